@@ -1,0 +1,20 @@
+Partial Class ChangePSRConfiguration
+	Inherits _Base
+
+	<System.Diagnostics.DebuggerNonUserCode()> _
+	Public Sub New()
+		InitializeComponent()
+	End Sub
+	'Form overrides dispose to clean up the component list.
+	<System.Diagnostics.DebuggerNonUserCode()> _
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing AndAlso components IsNot Nothing Then
+			components.Dispose()
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+
+End Class

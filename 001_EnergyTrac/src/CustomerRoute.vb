@@ -1,0 +1,364 @@
+Imports RenroRia
+Imports System.IO
+
+Public Class CustomerRoute
+    Inherits _Base
+
+#Region "User Defined classes"
+    Dim objclsDisplayFile As New clsDisplayFile
+#End Region
+
+#Region "User Defined Variables"
+    Dim dsDisplay As New DataSet
+    Dim dsDataSet As New DataSet
+#End Region
+
+    Public Shared fileStream As FileStream
+    Public Shared streamWriter As StreamWriter
+
+#Region "Variables"
+    Dim dsRouteList As New DataSet
+    Dim strErrmsg As String
+    Dim strCurrentRouteSortOrder As String
+    Dim intRecordCount As Integer
+    Dim tblLocations As New DataTable
+    Dim strCommandText As String
+    Dim objLookUp As New Lookup
+    Dim objclsCustomer As New clsCustomer
+    Dim dsCustomerTankInfo As New DataSet
+    Dim intCurrentTotalPages As Integer
+    Dim strPrinterName As String = String.Empty
+#End Region
+
+    Private Sub CustomerRoute_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        Try
+            If Startup.objConfiguration.ShowShortCutKey = True Then
+                If e.KeyCode = Keys.F4 Then btnPrint.PerformClick()
+                If e.KeyCode = Keys.F3 Then btnCreateInvoice.PerformClick()
+                If e.KeyCode = Keys.PageUp Then btnPageUp.PerformClick()
+                If e.KeyCode = Keys.PageDown Then btnPageDown.PerformClick()
+                If e.KeyCode = Keys.Escape Then btnClose.PerformClick()
+                If e.KeyCode = Keys.F1 Then btnHelp.PerformClick()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub CustomerRoute_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            If (Startup.objConfiguration.ShowShortCutKey = True) Then
+                btnPrint.Caption = "F4 - " & btnPrint.Caption
+                btnPageUp.Caption = "PageUp - " & btnPageUp.Caption
+                btnPageDown.Caption = "PageDown - " & btnPageDown.Caption
+
+
+                btnCreateInvoice.Caption = "F3 - " & btnCreateInvoice.Caption
+                btnClose.Caption = "Esc - " & btnClose.Caption
+                btnHelp.Caption = "F1 - " & btnHelp.Caption
+            End If
+            strHostName = Startup.objConfiguration.HostType
+            strCustomerID = Startup.objConfiguration.ListReturnValue
+            strRouteCustomerID = Startup.objConfiguration.ListReturnValue
+
+            If Not objclsCustomer.GetCustomerRouteView(strHostName, strCustomerID, strRouteCustomerID, dsCustomerTankInfo, strErrmsg) Then
+                Throw New Exception
+            Else
+                grdCustomerRoute.DataSource = dsCustomerTankInfo.Tables("CustomerTankInfo")
+                grvCustomerRoute.OptionsBehavior.Editable = False
+                grvCustomerRoute.BestFitColumns()
+                grvCustomerRoute.OptionsView.ColumnAutoWidth = True
+                grvCustomerRoute.OptionsSelection.EnableAppearanceFocusedCell = False
+                grvCustomerRoute.OptionsCustomization.AllowSort = False
+                Startup.objConfiguration.RouteDirectCustomer = Startup.objConfiguration.ListReturnValue
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub btnPrint_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
+        Dim strHour As String
+        Dim strMinute As String
+        Dim arrCustomerRouteInfo(,) As String
+        Dim intColumnCount As Integer
+        Dim intDisplayLineCount As Integer
+        Dim strDisplayString As String
+        Dim intLoop As Integer
+        Dim intRowLoop As Integer
+        Dim oColumn As DataColumn
+        Dim intloop12 As Integer
+        Dim objstreamwriter As StreamWriter
+        Dim objExportPDFOptions As DevExpress.XtraPrinting.PdfExportOptions
+        Dim currentDateTime As String
+
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            If Startup.objConfiguration.RouteSelected = True Then Exit Sub
+            If dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count > 0 Then
+                intCurrentTotalPages = Math.Round(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count / 55)
+                If intCurrentTotalPages = 0 Then intCurrentTotalPages = 1
+                If MessageBox.Show("You have chosen to print the report of approximately " & Trim(intCurrentTotalPages) & " pages." & vbNewLine & "Do you want to continue?", "Warning!", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+                    Me.Refresh()
+                    intDisplayLineCount = 1
+                    strDisplayString = ""
+                    intloop12 = 1
+                    If Startup.objConfiguration.DevExpressReports = "Y" Then
+                        Dim objCustomerRouteReport As New ViewCustomerRouteReport(strHostName, strCustomerID, strRouteCustomerID)
+                        Dim fileName As String = Application.StartupPath + "\invoice.pdf"
+                        objExportPDFOptions = objCustomerRouteReport.ExportOptions.Pdf
+                        objExportPDFOptions.Compressed = True
+                        objExportPDFOptions.ImageQuality = DevExpress.XtraPrinting.PdfJpegImageQuality.Low
+                        objExportPDFOptions.NeverEmbeddedFonts = "Tahoma;Courier New"
+                        objExportPDFOptions.DocumentOptions.Application = "Energy Trac"
+                        objCustomerRouteReport.ExportToPdf(fileName)
+                        objCustomerRouteReport.ShowPrintStatusDialog = False
+                        objCustomerRouteReport.PrintingSystem.ShowMarginsWarning = False
+                        objCustomerRouteReport.Print(Startup.objConfiguration.PrinterName)
+                    Else
+                        currentDateTime = Trim(Date.Now.Month) + "/" + Trim(Date.Now.Day) + "/" + Trim(Date.Now.Year)
+                        If Len(Trim(Date.Now.Hour)) = 1 Then
+                            strHour = "0" & Trim(Date.Now.Hour)
+                        Else
+                            strHour = Trim(Date.Now.Hour)
+                        End If
+                        If Len(Trim(Date.Now.Minute)) = 1 Then
+                            strMinute = "0" & Trim(Date.Now.Minute)
+                        Else
+                            strMinute = Trim(Date.Now.Minute)
+                        End If
+                        If Not File.Exists(Application.StartupPath & "\invoice.prn") Then
+                            objstreamwriter = File.CreateText(Application.StartupPath & "\invoice.prn")
+                        Else
+                            File.Delete(Application.StartupPath & "\invoice.prn")
+                            objstreamwriter = File.CreateText(Application.StartupPath & "\invoice.prn")
+                        End If
+                        objstreamwriter.Write(Chr(29) & "" & Chr(15))
+                        objstreamwriter.WriteLine("")
+                        objstreamwriter.WriteLine("")
+
+                        objstreamwriter.WriteLine(Space(66 - CInt(Len(Trim(UCase(Startup.objConfiguration.DataViewerSelectionName))) / 2)) & UCase(Startup.objConfiguration.DataViewerSelectionName))
+                        objstreamwriter.WriteLine("")
+                        objstreamwriter.WriteLine("Page: " & Trim(intloop12))
+                        objstreamwriter.WriteLine("")
+                        objstreamwriter.WriteLine("Driver: " & Trim(Startup.objConfiguration.DriverID) & Space(1) & Trim(Startup.objConfiguration.DriverName))
+                        objstreamwriter.WriteLine("Date: " & Trim(currentDateTime))
+                        objstreamwriter.WriteLine("Time: " & Trim(strHour) & ":" & Trim(strMinute))
+                        objstreamwriter.WriteLine("")
+                        objstreamwriter.WriteLine("")
+                        intColumnCount = dsCustomerTankInfo.Tables("CustomerTankInfo").Columns.Count - 1
+                        ReDim arrCustomerRouteInfo(intColumnCount, 3)
+                        intLoop = 0
+                        dt = dsCustomerTankInfo.Tables("CustomerTankInfo").Clone
+                        dt.TableName = "tblSchema"
+                        If dsCustomerTankInfo.Tables.Contains("tblSchema") Then
+                            dsCustomerTankInfo.Tables.Remove("tblSchema")
+                        End If
+                        dsCustomerTankInfo.Tables.Add(dt)
+                        For Each oColumn In dsCustomerTankInfo.Tables("tblSchema").Columns
+                            arrCustomerRouteInfo(intLoop, 0) = oColumn.ColumnName
+                            arrCustomerRouteInfo(intLoop, 1) = oColumn.DataType.Name
+                            arrCustomerRouteInfo(intLoop, 2) = Trim(Len(oColumn.ColumnName))
+                            intLoop = intLoop + 1
+                        Next
+                        SetMaxWidthValues(arrCustomerRouteInfo, dsCustomerTankInfo, "CustomerTankInfo")
+                        For intLoop = 0 To UBound(arrCustomerRouteInfo)
+                            strDisplayString = strDisplayString & Trim(arrCustomerRouteInfo(intLoop, 0)) & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(Trim(arrCustomerRouteInfo(intLoop, 0))))
+                        Next
+                        objstreamwriter.WriteLine(strDisplayString)
+                        objstreamwriter.WriteLine("")
+                        objstreamwriter.WriteLine("")
+                        intDisplayLineCount = 14
+                        For intRowLoop = 0 To dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count - 1
+                            strDisplayString = ""
+                            For intLoop = 0 To UBound(arrCustomerRouteInfo)
+                                If Not IsDBNull(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop)) Then
+                                    strDisplayString = strDisplayString & RTrim(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop)) & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(RTrim(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop))))
+                                Else
+                                    strDisplayString = strDisplayString & " " & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(" "))
+                                End If
+                            Next
+                            objstreamwriter.WriteLine(strDisplayString)
+                            If intDisplayLineCount > 55 Then
+                                If intRowLoop <= dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count - 1 Then
+                                    intloop12 = intloop12 + 1
+                                    objstreamwriter.Write(Chr(12))
+                                    objstreamwriter.WriteLine("")
+                                    objstreamwriter.WriteLine("")
+                                    objstreamwriter.WriteLine(Space(66 - CInt(Len(Trim(UCase(Startup.objConfiguration.DataViewerSelectionName))) / 2)) & UCase(Startup.objConfiguration.DataViewerSelectionName))
+                                    objstreamwriter.WriteLine("")
+                                    objstreamwriter.WriteLine("Page: " & Trim(intloop12))
+                                    objstreamwriter.WriteLine("")
+                                    objstreamwriter.WriteLine("Driver: " & Trim(Startup.objConfiguration.DriverID))
+                                    objstreamwriter.WriteLine("Date: " & Trim(currentDateTime))
+                                    objstreamwriter.WriteLine("Time: " & Trim(strHour) & ":" & Trim(strMinute))
+                                    objstreamwriter.WriteLine("")
+                                    objstreamwriter.WriteLine("")
+                                    strDisplayString = ""
+                                    For intLoop = 0 To UBound(arrCustomerRouteInfo)
+                                        strDisplayString = strDisplayString & Trim(arrCustomerRouteInfo(intLoop, 0)) & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(Trim(arrCustomerRouteInfo(intLoop, 0))))
+                                    Next
+                                    objstreamwriter.WriteLine(strDisplayString)
+                                    objstreamwriter.WriteLine("")
+                                    objstreamwriter.WriteLine("")
+                                    strDisplayString = ""
+                                    intDisplayLineCount = 14
+                                End If
+                            End If
+                            intDisplayLineCount = intDisplayLineCount + 1
+                        Next
+                        objstreamwriter.WriteLine(Chr(12))
+                        objstreamwriter.WriteLine(Chr(26))
+                        objstreamwriter.Close()
+                        strPrinterName = Startup.objConfiguration.PrinterName
+                        If Startup.objConfiguration.MeterType <> 2 Then
+                            clsRawPrint.SendFileToPrinter(strPrinterName, Application.StartupPath & "\invoice.prn")
+                        Else
+                            clsMeterInterface.ProcessMeterPrint(Application.StartupPath & "\invoice.prn", Startup.objConfiguration.PrintExtraLCCharacter.Trim)
+                        End If
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+    Private Sub SetMaxWidthValues(ByRef arrColumns As Array, ByVal dsData As DataSet, ByVal strTableName As String)
+        'This will set the column width values to the longest characters so it will be used for desired padding.
+        Dim intLen As Integer
+        Dim intColumnLoop As Integer
+        Dim intRowLoop As Integer
+        Try
+            For intRowLoop = 0 To dsCustomerTankInfo.Tables(strTableName).Rows.Count - 1
+                For intColumnLoop = 0 To UBound(arrColumns)
+                    If Not IsDBNull(dsData.Tables(strTableName).Rows(intRowLoop).Item(intColumnLoop)) Then
+                        intLen = Len(Trim(dsData.Tables(strTableName).Rows(intRowLoop).Item(intColumnLoop)))
+                    Else
+                        intLen = 0
+                    End If
+                    If intLen > CInt(arrColumns(intColumnLoop, 2)) Then
+                        arrColumns(intColumnLoop, 2) = Trim(intLen)
+                    End If
+                Next
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub btnCreateInvoice_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCreateInvoice.ItemClick
+        Try
+            If dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count > 0 Then
+                Startup.objConfiguration.RouteDirect = True
+                Startup.objConfiguration.customerrouteselected = True
+                Startup.objConfiguration.DirectAccess = True
+                Startup.objConfiguration.EditFormName = "Invoice"
+                Dim objInvoice As New Invoice
+                objInvoice.ShowInTaskbar = False
+                objInvoice.ShowDialog()
+                Me.Close()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub btnPageUp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPageUp.ItemClick
+        Try
+            If grvCustomerRoute.FocusedRowHandle > -1 Then
+                grvCustomerRoute.FocusedRowHandle = grvCustomerRoute.FocusedRowHandle - 1
+            End If
+        Catch ex As Exception
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub btnClose_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick
+        Try
+            Me.Close()
+        Catch ex As Exception
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub btnPageDown_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPageDown.ItemClick
+        Try
+            If grvCustomerRoute.FocusedRowHandle < grvCustomerRoute.RowCount Then
+                grvCustomerRoute.FocusedRowHandle = grvCustomerRoute.FocusedRowHandle + 1
+            End If
+        Catch ex As Exception
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Private Sub btnHelp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHelp.ItemClick
+        Try
+            Help.ShowHelp(Me, Application.StartupPath & "\HelpFiles\" & "ETHelp.chm", "etcustsearch.htm")
+        Catch ex As Exception
+            WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+    Dim intloop As Integer
+    Dim strHostName As String
+    Dim strCustomerID As String
+    Dim strRouteCustomerID As String
+    Dim dt As New DataTable
+    'Modified Redmine 1729
+    'Start
+    Public Sub OpenFile()
+        Dim logFileName As String
+        Try
+            If Not Directory.Exists(Application.StartupPath & "\ETLogs") Then
+                Directory.CreateDirectory(Application.StartupPath & "\ETLogs")
+            End If
+            logFileName = Application.StartupPath & "\ETLogs\" & "ETLogs-" & Replace(Now.ToShortDateString.Trim, "/", "_", 1, -1, CompareMethod.Binary) + ".log"
+            If (File.Exists(logFileName)) Then
+                fileStream = New FileStream(logFileName, FileMode.Append, FileAccess.Write)
+            Else
+                fileStream = New FileStream(logFileName, FileMode.Create, FileAccess.Write)
+            End If
+            streamWriter = New StreamWriter(fileStream)
+        Catch ex As Exception
+            MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+
+    End Sub
+
+    Public Sub WriteLog(ByVal strComments As String)
+        Try
+            OpenFile()
+            streamWriter.WriteLine(Date.Now + "  " + strComments)
+            streamWriter.WriteLine("-------------------------------------------------------------------------------------------------------------------------")
+            CloseFile()
+        Catch ex As Exception
+            MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+
+    End Sub
+
+    Public Sub CloseFile()
+        Try
+            streamWriter.Close()
+            fileStream.Close()
+        Catch ex As Exception
+            MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Public Function FindLineNumber(ByVal ex1 As Exception) As String
+
+        Try
+            Dim trace As New StackTrace(ex1, True)
+            Dim frame As StackFrame = trace.GetFrame(trace.FrameCount() - 1)
+
+            Dim intExLineNumber As Integer = frame.GetFileLineNumber
+
+            Return Convert.ToString(intExLineNumber)
+
+        Catch ex As Exception
+            Return "Line Number not found."
+
+        End Try
+
+    End Function
+    'End
+End Class

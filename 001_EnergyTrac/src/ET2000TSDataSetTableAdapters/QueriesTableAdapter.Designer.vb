@@ -1,0 +1,634 @@
+Option Strict Off
+Option Explicit On
+
+Namespace ET2000TSDataSetTableAdapters
+    
+    Partial Public Class QueriesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetTicketComment(ByVal chrCommentType As String, ByRef chrTicketComment As String, ByVal chrTicketNo As String, ByVal dtBillingDate As Global.System.Nullable(Of Date)) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(66),Global.System.Data.SqlClient.SqlCommand)
+            If (chrCommentType Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(chrCommentType,String)
+            End If
+            If (chrTicketComment Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(chrTicketComment,String)
+            End If
+            If (chrTicketNo Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(chrTicketNo,String)
+            End If
+            If (dtBillingDate.HasValue = true) Then
+                command.Parameters(4).Value = CType(dtBillingDate.Value,Date)
+            Else
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((command.Parameters(2).Value Is Nothing)  _
+                        OrElse (command.Parameters(2).Value.GetType Is  _
+                            GetType(Global.System.DBNull))) Then
+                chrTicketComment = Nothing
+            Else
+                chrTicketComment = CType(command.Parameters(2).Value,String)
+            End If
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetTransferAmounts(ByVal chrItem1 As String, ByVal chrItem2 As String, ByVal chrItem3 As String, ByVal chrItem4 As String, ByVal chrItem5 As String, ByVal chrItem6 As String, ByVal chrItem7 As String, ByVal chrItem8 As String, ByVal chrItem9 As String, ByVal chrHostType As String, ByVal chrShowTotals As String, ByVal intKey As Global.System.Nullable(Of Integer)) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(67),Global.System.Data.SqlClient.SqlCommand)
+            If (chrItem1 Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(chrItem1,String)
+            End If
+            If (chrItem2 Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(chrItem2,String)
+            End If
+            If (chrItem3 Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(chrItem3,String)
+            End If
+            If (chrItem4 Is Nothing) Then
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(4).Value = CType(chrItem4,String)
+            End If
+            If (chrItem5 Is Nothing) Then
+                command.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(5).Value = CType(chrItem5,String)
+            End If
+            If (chrItem6 Is Nothing) Then
+                command.Parameters(6).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(6).Value = CType(chrItem6,String)
+            End If
+            If (chrItem7 Is Nothing) Then
+                command.Parameters(7).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(7).Value = CType(chrItem7,String)
+            End If
+            If (chrItem8 Is Nothing) Then
+                command.Parameters(8).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(8).Value = CType(chrItem8,String)
+            End If
+            If (chrItem9 Is Nothing) Then
+                command.Parameters(9).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(9).Value = CType(chrItem9,String)
+            End If
+            If (chrHostType Is Nothing) Then
+                command.Parameters(10).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(10).Value = CType(chrHostType,String)
+            End If
+            If (chrShowTotals Is Nothing) Then
+                command.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(11).Value = CType(chrShowTotals,String)
+            End If
+            If (intKey.HasValue = true) Then
+                command.Parameters(12).Value = CType(intKey.Value,Integer)
+            Else
+                command.Parameters(12).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetTransferAmountsRebuild(ByVal chrItem1 As String, ByVal chrItem2 As String, ByVal chrItem3 As String, ByVal chrItem4 As String, ByVal chrItem5 As String, ByVal chrItem6 As String, ByVal chrItem7 As String, ByVal chrItem8 As String, ByVal chrItem9 As String, ByVal chrHostType As String, ByVal chrShowTotals As String, ByVal intKey As Global.System.Nullable(Of Integer), ByVal dtBillingDate As Global.System.Nullable(Of Date)) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(68),Global.System.Data.SqlClient.SqlCommand)
+            If (chrItem1 Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(chrItem1,String)
+            End If
+            If (chrItem2 Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(chrItem2,String)
+            End If
+            If (chrItem3 Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(chrItem3,String)
+            End If
+            If (chrItem4 Is Nothing) Then
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(4).Value = CType(chrItem4,String)
+            End If
+            If (chrItem5 Is Nothing) Then
+                command.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(5).Value = CType(chrItem5,String)
+            End If
+            If (chrItem6 Is Nothing) Then
+                command.Parameters(6).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(6).Value = CType(chrItem6,String)
+            End If
+            If (chrItem7 Is Nothing) Then
+                command.Parameters(7).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(7).Value = CType(chrItem7,String)
+            End If
+            If (chrItem8 Is Nothing) Then
+                command.Parameters(8).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(8).Value = CType(chrItem8,String)
+            End If
+            If (chrItem9 Is Nothing) Then
+                command.Parameters(9).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(9).Value = CType(chrItem9,String)
+            End If
+            If (chrHostType Is Nothing) Then
+                command.Parameters(10).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(10).Value = CType(chrHostType,String)
+            End If
+            If (chrShowTotals Is Nothing) Then
+                command.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(11).Value = CType(chrShowTotals,String)
+            End If
+            If (intKey.HasValue = true) Then
+                command.Parameters(12).Value = CType(intKey.Value,Integer)
+            Else
+                command.Parameters(12).Value = Global.System.DBNull.Value
+            End If
+            If (dtBillingDate.HasValue = true) Then
+                command.Parameters(13).Value = CType(dtBillingDate.Value,Date)
+            Else
+                command.Parameters(13).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetVoidedInvoices(ByVal chrTicketList As String) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(69),Global.System.Data.SqlClient.SqlCommand)
+            If (chrTicketList Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(chrTicketList,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function InsertCashDiscount(ByVal chrTicketID As String, ByVal chrCustomerID As String, ByVal decTankNo As String, ByVal dtBillingDate As Global.System.Nullable(Of Date), ByVal decAmount As Global.System.Nullable(Of Decimal), ByVal decQuantity As Global.System.Nullable(Of Decimal), ByVal decUnitPrice As Global.System.Nullable(Of Decimal), ByVal chrUOM As String, ByVal chrDescription As String, ByVal decTankFull As Global.System.Nullable(Of Decimal), ByVal chrRecType As String, ByVal chrDriverID As String, ByVal chrPayType As String, ByVal decDiscountPU As Global.System.Nullable(Of Decimal), ByVal chrTermCode As String, ByVal chrSalesAcct As String, ByVal chrItemID As String, ByVal chrCardNo As String, ByVal chrDiscountDesc1 As String, ByVal decDiscountPU1 As Global.System.Nullable(Of Decimal), ByVal decDiscountAmount1 As Global.System.Nullable(Of Decimal), ByVal chrDiscountDesc2 As String, ByVal decDiscountPU2 As Global.System.Nullable(Of Decimal), ByVal decDiscountAmount2 As Global.System.Nullable(Of Decimal), ByVal chrDiscountDesc3 As String, ByVal decDiscountPU3 As Global.System.Nullable(Of Decimal), ByVal decDiscountAmount3 As Global.System.Nullable(Of Decimal), ByVal decDiscAvail As Global.System.Nullable(Of Decimal), ByVal chrSplitLocation As String, ByVal chrSplitLot As String, ByVal chrDetOrTax As String, ByVal chrLegend As String, ByVal chrTermsDesc As String, ByVal decPpdApplied As Global.System.Nullable(Of Decimal), ByVal bitVoid As Global.System.Nullable(Of Boolean), ByVal bitTransmited As Global.System.Nullable(Of Boolean), ByVal chrDiscountAcct As String, ByVal chrSalesTaxAcct As String, ByVal decAmountTaxed As Global.System.Nullable(Of Decimal), ByVal chrSalesTaxID As String, ByVal chrFuelTaxID As String, ByVal intPBKey As Global.System.Nullable(Of Integer), ByVal chrStatusCode As String, ByVal chrFullType As String, ByVal chrComment As String) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(70),Global.System.Data.SqlClient.SqlCommand)
+            If (chrTicketID Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(chrTicketID,String)
+            End If
+            If (chrCustomerID Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(chrCustomerID,String)
+            End If
+            If (decTankNo Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(decTankNo,String)
+            End If
+            If (dtBillingDate.HasValue = true) Then
+                command.Parameters(4).Value = CType(dtBillingDate.Value,Date)
+            Else
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            If (decAmount.HasValue = true) Then
+                command.Parameters(5).Value = CType(decAmount.Value,Decimal)
+            Else
+                command.Parameters(5).Value = Global.System.DBNull.Value
+            End If
+            If (decQuantity.HasValue = true) Then
+                command.Parameters(6).Value = CType(decQuantity.Value,Decimal)
+            Else
+                command.Parameters(6).Value = Global.System.DBNull.Value
+            End If
+            If (decUnitPrice.HasValue = true) Then
+                command.Parameters(7).Value = CType(decUnitPrice.Value,Decimal)
+            Else
+                command.Parameters(7).Value = Global.System.DBNull.Value
+            End If
+            If (chrUOM Is Nothing) Then
+                command.Parameters(8).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(8).Value = CType(chrUOM,String)
+            End If
+            If (chrDescription Is Nothing) Then
+                command.Parameters(9).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(9).Value = CType(chrDescription,String)
+            End If
+            If (decTankFull.HasValue = true) Then
+                command.Parameters(10).Value = CType(decTankFull.Value,Decimal)
+            Else
+                command.Parameters(10).Value = Global.System.DBNull.Value
+            End If
+            If (chrRecType Is Nothing) Then
+                command.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(11).Value = CType(chrRecType,String)
+            End If
+            If (chrDriverID Is Nothing) Then
+                command.Parameters(12).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(12).Value = CType(chrDriverID,String)
+            End If
+            If (chrPayType Is Nothing) Then
+                command.Parameters(13).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(13).Value = CType(chrPayType,String)
+            End If
+            If (decDiscountPU.HasValue = true) Then
+                command.Parameters(14).Value = CType(decDiscountPU.Value,Decimal)
+            Else
+                command.Parameters(14).Value = Global.System.DBNull.Value
+            End If
+            If (chrTermCode Is Nothing) Then
+                command.Parameters(15).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(15).Value = CType(chrTermCode,String)
+            End If
+            If (chrSalesAcct Is Nothing) Then
+                command.Parameters(16).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(16).Value = CType(chrSalesAcct,String)
+            End If
+            If (chrItemID Is Nothing) Then
+                command.Parameters(17).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(17).Value = CType(chrItemID,String)
+            End If
+            If (chrCardNo Is Nothing) Then
+                command.Parameters(18).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(18).Value = CType(chrCardNo,String)
+            End If
+            If (chrDiscountDesc1 Is Nothing) Then
+                command.Parameters(19).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(19).Value = CType(chrDiscountDesc1,String)
+            End If
+            If (decDiscountPU1.HasValue = true) Then
+                command.Parameters(20).Value = CType(decDiscountPU1.Value,Decimal)
+            Else
+                command.Parameters(20).Value = Global.System.DBNull.Value
+            End If
+            If (decDiscountAmount1.HasValue = true) Then
+                command.Parameters(21).Value = CType(decDiscountAmount1.Value,Decimal)
+            Else
+                command.Parameters(21).Value = Global.System.DBNull.Value
+            End If
+            If (chrDiscountDesc2 Is Nothing) Then
+                command.Parameters(22).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(22).Value = CType(chrDiscountDesc2,String)
+            End If
+            If (decDiscountPU2.HasValue = true) Then
+                command.Parameters(23).Value = CType(decDiscountPU2.Value,Decimal)
+            Else
+                command.Parameters(23).Value = Global.System.DBNull.Value
+            End If
+            If (decDiscountAmount2.HasValue = true) Then
+                command.Parameters(24).Value = CType(decDiscountAmount2.Value,Decimal)
+            Else
+                command.Parameters(24).Value = Global.System.DBNull.Value
+            End If
+            If (chrDiscountDesc3 Is Nothing) Then
+                command.Parameters(25).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(25).Value = CType(chrDiscountDesc3,String)
+            End If
+            If (decDiscountPU3.HasValue = true) Then
+                command.Parameters(26).Value = CType(decDiscountPU3.Value,Decimal)
+            Else
+                command.Parameters(26).Value = Global.System.DBNull.Value
+            End If
+            If (decDiscountAmount3.HasValue = true) Then
+                command.Parameters(27).Value = CType(decDiscountAmount3.Value,Decimal)
+            Else
+                command.Parameters(27).Value = Global.System.DBNull.Value
+            End If
+            If (decDiscAvail.HasValue = true) Then
+                command.Parameters(28).Value = CType(decDiscAvail.Value,Decimal)
+            Else
+                command.Parameters(28).Value = Global.System.DBNull.Value
+            End If
+            If (chrSplitLocation Is Nothing) Then
+                command.Parameters(29).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(29).Value = CType(chrSplitLocation,String)
+            End If
+            If (chrSplitLot Is Nothing) Then
+                command.Parameters(30).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(30).Value = CType(chrSplitLot,String)
+            End If
+            If (chrDetOrTax Is Nothing) Then
+                command.Parameters(31).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(31).Value = CType(chrDetOrTax,String)
+            End If
+            If (chrLegend Is Nothing) Then
+                command.Parameters(32).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(32).Value = CType(chrLegend,String)
+            End If
+            If (chrTermsDesc Is Nothing) Then
+                command.Parameters(33).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(33).Value = CType(chrTermsDesc,String)
+            End If
+            If (decPpdApplied.HasValue = true) Then
+                command.Parameters(34).Value = CType(decPpdApplied.Value,Decimal)
+            Else
+                command.Parameters(34).Value = Global.System.DBNull.Value
+            End If
+            If (bitVoid.HasValue = true) Then
+                command.Parameters(35).Value = CType(bitVoid.Value,Boolean)
+            Else
+                command.Parameters(35).Value = Global.System.DBNull.Value
+            End If
+            If (bitTransmited.HasValue = true) Then
+                command.Parameters(36).Value = CType(bitTransmited.Value,Boolean)
+            Else
+                command.Parameters(36).Value = Global.System.DBNull.Value
+            End If
+            If (chrDiscountAcct Is Nothing) Then
+                command.Parameters(37).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(37).Value = CType(chrDiscountAcct,String)
+            End If
+            If (chrSalesTaxAcct Is Nothing) Then
+                command.Parameters(38).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(38).Value = CType(chrSalesTaxAcct,String)
+            End If
+            If (decAmountTaxed.HasValue = true) Then
+                command.Parameters(39).Value = CType(decAmountTaxed.Value,Decimal)
+            Else
+                command.Parameters(39).Value = Global.System.DBNull.Value
+            End If
+            If (chrSalesTaxID Is Nothing) Then
+                command.Parameters(40).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(40).Value = CType(chrSalesTaxID,String)
+            End If
+            If (chrFuelTaxID Is Nothing) Then
+                command.Parameters(41).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(41).Value = CType(chrFuelTaxID,String)
+            End If
+            If (intPBKey.HasValue = true) Then
+                command.Parameters(42).Value = CType(intPBKey.Value,Integer)
+            Else
+                command.Parameters(42).Value = Global.System.DBNull.Value
+            End If
+            If (chrStatusCode Is Nothing) Then
+                command.Parameters(43).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(43).Value = CType(chrStatusCode,String)
+            End If
+            If (chrFullType Is Nothing) Then
+                command.Parameters(44).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(44).Value = CType(chrFullType,String)
+            End If
+            If (chrComment Is Nothing) Then
+                command.Parameters(45).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(45).Value = CType(chrComment,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function InsertDeliveryDocumentDetail(ByVal chrTicketID As String, ByVal chrCustomerID As String, ByVal decTankNo As String, ByVal dtBillingDate As Global.System.Nullable(Of Date), ByVal chrRecType As String, ByVal chrDriverID As String, ByVal chrItemID As String, ByVal decQuantity As Global.System.Nullable(Of Decimal), ByVal decUnitPrice As Global.System.Nullable(Of Decimal), ByVal chrTax As String, ByVal chrPriceSchd As String, ByVal chrOvrDesc As String, ByVal chrMinorNo As String, ByVal chrSupplNo As String, ByVal chrOtherNo As String, ByVal chrReserved As String, ByVal bitTransmited As Global.System.Nullable(Of Boolean), ByVal chrTermCode As String, ByVal chrDetOrTax As String, ByVal chrTranType As String, ByVal intPBKey As Global.System.Nullable(Of Integer), ByVal chrStatusCode As String, ByVal chrComment As String) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(71),Global.System.Data.SqlClient.SqlCommand)
+            If (chrTicketID Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(chrTicketID,String)
+            End If
+            If (chrCustomerID Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(chrCustomerID,String)
+            End If
+            If (decTankNo Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(decTankNo,String)
+            End If
+            If (dtBillingDate.HasValue = true) Then
+                command.Parameters(4).Value = CType(dtBillingDate.Value,Date)
+            Else
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            If (chrRecType Is Nothing) Then
+                command.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(5).Value = CType(chrRecType,String)
+            End If
+            If (chrDriverID Is Nothing) Then
+                command.Parameters(6).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(6).Value = CType(chrDriverID,String)
+            End If
+            If (chrItemID Is Nothing) Then
+                command.Parameters(7).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(7).Value = CType(chrItemID,String)
+            End If
+            If (decQuantity.HasValue = true) Then
+                command.Parameters(8).Value = CType(decQuantity.Value,Decimal)
+            Else
+                command.Parameters(8).Value = Global.System.DBNull.Value
+            End If
+            If (decUnitPrice.HasValue = true) Then
+                command.Parameters(9).Value = CType(decUnitPrice.Value,Decimal)
+            Else
+                command.Parameters(9).Value = Global.System.DBNull.Value
+            End If
+            If (chrTax Is Nothing) Then
+                command.Parameters(10).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(10).Value = CType(chrTax,String)
+            End If
+            If (chrPriceSchd Is Nothing) Then
+                command.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(11).Value = CType(chrPriceSchd,String)
+            End If
+            If (chrOvrDesc Is Nothing) Then
+                command.Parameters(12).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(12).Value = CType(chrOvrDesc,String)
+            End If
+            If (chrMinorNo Is Nothing) Then
+                command.Parameters(13).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(13).Value = CType(chrMinorNo,String)
+            End If
+            If (chrSupplNo Is Nothing) Then
+                command.Parameters(14).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(14).Value = CType(chrSupplNo,String)
+            End If
+            If (chrOtherNo Is Nothing) Then
+                command.Parameters(15).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(15).Value = CType(chrOtherNo,String)
+            End If
+            If (chrReserved Is Nothing) Then
+                command.Parameters(16).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(16).Value = CType(chrReserved,String)
+            End If
+            If (bitTransmited.HasValue = true) Then
+                command.Parameters(17).Value = CType(bitTransmited.Value,Boolean)
+            Else
+                command.Parameters(17).Value = Global.System.DBNull.Value
+            End If
+            If (chrTermCode Is Nothing) Then
+                command.Parameters(18).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(18).Value = CType(chrTermCode,String)
+            End If
+            If (chrDetOrTax Is Nothing) Then
+                command.Parameters(19).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(19).Value = CType(chrDetOrTax,String)
+            End If
+            If (chrTranType Is Nothing) Then
+                command.Parameters(20).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(20).Value = CType(chrTranType,String)
+            End If
+            If (intPBKey.HasValue = true) Then
+                command.Parameters(21).Value = CType(intPBKey.Value,Integer)
+            Else
+                command.Parameters(21).Value = Global.System.DBNull.Value
+            End If
+            If (chrStatusCode Is Nothing) Then
+                command.Parameters(22).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(22).Value = CType(chrStatusCode,String)
+            End If
+            If (chrComment Is Nothing) Then
+                command.Parameters(23).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(23).Value = CType(chrComment,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+    End Class
+    
+End Namespace

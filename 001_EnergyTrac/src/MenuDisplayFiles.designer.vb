@@ -1,0 +1,388 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MenuDisplayFiles
+    Inherits Energy_Trac._Base
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+    Me.components = New System.ComponentModel.Container
+    Me.lblHeader = New DevExpress.XtraEditors.LabelControl
+    Me.btnViewAvailableDiscounts = New DevExpress.XtraEditors.SimpleButton
+    Me.btnViewTermsCodes = New DevExpress.XtraEditors.SimpleButton
+    Me.btnViewInventoryItems = New DevExpress.XtraEditors.SimpleButton
+    Me.btnViewProductPrices = New DevExpress.XtraEditors.SimpleButton
+    Me.btnViewFuelTaxes = New DevExpress.XtraEditors.SimpleButton
+    Me.btnViewCustomer = New DevExpress.XtraEditors.SimpleButton
+    Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+    Me.Bar1 = New DevExpress.XtraBars.Bar
+    Me.btnReturn = New DevExpress.XtraBars.BarLargeButtonItem
+    Me.btnAbout = New DevExpress.XtraBars.BarLargeButtonItem
+    Me.btnHelp = New DevExpress.XtraBars.BarLargeButtonItem
+    Me.Bar3 = New DevExpress.XtraBars.Bar
+    Me.lblVersion = New DevExpress.XtraBars.BarStaticItem
+    Me.lblCopyright = New DevExpress.XtraBars.BarStaticItem
+    Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl
+    Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl
+    Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl
+    Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl
+    Me.btnCertificatesForms = New DevExpress.XtraEditors.SimpleButton
+    Me.btnViewTankwagonInventory = New DevExpress.XtraEditors.SimpleButton
+    Me.lblCompany = New DevExpress.XtraEditors.LabelControl
+    Me.lblTime = New DevExpress.XtraEditors.LabelControl
+    Me.lblDate = New DevExpress.XtraEditors.LabelControl
+    Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+    CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+    Me.SuspendLayout()
+    '
+    'lblHeader
+    '
+    Me.lblHeader.Appearance.Font = New System.Drawing.Font("Tahoma", 16.0!)
+    Me.lblHeader.Location = New System.Drawing.Point(338, 105)
+    Me.lblHeader.Name = "lblHeader"
+    Me.lblHeader.Size = New System.Drawing.Size(114, 25)
+    Me.lblHeader.TabIndex = 23
+    Me.lblHeader.Text = "Display Files"
+    '
+    'btnViewAvailableDiscounts
+    '
+    Me.btnViewAvailableDiscounts.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewAvailableDiscounts.Appearance.Options.UseFont = True
+    Me.btnViewAvailableDiscounts.Appearance.Options.UseTextOptions = True
+    Me.btnViewAvailableDiscounts.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewAvailableDiscounts.Image = My.Resources.Resources.Discount
+    Me.btnViewAvailableDiscounts.Location = New System.Drawing.Point(400, 186)
+    Me.btnViewAvailableDiscounts.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewAvailableDiscounts.Name = "btnViewAvailableDiscounts"
+    Me.btnViewAvailableDiscounts.Size = New System.Drawing.Size(350, 57)
+    Me.btnViewAvailableDiscounts.TabIndex = 5
+    Me.btnViewAvailableDiscounts.TabStop = False
+    Me.btnViewAvailableDiscounts.Text = "  View Available Discounts"
+    '
+    'btnViewTermsCodes
+    '
+    Me.btnViewTermsCodes.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewTermsCodes.Appearance.Options.UseFont = True
+    Me.btnViewTermsCodes.Appearance.Options.UseTextOptions = True
+    Me.btnViewTermsCodes.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewTermsCodes.Image = My.Resources.Resources.TermsSetup
+    Me.btnViewTermsCodes.Location = New System.Drawing.Point(400, 261)
+    Me.btnViewTermsCodes.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewTermsCodes.Name = "btnViewTermsCodes"
+    Me.btnViewTermsCodes.Size = New System.Drawing.Size(350, 57)
+    Me.btnViewTermsCodes.TabIndex = 6
+    Me.btnViewTermsCodes.TabStop = False
+    Me.btnViewTermsCodes.Text = "  View Terms Codes"
+    '
+    'btnViewInventoryItems
+    '
+    Me.btnViewInventoryItems.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewInventoryItems.Appearance.Options.UseFont = True
+    Me.btnViewInventoryItems.Appearance.Options.UseTextOptions = True
+    Me.btnViewInventoryItems.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewInventoryItems.Image = My.Resources.Resources.PriceLevel
+    Me.btnViewInventoryItems.Location = New System.Drawing.Point(400, 336)
+    Me.btnViewInventoryItems.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewInventoryItems.Name = "btnViewInventoryItems"
+    Me.btnViewInventoryItems.Size = New System.Drawing.Size(350, 57)
+    Me.btnViewInventoryItems.TabIndex = 7
+    Me.btnViewInventoryItems.TabStop = False
+    Me.btnViewInventoryItems.Text = "  View Inventory Items"
+    '
+    'btnViewProductPrices
+    '
+    Me.btnViewProductPrices.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewProductPrices.Appearance.Options.UseFont = True
+    Me.btnViewProductPrices.Appearance.Options.UseTextOptions = True
+    Me.btnViewProductPrices.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewProductPrices.Image = My.Resources.Resources.Pricing
+    Me.btnViewProductPrices.Location = New System.Drawing.Point(35, 336)
+    Me.btnViewProductPrices.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewProductPrices.Name = "btnViewProductPrices"
+    Me.btnViewProductPrices.Size = New System.Drawing.Size(344, 57)
+    Me.btnViewProductPrices.TabIndex = 3
+    Me.btnViewProductPrices.TabStop = False
+    Me.btnViewProductPrices.Text = "  View Product Prices"
+    '
+    'btnViewFuelTaxes
+    '
+    Me.btnViewFuelTaxes.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewFuelTaxes.Appearance.Options.UseFont = True
+    Me.btnViewFuelTaxes.Appearance.Options.UseTextOptions = True
+    Me.btnViewFuelTaxes.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewFuelTaxes.Image = My.Resources.Resources.Tax
+    Me.btnViewFuelTaxes.Location = New System.Drawing.Point(35, 261)
+    Me.btnViewFuelTaxes.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewFuelTaxes.Name = "btnViewFuelTaxes"
+    Me.btnViewFuelTaxes.Size = New System.Drawing.Size(344, 57)
+    Me.btnViewFuelTaxes.TabIndex = 2
+    Me.btnViewFuelTaxes.TabStop = False
+    Me.btnViewFuelTaxes.Text = "  View Fuel Taxes"
+    '
+    'btnViewCustomer
+    '
+    Me.btnViewCustomer.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewCustomer.Appearance.Options.UseFont = True
+    Me.btnViewCustomer.Appearance.Options.UseTextOptions = True
+    Me.btnViewCustomer.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewCustomer.Image = My.Resources.Resources.Customers
+    Me.btnViewCustomer.Location = New System.Drawing.Point(36, 186)
+    Me.btnViewCustomer.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewCustomer.Name = "btnViewCustomer"
+    Me.btnViewCustomer.Size = New System.Drawing.Size(344, 57)
+    Me.btnViewCustomer.TabIndex = 1
+    Me.btnViewCustomer.TabStop = False
+    Me.btnViewCustomer.Text = "  View Customer Info"
+    '
+    'BarManager1
+    '
+    Me.BarManager1.AllowCustomization = False
+    Me.BarManager1.AllowQuickCustomization = False
+    Me.BarManager1.AllowShowToolbarsPopup = False
+    Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1, Me.Bar3})
+    Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+    Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+    Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+    Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+    Me.BarManager1.Form = Me
+    Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnReturn, Me.btnAbout, Me.lblVersion, Me.lblCopyright, Me.btnHelp})
+    Me.BarManager1.MaxItemId = 5
+    Me.BarManager1.StatusBar = Me.Bar3
+    '
+    'Bar1
+    '
+    Me.Bar1.BarItemHorzIndent = 15
+    Me.Bar1.BarItemVertIndent = 5
+    Me.Bar1.BarName = "Menu"
+    Me.Bar1.DockCol = 0
+    Me.Bar1.DockRow = 0
+    Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+    Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnReturn), New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.btnAbout, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph), New DevExpress.XtraBars.LinkPersistInfo(Me.btnHelp)})
+    Me.Bar1.OptionsBar.AllowQuickCustomization = False
+    Me.Bar1.OptionsBar.DrawDragBorder = False
+    Me.Bar1.OptionsBar.UseWholeRow = True
+    Me.Bar1.Text = "Tools"
+    '
+    'btnReturn
+    '
+    Me.btnReturn.Caption = "Return"
+    Me.btnReturn.Id = 0
+    Me.btnReturn.LargeGlyph = My.Resources.Resources.ReturnMenu
+    Me.btnReturn.Name = "btnReturn"
+    '
+    'btnAbout
+    '
+    Me.btnAbout.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+    Me.btnAbout.Caption = "About"
+    Me.btnAbout.Id = 1
+    Me.btnAbout.LargeGlyph = My.Resources.Resources.About
+    Me.btnAbout.Name = "btnAbout"
+    '
+    'btnHelp
+    '
+    Me.btnHelp.Glyph = My.Resources.Resources.Help
+    Me.btnHelp.Id = 4
+    Me.btnHelp.Name = "btnHelp"
+    '
+    'Bar3
+    '
+    Me.Bar3.BarName = "Status bar"
+    Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+    Me.Bar3.DockCol = 0
+    Me.Bar3.DockRow = 0
+    Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+    Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.lblVersion), New DevExpress.XtraBars.LinkPersistInfo(Me.lblCopyright)})
+    Me.Bar3.OptionsBar.AllowQuickCustomization = False
+    Me.Bar3.OptionsBar.DrawDragBorder = False
+    Me.Bar3.OptionsBar.UseWholeRow = True
+    Me.Bar3.Text = "Status bar"
+    '
+    'lblVersion
+    '
+    Me.lblVersion.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+    Me.lblVersion.Caption = "Energy Trac 4.0.1.101206"
+    Me.lblVersion.Id = 2
+    Me.lblVersion.Name = "lblVersion"
+    Me.lblVersion.TextAlignment = System.Drawing.StringAlignment.Near
+    '
+    'lblCopyright
+    '
+    Me.lblCopyright.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+    Me.lblCopyright.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+    Me.lblCopyright.Caption = "© Northwind Labs"
+    Me.lblCopyright.Id = 3
+    Me.lblCopyright.Name = "lblCopyright"
+    Me.lblCopyright.TextAlignment = System.Drawing.StringAlignment.Near
+    '
+    'barDockControlTop
+    '
+    Me.barDockControlTop.CausesValidation = False
+    Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+    Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+    Me.barDockControlTop.Size = New System.Drawing.Size(784, 65)
+    '
+    'barDockControlBottom
+    '
+    Me.barDockControlBottom.CausesValidation = False
+    Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+    Me.barDockControlBottom.Location = New System.Drawing.Point(0, 505)
+    Me.barDockControlBottom.Size = New System.Drawing.Size(784, 22)
+    '
+    'barDockControlLeft
+    '
+    Me.barDockControlLeft.CausesValidation = False
+    Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+    Me.barDockControlLeft.Location = New System.Drawing.Point(0, 65)
+    Me.barDockControlLeft.Size = New System.Drawing.Size(0, 440)
+    '
+    'barDockControlRight
+    '
+    Me.barDockControlRight.CausesValidation = False
+    Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+    Me.barDockControlRight.Location = New System.Drawing.Point(784, 65)
+    Me.barDockControlRight.Size = New System.Drawing.Size(0, 440)
+    '
+    'btnCertificatesForms
+    '
+    Me.btnCertificatesForms.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnCertificatesForms.Appearance.Options.UseFont = True
+    Me.btnCertificatesForms.Appearance.Options.UseTextOptions = True
+    Me.btnCertificatesForms.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnCertificatesForms.Image = My.Resources.Resources.Forms
+    Me.btnCertificatesForms.Location = New System.Drawing.Point(400, 411)
+    Me.btnCertificatesForms.LookAndFeel.SkinName = "Office Silver"
+    Me.btnCertificatesForms.Name = "btnCertificatesForms"
+    Me.btnCertificatesForms.Size = New System.Drawing.Size(350, 57)
+    Me.btnCertificatesForms.TabIndex = 8
+    Me.btnCertificatesForms.TabStop = False
+    Me.btnCertificatesForms.Text = "  Certificates / Forms / MSDS Menu"
+    '
+    'btnViewTankwagonInventory
+    '
+    Me.btnViewTankwagonInventory.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+    Me.btnViewTankwagonInventory.Appearance.Options.UseFont = True
+    Me.btnViewTankwagonInventory.Appearance.Options.UseTextOptions = True
+    Me.btnViewTankwagonInventory.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.btnViewTankwagonInventory.Image = My.Resources.Resources.TankwagonInventory
+    Me.btnViewTankwagonInventory.Location = New System.Drawing.Point(35, 411)
+    Me.btnViewTankwagonInventory.LookAndFeel.SkinName = "Office Silver"
+    Me.btnViewTankwagonInventory.Name = "btnViewTankwagonInventory"
+    Me.btnViewTankwagonInventory.Size = New System.Drawing.Size(344, 57)
+    Me.btnViewTankwagonInventory.TabIndex = 4
+    Me.btnViewTankwagonInventory.TabStop = False
+    Me.btnViewTankwagonInventory.Text = "  View Tankwagon Inventory"
+    '
+    'lblCompany
+    '
+    Me.lblCompany.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+    Me.lblCompany.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+    Me.lblCompany.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+    Me.lblCompany.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+    Me.lblCompany.Location = New System.Drawing.Point(35, 135)
+    Me.lblCompany.Name = "lblCompany"
+    Me.lblCompany.Size = New System.Drawing.Size(715, 23)
+    Me.lblCompany.TabIndex = 41
+    Me.lblCompany.Text = "Company Name"
+    '
+    'lblTime
+    '
+    Me.lblTime.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+    Me.lblTime.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+    Me.lblTime.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+    Me.lblTime.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+    Me.lblTime.Location = New System.Drawing.Point(640, 105)
+    Me.lblTime.Name = "lblTime"
+    Me.lblTime.Size = New System.Drawing.Size(110, 23)
+    Me.lblTime.TabIndex = 43
+    Me.lblTime.Text = "10:15 AM"
+    '
+    'lblDate
+    '
+    Me.lblDate.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+    Me.lblDate.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+    Me.lblDate.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+    Me.lblDate.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+    Me.lblDate.Location = New System.Drawing.Point(35, 105)
+    Me.lblDate.Name = "lblDate"
+    Me.lblDate.Size = New System.Drawing.Size(124, 23)
+    Me.lblDate.TabIndex = 42
+    Me.lblDate.Text = "06/01/2011"
+    '
+    'Timer1
+    '
+    Me.Timer1.Enabled = True
+    '
+    'MenuDisplayFiles
+    '
+    Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.ClientSize = New System.Drawing.Size(784, 527)
+    Me.Controls.Add(Me.lblTime)
+    Me.Controls.Add(Me.lblDate)
+    Me.Controls.Add(Me.lblCompany)
+    Me.Controls.Add(Me.btnCertificatesForms)
+    Me.Controls.Add(Me.btnViewTankwagonInventory)
+    Me.Controls.Add(Me.lblHeader)
+    Me.Controls.Add(Me.btnViewAvailableDiscounts)
+    Me.Controls.Add(Me.btnViewTermsCodes)
+    Me.Controls.Add(Me.btnViewInventoryItems)
+    Me.Controls.Add(Me.btnViewProductPrices)
+    Me.Controls.Add(Me.btnViewFuelTaxes)
+    Me.Controls.Add(Me.btnViewCustomer)
+    Me.Controls.Add(Me.barDockControlLeft)
+    Me.Controls.Add(Me.barDockControlRight)
+    Me.Controls.Add(Me.barDockControlBottom)
+    Me.Controls.Add(Me.barDockControlTop)
+    Me.KeyPreview = True
+    Me.LookAndFeel.SkinName = "Dashboard Blue"
+    Me.LookAndFeel.UseDefaultLookAndFeel = False
+    Me.Name = "MenuDisplayFiles"
+    Me.ShowInTaskbar = False
+    Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+    Me.Text = "Display Files"
+    CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+    Me.ResumeLayout(False)
+    Me.PerformLayout()
+
+End Sub
+
+    Friend WithEvents lblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnViewAvailableDiscounts As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewTermsCodes As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewInventoryItems As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewProductPrices As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewFuelTaxes As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewCustomer As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnReturn As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnAbout As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents lblVersion As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblCopyright As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnCertificatesForms As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewTankwagonInventory As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblCompany As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTime As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents btnHelp As DevExpress.XtraBars.BarLargeButtonItem
+
+End Class

@@ -1,0 +1,8 @@
+Imports RenroRia
+
+''' <summary>
+''' All controls and layout come from InitializeComponent; this body adds no behaviour.
+''' </summary>
+Public Class ReceivePaymentVoid
+
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' Controls and the _Base inheritance are declared in the designer partial.
+''' </summary>
+Public Class TransferTicketVoid
+
+
+End Class
