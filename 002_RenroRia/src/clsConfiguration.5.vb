@@ -55,7 +55,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             ' the message returned to the caller leaves out.
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -91,7 +91,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -126,7 +126,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrmsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
 
@@ -167,7 +167,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -204,7 +204,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -236,7 +236,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -267,7 +267,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -304,7 +304,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -343,7 +343,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -371,7 +371,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
             "Error Description :" & Ex.StackTrace & " Line No: " & _
-            clsConfiguration.FindLineNumber(Ex))
+            FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -408,7 +408,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -446,7 +446,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -491,7 +491,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -530,7 +530,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -568,7 +568,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -603,7 +603,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -634,7 +634,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -681,7 +681,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
 
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
 
@@ -719,7 +719,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -759,7 +759,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
 
@@ -794,7 +794,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -838,7 +838,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
 
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
 
@@ -872,7 +872,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function
@@ -901,7 +901,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             strErrMsg = Ex.Message
             WriteLog("ClsConfiguration: Error Message:" & Ex.Message & _
                     "Error Description :" & Ex.StackTrace & " Line No: " & _
-                    clsConfiguration.FindLineNumber(Ex))
+                    FindLineNumber(Ex))
             Return False
         End Try
     End Function

@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.VisualBasic.FileIO.FileSystem
 
 Partial Public Class clsInvoice
-    Inherits DALLibrary.clsDAL
+    Inherits clsDAL
     Implements IDisposable
 
 #Region "InsertInvoiceDetail"
