@@ -3,7 +3,7 @@ Partial Public Class ET2000TSDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableGetAvailableDiscountsView = CType(MyBase.Tables("GetAvailableDiscountsView"),GetAvailableDiscountsViewDataTable)
         If (initTable = true) Then
             If (Not (Me.tableGetAvailableDiscountsView) Is Nothing) Then

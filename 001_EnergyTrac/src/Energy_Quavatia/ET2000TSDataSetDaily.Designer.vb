@@ -1,12 +1,10 @@
 Imports Energy_Trac
-Namespace Global.Energy_Quavatia
+Namespace Global.Energy_Trac
 Partial Public Class ET2000TSDataSetDaily
     Inherits Global.System.Data.DataSet
     
     Partial Public Class GetHosePipingInspectionDataRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableGetHosePipingInspectionData As GetHosePipingInspectionDataDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

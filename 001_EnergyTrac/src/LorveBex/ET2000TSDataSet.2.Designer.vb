@@ -2,65 +2,13 @@ Option Strict Off
 Option Explicit On
 
 Imports Energy_Trac
-Namespace Global.LorveBex
+Namespace Global.Energy_Trac
 Partial Public Class ET2000TSDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class GetReprintDelDocDataDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Private columnrec_type As Global.System.Data.DataColumn
-        
-        Private columnticket_no As Global.System.Data.DataColumn
-        
-        Private columnitem_no As Global.System.Data.DataColumn
-        
-        Private columnquantity As Global.System.Data.DataColumn
-        
-        Private columntax As Global.System.Data.DataColumn
-        
-        Private columnterms As Global.System.Data.DataColumn
-        
-        Private columnpriceschd As Global.System.Data.DataColumn
-        
-        Private columnunit_price As Global.System.Data.DataColumn
-        
-        Private columnovr_desc As Global.System.Data.DataColumn
-        
-        Private columnminor_no As Global.System.Data.DataColumn
-        
-        Private columnsuppl_no As Global.System.Data.DataColumn
-        
-        Private columnother_no As Global.System.Data.DataColumn
-        
-        Private columnreserved As Global.System.Data.DataColumn
-        
-        Private columndetlortax As Global.System.Data.DataColumn
-        
-        Private columntransmitd As Global.System.Data.DataColumn
-        
-        Private columnpb_key As Global.System.Data.DataColumn
-        
-        Private columnchrStatusCode As Global.System.Data.DataColumn
-        
-        Private columnchrComment As Global.System.Data.DataColumn
-        
-        Private columnloc_no As Global.System.Data.DataColumn
-        
-        Private columnpatr_no As Global.System.Data.DataColumn
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetReprintDelDocDataRowChanging As GetReprintDelDocDataRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetReprintDelDocDataRowChanged As GetReprintDelDocDataRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetReprintDelDocDataRowDeleting As GetReprintDelDocDataRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetReprintDelDocDataRowDeleted As GetReprintDelDocDataRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,13 +1,11 @@
 Imports Energy_Trac
-Namespace Global.LorveBex
+Namespace Global.Energy_Trac
 Partial Public Class ET2000TSDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class GetRouteViewDSDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Private columnRoute___________Cust_ID____Name______________________Tank__Size__Comm___DDay_W_____Gal_Date________KFac___Co__Credit As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -58,18 +56,6 @@ Partial Public Class ET2000TSDataSet
                 Return CType(Me.Rows(index),GetRouteViewDSRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetRouteViewDSRowChanging As GetRouteViewDSRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetRouteViewDSRowChanged As GetRouteViewDSRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetRouteViewDSRowDeleting As GetRouteViewDSRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event GetRouteViewDSRowDeleted As GetRouteViewDSRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,31 +1,11 @@
 Imports Energy_Trac
-Namespace Global.LorveBex
+Namespace Global.Energy_Trac
 Partial Public Class ET2000TSDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class GetTicketMessageDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Private columnintID As Global.System.Data.DataColumn
-        
-        Private columnchrID As Global.System.Data.DataColumn
-
-        Private columnchrParamDesc As Global.System.Data.DataColumn
-        
-        Private columnvchrParamValue As Global.System.Data.DataColumn
-        
-        Private columnchrParamType As Global.System.Data.DataColumn
-        
-        Private columnintDisplaySize As Global.System.Data.DataColumn
-        
-        Private columnintSortOrder As Global.System.Data.DataColumn
-        
-        Private columnintPageNumber As Global.System.Data.DataColumn
-        
-        Private columnchrValidationCode As Global.System.Data.DataColumn
-        
-        Private columnchrShowValidation As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
@@ -59,18 +39,6 @@ Partial Public Class ET2000TSDataSet
                 Return CType(Me.Rows(index),GetTicketMessageRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event GetTicketMessageRowChanging As GetTicketMessageRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event GetTicketMessageRowChanged As GetTicketMessageRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event GetTicketMessageRowDeleting As GetTicketMessageRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event GetTicketMessageRowDeleted As GetTicketMessageRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
@@ -285,32 +253,6 @@ Partial Public Class ET2000TSDataSet
     Partial Public Class GetTranDayMonthInspectionDataDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Private columnlocation As Global.System.Data.DataColumn
-        
-        Private columncurrentdate As Global.System.Data.DataColumn
-        
-        Private columncurrenttime As Global.System.Data.DataColumn
-        
-        Private columnpertrans1 As Global.System.Data.DataColumn
-        
-        Private columnpertrans2 As Global.System.Data.DataColumn
-        
-        Private columnpertrans3 As Global.System.Data.DataColumn
-        
-        Private columnpertrans4 As Global.System.Data.DataColumn
-        
-        Private columnpertrans5 As Global.System.Data.DataColumn
-        
-        Private columndaily As Global.System.Data.DataColumn
-        
-        Private columnmonthly1 As Global.System.Data.DataColumn
-        
-        Private columnmonthly2 As Global.System.Data.DataColumn
-        
-        Private columnmonthly3 As Global.System.Data.DataColumn
-        
-        Private columnmonthly4 As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,5 +1,5 @@
 Imports Energy_Trac
-Namespace Global.LorveBex
+Namespace Global.Energy_Trac
 Partial Public Class ET2000TSDataSet
     Inherits Global.System.Data.DataSet
     

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports Energy_Trac
-Namespace Global.LorveBex.ET2000TSDataSetDailyTableAdapters
+Namespace Global.Energy_Trac.ET2000TSDataSetDailyTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
