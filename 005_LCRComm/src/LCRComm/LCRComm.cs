@@ -600,7 +600,7 @@ namespace LCRComm
                     bytReturn = clsLCPAPI.LCPGetProductInformation(bytNode, pTmpDevice, ptrProductMembers);
                     // This takes the code of the single byte, so a device byte of 6 yields 6, not
                     // the digit '6'.
-                    intDeviceType = System.Convert.ToInt32(Marshal.PtrToStringAnsi(pTmpDevice, 1).ToCharArray()[0]);
+                    intDeviceType = System.Convert.ToInt32(PtrToStringCodePage(pTmpDevice, 1).ToCharArray()[0]);
                     // Only device type 6 receives LCPabort. Any other type, or a failed probe,
                     // goes straight to cleanup.
                     if ( bytReturn == 0 && intDeviceType == 6)
@@ -2715,7 +2715,7 @@ namespace LCRComm
                         // The length overload copies exactly that many bytes, embedded zeros
                         // included, which the numeric conversions depend on. Text fields are then
                         // cut at the first NUL.
-                        strReturn = Marshal.PtrToStringAnsi(iprData, (int)(_bytFieldLength[(int)intField]));
+                        strReturn = PtrToStringCodePage(iprData, (int)(_bytFieldLength[(int)intField]));
                         if (strReturn.Contains("\0"))
                         {
                             strReturn = strReturn.Substring(0, strReturn.IndexOf('\0'));
@@ -2728,7 +2728,7 @@ namespace LCRComm
                     //
                     case 1: 
                     {
-                        strReturn = Marshal.PtrToStringAnsi(iprData, (int)(_bytFieldLength[(int)intField]));
+                        strReturn = PtrToStringCodePage(iprData, (int)(_bytFieldLength[(int)intField]));
                         // POSProductNumber keeps its raw characters. Every other type-1 field is
                         // decoded as a little-endian Int16, so bytes 2C 01 give "300".
                         if (intField != clsLCPAPI.LCR_FIELDS.LCRF_POSProductNumber)
@@ -2745,7 +2745,7 @@ namespace LCRComm
                     case 3:
                     {
                         // Always nine characters, whatever the stored field length.
-                        strReturn = Marshal.PtrToStringAnsi(iprData, 9);
+                        strReturn = PtrToStringCodePage(iprData, 9);
                         break;
                     } // End case 2, 3
 
@@ -2754,7 +2754,7 @@ namespace LCRComm
                     //
                     case 4:
                     {
-                        strReturn = Marshal.PtrToStringAnsi(iprData, (int)(_bytFieldLength[(int)intField]));
+                        strReturn = PtrToStringCodePage(iprData, (int)(_bytFieldLength[(int)intField]));
                         strReturn = ByteToInt32String(strReturn);
                         break;
                     } // End of 32-bit numerics
@@ -2764,7 +2764,7 @@ namespace LCRComm
                     //
                     case 5: 
                     {
-                        strReturn = Marshal.PtrToStringAnsi(iprData, (int)(_bytFieldLength[(int)intField]));
+                        strReturn = PtrToStringCodePage(iprData, (int)(_bytFieldLength[(int)intField]));
                         // The raw Int32 is scaled by VolumeToASCIIZ, which may read the decimals
                         // field again.
                         strReturn = VolumeToASCIIZ(ByteToInt32String(strReturn), true);
@@ -2776,7 +2776,7 @@ namespace LCRComm
                     //
                     case 6: 
                     {
-                        strReturn = Marshal.PtrToStringAnsi(iprData, (int)(_bytFieldLength[(int)intField]));
+                        strReturn = PtrToStringCodePage(iprData, (int)(_bytFieldLength[(int)intField]));
                         strReturn = string.Format("{0:g}", Convert.ToDouble(ByteToFloatString(strReturn)));
                         break;
                     } // End of case 6
@@ -2790,13 +2790,13 @@ namespace LCRComm
                             // the 80 test. For example, type 92 formats 3.14159 as "3.14".
                             if (_bytFieldType[(int)intField] >= ((byte)90))
                             {
-                                strReturn = Marshal.PtrToStringAnsi(iprData, 4);
+                                strReturn = PtrToStringCodePage(iprData, 4);
                                 strReturn = string.Format("{0:f" + (_bytFieldType[(int)intField] - 90).ToString() + "}", Convert.ToDouble(ByteToFloatString(strReturn)));
                                 break;
                             }
                             if (_bytFieldType[(int)intField] >= ((byte)80))
                             {
-                                strReturn = Marshal.PtrToStringAnsi(iprData, 4);
+                                strReturn = PtrToStringCodePage(iprData, 4);
                                 strReturn = string.Format("{0:f" + (_bytFieldType[(int)intField] - 80).ToString() + "}", Convert.ToDouble(ByteToFloatString(strReturn)));
                                 break;
                             }
@@ -2806,11 +2806,11 @@ namespace LCRComm
                                 // one.
                                 if (intField == clsLCPAPI.LCR_FIELDS.LCRF_POSTaxType)
                                 {
-                                    strReturn = Marshal.PtrToStringAnsi(iprData, 2);
+                                    strReturn = PtrToStringCodePage(iprData, 2);
                                 }
                                 else
                                 {
-                                    strReturn = Marshal.PtrToStringAnsi(iprData, 1);
+                                    strReturn = PtrToStringCodePage(iprData, 1);
                                 }
                                 break;
                             }
@@ -2987,7 +2987,7 @@ namespace LCRComm
                     // To*ByteString helpers build their strings with Convert.ToChar(byte), so the
                     // bytes they produce are written back exactly. A character above 255 makes
                     // Convert.ToByte throw, and the method returns IntPtr.Zero.
-                    Marshal.WriteByte((IntPtr)(unmanagedData.ToInt32() + intindex),
+                    Marshal.WriteByte((IntPtr)(unmanagedData.ToInt64() + intindex),
                         (Convert.ToByte(strValue.ToCharArray()[intindex])));
                 } // For (intIndex = 0; intIndex < strValue.Length; intIndex++)
 
@@ -3250,7 +3250,7 @@ namespace LCRComm
                // gives an empty string, the [0] index throws, and the method returns false.
                bytError = clsLCPAPI.LCP02GetNumFields(unmanagedData);
 
-               strValue = Marshal.PtrToStringAnsi(unmanagedData);
+               strValue = PtrToStringCodePage(unmanagedData);
 
                _log.Info("Trying to release native memory loc 21.");
                if (unmanagedData != System.IntPtr.Zero) {
@@ -3273,7 +3273,7 @@ namespace LCRComm
                   bytError = clsLCPAPI.LCP02GetFieldType(unmanagedData);
                   if (bytError == 0)
                   {
-                     strValue = Marshal.PtrToStringAnsi(unmanagedData, intHolder);
+                     strValue = PtrToStringCodePage(unmanagedData, intHolder);
                      foreach (char cWalk in strValue.ToCharArray(0, intHolder))
                      {
                         _bytFieldType[intLoopIndex++] = (Convert.ToByte(cWalk));
@@ -3288,7 +3288,7 @@ namespace LCRComm
                      {
                         // Only the first count entries are replaced; higher IDs keep level 100.
                         intLoopIndex = 0;
-                        strValue = Marshal.PtrToStringAnsi(unmanagedData, intHolder);
+                        strValue = PtrToStringCodePage(unmanagedData, intHolder);
                         foreach (char cWalk in strValue.ToCharArray(0, intHolder))
                         {
                            _bytFieldSecurity[intLoopIndex++] = (Convert.ToByte(cWalk));
