@@ -31,7 +31,7 @@ namespace EZCommand {
             // -2147483648 marks "no number read". Range checks run only for text boxes whose value
             // differs from it, so byte field 210 and types that read no number skip validation.
             double dbl = -2147483648;
-            LCRComm.LcpApi.LCR_DATA_TYPES lcrDataType;
+            LCRComm.clsLCPAPI.LCR_DATA_TYPES lcrDataType;
             string _controlTagValue = "";
             string controlName = "";
             DataRow[] foundRows = null;
@@ -51,17 +51,17 @@ namespace EZCommand {
                 // The tag has the form "fieldId[,...]|...|TABLE". The field id is the text before
                 // the first '|' and any ','. It indexes FieldType, FieldMin, FieldMax and
                 // FieldChanged.
-                lcrDataType = (LCRComm.LcpApi.LCR_DATA_TYPES)clsVariablesCS._clsLCRComm.FieldType[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
+                lcrDataType = (LCRComm.clsLCPAPI.LCR_DATA_TYPES)clsVariablesCS._clsLCRComm.FieldType[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
 
                 // Text holding "ERROR" is left as it is. It is not parsed, validated or written to
                 // any table.
                 if (ctl.Text.Contains("ERROR")) { return; }
                 // Float fields return before anything else runs, so they are never clamped, stored
                 // or marked changed here.
-                if (lcrDataType == LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_FLOAT || lcrDataType == LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_FLOAT_REV) { return; }
+                if (lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_FLOAT || lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_FLOAT_REV) { return; }
 
                 switch (lcrDataType) {
-                    case LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_INT:
+                    case LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_INT:
                         if (ctl.Text == "") {
                             ctl.Text = "0";
                         }
@@ -69,7 +69,7 @@ namespace EZCommand {
                         dbl = Convert.ToDouble(ctl.Text);
 
                         break;
-                    case LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_BYTE:
+                    case LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_BYTE:
                         // Field 210 is a byte field that keeps the sentinel value, so it gets no
                         // range check. It still goes through the table update and formatting.
                         if (Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) != ByteFieldSkippedOnLeave) {
@@ -80,7 +80,7 @@ namespace EZCommand {
                             dbl = Convert.ToDouble(ctl.Text);
                         }
                         break;
-                    case LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_USHORT:
+                    case LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_USHORT:
                         if (ctl.Text == "") {
                             ctl.Text = "0";
                         }
@@ -88,7 +88,7 @@ namespace EZCommand {
                         dbl = Convert.ToDouble(ctl.Text);
 
                         break;
-                    case LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_ULONG:
+                    case LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_ULONG:
                         if (ctl.Text == "") {
                             ctl.Text = "0";
                         }
@@ -99,14 +99,14 @@ namespace EZCommand {
                     default:
                         // Custom and string type codes are read as numbers too. Any other type
                         // code leaves the sentinel value and skips validation.
-                        if ((int)lcrDataType >= (int)LCRComm.LcpApi.LCR_DATA_TYPES.LCR_STRING_MIN) {
+                        if ((int)lcrDataType >= (int)LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_STRING_MIN) {
                             if (ctl.Text == "") {
                                 ctl.Text = "0";
                             }
 
                             dbl = Convert.ToDouble(ctl.Text);
                         }
-                        else if ((int)lcrDataType >= (int)LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_CUSTOM_MIN) {
+                        else if ((int)lcrDataType >= (int)LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_CUSTOM_MIN) {
                             if (ctl.Text == "") {
                                 ctl.Text = "0";
                             }
@@ -190,8 +190,8 @@ namespace EZCommand {
                 if (ctl.GetType().Name == "TextBox" && dbl != -2147483648) {
                     // Percentage and unsigned short fields follow the rules below. In these, zero
                     // is always accepted, even when it lies outside the minimum or maximum.
-                    if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PCNT || lcrDataType == LCRComm.LcpApi.LCR_DATA_TYPES.LCR_DATATYPE_USHORT) {
-                        if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_TIMEZONE) {
+                    if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PCNT || lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_USHORT) {
+                        if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_TIMEZONE) {
                             // For the time zone, values strictly between 0 and 1 are raised to 1.
                             // For example, 0.5 becomes 1 and 0 stays 0.
                             if (dbl > 0 && dbl < 1) {
@@ -219,7 +219,7 @@ namespace EZCommand {
                         else {
                             // The two pre-heat calibration fields are checked against the raw
                             // limits, without decimal scaling.
-                            if (Convert.ToInt32(_controlTagValue.Split('|')[0]) != (int)LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PREH_CAL_HIGH && Convert.ToInt32(_controlTagValue.Split('|')[0]) != (int)LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PREH_CAL_LOW) {
+                            if (Convert.ToInt32(_controlTagValue.Split('|')[0]) != (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PREH_CAL_HIGH && Convert.ToInt32(_controlTagValue.Split('|')[0]) != (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PREH_CAL_LOW) {
                                 int intDecimalPlaces = 0;
                                 string strFieldValue = "";
                                 int lngDecimal = 0;
@@ -227,7 +227,7 @@ namespace EZCommand {
                                 // The decimal format read from the device takes priority.
                                 // DecimalPlaces is only the fallback when that read is empty or
                                 // reports an error.
-                                strFieldValue = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_DECIMAL_FORMAT);
+                                strFieldValue = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_DECIMAL_FORMAT);
 
                                 if (strFieldValue != "" && !strFieldValue.StartsWith("ERROR")) {
                                     // The format number is the numeric code of the first character
@@ -267,7 +267,7 @@ namespace EZCommand {
                                     }
                                 }
 
-                                if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PCNT) {
+                                if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PCNT) {
                                     // For the percentage field, only the minimum is multiplied by
                                     // the scale factor; the maximum stays unscaled. With minimum 5
                                     // and factor 10, the lowest accepted nonzero value is 50.
@@ -376,14 +376,14 @@ namespace EZCommand {
                             // actually differs, so leaving a field unchanged does not dirty the
                             // configuration.
                             if (foundRows[0]["Value"].ToString() != ((C1Combo)ctl).SelectedIndex.ToString()) {
-                                switch ((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(_controlTagValue.Split('|')[0])) {
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PB900_LAN_IP_ADDRESS:
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_IPCHEM_LAN_IPADDRESS:
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PUMP_CONTROL_IPADDRESS:
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PH1710_IPADDRESS:
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_SDI12_IP_ADDRESS:
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_AW_LAN_IP:
-                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_TRAFO_IPADDRESS:
+                                switch ((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(_controlTagValue.Split('|')[0])) {
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PB900_LAN_IP_ADDRESS:
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_IPCHEM_LAN_IPADDRESS:
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PUMP_CONTROL_IPADDRESS:
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PH1710_IPADDRESS:
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_SDI12_IP_ADDRESS:
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_AW_LAN_IP:
+                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_TRAFO_IPADDRESS:
                                         foundRows[0]["Value"] = ctl.Text;
 
                                         break;

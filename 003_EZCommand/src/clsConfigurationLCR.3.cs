@@ -534,7 +534,7 @@ namespace EZCommand
                                             case "C1Combo":
                                                 {
                                                     C1Combo cmbField = (C1Combo)ctlWalk;
-                                                    cmbField.SelectedIndex = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])));
+                                                    cmbField.SelectedIndex = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])));
                                                     break;
                                                 }
                                         }
@@ -566,7 +566,7 @@ namespace EZCommand
                                             // The default entry is selected first. The later
                                             // branches then either keep it or replace it with the
                                             // stored value.
-                                            cmbField.SelectedIndex = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])));
+                                            cmbField.SelectedIndex = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])));
 
                                             // An empty stored value means the field was never set.
                                             if (drwFields[0]["Value"].ToString() == "")
@@ -581,9 +581,9 @@ namespace EZCommand
 
                                                 //  If not and no value is assigned then default to 1 for the number selectors
                                                 //  and leave the rest as they are.
-                                                switch ((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(strFields.Split('|')[0]))
+                                                switch ((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(strFields.Split('|')[0]))
                                                 {
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_LINPT0_PRODUCT_NUMBER:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_LINPT0_PRODUCT_NUMBER:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -591,7 +591,7 @@ namespace EZCommand
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_CASH_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_CASH_NUM:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -599,7 +599,7 @@ namespace EZCommand
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_MISC_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_MISC_NUM:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -607,7 +607,7 @@ namespace EZCommand
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_TAX_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_TAX_NUM:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -615,7 +615,7 @@ namespace EZCommand
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_VOLUME_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_VOLUME_NUM:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -623,7 +623,7 @@ namespace EZCommand
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_POS_PRODUCT_POSPRODNUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_POS_PRODUCT_POSPRODNUM:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -631,7 +631,7 @@ namespace EZCommand
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_LINPT1_NUMBER:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_LINPT1_NUMBER:
                                                         {
                                                             ctlWalk.Text = "1";
                                                             drwFields[0]["Value"] = "1";
@@ -653,51 +653,51 @@ namespace EZCommand
                                                 // group for later lookups. Controls visited after
                                                 // this one therefore show that group's rows. A
                                                 // non-numeric value throws, which stops the walk.
-                                                switch ((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])))
+                                                switch ((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])))
                                                 {
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_LINPT0_PRODUCT_NUMBER:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_LINPT0_PRODUCT_NUMBER:
                                                         {
                                                             ProductNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = ProductNumber.ToString();
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_CASH_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_CASH_NUM:
                                                         {
                                                             POSCashNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = POSCashNumber.ToString();
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_MISC_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_MISC_NUM:
                                                         {
                                                             POSMiscNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = POSMiscNumber.ToString();
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_POS_PRODUCT_POSPRODNUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_POS_PRODUCT_POSPRODNUM:
                                                         {
                                                             POSProductNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = POSProductNumber.ToString();
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_TAX_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_TAX_NUM:
                                                         {
                                                             POSTaxNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = POSTaxNumber.ToString();
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_VOLUME_NUM:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PRODUCT0_POS_VOLUME_NUM:
                                                         {
                                                             POSVolumeNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = POSVolumeNumber.ToString();
                                                             break;
                                                         }
 
-                                                    case LCRComm.LcpApi.LCR_FIELDS.LCR_FIELD_LINPT1_NUMBER:
+                                                    case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_LINPT1_NUMBER:
                                                         {
                                                             LinearizationPointNumber = Convert.ToInt32(drwFields[0]["Value"].ToString());
                                                             ctlWalk.Text = LinearizationPointNumber.ToString();
@@ -709,7 +709,7 @@ namespace EZCommand
                                                             // The default is reselected before a stored value is
                                                             // tried, so an out-of-range value leaves the default
                                                             // showing.
-                                                            cmbField.SelectedIndex = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])));
+                                                            cmbField.SelectedIndex = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32((strFields.Split('|')[0])));
 
                                                             //  If the value is a valid entry for the drop down then
                                                             //  put it in the display otherwise don't.

@@ -19,31 +19,31 @@ namespace EZCommand
         /// carried only through the control, and the method always returns an empty string, even
         /// when formatting fails.
         /// </summary>
-        public string FormatField(LcpApi.LCR_DATA_TYPES intDataType, Control ctl, double dblValue, string strTag)
+        public string FormatField(clsLCPAPI.LCR_DATA_TYPES intDataType, Control ctl, double dblValue, string strTag)
         {
             try
             {
                 _log.Debug("START: FormatField");
                 switch (intDataType)
                 {
-                    case LcpApi.LCR_DATA_TYPES.INTEGER:  // Direct conversion to string
+                    case clsLCPAPI.LCR_DATA_TYPES.INTEGER:  // Direct conversion to string
                         ctl.Text = dblValue.ToString();
                         break;
-                    case LcpApi.LCR_DATA_TYPES.FLOAT:    // No formatting needed on Temp Accuracy
+                    case clsLCPAPI.LCR_DATA_TYPES.FLOAT:    // No formatting needed on Temp Accuracy
                         // The first '|' field of the tag holds the field ID. For temperature
                         // accuracy the control is left untouched here, so whatever text it already
                         // holds stays.
-                        if (Convert.ToInt32(strTag.Split('|')[0]) != (int)LcpApi.LCR_FIELDS.PRODUCT_TEMPERATURE_ACCURACY)
+                        if (Convert.ToInt32(strTag.Split('|')[0]) != (int)clsLCPAPI.LCR_FIELDS.PRODUCT_TEMPERATURE_ACCURACY)
                         {
                             ctl.Text = dblValue.ToString();    // No formatting needed on Slope or Intercept
                         }
                         break;
-                    case LcpApi.LCR_DATA_TYPES.VOLUME:   // 6 digit fixed point numerical with null termination
+                    case clsLCPAPI.LCR_DATA_TYPES.VOLUME:   // 6 digit fixed point numerical with null termination
                         // The volume string is built without formatting, so dblValue.ToString()
                         // shapes the input that VolumeToASCIIZ receives.
                         ctl.Text = clsVariablesCS._clsLCRComm.VolumeToASCIIZ(dblValue.ToString(), false);
                         break;
-                    case LcpApi.LCR_DATA_TYPES.OTHER:    // Non-linear formatting included for custom needs
+                    case clsLCPAPI.LCR_DATA_TYPES.OTHER:    // Non-linear formatting included for custom needs
                         ctl.Text = String.Format("{0:g}", dblValue);
                         break;
                     default:
@@ -51,19 +51,19 @@ namespace EZCommand
                         // FIXED_POINT_2 is checked before FIXED_POINT_0 because every type at or
                         // above FIXED_POINT_2 also passes the FIXED_POINT_0 test. The order
                         // matters for the decimal count.
-                        if (intDataType >= LcpApi.LCR_DATA_TYPES.FIXED_POINT_2)
+                        if (intDataType >= clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_2)
                         {
                             // The distance from the base member gives the number of decimals. For
                             // example, a type two above FIXED_POINT_2 gives "{0:f2}", so 3.14159
                             // shows as "3.14".
-                            strFormat = @"{0:f" + (intDataType - LcpApi.LCR_DATA_TYPES.FIXED_POINT_2) + @"}";
+                            strFormat = @"{0:f" + (intDataType - clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_2) + @"}";
                             ctl.Text = String.Format(strFormat, dblValue);
                         }
-                        else if (intDataType >= LcpApi.LCR_DATA_TYPES.FIXED_POINT_0)
+                        else if (intDataType >= clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_0)
                         {
                             // Types below FIXED_POINT_0, and any not handled above, reach neither
                             // branch and leave ctl.Text unchanged.
-                            strFormat = @"{0:f" + (intDataType - LcpApi.LCR_DATA_TYPES.FIXED_POINT_0) + @"}";
+                            strFormat = @"{0:f" + (intDataType - clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_0) + @"}";
                             ctl.Text = String.Format(strFormat, dblValue);
                         }
                         break;
@@ -85,7 +85,7 @@ namespace EZCommand
         }
         #region Field Lookup Subs and Functions
         // CALIBRATION Field Lookup
-        public string CalibrationFieldLookup(string strCalibrationNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetNumber, bool blnRestoreNumber)
+        public string CalibrationFieldLookup(string strCalibrationNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetNumber, bool blnRestoreNumber)
         {
             // Reads one calibration field, either from the connected register or from the saved
             // configuration. Callers pass 1-based calibration numbers. On failure or no match it
@@ -107,7 +107,7 @@ namespace EZCommand
                         // The register expects a 0-based index, so calibration "3" is sent as "2".
                         // A number that does not parse throws here, and the exception is logged
                         // and gives "".
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.PRODUCT_CALIBRATIONS, (Convert.ToInt32(strCalibrationNumber) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_CALIBRATIONS, (Convert.ToInt32(strCalibrationNumber) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -132,7 +132,7 @@ namespace EZCommand
                             // If putting the original calibration back fails, the value already
                             // read is thrown away and "" is returned. The register may then be
                             // left on the other calibration.
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.PRODUCT_CALIBRATIONS, (ProductNumber - 1).ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_CALIBRATIONS, (ProductNumber - 1).ToString()) == false)
                             {
                                 return "";
                             }
@@ -152,8 +152,8 @@ namespace EZCommand
                     {
                         // Text-type fields are stored offline as a byte value. Here they are
                         // turned back into a single character, so a stored 65 comes back as "A".
-                        if ((clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] >= (byte)LcpApi.LCR_DATA_TYPES.TEXT) &&
-                            (clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] < (byte)LcpApi.LCR_DATA_TYPES.FORMAT))
+                        if ((clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] >= (byte)clsLCPAPI.LCR_DATA_TYPES.TEXT) &&
+                            (clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] < (byte)clsLCPAPI.LCR_DATA_TYPES.FORMAT))
                         {
                             return strValue = Convert.ToChar(Convert.ToByte(rowFindResults[0]["Value"])).ToString();
                         }
@@ -169,8 +169,8 @@ namespace EZCommand
                         rowFindResults = _dstConfiguration.Tables["PRODUCT"].Select("Group = '" + strCalibrationNumber + "' AND ID = '" + Convert.ToInt32(intFieldID) + "'");
                         if (rowFindResults.Length > 0)
                         {
-                            if ((clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] >= (byte)LcpApi.LCR_DATA_TYPES.TEXT) &&
-                                (clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] < (byte)LcpApi.LCR_DATA_TYPES.FORMAT))
+                            if ((clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] >= (byte)clsLCPAPI.LCR_DATA_TYPES.TEXT) &&
+                                (clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] < (byte)clsLCPAPI.LCR_DATA_TYPES.FORMAT))
                             {
                                 return strValue = Convert.ToChar(Convert.ToByte(rowFindResults[0]["Value"])).ToString();
                             }
@@ -196,7 +196,7 @@ namespace EZCommand
         }
         
         // LINEARIZATIONPOINT Field Lookup
-        public string LinearizationPointFieldLookup(string strCalibrationNumber, string strLinearizationPointNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetNumber, bool blnRestoreNumber)
+        public string LinearizationPointFieldLookup(string strCalibrationNumber, string strLinearizationPointNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetNumber, bool blnRestoreNumber)
         {
             // Same pattern as CalibrationFieldLookup, but for one linearization point. Offline,
             // the point is keyed by calibration (MasterGroup) and point (Group). Connected, only
@@ -214,7 +214,7 @@ namespace EZCommand
                     {
                         // The point number is converted to 0-based before selecting it, so point 1
                         // is sent as "0".
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.SELECTED_LINEARIZATION_POINT_NUMBER, (Convert.ToInt32(strLinearizationPointNumber) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.SELECTED_LINEARIZATION_POINT_NUMBER, (Convert.ToInt32(strLinearizationPointNumber) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -236,7 +236,7 @@ namespace EZCommand
                             }
                             // If the restore fails, the result is "", even though the read itself
                             // succeeded.
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.SELECTED_LINEARIZATION_POINT_NUMBER, (LinearizationPointNumber - 1).ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.SELECTED_LINEARIZATION_POINT_NUMBER, (LinearizationPointNumber - 1).ToString()) == false)
                             {
                                 return "";
                             }
@@ -252,8 +252,8 @@ namespace EZCommand
                                                                                          "' AND ID = '" + Convert.ToInt32(intFieldID) + "'");
                     if (rowFindResults.Length > 0)
                     {
-                        if ((clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] >= (byte)LcpApi.LCR_DATA_TYPES.TEXT) &&
-                            (clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] < (byte)LcpApi.LCR_DATA_TYPES.FORMAT))
+                        if ((clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] >= (byte)clsLCPAPI.LCR_DATA_TYPES.TEXT) &&
+                            (clsVariablesCS._clsLCRComm.FieldType[(int)intFieldID] < (byte)clsLCPAPI.LCR_DATA_TYPES.FORMAT))
                         {
                             return strValue = Convert.ToChar(Convert.ToByte(rowFindResults[0]["Value"])).ToString();
                         }
@@ -278,7 +278,7 @@ namespace EZCommand
         }
         
         // POSPRODUCT Field Lookup
-        public string POSProductFieldLookup(string strPOSProductNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
+        public string POSProductFieldLookup(string strPOSProductNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
         {
             // Reads one POS product field. Unlike the other lookups it writes no START/END debug
             // log.
@@ -295,7 +295,7 @@ namespace EZCommand
                         // The product number is sent exactly as given, with no -1. So the fill
                         // index is taken as-is, whereas the other selectors convert 1-based
                         // numbers to 0-based.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_PRODUCT_FILL_INDEX, strPOSProductNumber) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_PRODUCT_FILL_INDEX, strPOSProductNumber) == false)
                         {
                             return "";
                         }
@@ -315,7 +315,7 @@ namespace EZCommand
                             }
                             // POSProductNumber is restored without -1 as well, matching the index
                             // convention used for the select above.
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_PRODUCT_FILL_INDEX, POSProductNumber.ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_PRODUCT_FILL_INDEX, POSProductNumber.ToString()) == false)
                             {
                                 return "";
                             }
@@ -327,10 +327,10 @@ namespace EZCommand
                     // throws at [0], and the lookup then returns "".
                     switch (intFieldID)
                     {
-                        case LcpApi.LCR_FIELDS.POS_PRODUCT_TAX_CATEGORY:
-                        case LcpApi.LCR_FIELDS.POS_PRODUCT_DISCOUNT_CATEGORY:
-                        case LcpApi.LCR_FIELDS.POS_PRODUCT_PLU_NUMBER:
-                        case LcpApi.LCR_FIELDS.POS_PRODUCT_PLU_STATE:
+                        case clsLCPAPI.LCR_FIELDS.POS_PRODUCT_TAX_CATEGORY:
+                        case clsLCPAPI.LCR_FIELDS.POS_PRODUCT_DISCOUNT_CATEGORY:
+                        case clsLCPAPI.LCR_FIELDS.POS_PRODUCT_PLU_NUMBER:
+                        case clsLCPAPI.LCR_FIELDS.POS_PRODUCT_PLU_STATE:
                             // The conversion is done only on the connected path. Offline values
                             // are returned as stored, which this conversion assumes is already
                             // numeric.
@@ -364,7 +364,7 @@ namespace EZCommand
         }
 
         // POSCASH Field Lookup
-        public string POSCashDiscountFieldLookup(string strCashNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
+        public string POSCashDiscountFieldLookup(string strCashNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
         {
             string strValue = "";
             DataRow[] rowFindResults = null;
@@ -379,7 +379,7 @@ namespace EZCommand
                     {
                         // The cash discount number is 1-based from the caller and 0-based on the
                         // register.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_CASH_DISCOUNT_NUMBER, (Convert.ToInt32(strCashNumber) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_CASH_DISCOUNT_NUMBER, (Convert.ToInt32(strCashNumber) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -397,7 +397,7 @@ namespace EZCommand
                             {
                                 return strValue;
                             }
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_CASH_DISCOUNT_NUMBER, (POSCashNumber - 1).ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_CASH_DISCOUNT_NUMBER, (POSCashNumber - 1).ToString()) == false)
                             {
                                 return "";
                             }
@@ -432,7 +432,7 @@ namespace EZCommand
         }
 
         // POSCASHINTERVAL Field Lookup
-        public string POSCashDiscountIntervalFieldLookup(string strCashDiscount, string strCashDiscountInterval, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct)
+        public string POSCashDiscountIntervalFieldLookup(string strCashDiscount, string strCashDiscountInterval, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct)
         {
             // Interval lookups have no restore flag. After a connected read, the register stays on
             // the interval that was selected.
@@ -450,7 +450,7 @@ namespace EZCommand
                         // Only the interval number is selected. strCashDiscount is used only as
                         // the offline MasterGroup key, so the discount selection on the register
                         // must already be correct.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_CASH_DISCOUNT_INTERVAL_NUMBER, (Convert.ToInt32(strCashDiscountInterval) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_CASH_DISCOUNT_INTERVAL_NUMBER, (Convert.ToInt32(strCashDiscountInterval) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -488,7 +488,7 @@ namespace EZCommand
         }
 
         // POSMISC Field Lookup
-        public string POSMiscellaneousChargeFieldLookup(string strMiscellaneousChargeNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
+        public string POSMiscellaneousChargeFieldLookup(string strMiscellaneousChargeNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
         {
             string strValue = "";
             DataRow[] rowFindResults = null;
@@ -501,7 +501,7 @@ namespace EZCommand
                     // Load current miscellaneous charge, if requested
                     if (blnSetProduct == true)
                     {
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_MISC_NUMBER, (Convert.ToInt32(strMiscellaneousChargeNumber) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_MISC_NUMBER, (Convert.ToInt32(strMiscellaneousChargeNumber) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -512,7 +512,7 @@ namespace EZCommand
                     // The PLU state is converted to its character code before the restore. This
                     // way the numeric form is returned on every connected path, including the
                     // early return.
-                    if (intFieldID == LcpApi.LCR_FIELDS.POS_MISC_PLU_STATE)
+                    if (intFieldID == clsLCPAPI.LCR_FIELDS.POS_MISC_PLU_STATE)
                     {
                         // Convert the state character to its numeric value
                         strValue = Convert.ToByte(strValue.ToCharArray()[0]).ToString();
@@ -527,7 +527,7 @@ namespace EZCommand
                             {
                                 return strValue;
                             }
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_MISC_NUMBER, (POSMiscNumber - 1).ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_MISC_NUMBER, (POSMiscNumber - 1).ToString()) == false)
                             {
                                 return "";
                             }
@@ -562,7 +562,7 @@ namespace EZCommand
         }
 
         // POSTAX Field Lookup
-        public string POSTaxCategoryFieldLookup(string strTaxNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
+        public string POSTaxCategoryFieldLookup(string strTaxNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
         {
             string strValue = "";
             DataRow[] rowFindResults = null;
@@ -577,7 +577,7 @@ namespace EZCommand
                     {
                         // The tax category number is 1-based from the caller and 0-based on the
                         // register.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_TAX_CATEGORY_NUMBER, (Convert.ToInt32(strTaxNumber) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_TAX_CATEGORY_NUMBER, (Convert.ToInt32(strTaxNumber) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -595,7 +595,7 @@ namespace EZCommand
                             {
                                 return strValue;
                             }
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_TAX_CATEGORY_NUMBER, (POSTaxNumber - 1).ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_TAX_CATEGORY_NUMBER, (POSTaxNumber - 1).ToString()) == false)
                             {
                                 return "";
                             }
@@ -630,7 +630,7 @@ namespace EZCommand
         }
 
         // POSTAXID Field Lookup
-        public string POSTaxCategoryIDFieldLookup(string strTaxCategory, string strTaxCategoryID, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct)
+        public string POSTaxCategoryIDFieldLookup(string strTaxCategory, string strTaxCategoryID, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct)
         {
             // There is no restore here, and the select is left changed after the read.
             string strValue = "";
@@ -646,7 +646,7 @@ namespace EZCommand
                     {
                         // The tax category ID is sent unadjusted as the PLU number to select.
                         // strTaxCategory is used only offline, as MasterGroup.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_TAX_CATEGORY_PLU_NUMBER, strTaxCategoryID) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_TAX_CATEGORY_PLU_NUMBER, strTaxCategoryID) == false)
                         {
                             return "";
                         }
@@ -684,7 +684,7 @@ namespace EZCommand
         }
 
         // POSVOLUME Field Lookup
-        public string POSVolumeDiscountFieldLookup(string strVolumeNumber, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
+        public string POSVolumeDiscountFieldLookup(string strVolumeNumber, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct, bool blnRestoreProduct)
         {
             string strValue = "";
             DataRow[] rowFindResults = null;
@@ -699,7 +699,7 @@ namespace EZCommand
                     {
                         // The volume discount number is 1-based from the caller and 0-based on the
                         // register.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_VOLUME_DISCOUNT_NUMBER, (Convert.ToInt32(strVolumeNumber) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_VOLUME_DISCOUNT_NUMBER, (Convert.ToInt32(strVolumeNumber) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -717,7 +717,7 @@ namespace EZCommand
                             {
                                 return strValue;
                             }
-                            if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_VOLUME_DISCOUNT_NUMBER, (POSVolumeNumber - 1).ToString()) == false)
+                            if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_VOLUME_DISCOUNT_NUMBER, (POSVolumeNumber - 1).ToString()) == false)
                             {
                                 return "";
                             }
@@ -752,7 +752,7 @@ namespace EZCommand
         }
 
         // POSVOLUMEINTERVAL Field Lookup
-        public string POSVolumeDiscountIntervalFieldLookup(string strVolumeDiscount, string strVolumeDiscountInterval, LcpApi.LCR_FIELDS intFieldID, bool blnSetProduct)
+        public string POSVolumeDiscountIntervalFieldLookup(string strVolumeDiscount, string strVolumeDiscountInterval, clsLCPAPI.LCR_FIELDS intFieldID, bool blnSetProduct)
         {
             string strValue = "";
             DataRow[] rowFindResults = null;
@@ -767,7 +767,7 @@ namespace EZCommand
                     {
                         // Only the interval is selected, with no restore. The volume discount on
                         // the register must already be the intended one.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POS_VOLUME_DISCOUNT_INTERVAL_NUMBER, (Convert.ToInt32(strVolumeDiscountInterval) - 1).ToString()) == false)
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POS_VOLUME_DISCOUNT_INTERVAL_NUMBER, (Convert.ToInt32(strVolumeDiscountInterval) - 1).ToString()) == false)
                         {
                             return "";
                         }
@@ -847,15 +847,15 @@ namespace EZCommand
                                 if ((rowFindResults == null) || (rowFindResults.Length > 0))
                                 {
                                     // Get Data ID
-                                    LcpApi.LCR_FIELDS intFieldID = (LcpApi.LCR_FIELDS)(Convert.ToInt32(strTag.Split('|')[0].Split(',')[0]));
+                                    clsLCPAPI.LCR_FIELDS intFieldID = (clsLCPAPI.LCR_FIELDS)(Convert.ToInt32(strTag.Split('|')[0].Split(',')[0]));
 
                                     // Set selection value, if requested and if applicable for the setting
-                                    if (intFieldID == LcpApi.LCR_FIELDS.COMPUTER_BAUD_RATE)
+                                    if (intFieldID == clsLCPAPI.LCR_FIELDS.COMPUTER_BAUD_RATE)
                                     {
                                         // For the baud rate, the selection after the comma is
                                         // written to the register before the rate is read. If that
                                         // write fails, this control is skipped.
-                                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.COMPUTER_BAUD_RATE_SELECTION,
+                                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.COMPUTER_BAUD_RATE_SELECTION,
                                                                                  ctlControl.Tag.ToString().Split('|')[0].Split(',')[1]) == false)
                                         {
                                             continue;       // move on to next general setting
@@ -877,11 +877,11 @@ namespace EZCommand
                                     if (!strValue.Contains("ERROR"))
                                     {
                                         // Get Data Type
-                                        LcpApi.LCR_DATA_TYPES intDataType = (LcpApi.LCR_DATA_TYPES)(clsVariablesCS._clsLCRComm.FieldType[Convert.ToInt32(strTag.Split('|')[0].Split(',')[0])]);
+                                        clsLCPAPI.LCR_DATA_TYPES intDataType = (clsLCPAPI.LCR_DATA_TYPES)(clsVariablesCS._clsLCRComm.FieldType[Convert.ToInt32(strTag.Split('|')[0].Split(',')[0])]);
                                         // Text-type fields are stored as the character code of
                                         // their first character, the same way the lookups decode
                                         // them. An empty reply leaves the row as it was.
-                                        if ((intDataType >= LcpApi.LCR_DATA_TYPES.TEXT) && (intDataType < LcpApi.LCR_DATA_TYPES.FORMAT))
+                                        if ((intDataType >= clsLCPAPI.LCR_DATA_TYPES.TEXT) && (intDataType < clsLCPAPI.LCR_DATA_TYPES.FORMAT))
                                         {
                                             if (strValue != "")
                                             {
@@ -898,7 +898,7 @@ namespace EZCommand
                         }
                     }
                     // Since these controls are not setup in the same fashion as the above, they need to be handled differently
-                    strValue = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.PRODUCT_COUNT);
+                    strValue = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.PRODUCT_COUNT);
                     worker.ReportProgress(0);
                     if (worker.CancellationPending == true)
                     {
@@ -906,7 +906,7 @@ namespace EZCommand
                     }
                     if (!strValue.Contains("ERROR"))
                     {
-                        rowFindResults = _dstConfiguration.Tables["GENERAL"].Select("ID = '" + ((int)LcpApi.LCR_FIELDS.PRODUCT_COUNT).ToString() + "'");
+                        rowFindResults = _dstConfiguration.Tables["GENERAL"].Select("ID = '" + ((int)clsLCPAPI.LCR_FIELDS.PRODUCT_COUNT).ToString() + "'");
                         if ((rowFindResults != null) && (rowFindResults.Length > 0))
                         {
                             rowFindResults[0]["Value"] = strValue;

@@ -7,7 +7,7 @@ namespace EZCommand
     using System.Data;
     using System;
     using System.Windows.Forms;
-    using static LcpApi;
+    using static clsLCPAPI;
 
     public partial class clsConfigurationLCR
     {

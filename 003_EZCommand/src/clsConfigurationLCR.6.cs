@@ -40,13 +40,13 @@ namespace EZCommand
                         // product.
                         if (blnSetProduct)
                         {
-                            if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.PRODUCT, strPOSProductNumber))
+                            if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT, strPOSProductNumber))
                             {
                                 return false;
                             }
                         }
 
-                        if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.GROSS_PRESET, strPrice))
+                        if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET, strPrice))
                         {
                             return false;
                         }
@@ -57,7 +57,7 @@ namespace EZCommand
                             // one just priced, which avoids a redundant write.
                             if (POSProductNumber.ToString() != strPOSProductNumber)
                             {
-                                if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.PRODUCT, POSProductNumber.ToString()))
+                                if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT, POSProductNumber.ToString()))
                                 {
                                     return false;
                                 }
@@ -68,7 +68,7 @@ namespace EZCommand
 
                 // The dataset is updated only after every register write has succeeded. A failed
                 // write returns false before this point.
-                sdrFields = _dstConfiguration.Tables["POSPRODUCT"].Select("Group = '" + strPOSProductNumber + "'" + " AND ID = '" + ((int)LcpApi.LCR_FIELDS.GROSS_PRESET).ToString() + "'");
+                sdrFields = _dstConfiguration.Tables["POSPRODUCT"].Select("Group = '" + strPOSProductNumber + "'" + " AND ID = '" + ((int)clsLCPAPI.LCR_FIELDS.GROSS_PRESET).ToString() + "'");
 
                 if (sdrFields != null)
                 {
@@ -264,29 +264,29 @@ namespace EZCommand
                             {
                                 switch (intConfigurationFields[j])
                                 {
-                                    case (int)LcpApi.LCR_FIELDS.DATE_FORMAT:
+                                    case (int)clsLCPAPI.LCR_FIELDS.DATE_FORMAT:
                                         configSLFRecord.dateFormat = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.ODOMETER:
+                                    case (int)clsLCPAPI.LCR_FIELDS.ODOMETER:
                                         configSLFRecord.odometer = (float)Convert.ToDouble(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.PULSES_DISTANCE:
+                                    case (int)clsLCPAPI.LCR_FIELDS.PULSES_DISTANCE:
                                         configSLFRecord.pulsesPerDistance = (float)Convert.ToDouble(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.SALE_NUMBER:
+                                    case (int)clsLCPAPI.LCR_FIELDS.SALE_NUMBER:
                                         configSLFRecord.saleNumber = Convert.ToInt32(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.TICKET_NUMBER:
+                                    case (int)clsLCPAPI.LCR_FIELDS.TICKET_NUMBER:
                                         configSLFRecord.ticketNumber = Convert.ToInt32(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.LOW_FLOW_TIME:
+                                    case (int)clsLCPAPI.LCR_FIELDS.LOW_FLOW_TIME:
                                         configSLFRecord.noFlowTimer = Convert.ToInt16(strConversion);
                                         break;
                                     // This sets the multiplier used by the product loop below.
                                     // GENERAL is read first, so the multiplier is in place before
                                     // any preset or total is scaled. A decimals value outside 0 to
                                     // 2 leaves the multiplier at its starting value of 1.
-                                    case (int)LcpApi.LCR_FIELDS.DECIMAL_POINT:
+                                    case (int)clsLCPAPI.LCR_FIELDS.DECIMAL_POINT:
                                         configSLFRecord.decimals = Convert.ToByte(strConversion);
 
                                         switch (configSLFRecord.decimals)
@@ -302,46 +302,46 @@ namespace EZCommand
                                                 break;
                                         }
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.FLOW_DIRECTION:
+                                    case (int)clsLCPAPI.LCR_FIELDS.FLOW_DIRECTION:
                                         configSLFRecord.flowDirection = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.PRESET_TYPE:
+                                    case (int)clsLCPAPI.LCR_FIELDS.PRESET_TYPE:
                                         configSLFRecord.presetsAllowed = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.ACTION:
+                                    case (int)clsLCPAPI.LCR_FIELDS.ACTION:
                                         configSLFRecord.presetType = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.PRINT_STYLE:
+                                    case (int)clsLCPAPI.LCR_FIELDS.PRINT_STYLE:
                                         configSLFRecord.printerType = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.PRINT_GROSS:
+                                    case (int)clsLCPAPI.LCR_FIELDS.PRINT_GROSS:
                                         configSLFRecord.printGross = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.PULSE_OUTPUT:
+                                    case (int)clsLCPAPI.LCR_FIELDS.PULSE_OUTPUT:
                                         configSLFRecord.pulseOutputEdge = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.QUANTITY_UNITS:
+                                    case (int)clsLCPAPI.LCR_FIELDS.QUANTITY_UNITS:
                                         configSLFRecord.quantityUnits = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.RATE_UNIT:
+                                    case (int)clsLCPAPI.LCR_FIELDS.RATE_UNIT:
                                         configSLFRecord.rateUnit = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.RESIDUAL:
+                                    case (int)clsLCPAPI.LCR_FIELDS.RESIDUAL:
                                         configSLFRecord.residual = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.TEMPERATURE_SCALE:
+                                    case (int)clsLCPAPI.LCR_FIELDS.TEMPERATURE_SCALE:
                                         configSLFRecord.tempScale = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.TICKET_REQUIRED:
+                                    case (int)clsLCPAPI.LCR_FIELDS.TICKET_REQUIRED:
                                         configSLFRecord.ticketRequired = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.VOLUME_CORRECTED:
+                                    case (int)clsLCPAPI.LCR_FIELDS.VOLUME_CORRECTED:
                                         configSLFRecord.volCorrected = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.METER_ID:
+                                    case (int)clsLCPAPI.LCR_FIELDS.METER_ID:
                                         configSLFRecord.meterID = strConversion;
                                         break;
-                                    case (int)LcpApi.LCR_FIELDS.UNIT_ID:
+                                    case (int)clsLCPAPI.LCR_FIELDS.UNIT_ID:
                                         configSLFRecord.unitID = strConversion;
                                         break;
                                 }
@@ -360,7 +360,7 @@ namespace EZCommand
                         try
                         {
                             strConversion = "";
-                            sdrFields = _dstConfiguration.Tables["GENERAL"].Select("ID = '" + ((int)LcpApi.LCR_FIELDS.HEADER).ToString() + "," + j.ToString() + "'");
+                            sdrFields = _dstConfiguration.Tables["GENERAL"].Select("ID = '" + ((int)clsLCPAPI.LCR_FIELDS.HEADER).ToString() + "," + j.ToString() + "'");
 
                             if (sdrFields.Length > 0)
                             {
@@ -406,10 +406,10 @@ namespace EZCommand
                                     {
                                         switch (intCorrectionFields[j])
                                         {
-                                            case (int)LcpApi.LCR_FIELDS.POINT_FLOW_RATE:
+                                            case (int)clsLCPAPI.LCR_FIELDS.POINT_FLOW_RATE:
                                                 configSLFRecord.product[intProductNumber].flowRate[intCorrectionNumber] = (float)Convert.ToDouble(strConversion);
                                                 break;
-                                            case (int)LcpApi.LCR_FIELDS.PERCENT_ERROR:
+                                            case (int)clsLCPAPI.LCR_FIELDS.PERCENT_ERROR:
                                                 configSLFRecord.product[intProductNumber].percentError[intCorrectionNumber] = (float)Convert.ToDouble(strConversion);
                                                 break;
                                         }
@@ -461,31 +461,31 @@ namespace EZCommand
                                 {
                                     switch (intProductFields[j])
                                     {
-                                        case (int)LcpApi.LCR_FIELDS.COMP_TYPE:
+                                        case (int)clsLCPAPI.LCR_FIELDS.COMP_TYPE:
                                             configSLFRecord.product[intProductNumber].compType = Convert.ToByte(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.AUX_MULTIPLIER:
+                                        case (int)clsLCPAPI.LCR_FIELDS.AUX_MULTIPLIER:
                                             configSLFRecord.product[intProductNumber].auxMult = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.BASE_TEMP:
+                                        case (int)clsLCPAPI.LCR_FIELDS.BASE_TEMP:
                                             configSLFRecord.product[intProductNumber].baseTemp = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.COMP_PARAM:
+                                        case (int)clsLCPAPI.LCR_FIELDS.COMP_PARAM:
                                             configSLFRecord.product[intProductNumber].compParam = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.PERCENT_TAX:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PERCENT_TAX:
                                             configSLFRecord.product[intProductNumber].percentTax = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.PER_UNIT_PRICE:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PER_UNIT_PRICE:
                                             configSLFRecord.product[intProductNumber].pricePerUnit = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.PULSES_UNIT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PULSES_UNIT:
                                             configSLFRecord.product[intProductNumber].pulsesPerUnit = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.PER_UNIT_TAX:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PER_UNIT_TAX:
                                             configSLFRecord.product[intProductNumber].taxPerUnit = (float)Convert.ToDouble(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.GROSS_PRESET_POINT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.GROSS_PRESET_POINT:
                                             // Totals and preset points are stored as whole numbers
                                             // scaled by the decimal setting. With 0 decimals,
                                             // 12.345 * 100 = 1234.5 and is truncated to 1234. With
@@ -494,37 +494,37 @@ namespace EZCommand
                                             // never rounded up.
                                             configSLFRecord.product[intProductNumber].grossPreset = (int)Math.Truncate(Convert.ToDouble(strConversion) * intDecimalMultiplier);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.GROSS_TOTAL_OUTPUT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.GROSS_TOTAL_OUTPUT:
                                             configSLFRecord.product[intProductNumber].grossTotal = (int)Math.Truncate(Convert.ToDouble(strConversion) * intDecimalMultiplier);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.NET_PRESET_POINT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.NET_PRESET_POINT:
                                             configSLFRecord.product[intProductNumber].netPreset = (int)Math.Truncate(Convert.ToDouble(strConversion) * intDecimalMultiplier);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.NET_TOTAL_OUTPUT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.NET_TOTAL_OUTPUT:
                                             configSLFRecord.product[intProductNumber].netTotal = (int)Math.Truncate(Convert.ToDouble(strConversion) * intDecimalMultiplier);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.S1_CLOSE_POINT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.S1_CLOSE_POINT:
                                             configSLFRecord.product[intProductNumber].s1Close = (int)Math.Truncate(Convert.ToDouble(strConversion) * intDecimalMultiplier);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.AUX_UNITS_TYPE:
+                                        case (int)clsLCPAPI.LCR_FIELDS.AUX_UNITS_TYPE:
                                             configSLFRecord.product[intProductNumber].auxUnit = Convert.ToByte(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.LINEARIZE_TYPE:
+                                        case (int)clsLCPAPI.LCR_FIELDS.LINEARIZE_TYPE:
                                             configSLFRecord.product[intProductNumber].linearize = Convert.ToByte(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.PRODUCT_CODE:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PRODUCT_CODE:
                                             configSLFRecord.product[intProductNumber].code = strConversion;
                                            break;
-                                        case (int)LcpApi.LCR_FIELDS.PRODUCT_NAME:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PRODUCT_NAME:
                                             configSLFRecord.product[intProductNumber].name = strConversion;
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.AUX_PULSE_OUT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.AUX_PULSE_OUT:
                                             configSLFRecord.product[intProductNumber].aux1State = Convert.ToByte(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.AUX2_PULSE_OUT:
+                                        case (int)clsLCPAPI.LCR_FIELDS.AUX2_PULSE_OUT:
                                             configSLFRecord.product[intProductNumber].aux2State = Convert.ToByte(strConversion);
                                             break;
-                                        case (int)LcpApi.LCR_FIELDS.PRODUCT_TYPE:
+                                        case (int)clsLCPAPI.LCR_FIELDS.PRODUCT_TYPE:
                                             configSLFRecord.product[intProductNumber].type = Convert.ToByte(strConversion);
                                             break;
                                     }
@@ -707,7 +707,7 @@ namespace EZCommand
                 _frmProgress.EventUserCancel += new frmProgress.dlgEventUserCancel(_frmProgress_EventUserCancel);
                 // While the download runs, the refresh state is set to NONE. The finally block
                 // always sets it to NOT_REFRESHING.
-                clsVariablesCS._clsLCRComm._intLCRRefreshState = LCRComm.LCRComm.LCR_REFRESH_STATE.NONE;
+                clsVariablesCS._clsLCRComm._intLCRRefreshState = LCRComm.LCRComm.LCR_REFRESH_STATE.RS_NONE;
 
                 lock (_frmProgress)
                 {
@@ -794,7 +794,7 @@ namespace EZCommand
             finally
             {
                 _log.Debug("END: WriteConfigurationToLCR");
-                clsVariablesCS._clsLCRComm._intLCRRefreshState = LCRComm.LCRComm.LCR_REFRESH_STATE.NOT_REFRESHING;
+                clsVariablesCS._clsLCRComm._intLCRRefreshState = LCRComm.LCRComm.LCR_REFRESH_STATE.RS_DELIVERY_STATUS;
             }
             return false;
         }

@@ -28,7 +28,7 @@ namespace EZCommand
 					int intCalibration, intLinearization, intErrorArray = 0;
 					string strError = "", strSetting = "";
 					object[] obj;
-					LCRComm.LcpApi.LCR_MACHINE_STATUS intLCRModel;
+					LCRComm.clsLCPAPI.LCR_MACHINE_STATUS intLCRModel;
 
 					// The argument must be an object array whose first two items are booleans. The
 					// first is the LCR flag and the second is the POS flag; they choose which
@@ -39,7 +39,7 @@ namespace EZCommand
 					// The low three bits of DeviceStatus give the model. For example, a status of
 					// 13 masked with 7 gives 5. Most failures below are recorded only when this
 					// equals _APT1850MI_IDLE; on other models they pass silently.
-					intLCRModel = (LcpApi.LCR_MACHINE_STATUS)(SystemFrameworkCS.clsVariablesCS._clsLCRComm.DeviceStatus & 7);
+					intLCRModel = (clsLCPAPI.LCR_MACHINE_STATUS)(SystemFrameworkCS.clsVariablesCS._clsLCRComm.DeviceStatus & 7);
 					BackgroundWorker worker = sender as BackgroundWorker;
 
 					// Must write certain setting first for dependancies
@@ -52,8 +52,8 @@ namespace EZCommand
 						{
 							// An ID may carry extra data after a comma. Only the part before the
 							// first comma is the field number.
-							if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) != ((int)LcpApi.LCR_FIELDS.LCR_MACHINEID_STRING_FIELD) &&
-								Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) != ((int)LcpApi.LCR_FIELDS.LCR_OPTIONS_FIELD))
+							if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) != ((int)clsLCPAPI.LCR_FIELDS.LCR_MACHINEID_STRING_FIELD) &&
+								Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) != ((int)clsLCPAPI.LCR_FIELDS.LCR_OPTIONS_FIELD))
 							{
 								continue;
 							}
@@ -62,11 +62,11 @@ namespace EZCommand
 								e.Cancel = true;
 								return;
 							}
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
 							{
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
 							}
 						}
@@ -76,18 +76,18 @@ namespace EZCommand
 						// When the LCR flag is true, only the password field is written up front.
 						foreach (DataRow myRow in _dstConfiguration.Tables["GENERAL"].Rows)
 						{
-							if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)LcpApi.LCR_FIELDS.LCR_PASSWORD_FIELD))
+							if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.LCR_PASSWORD_FIELD))
 							{
 								if (worker.CancellationPending)
 								{
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
 								{
-									if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+									if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 									{
-										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 									}
 								}
 							}
@@ -126,9 +126,9 @@ namespace EZCommand
 							// Groups are 1-based and the device index is 0-based. Group 3 is sent
 							// as "2". If this write fails on the idle model, the whole download
 							// stops, because later writes would land on the wrong calibration.
-							if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), ref strError))
 							{
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
 									_strErrorArray[intErrorArray++] = "Could not set calibration number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -152,20 +152,20 @@ namespace EZCommand
 						// them.
 						if (myRow["Value"].ToString() != "")
 						{
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 							{
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for calibration " + intCalibration.ToString();
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for calibration " + intCalibration.ToString();
 								}
 							}
 						}
 					}
 					// Selects calibration index 0 again once the calibration rows are written, so
 					// the later sections start from a known index.
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", ref strError))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", ref strError))
 					{
-						if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+						if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 						{
 							_strErrorArray[intErrorArray++] = "Could not set calibration number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 							return;
@@ -199,9 +199,9 @@ namespace EZCommand
 								e.Cancel = true;
 								return;
 							}
-							if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), ref strError))
 							{
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
 									_strErrorArray[intErrorArray++] = "Could not set calibration number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -225,9 +225,9 @@ namespace EZCommand
 										return;
 									}
 									// Point groups are 1-based. Point 4 selects pocket index "3".
-									if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, (intLinearization - 1).ToString(), ref strError))
+									if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, (intLinearization - 1).ToString(), ref strError))
 									{
-										if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+										if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 										{
 											_strErrorArray[intErrorArray++] = "Could not set linearization point to '" + intLinearization.ToString() + "', error " + strError + ", aborting download.";
 											return;
@@ -249,11 +249,11 @@ namespace EZCommand
 								}
 								if (myLinRow["Value"].ToString() != "")
 								{
-									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myLinRow["ID"]), myLinRow["Value"].ToString(), ref strError))
+									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myLinRow["ID"]), myLinRow["Value"].ToString(), ref strError))
 									{
-										if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+										if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 										{
-											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myLinRow["ID"])).ToString() + " to '" + myLinRow["Value"].ToString() + "' for linearization point " + intLinearization.ToString();
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myLinRow["ID"])).ToString() + " to '" + myLinRow["Value"].ToString() + "' for linearization point " + intLinearization.ToString();
 										}
 									}
 								}
@@ -276,28 +276,28 @@ namespace EZCommand
 						// while the calibration index is still selected.
 						if (myRow["Value"].ToString() != "")
 						{
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 							{
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for calibration " + intCalibration.ToString();
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for calibration " + intCalibration.ToString();
 								}
 							}
 						}
 					}
 					// Both indexes are set back to 0 afterwards, so later general writes do not
 					// act on the last calibration or point used.
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", ref strError))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", ref strError))
 					{
-						if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+						if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 						{
 							_strErrorArray[intErrorArray++] = "Could not set calibration number to '0', error " + strError + ", aborting download.";
 							return;
 						}
 					}
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, "0", ref strError))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, "0", ref strError))
 					{
-						if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+						if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 						{
 							_strErrorArray[intErrorArray++] = "Could not set linearization point to '0', error " + strError + ", aborting download.";
 							return;
@@ -332,9 +332,9 @@ namespace EZCommand
 							if (myRow["Value"].ToString() != "")
 							{
 								// POS IDs also use only the part before a comma.
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
 							}
 						}
@@ -354,7 +354,7 @@ namespace EZCommand
 								}
 								// Unlike the other indexes, the POS product index takes the group
 								// number as it is, with no minus one.
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, intCalibration.ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, intCalibration.ToString(), ref strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS product number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -374,19 +374,19 @@ namespace EZCommand
 								return;
 							}
 							// The product clean-name field is never written from the table.
-							if (Convert.ToInt32(myRow["ID"]) != ((int)LcpApi.LCR_FIELDS.LCR_POS_PRODUCT_CLEANAME_FIELD))
+							if (Convert.ToInt32(myRow["ID"]) != ((int)clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_CLEANAME_FIELD))
 							{
 								if (myRow["Value"].ToString() != "")
 								{
-									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 									{
-										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS product " + intCalibration.ToString();
+										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS product " + intCalibration.ToString();
 									}
 								}
 							}
 						}
 						// Selects product 1 again after the product rows are written.
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", ref strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS product number to '1', error " + strError + ", aborting download.";
 							return;
@@ -414,7 +414,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS cash discount number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -436,9 +436,9 @@ namespace EZCommand
 										}
 										if (myRow["Value"].ToString() != "")
 										{
-											if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD, (intLinearization - 1).ToString(), ref strError))
+											if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD, (intLinearization - 1).ToString(), ref strError))
 											{
-												_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
+												_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
 											}
 										}
 									}
@@ -457,9 +457,9 @@ namespace EZCommand
 									}
 									if (myIntRow["Value"].ToString() != "")
 									{
-										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strError))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strError))
 										{
-											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS cash discount interval " + intLinearization.ToString() + " for POS cash discount number " + intCalibration.ToString();
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS cash discount interval " + intLinearization.ToString() + " for POS cash discount number " + intCalibration.ToString();
 										}
 									}
 								}
@@ -479,15 +479,15 @@ namespace EZCommand
 							}
 							if (myRow["Value"].ToString() != "")
 							{
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
 								}
 							}
 						}
 
 						// Cash discount index goes back to 0.
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, "0", ref strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS cash discount number to '0', error " + strError + ", aborting download.";
 							return;
@@ -513,7 +513,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS tax number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -535,9 +535,9 @@ namespace EZCommand
 											return;
 										}
 										// The tax ID group is sent unchanged as the tax ID index.
-										if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_TAX_TAXINDEX_UINT8_FIELD, strError, ref strSetting))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_TAXINDEX_UINT8_FIELD, strError, ref strSetting))
 										{
-											_strErrorArray[intErrorArray++] = "Error occurred (" + strSetting + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS tax number " + intCalibration.ToString();
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strSetting + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS tax number " + intCalibration.ToString();
 										}
 									}
 
@@ -555,9 +555,9 @@ namespace EZCommand
 									}
 									if (myIntRow["Value"].ToString() != "")
 									{
-										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strSetting))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strSetting))
 										{
-											_strErrorArray[intErrorArray++] = "Error occurred (" + strSetting + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS tax ID " + strError + " for POS tax number " + intCalibration.ToString();
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strSetting + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS tax ID " + strError + " for POS tax number " + intCalibration.ToString();
 										}
 									}
 								}
@@ -579,15 +579,15 @@ namespace EZCommand
 							{
 								// The tax row itself goes last for its group and reuses strError
 								// for its error text.
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS tax number " + intCalibration.ToString();
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS tax number " + intCalibration.ToString();
 								}
 							}
 						}
 
 						// Tax index goes back to 0.
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, "0", ref strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS tax number to '0', error " + strError + ", aborting download.";
 							return;
@@ -615,7 +615,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, (intCalibration - 1).ToString(), ref strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS volume discount number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -633,9 +633,9 @@ namespace EZCommand
 											e.Cancel = true;
 											return;
 										}
-										if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INTERVAL_UINT8_FIELD, (intLinearization - 1).ToString(), ref strError))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INTERVAL_UINT8_FIELD, (intLinearization - 1).ToString(), ref strError))
 										{
-											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS volume discount number " + intCalibration.ToString();
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS volume discount number " + intCalibration.ToString();
 										}
 									}
 
@@ -653,9 +653,9 @@ namespace EZCommand
 									}
 									if (myIntRow["Value"].ToString() != "")
 									{
-										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strError))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strError))
 										{
-											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS volume discount interval " + intLinearization.ToString() + " for POS volume discount number " + intCalibration.ToString();
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS volume discount interval " + intLinearization.ToString() + " for POS volume discount number " + intCalibration.ToString();
 										}
 									}
 								}
@@ -675,13 +675,13 @@ namespace EZCommand
 							}
 							if (myRow["Value"].ToString() != "")
 							{
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS volume discount number " + intCalibration.ToString();
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS volume discount number " + intCalibration.ToString();
 								}
 							}
 						}
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, "0", ref strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS volume discount number to '0', error " + strError + ", aborting download.";
 							return;
@@ -707,7 +707,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS miscellaneous charge number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -728,13 +728,13 @@ namespace EZCommand
 							}
 							if (myRow["Value"].ToString() != "")
 							{
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS miscellaneous charge number " + intCalibration.ToString();
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS miscellaneous charge number " + intCalibration.ToString();
 								}
 							}
 						}
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, "0", ref strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS miscellaneous charge number to '0', error " + strError + ", aborting download.";
 							return;
@@ -742,7 +742,7 @@ namespace EZCommand
 
 
 						// Must make sure write to POSProductIndex to 1 before change to POS GENERAL SETTING
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", ref strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS product number to '1', error " + strError + ", aborting download.";
 							return;
@@ -763,7 +763,7 @@ namespace EZCommand
 						// For the air delay row, the part of the ID after the comma is written to
 						// the auto-quantity air delay field first. The row itself is written later
 						// in this same pass.
-						if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)LcpApi.LCR_FIELDS.LCR_AIR_DELAY_FLOAT_FIELD))
+						if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.LCR_AIR_DELAY_FLOAT_FIELD))
 						{
 							worker.ReportProgress(0);
 							if (worker.CancellationPending)
@@ -771,11 +771,11 @@ namespace EZCommand
 								e.Cancel = true;
 								return;
 							}
-							if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD, myRow["ID"].ToString().Split(',')[1], ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD, myRow["ID"].ToString().Split(',')[1], ref strError))
 							{
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
 							}
 						}
@@ -806,9 +806,9 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), (Convert.ToInt32(myRow["Value"].ToString()) - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), (Convert.ToInt32(myRow["Value"].ToString()) - 1).ToString(), ref strError))
 								{
-									if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+									if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 									{
 										_strErrorArray[intErrorArray++] = "Could not set active calibration number to '" + intCalibration.ToString() + "', aborting download.";
 										return;
@@ -830,7 +830,7 @@ namespace EZCommand
 						{
 							// The stored timeout is one below the device value. A stored "5" is
 							// sent as "6".
-							if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)LcpApi.LCR_FIELDS.LCR_MACHINE_TIMEOUT_FIELD))
+							if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.LCR_MACHINE_TIMEOUT_FIELD))
 							{
 								strSetting = (Convert.ToInt32(myRow["Value"]) + 1).ToString();
 							}
@@ -839,14 +839,14 @@ namespace EZCommand
 								strSetting = myRow["Value"].ToString();
 							}
 
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), strSetting, ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), strSetting, ref strError))
 							{
 								// A handful of settings have possibilities of failing for void reason due to a dependent
 								// setting being written automatically.  Therefore it may not need it for a certain calibration,
 								// usually 0.
-								if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)LcpApi.LCR_FIELDS.LCR_CAL_NUM_DATACORRECTIONPOINTS_FIELD) ||
-									Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)LcpApi.LCR_FIELDS.LCR_CAL_DATACORRECTION_POINTS_DENOMINATOR_FIELD) ||
-									Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)LcpApi.LCR_FIELDS.LCR_CAL_LCR_AT_20MA_FIELD))
+								if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.LCR_CAL_NUM_DATACORRECTIONPOINTS_FIELD) ||
+									Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.LCR_CAL_DATACORRECTION_POINTS_DENOMINATOR_FIELD) ||
+									Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.LCR_CAL_LCR_AT_20MA_FIELD))
 								{
 									// For these three fields, a failure whose error text contains
 									// "35" is ignored and left out of the error list.
@@ -856,9 +856,9 @@ namespace EZCommand
 									}
 								}
 
-								if (intLCRModel == LcpApi.LCR_MACHINE_STATUS._APT1850MI_IDLE)
+								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((LcpApi.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + strSetting + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + strSetting + "'";
 								}
 							}
 						}

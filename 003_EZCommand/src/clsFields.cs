@@ -533,7 +533,7 @@ namespace EZCommand
         ///
         /// The only error will be "FULL", which says that there is no data in the specified field of the LCR
         ///</returns>
-        public void UpdateFieldByID(Control.ControlCollection ccnWalk, LcpApi.LCR_FIELDS intFieldID, string strValue)
+        public void UpdateFieldByID(Control.ControlCollection ccnWalk, clsLCPAPI.LCR_FIELDS intFieldID, string strValue)
 		{
 			int intFlag = 0;
 			string[] strGroup = null;
@@ -589,9 +589,9 @@ namespace EZCommand
 								else
 								{
                                     // Work around for cLCP.PASSWORD_CHANGE_1 and cLCP.PASSWORD_CHANGE_2 not causing an ERROR since they return a field length of 0
-                                    if (intFieldID == LcpApi.LCR_FIELDS.PASSWORD_CHANGE_1)
+                                    if (intFieldID == clsLCPAPI.LCR_FIELDS.PASSWORD_CHANGE_1)
 									{
-										strCode = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.LCR_CODE);
+										strCode = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.LCR_CODE);
 										// Exactly one of these two fields is shown per register.
 										// On codes starting SR6 or SD6 the password change field
 										// shows "N/A", and on every other code the serial number
@@ -610,9 +610,9 @@ namespace EZCommand
 										}
 									}
 									
-									else if (intFieldID == LcpApi.LCR_FIELDS.SERIAL_NUMBER_1)
+									else if (intFieldID == clsLCPAPI.LCR_FIELDS.SERIAL_NUMBER_1)
 									{
-										strCode = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.LCR_CODE);
+										strCode = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.LCR_CODE);
 										if (!(strCode.StartsWith("SR6") | strCode.StartsWith("SD6")))
 										{
 											ctlGroup[0].Text = "N/A";
@@ -649,13 +649,13 @@ namespace EZCommand
 									
 									// The field ID is read back from the Tag written by
 									// LoadControlFieldConfiguration.
-									switch ((LcpApi.LCR_FIELDS)Convert.ToInt32(ctlGroup[0].Tag.ToString().Split('|')[0]))
+									switch ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(ctlGroup[0].Tag.ToString().Split('|')[0]))
 									{
 										// The register sends the language as the code of its first
 										// character, counting from 1, so code 1 selects index 0.
 										// An empty value, or a character above 255, throws in the
 										// conversion and ends the whole update in the catch below.
-										case LcpApi.LCR_FIELDS.LANGUAGE:
+										case clsLCPAPI.LCR_FIELDS.LANGUAGE:
 
 											((C1Combo)ctlGroup[0]).SelectedIndex = Convert.ToByte(strValue.ToCharArray()[0]) - 1;
 											break;
@@ -663,12 +663,12 @@ namespace EZCommand
 										// a code of 4 shows "5". The text is written only when a
 										// security level is set (not -1) and it differs from what
 										// is already shown.
-										case LcpApi.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_1:
-										case LcpApi.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_2:
-										case LcpApi.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_3:
-										case LcpApi.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_4:
-										case LcpApi.LCR_FIELDS.SS_METER_ACTIVE_TIMEOUT:
-										case LcpApi.LCR_FIELDS.SS_METER_IN_NET_OUT_OF_SERVICE:
+										case clsLCPAPI.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_1:
+										case clsLCPAPI.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_2:
+										case clsLCPAPI.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_3:
+										case clsLCPAPI.LCR_FIELDS.SECONDS_TO_SSMETER_TIMEOUT_4:
+										case clsLCPAPI.LCR_FIELDS.SS_METER_ACTIVE_TIMEOUT:
+										case clsLCPAPI.LCR_FIELDS.SS_METER_IN_NET_OUT_OF_SERVICE:
 											
 											// Configured to display ERROR Text if the combobox selection is not a valid selection from the LCR
 											// Display the value returned only if it is greater than the current list index
@@ -681,7 +681,7 @@ namespace EZCommand
 											
 										// Drift check displays the raw code itself, without the
 										// offset used for the timeouts.
-										case LcpApi.LCR_FIELDS.DRIFT_CHECK:
+										case clsLCPAPI.LCR_FIELDS.DRIFT_CHECK:
 
 											// Configured to display ERROR Text if the combobox selection is not a valid selection from the LCR
 											// Display the value returned only if it is greater than the current list index
@@ -693,7 +693,7 @@ namespace EZCommand
 											break;
 
 										// Input mode is left as it is.
-										case LcpApi.LCR_FIELDS.SS_METER_INPUT_MODE:
+										case clsLCPAPI.LCR_FIELDS.SS_METER_INPUT_MODE:
 											break;
 											
 										// The field default is selected first, so an out-of-range
@@ -703,7 +703,7 @@ namespace EZCommand
 											
 											// Default to the first selection if something is returned outside the bounds of the list
 											_log.Debug("UpdateFieldByID: Clearing selection for " + ctlGroup[0].Name);
-											((C1Combo)ctlGroup[0]).SelectedIndex = clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((LcpApi.LCR_FIELDS)Convert.ToInt32(ctlGroup[0].Tag.ToString().Split('|')[0]));
+											((C1Combo)ctlGroup[0]).SelectedIndex = clsVariablesCS._clsLCRComm.GetComboBoxFieldDefault((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(ctlGroup[0].Tag.ToString().Split('|')[0]));
 							
 											// Check the return value with what is in the list
 											_log.Debug("UpdateFieldByID: Value returned from LCR " + Convert.ToByte(strValue.ToCharArray()[0]).ToString());
@@ -815,27 +815,27 @@ namespace EZCommand
                             // go on to the Tag handling below.
                             if (ct.Name == "txtNewNode")
                             {
-                                (((TextBox)ct)).ReadOnly = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(LcpApi.LCR_FIELDS.DEVICE_NETWORK_NODE_ADDRESS)] > clsVariablesCS._clsLCRComm.CurrentSecurity;
+                                (((TextBox)ct)).ReadOnly = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(clsLCPAPI.LCR_FIELDS.DEVICE_NETWORK_NODE_ADDRESS)] > clsVariablesCS._clsLCRComm.CurrentSecurity;
 
                             }
                             if (ct.Name == "btnNewNode")
                             {
-                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(LcpApi.LCR_FIELDS.DEVICE_NETWORK_NODE_ADDRESS)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
+                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(clsLCPAPI.LCR_FIELDS.DEVICE_NETWORK_NODE_ADDRESS)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
 
                             }
                             if (ct.Name == "btnRegSSSendTemperature")
                             {
-                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(LcpApi.LCR_FIELDS.SS_MTF_TEMPERATURE)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
+                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(clsLCPAPI.LCR_FIELDS.SS_MTF_TEMPERATURE)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
 
                             }
                             if (ct.Name == "btnRegCSSendProverQuantity")
                             {
-                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(LcpApi.LCR_FIELDS.PROVER_VOLUME)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
+                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(clsLCPAPI.LCR_FIELDS.PROVER_VOLUME)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
 
                             }
                             if (ct.Name == "btnRegCSSendLinearProverQuantity")
                             {
-                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(LcpApi.LCR_FIELDS.LINEAR_PROVER_VOLUME)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
+                                (((Button)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[(int)(clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_VOLUME)] <= clsVariablesCS._clsLCRComm.CurrentSecurity;
 
                             }
                             if (ct.Tag != null)
@@ -848,49 +848,49 @@ namespace EZCommand
                                 intID = Convert.ToInt32(strTag.Split('|')[0].Split(',')[0]);
 
                                 // These fields are always read only
-                                switch ((LcpApi.LCR_FIELDS)intID)
+                                switch ((clsLCPAPI.LCR_FIELDS)intID)
                                 {
                                     // The listed fields are locked whatever the level. continue
                                     // skips the background step below, so their colour is left
                                     // unchanged.
-                                    case LcpApi.LCR_FIELDS.SERIAL_NUMBER_1:
-                                    case LcpApi.LCR_FIELDS.SERIAL_NUMBER_2:
-                                    case LcpApi.LCR_FIELDS.SERIAL_NUMBER_3:
-                                    case LcpApi.LCR_FIELDS.SERIAL_NUMBER_4:
-                                    case LcpApi.LCR_FIELDS.PASSWORD_OLD_1:
-                                    case LcpApi.LCR_FIELDS.PASSWORD_OLD_2:
-                                    case LcpApi.LCR_FIELDS.PASSWORD_CHANGE_1:
-                                    case LcpApi.LCR_FIELDS.PASSWORD_CHANGE_2:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_TEMPERATURE:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_TEMPERATURE_RANGE_LOW:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_TEMPERATURE_RANGE_HIGH:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_PRESSURE:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_PRESSURE_RANGE_LOW:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_PRESSURE_RANGE_HIGH:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_BAROMETER:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_BAROMETER_RANGE_LOW:
-                                    case LcpApi.LCR_FIELDS.EXTERNAL_BAROMETER_RANGE_HIGH:
-                                    case LcpApi.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_1:
-                                    case LcpApi.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_2:
-                                    case LcpApi.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_3:
-                                    case LcpApi.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_4:
-                                    case LcpApi.LCR_FIELDS.LCR_CODE:
-                                    case LcpApi.LCR_FIELDS.FIRMWARE_VERSION:
-                                    case LcpApi.LCR_FIELDS.CALENDAR_MONTH:
-                                    case LcpApi.LCR_FIELDS.CALENDAR_DAY:
-                                    case LcpApi.LCR_FIELDS.CALENDAR_HOUR:
-                                    case LcpApi.LCR_FIELDS.CALENDAR_MINUTE:
-                                    case LcpApi.LCR_FIELDS.CALENDAR_SECOND:
-                                    case LcpApi.LCR_FIELDS.HOUR_METER_MINUTE_TENTHS:
-                                    case LcpApi.LCR_FIELDS.INPUT_FREQUENCY:
-                                    case LcpApi.LCR_FIELDS.NETWORK_1_ADDRESS:
-                                    case LcpApi.LCR_FIELDS.NETWORK_2_ADDRESS:
-                                    case LcpApi.LCR_FIELDS.NETWORK_3_ADDRESS:
-                                    case LcpApi.LCR_FIELDS.NETWORK_4_ADDRESS:
-                                    case LcpApi.LCR_FIELDS.PRESET_COUNTER:
-                                    case LcpApi.LCR_FIELDS.DEVICE_TYPE:
-                                    case LcpApi.LCR_FIELDS.BOOT_VERSION:
-                                    case LcpApi.LCR_FIELDS.PRODUCT_CODE:
+                                    case clsLCPAPI.LCR_FIELDS.SERIAL_NUMBER_1:
+                                    case clsLCPAPI.LCR_FIELDS.SERIAL_NUMBER_2:
+                                    case clsLCPAPI.LCR_FIELDS.SERIAL_NUMBER_3:
+                                    case clsLCPAPI.LCR_FIELDS.SERIAL_NUMBER_4:
+                                    case clsLCPAPI.LCR_FIELDS.PASSWORD_OLD_1:
+                                    case clsLCPAPI.LCR_FIELDS.PASSWORD_OLD_2:
+                                    case clsLCPAPI.LCR_FIELDS.PASSWORD_CHANGE_1:
+                                    case clsLCPAPI.LCR_FIELDS.PASSWORD_CHANGE_2:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_TEMPERATURE:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_TEMPERATURE_RANGE_LOW:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_TEMPERATURE_RANGE_HIGH:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_PRESSURE:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_PRESSURE_RANGE_LOW:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_PRESSURE_RANGE_HIGH:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_BAROMETER:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_BAROMETER_RANGE_LOW:
+                                    case clsLCPAPI.LCR_FIELDS.EXTERNAL_BAROMETER_RANGE_HIGH:
+                                    case clsLCPAPI.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_1:
+                                    case clsLCPAPI.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_2:
+                                    case clsLCPAPI.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_3:
+                                    case clsLCPAPI.LCR_FIELDS.BILL_FROM_ADDRESS_LINE_4:
+                                    case clsLCPAPI.LCR_FIELDS.LCR_CODE:
+                                    case clsLCPAPI.LCR_FIELDS.FIRMWARE_VERSION:
+                                    case clsLCPAPI.LCR_FIELDS.CALENDAR_MONTH:
+                                    case clsLCPAPI.LCR_FIELDS.CALENDAR_DAY:
+                                    case clsLCPAPI.LCR_FIELDS.CALENDAR_HOUR:
+                                    case clsLCPAPI.LCR_FIELDS.CALENDAR_MINUTE:
+                                    case clsLCPAPI.LCR_FIELDS.CALENDAR_SECOND:
+                                    case clsLCPAPI.LCR_FIELDS.HOUR_METER_MINUTE_TENTHS:
+                                    case clsLCPAPI.LCR_FIELDS.INPUT_FREQUENCY:
+                                    case clsLCPAPI.LCR_FIELDS.NETWORK_1_ADDRESS:
+                                    case clsLCPAPI.LCR_FIELDS.NETWORK_2_ADDRESS:
+                                    case clsLCPAPI.LCR_FIELDS.NETWORK_3_ADDRESS:
+                                    case clsLCPAPI.LCR_FIELDS.NETWORK_4_ADDRESS:
+                                    case clsLCPAPI.LCR_FIELDS.PRESET_COUNTER:
+                                    case clsLCPAPI.LCR_FIELDS.DEVICE_TYPE:
+                                    case clsLCPAPI.LCR_FIELDS.BOOT_VERSION:
+                                    case clsLCPAPI.LCR_FIELDS.PRODUCT_CODE:
                                         ((TextBox)ct).ReadOnly = true;
                                         continue;
                                 }
@@ -899,7 +899,7 @@ namespace EZCommand
                                 {
                                     case "TextBox":
 
-                                        if (intID == (int)LcpApi.LCR_FIELDS.BATCH_PRESET || intID == (int)LcpApi.LCR_FIELDS.AUTO_BATCH_PRESET)
+                                        if (intID == (int)clsLCPAPI.LCR_FIELDS.BATCH_PRESET || intID == (int)clsLCPAPI.LCR_FIELDS.AUTO_BATCH_PRESET)
                                         {
                                             ((TextBox)ct).ReadOnly = clsVariablesCS._clsLCRComm.FieldSecurity[intID] > clsVariablesCS._clsLCRComm.CurrentSecurity;
 
@@ -908,7 +908,7 @@ namespace EZCommand
                                             {
                                                 // The metering mode is read from the register each
                                                 // time a batch preset passes the level check.
-                                                strMode = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.METERING_MODE);
+                                                strMode = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.METERING_MODE);
 
                                                 if (strMode != "" & strMode.StartsWith("ERROR") == false)
                                                 {
@@ -923,7 +923,7 @@ namespace EZCommand
                                                         {
                                                             ((TextBox)ct).ReadOnly = true;
                                                         }
-                                                        else if (intLCROperation == 9 & intID == (int)LcpApi.LCR_FIELDS.BATCH_PRESET)
+                                                        else if (intLCROperation == 9 & intID == (int)clsLCPAPI.LCR_FIELDS.BATCH_PRESET)
                                                         {
                                                             ((TextBox)ct).ReadOnly = true;
                                                         }
@@ -936,18 +936,18 @@ namespace EZCommand
                                             }
                                         }
                                         // Fields marked as Hidden can be written
-                                        else if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)LcpApi.SETUP_GROUP.SG_HIDDEN)
+                                        else if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_HIDDEN)
                                         {
                                             ((TextBox)ct).ReadOnly = false;
                                         }
                                         else
                                         {
-                                            ((TextBox)ct).ReadOnly = (clsVariablesCS._clsLCRComm.FieldSecurity[intID] > clsVariablesCS._clsLCRComm.CurrentSecurity) || (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)LcpApi.SETUP_GROUP.SG_NOT_USED);
+                                            ((TextBox)ct).ReadOnly = (clsVariablesCS._clsLCRComm.FieldSecurity[intID] > clsVariablesCS._clsLCRComm.CurrentSecurity) || (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_NOT_USED);
 
                                             // Totalizer presets ignore the not-used setting. They
                                             // are locked only by the level or by the register
                                             // refusing that kind of preset.
-                                            if ((intID == (int)LcpApi.LCR_FIELDS.GROSS_TOTALIZER_PRESET) || (intID == (int)LcpApi.LCR_FIELDS.NET_TOTALIZER_PRESET))
+                                            if ((intID == (int)clsLCPAPI.LCR_FIELDS.GROSS_TOTALIZER_PRESET) || (intID == (int)clsLCPAPI.LCR_FIELDS.NET_TOTALIZER_PRESET))
                                             {
                                                 ((TextBox)ct).ReadOnly = false;
                                                 if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] > clsVariablesCS._clsLCRComm.CurrentSecurity)
@@ -958,14 +958,14 @@ namespace EZCommand
                                                 else
                                                 {
                                                     // Net Preset Check						
-                                                    if (intID == (int)LcpApi.LCR_FIELDS.NET_TOTALIZER_PRESET && clsVariablesCS._clsLCRComm.LCPNetPresetIsAllowed() == false)
+                                                    if (intID == (int)clsLCPAPI.LCR_FIELDS.NET_TOTALIZER_PRESET && clsVariablesCS._clsLCRComm.LCPNetPresetIsAllowed() == false)
                                                     {
                                                         ((TextBox)ct).BackColor = SystemColors.Control;
                                                         ((TextBox)ct).ReadOnly = true;
                                                     }
 
                                                     // Gross Preset Check
-                                                    if (intID == (int)LcpApi.LCR_FIELDS.GROSS_TOTALIZER_PRESET && clsVariablesCS._clsLCRComm.LCPGrossPresetIsAllowed() == false)
+                                                    if (intID == (int)clsLCPAPI.LCR_FIELDS.GROSS_TOTALIZER_PRESET && clsVariablesCS._clsLCRComm.LCPGrossPresetIsAllowed() == false)
                                                     {
                                                         ((TextBox)ct).BackColor = SystemColors.Control;
                                                         ((TextBox)ct).ReadOnly = true;
@@ -974,12 +974,12 @@ namespace EZCommand
                                             }
 
                                             // This code accounts for fields which never are written - you must push a button to activate the calculation.
-                                            else if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)LcpApi.SETUP_GROUP.SG_READ_ONLY)
+                                            else if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_READ_ONLY)
                                             {
                                                 // Among read-only fields, only these calculated
                                                 // results are forced read-only. Other read-only
                                                 // fields keep the result of the level comparison.
-                                                if (intID == (int)LcpApi.LCR_FIELDS.METER_FACTOR_PERCENT_CHANGE || intID == (int)LcpApi.LCR_FIELDS.CALCULATED_METER_FACTOR || intID == (int)LcpApi.LCR_FIELDS.PROVER_VARIATION_PERCENT || intID == (int)LcpApi.LCR_FIELDS.VAPOR_PRESSURE_EQUILIBRIUM_RATIO || intID == (int)LcpApi.LCR_FIELDS.MASS_CORRECTION_FACTOR || intID == (int)LcpApi.LCR_FIELDS.VOLUME_CORRECTION_FACTOR)
+                                                if (intID == (int)clsLCPAPI.LCR_FIELDS.METER_FACTOR_PERCENT_CHANGE || intID == (int)clsLCPAPI.LCR_FIELDS.CALCULATED_METER_FACTOR || intID == (int)clsLCPAPI.LCR_FIELDS.PROVER_VARIATION_PERCENT || intID == (int)clsLCPAPI.LCR_FIELDS.VAPOR_PRESSURE_EQUILIBRIUM_RATIO || intID == (int)clsLCPAPI.LCR_FIELDS.MASS_CORRECTION_FACTOR || intID == (int)clsLCPAPI.LCR_FIELDS.VOLUME_CORRECTION_FACTOR)
                                                 {
                                                     ((TextBox)ct).ReadOnly = true;
                                                 }
@@ -1013,16 +1013,16 @@ namespace EZCommand
                                         // Hidden fields are always enabled, as with text boxes.
                                         // Otherwise a combo needs a sufficient level and a field
                                         // that is in use.
-                                        if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)LcpApi.SETUP_GROUP.SG_HIDDEN)
+                                        if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_HIDDEN)
                                         {
                                             ((C1.Win.C1List.C1Combo)ct).Enabled = true;
                                         }
                                         else
                                         {
-                                            ((C1.Win.C1List.C1Combo)ct).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[intID] <= clsVariablesCS._clsLCRComm.CurrentSecurity && clsVariablesCS._clsLCRComm.FieldSecurity[intID] != (int)LcpApi.SETUP_GROUP.SG_NOT_USED;
+                                            ((C1.Win.C1List.C1Combo)ct).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[intID] <= clsVariablesCS._clsLCRComm.CurrentSecurity && clsVariablesCS._clsLCRComm.FieldSecurity[intID] != (int)clsLCPAPI.SETUP_GROUP.SG_NOT_USED;
 
                                             // special case since this is always read only
-                                            if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)LcpApi.SETUP_GROUP.SG_READ_ONLY && intID == (int)LcpApi.LCR_FIELDS.RECORD_KEYPRESSES)
+                                            if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_READ_ONLY && intID == (int)clsLCPAPI.LCR_FIELDS.RECORD_KEYPRESSES)
                                             {
                                                 ((C1.Win.C1List.C1Combo)ct).Enabled = false;
                                             }
@@ -1052,13 +1052,13 @@ namespace EZCommand
 
                                         // Date inputs follow the same hidden, level and not-used
                                         // rules as combos.
-                                        if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)LcpApi.SETUP_GROUP.SG_HIDDEN)
+                                        if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_HIDDEN)
                                         {
                                             ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ct)).Enabled = true;
                                         }
                                         else
                                         {
-                                            ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[intID] <= clsVariablesCS._clsLCRComm.CurrentSecurity && clsVariablesCS._clsLCRComm.FieldSecurity[intID] != (int)LcpApi.SETUP_GROUP.SG_NOT_USED;
+                                            ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[intID] <= clsVariablesCS._clsLCRComm.CurrentSecurity && clsVariablesCS._clsLCRComm.FieldSecurity[intID] != (int)clsLCPAPI.SETUP_GROUP.SG_NOT_USED;
                                         }
                                         break;
                                 }
@@ -1198,7 +1198,7 @@ namespace EZCommand
         /// <summary>
         /// Like the ticket version, but measured in the label's own font.
         /// </summary>
-        public int FindControlMinimumWidthByID(LcpApi.LCR_FIELDS intFieldID, Label lblSize)
+        public int FindControlMinimumWidthByID(clsLCPAPI.LCR_FIELDS intFieldID, Label lblSize)
         {
             int intLength = 0;
             DataRow[] drwFields = null;
@@ -1236,7 +1236,7 @@ namespace EZCommand
         /// Searches the clsField object for the corresponding ID
         /// </summary>
         /// <param name="intFieldID">The control ID to find</param>
-        public string[] FindControlNameByID(LcpApi.LCR_FIELDS intFieldID)
+        public string[] FindControlNameByID(clsLCPAPI.LCR_FIELDS intFieldID)
 		{
 
 			string[] arrStr = null;
@@ -1453,7 +1453,7 @@ namespace EZCommand
 						}
 
 						// See if the configuration file has a description for the id, otherwise the control will be the default language control and may have the wrong length
-						FindControlNameByID((LcpApi.LCR_FIELDS)Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0]));
+						FindControlNameByID((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0]));
 
 						// Save it to the array - only grab the number which is in the first location in the ID array (FFLOAT(3,2))
 						clsVariablesCS._clsLCRComm.FieldLength[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = bytValue;

@@ -284,7 +284,7 @@ namespace EZCommand
             _log.Debug("START: btnRun_Click");
             try
             {
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.LcpApi.LCP_COMMANDS.LCP_CMD_Run);
+                SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.clsLCPAPI.LCP_COMMANDS.LCP_CMD_Run);
             }
             catch (Exception ex)
             {
@@ -301,7 +301,7 @@ namespace EZCommand
 			_log.Debug("START: btnStop_Click");
 			try
 			{
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.LcpApi.LCP_COMMANDS.LCP_CMD_Stop);
+                SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.clsLCPAPI.LCP_COMMANDS.LCP_CMD_Stop);
 			}
 			catch (Exception ex)
 			{
@@ -318,7 +318,7 @@ namespace EZCommand
 			_log.Debug("START: btnPrint_Click");
 			try
 			{
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.LcpApi.LCP_COMMANDS.LCP_CMD_Print);
+                SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.clsLCPAPI.LCP_COMMANDS.LCP_CMD_Print);
 			}
 			catch (Exception ex)
 			{
@@ -340,7 +340,7 @@ namespace EZCommand
 			try
 			{
 				// Shift print needs to set the diagnostics register to 0
-                if (!SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.LCP_FIELD_Diag_Reg, "0"))
+                if (!SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.LCP_FIELD_Diag_Reg, "0"))
 				{
 					ucl_UpdateStatus("Shift Print command failed", false, false, true);
 					return;

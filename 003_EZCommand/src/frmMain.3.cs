@@ -157,7 +157,7 @@ namespace EZCommand
                         if (clsVariablesCS._clsLCRComm.CurrentSecurity == 4)
                         {
                             _log.Debug("Security is at Factory level");
-                            if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_FIELD_PASSWORD, ""))
+                            if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_PASSWORD, ""))
                             {
                                 _log.Debug("Exited Factory mode");
                                 this.ucl_UpdateStatus("Exited Factory mode", false, false, false);
@@ -425,13 +425,13 @@ namespace EZCommand
                 // is still activated below.
                 switch (clsVariablesCS._clsLCRComm.LCPGetCommTypeSetting())
                 {
-                    case LCRComm.COMMUNICATION_TYPE.COMM_TYPE_NOT_SET:
+                    case LCRComm.COMMUNICATION_TYPE.NOT_SET:
                         _log.Info("LCRComm: Communication settings are not set.");
                         MessageBox.Show("The LCP communication settings are incomplete. Goto Tools->Setup Communication to configure settings.", "EZCommand");
                         this.ucl_UpdateStatus("The LCP communication settings are not set.", false, true, true);
                         break;
 
-                    case LCRComm.COMMUNICATION_TYPE.COMM_TYPE_IP:
+                    case LCRComm.COMMUNICATION_TYPE.IP_COMMUNICATION:
                         _log.Info("LCRComm: Communication setting type is incorrect.");
                         MessageBox.Show("The LCP communication settings need to be set to Serial instead of IP to flash. Goto Tools->Setup Communication to configure settings.", "EZCommand");
                         this.ucl_UpdateStatus("Goto Tools->Setup Communication to switch to serial communication.", false, true, true);
@@ -844,7 +844,7 @@ namespace EZCommand
         /// Pushes one field value read from the device into the matching control on the visible
         /// page.
         /// </summary>
-        private void _clsLCRComm_RefreshFieldUpdate(LcpApi.LCR_FIELDS intFieldID, string strValue)
+        private void _clsLCRComm_RefreshFieldUpdate(clsLCPAPI.LCR_FIELDS intFieldID, string strValue)
         {
             TabPage tpgSelected = null;
 

@@ -96,7 +96,7 @@ namespace EZCommand
                         {
                             break;
                         }
-                        LcpApi.LCP02Close();
+                        clsLCPAPI.LCP02Close();
                         break;
                     }
                     else

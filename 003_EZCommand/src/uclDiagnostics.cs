@@ -431,27 +431,27 @@ namespace EZCommand
                 // Bits 0 to 2 of DeviceStatus hold the switch position, so the masked value ranges
                 // from 0 to 7. It is cast straight to LCR_MACHINE_STATUS, so the
                 // MS_SWITCH_POSITION_ members must use those low values.
-                switch ((LCRComm.LcpApi.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & 0x7)))
+                switch ((LCRComm.clsLCPAPI.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & 0x7)))
                 {
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_BETWEEN:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_BETWEEN:
                         strState = "Between";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_RUN:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_RUN:
                         strState = "Run";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_STOP:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_STOP:
                         strState = "Stop";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_PRINT:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_PRINT:
                         strState = "Print";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_SPRINT:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_SPRINT:
                         strState = "S/Print";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_CALIBRATE:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_CALIBRATE:
                         strState = "Calibrate";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_UNKNOWN:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_UNKNOWN:
                         strState = "Unknown";
                         break;
                 }
@@ -464,30 +464,30 @@ namespace EZCommand
                 // DeviceStatus 0x25 gives 0x20 here and 0x5 in the switch-position test above. Bit
                 // 3 (Printing) and bit 7 (Other Errors) fall outside both masks and get their own
                 // Yes/No fields below.
-                switch ((LCRComm.LcpApi.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & 0x70)))
+                switch ((LCRComm.clsLCPAPI.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & 0x70)))
                 {
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_RUN:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_RUN:
                         strState = "Run";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_STOP:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_STOP:
                         strState = "Stop";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_END_DELIVERY:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_END_DELIVERY:
                         strState = "End Delivery";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_AUX:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_AUX:
                         strState = "Aux";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_SHIFT:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_SHIFT:
                         strState = "Shift";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_CALIBRATE:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_CALIBRATE:
                         strState = "Calibrate";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_WAIT_NO_FLOW:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_WAIT_NO_FLOW:
                         strState = "Wait - No Flow";
                         break;
-                    case LCRComm.LcpApi.LCR_MACHINE_STATUS.MS_STATE_UNKNOWN:
+                    case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_UNKNOWN:
                         strState = "Unknown";
                         break;
                 }
@@ -608,13 +608,13 @@ namespace EZCommand
                 // Any other result leaves the "please wait" status in place.
                 switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
-                    case LCRComm.LCRComm.LCR_READ_STATUS.LCR_CONNECTION_FAILED:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         CommunicationFailed();
                         break;
-                    case LCRComm.LCRComm.LCR_READ_STATUS.LCR_READ_SUCCEEDED:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         UpdateStatus("Successfully retrieved Diagnostic fields from the LCR", false, false, false);
                         break;
-                    case LCRComm.LCRComm.LCR_READ_STATUS.LCR_READ_FAILED:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         UpdateStatus("Red fields show errors retrieving Diagnostic fields from the LCR", false, false, false);
                         break;
                 }

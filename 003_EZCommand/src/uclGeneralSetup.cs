@@ -421,15 +421,15 @@ namespace EZCommand
 
                     switch (clsVariablesCS._clsLCRComm.WriteDataToLCR(this.Controls))
                     {
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.Communication_Failed:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             CommunicationFailed();
                             break;
 
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.Success:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             UpdateStatus("Successfully wrote General Setup fields to the LCR", false, false, false);
                             break;
 
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.Error:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             UpdateStatus("Red fields show errors writing General Setup fields to the LCR", false, false, false);
                             break;
                     }
@@ -507,16 +507,16 @@ namespace EZCommand
                 // Communication_Failed does not, and only raises CommunicationFailed.
                 switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
-                    case LCRComm.LCRComm.LCR_READ_STATUS.Communication_Failed:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         CommunicationFailed();
                         break;
 
-                    case LCRComm.LCRComm.LCR_READ_STATUS.Success:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         UpdateStatus("Successfully retrieved General Setup fields from the LCR", false, false, false);
                         clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
                         break;
 
-                    case LCRComm.LCRComm.LCR_READ_STATUS.Error:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         UpdateStatus("Red fields show errors retrieving General Setup fields from the LCR", false, false, false);
                         clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
                         break;

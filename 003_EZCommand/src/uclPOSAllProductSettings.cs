@@ -202,19 +202,19 @@ namespace EZCommand
                     // Statuses other than these three produce no message.
                     switch (clsVariablesCS._clsLCRComm.WriteDataToLCR(this.Controls))
                     {
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.NO_PORT:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             {
                                 CommunicationFailed();
                                 break;
                             }
 
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.NO_ERROR:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             {
                                 UpdateStatus("Successfully wrote Product Setting fields to the LCR", false, false, false);
                                 break;
                             }
 
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WITH_ERROR:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             {
                                 UpdateStatus("Red fields show errors writing Product Setting fields to the LCR", false, false, false);
                                 break;
@@ -269,7 +269,7 @@ namespace EZCommand
                 switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
                     // A missing port leaves the configuration untouched.
-                    case LCRComm.LCRComm.LCR_READ_STATUS.NO_PORT:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         {
                             CommunicationFailed();
                             break;
@@ -277,14 +277,14 @@ namespace EZCommand
 
                     // Both a clean read and a partial read copy the control values into the
                     // configuration, so fields read with errors are stored as well.
-                    case LCRComm.LCRComm.LCR_READ_STATUS.NO_ERROR:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         {
                             UpdateStatus("Successfully retrieved Product Setting fields from the LCR", false, false, false);
                             clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
                             break;
                         }
 
-                    case LCRComm.LCRComm.LCR_READ_STATUS.WITH_ERROR:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         {
                             UpdateStatus("Red fields show errors retrieving Product Setting fields from the LCR", false, false, false);
                             clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);

@@ -153,7 +153,7 @@ namespace EZCommand
                 {
                     strItem = bytItem.ToString();
                     strItem = strItem + ";" + clsVariables._clsConfiguration.POSCashDiscountFieldLookup(
-                        bytItem.ToString(), LcpApi.LCR_FIELDS.POSCashName, true, true);
+                        bytItem.ToString(), clsLCPAPI.LCR_FIELDS.POSCashName, true, true);
                     c1cSender.AddItem(strItem);
                 }
 
@@ -245,7 +245,7 @@ namespace EZCommand
                     // The combo lists discounts 1 to 16, but the LCR numbers them from 0, so one
                     // is subtracted: choosing "3" selects LCR discount 2. A failed select returns
                     // before any fields are read, which leaves the page cleared.
-                    if (!clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POSCashNumber,
+                    if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POSCashNumber,
                         (int.Parse(strCashDiscountNumber) - 1).ToString()))
                     {
                         // Update Status Window
@@ -312,7 +312,7 @@ namespace EZCommand
                         if (bkwSender.CancellationPending)
                             return;
 
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POSCashNumber, intDiscount.ToString()))
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POSCashNumber, intDiscount.ToString()))
                             clsVariables._clsConfiguration.PopulatePOSCashDiscountFields((intDiscount + 1).ToString(), sender);
                     }
                 }
@@ -428,14 +428,14 @@ namespace EZCommand
                     // tiers are not sent.
                     switch (clsVariablesCS._clsLCRComm.WriteDataToLCR(this.Controls))
                     {
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.FAILED:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             CommunicationFailed();
                             break;
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.SUCCESS:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             SaveCashDiscountData();
                             UpdateStatus("Successfully wrote Cash Discount fields to the LCR", false, false, false);
                             break;
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WARNING:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             SaveCashDiscountData();
                             UpdateStatus("Red fields show errors writing Cash Discount fields to the LCR", false, false, false);
                             break;
@@ -492,11 +492,11 @@ namespace EZCommand
                 // Fields are cleared on the whole page, but the read goes into ccnControls.
                 switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
-                    case LCRComm.LCRComm.LCR_READ_STATUS.FAILED:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                        CommunicationFailed();
                        break;
                     // Fields Successfully read from the LCR
-                    case LCRComm.LCRComm.LCR_READ_STATUS.SUCCESS:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                        LoadCashDiscountData();
                        UpdateStatus("Successfully retrieved Cash Discount fields from the LCR", false, false, false);
                        // Stores the shown discount number and copies the values just read into the
@@ -505,7 +505,7 @@ namespace EZCommand
                        clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
                        break;
                     // Some Data is Incorrect
-                    case LCRComm.LCRComm.LCR_READ_STATUS.WARNING:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                        LoadCashDiscountData();
                        UpdateStatus("Red fields show errors retrieving Cash Discount fields from the LCR", false, false, false);
                        clsVariables._clsConfiguration.POSCashNumber = Convert.ToInt32(cboPOSCashCashDiscountNumber.Text);
@@ -551,15 +551,15 @@ namespace EZCommand
                     // the lookup takes tiers 1 to 3.
                     txtDiscount = (TextBox)this.Controls.Find("txtPOSCashCashDiscountDays" + intCounter.ToString(), false)[0];
                     txtDiscount.Text = clsVariables._clsConfiguration.POSCashDiscountIntervalFieldLookup(
-                        cboPOSCashCashDiscountNumber.Text, (intCounter + 1).ToString(), LcpApi.LCR_FIELDS.POSCashDays, true);
+                        cboPOSCashCashDiscountNumber.Text, (intCounter + 1).ToString(), clsLCPAPI.LCR_FIELDS.POSCashDays, true);
 
                     txtDiscount = (TextBox)this.Controls.Find("txtPOSCashCashDiscountPercent" + intCounter.ToString(), false)[0];
                     txtDiscount.Text = clsVariables._clsConfiguration.POSCashDiscountIntervalFieldLookup(
-                        cboPOSCashCashDiscountNumber.Text, (intCounter + 1).ToString(), LcpApi.LCR_FIELDS.POSCashPercent, false);
+                        cboPOSCashCashDiscountNumber.Text, (intCounter + 1).ToString(), clsLCPAPI.LCR_FIELDS.POSCashPercent, false);
 
                     txtDiscount = (TextBox)this.Controls.Find("txtPOSCashCashDiscountPerUnit" + intCounter.ToString(), false)[0];
                     txtDiscount.Text = clsVariables._clsConfiguration.POSCashDiscountIntervalFieldLookup(
-                        cboPOSCashCashDiscountNumber.Text, (intCounter + 1).ToString(), LcpApi.LCR_FIELDS.POSCashPerUnit, false);
+                        cboPOSCashCashDiscountNumber.Text, (intCounter + 1).ToString(), clsLCPAPI.LCR_FIELDS.POSCashPerUnit, false);
                 }
             }
             catch (Exception ex)
@@ -588,16 +588,16 @@ namespace EZCommand
                 {
                     // The tier (0 to 2) is selected first, and the days, percent and per-unit
                     // writes that follow go to that tier, so this order must stay.
-                    clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POSCashInterval, intCounter.ToString());
+                    clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POSCashInterval, intCounter.ToString());
                     
                     txtDiscount = (TextBox)this.Controls.Find("txtPOSCashCashDiscountDays" + intCounter.ToString(), false)[0];
-                    clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POSCashDays, txtDiscount.Text);
+                    clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POSCashDays, txtDiscount.Text);
 
                     txtDiscount = (TextBox)this.Controls.Find("txtPOSCashCashDiscountPercent" + intCounter.ToString(), false)[0];
-                    clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POSCashPercent, txtDiscount.Text);
+                    clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POSCashPercent, txtDiscount.Text);
 
                     txtDiscount = (TextBox)this.Controls.Find("txtPOSCashCashDiscountPerUnit" + intCounter.ToString(), false)[0];
-                    clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.POSCashPerUnit, txtDiscount.Text);
+                    clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.POSCashPerUnit, txtDiscount.Text);
                 }
             }
             catch (Exception ex)

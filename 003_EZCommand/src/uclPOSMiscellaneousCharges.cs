@@ -9,7 +9,7 @@ using C1.Win.C1List;
 using LCRComm;
 using SystemFrameworkCS;
 
-using LCR_FIELDS = LcpApi.LCR_FIELDS;
+using LCR_FIELDS = clsLCPAPI.LCR_FIELDS;
 
 namespace EZCommand
 {
@@ -855,15 +855,15 @@ namespace EZCommand
           // Statuses other than the three listed leave the status line unchanged.
           switch (clsVariablesCS._clsLCRComm.WriteDataToLCR(this.Controls))
           {
-            case LCRComm.LCRComm.LCR_WRITE_STATUS.DATA_WRITE_COMM_FAILED:
+            case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
               CommunicationFailed();
               break;
 
-            case LCRComm.LCRComm.LCR_WRITE_STATUS.DATA_WRITE_SUCCCESSFUL:
+            case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
               UpdateStatus("Successfully wrote Miscellaneous Charge fields to the LCR", false, false, false);
               break;
 
-            case LCRComm.LCRComm.LCR_WRITE_STATUS.DATA_WRITE_FAILED:
+            case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
               UpdateStatus("Red fields show errors writing Miscellaneous Charge fields to the LCR", false, false, false);
               // A partial failure is shown on the fields themselves rather than treated as a
               // communication failure.
@@ -919,11 +919,11 @@ namespace EZCommand
         UpdateStatus("Retrieving Miscellaneous Charge fields from the LCR, please wait...", true, false, false);
         switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
         {
-          case LCRComm.LCRComm.LCR_READ_STATUS.DATA_READ_COMM_FAILED:
+          case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
             CommunicationFailed();
             break;
 
-          case LCRComm.LCRComm.LCR_READ_STATUS.DATA_READ_SUCCCESSFUL:
+          case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
             UpdateStatus("Successfully retrieved Miscellaneous Charge fields from the LCR", false, false, false);
             // POSMiscNumber is taken from the combo as it stands after the read, before the read
             // values are written into the configuration. A combo without a number throws here and
@@ -932,7 +932,7 @@ namespace EZCommand
             clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
             break;
 
-          case LCRComm.LCRComm.LCR_READ_STATUS.DATA_READ_FAILED:
+          case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
             UpdateStatus("Red fields show errors retrieving Miscellaneous Charge fields from the LCR", false, false, false);
             clsVariables._clsConfiguration.POSMiscNumber = Convert.ToInt32(cboPOSMiscMiscellaneousChargeNumber.Text);
             clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);

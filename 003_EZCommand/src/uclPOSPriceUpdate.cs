@@ -205,13 +205,13 @@ namespace EZCommand
                 {
                     // Cell 0 is the price. For example, with a maximum of 99.99, a typed 150 is
                     // replaced by the text of the maximum.
-                    if (Convert.ToDouble(row.Cells[0].Value.ToString()) > clsVariablesCS._clsLCRComm.FieldMax[(int)LcpApi.LCR_FIELDS.f_Val_Unit])
+                    if (Convert.ToDouble(row.Cells[0].Value.ToString()) > clsVariablesCS._clsLCRComm.FieldMax[(int)clsLCPAPI.LCR_FIELDS.f_Val_Unit])
                     {
-                        row.Cells[0].Value = clsVariablesCS._clsLCRComm.FieldMax[(int)LcpApi.LCR_FIELDS.f_Val_Unit].ToString();
+                        row.Cells[0].Value = clsVariablesCS._clsLCRComm.FieldMax[(int)clsLCPAPI.LCR_FIELDS.f_Val_Unit].ToString();
                     }
-                    if (Convert.ToDouble(row.Cells[0].Value.ToString()) < clsVariablesCS._clsLCRComm.FieldMin[(int)LcpApi.LCR_FIELDS.f_Val_Unit])
+                    if (Convert.ToDouble(row.Cells[0].Value.ToString()) < clsVariablesCS._clsLCRComm.FieldMin[(int)clsLCPAPI.LCR_FIELDS.f_Val_Unit])
                     {
-                        row.Cells[0].Value = clsVariablesCS._clsLCRComm.FieldMin[(int)LcpApi.LCR_FIELDS.f_Val_Unit].ToString();
+                        row.Cells[0].Value = clsVariablesCS._clsLCRComm.FieldMin[(int)clsLCPAPI.LCR_FIELDS.f_Val_Unit].ToString();
                     }
                 }
             }
@@ -274,7 +274,7 @@ namespace EZCommand
 
                 foreach (DataGridViewRow row in dgdPOSPU.Rows)
                 {
-                    LcpApi.LCR_DATA_TYPES iDataType = (LcpApi.LCR_DATA_TYPES)clsVariablesCS._clsLCRComm.FieldType[(int)LcpApi.LCR_FIELDS.f_Val_Unit];
+                    clsLCPAPI.LCR_DATA_TYPES iDataType = (clsLCPAPI.LCR_DATA_TYPES)clsVariablesCS._clsLCRComm.FieldType[(int)clsLCPAPI.LCR_FIELDS.f_Val_Unit];
                     // The field's data type minus 90 becomes the decimal count of a fixed-point
                     // format. For example, a type value of 92 gives "{0:f2}", so a price of 3.5 is
                     // stored back in the cell as "3.50".
@@ -294,7 +294,7 @@ namespace EZCommand
                 }
 
                 // Reached only when every row was written.
-                clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.f_Timeout, "1");
+                clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.f_Timeout, "1");
 
                 UpdateStatus("Finished updating POS product price fields", false, false, false);
 
@@ -350,8 +350,8 @@ namespace EZCommand
 
                     dgdPOSPU[(int)POS_PRICE_GRID.PG_ID, iRow].Value = bID.ToString();
 
-                    dgdPOSPU[(int)POS_PRICE_GRID.PG_NAME, iRow].Value = clsVariables._clsConfiguration.POSProductFieldLookup(bID.ToString(), LcpApi.LCR_FIELDS.f_PLU_Remote, true, false);
-                    dgdPOSPU[(int)POS_PRICE_GRID.PG_PRICE, iRow].Value = clsVariables._clsConfiguration.POSProductFieldLookup(bID.ToString(), LcpApi.LCR_FIELDS.f_Val_Unit, false, false);
+                    dgdPOSPU[(int)POS_PRICE_GRID.PG_NAME, iRow].Value = clsVariables._clsConfiguration.POSProductFieldLookup(bID.ToString(), clsLCPAPI.LCR_FIELDS.f_PLU_Remote, true, false);
+                    dgdPOSPU[(int)POS_PRICE_GRID.PG_PRICE, iRow].Value = clsVariables._clsConfiguration.POSProductFieldLookup(bID.ToString(), clsLCPAPI.LCR_FIELDS.f_Val_Unit, false, false);
 
                     if (clsVariablesCS._clsLCRComm.IsConnected)
                     {
@@ -362,13 +362,13 @@ namespace EZCommand
                     // calibration number. Otherwise they stay blank.
                     if (dgdPOSPU[(int)POS_PRICE_GRID.PG_NAME, iRow].Value.ToString() != "")
                     {
-                        sCalibrationNumber = clsVariables._clsConfiguration.POSProductFieldLookup(bID.ToString(), LcpApi.LCR_FIELDS.f_PLU_Cal_Cap, false, false);
+                        sCalibrationNumber = clsVariables._clsConfiguration.POSProductFieldLookup(bID.ToString(), clsLCPAPI.LCR_FIELDS.f_PLU_Cal_Cap, false, false);
                         if (sCalibrationNumber != "")
                         {
                             // Lookups use the calibration number plus one, so "0" looks up "1".
                             // Text that is not a number from 0 to 255 throws and ends the whole
                             // load.
-                            dgdPOSPU[(int)POS_PRICE_GRID.PG_CALIBRATION_NAME, iRow].Value = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), LcpApi.LCR_FIELDS.f_Cal_Desc, true, false);
+                            dgdPOSPU[(int)POS_PRICE_GRID.PG_CALIBRATION_NAME, iRow].Value = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Desc, true, false);
 
                             // Product 100 passes true as the final lookup argument, where all
                             // other products pass false.
@@ -376,11 +376,11 @@ namespace EZCommand
                             {
                                 if (clsVariablesCS._clsLCRComm.IsConnected)
                                 {
-                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber.ToCharArray()[0]) + 1).ToString(), LcpApi.LCR_FIELDS.f_Cal_Use, false, false);
+                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber.ToCharArray()[0]) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Use, false, false);
                                 }
                                 else
                                 {
-                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), LcpApi.LCR_FIELDS.f_Cal_Use, false, false);
+                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Use, false, false);
                                 }
                                 // The type is the code of the first character and is used as a row
                                 // index into the hidden combo. An index outside the combo's list
@@ -394,11 +394,11 @@ namespace EZCommand
                             {
                                 if (clsVariablesCS._clsLCRComm.IsConnected)
                                 {
-                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber.ToCharArray()[0]) + 1).ToString(), LcpApi.LCR_FIELDS.f_Cal_Use, false, true);
+                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber.ToCharArray()[0]) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Use, false, true);
                                 }
                                 else
                                 {
-                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), LcpApi.LCR_FIELDS.f_Cal_Use, false, true);
+                                    sCalibrationType = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Use, false, true);
                                 }
                                 if (sCalibrationType != "" && Convert.ToByte(sCalibrationType.ToCharArray()[0]) < cboRegCSCalibrationType.ListCount)
                                 {
@@ -414,7 +414,7 @@ namespace EZCommand
                 //read at beginning of mode operation
                 if (clsVariablesCS._clsLCRComm.IsConnected)
                 {
-                    clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.f_Timeout, iProductNumber.ToString());
+                    clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.f_Timeout, iProductNumber.ToString());
 
                     UpdateStatus("POS product list retrieved successfully", false, false, false);
                 }

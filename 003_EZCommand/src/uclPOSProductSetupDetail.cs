@@ -719,20 +719,20 @@ namespace EZCommand
 
                     strComboValues = bytCtr.ToString();
 
-                    strDesc = clsVariables._clsConfiguration.POSProductFieldLookup(bytCtr.ToString(), LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_Name, true, false);
+                    strDesc = clsVariables._clsConfiguration.POSProductFieldLookup(bytCtr.ToString(), clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_Name, true, false);
                     strComboValues = strComboValues + ";" + strDesc;
 
-                    strCode = clsVariables._clsConfiguration.POSProductFieldLookup(bytCtr.ToString(), LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u32_ProductCode, false, false);
+                    strCode = clsVariables._clsConfiguration.POSProductFieldLookup(bytCtr.ToString(), clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u32_ProductCode, false, false);
                     strComboValues = strComboValues + ";" + strCode;
 
                     cboPOSProductNumber.AddItem(strComboValues);
                 }
 
                 // Clear product config fields
-                clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, "0");
-                clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_TaxCategoryID, "0");
-                clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_VolumeDiscountID, "0");
-                clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_CashDiscountID, "0");
+                clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, "0");
+                clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_TaxCategoryID, "0");
+                clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_VolumeDiscountID, "0");
+                clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_CashDiscountID, "0");
 
                 // Configure combo list
                 cboPOSProductNumber.DropDownWidth = 240;
@@ -759,7 +759,7 @@ namespace EZCommand
                 // Restore original selection since it was lost when we loaded items
                 _blnDoNotReload = true;
                 cboPOSProductNumber.Text = strID;
-                clsVariables._clsConfiguration.POSProductFieldLookup(strID, LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_VolumeDiscount_Name, true, false);
+                clsVariables._clsConfiguration.POSProductFieldLookup(strID, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_VolumeDiscount_Name, true, false);
                 _blnDoNotReload = false;
 
                 if (clsVariablesCS._clsLCRComm.IsConnected)
@@ -837,7 +837,7 @@ namespace EZCommand
                     // The product ID is set in the register before reading, so the read returns
                     // that product's values. If the set fails, the fields stay cleared and nothing
                     // is read.
-                    if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, strID) == false)
+                    if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, strID) == false)
                     {
                         UpdateStatus?.Invoke("Could not set POS product ID in LCR", false, false, true);
                         return;
@@ -912,7 +912,7 @@ namespace EZCommand
                 // The name is blanked first, so a lookup that throws leaves it empty instead of
                 // showing the previously linked name.
                 txtPOSPSCalibrationName.Text = "";
-                txtPOSPSCalibrationName.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(strID, LcpApi.LCR_FIELDS.FIELD_nconfig_Cal_u8_CalibrationName, true, true);
+                txtPOSPSCalibrationName.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(strID, clsLCPAPI.LCR_FIELDS.FIELD_nconfig_Cal_u8_CalibrationName, true, true);
             }
 
             catch (Exception ex)
@@ -958,7 +958,7 @@ namespace EZCommand
 
                 // The name is blanked first, so a lookup that throws leaves it empty.
                 txtPOSPSCashDiscountName.Text = "";
-                txtPOSPSCashDiscountName.Text = clsVariables._clsConfiguration.POSCashDiscountFieldLookup(strID, LcpApi.LCR_FIELDS.FIELD_ntrans_POSCashDiscount_u8_Name, true, true);
+                txtPOSPSCashDiscountName.Text = clsVariables._clsConfiguration.POSCashDiscountFieldLookup(strID, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSCashDiscount_u8_Name, true, true);
             }
 
             catch (Exception ex)
@@ -1004,7 +1004,7 @@ namespace EZCommand
 
                 // The name is blanked first, so a lookup that throws leaves it empty.
                 txtPOSPSTaxCategoryName.Text = "";
-                txtPOSPSTaxCategoryName.Text = clsVariables._clsConfiguration.POSTaxCategoryFieldLookup(strID, LcpApi.LCR_FIELDS.FIELD_ntrans_POSTaxCategory_u8_Name, true, true);
+                txtPOSPSTaxCategoryName.Text = clsVariables._clsConfiguration.POSTaxCategoryFieldLookup(strID, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSTaxCategory_u8_Name, true, true);
             }
 
             catch (Exception ex)
@@ -1050,7 +1050,7 @@ namespace EZCommand
 
                 // The name is blanked first, so a lookup that throws leaves it empty.
                 txtPOSPSVolumeDiscountName.Text = "";
-                txtPOSPSVolumeDiscountName.Text = clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(strID, LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_VolumeDiscount_Name, true, true);
+                txtPOSPSVolumeDiscountName.Text = clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(strID, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_VolumeDiscount_Name, true, true);
             }
 
             catch (Exception ex)
@@ -1093,7 +1093,7 @@ namespace EZCommand
                     }
 
                     // Retrieve current POS product ID from LCR
-                    string strFirstNumber = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID);
+                    string strFirstNumber = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID);
 
                     // The first character of the returned ID is converted to a byte, and that byte
                     // is where the sweep below starts and stops.
@@ -1123,7 +1123,7 @@ namespace EZCommand
                         }
 
                         // Set and load pre-set specified number
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, bytProductNumber.ToString()))
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, bytProductNumber.ToString()))
                         {
                             // The sweep only breaks inside a successful set. If setting the first
                             // value fails, the loop keeps going round until cancelled.
@@ -1249,15 +1249,15 @@ namespace EZCommand
                     switch (clsVariablesCS._clsLCRComm.WriteDataToLCR(this.Controls))
                     {
                         // Communciation had problems
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WriteDataFailed:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             CommunicationFailed?.Invoke();
                             break;
                         // Write worked!
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WriteDataOK:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             UpdateStatus?.Invoke("Successfully wrote POS Product fields to the LCR", false, false, false);
                             break;
                         // Something went wrong with a field
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WriteDataPartial:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             UpdateStatus?.Invoke("Red fields show errors writing POS Product fields to the LCR", false, false, false);
                             break;
                     }
@@ -1324,11 +1324,11 @@ namespace EZCommand
                 switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
                     // Communciation had a problem
-                    case LCRComm.LCRComm.LCR_READ_STATUS.ReadDataFailed:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         CommunicationFailed?.Invoke();
                         break;
                     // Read worked!
-                    case LCRComm.LCRComm.LCR_READ_STATUS.ReadDataOK:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         UpdateStatus?.Invoke("Successfully retrieved POS Product fields from the LCR", false, false, false);
 
                         // This throws on an empty or non-numeric combo Text. The method then
@@ -1338,7 +1338,7 @@ namespace EZCommand
                         clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
                         break;
                     // Something went wrong with a field
-                    case LCRComm.LCRComm.LCR_READ_STATUS.ReadDataPartial:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         UpdateStatus?.Invoke("Red fields show errors retrieving POS Product fields from the LCR", false, false, false);
 
                         clsVariables._clsConfiguration.POSProductNumber = Convert.ToInt32(cboPOSProductNumber.Text);
@@ -1373,10 +1373,10 @@ namespace EZCommand
                 _log.Debug("START: LoadProductSetupData");
 
                 // Each name is resolved from the number currently shown in its combo.
-                txtPOSPSCalibrationName.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboPOSPSCalibrationNumber.Text, LcpApi.LCR_FIELDS.FIELD_nconfig_Cal_u8_CalibrationName, true, true);
-                txtPOSPSCashDiscountName.Text = clsVariables._clsConfiguration.POSCashDiscountFieldLookup(cboPOSPSCashDiscountNumber.Text, LcpApi.LCR_FIELDS.FIELD_ntrans_POSCashDiscount_u8_Name, true, true);
-                txtPOSPSTaxCategoryName.Text = clsVariables._clsConfiguration.POSTaxCategoryFieldLookup(cboPOSPSTaxCategoryNumber.Text, LcpApi.LCR_FIELDS.FIELD_ntrans_POSTaxCategory_u8_Name, true, true);
-                txtPOSPSVolumeDiscountName.Text = clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(cboPOSPSVolumeDiscountNumber.Text, LcpApi.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_VolumeDiscount_Name, true, true);
+                txtPOSPSCalibrationName.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboPOSPSCalibrationNumber.Text, clsLCPAPI.LCR_FIELDS.FIELD_nconfig_Cal_u8_CalibrationName, true, true);
+                txtPOSPSCashDiscountName.Text = clsVariables._clsConfiguration.POSCashDiscountFieldLookup(cboPOSPSCashDiscountNumber.Text, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSCashDiscount_u8_Name, true, true);
+                txtPOSPSTaxCategoryName.Text = clsVariables._clsConfiguration.POSTaxCategoryFieldLookup(cboPOSPSTaxCategoryNumber.Text, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSTaxCategory_u8_Name, true, true);
+                txtPOSPSVolumeDiscountName.Text = clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(cboPOSPSVolumeDiscountNumber.Text, clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_VolumeDiscount_Name, true, true);
             }
 
             catch (Exception e)

@@ -6,7 +6,7 @@ using C1.Win.C1List;
 using LCRComm;
 using NLog;
 using SystemFrameworkCS;
-using LCL = LCRComm.LcpApi;
+using LCL = LCRComm.clsLCPAPI;
 
 namespace EZCommand
 {
@@ -793,16 +793,16 @@ namespace EZCommand
                     switch (clsVariablesCS._clsLCRComm
                                         .WriteDataToLCR(Controls))
                     {
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.HASERRORS:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             CommunicationFailed();
                             break;
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.SUCCESS:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             SaveTaxCategoryData(false);
                             UpdateStatus(
                                "Successfully wrote Tax Category fields to the LCR",
                                false, false, false);
                             break;
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.REVERTED:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             SaveTaxCategoryData(false);
                             UpdateStatus(
                                "Red fields show errors writing Tax Category fields to the LCR",
@@ -883,10 +883,10 @@ namespace EZCommand
                 // and only the status text differs. HASERRORS leaves both untouched.
                 switch (clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
-                    case LCRComm.LCRComm.LCR_READ_STATUS.HASERRORS:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         CommunicationFailed();
                         break;
-                    case LCRComm.LCRComm.LCR_READ_STATUS.SUCCESS:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         LoadTaxCategoryData();
                         UpdateStatus(
                            "Successfully retrieved Tax Category fields from the LCR",
@@ -900,7 +900,7 @@ namespace EZCommand
                         clsVariables._clsConfiguration.UpdateConfiguration(
                             ccnControls, false);
                         break;
-                    case LCRComm.LCRComm.LCR_READ_STATUS.READERROR:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         LoadTaxCategoryData();
                         UpdateStatus(
                            "Red fields show errors retrieving Tax Category fields from the LCR",

@@ -129,7 +129,7 @@ namespace EZCommand
                     strEntry = byteNum.ToString();
                     // Each item is "number;name". The combo's ';' item separator splits it into
                     // the "#" and "Name" columns.
-                    strEntry = strEntry + ";" + clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(byteNum.ToString(), LCRComm.LcpApi.LCR_FIELDS.POS_VOL_NAME, true, false);
+                    strEntry = strEntry + ";" + clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(byteNum.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_NAME, true, false);
                     cboMySender.AddItem(strEntry);
                 }
 
@@ -211,7 +211,7 @@ namespace EZCommand
                     // The combo lists schemes from 1, but the register's POS_VOL_NUMBER field
                     // counts from 0, so entry "3" is sent as "2". On failure the method stops and
                     // the fields stay as they are, which may already be cleared.
-                    if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.POS_VOL_NUMBER, (int.Parse(strCurrentRow) - 1).ToString()) == false)
+                    if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_NUMBER, (int.Parse(strCurrentRow) - 1).ToString()) == false)
                     {
                         this.UpdateStatus("Could not set product ID in LCR", false, false, true);
                         return;
@@ -265,7 +265,7 @@ namespace EZCommand
                     for (byteNum = 15; byteNum >= 0; byteNum = byteNum - 1)
                     {
                         if (objWorker.CancellationPending == true) return;
-                        if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.POS_VOL_NUMBER, byteNum.ToString()) == true)
+                        if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_NUMBER, byteNum.ToString()) == true)
                         {
                             clsVariables._clsConfiguration.PopulateVolCashDiscountFields((byteNum + 1).ToString(), sender);
                         }
@@ -364,14 +364,14 @@ namespace EZCommand
                     // afterwards. That also happens when the write completes with errors.
                     switch (SystemFrameworkCS.clsVariablesCS._clsLCRComm.WriteDataToLCR(this.Controls))
                     {
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.COMMUNICATION_FAILED:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             this.CommunicationFailed();
                             break;
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WRITE_COMPLETED_SUCCESSFULLY:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             SaveVolumeDiscountData();
                             this.UpdateStatus("Successfully wrote Volume Discount fields to the LCR", false, false, false);
                             break;
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.WRITE_COMPLETED_WITH_ERRORS:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             SaveVolumeDiscountData();
                             this.UpdateStatus("Red fields show errors writing Volume Discount fields to the LCR", false, false, false);
                             break;
@@ -420,10 +420,10 @@ namespace EZCommand
                 this.UpdateStatus("Retrieving Volume Discount fields from the LCR, please wait...", true, false, false);
                 switch (SystemFrameworkCS.clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls))
                 {
-                    case LCRComm.LCRComm.LCR_READ_STATUS.COMMUNICATION_FAILED:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         this.CommunicationFailed();
                         break;
-                    case LCRComm.LCRComm.LCR_READ_STATUS.READ_COMPLETED_SUCCESSFULLY:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         LoadVolumeDiscountData();
                         this.UpdateStatus("Successfully retrieved Volume Discount fields from the LCR", false, false, false);
                         // Records the scheme shown on screen, then saves the values just read into
@@ -432,7 +432,7 @@ namespace EZCommand
                         clsVariables._clsConfiguration.POSVolumeNumber = Convert.ToInt32(this.cboPOSVolVolumeDiscountNumber.Text);
                         clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
                         break;
-                    case LCRComm.LCRComm.LCR_READ_STATUS.READ_COMPLETED_WITH_ERRORS:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         LoadVolumeDiscountData();
                         this.UpdateStatus("Red fields show errors retrieving Volume Discount fields from the LCR", false, false, false);
                         clsVariables._clsConfiguration.POSVolumeNumber = Convert.ToInt32(this.cboPOSVolVolumeDiscountNumber.Text);
@@ -471,11 +471,11 @@ namespace EZCommand
                     // no control has that name. The exception is logged, and the remaining fields
                     // keep their old text.
                     txtMyTextbox = (TextBox)this.Controls.Find("txtPOSVolVolumeDiscountAmount" + byteNum.ToString(), false)[0];
-                    txtMyTextbox.Text = clsVariables._clsConfiguration.POSVolumeDiscountIntervalFieldLookup(this.cboPOSVolVolumeDiscountNumber.Text, (byteNum + 1).ToString(), LCRComm.LcpApi.LCR_FIELDS.POS_VOL_AMOUNT, true);
+                    txtMyTextbox.Text = clsVariables._clsConfiguration.POSVolumeDiscountIntervalFieldLookup(this.cboPOSVolVolumeDiscountNumber.Text, (byteNum + 1).ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_AMOUNT, true);
                     txtMyTextbox = (TextBox)this.Controls.Find("txtPOSVolVolumeDiscountPercent" + byteNum.ToString(), false)[0];
-                    txtMyTextbox.Text = clsVariables._clsConfiguration.POSVolumeDiscountIntervalFieldLookup(this.cboPOSVolVolumeDiscountNumber.Text, (byteNum + 1).ToString(), LCRComm.LcpApi.LCR_FIELDS.POS_VOL_PERCENT, false);
+                    txtMyTextbox.Text = clsVariables._clsConfiguration.POSVolumeDiscountIntervalFieldLookup(this.cboPOSVolVolumeDiscountNumber.Text, (byteNum + 1).ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_PERCENT, false);
                     txtMyTextbox = (TextBox)this.Controls.Find("txtPOSVolVolumeDiscountPerUnit" + byteNum.ToString(), false)[0];
-                    txtMyTextbox.Text = clsVariables._clsConfiguration.POSVolumeDiscountIntervalFieldLookup(this.cboPOSVolVolumeDiscountNumber.Text, (byteNum + 1).ToString(), LCRComm.LcpApi.LCR_FIELDS.POS_VOL_UNIT, false);
+                    txtMyTextbox.Text = clsVariables._clsConfiguration.POSVolumeDiscountIntervalFieldLookup(this.cboPOSVolVolumeDiscountNumber.Text, (byteNum + 1).ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_UNIT, false);
                 }
             }
             catch (Exception ex)
@@ -501,13 +501,13 @@ namespace EZCommand
                     // The interval index must be set first, because the amount, percent and
                     // per-unit values that follow are stored against it. The results of these
                     // calls are not checked.
-                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.POS_VOL_INTERVAL, byteNum.ToString());
+                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_INTERVAL, byteNum.ToString());
                     txtMyTextbox = (TextBox)this.Controls.Find("txtPOSVolVolumeDiscountAmount" + byteNum.ToString(), false)[0];
-                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.POS_VOL_AMOUNT, txtMyTextbox.Text);
+                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_AMOUNT, txtMyTextbox.Text);
                     txtMyTextbox = (TextBox)this.Controls.Find("txtPOSVolVolumeDiscountPercent" + byteNum.ToString(), false)[0];
-                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.POS_VOL_PERCENT, txtMyTextbox.Text);
+                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_PERCENT, txtMyTextbox.Text);
                     txtMyTextbox = (TextBox)this.Controls.Find("txtPOSVolVolumeDiscountPerUnit" + byteNum.ToString(), false)[0];
-                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.LcpApi.LCR_FIELDS.POS_VOL_UNIT, txtMyTextbox.Text);
+                    SystemFrameworkCS.clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOL_UNIT, txtMyTextbox.Text);
                 }
             }
             catch (Exception ex)

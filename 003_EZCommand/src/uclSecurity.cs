@@ -193,18 +193,18 @@ namespace EZCommand
                     // handling below.
                     switch (lcsStatus)
                     {
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LCR_NO_COMMUNICATION:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
                             CommunicationFailed();
                             // Returning here leaves the factory key and the reset choice
                             // untouched, so a reset selection survives a write that found no
                             // communication.
                             return;
 
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LCR_SUCCESS:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
                             UpdateStatus("Successfully wrote Security fields to the LCR", false, false, false);
                             break;
 
-                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LCR_WARNING:
+                        case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
                             UpdateStatus("Red fields show errors writing Security fields to the LCR", false, false, false);
                             break;
                     }
@@ -220,7 +220,7 @@ namespace EZCommand
                     cboRegSecLCRReset.SelectedIndex = 1;
 
                     // Reload security setting
-                    string strTemp = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.LcpApi.LCR_FIELDS.LCR_SECURITY);
+                    string strTemp = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.LCR_SECURITY);
                     // An empty reply or one starting with "ERROR" leaves the current selection as
                     // it is. The empty check also keeps the [0] index below in range.
                     if (strTemp != "" &&
@@ -295,15 +295,15 @@ namespace EZCommand
                 LCRComm.LCRComm.LCR_READ_STATUS lcsStatus = clsVariablesCS._clsLCRComm.RetrieveDataFromLCR(ccnControls);
                 switch (lcsStatus)
                 {
-                    case LCRComm.LCRComm.LCR_READ_STATUS.LCR_NO_COMMUNICATION:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
                         CommunicationFailed();
                         break;
 
-                    case LCRComm.LCRComm.LCR_READ_STATUS.LCR_SUCCESS:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
                         UpdateStatus("Successfully retrieved Security fields from the LCR", false, false, false);
                         break;
 
-                    case LCRComm.LCRComm.LCR_READ_STATUS.LCR_WARNING:
+                    case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
                         UpdateStatus("Red fields show errors retrieving Security fields from the LCR", false, false, false);
                         break;
                 }

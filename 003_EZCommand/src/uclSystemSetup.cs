@@ -59,7 +59,7 @@ namespace EZCommand
 			{
 				_log.Debug("START: btnRegSSSendTemperature_Click");
 				// strError is filled only when the set fails. The text is sent exactly as typed.
-				if (clsVariablesCS._clsLCRComm.LCPSetField(LcpApi.LCR_FIELDS.LCR_FIELD_SS_TEMP_VALUE, txtRegSSTemperature.Text, ref strError) == false)
+				if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_SS_TEMP_VALUE, txtRegSSTemperature.Text, ref strError) == false)
 				{
 					UpdateStatus("Temperature set failed, error = " + strError, false, false, true);
 				}
@@ -68,7 +68,7 @@ namespace EZCommand
 					UpdateStatus("Temperature set succeeded", false, false, false);
 				}
 				// The offset is read back whether or not the set succeeded.
-				txtRegSSTemperatureOffset.Text = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.LCR_FIELD_SS_TEMP_OFFSET);
+				txtRegSSTemperatureOffset.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_SS_TEMP_OFFSET);
 			}
 			catch (Exception exc)
 			{
@@ -357,13 +357,13 @@ namespace EZCommand
 					// PARTIAL goes on like SUCCESS; the failed fields are shown in red.
 					switch (clsVariablesCS._clsLCRComm.WriteDataToLCR(Controls))
 					{
-						case LCRComm.LCRComm.LCR_WRITE_STATUS.LCR_WRITE_STATUS_ERROR:
+						case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_FAIL:
 							CommunicationFailed();
 							return;
-						case LCRComm.LCRComm.LCR_WRITE_STATUS.LCR_WRITE_STATUS_SUCCESS:
+						case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED:
 							UpdateStatus("Successfully wrote System Setup fields to the LCR", false, false, false);
 							break;
-						case LCRComm.LCRComm.LCR_WRITE_STATUS.LCR_WRITE_STATUS_PARTIAL:
+						case LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED_WITH_ERRORS:
 							UpdateStatus("Red fields show errors writing System Setup fields to the LCR", false, false, false);
 							break;
 					}
@@ -373,7 +373,7 @@ namespace EZCommand
 					clsVariablesCS._clsLCRComm.DecimalPlaces = cboRegSSDecimal.SelectedIndex;
 
 					clsVariablesCS._clsLCRComm.ClearErrorBackground(txtRegSSTemperatureOffset, false);
-					txtRegSSTemperatureOffset.Text = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.LCR_FIELD_SS_TEMP_OFFSET);
+					txtRegSSTemperatureOffset.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_SS_TEMP_OFFSET);
 					// A reply holding NOT_USED or ERROR is shown as an empty box instead of the
 					// raw text.
 					if (txtRegSSTemperatureOffset.Text.Contains("NOT_USED") || txtRegSSTemperatureOffset.Text.Contains("ERROR"))
@@ -381,7 +381,7 @@ namespace EZCommand
 						txtRegSSTemperatureOffset.Text = "";
 					}
 					clsVariablesCS._clsLCRComm.ClearErrorBackground(txtRegSSTemperature, false);
-					txtRegSSTemperature.Text = clsVariablesCS._clsLCRComm.LCPGetField(LcpApi.LCR_FIELDS.LCR_FIELD_SS_TEMP_VALUE);
+					txtRegSSTemperature.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_SS_TEMP_VALUE);
 					if (txtRegSSTemperature.Text.Contains("NOT_USED") || txtRegSSTemperature.Text.Contains("ERROR"))
 					{
 						txtRegSSTemperature.Text = "";
@@ -462,10 +462,10 @@ namespace EZCommand
 				// status. It returns false only when not connected or when an exception is thrown.
 				switch (blnStatus)
 				{
-					case LCRComm.LCRComm.LCR_READ_STATUS.LCR_READ_STATUS_ERROR:
+					case LCRComm.LCRComm.LCR_READ_STATUS.LR_FAIL:
 						CommunicationFailed();
 						break;
-					case LCRComm.LCRComm.LCR_READ_STATUS.LCR_READ_STATUS_SUCCESS:
+					case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED:
 						if (_blnRetrieveDisplay == true)
 						{
 							UpdateStatus("Successfully retrieved System Setup fields from the LCR", false, false, false);
@@ -474,7 +474,7 @@ namespace EZCommand
 						// ERROR read leaves it as it was.
 						clsVariables._clsConfiguration.UpdateConfiguration(ccnControls, false);
 						break;
-					case LCRComm.LCRComm.LCR_READ_STATUS.LCR_READ_STATUS_PARTIAL:
+					case LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED_WITH_ERRORS:
 						if (_blnRetrieveDisplay == true)
 						{
 							UpdateStatus("Red fields show errors retrieving System Setup fields from the LCR", false, false, false);

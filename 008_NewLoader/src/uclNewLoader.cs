@@ -1618,7 +1618,7 @@ namespace NewLoader
                 //
                 // Check for errors.
                 //
-                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SERIAL_SEND_STATUS_SUCCESS)
+                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SS_SUCCESS)
                 {
                     if (_clsBootloaderComm != null)
                     {
@@ -2724,10 +2724,10 @@ namespace NewLoader
             int intEndAddress = 0;
             int intEraseAddress = 0;
             int intCount = 0;
-            LCRComm.clsCRC32.DWORD dwCRC32 = new LCRComm.clsCRC32.DWORD();
+            Crc32Calculator.DWORD dwCRC32 = new Crc32Calculator.DWORD();
             PROGRAM_STATE intProgramState = PROGRAM_STATE.PS_ERASE;
             string strApplicationText = "";
-            LCRComm.clsCRC32 clsCRC32 = null;
+            Crc32Calculator clsCRC32 = null;
 
             try
             {
@@ -2832,8 +2832,8 @@ namespace NewLoader
                     //
                     // Calculate the CRC for the application.
                     //
-                    dwCRC32 = new LCRComm.clsCRC32.DWORD();
-                    clsCRC32 = new LCRComm.clsCRC32();
+                    dwCRC32 = new Crc32Calculator.DWORD();
+                    clsCRC32 = new Crc32Calculator();
                     dwCRC32 = clsCRC32.Init_CRC32(dwCRC32);
                     // The CRC covers 0x2004 up to the end, so it excludes its own 4 bytes at
                     // 0x2000..0x2003. It is stored byte0 to byte3 in that slot. It must be
@@ -3112,7 +3112,7 @@ namespace NewLoader
                 Marshal.StructureToPtr(IP_Addr, ipPTR, false);
                 Int32 structSize = Marshal.SizeOf(IP_Addr);
 
-                enmReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
+                enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
 
                 // Same retry rule as LCPInstallOpen: with firmware selected, up to 10 more
                 // attempts 1 s apart.
@@ -3121,7 +3121,7 @@ namespace NewLoader
                     while ((enmReturnCode != ReturnCode.SLF_OK) && (intCount++ < 10))
                     {
                         System.Threading.Thread.Sleep(1000);
-                        enmReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
+                        enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
                     }
                 }
 
@@ -3161,7 +3161,7 @@ namespace NewLoader
                     LCRComm.clsLCPAPI.LCPIP_ADDR IP_Addr = new LCRComm.clsLCPAPI.LCPIP_ADDR(LCRComm.clsLCPAPI.LCP_IPVERSION.IP_VERSION_4);
                     IntPtr ipPTR = Marshal.AllocHGlobal(Marshal.SizeOf(IP_Addr));
                     Marshal.StructureToPtr(IP_Addr, ipPTR, false);
-                    LCRComm.clsLCPFAPI.LCPabort(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
+                    LCRComm.LcpFileApi.LCPabort(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
 
                     if (ipPTR != System.IntPtr.Zero)
                     {
@@ -3234,7 +3234,7 @@ namespace NewLoader
                 //
                 // Check if file already exists on server. If exists, prompt to delete first.
                 //
-                enmReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFFileExists(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
+                enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFFileExists(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                                         fsreqParams, ipFilename, intCreated_ptr);
 
                 intCreated = Marshal.ReadInt32(intCreated_ptr);
@@ -3268,7 +3268,7 @@ namespace NewLoader
                 {
                     ipFilename = Marshal.StringToHGlobalAnsi(fioCurrent.Name);
                     ipFilenameTarget = Marshal.AllocHGlobal(1);
-                    enmReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
+                    enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                         fsreqParams, ipFilename, SLFa_READWRITE, ipFilenameTarget);
 
                     if (enmReturnCode == ReturnCode.SLF_OK)
@@ -3289,10 +3289,10 @@ namespace NewLoader
 
                         // The record count of the existing file sets the length of the delete
                         // progress bar.
-                        enmReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFFileInfo(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
+                        enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFFileInfo(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
                                                                                                                                              fileIDInt16, sfFileInfo);
                         mSLFFileInformation mslfFileDetails = new mSLFFileInformation((SLFFileInformation)Marshal.PtrToStructure(sfFileInfo, typeof(SLFFileInformation)));
-                        LCRComm.clsLCPFAPI.LCPSLFCloseFile((UInt16)SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, fileIDInt16);
+                        LCRComm.LcpFileApi.LCPSLFCloseFile((UInt16)SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, fileIDInt16);
 
                         UpdateStatus("Deleting " + fioCurrent.Name + " file...", true, false, false);
 
@@ -3477,7 +3477,7 @@ namespace NewLoader
                                 //
                                 // Check for errors.
                                 //
-                                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SERIAL_SEND_STATUS_SUCCESS)
+                                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SS_SUCCESS)
                                 {
                                     intRetryCount++;
                                     UpdateStatus("Erase, bad response; Retry #" + intRetryCount, false, false, false);
@@ -3638,7 +3638,7 @@ namespace NewLoader
                                         //
                                         // Check for errors.
                                         //
-                                        if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SERIAL_SEND_STATUS_SUCCESS)
+                                        if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SS_SUCCESS)
                                         {
                                             intRetryCount++;
                                             UpdateStatus("Start programming, bad response; Retry #" + intRetryCount, false, false, false);
@@ -3739,7 +3739,7 @@ namespace NewLoader
                                 //
                                 // Check for errors.
                                 //
-                                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SERIAL_SEND_STATUS_SUCCESS)
+                                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SS_SUCCESS)
                                 {
                                     _log.Debug("FlashToLCR PS_PROGRAMMING_3: Bad response");
                                     intRetryCount++;
@@ -3802,7 +3802,7 @@ namespace NewLoader
                                 //
                                 // Check for errors.
                                 //
-                                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SERIAL_SEND_STATUS_SUCCESS)
+                                if (_clsBootloaderComm.SendStatus != LCRComm.LCRBootloaderComm.SERIAL_SEND_STATUS.SS_SUCCESS)
                                 {
                                     intRetryCount++;
                                     UpdateStatus("Erase partial, bad response; Retry #" + intRetryCount, false, false, false);
@@ -3970,7 +3970,7 @@ namespace NewLoader
                 LCRComm.clsLCPAPI.LCPIP_ADDR IP_Addr = new LCRComm.clsLCPAPI.LCPIP_ADDR(LCRComm.clsLCPAPI.LCP_IPVERSION.IP_VERSION_4);
                 fsreqParams = Marshal.AllocHGlobal(Marshal.SizeOf(IP_Addr));
                 Marshal.StructureToPtr(IP_Addr, fsreqParams, false);
-                enmReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams);
+                enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams);
 
                 if (enmReturnCode != ReturnCode.SLF_OK)
                 {
@@ -4035,7 +4035,7 @@ namespace NewLoader
                         // Send the record to the LCR.
                         // 
                         Marshal.Copy(chrGet, 0, lpChrGet, msftargetFdX.recSize);
-                        numWritten = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFCreateRec(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
+                        numWritten = (ReturnCode)LCRComm.LcpFileApi.LCPSLFCreateRec(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
                                                                                                                                            targetFileNumber, lpChrGet);
                         // A failed create stops the copy, and the check after the loop reports it.
                         if (numWritten != ReturnCode.SLF_OK)
@@ -4074,7 +4074,7 @@ namespace NewLoader
                     // Send the record to the LCR.
                     // 
                     Marshal.Copy(chrGet, 0, lpChrGet, msftargetFdX.recSize);
-                    numWritten = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFCreateRec(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
+                    numWritten = (ReturnCode)LCRComm.LcpFileApi.LCPSLFCreateRec(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                                             fsreqParams, targetFileNumber, lpChrGet);
                     if (numWritten != ReturnCode.SLF_OK)
                     {
@@ -4116,7 +4116,7 @@ namespace NewLoader
                 // still uses it.
                 if (targetFileNumber > 0)
                 {
-                    LCRComm.clsLCPFAPI.LCPSLFCloseFile((UInt16)SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, targetFileNumber);
+                    LCRComm.LcpFileApi.LCPSLFCloseFile((UInt16)SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, targetFileNumber);
                 }
 
                 if (fsreqParams != System.IntPtr.Zero)
@@ -4165,7 +4165,7 @@ namespace NewLoader
 
                 if (intReturnCode == ReturnCode.SLF_OK)
                 {
-                    intReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
+                    intReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                       fsreqParams, iprFilename, SLFa_READWRITE, iprOptReq);
                     blnCreated = true;
                 }
@@ -4218,7 +4218,7 @@ namespace NewLoader
                 IntPtr fsreqParams = Marshal.AllocHGlobal(Marshal.SizeOf(ipAddress));
                 Marshal.StructureToPtr(ipAddress, fsreqParams, false);
 
-                intDelReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFDeleteFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
+                intDelReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFDeleteFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
                                                                                                                                    ipFilename);
                 if (fsreqParams != System.IntPtr.Zero)
                 {
@@ -4301,7 +4301,7 @@ namespace NewLoader
                 fsreqParams = Marshal.AllocHGlobal(Marshal.SizeOf(ipAddress));
                 Marshal.StructureToPtr(ipAddress, fsreqParams, false);
 
-                intReturnCode =  (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFCreateFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode,
+                intReturnCode =  (ReturnCode)LCRComm.LcpFileApi.LCPSLFCreateFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode,
                                                                                                                       fsreqParams,
                                                                                                                       iprFilename,
                                                                                                                       msfSource.fileType,
@@ -4330,7 +4330,7 @@ namespace NewLoader
                             //
                             // Create the key on the RTU.
                             //
-                            intReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFCreateKey(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode,
+                            intReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFCreateKey(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode,
                                                                                                                         fsreqParams,
                                                                                                                         iprFilename, 
                                                                                                                         msfKI.keyType, 
@@ -4346,7 +4346,7 @@ namespace NewLoader
 
                     if (intReturnCode == ReturnCode.SLF_OK)
                     {
-                        intReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFFinalizeCreate(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
+                        intReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFFinalizeCreate(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                                                             fsreqParams, iprFilename);
                     }
                     else
@@ -4354,7 +4354,7 @@ namespace NewLoader
                         //
                         // Delete file.
                         //
-                        intReturnCode = (ReturnCode)LCRComm.clsLCPFAPI.LCPSLFDeleteFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
+                        intReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFDeleteFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                                                         fsreqParams, iprFilename);
                     }
                 }
