@@ -7,7 +7,7 @@ namespace EZCommand
     using System.Data;
     using System;
     using System.Windows.Forms;
-    using static clsLCPAPI;
+    using static LCRComm.clsLCPAPI;
 
     public partial class clsConfigurationLCR
     {

@@ -9,7 +9,7 @@ using C1.Win.C1List;
 using LCRComm;
 using SystemFrameworkCS;
 
-using LCR_FIELDS = clsLCPAPI.LCR_FIELDS;
+using LCR_FIELDS = LCRComm.clsLCPAPI.LCR_FIELDS;
 
 namespace EZCommand
 {
