@@ -96,7 +96,7 @@ namespace EZCommand
                         {
                             break;
                         }
-                        clsLCPAPI.LCP02Close();
+                        LCRComm.clsLCPAPI.LCP02Close();
                         break;
                     }
                     else

@@ -116,7 +116,7 @@ namespace EZCommand
             {
                 _log.Debug("START: btnRegCSSendProverQuantity_Click");
 
-                if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PROVER_QUANTITY, txtRegCSProverQuantity.Text, ref strError))
+                if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PROVER_QUANTITY, txtRegCSProverQuantity.Text, ref strError))
                 {
                     UpdateStatus("Prover quantity set failed, error = " + strError, false, false, true);
                 }
@@ -127,10 +127,10 @@ namespace EZCommand
                 
                 //Load the values off the LCR in a regular order.
                 //This will update the K-Factor that LCR has already calculated.
-                txtRegCSPulsePerUnit.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, clsLCPAPI.LCR_FIELDS.CAL_SUB_QUANTITY, false, false);
+                txtRegCSPulsePerUnit.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.CAL_SUB_QUANTITY, false, false);
 
                 //This will update the linearization prover quantity.
-                txtRegCSLinearProverQuantity.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_QUAN, false, false);
+                txtRegCSLinearProverQuantity.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_QUAN, false, false);
             }
             catch (Exception ex)
             {
@@ -155,7 +155,7 @@ namespace EZCommand
             {
                 _log.Debug("START: btnRegCSSendLinearProverQuantity_Click");
 
-                if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_QUAN, txtRegCSLinearProverQuantity.Text, ref strError))
+                if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_QUAN, txtRegCSLinearProverQuantity.Text, ref strError))
                 {
                     UpdateStatus("Linear prover quantity set failed, error = " + strError, false, false, true);
                 }
@@ -192,7 +192,7 @@ namespace EZCommand
 
                 // Sent without a connection check or status message. These buttons are enabled and
                 // disabled together with Apply in EnableApplyToLCR.
-                clsVariablesCS._clsLCRComm.LCPSendCommandCode(clsLCPAPI.LCP_COMMANDS.START_CAL);
+                clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.clsLCPAPI.LCP_COMMANDS.START_CAL);
             }
             catch (Exception ex)
             {
@@ -215,7 +215,7 @@ namespace EZCommand
             {
                 _log.Debug("START: btnRegCSEndCalibration_Click");
 
-                clsVariablesCS._clsLCRComm.LCPSendCommandCode(clsLCPAPI.LCP_COMMANDS.END_CAL);
+                clsVariablesCS._clsLCRComm.LCPSendCommandCode(LCRComm.clsLCPAPI.LCP_COMMANDS.END_CAL);
             }
             catch (Exception ex)
             {
@@ -338,14 +338,14 @@ namespace EZCommand
                     strLCRSummary = strLCRSummary + ";" + bytCounter.ToString();
 
                     //Get the code.
-                    strLCRFieldValue = clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), clsLCPAPI.LCR_FIELDS.CAL_CODE, true, false);
+                    strLCRFieldValue = clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.CAL_CODE, true, false);
                     strLCRSummary = strLCRSummary + ";" + strLCRFieldValue;
 
                     //Get the name.
-                    strLCRSummary = strLCRSummary + ";" + clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), clsLCPAPI.LCR_FIELDS.CAL_NAME, false, false);
+                    strLCRSummary = strLCRSummary + ";" + clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.CAL_NAME, false, false);
 
                     //Get the type.
-                    strLCRFieldValue = clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), clsLCPAPI.LCR_FIELDS.CALIB_TYPE, false, false);
+                    strLCRFieldValue = clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.CALIB_TYPE, false, false);
                     // The separator is added before the range check, so a blank type still keeps
                     // the five columns aligned.
                     strLCRSummary = strLCRSummary + ";";
@@ -363,7 +363,7 @@ namespace EZCommand
                             }
                             else
                             {
-                                _log.Debug("cboRegCSCalibrationNumber_BeforeOpen: Selection retrieved from LCR is outside the range of the field (" + clsLCPAPI.LCR_FIELDS.CALIB_TYPE.ToString() + ").  LCR sent " + Convert.ToByte(strLCRFieldValue.ToCharArray()[0]).ToString());
+                                _log.Debug("cboRegCSCalibrationNumber_BeforeOpen: Selection retrieved from LCR is outside the range of the field (" + LCRComm.clsLCPAPI.LCR_FIELDS.CALIB_TYPE.ToString() + ").  LCR sent " + Convert.ToByte(strLCRFieldValue.ToCharArray()[0]).ToString());
                             }
                         }
                         else
@@ -374,13 +374,13 @@ namespace EZCommand
                             }
                             else
                             {
-                                _log.Debug("cboRegCSCalibrationNumber_BeforeOpen: Selection retrieved from LCR is outside the range of the field (" + clsLCPAPI.LCR_FIELDS.CALIB_TYPE.ToString() + ").  LCR sent " + Convert.ToByte(strLCRFieldValue.ToCharArray()[0]).ToString());
+                                _log.Debug("cboRegCSCalibrationNumber_BeforeOpen: Selection retrieved from LCR is outside the range of the field (" + LCRComm.clsLCPAPI.LCR_FIELDS.CALIB_TYPE.ToString() + ").  LCR sent " + Convert.ToByte(strLCRFieldValue.ToCharArray()[0]).ToString());
                             }
                         }
                     }
 
                     //Get the compensation type.
-                    strLCRFieldValue = clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), clsLCPAPI.LCR_FIELDS.COMP_TYPE, false, false);
+                    strLCRFieldValue = clsVariables._clsConfiguration.CalibrationFieldLookup(bytCounter.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.COMP_TYPE, false, false);
                     strLCRSummary = strLCRSummary + ";";
                     if (strLCRFieldValue != "")
                     {
@@ -393,7 +393,7 @@ namespace EZCommand
                 }
 
                 //Reset the product ID back to configured in the LCR.
-                clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_ID, (Convert.ToInt32(clsVariables._clsConfiguration.ProductNumber.ToString()) - 1).ToString());
+                clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PRODUCT_ID, (Convert.ToInt32(clsVariables._clsConfiguration.ProductNumber.ToString()) - 1).ToString());
 
                 // The column widths below add up to 30 + 60 + 100 + 125 + 125 = 440 of the 450
                 // width. ExtendRightColumn lets the last column take the rest.
@@ -514,7 +514,7 @@ namespace EZCommand
                         {
                             // The LCR's product ID is zero-based, so calibration 3 is sent as 2.
                             // On failure, the fields cleared above stay blank.
-                            if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_ID, (int.Parse(strEnteredValue) - 1).ToString()))
+                            if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PRODUCT_ID, (int.Parse(strEnteredValue) - 1).ToString()))
                             {
                                 UpdateStatus("Could not set calibration ID in LCR", false, false, true);
                                 return;
@@ -583,7 +583,7 @@ namespace EZCommand
                             //Before we pull in new fields we should save the current ones.
                             Save();
 
-                            if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.COMP_TYPE, iCompenstionTypeSelectedIndex.ToString()))
+                            if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.COMP_TYPE, iCompenstionTypeSelectedIndex.ToString()))
                             {
                                 UpdateStatus("Could not set compensation type in LCR", false, false, true);
                                 return;
@@ -652,8 +652,8 @@ namespace EZCommand
                     txtRegCSLinearProverQuantity.BackColor = System.Drawing.SystemColors.Control;
                 }
 
-                txtRegCSFlowRate.Text = clsVariables._clsConfiguration.LinearizationPointFieldLookup(cboRegCSCalibrationNumber.Text, cboRegCSPointNumber.WillChangeToText, clsLCPAPI.LCR_FIELDS.FLOW_RATE, true, false);
-                txtRegCSPercentError.Text = clsVariables._clsConfiguration.LinearizationPointFieldLookup(cboRegCSCalibrationNumber.Text, cboRegCSPointNumber.WillChangeToText, clsLCPAPI.LCR_FIELDS.PCT_ERROR, false, false);
+                txtRegCSFlowRate.Text = clsVariables._clsConfiguration.LinearizationPointFieldLookup(cboRegCSCalibrationNumber.Text, cboRegCSPointNumber.WillChangeToText, LCRComm.clsLCPAPI.LCR_FIELDS.FLOW_RATE, true, false);
+                txtRegCSPercentError.Text = clsVariables._clsConfiguration.LinearizationPointFieldLookup(cboRegCSCalibrationNumber.Text, cboRegCSPointNumber.WillChangeToText, LCRComm.clsLCPAPI.LCR_FIELDS.PCT_ERROR, false, false);
 
                 //Update the active calibration point number.
                 clsVariables._clsConfiguration.LinearizationPointNumber = cboRegCSPointNumber.WillChangeToIndex + 1;
@@ -728,7 +728,7 @@ namespace EZCommand
 
                     //Retrieve the initial product id set in the LCR.
                     //This is used to reset the LCR back to the active product id when we are done.
-                    strLCRFieldValue = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.PRODUCT_ID);
+                    strLCRFieldValue = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.PRODUCT_ID);
                     // The ID is the code of the first character of the field, not parsed digit
                     // text. The wrap and the stop test below compare against this value.
                     bytInitialProductID = Convert.ToByte(strLCRFieldValue.ToCharArray()[0]);
@@ -751,7 +751,7 @@ namespace EZCommand
                         bytProductID = (bytProductID + 1 == clsVariablesCS._clsLCRComm.ProductCount ? (byte)0 : (byte)(bytProductID + 1));
 
                         //Attempt to set the product ID.
-                        if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_ID, bytProductID.ToString()))
+                        if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PRODUCT_ID, bytProductID.ToString()))
                         {
                             //Grab each linearization point for the productID.
                             for (bytCounter = 10; bytCounter > 0; bytCounter--)
@@ -759,7 +759,7 @@ namespace EZCommand
                                 // The LCR numbers linearization points from zero and the
                                 // configuration from one, so counter 10 selects LCR point 9 and is
                                 // stored as point 10. A point whose select fails is skipped.
-                                if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LINPOINT_NO, (bytCounter - 1).ToString()))
+                                if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.LINPOINT_NO, (bytCounter - 1).ToString()))
                                 {
                                     // Product numbers passed to the configuration are one-based,
                                     // one above the LCR's product ID.
@@ -946,8 +946,8 @@ namespace EZCommand
 
                     // These flags are read before WriteDataToLCR runs, so they reflect the edits
                     // about to be written.
-                    if (clsVariablesCS._clsLCRComm.FieldChanged[(int)clsLCPAPI.LCR_FIELDS.COMP_TYPE] == 1 || clsVariablesCS._clsLCRComm.FieldChanged[(int)clsLCPAPI.LCR_FIELDS.COMP_PARAM] == 1 ||
-                        clsVariablesCS._clsLCRComm.FieldChanged[(int)clsLCPAPI.LCR_FIELDS.BASE_TEMPERATURE] == 1)
+                    if (clsVariablesCS._clsLCRComm.FieldChanged[(int)LCRComm.clsLCPAPI.LCR_FIELDS.COMP_TYPE] == 1 || clsVariablesCS._clsLCRComm.FieldChanged[(int)LCRComm.clsLCPAPI.LCR_FIELDS.COMP_PARAM] == 1 ||
+                        clsVariablesCS._clsLCRComm.FieldChanged[(int)LCRComm.clsLCPAPI.LCR_FIELDS.BASE_TEMPERATURE] == 1)
                     {
                         blnProductIdChanged = true;
                     }
@@ -977,7 +977,7 @@ namespace EZCommand
                         //That way if the user switches compensation types, they will
                         //get the red error color again if need be.
                         SystemFrameworkCS.clsVariablesCS._clsLCRComm.ClearErrorBackground(txtRegCSCompensationParameter, false);
-                        txtRegCSCompensationParameter.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, clsLCPAPI.LCR_FIELDS.COMP_PARAM, false, false);
+                        txtRegCSCompensationParameter.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.COMP_PARAM, false, false);
 
                         //Unused fields are shown as dashes, errors as blanks.
                         if (txtRegCSCompensationParameter.Text.Contains("NOT_USED"))
@@ -993,7 +993,7 @@ namespace EZCommand
                         }
 
                         SystemFrameworkCS.clsVariablesCS._clsLCRComm.ClearErrorBackground(txtRegCSBaseTemperature, false);
-                        txtRegCSBaseTemperature.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, clsLCPAPI.LCR_FIELDS.BASE_TEMPERATURE, false, false);
+                        txtRegCSBaseTemperature.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(cboRegCSCalibrationNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.BASE_TEMPERATURE, false, false);
 
                         if (txtRegCSBaseTemperature.Text.Contains("NOT_USED"))
                         {
@@ -1009,8 +1009,8 @@ namespace EZCommand
 
                         //Indicate that the temp. and comp. fields have been synced up with the LCR and no
                         //longer need writing in any save actions.
-                        clsVariablesCS._clsLCRComm.FieldChanged[(int)clsLCPAPI.LCR_FIELDS.COMP_PARAM] = 0;
-                        clsVariablesCS._clsLCRComm.FieldChanged[(int)clsLCPAPI.LCR_FIELDS.BASE_TEMPERATURE] = 0;
+                        clsVariablesCS._clsLCRComm.FieldChanged[(int)LCRComm.clsLCPAPI.LCR_FIELDS.COMP_PARAM] = 0;
+                        clsVariablesCS._clsLCRComm.FieldChanged[(int)LCRComm.clsLCPAPI.LCR_FIELDS.BASE_TEMPERATURE] = 0;
                     }
                 }
             }

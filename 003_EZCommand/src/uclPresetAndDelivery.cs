@@ -135,7 +135,7 @@ namespace EZCommand
 					strTemp += i.ToString();
 
 					// Create string containing product calibration for the product number
-					strPos = clsVariables._clsConfiguration.CalibrationFieldLookup(i.ToString(), clsLCPAPI.LCR_FIELDS.CODE, true, false);
+					strPos = clsVariables._clsConfiguration.CalibrationFieldLookup(i.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.CODE, true, false);
 
 					// If product is found, populate the code field
 					if (!(strPos == ""))
@@ -144,10 +144,10 @@ namespace EZCommand
 						strTemp += ";" + strPos;
 
 						// Product Name
-						strTemp += ";" + clsVariables._clsConfiguration.CalibrationFieldLookup(i.ToString(), clsLCPAPI.LCR_FIELDS.NAME, false, false);
+						strTemp += ";" + clsVariables._clsConfiguration.CalibrationFieldLookup(i.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.NAME, false, false);
 
 						// Product Calibration Type
-						strPos = clsVariables._clsConfiguration.CalibrationFieldLookup(i.ToString(), clsLCPAPI.LCR_FIELDS.TYPE, false, true);
+						strPos = clsVariables._clsConfiguration.CalibrationFieldLookup(i.ToString(), LCRComm.clsLCPAPI.LCR_FIELDS.TYPE, false, true);
                         // The type separator is always added, even when the type is empty, so
                         // every found product fills all four columns.
                         strTemp +=";";
@@ -223,7 +223,7 @@ namespace EZCommand
 				if (clsVariablesCS._clsLCRComm.IsConnected)
 				{
 					// Make sure the LCR product number is the same as what was previously selected
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_NUMBER, "0"))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PRODUCT_NUMBER, "0"))
 					{
 						// If the write fails, the handler returns without the success status.
 						return;
@@ -318,7 +318,7 @@ namespace EZCommand
 						byte bytTemp = byte.Parse((Int32.Parse(strProd) - 1).ToString());
 
 						// Set product number and retrieve data for the entire Regular tab
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.PRODUCT_NUMBER, bytTemp.ToString()))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PRODUCT_NUMBER, bytTemp.ToString()))
 						{
 							// Update status
 							this.UpdateStatus("Could not set product ID in LCR", false, false, true);
@@ -469,14 +469,14 @@ namespace EZCommand
 					if (clsVariablesCS._clsLCRComm.POSInstalled)
 					{
                         // If writing fixed price to LCR passes, then retrieve gross/net presets
-						if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIXED_PRICE, dblPrice.ToString()))
+						if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.FIXED_PRICE, dblPrice.ToString()))
                         {
 							// If compensation off  
 							if (clsVariablesCS._clsLCRComm.LCPCalibrationCompensationIsNone())
                             {
 								// Retrieve presets
-								txtRegPDGrossPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET);
-								txtRegPDNetPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.NET_PRESET);
+								txtRegPDGrossPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.GROSS_PRESET);
+								txtRegPDNetPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.NET_PRESET);
 
 								// Update status
 								this.UpdateStatus("Price Preset - Gross Preset calculated", false, false, false);
@@ -485,8 +485,8 @@ namespace EZCommand
 							else
                             {
 								// Use net preset directly on LCR
-								txtRegPDNetPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.NET_PRESET);
-								txtRegPDGrossPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET);
+								txtRegPDNetPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.NET_PRESET);
+								txtRegPDGrossPreset.Text = clsVariablesCS._clsLCRComm.LCPGetField(LCRComm.clsLCPAPI.LCR_FIELDS.GROSS_PRESET);
 
 								// Update status
 								this.UpdateStatus("Price Preset - Net Preset calculated", false, false, false);
@@ -608,8 +608,8 @@ namespace EZCommand
 								}
 
 								// Write both presets to the LCR
-								if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET, dblGross.ToString()) &&
-									(clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.NET_PRESET, "0")))
+								if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.GROSS_PRESET, dblGross.ToString()) &&
+									(clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.NET_PRESET, "0")))
 								{
 									// Update status
 									this.UpdateStatus("Price Preset - Gross Preset calculated", false, false, false);
@@ -655,8 +655,8 @@ namespace EZCommand
 								}
 
 								// Write both presets to the LCR
-								if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.NET_PRESET, dblGross.ToString()) &&
-									(clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET, "0")))
+								if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.NET_PRESET, dblGross.ToString()) &&
+									(clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.GROSS_PRESET, "0")))
 								{
 									// Update status
 									this.UpdateStatus("Price Preset - Net Preset calculated", false, false, false);
@@ -760,8 +760,8 @@ namespace EZCommand
 					}
 
 					// Write both presets to the LCR
-					if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET, dblGross.ToString()) &&
-						(clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.NET_PRESET, "0")))
+					if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.GROSS_PRESET, dblGross.ToString()) &&
+						(clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.NET_PRESET, "0")))
 					{
 						// Update status
 						this.UpdateStatus("Gross Preset - updated", false, false, false);
@@ -860,8 +860,8 @@ namespace EZCommand
 						}
 
 						// Write both presets to the LCR
-						if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.NET_PRESET, dblNet.ToString()) &&   
-							(clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET, "0")))
+						if (clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.NET_PRESET, dblNet.ToString()) &&   
+							(clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.GROSS_PRESET, "0")))
 						{
 							// Update status
 							this.UpdateStatus("Net Preset - updated", false, false, false);
@@ -1307,16 +1307,16 @@ namespace EZCommand
 				if (clsVariablesCS._clsLCRComm.POSInstalled)
 				{
 					// Set calibration name
-					txtRegPDCalibrationName.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(this.cboRegPDCalibrationNumber.Text, clsLCPAPI.LCR_FIELDS.NAME, true, true);	// last para - try again with non-string comparison
+					txtRegPDCalibrationName.Text = clsVariables._clsConfiguration.CalibrationFieldLookup(this.cboRegPDCalibrationNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.NAME, true, true);	// last para - try again with non-string comparison
                     
 					// Set discount names
-					txtRegPDCashDiscountName.Text = clsVariables._clsConfiguration.POSCashDiscountFieldLookup(this.cboRegPDCashDiscountNumber.Text, clsLCPAPI.LCR_FIELDS.POS_CASH_DISCOUNT_NAME, true, true);
+					txtRegPDCashDiscountName.Text = clsVariables._clsConfiguration.POSCashDiscountFieldLookup(this.cboRegPDCashDiscountNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.POS_CASH_DISCOUNT_NAME, true, true);
                     
 					// Set category name
-					txtRegPDTaxCategoryName.Text = clsVariables._clsConfiguration.POSTaxCategoryFieldLookup(this.cboRegPDTaxCategoryNumber.Text, clsLCPAPI.LCR_FIELDS.POS_TAX_CATEGORY_NAME, true, true);
+					txtRegPDTaxCategoryName.Text = clsVariables._clsConfiguration.POSTaxCategoryFieldLookup(this.cboRegPDTaxCategoryNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.POS_TAX_CATEGORY_NAME, true, true);
                     
 					// Set volume name
-					txtRegPDVolumeDiscountName.Text = clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(this.cboRegPDVolumeDiscountNumber.Text, clsLCPAPI.LCR_FIELDS.POS_VOLUME_DISCOUNT_PRICE, true, true);
+					txtRegPDVolumeDiscountName.Text = clsVariables._clsConfiguration.POSVolumeDiscountFieldLookup(this.cboRegPDVolumeDiscountNumber.Text, LCRComm.clsLCPAPI.LCR_FIELDS.POS_VOLUME_DISCOUNT_PRICE, true, true);
 				}
 
 				// True means a read was attempted while connected. That includes FORM_NOT_SCANNED

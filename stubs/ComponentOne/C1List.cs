@@ -11,8 +11,8 @@ namespace C1.Win.C1List
 {
     public enum DataModeEnum { Normal, AddItem }
     public enum ComboStyleEnum { DropdownCombo, SimpleCombo, DropdownList }
-    public enum AlignHorzEnum { General, Near, Center, Far }
-    public enum DropdownPositionEnum { Default, LeftDown, RightDown, LeftCorner, AlignToLeft }
+    public enum AlignHorzEnum { General, Near, Center, Far, Left = Near }
+    public enum DropdownPositionEnum { Default, LeftDown, RightDown, LeftUp, LeftCorner, AlignToLeft }
 
     public class Style
     {
