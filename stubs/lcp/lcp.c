@@ -216,6 +216,7 @@ static void ensure_loaded(void)
         if (fread(&dev, sizeof dev, 1, fp) != 1 || dev.version != 1) set_defaults();
         fclose(fp);
     }
+    dev.level = 1;      /* a register starts at delivery level */
     memset(&run, 0, sizeof run);
     run.sw = SW_STOP;
     run.state = ST_END_DELIVERY;

@@ -51,12 +51,22 @@ namespace EZCommand.Tests
             Assert.Equal("600", lcr.Product);
             Assert.Equal(16, lcr.ProductCount);
 
-            // a level 2 field is refused until the unlock password is given
-            Assert.False(lcr.LCPSetField(LCL.LCR_FIELDS.METER_ID, "TRUCK 7", out string error));
-            Assert.Equal("ERROR: 35", error);
+            // a page with the meter ID: a level 2 field, refused until the unlock password is
+            // given, so the change stays pending
+            int id = (int)LCL.LCR_FIELDS.METER_ID;
+            var box = new TextBox { Name = "txtMeterID", Tag = id + "|TEXT|GENERAL", Text = "TRUCK 7" };
+            var page = new Panel();
+            page.Controls.Add(box);
+            lcr.FieldChanged[id] = 1;
+            Assert.True(lcr.RetrieveSecurityLevel());
+            Assert.Equal(LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED, lcr.WriteDataToLCR(page.Controls));
+            Assert.Equal(1, lcr.FieldChanged[id]);
             Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, "1"));
-            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.METER_ID, "TRUCK 7"));
-            Assert.Equal("TRUCK 7", lcr.LCPGetField(LCL.LCR_FIELDS.METER_ID));
+            Assert.Equal(LCRComm.LCRComm.LCR_WRITE_STATUS.LW_SUCCEED, lcr.WriteDataToLCR(page.Controls));
+            Assert.Equal(0, lcr.FieldChanged[id]);
+            box.Text = "";
+            Assert.Equal(LCRComm.LCRComm.LCR_READ_STATUS.LR_SUCCEED, lcr.RetrieveDataFromLCR(page.Controls));
+            Assert.Equal("TRUCK 7", box.Text);
 
             Assert.True(lcr.LCPSendCommandCode(LCL.LCP_COMMANDS.LCRC_RUN));
             Assert.True(lcr.RetrieveDeliveryStatus());
