@@ -133,6 +133,17 @@ namespace C1.Win.C1List
 
         public int ListCount { get { return Items.Count; } }
 
+        /// <summary>Column 0 of the selected row; setting "" clears the selection.</summary>
+        public override string Text
+        {
+            get { return base.Text; }
+            set
+            {
+                if (string.IsNullOrEmpty(value)) { SelectedIndex = -1; }
+                else { base.Text = value; }
+            }
+        }
+
         /// <summary>The row index and column-0 text a SelChange handler is asked about.</summary>
         public int WillChangeToIndex { get; private set; } = -1;
         public string WillChangeToText { get; private set; } = "";

@@ -4,8 +4,8 @@
  * (kept per index bank), security level and passwords, status and delivery registers, the
  * commands that drive a delivery, the values it computes, and the SLF files it keeps.
  *
- * The register's settings are kept in the file named by LCP_STATE (default ~/.lcp/lcr600.state),
- * loaded on first use and written back when a session closes. Built into liblcp.so; the three
+ * The register's settings and files are kept in the file named by LCP_STATE (default
+ * ~/.lcp/lcr600.state), loaded on first use and written back when a session closes. Built into liblcp.so; the three
  * DLL names are mapped to it by LCRComm.dll.config. */
 #include <math.h>
 #include <stdint.h>
@@ -187,12 +187,37 @@ static void save(void)
 {
     FILE *fp;
     char dir[512], *slash;
+    int i;
     if (!loaded) return;
     strcpy(dir, state_path);
     if ((slash = strrchr(dir, '/')) != NULL) { *slash = 0; mkdir(dir, 0755); }
     if ((fp = fopen(state_path, "wb")) != NULL) {
         fwrite(&dev, sizeof dev, 1, fp);
+        /* then the file server's SLF files, each followed by its records */
+        for (i = 0; i < MAX_FILES; i++)
+            if (files[i].used) {
+                fwrite(&files[i], sizeof files[i], 1, fp);
+                fwrite(files[i].recs, files[i].recsize, files[i].nrec, fp);
+            }
         fclose(fp);
+    }
+}
+
+static void load_files(FILE *fp)
+{
+    int i;
+    for (i = 0; i < MAX_FILES; i++) {
+        free(files[i].recs);
+        memset(&files[i], 0, sizeof files[i]);
+    }
+    for (i = 0; i < MAX_FILES && fread(&files[i], sizeof files[i], 1, fp) == 1; i++) {
+        files[i].handles = 0;
+        files[i].recs = malloc((size_t)files[i].recsize * (files[i].nrec + 1));
+        if (!files[i].recs || fread(files[i].recs, files[i].recsize, files[i].nrec, fp) != (size_t)files[i].nrec) {
+            free(files[i].recs);
+            memset(&files[i], 0, sizeof files[i]);
+            break;
+        }
     }
 }
 
@@ -214,6 +239,7 @@ static void ensure_loaded(void)
     set_defaults();
     if ((fp = fopen(state_path, "rb")) != NULL) {
         if (fread(&dev, sizeof dev, 1, fp) != 1 || dev.version != 1) set_defaults();
+        else load_files(fp);
         fclose(fp);
     }
     dev.level = 1;      /* a register starts at delivery level */
@@ -621,6 +647,7 @@ EXPORT u8 LCPGetProductInformation(u8 node, u8 *pid, u8 *name)
 EXPORT u8 LCPUninstall(void)
 {
     ensure_loaded();
+    if (link_.installed) save();
     link_.installed = 0;
     return OK;
 }
@@ -818,6 +845,7 @@ EXPORT u8 LCPabort(u8 node, const void *ip)
     (void)ip;
     ensure_loaded();
     if (node != dev.node) return RA_DEVICE;
+    if (link_.fs_session) save();
     link_.fs_session = 0;
     return OK;
 }
