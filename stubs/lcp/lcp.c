@@ -73,7 +73,6 @@ static struct {
     double gross, base, t0, preset, cal_gross, cal_seconds;
     u8 sw, state;
     double print_until; u8 print_kind;
-    int pump_and_print;
 } run;
 
 static struct {
@@ -434,14 +433,14 @@ static u8 get_field(int f, u8 *out)
 /* "HH:MM[:SS]" or a date in the register's date format, as typed */
 static u8 set_clock(const u8 *in, int date)
 {
-    char text[10];
+    char text[9];
     int a, b, c = 0, n;
     time_t t = time(NULL) + (time_t)dev.clock_offset;
     struct tm tm;
-    memcpy(text, in, 9);
-    text[9] = 0;
+    memcpy(text, in, 8);       /* sent as typed, without a terminator */
+    text[8] = 0;
     localtime_r(&t, &tm);
-    n = sscanf(text, date ? "%d/%d/%d" : "%d:%d:%d", &a, &b, &c);
+    n = sscanf(text, date ? "%2d/%2d/%2d" : "%2d:%2d:%2d", &a, &b, &c);
     if (date) {
         if (n != 3) return RG_FIELDRANGE;
         if (byte_of(F_LCRF_DateFormat_UL) != 0) { n = a; a = b; b = n; }
@@ -754,7 +753,6 @@ EXPORT u8 LCP02IPIssueCommand(u8 node, const void *ip, u8 cmd, u8 mode)
     (void)ip; (void)mode;
     ensure_loaded();
     if ((rc = reach(node)) != OK) return rc;
-    run.pump_and_print = 0;
     return command(cmd);
 }
 
@@ -795,16 +793,14 @@ EXPORT u8 LCP02IPMustGetSecurityLevel(u8 node, const void *ip, u8 *level, int en
     return OK;
 }
 
-/* hands the register back to the operator: the next delivery is started at the register */
+/* hands the register back to the operator, which it can only do between deliveries */
 EXPORT u8 LCP02IPActivatePumpAndPrint(u8 node, const void *ip, u8 mode)
 {
     u8 rc;
     (void)ip; (void)mode;
     ensure_loaded();
     if ((rc = reach(node)) != OK) return rc;
-    if (run.active) return RG_BADSTATE;
-    run.pump_and_print = 1;
-    return OK;
+    return run.active ? RG_BADSTATE : OK;
 }
 
 /* LCLCPF32.dll: the LCR600 file server */
