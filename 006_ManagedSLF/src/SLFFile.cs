@@ -84,6 +84,24 @@ namespace ManagedSLF
         public string publicKey;		/* The public key in use on file */
 
         public string name;
+
+        public mSLFFileInformation()
+        {
+        }
+
+        public mSLFFileInformation(SLFFileInformation info)
+        {
+            version = info.version;
+            totalRecords = info.totalRecords;
+            numRecords = info.numRecords;
+            fileID = info.fileID;
+            numKeys = info.numKeys;
+            recSize = info.recSize;
+            fileType = info.fileType;
+            encrypted = info.encrypted;
+            publicKey = info.publicKey == null ? "" : System.Text.Encoding.ASCII.GetString(info.publicKey).TrimEnd('\0');
+            name = info.name;
+        }
     }
 
     /// <summary>
@@ -95,6 +113,17 @@ namespace ManagedSLF
         public ushort keyOffset;      /* offset from 0 for this key */
         public ushort keySize;        /* max size of this key */
         public byte keyType;          /* Type of key (Binary, Text, ...) */
+
+        public mSLFKeyInformation()
+        {
+        }
+
+        public mSLFKeyInformation(SLFKeyInformation info)
+        {
+            keyOffset = info.keyOffset;
+            keySize = info.keySize;
+            keyType = info.keyType;
+        }
     }
 
     /// <summary>

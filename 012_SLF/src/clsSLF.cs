@@ -29,7 +29,7 @@ namespace SLF
                     "SLF.clsSLF+LCPFSLanguageRecord, SLF");
 
                 _LCPFSNetKeys = new SLFKeyDefinition[]{
-                    new SLFKeyDefinition(KeyType.KeyDuplicates,0,2)
+                    new SLFKeyDefinition(KeyType.mSLFk_Duplicates,0,2)
                 };
 
             }
@@ -107,10 +107,10 @@ namespace SLF
                     null,
                     "LCR Fields: English",
                     284,
-                    FileStartup.NewFile);
+                    FileStartup.mSLF_FILE_DESIRED);
 
                 this._slfFile = new SLFFile(fileOK);
-                if (this._slfFile.SetSafeWrites(1) == ReturnCode.Success)
+                if (this._slfFile.SetSafeWrites(1) == ReturnCode.mSLFr_OK)
                 {
                     return true;
                 }
@@ -151,7 +151,7 @@ namespace SLF
                 // On any failure, strReadValue stays "" and false is returned. The error is logged
                 // rather than thrown.
                 if (this._slfFile.ReadEQ(ref bytRecordKey, ref bytRec)
-                   != ReturnCode.Success)
+                   != ReturnCode.mSLFr_OK)
                 {
                     _log.Error(@"SLF: ReadIndexFromFile: Record " + intIndex.ToString()
                         + " not found");
@@ -187,7 +187,7 @@ namespace SLF
             byte[] bytRecordKey = null;
             byte[] bytRec = null;
 
-            ReturnCode drcReturnCode = ReturnCode.Success;
+            ReturnCode drcReturnCode = ReturnCode.mSLFr_OK;
             LCPFSLanguageRecord lngRecord;
 
             uint intDataField;
@@ -219,7 +219,7 @@ namespace SLF
                 bytRecordKey = BitConverter.GetBytes(intIndex);
 
                 drcReturnCode = this._slfFile.ReadEQ(ref bytRecordKey, ref bytRec);
-                if(drcReturnCode!= ReturnCode.Success)
+                if(drcReturnCode!= ReturnCode.mSLFr_OK)
                 {
                     _log.Debug("LoadComboList: Did not read title record successfully. Return code = " + drcReturnCode.ToString());
                     return false;
@@ -238,7 +238,7 @@ namespace SLF
                     drcReturnCode = this._slfFile.ReadNX(ref bytRec);
                     // A short read stops the loop but still returns true with the options read so
                     // far.
-                    if (drcReturnCode != ReturnCode.Success)
+                    if (drcReturnCode != ReturnCode.mSLFr_OK)
                     {
                         _log.Debug("LoadComboList: Return code = " + drcReturnCode.ToString());
                         break;
@@ -297,7 +297,7 @@ namespace SLF
                     null,
                     "000:Deliv:LCR 600 Delivery",
                     512,
-                    FileStartup.UseExisting);
+                    FileStartup.mSLF_FILE_DESIRED);
 
                 slfFile = new SLFFile(fileOK);                                
 
@@ -350,7 +350,7 @@ namespace SLF
         public bool WriteRecordToFile(SLFFile slfFile, LCPFSTicketRecord lnrRecord)
         {
 
-            ReturnCode drcReturnCode = ReturnCode.NotFound;
+            ReturnCode drcReturnCode = ReturnCode.mSLFr_RecordNotFound;
                         
             try
             {
@@ -358,14 +358,14 @@ namespace SLF
 
                 drcReturnCode = slfFile.CreateRec(SLFFile.Serialize(lnrRecord));
 
-                if (drcReturnCode == ReturnCode.Success)
+                if (drcReturnCode == ReturnCode.mSLFr_OK)
                 {
                     return true;
                 }
 
                 switch (drcReturnCode)
                 {
-                    case ReturnCode.DuplicateValue:
+                    case ReturnCode.mSLFr_DuplicateKey:
                         //*--record already exists--*/
                         byte[] bytRecordKey =
                             BitConverter.GetBytes(lnrRecord.shtLine_LineOrdinal);
@@ -376,11 +376,11 @@ namespace SLF
 
                         // UpdateRec only runs after the lookup on the same ordinal succeeds. A
                         // failed lookup falls through to the second error log and returns false.
-                        if (drcReturnCode == ReturnCode.Success)
+                        if (drcReturnCode == ReturnCode.mSLFr_OK)
                         {
                             drcReturnCode =
                                 slfFile.UpdateRec(SLFFile.Serialize(lnrRecord));
-                            if (drcReturnCode == ReturnCode.Success)
+                            if (drcReturnCode == ReturnCode.mSLFr_OK)
                             {
                                 return true;
                             }
