@@ -5,8 +5,8 @@
  * commands that drive a delivery, the values it computes, and the SLF files it keeps.
  *
  * The register's settings and files are kept in the file named by LCP_STATE (default
- * ~/.lcp/lcr600.state), loaded on first use and written back when a session closes. Built into liblcp.so; the three
- * DLL names are mapped to it by LCRComm.dll.config. */
+ * ~/.lcp/lcr600.state), loaded on first use and written back when a session closes. Built into
+ * liblcp.so; the three DLL names are mapped to it by LCRComm.dll.config. */
 #include <math.h>
 #include <stdint.h>
 #include <stdio.h>
