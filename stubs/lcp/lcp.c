@@ -148,6 +148,8 @@ static int slot_of(int f)
     case B_V: return vol;
     case B_VI: return vol * 4 + byte_of(F_POS_VOL_INTERVAL);
     case B_M: return byte_of(F_LCRF_POSMiscChargeNumber);
+    case B_B: return byte_of(F_COMPUTER_BAUD_RATE_SELECTION);
+    case B_A: return byte_of(F_LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD);
     default: return 0;
     }
 }
@@ -158,7 +160,7 @@ static u8 *cell(int f) { return dev.val[f][slot_of(f)]; }
 static int selector_max(enum bank b)
 {
     switch (b) {
-    case B_SC: return 15; case B_SL: return 9; case B_SP: return 100; case B_SI: return 9;
+    case B_SC: return 15; case B_SL: case B_SI: case B_SB: case B_SA: return 9; case B_SP: return 100;
     case B_SDI: case B_SVI: return 3;
     case B_ST: case B_SD: case B_SV: case B_SM: return 16;
     default: return -1;
@@ -624,7 +626,7 @@ EXPORT u8 LCPMakeIPNodeKnown(u8 node, const void *ip, int netPort)
     return OK;
 }
 
-/* the register answers when the link runs at the baud rate it is set to */
+/* the register answers when the link runs at the baud rate set for its first computer port */
 static int answers(u8 node)
 {
     if (node != dev.node) return 0;

@@ -5,8 +5,8 @@
 #ifndef LCP_FIELDS_H
 #define LCP_FIELDS_H
 
-enum bank { B_X, B_G, B_C, B_L, B_P, B_T, B_I, B_D, B_DI, B_V, B_VI, B_M,
-            B_SC, B_SL, B_SP, B_ST, B_SI, B_SD, B_SDI, B_SV, B_SVI, B_SM };
+enum bank { B_X, B_G, B_C, B_L, B_P, B_T, B_I, B_D, B_DI, B_V, B_VI, B_M, B_B, B_A,
+            B_SC, B_SL, B_SP, B_ST, B_SI, B_SD, B_SDI, B_SV, B_SVI, B_SM, B_SB, B_SA };
 
 struct field_def { int id; int type; int security; enum bank bank; const char *deflt; };
 
@@ -113,8 +113,6 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_POS_PRODUCT_DISCOUNT_CATEGORY 102
 #define F_FIELD_ntrans_POSProduct_u16_CashDiscountID 103
 #define F_POS_PRODUCT_PLU_STATE 104
-#define F_f_PLU_Cal_Cap 105
-#define F_f_PLU_Remote 106
 #define F_LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE 107
 #define F_LCR_FIELD_CONFIG_POS_PROD_ALARMACTIONS 108
 #define F_LCR_FIELD_CONFIG_POS_PROD_INDEXBIASAPPLICATION 109
@@ -151,12 +149,13 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_LCR_FIELD_CONFIG_POS_ALL_INPUTSOURCE 140
 #define F_LCR_FIELD_CONFIG_POS_ALL_SETPOINT1ACTION 141
 #define F_LCR_FIELD_CONFIG_POS_ALL_SETPOINT2ACTION 142
-#define F_f_Timeout 143
 #define F_LCR_FIELD_SS_TEMP_OFFSET 144
 #define F_LCRF_Temp_WM 145
 #define F_DEVICE_NETWORK_NODE_ADDRESS 146
 #define F_LCR_AIR_DELAY_FLOAT_FIELD 147
 #define F_COMPUTER_BAUD_RATE 148
+#define F_COMPUTER_BAUD_RATE_SELECTION 105
+#define F_LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD 106
 #define F_ACTION 149
 #define F_HEADER 150
 #define F_PULSES_DISTANCE 151
@@ -332,8 +331,8 @@ static const struct field_def field_table[] = {
     {102,  1,  2, B_P, "0"}, /* POS_PRODUCT_DISCOUNT_CATEGORY */
     {103,  1,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u16_CashDiscountID */
     {104, 50,  2, B_P, "0"}, /* POS_PRODUCT_PLU_STATE */
-    {105, 50,  2, B_P, "0"}, /* f_PLU_Cal_Cap */
-    {106, 50,  2, B_P, "0"}, /* f_PLU_Remote */
+    {105, 50,  2, B_SB, "0"}, /* COMPUTER_BAUD_RATE_SELECTION */
+    {106, 50,  2, B_SA, "0"}, /* LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD */
     {107, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE */
     {108, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_ALARMACTIONS */
     {109, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_INDEXBIASAPPLICATION */
@@ -370,12 +369,11 @@ static const struct field_def field_table[] = {
     {140, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_INPUTSOURCE */
     {141, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_SETPOINT1ACTION */
     {142, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_SETPOINT2ACTION */
-    {143,  1,  2, B_G, "0"}, /* f_Timeout */
     {144, 91,  9, B_G, "0"}, /* LCR_FIELD_SS_TEMP_OFFSET */
     {145, 91,  3, B_G, "0"}, /* LCRF_Temp_WM */
     {146, 50,  9, B_G, "250"}, /* DEVICE_NETWORK_NODE_ADDRESS */
-    {147, 91,  2, B_G, "0"}, /* LCR_AIR_DELAY_FLOAT_FIELD */
-    {148, 50,  2, B_G, "2"}, /* COMPUTER_BAUD_RATE */
+    {147, 91,  2, B_A, "0"}, /* LCR_AIR_DELAY_FLOAT_FIELD */
+    {148, 50,  2, B_B, "2"}, /* COMPUTER_BAUD_RATE */
     {149, 50,  2, B_G, "0"}, /* ACTION */
     {150,  0,  2, B_G, ""}, /* HEADER */
     {151, 92,  3, B_G, "0"}, /* PULSES_DISTANCE */
