@@ -245,39 +245,39 @@ namespace EZCommand
 				// at 0.
 				if (strType.Contains("TEXT"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_CHAR;
+					intDataType = Constants.DATA_TYPE.DT_STRING;
 				}
 				else if (strType.Contains("INTEGER"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_INT;
+					intDataType = Constants.DATA_TYPE.DT_NUMERIC;
 				}
 				else if (strType.Contains("DATE"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_DATE;
+					intDataType = Constants.DATA_TYPE.DT_DATE;
 				}
 				else if (strType.Contains("TIME"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_TIME;
+					intDataType = Constants.DATA_TYPE.DT_TIME;
 				}
 				else if (strType.Contains("LONG"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_INT;
+					intDataType = Constants.DATA_TYPE.DT_NUMERIC;
 				}
 				else if (strType.Contains("VOLUME"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_FLOAT;
+					intDataType = Constants.DATA_TYPE.DT_DOUBLE_NUMERIC;
 				}
 				else if (strType.Contains("FFLOAT"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_FLOAT;
+					intDataType = Constants.DATA_TYPE.DT_DOUBLE_NUMERIC;
 				}
 				else if (strType.Contains("UFLOAT"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_FLOAT;
+					intDataType = Constants.DATA_TYPE.DT_DOUBLE_NUMERIC;
 				}
 				else if (strType.Contains("SFLOAT"))
 				{
-					intDataType = Constants.DATA_TYPE.DATA_TYPE_FLOAT;
+					intDataType = Constants.DATA_TYPE.DT_DOUBLE_NUMERIC;
 				}
 
 				chrKeyValue = clsFunctions.ConvertKeys(e);

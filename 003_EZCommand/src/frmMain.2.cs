@@ -371,7 +371,7 @@ namespace EZCommand
 
 				// Only navigation keys and characters valid for an integer get through, so the
 				// node box holds digits only.
-				if (!SystemFrameworkCS.clsFunctions.CheckNavigationKeys(e) && !SystemFrameworkCS.clsFunctions.CheckValidCharacters(chrNode, SystemFrameworkCS.Constants.DATA_TYPE.Integer))
+				if (!SystemFrameworkCS.clsFunctions.CheckNavigationKeys(e) && !SystemFrameworkCS.clsFunctions.CheckValidCharacters(chrNode, SystemFrameworkCS.Constants.DATA_TYPE.DT_NUMERIC))
 				{
 					e.SuppressKeyPress = true;
 				}

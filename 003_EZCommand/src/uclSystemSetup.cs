@@ -180,7 +180,7 @@ namespace EZCommand
 		private void txtNewNode_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
 		{
 			char charEntered;
-			Constants.DATA_TYPE enmDataType = Constants.DATA_TYPE.INTEGER;
+			Constants.DATA_TYPE enmDataType = Constants.DATA_TYPE.DT_NUMERIC;
 
 			try
 			{

@@ -3095,7 +3095,7 @@ namespace NewLoader
 
         private byte LCPFileServerOpen()
         {
-            ReturnCode      enmReturnCode   = ReturnCode.SLF_OK;
+            ReturnCode      enmReturnCode   = ReturnCode.mSLFr_OK;
             Int32           intCount        = 0;
 
             try
@@ -3118,7 +3118,7 @@ namespace NewLoader
                 // attempts 1 s apart.
                 if (chkEnableFirmware.Checked)
                 {
-                    while ((enmReturnCode != ReturnCode.SLF_OK) && (intCount++ < 10))
+                    while ((enmReturnCode != ReturnCode.mSLFr_OK) && (intCount++ < 10))
                     {
                         System.Threading.Thread.Sleep(1000);
                         enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, ipPTR);
@@ -3191,8 +3191,8 @@ namespace NewLoader
             // false only when an exception was caught.
             SLFFileInformation          slfFileDetails  = new SLFFileInformation();
             FileInfo                    fioCurrent      = null;
-            ReturnCode                  intDelReturnCode = ReturnCode.SLF_OK;
-            ReturnCode                  enmReturnCode   = ReturnCode.SLF_OK;
+            ReturnCode                  intDelReturnCode = ReturnCode.mSLFr_OK;
+            ReturnCode                  enmReturnCode   = ReturnCode.mSLFr_OK;
             Int32                       intCreated      = 0;
             bool                        blnCreated = false;
             IntPtr                      ipFilename      = System.IntPtr.Zero;
@@ -3271,7 +3271,7 @@ namespace NewLoader
                     enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                         fsreqParams, ipFilename, SLFa_READWRITE, ipFilenameTarget);
 
-                    if (enmReturnCode == ReturnCode.SLF_OK)
+                    if (enmReturnCode == ReturnCode.mSLFr_OK)
                     {
                         //
                         // Get file size.
@@ -3357,7 +3357,7 @@ namespace NewLoader
 
                 // When no delete was needed, intDelReturnCode is still SLF_OK and the upload goes
                 // ahead.
-                if (intDelReturnCode == ReturnCode.SLF_OK)
+                if (intDelReturnCode == ReturnCode.mSLFr_OK)
                 {
                     //
                     // Now transfer file.
@@ -3911,9 +3911,9 @@ namespace NewLoader
             byte[]              chrGet              = null;
             IntPtr              lpChrGet            = System.IntPtr.Zero;
             IntPtr              ipFilename          = System.IntPtr.Zero;
-            ReturnCode          enmReturnCode       = ReturnCode.SLFE_UNINITIALIZED;
-            ReturnCode          numRead             = ReturnCode.SLFE_UNINITIALIZED;
-            ReturnCode          numWritten          = ReturnCode.SLFE_UNINITIALIZED;
+            ReturnCode          enmReturnCode       = ReturnCode.mSLFr_HW_Unknown;
+            ReturnCode          numRead             = ReturnCode.mSLFr_HW_Unknown;
+            ReturnCode          numWritten          = ReturnCode.mSLFr_HW_Unknown;
             UInt16              targetFileNumber    = 0;
             UInt16              SL7MsgMask          = 0x00FF;
             IntPtr              fsreqParams         = System.IntPtr.Zero;
@@ -3933,9 +3933,9 @@ namespace NewLoader
 
                 slfFile = new SLFFile(filename);
         
-                enmReturnCode = slfFile.Open(ManagedSLF.FileAccess.READONLY);
+                enmReturnCode = slfFile.Open(ManagedSLF.FileAccess.mSLFa_READONLY);
 
-                if (enmReturnCode != ReturnCode.SLF_OK)
+                if (enmReturnCode != ReturnCode.mSLFr_OK)
                 {
                     UpdateStatus("Source file open failed.  Error = " + enmReturnCode, false, false, true);
                     return;
@@ -3972,7 +3972,7 @@ namespace NewLoader
                 Marshal.StructureToPtr(IP_Addr, fsreqParams, false);
                 enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPfsreq(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams);
 
-                if (enmReturnCode != ReturnCode.SLF_OK)
+                if (enmReturnCode != ReturnCode.mSLFr_OK)
                 {
                     UpdateStatus("Could not start LCPF transaction.  Error = " + enmReturnCode, false, false, true);
                     return;
@@ -3983,7 +3983,7 @@ namespace NewLoader
                 //
                 enmReturnCode = OpenNewServerSLFFile(ipFilename, msftargetFdX, ref targetFileNumber, ref created);
 
-                if (enmReturnCode != ReturnCode.SLF_OK)
+                if (enmReturnCode != ReturnCode.mSLFr_OK)
                 {
                     UpdateStatus("Destination file open failed.  Error = " + enmReturnCode, false, false, true);
                     return;
@@ -4012,7 +4012,7 @@ namespace NewLoader
                     //
                     enmReturnCode = slfFile.ReadLO(0, ref chrGet);
 
-                    if (enmReturnCode != ReturnCode.SLF_OK)
+                    if (enmReturnCode != ReturnCode.mSLFr_OK)
                     {
                         UpdateStatus("Read from source file failed, error = " + enmReturnCode, false, false, true);
                         return;
@@ -4038,12 +4038,12 @@ namespace NewLoader
                         numWritten = (ReturnCode)LCRComm.LcpFileApi.LCPSLFCreateRec(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, fsreqParams, 
                                                                                                                                            targetFileNumber, lpChrGet);
                         // A failed create stops the copy, and the check after the loop reports it.
-                        if (numWritten != ReturnCode.SLF_OK)
+                        if (numWritten != ReturnCode.mSLFr_OK)
                         {
                             _log.Error("Could not write record to target file, error is " + numWritten);
                         }
 
-                        if (numWritten != ReturnCode.SLF_OK)
+                        if (numWritten != ReturnCode.mSLFr_OK)
                         {
                             break;
                         }
@@ -4053,7 +4053,7 @@ namespace NewLoader
                         //
                         numRead = slfFile.ReadNX(0, ref chrGet);
                     }
-                    while (numRead == ReturnCode.SLF_OK);
+                    while (numRead == ReturnCode.mSLFr_OK);
                 }
                 else
                 {
@@ -4062,7 +4062,7 @@ namespace NewLoader
                     //
                     enmReturnCode = slfFile.Read(ref chrGet);
 
-                    if (enmReturnCode != ReturnCode.SLF_OK)
+                    if (enmReturnCode != ReturnCode.mSLFr_OK)
                     {
                         UpdateStatus("Read from source file failed, error = " + enmReturnCode, false, false, true);
                         return;
@@ -4076,13 +4076,13 @@ namespace NewLoader
                     Marshal.Copy(chrGet, 0, lpChrGet, msftargetFdX.recSize);
                     numWritten = (ReturnCode)LCRComm.LcpFileApi.LCPSLFCreateRec(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                                             fsreqParams, targetFileNumber, lpChrGet);
-                    if (numWritten != ReturnCode.SLF_OK)
+                    if (numWritten != ReturnCode.mSLFr_OK)
                     {
                         _log.Error("Could not write record to target file, error is " + numWritten);
                     }
                 }
 
-                if (numWritten != ReturnCode.SLF_OK)
+                if (numWritten != ReturnCode.mSLFr_OK)
                 {
                     UpdateStatus("Write to destination file failed, error = " + numWritten, false, false, true);
                     return;
@@ -4141,7 +4141,7 @@ namespace NewLoader
             // Creates the node file through CreateSLFFile, opens it read-write and returns its
             // number in shtFileNumber. The number is read back from the buffer LCPSLFOpenFile
             // filled. blnCreated becomes true once the create succeeded.
-            ReturnCode intReturnCode    = ReturnCode.SLFE_UNINITIALIZED;
+            ReturnCode intReturnCode    = ReturnCode.mSLFr_HW_Unknown;
             IntPtr iprOptReq            = System.IntPtr.Zero;
             string strFile              = "";
 
@@ -4163,7 +4163,7 @@ namespace NewLoader
 
                 intReturnCode = CreateSLFFile(iprFilename, msfSource);
 
-                if (intReturnCode == ReturnCode.SLF_OK)
+                if (intReturnCode == ReturnCode.mSLFr_OK)
                 {
                     intReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                       fsreqParams, iprFilename, SLFa_READWRITE, iprOptReq);
@@ -4203,7 +4203,7 @@ namespace NewLoader
 
             // Deletes the file on the node, then sets abortDelProgressBar so the pacing thread
             // stops stepping the bar.
-            ReturnCode intDelReturnCode = ReturnCode.SLFE_UNINITIALIZED;
+            ReturnCode intDelReturnCode = ReturnCode.mSLFr_HW_Unknown;
             
             try
             {
@@ -4282,7 +4282,7 @@ namespace NewLoader
             // Creation on the node takes three steps: LCPSLFCreateFile, one LCPSLFCreateKey per
             // key, then LCPSLFFinalizeCreate. A failed key deletes the partly created file. Key
             // definitions come from slfFile, so the source must be open.
-            ReturnCode      intReturnCode       = ReturnCode.SLFE_UNINITIALIZED;
+            ReturnCode      intReturnCode       = ReturnCode.mSLFr_HW_Unknown;
             IntPtr          iprPublicKey        = System.IntPtr.Zero;
             IntPtr          iprName             = System.IntPtr.Zero;
             IntPtr          iprKeyID            = System.IntPtr.Zero;
@@ -4344,7 +4344,7 @@ namespace NewLoader
                         }
                     }
 
-                    if (intReturnCode == ReturnCode.SLF_OK)
+                    if (intReturnCode == ReturnCode.mSLFr_OK)
                     {
                         intReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFFinalizeCreate(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                                                             fsreqParams, iprFilename);

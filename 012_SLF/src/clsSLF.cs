@@ -128,7 +128,7 @@ namespace SLF
             return false;
         }
 
-        public bool ReadIndexFromFile(out string strReadValue, int intIndex)
+        public bool ReadIndexFromFile(ref string strReadValue, int intIndex)
         {
             byte[] bytRecordKey = null;
             byte[] bytRec = null;
@@ -182,7 +182,7 @@ namespace SLF
         /// It joins their texts with '|', e.g. "Low|Medium|High". The title's own text is not part
         /// of the list.
         /// </summary>
-        public bool LoadComboList(out string strList, int intIndex)
+        public bool LoadComboList(ref string strList, int intIndex)
         {
             byte[] bytRecordKey = null;
             byte[] bytRec = null;

@@ -43,11 +43,12 @@ namespace EZCommand.Tests
 
             var language = new clsSLF();
             Assert.True(language.LoadLanguageFile(path));
-            Assert.True(language.ReadIndexFromFile(out string text, 12));
+            string text = null, list = null;
+            Assert.True(language.ReadIndexFromFile(ref text, 12));
             Assert.Equal("Medium", text);
-            Assert.True(language.LoadComboList(out string list, 10));
+            Assert.True(language.LoadComboList(ref list, 10));
             Assert.Equal("Low|Medium|High", list);
-            Assert.False(language.ReadIndexFromFile(out text, 14));
+            Assert.False(language.ReadIndexFromFile(ref text, 14));
             Assert.Equal("", text);
             language.Dispose();
         }
