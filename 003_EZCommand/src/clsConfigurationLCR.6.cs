@@ -215,7 +215,7 @@ namespace EZCommand
                 slffd = new SLFFileDefinition(strFQN, (ushort)Marshal.SizeOf(typeof(SLF.clsSLF.ConfigSLFRecord)), 
                                                          (ushort)0, null, (byte)0, (byte[])null, null, (string)"LCRHost:LCR Configuration",
                                                          (ushort)256, 
-                                                         (FileStartup)((byte)FileStartup.Create | (byte)FileStartup.Overwrite));
+                                                         (FileStartup)((byte)FileStartup.mSLF_FILE_CREATE | (byte)FileStartup.mSLF_FILE_IGNORE));
 
 
                 // Any old .lcr file is deleted before the SLF file is opened, so the new file
