@@ -33,12 +33,13 @@ namespace EZCommand.Tests
             using (var file = new SLFFile(new SLFFileDefinition(path, 262, 1, keys, 0, null, null,
                 "LCR Fields: English", 284, FileStartup.mSLF_FILE_CREATE)))
             {
-                // Written out of key order; the title's count is its low 16 bits.
+                // Written out of key order; the title's count is its low 16 bits. 266 (bytes 0A 01)
+                // comes after 13 only when keys are compared as numbers.
                 file.CreateRec(LanguageRecord(12, 0, "Medium"));
                 file.CreateRec(LanguageRecord(10, 0x00020003, "Level"));
                 file.CreateRec(LanguageRecord(13, 0, "High"));
                 file.CreateRec(LanguageRecord(11, 0, "Low"));
-                file.CreateRec(LanguageRecord(300, 0, "Other"));
+                file.CreateRec(LanguageRecord(266, 0, "Other"));
             }
 
             var language = new clsSLF();
