@@ -22,9 +22,13 @@ BEGIN
   SELECT COUNT(*) INTO intFuelTaxesCount FROM tblMstFuelTax;
 END //
 
--- Keeps the recent-customer list to the given number of newest entries.
+-- Keeps the recent-customer list to the given number of newest entries (a negative number
+-- fails as TOP does).
 CREATE OR REPLACE PROCEDURE UpdateRecentCustomers(IN intRecentCustomerRange INT)
 BEGIN
+  IF intRecentCustomerRange < 0 THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'A TOP N or FETCH rows count value may not be negative.';
+  END IF;
   DELETE FROM tblRecentCustomers
   WHERE intID NOT IN (SELECT intID FROM (SELECT intID FROM tblRecentCustomers
                                          ORDER BY intID DESC LIMIT intRecentCustomerRange) AS kept);
