@@ -779,7 +779,7 @@ namespace OldLoader
                 intCommType = clsVariablesCS._clsLCRComm.LCPGetCommTypeSetting();
                 // Only the serial communication type can flash. Any other type returns false
                 // without a message.
-                if (intCommType == LCRComm.LCRComm.COMMUNICATION_TYPE.LCP_Serial)
+                if (intCommType == LCRComm.LCRComm.COMMUNICATION_TYPE.SERIAL_COMMUNICATION)
                 {
                     bytUARTBaud = 2;
                     bytFlowControl = 2;
