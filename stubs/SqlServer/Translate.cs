@@ -7,6 +7,7 @@ using System.Diagnostics;
 using System.IO;
 using System.Linq;
 using System.Text.RegularExpressions;
+using MySqlConnector;
 
 namespace SqlServerStandIn
 {
@@ -62,10 +63,12 @@ namespace SqlServerStandIn
             string file = Path(m, ps);
             if (!File.Exists(file)) throw new StandInException(3201, "Cannot open backup device '" + file + "'. Operating system error 2(The system cannot find the file specified.).");
             string name = FindDatabase(m.Groups[1].Value) ?? m.Groups[1].Value;
+            string current;
+            using (var c = new MySqlCommand("SELECT DATABASE()", db)) current = c.ExecuteScalar() as string;
             Exec("DROP DATABASE IF EXISTS `" + name + "`");
             Exec("CREATE DATABASE `" + name + "`");
             Tool("mariadb", Quote(name), file, file);
-            Exec("USE `" + name + "`");
+            if (current != null) Exec("USE `" + current + "`");   // the session stays in its database
             w.Info(3014, "RESTORE DATABASE successfully processed.");
         }
 

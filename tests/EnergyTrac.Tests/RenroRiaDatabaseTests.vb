@@ -47,6 +47,17 @@ Public Class RenroRiaDatabaseTests
     End Sub
 
     <Fact>
+    Public Sub BackupfileWritesTheDatabaseIntoTheFolderUnderTheConfiguredName()
+        Dim config As New RenroRia.clsConfiguration
+        config.LaptopConfiguration()
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim msg As String = ""
+        Assert.True(config.Backupfile(folder, msg))
+        Assert.Contains("CREATE TABLE `tblMstConfig`", File.ReadAllText(Path.Combine(folder, config.DatabaseName)))
+        Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
     Public Sub AFailingCallReturnsFalseWithTheMessageAndWritesTheLog()
         Dim config As New RenroRia.clsConfiguration
         Dim log As String = Path.Combine(Path.GetDirectoryName(GetType(RenroRia.clsDAL).Assembly.Location), "ETLogs", "ETLogs-" & Replace(Now.ToShortDateString.Trim, "/", "_") & ".log")
