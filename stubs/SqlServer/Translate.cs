@@ -38,6 +38,8 @@ namespace SqlServerStandIn
             sql = Regex.Replace(sql, @"\[([^\]]*)\]", "`$1`");
             sql = Regex.Replace(sql, @"(\w+)\.\.(\w+)", "$1.$2");
             sql = Regex.Replace(sql, @"(?<![.\w`])(sysobjects|sysdatabases)\b", "master.$1", RegexOptions.IgnoreCase);
+            // T-SQL runs INSERT statements that only a line break separates (MenuFileTransfer's import).
+            sql = Regex.Replace(sql, @"(?<=\))[ \t]*\r?\n(?=\s*INSERT\s+INTO\s)", ";\n", RegexOptions.IgnoreCase);
             return sql;
         }
 
