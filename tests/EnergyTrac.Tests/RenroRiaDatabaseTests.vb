@@ -17,7 +17,7 @@ Public Class RenroRiaDatabaseTests
             Assert.Equal(RenroRia.eSytemType.LT, config.SystemType)
             Assert.Equal(3, config.NoOfDecimal)
         Finally
-            config.UpdateBillingDate(saved.ToString("yyyy-MM-dd"))
+            config.UpdateBillingDate(saved.ToShortDateString)
         End Try
     End Sub
 
