@@ -47,6 +47,25 @@ Public Class RenroRiaDatabaseTests
     End Sub
 
     <Fact>
+    Public Sub CheckInspectionIsDoneOnlyForTheDriverAndBillingDateRecorded()
+        Dim config As New RenroRia.clsConfiguration With {.DriverID = "~1", .BillingDate = New Date(2025, 3, 4)}
+        StandIn.Execute("INSERT INTO tblVehicleInspection (dtBillingDate, chrLocNo) VALUES (@p0, @p1)", New Date(2025, 3, 4, 6, 30, 0), "~1")
+        Try
+            config.CheckInspection()
+            Assert.Equal("Y", config.InspectionDone)
+            config.BillingDate = New Date(2025, 3, 5)
+            config.CheckInspection()
+            Assert.Equal("N", config.InspectionDone)
+            config.DriverID = "~2"
+            config.BillingDate = New Date(2025, 3, 4)
+            config.CheckInspection()
+            Assert.Equal("N", config.InspectionDone)
+        Finally
+            StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = @p0", "~1")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BackupfileWritesTheDatabaseIntoTheFolderUnderTheConfiguredName()
         Dim config As New RenroRia.clsConfiguration
         config.LaptopConfiguration()
