@@ -191,6 +191,7 @@ namespace DevExpress.XtraGrid.Columns
             OptionsColumn = new OptionsColumn(Changed);
             AppearanceCell.Change += (s, e) => Changed();
             AppearanceHeader.Change += (s, e) => Changed();
+            DisplayFormat.Changed += (s, e) => Changed();
         }
         void Changed() => View?.ColumnsChanged();
         public string Name { get; set; } = "";

@@ -97,7 +97,7 @@ namespace DevExpress.XtraPrinting
             string dir = Path.Combine(Root, safe.Length > 0 ? safe : "default");
             Directory.CreateDirectory(dir);
             string file = Path.Combine(dir, string.Format("{0:yyyyMMdd-HHmmss-fff}-{1}-{2}.txt", DateTime.Now, System.Threading.Interlocked.Increment(ref jobs), job));
-            File.WriteAllText(file, text, Encoding.UTF8);
+            File.WriteAllText(file, text, new UTF8Encoding(false));
             return file;
         }
     }
@@ -212,7 +212,8 @@ namespace DevExpress.XtraReports.UI
         public XRBindingCollection DataBindings { get; } = new XRBindingCollection();
         public XRControlCollection Controls { get; } = new XRControlCollection();
         public event PrintEventHandler BeforePrint;
-        /// <summary>False when a BeforePrint handler cancels this element for this print.</summary>
+        /// <summary>False when a BeforePrint handler cancels this element for this print (a handler may
+        /// also set Visible, which is read after it).</summary>
         internal bool RaiseBeforePrint()
         {
             var e = new PrintEventArgs();
@@ -402,7 +403,7 @@ namespace DevExpress.XtraReports.UI
 
         void Place(Canvas canvas, XRControl c, float ox, float oy, object row, int page, int pages)
         {
-            if (!c.Visible || !c.RaiseBeforePrint()) return;
+            if (!c.RaiseBeforePrint() || !c.Visible) return;
             float x = ox + c.LocationFloat.X, y = oy + c.LocationFloat.Y;
             int cx = Col(x), cy = Row(y), w = Math.Max(1, Col(c.SizeF.Width)), h = Math.Max(1, Row(c.SizeF.Height));
             switch (c)
@@ -466,7 +467,7 @@ namespace DevExpress.XtraReports.UI
 
         List<string> RenderBand(Band band, object row, int page, int pages)
         {
-            if (band == null || !band.Visible || !band.RaiseBeforePrint()) return new List<string>();
+            if (band == null || !band.RaiseBeforePrint() || !band.Visible) return new List<string>();
             var canvas = new Canvas(Math.Max(Columns, 1), Row(band.HeightF));
             foreach (var c in band.Controls) Place(canvas, c, 0, 0, row, page, pages);
             return canvas.Text();

@@ -129,8 +129,10 @@ namespace DevExpress.Utils
 
     public class FormatInfo
     {
-        public FormatType FormatType { get; set; }
-        public string FormatString { get; set; } = "";
+        FormatType type; string format = "";
+        internal event EventHandler Changed;
+        public FormatType FormatType { get => type; set { type = value; Changed?.Invoke(this, EventArgs.Empty); } }
+        public string FormatString { get => format; set { format = value ?? ""; Changed?.Invoke(this, EventArgs.Empty); } }
         public string Format(object value)
         {
             if (value == null || value == DBNull.Value) return "";
