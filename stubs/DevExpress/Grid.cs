@@ -370,6 +370,15 @@ namespace DevExpress.XtraGrid.Views.Grid
             Dgv.CellContentClick += CheckCellClick;
             Dgv.CurrentCellDirtyStateChanged += (s, e) => { if (Dgv.CurrentCell is DataGridViewCheckBoxCell) Dgv.CommitEdit(DataGridViewDataErrorContexts.Commit); };
             Dgv.RowHeaderMouseClick += (s, e) => { if (e.RowIndex >= 0 && HasDetails) { if (IsMasterRowExpanded(e.RowIndex)) CollapseMasterRow(e.RowIndex); else ExpandMasterRow(e.RowIndex); } };
+            Dgv.RowPostPaint += (s, e) =>
+            {
+                if (!HasDetails || e.RowIndex < 0) return;
+                var box = new Rectangle(e.RowBounds.X + Dgv.RowHeadersWidth - 14, e.RowBounds.Y + (e.RowBounds.Height - 9) / 2, 9, 9);
+                e.Graphics.FillRectangle(SystemBrushes.Window, box);
+                e.Graphics.DrawRectangle(SystemPens.ControlDark, box);
+                e.Graphics.DrawLine(SystemPens.ControlText, box.X + 2, box.Y + 4, box.X + 6, box.Y + 4);
+                if (!IsMasterRowExpanded(e.RowIndex)) e.Graphics.DrawLine(SystemPens.ControlText, box.X + 4, box.Y + 2, box.X + 4, box.Y + 6);
+            };
             Dgv.ColumnWidthChanged += (s, e) => LayoutFilterRow();
             Dgv.Scroll += (s, e) => LayoutFilterRow();
         }
@@ -421,7 +430,6 @@ namespace DevExpress.XtraGrid.Views.Grid
             }
             finally { binding = false; }
             focused = RowCount > 0 ? 0 : GridControl.InvalidRowHandle;
-            if (HasDetails) for (int i = 0; i < Dgv.Rows.Count; i++) Dgv.Rows[i].HeaderCell.Value = "+";
         }
 
         void PopulateColumns()
@@ -684,7 +692,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 views.Add(v);
             }
             details[row] = views;
-            if (rowHandle < Dgv.Rows.Count) Dgv.Rows[rowHandle].HeaderCell.Value = "-";
+            if (rowHandle < Dgv.Rows.Count) Dgv.InvalidateRow(rowHandle);
             for (int i = 0; i < views.Count; i++) MasterRowExpanded?.Invoke(this, new CustomMasterRowEventArgs(rowHandle, i));
             ShowFocusedDetail();
         }
@@ -692,7 +700,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             var row = GetDataRow(rowHandle);
             if (row == null || !details.Remove(row)) return;
-            if (rowHandle < Dgv.Rows.Count) Dgv.Rows[rowHandle].HeaderCell.Value = "+";
+            if (rowHandle < Dgv.Rows.Count) Dgv.InvalidateRow(rowHandle);
             ShowFocusedDetail();
         }
         public bool IsMasterRowExpanded(int rowHandle) { var row = GetDataRow(rowHandle); return row != null && details.ContainsKey(row); }

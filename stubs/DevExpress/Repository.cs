@@ -167,6 +167,8 @@ namespace DevExpress.XtraEditors.Repository
         public AppearanceObject AppearanceReadOnly { get; } = new AppearanceObject();
         public bool AutoHeight { get => autoHeight; set { autoHeight = value; OnChanged(); } }
         public bool ReadOnly { get => readOnly; set { readOnly = value; OnChanged(); } }
+        /// <summary>True between BeginInit and EndInit: editors raise no events while loading.</summary>
+        public bool IsLoading => initializing;
         public void BeginInit() => initializing = true;
         public void EndInit() { initializing = false; OnChanged(); }
     }
