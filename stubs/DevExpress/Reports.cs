@@ -275,8 +275,10 @@ namespace DevExpress.XtraReports.UI
         public bool UsePaperKind { get; set; }
     }
 
-    public class XtraReport : Component
+    public class XtraReport : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         const float Cpi = 10, Lpi = 6;
         List<List<string>> document;
         bool filled;
