@@ -346,7 +346,7 @@ namespace DevExpress.XtraGrid.Views.Grid
     public class GridView : BaseView
     {
         internal readonly InnerGrid Dgv = new InnerGrid();
-        IList list; GridControl grid; int updates, focused = GridControl.InvalidRowHandle; bool columnsDirty, binding, autoColumns;
+        IList list; GridControl grid; int updates, focused = GridControl.InvalidRowHandle; bool columnsDirty, columnsPending, binding, autoColumns;
         readonly Dictionary<DataRow, List<GridView>> details = new Dictionary<DataRow, List<GridView>>();
 
         public GridView()
@@ -381,6 +381,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             };
             Dgv.ColumnWidthChanged += (s, e) => LayoutFilterRow();
             Dgv.Scroll += (s, e) => LayoutFilterRow();
+            Dgv.HandleCreated += (s, e) => EnsureColumns();
         }
 
         public override GridControl GridControl
@@ -446,19 +447,25 @@ namespace DevExpress.XtraGrid.Views.Grid
             autoColumns = true;
         }
 
+        /// <summary>Column changes are gathered and applied once, when the grid is next idle (or
+        /// sooner, when something needs the shown columns).</summary>
         internal void ColumnsChanged()
         {
             if (binding) return;
             if (updates > 0) { columnsDirty = true; return; }
-            RebuildColumns();
+            if (columnsPending) return;
+            columnsPending = true;
+            if (Dgv.IsHandleCreated) Dgv.BeginInvoke((Action)EnsureColumns);
         }
+        void EnsureColumns() { if (columnsPending) RebuildColumns(); }
 
-        internal DataGridViewColumn DgvColumn(GridColumn c) => Dgv.Columns.Cast<DataGridViewColumn>().FirstOrDefault(d => d.Tag == c);
+        internal DataGridViewColumn DgvColumn(GridColumn c) { EnsureColumns(); return Dgv.Columns.Cast<DataGridViewColumn>().FirstOrDefault(d => d.Tag == c); }
 
         Type FieldType(string field) => list is ITypedList tl ? tl.GetItemProperties(null).Find(field, true)?.PropertyType : null;
 
         void RebuildColumns()
         {
+            columnsPending = false;
             var current = Dgv.CurrentCell;
             int row = current?.RowIndex ?? -1;
             Dgv.Columns.Clear();
@@ -614,7 +621,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         public GridColumn FocusedColumn
         {
-            get => Dgv.CurrentCell != null ? Dgv.Columns[Dgv.CurrentCell.ColumnIndex].Tag as GridColumn : null;
+            get { EnsureColumns(); return Dgv.CurrentCell != null ? Dgv.Columns[Dgv.CurrentCell.ColumnIndex].Tag as GridColumn : null; }
             set
             {
                 var d = value == null ? null : DgvColumn(value);
@@ -646,6 +653,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         public void BestFitColumns()
         {
+            EnsureColumns();
             foreach (DataGridViewColumn d in Dgv.Columns) d.AutoSizeMode = DataGridViewAutoSizeColumnMode.None;
             Dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells);
             foreach (DataGridViewColumn d in Dgv.Columns) if (d.Tag is GridColumn c) c.Width = d.Width;
