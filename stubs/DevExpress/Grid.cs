@@ -397,7 +397,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridOptionsLayout OptionsLayout { get; } = new GridOptionsLayout();
         public GridOptionsSelection OptionsSelection { get; } = new GridOptionsSelection();
         public GridOptionsView OptionsView { get; } = new GridOptionsView();
-        public BorderStyles BorderStyle { get; set; }
+        BorderStyles border;
+        public BorderStyles BorderStyle { get => border; set { border = value; ApplyOptions(); } }
         public DrawFocusRectStyle FocusRectStyle { get; set; }
         public string PaintStyleName { get; set; } = "";
 
@@ -499,6 +500,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal void ApplyOptions()
         {
             Dgv.ReadOnly = !OptionsBehavior.Editable || OptionsBehavior.ReadOnly;
+            Dgv.BorderStyle = BorderStyle == BorderStyles.NoBorder ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle;
             Dgv.RowHeadersVisible = OptionsView.ShowIndicator || HasDetails;
             Dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders;
             Dgv.MultiSelect = OptionsSelection.MultiSelect;
