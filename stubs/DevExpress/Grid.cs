@@ -257,7 +257,6 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
     {
         internal GridHitInfo(int rowHandle) { RowHandle = rowHandle; }
         public int RowHandle { get; }
-        public bool InRow => RowHandle >= 0;
     }
 }
 

@@ -36,8 +36,6 @@ namespace DevExpress.XtraPrinting
     public class PdfDocumentOptions
     {
         public string Application { get; set; } = "";
-        public string Author { get; set; } = "";
-        public string Title { get; set; } = "";
     }
 
     public class PdfExportOptions
@@ -75,7 +73,6 @@ namespace DevExpress.XtraPrinting
     public class PrintingSystem
     {
         public bool ShowMarginsWarning { get; set; } = true;
-        public bool ShowPrintStatusDialog { get; set; } = true;
     }
 
     /// <summary>Printers are folders: SPOOL_ROOT (or ~/spool) / printer name / one file per job.</summary>
@@ -125,7 +122,7 @@ namespace DevExpress.XtraPrinting
                 obj("<< /Type /Catalog /Pages 2 0 R >>");
                 obj("<< /Type /Pages /Kids [" + kids + "] /Count " + n + " >>");
                 obj("<< /Type /Font /Subtype /Type1 /BaseFont /Courier /Encoding /WinAnsiEncoding >>");
-                obj("<< /Producer (" + Esc(options?.DocumentOptions.Application ?? "") + ") /Title (" + Esc(options?.DocumentOptions.Title ?? "") + ") >>");
+                obj("<< /Producer (" + Esc(options?.DocumentOptions.Application ?? "") + ") >>");
                 for (int i = 0; i < n; i++)
                 {
                     var sb = new StringBuilder();
@@ -174,11 +171,9 @@ namespace DevExpress.XtraReports.UI
     public class XRBinding
     {
         public XRBinding(string propertyName, object dataSource, string dataMember) { PropertyName = propertyName; DataSource = dataSource; DataMember = dataMember; }
-        public XRBinding(string propertyName, object dataSource, string dataMember, string formatString) : this(propertyName, dataSource, dataMember) { FormatString = formatString; }
         public string PropertyName { get; }
         public object DataSource { get; }
         public string DataMember { get; }
-        public string FormatString { get; set; } = "";
     }
 
     public class XRBindingCollection : List<XRBinding> { }
@@ -188,9 +183,6 @@ namespace DevExpress.XtraReports.UI
     {
         public bool UseTextAlignment { get; set; } = true;
         public bool UseFont { get; set; } = true;
-        public bool UseBackColor { get; set; } = true;
-        public bool UsePadding { get; set; } = true;
-        public bool UseBorders { get; set; } = true;
     }
 
     /// <summary>A report element placed by LocationFloat/SizeF in hundredths of an inch.</summary>
@@ -225,7 +217,6 @@ namespace DevExpress.XtraReports.UI
     public class XRLabel : XRControl
     {
         public bool AutoWidth { get; set; }
-        public bool Multiline { get; set; }
     }
     public class XRCheckBox : XRControl { public bool Checked { get; set; } }
     public class XRLine : XRControl { }
@@ -271,8 +262,6 @@ namespace DevExpress.XtraReports.UI
     public class PrinterSettingsUsing
     {
         public bool UseLandscape { get; set; }
-        public bool UseMargins { get; set; }
-        public bool UsePaperKind { get; set; }
     }
 
     public class XtraReport : Component, ISupportInitialize
@@ -312,7 +301,6 @@ namespace DevExpress.XtraReports.UI
             var pages = document ?? Layout();
             Spool.Write(printerName, GetType().Name, string.Join("\f", pages.Select(p => string.Join(Environment.NewLine, p) + Environment.NewLine)));
         }
-        public void Print() => Print(new PrinterSettings().PrinterName);
 
         public void ExportToPdf(string path) => TextPdf.Write(path, ExportOptions.Pdf.Select(document ?? Layout()), Landscape, ExportOptions.Pdf);
 
@@ -363,7 +351,6 @@ namespace DevExpress.XtraReports.UI
             object v = null;
             if (row is DataRowView r) v = r.Row.Table.Columns.Contains(field) ? r[field] : null;
             else v = TypeDescriptor.GetProperties(row).Find(field, true)?.GetValue(row);
-            if (v != null && v != DBNull.Value && b.FormatString.Length > 0) return string.Format(b.FormatString, v);
             return v == DBNull.Value ? null : v;
         }
 

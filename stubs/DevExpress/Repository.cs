@@ -77,19 +77,11 @@ namespace DevExpress.XtraEditors.Controls
             ImageLocation imageLocation, Image image, KeyShortcut shortcut, SerializableAppearanceObject appearance,
             string toolTip, object tag, SuperToolTip superTip, bool enableImageTransparency)
         {
-            Kind = kind; Caption = caption; Width = width; Enabled = enabled; this.visible = visible; IsLeft = isLeft;
-            Image = image; Shortcut = shortcut; Appearance = appearance; ToolTip = toolTip; Tag = tag;
+            Kind = kind; Enabled = enabled; this.visible = visible; Shortcut = shortcut;
         }
-        public ButtonPredefines Kind { get; set; }
-        public string Caption { get; set; } = "";
-        public int Width { get; set; } = -1;
-        public bool Enabled { get; set; } = true;
-        public bool IsLeft { get; set; }
-        public Image Image { get; set; }
-        public KeyShortcut Shortcut { get; set; }
-        public SerializableAppearanceObject Appearance { get; set; }
-        public string ToolTip { get; set; }
-        public object Tag { get; set; }
+        public ButtonPredefines Kind { get; }
+        public bool Enabled { get; } = true;
+        public KeyShortcut Shortcut { get; }
         public bool Visible { get => visible; set { visible = value; Changed?.Invoke(this, EventArgs.Empty); } }
         internal event EventHandler Changed;
     }
