@@ -8,15 +8,12 @@ namespace EZCommand {
 
     using C1.Win.C1Input;
     using C1.Win.C1List;
-    using IPAddressControlLib;
 
-    using LCPComm;
     using LCRLoader;
     using OldLoader;
     using NewLoader;
     using NLog;
 
-    using clsLoad = OldLoader.clsLoad;
 
 
 

@@ -62,7 +62,7 @@ namespace EZCommand
 								e.Cancel = true;
 								return;
 							}
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), out strError))
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
@@ -83,7 +83,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), out strError))
 								{
 									if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 									{
@@ -126,7 +126,7 @@ namespace EZCommand
 							// Groups are 1-based and the device index is 0-based. Group 3 is sent
 							// as "2". If this write fails on the idle model, the whole download
 							// stops, because later writes would land on the wrong calibration.
-							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), out strError))
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
@@ -152,7 +152,7 @@ namespace EZCommand
 						// them.
 						if (myRow["Value"].ToString() != "")
 						{
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
@@ -163,7 +163,7 @@ namespace EZCommand
 					}
 					// Selects calibration index 0 again once the calibration rows are written, so
 					// the later sections start from a known index.
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", ref strError))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", out strError))
 					{
 						if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 						{
@@ -199,7 +199,7 @@ namespace EZCommand
 								e.Cancel = true;
 								return;
 							}
-							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, (intCalibration - 1).ToString(), out strError))
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
@@ -225,7 +225,7 @@ namespace EZCommand
 										return;
 									}
 									// Point groups are 1-based. Point 4 selects pocket index "3".
-									if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, (intLinearization - 1).ToString(), ref strError))
+									if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, (intLinearization - 1).ToString(), out strError))
 									{
 										if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 										{
@@ -249,7 +249,7 @@ namespace EZCommand
 								}
 								if (myLinRow["Value"].ToString() != "")
 								{
-									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myLinRow["ID"]), myLinRow["Value"].ToString(), ref strError))
+									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myLinRow["ID"]), myLinRow["Value"].ToString(), out strError))
 									{
 										if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 										{
@@ -276,7 +276,7 @@ namespace EZCommand
 						// while the calibration index is still selected.
 						if (myRow["Value"].ToString() != "")
 						{
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
@@ -287,7 +287,7 @@ namespace EZCommand
 					}
 					// Both indexes are set back to 0 afterwards, so later general writes do not
 					// act on the last calibration or point used.
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", ref strError))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_PRODUCTINDEX_NUM_FIELD, "0", out strError))
 					{
 						if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 						{
@@ -295,7 +295,7 @@ namespace EZCommand
 							return;
 						}
 					}
-					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, "0", ref strError))
+					if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_LINEARCORRECTIONPOCKET_INDEX_FIELD, "0", out strError))
 					{
 						if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 						{
@@ -332,7 +332,7 @@ namespace EZCommand
 							if (myRow["Value"].ToString() != "")
 							{
 								// POS IDs also use only the part before a comma.
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
@@ -354,7 +354,7 @@ namespace EZCommand
 								}
 								// Unlike the other indexes, the POS product index takes the group
 								// number as it is, with no minus one.
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, intCalibration.ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, intCalibration.ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS product number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -378,7 +378,7 @@ namespace EZCommand
 							{
 								if (myRow["Value"].ToString() != "")
 								{
-									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+									if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 									{
 										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS product " + intCalibration.ToString();
 									}
@@ -386,7 +386,7 @@ namespace EZCommand
 							}
 						}
 						// Selects product 1 again after the product rows are written.
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", out strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS product number to '1', error " + strError + ", aborting download.";
 							return;
@@ -414,7 +414,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, (intCalibration - 1).ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS cash discount number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -436,7 +436,7 @@ namespace EZCommand
 										}
 										if (myRow["Value"].ToString() != "")
 										{
-											if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD, (intLinearization - 1).ToString(), ref strError))
+											if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD, (intLinearization - 1).ToString(), out strError))
 											{
 												_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
 											}
@@ -457,7 +457,7 @@ namespace EZCommand
 									}
 									if (myIntRow["Value"].ToString() != "")
 									{
-										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strError))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), out strError))
 										{
 											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS cash discount interval " + intLinearization.ToString() + " for POS cash discount number " + intCalibration.ToString();
 										}
@@ -479,7 +479,7 @@ namespace EZCommand
 							}
 							if (myRow["Value"].ToString() != "")
 							{
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
 								}
@@ -487,7 +487,7 @@ namespace EZCommand
 						}
 
 						// Cash discount index goes back to 0.
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INDEX_FIELD, "0", out strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS cash discount number to '0', error " + strError + ", aborting download.";
 							return;
@@ -513,7 +513,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, (intCalibration - 1).ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS tax number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -535,7 +535,7 @@ namespace EZCommand
 											return;
 										}
 										// The tax ID group is sent unchanged as the tax ID index.
-										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_TAXINDEX_UINT8_FIELD, strError, ref strSetting))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_TAXINDEX_UINT8_FIELD, strError, out strSetting))
 										{
 											_strErrorArray[intErrorArray++] = "Error occurred (" + strSetting + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS tax number " + intCalibration.ToString();
 										}
@@ -555,7 +555,7 @@ namespace EZCommand
 									}
 									if (myIntRow["Value"].ToString() != "")
 									{
-										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strSetting))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), out strSetting))
 										{
 											_strErrorArray[intErrorArray++] = "Error occurred (" + strSetting + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS tax ID " + strError + " for POS tax number " + intCalibration.ToString();
 										}
@@ -579,7 +579,7 @@ namespace EZCommand
 							{
 								// The tax row itself goes last for its group and reuses strError
 								// for its error text.
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS tax number " + intCalibration.ToString();
 								}
@@ -587,7 +587,7 @@ namespace EZCommand
 						}
 
 						// Tax index goes back to 0.
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_TAX_INDEX_FIELD, "0", out strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS tax number to '0', error " + strError + ", aborting download.";
 							return;
@@ -615,7 +615,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, (intCalibration - 1).ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS volume discount number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -633,7 +633,7 @@ namespace EZCommand
 											e.Cancel = true;
 											return;
 										}
-										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INTERVAL_UINT8_FIELD, (intLinearization - 1).ToString(), ref strError))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INTERVAL_UINT8_FIELD, (intLinearization - 1).ToString(), out strError))
 										{
 											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS volume discount number " + intCalibration.ToString();
 										}
@@ -653,7 +653,7 @@ namespace EZCommand
 									}
 									if (myIntRow["Value"].ToString() != "")
 									{
-										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), ref strError))
+										if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"]), myIntRow["Value"].ToString(), out strError))
 										{
 											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myIntRow["ID"])).ToString() + " to '" + myIntRow["Value"].ToString() + "' in POS volume discount interval " + intLinearization.ToString() + " for POS volume discount number " + intCalibration.ToString();
 										}
@@ -675,13 +675,13 @@ namespace EZCommand
 							}
 							if (myRow["Value"].ToString() != "")
 							{
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS volume discount number " + intCalibration.ToString();
 								}
 							}
 						}
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_VOLUME_INDEX_UINT8_FIELD, "0", out strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS volume discount number to '0', error " + strError + ", aborting download.";
 							return;
@@ -707,7 +707,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, (intCalibration - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, (intCalibration - 1).ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Could not set POS miscellaneous charge number to '" + intCalibration.ToString() + "', error " + strError + ", aborting download.";
 									return;
@@ -728,13 +728,13 @@ namespace EZCommand
 							}
 							if (myRow["Value"].ToString() != "")
 							{
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"]), myRow["Value"].ToString(), out strError))
 								{
 									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "' for POS miscellaneous charge number " + intCalibration.ToString();
 								}
 							}
 						}
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, "0", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_CHARGE_POINT_MISC_INDEX_FIELD, "0", out strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS miscellaneous charge number to '0', error " + strError + ", aborting download.";
 							return;
@@ -742,7 +742,7 @@ namespace EZCommand
 
 
 						// Must make sure write to POSProductIndex to 1 before change to POS GENERAL SETTING
-						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", ref strError))
+						if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_PRODUCT_INDEX_FIELD, "1", out strError))
 						{
 							_strErrorArray[intErrorArray++] = "Could not set POS product number to '1', error " + strError + ", aborting download.";
 							return;
@@ -771,7 +771,7 @@ namespace EZCommand
 								e.Cancel = true;
 								return;
 							}
-							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD, myRow["ID"].ToString().Split(',')[1], ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD, myRow["ID"].ToString().Split(',')[1], out strError))
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
@@ -806,7 +806,7 @@ namespace EZCommand
 									e.Cancel = true;
 									return;
 								}
-								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), (Convert.ToInt32(myRow["Value"].ToString()) - 1).ToString(), ref strError))
+								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), (Convert.ToInt32(myRow["Value"].ToString()) - 1).ToString(), out strError))
 								{
 									if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 									{
@@ -839,7 +839,7 @@ namespace EZCommand
 								strSetting = myRow["Value"].ToString();
 							}
 
-							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), strSetting, ref strError))
+							if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), strSetting, out strError))
 							{
 								// A handful of settings have possibilities of failing for void reason due to a dependent
 								// setting being written automatically.  Therefore it may not need it for a certain calibration,

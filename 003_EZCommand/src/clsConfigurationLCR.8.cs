@@ -7,7 +7,6 @@ using C1.Win.C1Input;
 
 using SystemFrameworkCS;
 
-using LCPComm;
 
 namespace EZCommand
 {

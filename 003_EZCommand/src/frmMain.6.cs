@@ -9,14 +9,9 @@ using C1.Win.C1Input;
 using NLog;
 using SystemFrameworkCS;
 
-using LMStudio;
-using LCPComm;
-using Common;
 using LCRLoader;
-using LMLoader;
 
 using SLF;
-using SLFP = SLF.Properties;
 
 using EZCommand.Properties;
 

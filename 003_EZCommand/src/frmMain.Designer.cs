@@ -2,17 +2,10 @@ namespace EZCommand {
     using System;
     using System.Collections.Generic;
     using System.Windows.Forms;
-    using uc = SystemFrameworkCS.UsbComm;
-#if !R3_7
-    using sl = SystemLibraryCS;
-#endif
     using nl = NLog;
-    using co = EZCommand.Common;
     using st = System.Timers;
     using System.Drawing;
     using c1 = C1.Win.C1List;
-    using LCRCommLib;
-    using ElectroCountUSBClassLib;
     using System.ComponentModel;
 
     partial class frmMain

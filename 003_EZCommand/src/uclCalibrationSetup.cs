@@ -116,7 +116,7 @@ namespace EZCommand
             {
                 _log.Debug("START: btnRegCSSendProverQuantity_Click");
 
-                if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PROVER_QUANTITY, txtRegCSProverQuantity.Text, ref strError))
+                if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.PROVER_QUANTITY, txtRegCSProverQuantity.Text, out strError))
                 {
                     UpdateStatus("Prover quantity set failed, error = " + strError, false, false, true);
                 }
@@ -155,7 +155,7 @@ namespace EZCommand
             {
                 _log.Debug("START: btnRegCSSendLinearProverQuantity_Click");
 
-                if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_QUAN, txtRegCSLinearProverQuantity.Text, ref strError))
+                if (!clsVariablesCS._clsLCRComm.LCPSetField(LCRComm.clsLCPAPI.LCR_FIELDS.LINEAR_PROVER_QUAN, txtRegCSLinearProverQuantity.Text, out strError))
                 {
                     UpdateStatus("Linear prover quantity set failed, error = " + strError, false, false, true);
                 }

@@ -59,7 +59,7 @@ namespace EZCommand
 			{
 				_log.Debug("START: btnRegSSSendTemperature_Click");
 				// strError is filled only when the set fails. The text is sent exactly as typed.
-				if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_SS_TEMP_VALUE, txtRegSSTemperature.Text, ref strError) == false)
+				if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_FIELD_SS_TEMP_VALUE, txtRegSSTemperature.Text, out strError) == false)
 				{
 					UpdateStatus("Temperature set failed, error = " + strError, false, false, true);
 				}

@@ -2,6 +2,7 @@
 // C1DateEdit members the code uses, over the WinForms TextBox. A C1DateEdit holds its date or
 // time as text in CustomFormat.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
@@ -44,8 +45,10 @@ namespace C1.Win.C1Input
         public int DayNameLength { get; set; }
     }
 
-    public class C1TextBox : TextBox
+    public class C1TextBox : TextBox, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public FormatTypeEnum FormatType { get; set; }
         public string CustomFormat { get; set; } = "";
         public string EditMask { get; set; } = "";

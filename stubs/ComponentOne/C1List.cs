@@ -42,7 +42,7 @@ namespace C1.Win.C1List
         public string Caption { get; set; } = "";
     }
 
-    public class C1Combo : ComboBox
+    public class C1Combo : ComboBox, ISupportInitialize
     {
         private class Row
         {
@@ -62,6 +62,9 @@ namespace C1.Win.C1List
             DropDownStyle = ComboBoxStyle.DropDownList;
             DrawMode = DrawMode.OwnerDrawFixed;
         }
+
+        public void BeginInit() { }
+        public void EndInit() { }
 
         public event CancelEventHandler SelChange;
         public event CancelEventHandler BeforeOpen;
