@@ -1,5 +1,5 @@
 // Stands in for DevExpress.XtraReports.UI and DevExpress.XtraPrinting: a report fills its data
-// source, binds its controls to the rows and lays each band out as lines of text (ten characters
+// source, binds its controls to the rows and lays each band out as lines of text (fifteen characters
 // and six lines to the inch); Print puts the text into the printer's spool folder, ExportToPdf
 // writes it as a PDF of plain text pages.
 using System;
@@ -268,7 +268,7 @@ namespace DevExpress.XtraReports.UI
     {
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
-        const float Cpi = 10, Lpi = 6;
+        const float Cpi = 15, Lpi = 6;
         List<List<string>> document;
         bool filled;
 
