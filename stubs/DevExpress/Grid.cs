@@ -128,6 +128,15 @@ namespace DevExpress.XtraGrid
             else base.OnMouseDown(e);
         }
         internal void NativeMouseDown(MouseEventArgs e) => base.OnMouseDown(e);
+
+        // Enter stays on the focused row (it ends a cell edit) and reaches the KeyDown handlers.
+        protected override bool ProcessDialogKey(Keys keyData)
+        {
+            if ((keyData & Keys.KeyCode) == Keys.Enter) { if (IsCurrentCellInEditMode) EndEdit(); return false; }
+            return base.ProcessDialogKey(keyData);
+        }
+        protected override bool ProcessDataGridViewKey(KeyEventArgs e) => e.KeyCode == Keys.Enter ? false : base.ProcessDataGridViewKey(e);
+        protected override bool IsInputKey(Keys keyData) => (keyData & Keys.KeyCode) == Keys.Enter || base.IsInputKey(keyData);
     }
 }
 
