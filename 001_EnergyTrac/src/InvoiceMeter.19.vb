@@ -16,11 +16,6 @@ Partial Public Class InvoiceMeter
 
 #Region "Shared Variables"
 
-    Public Shared strWork1 As String
-    Public Shared strX1 As String
-    Public Shared strF1 As String
-    Public Shared strSmartLinkReading2 As String
-    Public Shared strSmartLinkTotalizer2 As String
 #End Region
 
 #Region "Smartlink Meter Functions"

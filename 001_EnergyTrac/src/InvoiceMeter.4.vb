@@ -5,8 +5,6 @@ Imports DevExpress.XtraLayout
 
 Partial Public Class InvoiceMeter
     Inherits _Base
-    Public Shared strMeter2Item As String
-    Public Shared strMeter2ItemName As String
 
     ''' <summary>
     ''' Handles the meter #2 entry. "X" closes the meter connection and the screen, and "N" skips

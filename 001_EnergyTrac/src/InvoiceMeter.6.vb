@@ -3,7 +3,6 @@ Partial Public Class InvoiceMeter
     Inherits _Base
 
 #Region "Event form declarations "
-    Public Shared strReg2Name As String
 #End Region
 
 #Region "Private Sub"

@@ -777,7 +777,7 @@ Partial Public Class InvoiceMeter
 
                 ' Timer counts seconds since midnight. The check below gives the Remote Print wait
                 ' 300 seconds, five minutes, from this point.
-                dblTimeOut = Timer
+                dblTimeOut = DateAndTime.Timer
 
                 Do While True
                     If boolAbortPressed Then
@@ -851,7 +851,7 @@ Partial Public Class InvoiceMeter
                     End If
                     'This is a fault proofing measure.
                     'It allows to abort the Remote Print button process if it takes too long
-                    If Timer > dblTimeOut + 300 Then
+                    If DateAndTime.Timer > dblTimeOut + 300 Then
                         intMeter1Status = 1
                         Exit Do
                     End If
@@ -1355,8 +1355,8 @@ Partial Public Class InvoiceMeter
                     ' Example: 123.45 gives "   123.45". A whole number such as 150 comes back
                     ' with no point, so the next line keeps the last 7 characters and adds ".0",
                     ' giving "    150.0", still 9 wide.
-                    strWork = Right$(Space(8) & Str(sngBparta1 + sngBparta2), 9)
-                    If InStr(strWork, ".") = 0 Then strWork = Right$(strWork, 7) + ".0"
+                    strWork = Strings.Right$(Space(8) & Str(sngBparta1 + sngBparta2), 9)
+                    If InStr(strWork, ".") = 0 Then strWork = Strings.Right$(strWork, 7) + ".0"
                     strArrayVouchInfo(4) = "GALLONS FINISH. " & strWork
                     ' strSmartLinkReading1 is set only when register 1 delivered something.
                     ' Otherwise it falls to the "0.0" default before the insert.
@@ -1374,8 +1374,8 @@ Partial Public Class InvoiceMeter
 
                     strArrayVouchInfo(6) = "GALLONS START 2       0.0"
 
-                    strWork = Right$(Space(8) & Str(sngBpartb1 + sngBpartb2), 9)
-                    If InStr(strWork, ".") = 0 Then strWork = Right$(strWork, 7) + ".0"
+                    strWork = Strings.Right$(Space(8) & Str(sngBpartb1 + sngBpartb2), 9)
+                    If InStr(strWork, ".") = 0 Then strWork = Strings.Right$(strWork, 7) + ".0"
 
                     strArrayVouchInfo(7) = "GALLONS FINISH. " & strWork
                     strSmartLinkReading2 = strWork

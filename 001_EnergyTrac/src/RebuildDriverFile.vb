@@ -147,10 +147,10 @@ Public Class RebuildDriverFile
             Else
                 strNDF = strNDF & Trim(Month(strBillingDate))
             End If
-            If Len(Trim(Day(strBillingDate))) = 1 Then
-                strNDF = Trim(strNDF) & "0" & Trim(Day(strBillingDate))
+            If Len(Trim(DateAndTime.Day(strBillingDate))) = 1 Then
+                strNDF = Trim(strNDF) & "0" & Trim(DateAndTime.Day(strBillingDate))
             Else
-                strNDF = strNDF & Trim(Day(strBillingDate))
+                strNDF = strNDF & Trim(DateAndTime.Day(strBillingDate))
             End If
             strHostType = objConfiguration.HostType
             If dsSendReceive.Tables("tblSendReceive").Rows.Count > 0 Then
@@ -238,10 +238,10 @@ Public Class RebuildDriverFile
                                                     Else
                                                         strPullMonth = Trim(Month(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY))) & "/"
                                                     End If
-                                                    If Len(Trim(Day(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY)))) = 1 Then
-                                                        strPullMonth = strPullMonth & "0" & Trim(Day(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY))) & "/"
+                                                    If Len(Trim(DateAndTime.Day(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY)))) = 1 Then
+                                                        strPullMonth = strPullMonth & "0" & Trim(DateAndTime.Day(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY))) & "/"
                                                     Else
-                                                        strPullMonth = strPullMonth & Trim(Day(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY))) & "/"
+                                                        strPullMonth = strPullMonth & Trim(DateAndTime.Day(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY))) & "/"
                                                     End If
                                                     strPullMonth = strPullMonth & Trim(Year(dsSendReceive.Tables("tblSendReceiveResult").Rows(intX).Item(intY)))
 

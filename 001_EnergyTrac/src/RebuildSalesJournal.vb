@@ -179,10 +179,10 @@ Public Class RebuildSalesJournal
                 strJulianDate = strJulianDate & Trim(CStr(Month(dtReportDate)))
             End If
 
-            If Len(Trim(CStr(Day(dtReportDate)))) = 1 Then
-                strJulianDate = Trim(strJulianDate) & "0" & Trim(CStr(Day(dtReportDate)))
+            If Len(Trim(CStr(DateAndTime.Day(dtReportDate)))) = 1 Then
+                strJulianDate = Trim(strJulianDate) & "0" & Trim(CStr(DateAndTime.Day(dtReportDate)))
             Else
-                strJulianDate = strJulianDate & Trim(CStr(Day(dtReportDate)))
+                strJulianDate = strJulianDate & Trim(CStr(DateAndTime.Day(dtReportDate)))
             End If
 
             ' The PSR folder must exist before the old files are checked and the new ones are
@@ -674,10 +674,10 @@ Public Class RebuildSalesJournal
                 strJulianDate = strJulianDate & Trim(CStr(Month(dtReprintDate)))
             End If
 
-            If Len(Trim(CStr(Day(dtReprintDate)))) = 1 Then
-                strJulianDate = Trim(strJulianDate) & "0" & Trim(CStr(Day(dtReprintDate)))
+            If Len(Trim(CStr(DateAndTime.Day(dtReprintDate)))) = 1 Then
+                strJulianDate = Trim(strJulianDate) & "0" & Trim(CStr(DateAndTime.Day(dtReprintDate)))
             Else
-                strJulianDate = strJulianDate & Trim(CStr(Day(dtReprintDate)))
+                strJulianDate = strJulianDate & Trim(CStr(DateAndTime.Day(dtReprintDate)))
             End If
 
             ' AppendText adds to the end of the ZI file. The Sales section and then the Receipts

@@ -60,10 +60,10 @@ Partial Public Class TransmitToOffice
                 strCurrentYearMonthDay = strCurrentYearMonthDay & Trim(CStr(Month(objConfiguration.BillingDate)))
             End If
 
-            If Len(Trim(Day(objConfiguration.BillingDate))) = 1 Then
-                strCurrentYearMonthDay = Trim(strCurrentYearMonthDay) & "0" & Trim((CStr(Day(objConfiguration.BillingDate))))
+            If Len(Trim(DateAndTime.Day(objConfiguration.BillingDate))) = 1 Then
+                strCurrentYearMonthDay = Trim(strCurrentYearMonthDay) & "0" & Trim((CStr(DateAndTime.Day(objConfiguration.BillingDate))))
             Else
-                strCurrentYearMonthDay = strCurrentYearMonthDay & Trim((CStr(Day(objConfiguration.BillingDate))))
+                strCurrentYearMonthDay = strCurrentYearMonthDay & Trim((CStr(DateAndTime.Day(objConfiguration.BillingDate))))
             End If
 
 
@@ -189,10 +189,10 @@ Partial Public Class TransmitToOffice
                                                         strCurrentDate = Trim(CStr(Month(CDate(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) & "/"
                                                     End If
 
-                                                    If Len(Trim((Day(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) = 1 Then
-                                                        strCurrentDate = strCurrentDate & "0" & Trim(CStr(Day(CDate(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) & "/"
+                                                    If Len(Trim((DateAndTime.Day(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) = 1 Then
+                                                        strCurrentDate = strCurrentDate & "0" & Trim(CStr(DateAndTime.Day(CDate(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) & "/"
                                                     Else
-                                                        strCurrentDate = strCurrentDate & Trim(CStr(Day(CDate(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) & "/"
+                                                        strCurrentDate = strCurrentDate & Trim(CStr(DateAndTime.Day(CDate(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns))))) & "/"
                                                     End If
 
                                                     strCurrentDate = strCurrentDate & Trim(CStr(Year(CDate(dsSendReceive.Tables!tblSendReceiveResult.Rows(intRows).Item(intColumns)))))
@@ -284,7 +284,7 @@ Partial Public Class TransmitToOffice
 
             lblTransmitMessage.Text = "Processed " & Trim(CStr(dsSendReceive.Tables!tblSendReceive.Rows.Count)) & " Tables....." & vbCrLf
 
-            Getconfigsettings()
+            objclsFileTransfer.GetConfigSettings(dsSendReceive, strErrMsg)
 
             Application.DoEvents()
             Refresh()

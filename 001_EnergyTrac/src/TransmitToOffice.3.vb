@@ -49,9 +49,9 @@ Partial Public Class TransmitToOffice
                         ' FastZip treats the filter as a name pattern, so each pass takes entries
                         ' whose names contain dbf, txt or xml; anything else stays in the archive.
                         ' Overwrite.Always replaces files left from a previous receive.
-                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "dbf", "")
-                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "txt", "")
-                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "xml", "")
+                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "dbf", "", False)
+                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "txt", "", False)
+                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "xml", "", False)
                         ' DoEvents keeps the form repainting during this synchronous work on the
                         ' UI thread. It also lets clicks and other input run before the step
                         ' finishes.
@@ -84,7 +84,7 @@ Partial Public Class TransmitToOffice
                 WriteLog(System.DateTime.Now & ": Extracting Program Update Zip file..... Please wait")
                 ' Every entry is extracted here. GetVersionNumber later searches this same
                 ' directory for the .sql script that carries the new version.
-                objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Startup.objConfiguration.alnovik_prgupdat, FastZip.Overwrite.Always, Nothing, "", "")
+                objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Startup.objConfiguration.alnovik_prgupdat, FastZip.Overwrite.Always, Nothing, "", "", False)
                 Application.DoEvents()
                 Me.Refresh()
                 ExtractZipFile = True

@@ -387,10 +387,10 @@ Partial Public Class TransmitToOffice
             Else
                 strFileDate &= Trim(Month(objConfiguration.BillingDate))
             End If
-            If Len(Trim(Day(objConfiguration.BillingDate))) = 1 Then
-                strFileDate = Trim(strFileDate) & "0" & Trim(Day(objConfiguration.BillingDate))
+            If Len(Trim(DateAndTime.Day(objConfiguration.BillingDate))) = 1 Then
+                strFileDate = Trim(strFileDate) & "0" & Trim(DateAndTime.Day(objConfiguration.BillingDate))
             Else
-                strFileDate &= Trim(Day(objConfiguration.BillingDate))
+                strFileDate &= Trim(DateAndTime.Day(objConfiguration.BillingDate))
             End If
             Application.DoEvents()
             Me.Refresh()

@@ -1,8 +1,8 @@
 Imports Energy_Trac
-Namespace Global.Energy_Quavatia
+Namespace Global.Energy_Trac
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class LineFlushPumpVoid
-    Inherits Energy_Quavatia._Base
+    Inherits _Base
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

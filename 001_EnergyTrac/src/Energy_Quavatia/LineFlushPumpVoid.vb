@@ -1,5 +1,5 @@
 Imports Energy_Trac
-Namespace Global.Energy_Quavatia
+Namespace Global.Energy_Trac
 ''' <summary>
 ''' Base class and controls live in the designer partial; inherit nothing else here.
 ''' </summary>

@@ -1,43 +1,9 @@
 Imports Energy_Trac
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraTab
-Namespace Global.LorveBex
+Namespace Global.Energy_Trac
 Partial Public Class ChangeTicketControl
     Inherits _Base
-
-    Friend WithEvents lbleSignature As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cboPage4_12 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage1_11 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents btnPage5 As DevExpress.XtraBars.BarLargeButtonItem
-    Friend WithEvents pge8 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents cboPage5_06 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage5_05 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage5_04 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage5_03 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage5_02 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage5_01 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents LabelControl63 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl62 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl61 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl60 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl59 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl58 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents btnPage6 As DevExpress.XtraBars.BarLargeButtonItem
-    Friend WithEvents pge9 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents cboPage6_01 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents LabelControl64 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cboPage6_06 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage6_05 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage6_04 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage6_03 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cboPage6_02 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents LabelControl69 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl68 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl67 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl66 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl65 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cboPage6_07 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
 
 #Region "TOOL STRIP BUTTONS CLICK"
 

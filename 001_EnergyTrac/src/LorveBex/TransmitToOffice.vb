@@ -1,24 +1,9 @@
 Imports Energy_Trac
-Namespace Global.LorveBex
+Namespace Global.Energy_Trac
 Partial Public Class TransmitToOffice
     Inherits _Base
-    Dim blnRamFlashCheck As Boolean
-    Dim strProcessType As String
-    Dim blnUpdateApp As Boolean
-    Dim blnUseLocalFile As Boolean
-    Dim strCopyDrive As String
-    Dim blnRunBackGroungWorked As Boolean
-    Dim blnUseDriveMapping As Boolean
 
-    Friend WithEvents btnClose As DevExpress.XtraBars.BarLargeButtonItem
-    Friend WithEvents lblTransmitMessage As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents btnRamFlashCard As DevExpress.XtraBars.BarLargeButtonItem
-    Friend WithEvents btnNetwork As DevExpress.XtraBars.BarLargeButtonItem
-    Friend WithEvents btnNoSend As DevExpress.XtraBars.BarLargeButtonItem
-    Friend WithEvents btnHelp As DevExpress.XtraBars.BarLargeButtonItem
-
-
-    Private Sub btnRamFlashCard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRamFlashCard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRamFlashCard.ItemClick
         Try
             btnRamFlashCard.Enabled = False
             btnNetwork.Enabled = False
