@@ -26,13 +26,13 @@ namespace EZCommand
 					SystemFrameworkCS.clsFunctions.SavePeristantSetting("EZCommand", "Configuration", "RefreshEnabled", "True");
                     // The icon and tooltip show the action a click will take, not the current
                     // state.
-                    tbrMain.Items["tsbRefreshEnable"].Image = Image.FromFile(@"Graphics\gears_stop.ico");
+                    tbrMain.Items["tsbRefreshEnable"].Image = Image.FromFile(@"Graphics/gears_stop.ico");
                     tbrMain.Items["tsbRefreshEnable"].ToolTipText = "Stop Live Refresh";
 				}
 				else
 				{
                     SystemFrameworkCS.clsFunctions.SavePeristantSetting("EZCommand", "Configuration", "RefreshEnabled", "False");
-                    tbrMain.Items["tsbRefreshEnable"].Image = Image.FromFile(@"Graphics\gears_run.ico");
+                    tbrMain.Items["tsbRefreshEnable"].Image = Image.FromFile(@"Graphics/gears_run.ico");
                     tbrMain.Items["tsbRefreshEnable"].ToolTipText = "Start Live Refresh";
 				}
 			}

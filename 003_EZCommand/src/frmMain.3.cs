@@ -793,15 +793,15 @@ namespace EZCommand
                     switch (clsVariablesCS._clsLCRComm.DeviceStatus & 7)
                     {
                         case 5:
-                            this.pbxLCRSwitch.Load(_strFQN + @"\Graphics\Selector Switch Calibration.bmp");
+                            this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Calibration.bmp");
                             break;
 
                         case 3:
-                            this.pbxLCRSwitch.Load(_strFQN + @"\Graphics\Selector Switch Print.bmp");
+                            this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Print.bmp");
                             break;
 
                         case 1:
-                            this.pbxLCRSwitch.Load(_strFQN + @"\Graphics\Selector Switch Run.bmp");
+                            this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Run.bmp");
                             break;
                     }
 
@@ -818,11 +818,11 @@ namespace EZCommand
                     switch (clsVariablesCS._clsLCRComm.DeviceStatus & 7)
                     {
                         case 4:
-                            this.pbxLCRSwitch.Load(_strFQN + @"\Graphics\Selector Switch Shift.bmp");
+                            this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Shift.bmp");
                             break;
 
                         case 2:
-                            this.pbxLCRSwitch.Load(_strFQN + @"\Graphics\Selector Switch Stop.bmp");
+                            this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Stop.bmp");
                             break;
                     }
 

@@ -154,7 +154,7 @@ namespace EZCommand
                 sllStatus.ForeColor = Color.Black;
                 EnableDisable(false);
                 DisableApplyToLCR();
-                pbxLCRSwitch.Load(_strFQN + @"\Graphics\Selector Switch None.bmp");
+                pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch None.bmp");
                 // The product count goes back to 16, so a later save with no register sizes its
                 // progress for 16 products.
                 SystemFrameworkCS.clsVariablesCS._clsLCRComm.ProductCount = 16;
