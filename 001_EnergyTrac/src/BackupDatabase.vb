@@ -138,7 +138,7 @@ Public Class BackupDatabase
             ' now go through the order and archive the cmk\coop resend
             ' files
 
-            If System.IO.Directory.Exists(Startup.objConfiguration.cmkcoop_resend) = True Then
+            If System.IO.Directory.Exists(Startup.objConfiguration.alnovik_resend) = True Then
                 ' A resend folder left by an earlier run is emptied back into cmkcoop_resend
                 ' first, so the copy below, which does not overwrite, finds no clashing names.
                 If System.IO.Directory.Exists(Application.StartupPath & "\resend") = False Then
@@ -149,13 +149,13 @@ Public Class BackupDatabase
                     For i = 0 To filesResend.Length - 1
                         ' cmkcoop_resend is joined to the file name directly, so it must end in a
                         ' path separator.
-                        System.IO.File.Copy(filesResend(i).FullName, Startup.objConfiguration.cmkcoop_resend & Trim(filesResend(i).Name), True)
+                        System.IO.File.Copy(filesResend(i).FullName, Startup.objConfiguration.alnovik_resend & Trim(filesResend(i).Name), True)
                         System.IO.File.Delete(filesResend(i).FullName)
                     Next i
                     dirResend = Nothing
                     filesResend = Nothing
                 End If
-                Dim dir As New DirectoryInfo(Startup.objConfiguration.cmkcoop_resend)
+                Dim dir As New DirectoryInfo(Startup.objConfiguration.alnovik_resend)
                 Dim files As FileInfo() = dir.GetFiles("*.*")
                 For i = 0 To files.Length - 1
                     System.IO.File.Copy(files(i).FullName, Application.StartupPath & "\resend\" & files(i).Name)

@@ -206,13 +206,13 @@ Public Class MenuFileTransfer
         ' The import always targets this one table.
         strTableName = "tblMstItemMaster1"
         Try
-            If System.IO.Directory.Exists(objConfiguration.cmkcoop_psr) = False Then
-                System.IO.Directory.CreateDirectory(objConfiguration.cmkcoop_psr)
+            If System.IO.Directory.Exists(objConfiguration.alnovik_psr) = False Then
+                System.IO.Directory.CreateDirectory(objConfiguration.alnovik_psr)
             End If
 
             ' The file name is appended with no separator, so cmkcoop_psr has to end with a
             ' backslash.
-            strXMLFileName = objConfiguration.cmkcoop_psr & "etitm1.xml"
+            strXMLFileName = objConfiguration.alnovik_psr & "etitm1.xml"
 
             If IO.File.Exists(strXMLFileName) Then
                 dsTable1.ReadXml(strXMLFileName)

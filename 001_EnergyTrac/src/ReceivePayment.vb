@@ -1,0 +1,11 @@
+''' <summary>
+''' Receipt of a customers payment, opened from the menus Payment button and the customer
+''' invoicing menu. The payment entry itself is not written yet: the screen shows its title and
+''' Close.
+''' </summary>
+Public Class ReceivePayment
+
+    Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick
+        Me.Close()
+    End Sub
+End Class
