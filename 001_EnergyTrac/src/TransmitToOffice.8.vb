@@ -11,7 +11,7 @@ Partial Public Class TransmitToOffice
 #Region "Variable Declarations"
 
 	Private blnVPNConnected As Boolean
-	Declare Function WNetCancelConnection2 Lib "mpr.dll" Alias "WNetCancelConnection2A" (ByVal lpName As String, ByVal dwFlags As Integer, ByVal fForce As Integer) As Integer
+	Declare Function WNetCancelConnection2 Lib "mpr.dll" Alias "WNetCancelConnection2A" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpName As String, ByVal dwFlags As Integer, ByVal fForce As Integer) As Integer
 #End Region
 
     Friend WithEvents btnNoSend As DevExpress.XtraBars.BarLargeButtonItem

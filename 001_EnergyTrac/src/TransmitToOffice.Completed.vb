@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Runtime.InteropServices
 
 Partial Public Class TransmitToOffice
     Inherits _Base
@@ -21,12 +22,13 @@ Partial Public Class TransmitToOffice
         Dim lpProvider As String
     End Structure
 
-    Declare Function WNetAddConnection2 Lib "mpr.dll" Alias "WNetAddConnection2A" (ByRef lpNetResource As NETRESOURCE, ByVal lpPassword As String, ByVal lpUserName As String, ByVal dwFlags As Integer) As Integer
+    Declare Function WNetAddConnection2 Lib "mpr.dll" Alias "WNetAddConnection2A" (ByRef lpNetResource As NETRESOURCE, <MarshalAs(UnmanagedType.LPStr)> ByVal lpPassword As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpUserName As String, ByVal dwFlags As Integer) As Integer
     ''' <summary>
     ''' PyroTrans batch interface: runs one script command in the session of lpApp. The reply
     ''' ("[nnn] text", nnn 2xx on success) is written into lpResult, at most lngLength characters.
+    ''' Strings go as LPStr: Mono cannot marshal VB's default for Declare strings (VBByRefStr).
     ''' </summary>
-    Declare Function PyroBatch Lib "PyroBatch.dll" (ByVal lpApp As String, ByVal lpBuffer As String, ByRef lpResult As String, ByRef lngLength As Long) As Long
+    Declare Function PyroBatch Lib "PyroBatch.dll" (<MarshalAs(UnmanagedType.LPStr)> ByVal lpApp As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpBuffer As String, <MarshalAs(UnmanagedType.LPStr)> ByRef lpResult As String, ByRef lngLength As Long) As Long
 
     ''' <summary>
     ''' "Send", "ReSend" or "Receive": which transfer the buttons run.

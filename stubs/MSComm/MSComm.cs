@@ -2,10 +2,13 @@
 // MSCommLib constants: the members the code uses, over System.IO.Ports.SerialPort. CommPort n opens
 // the device named by the environment variable MSCOMM_COM<n> if set, else COM<n> on Windows and
 // /dev/ttyS<n-1> elsewhere. Received text raises OnComm (comEvReceive) on the form's thread once
-// RThreshold characters wait, as the control does.
+// RThreshold characters wait, as the control does. A pseudo-terminal (a meter stand-in made with
+// socat) has no modem lines, which Mono's SerialPort insists on setting; such a device is opened
+// and read directly instead.
 using System;
 using System.ComponentModel;
 using System.IO.Ports;
+using System.Runtime.InteropServices;
 using System.Text;
 using System.Windows.Forms;
 
@@ -31,6 +34,13 @@ namespace AxMSCommLib
         readonly SerialPort port = new SerialPort();
         readonly Timer poll = new Timer { Interval = 10 };
         string pending = "";
+        int pty = -1;
+
+        [DllImport("libc", SetLastError = true)] static extern int open(string path, int flags);
+        [DllImport("libc", SetLastError = true)] static extern int read(int fd, byte[] buf, IntPtr count);
+        [DllImport("libc", SetLastError = true)] static extern int write(int fd, byte[] buf, IntPtr count);
+        [DllImport("libc")] static extern int close(int fd);
+        const int O_RDWR = 2, O_NOCTTY = 0x100, O_NONBLOCK = 0x800;
 
         public event EventHandler OnComm;
 
@@ -62,22 +72,31 @@ namespace AxMSCommLib
 
         public bool PortOpen
         {
-            get => port.IsOpen;
+            get => port.IsOpen || pty >= 0;
             set
             {
-                if (value == port.IsOpen) return;
+                if (value == PortOpen) return;
                 if (value)
                 {
                     port.PortName = Environment.GetEnvironmentVariable("MSCOMM_COM" + CommPort)
                         ?? (Environment.OSVersion.Platform == PlatformID.Win32NT ? "COM" + CommPort : "/dev/ttyS" + (CommPort - 1));
-                    port.Open();
+                    try
+                    {
+                        port.Open();
+                    }
+                    catch (System.IO.IOException) when (Environment.OSVersion.Platform == PlatformID.Unix)
+                    {
+                        pty = open(port.PortName, O_RDWR | O_NOCTTY | O_NONBLOCK);
+                        if (pty < 0) throw;
+                    }
                     pending = "";
                     poll.Start();
                 }
                 else
                 {
                     poll.Stop();
-                    port.Close();
+                    if (pty >= 0) { close(pty); pty = -1; }
+                    else port.Close();
                 }
             }
         }
@@ -98,19 +117,26 @@ namespace AxMSCommLib
         {
             set
             {
-                if (value is byte[] b) port.Write(b, 0, b.Length);
-                else port.Write(Convert.ToString(value));
+                var b = value as byte[] ?? Ansi.GetBytes(Convert.ToString(value));
+                if (pty >= 0) write(pty, b, (IntPtr)b.Length);
+                else port.Write(b, 0, b.Length);
             }
         }
 
         void Fill()
         {
-            if (port.IsOpen && port.BytesToRead > 0) pending += port.ReadExisting();
+            if (pty >= 0)
+            {
+                var buf = new byte[4096];
+                int n;
+                while ((n = read(pty, buf, (IntPtr)buf.Length)) > 0) pending += Ansi.GetString(buf, 0, n);
+            }
+            else if (port.IsOpen && port.BytesToRead > 0) pending += port.ReadExisting();
         }
 
         void Poll(object sender, EventArgs e)
         {
-            if (!port.IsOpen) return;
+            if (!PortOpen) return;
             int before = pending.Length;
             Fill();
             if (RThreshold > 0 && pending.Length >= RThreshold && pending.Length > before)
@@ -125,7 +151,7 @@ namespace AxMSCommLib
 
         protected override void Dispose(bool disposing)
         {
-            if (disposing) { poll.Dispose(); port.Dispose(); }
+            if (disposing) { poll.Dispose(); if (pty >= 0) { close(pty); pty = -1; } port.Dispose(); }
             base.Dispose(disposing);
         }
     }
