@@ -27,6 +27,7 @@ Partial Class Customer
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -93,11 +94,21 @@ Partial Class Customer
         Me.barDockControlRight.Location = New System.Drawing.Point(784, 65)
         Me.barDockControlRight.Size = New System.Drawing.Size(0, 462)
         '
+        'lblTitle
+        '
+        Me.lblTitle.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.lblTitle.Location = New System.Drawing.Point(24, 89)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Size = New System.Drawing.Size(300, 23)
+        Me.lblTitle.TabIndex = 4
+        Me.lblTitle.Text = "Customer"
+        '
         'Customer
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
+        Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
@@ -121,4 +132,5 @@ Partial Class Customer
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
 End Class

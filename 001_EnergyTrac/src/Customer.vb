@@ -104,6 +104,7 @@ Public Class Customer
 
     Private Sub Customer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Customer " & Trim(strCustomerID)
+        lblTitle.Text = Me.Text
     End Sub
 
     Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick

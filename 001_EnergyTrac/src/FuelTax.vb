@@ -7,7 +7,10 @@
 Public Class FuelTax
 
     Private Sub FuelTax_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Trim(objConfiguration.DataViewerSelectionName) <> "" Then Me.Text = objConfiguration.DataViewerSelectionName
+        If Trim(objConfiguration.DataViewerSelectionName) <> "" Then
+            Me.Text = objConfiguration.DataViewerSelectionName
+            lblTitle.Text = Me.Text
+        End If
     End Sub
 
     Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick

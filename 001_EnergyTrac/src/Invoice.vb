@@ -1,5 +1,5 @@
 ''' <summary>
-''' Invoicing of a customer, opened from the menus Tickets button, the customer invoicing menu,
+''' Invoicing of a customer, opened from the menu's Tickets button, the customer invoicing menu,
 ''' the customer search and the customer route. The invoice entry itself is not written yet: the
 ''' screen shows its title and Close.
 ''' </summary>

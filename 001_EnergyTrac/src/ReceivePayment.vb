@@ -1,5 +1,5 @@
 ''' <summary>
-''' Receipt of a customers payment, opened from the menus Payment button and the customer
+''' Receipt of a customer's payment, opened from the menu's Payment button and the customer
 ''' invoicing menu. The payment entry itself is not written yet: the screen shows its title and
 ''' Close.
 ''' </summary>

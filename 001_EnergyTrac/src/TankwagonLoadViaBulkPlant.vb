@@ -1,5 +1,5 @@
 ''' <summary>
-''' Loading the tank wagon from the bulk plant, opened from the menus Load Truck button and the
+''' Loading the tank wagon from the bulk plant, opened from the menu's Load Truck button and the
 ''' load fuel menu. The load entry itself is not written yet: the screen shows its title and Close.
 ''' </summary>
 Public Class TankwagonLoadViaBulkPlant

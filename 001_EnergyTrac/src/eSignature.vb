@@ -20,6 +20,7 @@ Public Class eSignature
         End Get
         Set(ByVal value As String)
             Me.Text = value
+            lblTitle.Text = value
         End Set
     End Property
 
