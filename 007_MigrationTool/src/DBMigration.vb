@@ -86,15 +86,16 @@ Public Class DBMigration
                 GetDataFromSource(strQuery, dsTableList)
             Next
 
-            CopyDirectory("C:\ETXXI\BOL", "C:\Program Files\braneTra\Energy Trac\BOL")
-            CopyDirectory("C:\ETXXI\DelDoc", "C:\Program Files\braneTra\Energy Trac\DelDoc")
-            CopyDirectory("C:\ETXXI\HosePipeCheck", "C:\Program Files\braneTra\Energy Trac\HosePipeCheck")
-            CopyDirectory("C:\ETXXI\Invoice", "C:\Program Files\braneTra\Energy Trac\Invoice")
-            CopyDirectory("C:\ETXXI\Payment", "C:\Program Files\braneTra\Energy Trac\Payment")
-            CopyDirectory("C:\ETXXI\SalesJournal", "C:\Program Files\braneTra\Energy Trac\SalesJournal")
-            CopyDirectory("C:\ETXXI\Transfers", "C:\Program Files\braneTra\Energy Trac\Transfers")
-            CopyDirectory("C:\ETXXI\VehInspection", "C:\Program Files\braneTra\Energy Trac\VehInspection")
-            CopyDirectory("C:\ETXXI\LPCheck", "C:\Program Files\braneTra\Energy Trac\LPCheck")
+            ' The system drive (C: on Windows; none under Mono, where the folders hang from the root).
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\BOL", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\BOL")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\DelDoc", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\DelDoc")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\HosePipeCheck", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\HosePipeCheck")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\Invoice", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\Invoice")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\Payment", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\Payment")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\SalesJournal", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\SalesJournal")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\Transfers", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\Transfers")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\VehInspection", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\VehInspection")
+            CopyDirectory(Environ("SystemDrive") & "\ETXXI\LPCheck", Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\LPCheck")
 
             MarqueeProgressBarControl1.Text = "Files transfer completed..."
 
@@ -237,7 +238,7 @@ Public Class DBMigration
     'Helper method to create and write log in the file
     Private Sub WriteLogToFile(ByVal strMessage As String)
         ' Opened in append mode, so the log accumulates across runs.
-        Dim MyFile As New System.IO.StreamWriter("C:\Program Files\braneTra\Energy Trac\MigrationLog.txt", True)
+        Dim MyFile As New System.IO.StreamWriter(Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\MigrationLog.txt", True)
         MyFile.WriteLine(strMessage)
         MyFile.Close()
         blnInfoMsgEventFired = True
@@ -245,7 +246,8 @@ Public Class DBMigration
 
     'Open and display file created by the migration tool
     Private Sub btnLog_Click(sender As Object, e As EventArgs) Handles btnLog.Click
-        Process.Start("notepad.exe", "C:\Program Files\braneTra\Energy Trac\MigrationLog.txt")
+        ' Quoted so the path stays one argument where the command line is split on spaces.
+        Process.Start("notepad.exe", """" & Environ("SystemDrive") & "\Program Files\braneTra\Energy Trac\MigrationLog.txt""")
     End Sub
 
     'retrieve list of databases

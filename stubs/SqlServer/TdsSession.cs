@@ -327,7 +327,19 @@ namespace SqlServerStandIn
         }
 
         // Runs MariaDB SQL and writes each result set and row count as SQL Server would.
+        // A warning the SQL raises itself (SIGNAL SQLSTATE '01...') comes back as SQL Server's PRINT does.
         void Run(TdsWriter w, string sql, bool inProc)
+        {
+            MySqlInfoMessageEventHandler print = (s, e) =>
+            {
+                foreach (var m in e.Errors) if ((int)m.ErrorCode == 1642) w.Info(0, m.Message);
+            };
+            db.InfoMessage += print;
+            try { RunSql(w, sql, inProc); }
+            finally { db.InfoMessage -= print; }
+        }
+
+        void RunSql(TdsWriter w, string sql, bool inProc)
         {
             int done = inProc ? 0xFF : 0xFD;
             using (var c = new MySqlCommand(sql, db) { CommandTimeout = 0 })
