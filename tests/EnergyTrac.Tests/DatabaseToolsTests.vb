@@ -70,6 +70,24 @@ Public Class DatabaseToolsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ARestoreWithoutAUsableBackupSaysSoAndKeepsET2000TS()
+        Dim rows As Object = Scalar("SELECT COUNT(*) FROM tblMstConfig")
+        Using form As New WindowsApplication1.RestoreETDB
+            form.Show()
+            ' Nothing browsed, and no default file where the OS name gives none.
+            Dim shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "SimpleButton1"), DialogResult.Yes, DialogResult.OK)
+            Assert.Equal("Database backup file not found in default location. Please Browse backup file", shown.Last())
+            ' A browsed file the server cannot open.
+            form.Controls.Find("txtFileName", True)(0).Text = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".bak")
+            form.GetType().GetField("blnBrowsefile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, True)
+            shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "SimpleButton1"), DialogResult.Yes, DialogResult.OK)
+            Assert.StartsWith("Microsoft.SqlServer.Management.Smo.SmoException: Restore failed for Server", shown.Last())
+            Assert.Contains("Cannot open backup device", shown.Last())
+        End Using
+        Assert.Equal(rows, Scalar("SELECT COUNT(*) FROM tblMstConfig"))
+    End Sub
+
     ''' <summary>Runs SQL on the legacy database ET2000 through the stand-in.</summary>
     Private Shared Sub Legacy(sql As String, ParamArray values() As Object)
         Using conn As New SqlConnection("Data Source=(local)\EnergyTrac;Initial Catalog=ET2000;Integrated Security=SSPI"), cmd As New SqlCommand(sql, conn)
