@@ -136,16 +136,27 @@ namespace C1.Win.C1List
 
         public int ListCount { get { return Items.Count; } }
 
-        /// <summary>Column 0 of the selected row; setting "" clears the selection.</summary>
+        /// <summary>Column 0 of the selected row; setting "" clears the selection. Text that is
+        /// no row's column 0 (a number whose list is built when the list opens) is kept and
+        /// shown with no row selected, raising no SelChange.</summary>
         public override string Text
         {
-            get { return base.Text; }
+            get { return SelectedIndex < 0 ? _freeText : base.Text; }
             set
             {
-                if (string.IsNullOrEmpty(value)) { SelectedIndex = -1; }
-                else { base.Text = value; }
+                _freeText = "";
+                if (string.IsNullOrEmpty(value)) { SelectedIndex = -1; return; }
+                int intIndex = FindStringExact(value);
+                if (intIndex >= 0) { SelectedIndex = intIndex; return; }
+                _reverting = true;
+                SelectedIndex = -1;
+                _reverting = false;
+                _lastIndex = -1;
+                _freeText = value;
+                Invalidate();
             }
         }
+        private string _freeText = "";
 
         /// <summary>The row index and column-0 text a SelChange handler is asked about.</summary>
         public int WillChangeToIndex { get; private set; } = -1;
@@ -201,6 +212,7 @@ namespace C1.Win.C1List
                 return;
             }
             _lastIndex = SelectedIndex;
+            if (SelectedIndex >= 0) _freeText = "";
             base.OnSelectedIndexChanged(e);
         }
 
@@ -218,7 +230,11 @@ namespace C1.Win.C1List
         protected override void OnDrawItem(DrawItemEventArgs e)
         {
             e.DrawBackground();
-            if (e.Index >= 0)
+            if (e.Index < 0 && _freeText != "")
+            {
+                TextRenderer.DrawText(e.Graphics, _freeText, Font, e.Bounds, ForeColor, TextFormatFlags.Left | TextFormatFlags.VerticalCenter);
+            }
+            else if (e.Index >= 0)
             {
                 string strText = (e.State & DrawItemState.ComboBoxEdit) != 0 ? Items[e.Index].ToString()
                     : string.Join("  ", ((Row)Items[e.Index]).Cells);

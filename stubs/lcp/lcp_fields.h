@@ -48,13 +48,13 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_LCRF_POSVolumeDiscountNumber 37
 #define F_POS_VOL_INTERVAL 38
 #define F_LCRF_POSMiscChargeNumber 39
-#define F_GROSS_PRESET 40
-#define F_NET_PRESET 41
+#define F_GROSS_PRESET 45
+#define F_NET_PRESET 46
 #define F_LCRF_PricePreset 42
 #define F_BATCH_PRESET 43
 #define F_AUTO_BATCH_PRESET 44
-#define F_PRESET_COUNTER 45
-#define F_PRODUCT_COUNT 46
+#define F_PRESET_COUNTER 40
+#define F_PRODUCT_COUNT 41
 #define F_GROSS_TOTALIZER_PRESET 47
 #define F_NET_TOTALIZER_PRESET 48
 #define F_GROSS_VOLUME 49
@@ -266,13 +266,13 @@ static const struct field_def field_table[] = {
     { 37, 50,  1, B_SV, "0"}, /* LCRF_POSVolumeDiscountNumber */
     { 38, 50,  1, B_SVI, "0"}, /* POS_VOL_INTERVAL */
     { 39, 50,  1, B_SM, "0"}, /* LCRF_POSMiscChargeNumber */
-    { 40,  5,  1, B_G, "0"}, /* GROSS_PRESET */
-    { 41,  5,  1, B_G, "0"}, /* NET_PRESET */
+    { 45,  5,  1, B_G, "0"}, /* GROSS_PRESET */
+    { 46,  5,  1, B_G, "0"}, /* NET_PRESET */
     { 42, 92,  1, B_G, "0"}, /* LCRF_PricePreset */
     { 43,  5,  1, B_G, "0"}, /* BATCH_PRESET */
     { 44,  5,  2, B_G, "0"}, /* AUTO_BATCH_PRESET */
-    { 45,  4,  9, B_G, "0"}, /* PRESET_COUNTER */
-    { 46, 50,  9, B_G, "16"}, /* PRODUCT_COUNT */
+    { 40,  4,  9, B_G, "0"}, /* PRESET_COUNTER */
+    { 41, 50,  9, B_G, "16"}, /* PRODUCT_COUNT */
     { 47,  5,  4, B_G, "0"}, /* GROSS_TOTALIZER_PRESET */
     { 48,  5,  4, B_G, "0"}, /* NET_TOTALIZER_PRESET */
     { 49,  5,  9, B_G, "0"}, /* GROSS_VOLUME */

@@ -27,7 +27,7 @@ namespace EZCommand.Tests
             Assert.Equal(3, Find<TabControl>(main, "tabFlashSoftware").TabPages.Count);
 
             // the first page is tagged from the field file, its lists filled from the language file
-            Assert.Equal("40|VOLUME|NONE", Find<TextBox>(main, "txtRegPDGrossPreset").Tag);
+            Assert.Equal("45|VOLUME|NONE", Find<TextBox>(main, "txtRegPDGrossPreset").Tag);
             var presetType = Find<C1Combo>(main, "cboRegGSPresetType");
             Assert.Equal("12|LIST|GENERAL", presetType.Tag);
             Assert.Equal(2, presetType.ListCount);
