@@ -57,6 +57,8 @@ namespace EZCommand {
                 // or marked changed here.
                 if (lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_FLOAT || lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_FLOAT_REV) { return; }
 
+                // A list's text is the item shown, not a number; combos are kept by their index below.
+                if (!(ctl is C1Combo))
                 switch (lcrDataType) {
                     case LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_INT:
                         if (ctl.Text == "") {

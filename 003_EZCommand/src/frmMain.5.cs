@@ -32,6 +32,7 @@ namespace EZCommand
                 // Tabs are removed by the index held in each constant. Removing a page shifts the
                 // pages after it, so each constant must hold the position at the moment its
                 // removal runs.
+                _tpgPOS = tabMain.TabPages[TAB_MAIN_POS_SETTINGS];
                 tabMain.TabPages.Remove(tabMain.TabPages[TAB_MAIN_POS_SETTINGS]);
 
                 tabRegistration.TabPages.Remove(tabRegistration.TabPages[TAB_REGISTRATION_TICKET]);

@@ -201,6 +201,7 @@ namespace C1.Win.C1List
                 return;
             }
             WillChangeToIndex = SelectedIndex;
+            int intPick = SelectedIndex;
             WillChangeToText = SelectedIndex < 0 ? "" : Items[SelectedIndex].ToString();
             CancelEventArgs args = new CancelEventArgs();
             SelChange?.Invoke(this, args);
@@ -210,6 +211,13 @@ namespace C1.Win.C1List
                 SelectedIndex = _lastIndex < Items.Count ? _lastIndex : -1;
                 _reverting = false;
                 return;
+            }
+            // SelChange comes before the pick takes effect: a handler clearing the text does not undo it
+            if (SelectedIndex != intPick && intPick < Items.Count)
+            {
+                _reverting = true;
+                SelectedIndex = intPick;
+                _reverting = false;
             }
             _lastIndex = SelectedIndex;
             if (SelectedIndex >= 0) _freeText = "";

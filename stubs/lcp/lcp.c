@@ -135,14 +135,14 @@ static int byte_of(int f) { return dev.val[f][0][0]; }
 
 static int slot_of(int f)
 {
-    int cal = byte_of(F_LCRF_CalibrationNumber_NE), tax = byte_of(F_LCRF_POSTaxCategory);
+    int cal = byte_of(F_LCRF_CalibrationNumber_NE), tax = byte_of(F_POS_TAX_CATEGORY_NUMBER);
     int cash = byte_of(F_LCRF_POSCashDiscountNumber), vol = byte_of(F_LCRF_POSVolumeDiscountNumber);
     switch (def_of[f]->bank) {
     case B_C: return cal;
     case B_L: return cal * 10 + byte_of(F_SELECTED_LINEARIZATION_POINT_NUMBER);
     case B_P: return get_i16(dev.val[F_LCRF_POSProductNumber][0]);
     case B_T: return tax;
-    case B_I: return tax * 10 + byte_of(F_LCR_POS_TAX_TAXINDEX_UINT8_FIELD);
+    case B_I: return tax * 10 + byte_of(F_LCRF_POSTaxCategory);
     case B_D: return cash;
     case B_DI: return cash * 4 + byte_of(F_POSCashInterval);
     case B_V: return vol;

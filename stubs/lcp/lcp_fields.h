@@ -41,8 +41,8 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_LCRF_POSProductCalibration 30
 #define F_LCRF_CalibrationNumber_NE 31
 #define F_SELECTED_LINEARIZATION_POINT_NUMBER 32
-#define F_LCRF_POSTaxCategory 33
-#define F_LCR_POS_TAX_TAXINDEX_UINT8_FIELD 34
+#define F_POS_TAX_CATEGORY_NUMBER 33
+#define F_LCRF_POSTaxCategory 34
 #define F_LCRF_POSCashDiscountNumber 35
 #define F_POSCashInterval 36
 #define F_LCRF_POSVolumeDiscountNumber 37
@@ -119,7 +119,6 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_LCR_FIELD_CONFIG_POS_PROD_SETPOINT1ACTION 110
 #define F_LCR_FIELD_CONFIG_POS_PROD_SETPOINT2ACTION 111
 #define F_POS_TAX_CATEGORY_NAME 112
-#define F_POS_TAX_CATEGORY_PLU_NUMBER 113
 #define F_LCR_FIELD_CONFIG_POS_TAX_DEFAULTTAXID 114
 #define F_taxcategoryidname 115
 #define F_taxcategoryidtaxtype 116
@@ -259,8 +258,8 @@ static const struct field_def field_table[] = {
     { 30, 50,  2, B_P, "0"}, /* LCRF_POSProductCalibration */
     { 31, 50,  1, B_SC, "0"}, /* LCRF_CalibrationNumber_NE */
     { 32, 50,  1, B_SL, "0"}, /* SELECTED_LINEARIZATION_POINT_NUMBER */
-    { 33, 50,  1, B_ST, "0"}, /* LCRF_POSTaxCategory */
-    { 34, 50,  1, B_SI, "0"}, /* LCR_POS_TAX_TAXINDEX_UINT8_FIELD */
+    { 33, 50,  1, B_ST, "0"}, /* POS_TAX_CATEGORY_NUMBER */
+    { 34, 50,  1, B_SI, "0"}, /* LCRF_POSTaxCategory */
     { 35, 50,  1, B_SD, "0"}, /* LCRF_POSCashDiscountNumber */
     { 36, 50,  1, B_SDI, "0"}, /* POSCashInterval */
     { 37, 50,  1, B_SV, "0"}, /* LCRF_POSVolumeDiscountNumber */
@@ -339,7 +338,6 @@ static const struct field_def field_table[] = {
     {110, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_SETPOINT1ACTION */
     {111, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_SETPOINT2ACTION */
     {112,  0,  2, B_T, ""}, /* POS_TAX_CATEGORY_NAME */
-    {113,  1,  2, B_T, "0"}, /* POS_TAX_CATEGORY_PLU_NUMBER */
     {114, 50,  2, B_T, "0"}, /* LCR_FIELD_CONFIG_POS_TAX_DEFAULTTAXID */
     {115,  0,  2, B_I, ""}, /* taxcategoryidname */
     {116, 50,  2, B_I, "0"}, /* taxcategoryidtaxtype */

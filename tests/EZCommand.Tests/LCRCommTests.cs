@@ -40,6 +40,7 @@ namespace EZCommand.Tests
             // EZCommandFields.xml gives text fields 18 characters
             lcr.FieldLength[(int)LCL.LCR_FIELDS.LCRF_Software_NE] = 18;
             lcr.FieldLength[(int)LCL.LCR_FIELDS.METER_ID] = 18;
+            lcr.FieldLength[(int)LCL.LCR_FIELDS.LCRF_FeaturesActivated] = 4;
             return lcr;
         }
 

@@ -115,7 +115,7 @@ namespace LCRComm
                                     break;
                                 }
                                 int intValue = (intTAG == (int)clsLCPAPI.LCR_FIELDS.LCRF_POSTaxType) ?
-                                    Convert.ToInt32(ByteToInt16String(strValue)) : Convert.ToInt32(strValue.ToCharArray()[0]);
+                                    Convert.ToInt32(strValue) : Convert.ToInt32(strValue.ToCharArray()[0]);
                                 if ((intTAG == (int)clsLCPAPI.LCR_FIELDS.LCRF_POSCashDiscountNumber) ||
                                     (intTAG == (int)clsLCPAPI.LCR_FIELDS.LCRF_POSVolumeDiscountNumber))
                                 {
@@ -124,7 +124,8 @@ namespace LCRComm
                                 }
                                 if (intTAG == (int)clsLCPAPI.LCR_FIELDS.LCRF_POSTaxType)
                                 {
-                                    intValue--;
+                                    // 0 to 2 are the list's types; a tax on tax mask shows as its last item
+                                    intValue = Math.Min(intValue, 3);
                                 }
                                 else if ((intTAG == (int)clsLCPAPI.LCR_FIELDS.LCRF_POSCashDiscountApply) && HideLCR600Fields && (intValue > 3))
                                 {

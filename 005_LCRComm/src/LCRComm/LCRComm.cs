@@ -710,7 +710,7 @@ namespace LCRComm
                 // Retrieve the field information, a string of all the types, a string of all the lengths, and construct a
                 // field handle list out of it
                 //
-                if ((ProcessFieldInformation() && ProcessVersion()) == true)
+                if ((ProcessFieldInformation() && ProcessVersion() && ProcessPOS()) == true)
                 {
                     _strDateFormat = LCPGetField(clsLCPAPI.LCR_FIELDS.LCRF_DateFormat_UL);
                     if (_strDateFormat != "")
@@ -2802,11 +2802,11 @@ namespace LCRComm
                             }
                             if (_bytFieldType[(int)intField] >= ((byte)10))
                             {
-                                // POSTaxType reads two raw characters; other types from 10 up read
+                                // POSTaxType reads a two-byte number; other types from 10 up read
                                 // one.
                                 if (intField == clsLCPAPI.LCR_FIELDS.LCRF_POSTaxType)
                                 {
-                                    strReturn = PtrToStringCodePage(iprData, 2);
+                                    strReturn = ByteToInt16String(PtrToStringCodePage(iprData, 2));
                                 }
                                 else
                                 {
