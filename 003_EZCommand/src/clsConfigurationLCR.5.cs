@@ -612,6 +612,7 @@ namespace EZCommand
                         strLCRTags = clsVariablesCS._clsLCRComm.LCPGetField((LCR_FIELDS)i);
                         switch ((LCR_FIELDS)i)
                         {
+                            case LCR_FIELDS.LCR_FIELD_CONFIG_POS_VOLUME_SENSORCONFIGONRELOAD:
                             case LCR_FIELDS.LCR_FIELD_CONFIG_POS_VOLUME_VOLUMECALCSAMPLETYPE:
                                 if (strLCRTags != "")
                                 {
@@ -753,6 +754,7 @@ namespace EZCommand
                         strLCRTags = clsVariablesCS._clsLCRComm.LCPGetField((LCR_FIELDS)i);
                         switch ((LCR_FIELDS)i)
                         {
+                            case LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP:
                             case LCR_FIELDS.LCR_FIELD_CONFIG_POS_MISC_INDEXUNITS:
                                 if (strLCRTags != "")
                                 {

@@ -46,7 +46,7 @@ namespace EZCommand
                             }
                         }
 
-                        if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.GROSS_PRESET, strPrice))
+                        if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.f_Val_Unit, strPrice))
                         {
                             return false;
                         }
@@ -68,7 +68,7 @@ namespace EZCommand
 
                 // The dataset is updated only after every register write has succeeded. A failed
                 // write returns false before this point.
-                sdrFields = _dstConfiguration.Tables["POSPRODUCT"].Select("Group = '" + strPOSProductNumber + "'" + " AND ID = '" + ((int)clsLCPAPI.LCR_FIELDS.GROSS_PRESET).ToString() + "'");
+                sdrFields = _dstConfiguration.Tables["POSPRODUCT"].Select("Group = '" + strPOSProductNumber + "'" + " AND ID = '" + ((int)clsLCPAPI.LCR_FIELDS.f_Val_Unit).ToString() + "'");
 
                 if (sdrFields != null)
                 {

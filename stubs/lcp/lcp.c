@@ -562,7 +562,7 @@ static u8 set_field(int f, const u8 *in)
     if (max >= 0 || f == F_PRODUCT_NUMBER) {
         v = d->type == 1 ? get_i16(in) : in[0];
         if (f == F_PRODUCT_NUMBER) max = 15;
-        if (v < 0 || v > max || (d->bank == B_SP && v < 1)) return RG_FIELDRANGE;
+        if (v < 0 || v > max) return RG_FIELDRANGE;
         /* the product chosen for delivery is also the product whose settings are shown */
         if (f == F_PRODUCT_NUMBER) dev.val[F_LCRF_CalibrationNumber_NE][0][0] = (u8)v;
     }

@@ -323,12 +323,12 @@ static const struct field_def field_table[] = {
     { 95, 92,  3, B_L, "0"}, /* LCRF_LinearProverQty_WM */
     { 96, 92,  3, B_L, "0"}, /* LCR_FIELD_LINEARIZATION_AS_FOUND_INPUT */
     { 97, 92,  3, B_L, "0"}, /* LCR_FIELD_LINEARIZATION_AS_FOUND_OUTPUT */
-    { 98, 83,  2, B_P, "0"}, /* f_Val_Unit */
+    { 98, 93,  2, B_P, "0"}, /* f_Val_Unit */
     { 99,  4,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u32_ProductCode */
     {100,  0,  2, B_P, ""}, /* FIELD_ntrans_POSProduct_u8_Name */
-    {101,  1,  2, B_P, "0"}, /* POS_PRODUCT_TAX_CATEGORY */
-    {102,  1,  2, B_P, "0"}, /* POS_PRODUCT_DISCOUNT_CATEGORY */
-    {103,  1,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u16_CashDiscountID */
+    {101, 50,  2, B_P, "0"}, /* POS_PRODUCT_TAX_CATEGORY */
+    {102, 50,  2, B_P, "0"}, /* POS_PRODUCT_DISCOUNT_CATEGORY */
+    {103, 50,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u16_CashDiscountID */
     {104, 50,  2, B_P, "0"}, /* POS_PRODUCT_PLU_STATE */
     {105, 50,  2, B_SB, "0"}, /* COMPUTER_BAUD_RATE_SELECTION */
     {106, 50,  2, B_SA, "0"}, /* LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD */

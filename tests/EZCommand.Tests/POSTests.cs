@@ -85,6 +85,152 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void ProductSetup()
+        {
+            // the page shown as a user opens it
+            Find<TabControl>("tabMain").SelectedTab = Find<TabPage>("tbpPOSSettings");
+            Find<TabControl>("tabPOSSettings").SelectedTab = Find<TabPage>("tbpProductSetup");
+            var setup = Find<uclPOSProductSetupDetail>("uclPOSProductSetupDetail1");
+            var product = Find<C1Combo>("cboPOSProductNumber");
+            product.DroppedDown = true;
+            product.DroppedDown = false;
+            Assert.Equal(100, product.ListCount);
+            product.SelectedIndex = 6;
+            Type(Find<TextBox>("txtPOSPSProductName"), "DIESEL");
+            Type(Find<TextBox>("txtPOSPSProductCode"), "42");
+            Type(Find<TextBox>("txtPOSPSPricePerUnit"), "3.129");
+            var tax = Find<C1Combo>("cboPOSPSTaxCategoryNumber");
+            tax.SelectedIndex = 2;
+            clsVariables._clsConfiguration.ctlWalk_Leave(tax, EventArgs.Empty);
+            setup.Save();
+
+            Assert.Equal("DIESEL", Read(LCL.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_Name, LCL.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, 7));
+            Assert.Equal("42", LCR.LCPGetField(LCL.LCR_FIELDS.FIELD_ntrans_POSProduct_u32_ProductCode));
+            Assert.Equal("3.129", LCR.LCPGetField(LCL.LCR_FIELDS.f_Val_Unit));
+            Assert.Equal("\u0002", LCR.LCPGetField(LCL.LCR_FIELDS.POS_PRODUCT_TAX_CATEGORY));
+
+            // Restore reads product 7 back from the register
+            Find<TextBox>("txtPOSPSProductName").Text = "GASOLINE";
+            setup.Clear(true);
+            Assert.Equal("7", product.Text);
+            Assert.Equal("DIESEL", Find<TextBox>("txtPOSPSProductName").Text);
+            Assert.Equal("3", tax.Text);
+        }
+
+        [Fact]
+        public void VolumeAndCashDiscounts()
+        {
+            var volume = Find<uclPOSVolumeDiscount>("uclPOSVolumeDiscount1");
+            volume.Activate();
+            Pick(Find<C1Combo>("cboPOSVolVolumeDiscountNumber"), volume.cboPOSVolVolumeDiscountNumber_BeforeOpen, 4);
+            Type(Find<TextBox>("txtPOSVolVolumeDiscountName"), "FLEET");
+            Find<TextBox>("txtPOSVolVolumeDiscountAmount1").Text = "500";
+            Find<TextBox>("txtPOSVolVolumeDiscountPercent1").Text = "2.5";
+            volume.Save();
+            Assert.Equal("FLEET", Read(LCL.LCR_FIELDS.POS_VOL_NAME, LCL.LCR_FIELDS.POS_VOL_NUMBER, 4));
+            Assert.Equal("500.0", Read(LCL.LCR_FIELDS.POS_VOL_AMOUNT, LCL.LCR_FIELDS.POS_VOL_INTERVAL, 1));
+            Assert.Equal("2.50", LCR.LCPGetField(LCL.LCR_FIELDS.POS_VOL_PERCENT));
+
+            var cash = Find<uclPOSCashDiscount>("uclPOSCashDiscount1");
+            cash.Activate();
+            Pick(Find<C1Combo>("cboPOSCashCashDiscountNumber"), cash.cboPOSCashCashDiscountNumber_BeforeOpen, 1);
+            Type(Find<TextBox>("txtPOSCashCashDiscountName"), "NET 10");
+            Find<TextBox>("txtPOSCashCashDiscountDays0").Text = "10";
+            Find<TextBox>("txtPOSCashCashDiscountPercent0").Text = "2";
+            Find<TextBox>("txtPOSCashCashDiscountDays2").Text = "30";
+            cash.Save();
+            Assert.Equal("NET 10", Read(LCL.LCR_FIELDS.POSCashName, LCL.LCR_FIELDS.POSCashNumber, 1));
+            Assert.Equal("10", Read(LCL.LCR_FIELDS.POSCashDays, LCL.LCR_FIELDS.POSCashInterval, 0));
+            Assert.Equal("2.00", LCR.LCPGetField(LCL.LCR_FIELDS.POSCashPercent));
+            Assert.Equal("30", Read(LCL.LCR_FIELDS.POSCashDays, LCL.LCR_FIELDS.POSCashInterval, 2));
+
+            // shown again from the register
+            cash.Activate();
+            Assert.Equal("10", Find<TextBox>("txtPOSCashCashDiscountDays0").Text);
+            Assert.Equal("30", Find<TextBox>("txtPOSCashCashDiscountDays2").Text);
+        }
+
+        [Fact]
+        public void MiscellaneousCharge()
+        {
+            var misc = Find<uclPOSMiscellaneousCharges>("uclPOSMiscellaneousCharges1");
+            misc.Activate();
+            var number = Find<C1Combo>("cboPOSMiscMiscellaneousChargeNumber");
+            number.DroppedDown = true;
+            number.DroppedDown = false;
+            number.SelectedIndex = 3;
+            Type(Find<TextBox>("txtPOSMiscMiscellaneousChargeName"), "HAZMAT");
+            Type(Find<TextBox>("txtPOSMiscMiscellaneousChargeAmount"), "12.5");
+            var tax = Find<C1Combo>("cboPOSMiscTaxCategoryNumber");
+            tax.SelectedIndex = 1;
+            clsVariables._clsConfiguration.ctlWalk_Leave(tax, EventArgs.Empty);
+            misc.Save();
+
+            Assert.Equal("HAZMAT", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 3));
+            Assert.Equal("12.5000", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_UNIT_PRICE));
+            Assert.Equal("\u0001", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP));
+        }
+
+        [Fact]
+        public void AllProductSettingsAndPriceUpdate()
+        {
+            var all = Find<uclPOSAllProductSettings>("uclPOSAllProductSettings1");
+            all.Activate();
+            var lockPrice = Find<C1Combo>("cboPOSAllLockPrice");
+            lockPrice.SelectedIndex = 1;
+            clsVariables._clsConfiguration.ctlWalk_Leave(lockPrice, EventArgs.Empty);
+            all.Save();
+            Assert.Equal("\u0001", LCR.LCPGetField((LCL.LCR_FIELDS)Convert.ToInt32(lockPrice.Tag.ToString().Split('|')[0])));
+
+            var prices = Find<uclPOSPriceUpdate>("uclPOSPriceUpdate1");
+            prices.Activate();
+            var grid = Find<DataGridView>("dgdPOSPU");
+            Assert.Equal(100, grid.Rows.Count);
+            grid[0, 4].Value = "2.5";
+            prices.Save();
+            Assert.Equal("2.500", Read(LCL.LCR_FIELDS.f_Val_Unit, LCL.LCR_FIELDS.PRODUCT, 5));
+        }
+
+        [Fact]
+        public void SavePOSThenUpdateLCRPOS()
+        {
+            // a misc charge on the register, saved with the POS settings to a configuration file
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, "5"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, "FREIGHT"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP, "4"));
+            string file = Path.Combine(Path.GetTempPath(), "pos-" + Guid.NewGuid() + ".xml");
+            clsVariables._clsConfiguration.FQN = file;
+            _main.ConfigurationSave(true);
+            var saved = new System.Data.DataSet();
+            saved.ReadXml(file);
+            Assert.Equal(new[] { "FREIGHT", "4" }, saved.Tables["POSMISC"].Select("Group = '6' AND ID IN ('133', '135')", "ID").Select(r => r["Value"]).ToArray());
+
+            // the register changed since, then the file is sent back: POS settings only
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, "5"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, "OTHER"));
+            string[] results = null;
+            var closer = new Timer { Interval = 200 };
+            closer.Tick += (o, e) =>
+            {
+                foreach (Form f in Application.OpenForms.Cast<Form>().ToArray())
+                    if (f is frmMessage)
+                    {
+                        results = ((ListBox)f.Controls[0]).Items.Cast<string>().ToArray();
+                        f.Close();
+                    }
+            };
+            closer.Start();
+            Assert.True(clsVariables._clsConfiguration.WriteConfigurationToLCR(_main, true, false));
+            closer.Dispose();
+            Assert.Equal("FREIGHT", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 5));
+            Assert.Equal("\u0004", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP));
+            // what the user unlocked may be written; the weights and measures fields are refused
+            Assert.Contains(results, r => r.Contains("ERROR: 35") && r.Contains("linearization point"));
+            Assert.DoesNotContain(results, r => r.Contains("POS") || r.Contains("MISC") || r.Contains("113"));
+            File.Delete(file);
+        }
+
+        [Fact]
         public void TaxWithTaxOnTax()
         {
             var tax = Find<uclPOSTax>("uclPOSTax1");
@@ -125,6 +271,51 @@ namespace EZCommand.Tests
             Assert.Equal("LOCAL", Find<TextBox>("txtPOSTaxTaxCategoryIDName1").Text);
             Assert.Equal(3, Find<C1Combo>("cboPOSTaxTaxCategoryIDType1").SelectedIndex);
             Assert.Equal(0x4u, LCR.GetTaxOnTax(1));
+        }
+
+        // the rules the pages rest on
+
+        [Fact]
+        public void WriteTheRegisterRefusesStaysPending()
+        {
+            var misc = Find<uclPOSMiscellaneousCharges>("uclPOSMiscellaneousCharges1");
+            misc.Activate();
+            var number = Find<C1Combo>("cboPOSMiscMiscellaneousChargeNumber");
+            number.SelectedIndex = 0;
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, ""));
+            LCR.RetrieveSecurityLevel();
+            Type(Find<TextBox>("txtPOSMiscMiscellaneousChargeName"), "DELIVERY");
+            misc.Save();
+            int name = (int)LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME;
+            Assert.Equal("", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 0));
+            Assert.Equal(1, LCR.FieldChanged[name]);
+
+            // once unlocked, the next Apply writes it
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, "1"));
+            LCR.RetrieveSecurityLevel();
+            misc.Save();
+            Assert.Equal("DELIVERY", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 0));
+            Assert.Equal(0, LCR.FieldChanged[name]);
+        }
+
+        [Fact]
+        public void TaxOnTaxNeitherOnItselfNorInACircle()
+        {
+            LCR.SetTaxOnTax(0, 0x10);   // A is charged on C
+            using (var dialog = new frmTaxOnTax())
+            {
+                dialog._uclTaxOnTax.EnableForm = true;
+                dialog._uclTaxOnTax.TaxIDIndex = 2;
+                dialog.Show();
+                Func<string, CheckBox> box = n => (CheckBox)dialog.Controls.Find("chkTaxOnTax" + n, true)[0];
+                Assert.False(box("C").Enabled);
+                Assert.False(box("A").Enabled);
+                Assert.True(box("B").Enabled);
+                box("B").Checked = true;
+                box("J").Checked = true;
+                ((Button)dialog.Controls.Find("btnTaxOnTaxSave", true)[0]).PerformClick();
+            }
+            Assert.Equal(0x8u | 0x800u, LCR.GetTaxOnTax(2));
         }
     }
 }
