@@ -729,11 +729,14 @@ namespace EZCommand
                 _frmProgress.ShowDialog(l_frmMain);
 
                 // The cancel handler is removed before the form is disposed, so the form holds no
-                // reference back to this object.
+                // reference back to this object; ConfigurationSendCompleted may have done so.
+                if (_frmProgress != null)
+                {
                 _frmProgress.EventUserCancel -= new frmProgress.dlgEventUserCancel(_frmProgress_EventUserCancel);
                 //CLOSE DIALOG
                 _frmProgress.Dispose();
                 _frmProgress = null;
+                }
 
                 StatusDisplay("Successfully downloaded configuration to the LCR.", false, false, false);
 

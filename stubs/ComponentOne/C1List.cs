@@ -162,9 +162,10 @@ namespace C1.Win.C1List
         public int WillChangeToIndex { get; private set; } = -1;
         public string WillChangeToText { get; private set; } = "";
 
+        /// <summary>Column 0 of the row selected before the change a SelChange handler is asked about.</summary>
         public new string SelectedText
         {
-            get { return SelectedIndex < 0 ? "" : Items[SelectedIndex].ToString(); }
+            get { return _lastIndex < 0 || _lastIndex >= Items.Count ? "" : Items[_lastIndex].ToString(); }
         }
 
         public void AddItem(string strRow)
@@ -226,6 +227,13 @@ namespace C1.Win.C1List
 
         protected override void OnDropDown(EventArgs e)
         {
+            if (_reopening)
+            {
+                _reopening = false;
+                base.OnDropDown(e);
+                return;
+            }
+            int intCount = Items.Count;
             CancelEventArgs args = new CancelEventArgs();
             BeforeOpen?.Invoke(this, args);
             base.OnDropDown(e);
@@ -233,7 +241,14 @@ namespace C1.Win.C1List
             {
                 DroppedDown = false;
             }
+            else if (Items.Count != intCount && IsHandleCreated)
+            {
+                // the list BeforeOpen built shows when the list opens again
+                _reopening = true;
+                BeginInvoke((MethodInvoker)delegate { DroppedDown = false; DroppedDown = true; });
+            }
         }
+        private bool _reopening;
 
         protected override void OnDrawItem(DrawItemEventArgs e)
         {

@@ -9,6 +9,7 @@
  */
 #include <errno.h>
 #include <fcntl.h>
+#include <limits.h>
 #include <stdlib.h>
 #include <string.h>
 #include <strings.h>
@@ -239,11 +240,22 @@ EXPORT unsigned char SLFAbortSession(void)
     return close_all();
 }
 
+/* A Windows caller may separate folders with '\\': the file is opened here with '/'. */
+static const char *host_path(const char *path, char *buf)
+{
+    size_t i;
+    if (path == NULL) return NULL;
+    for (i = 0; path[i] && i < PATH_MAX - 1; i++) buf[i] = path[i] == '\\' ? '/' : path[i];
+    buf[i] = 0;
+    return buf;
+}
+
 /* Starts a new file: its keys follow through SLFCreateKey, then SLFFinalizeCreate. */
 EXPORT unsigned char SLFCreateFile(const char *path, unsigned short recSize, unsigned char encrypted,
                                    const unsigned char *publicKey, const char *name,
                                    unsigned short fileID)
 {
+    char pb[PATH_MAX];
     SLFHeader hdr;
     int fd, rc;
     if (path == NULL || *path == 0 || recSize == 0) return SLF_PARAMETER;
@@ -255,7 +267,7 @@ EXPORT unsigned char SLFCreateFile(const char *path, unsigned short recSize, uns
     hdr.encrypted = encrypted;
     if (publicKey) memcpy(hdr.publicKey, publicKey, SLF_PUBLIC_KEY_SIZE);
     if (name) strncpy(hdr.name, name, SLF_NAME_SIZE - 1);
-    fd = open(path, O_RDWR | O_CREAT | O_TRUNC, 0644);
+    fd = open(host_path(path, pb), O_RDWR | O_CREAT | O_TRUNC, 0644);
     if (fd < 0) return SLF_OPEN;
     rc = write_header(fd, &hdr);
     close(fd);
@@ -265,9 +277,10 @@ EXPORT unsigned char SLFCreateFile(const char *path, unsigned short recSize, uns
 EXPORT unsigned char SLFCreateKey(const char *path, unsigned char keyType, unsigned short keyOffset,
                                   unsigned short keySize, unsigned short *keyID)
 {
+    char pb[PATH_MAX];
     SLFHeader hdr;
     int fd, rc;
-    fd = open(path, O_RDWR);
+    fd = open(host_path(path, pb), O_RDWR);
     if (fd < 0) return SLF_FILE_NOT_FOUND;
     rc = read_header(fd, &hdr);
     if (rc == SLF_OK && hdr.finalized) rc = SLF_FINALIZED;
@@ -287,9 +300,10 @@ EXPORT unsigned char SLFCreateKey(const char *path, unsigned char keyType, unsig
 
 EXPORT unsigned char SLFFinalizeCreate(const char *path)
 {
+    char pb[PATH_MAX];
     SLFHeader hdr;
     int fd, rc;
-    fd = open(path, O_RDWR);
+    fd = open(host_path(path, pb), O_RDWR);
     if (fd < 0) return SLF_FILE_NOT_FOUND;
     rc = read_header(fd, &hdr);
     if (rc == SLF_OK && hdr.finalized) rc = SLF_FINALIZED;
@@ -304,6 +318,7 @@ EXPORT unsigned char SLFFinalizeCreate(const char *path)
 /* access: 0 read only, 1 read/write. The first record becomes the current one. */
 EXPORT unsigned char SLFOpenFile(const char *path, unsigned char access, unsigned short *fx)
 {
+    char pb[PATH_MAX];
     SLFView v;
     long i;
     int fd, rc, n;
@@ -312,7 +327,7 @@ EXPORT unsigned char SLFOpenFile(const char *path, unsigned char access, unsigne
     for (n = 1; n <= SLF_MAX_HANDLES && handles[n].used; n++)
         ;
     if (n > SLF_MAX_HANDLES) return SLF_NO_HANDLES;
-    fd = open(path, access ? O_RDWR : O_RDONLY);
+    fd = open(host_path(path, pb), access ? O_RDWR : O_RDONLY);
     if (fd < 0) return errno == ENOENT ? SLF_FILE_NOT_FOUND : SLF_OPEN;
     rc = read_header(fd, &v.hdr);
     if (rc == SLF_OK && !v.hdr.finalized) rc = SLF_NOT_FINALIZED;
@@ -335,9 +350,10 @@ EXPORT unsigned char SLFOpenFile(const char *path, unsigned char access, unsigne
 
 EXPORT unsigned char SLFDeleteFile(const char *path)
 {
+    char pb[PATH_MAX];
     if (path == NULL) return SLF_PARAMETER;
-    if (access(path, F_OK) != 0) return SLF_FILE_NOT_FOUND;
-    return unlink(path) == 0 ? SLF_OK : SLF_UNLINK;
+    if (access(host_path(path, pb), F_OK) != 0) return SLF_FILE_NOT_FOUND;
+    return unlink(pb) == 0 ? SLF_OK : SLF_UNLINK;
 }
 
 EXPORT unsigned char SLFFileInfo(unsigned short fx, SLFFileInformation *info)

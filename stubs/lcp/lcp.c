@@ -477,7 +477,8 @@ static u8 compute(int f, const u8 *in)
         /* the prover's quantity against the meter's gross of the last calibration run */
         p = get_f(in);
         g = run.cal_gross;
-        if (p <= 0) return RG_FIELDRANGE;
+        if (p == 0) return 0xFF;    /* no prover reading: kept, nothing worked out */
+        if (p < 0) return RG_FIELDRANGE;
         if (g <= 0) return RG_BADSTATE;
         put_f(cell(F_CAL_SUB_QUANTITY), (float)(get_f(cell(F_CAL_SUB_QUANTITY)) * g / p));
         put_f(cell(F_CALCULATED_METER_FACTOR), (float)(p / g));
@@ -489,7 +490,8 @@ static u8 compute(int f, const u8 *in)
     case F_LCRF_LinearProverQty_WM:
         p = get_f(in);
         g = run.cal_gross;
-        if (p <= 0) return RG_FIELDRANGE;
+        if (p == 0) return 0xFF;    /* no prover reading: kept, nothing worked out */
+        if (p < 0) return RG_FIELDRANGE;
         if (g <= 0) return RG_BADSTATE;
         put_f(cell(F_PCT_ERROR), (float)((g - p) / p * 100));
         return OK;
@@ -507,8 +509,8 @@ static u8 compute(int f, const u8 *in)
     case F_LCRF_FactoryKey_AE:
         return PROTECTED;   /* no activation key is accepted here */
     case F_LCRF_LCRReset_FL:
-        /* back to a new register's settings, on the same node */
-        if (in[0] == 0) return OK;
+        /* 0 resets: back to a new register's settings, on the same node; 1 is none */
+        if (in[0] != 0) return OK;
         point = dev.node;
         set_defaults();
         dev.node = (u8)point;

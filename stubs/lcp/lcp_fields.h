@@ -242,7 +242,7 @@ static const struct field_def field_table[] = {
     { 12, 50,  2, B_G, "0"}, /* PRESET_TYPE */
     { 13, 50,  3, B_G, "0"}, /* LCRF_Security_UL */
     { 14,  0,  4, B_G, ""}, /* LCRF_FactoryKey_AE */
-    { 15, 50,  4, B_G, "0"}, /* LCRF_LCRReset_FL */
+    { 15, 50,  3, B_G, "1"}, /* LCRF_LCRReset_FL */
     { 16,  0,  0, B_G, ""}, /* LCR_FIELD_PASSWORD */
     { 17,  0,  2, B_G, ""}, /* PASSWORD_OLD_1 */
     { 18,  0,  2, B_G, ""}, /* PASSWORD_CHANGE_1 */
@@ -369,7 +369,7 @@ static const struct field_def field_table[] = {
     {142, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_SETPOINT2ACTION */
     {144, 91,  9, B_G, "0"}, /* LCR_FIELD_SS_TEMP_OFFSET */
     {145, 91,  3, B_G, "0"}, /* LCRF_Temp_WM */
-    {146, 50,  9, B_G, "250"}, /* DEVICE_NETWORK_NODE_ADDRESS */
+    {146, 50,  2, B_G, "250"}, /* DEVICE_NETWORK_NODE_ADDRESS */
     {147, 91,  2, B_A, "0"}, /* LCR_AIR_DELAY_FLOAT_FIELD */
     {148, 50,  2, B_B, "2"}, /* COMPUTER_BAUD_RATE */
     {149, 50,  2, B_G, "0"}, /* ACTION */
