@@ -9,7 +9,6 @@ namespace EZCommand {
     using C1.Win.C1Input;
     using C1.Win.C1List;
 
-    using LCRLoader;
     using OldLoader;
     using NewLoader;
     using NLog;

@@ -1,5 +1,4 @@
 using C1.Win.C1List;
-using LCRLoader;
 using ManagedSLF;
 using System;
 using System.Linq;

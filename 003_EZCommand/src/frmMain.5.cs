@@ -236,7 +236,7 @@ namespace EZCommand
                 #region "Flash Software"
                 // The three loaders declare their own delegate types, but all of them share
                 // ucl_UpdateStatus.
-                uclLCRLoader1.UpdateStatus += new LCRLoader.uclLCRLoader.dlgStatus(ucl_UpdateStatus);
+                uclLCRLoader1.UpdateStatus += new NewLoader.uclNewLoader.dlgStatus(ucl_UpdateStatus);
                 uclOldLoader1.UpdateStatus += new SystemFrameworkCS.dlgStatus(ucl_UpdateStatus);                
                 uclNewLoader1.UpdateStatus += new NewLoader.uclNewLoader.dlgStatus(ucl_UpdateStatus);
                 uclNewLoader1.CommunicationFailed += new NewLoader.uclNewLoader.dlgCommunicationFailed(ucl_CommunicationFailed);

@@ -9,7 +9,6 @@ using C1.Win.C1Input;
 using NLog;
 using SystemFrameworkCS;
 
-using LCRLoader;
 
 using SLF;
 

@@ -56,7 +56,7 @@ namespace EZCommand {
             this.tbpFlashSoftware = new System.Windows.Forms.TabPage();
             this.tabFlashSoftware = new System.Windows.Forms.TabControl();
             this.tbpFlashLCRPlusPlus = new System.Windows.Forms.TabPage();
-            this.uclLCRLoader1 = new LCRLoader.uclLCRLoader();
+            this.uclLCRLoader1 = new NewLoader.uclNewLoader();
             this.tbpFlashLCR = new System.Windows.Forms.TabPage();
             this.uclOldLoader1 = new OldLoader.uclOldLoader();
             this.tbpFlashLCR600 = new System.Windows.Forms.TabPage();

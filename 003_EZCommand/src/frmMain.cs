@@ -168,7 +168,7 @@ namespace EZCommand
 		private TabControl tabFlashSoftware;
 		private TabPage tbpFlashLCRPlusPlus;
 		private TabPage tbpFlashLCR;
-		private LCRLoader.uclLCRLoader uclLCRLoader1;
+		private NewLoader.uclNewLoader uclLCRLoader1;
 		private OldLoader.uclOldLoader uclOldLoader1;
 		private ToolStripMenuItem mimToolsRefreshEnabled;
 		private ToolStripButton tsbRefreshEnable;
