@@ -368,7 +368,7 @@ namespace EZCommand
                             // Lookups use the calibration number plus one, so "0" looks up "1".
                             // Text that is not a number from 0 to 255 throws and ends the whole
                             // load.
-                            dgdPOSPU[(int)POS_PRICE_GRID.PG_CALIBRATION_NAME, iRow].Value = clsVariables._clsConfiguration.CalibrationFieldLookup((Convert.ToByte(sCalibrationNumber) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Desc, true, false);
+                            dgdPOSPU[(int)POS_PRICE_GRID.PG_CALIBRATION_NAME, iRow].Value = clsVariables._clsConfiguration.CalibrationFieldLookup(((clsVariablesCS._clsLCRComm.IsConnected ? Convert.ToByte(sCalibrationNumber.ToCharArray()[0]) : Convert.ToByte(sCalibrationNumber)) + 1).ToString(), clsLCPAPI.LCR_FIELDS.f_Cal_Desc, true, false);
 
                             // Product 100 passes true as the final lookup argument, where all
                             // other products pass false.

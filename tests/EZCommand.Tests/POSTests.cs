@@ -182,10 +182,15 @@ namespace EZCommand.Tests
             all.Save();
             Assert.Equal("\u0001", LCR.LCPGetField((LCL.LCR_FIELDS)Convert.ToInt32(lockPrice.Tag.ToString().Split('|')[0])));
 
+            // a named product shows with its calibration, and the list goes on past it
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.PRODUCT, "2"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.f_PLU_Remote, "GAS"));
             var prices = Find<uclPOSPriceUpdate>("uclPOSPriceUpdate1");
             prices.Activate();
             var grid = Find<DataGridView>("dgdPOSPU");
             Assert.Equal(100, grid.Rows.Count);
+            Assert.Equal("GAS", grid[2, 1].Value);
+            Assert.Equal("PRODUCT", grid[3, 1].Value);
             grid[0, 4].Value = "2.5";
             prices.Save();
             Assert.Equal("2.500", Read(LCL.LCR_FIELDS.f_Val_Unit, LCL.LCR_FIELDS.PRODUCT, 5));

@@ -289,7 +289,8 @@ namespace LCRComm
             LCR_FIELD_LINEARIZATION_AS_FOUND_OUTPUT = 97,
             f_Val_Unit = 98,
             FIELD_ntrans_POSProduct_u32_ProductCode = 99,
-            POS_PRODUCT_PLU_NUMBER = FIELD_ntrans_POSProduct_u32_ProductCode,
+            // a one-byte product field (the lookup reads it as a character), not the product code
+            POS_PRODUCT_PLU_NUMBER = 27,
             FIELD_ntrans_POSProduct_u8_Name = 100,
             LCR_POS_PRODUCT_CLEANAME_FIELD = FIELD_ntrans_POSProduct_u8_Name,
             f_PLU_Remote = FIELD_ntrans_POSProduct_u8_Name,
