@@ -308,7 +308,7 @@ static u8 machine_status(void)
 static void fill_status(LCRStatus *st)
 {
     advance();
-    st->deliveryCode = (run.active ? 0x0400 : 0) | (run.flowing ? 0x0008 : 0);
+    st->deliveryCode = (run.active ? 0x0400 : 0) | (run.flowing ? 0x0008 | 0x0004 : 0);  /* 0x4 flow active */
     st->deliveryStatus = 0;
     st->printerStatus = printing() ? (0x80 | run.print_kind) : 0;
 }

@@ -1,0 +1,189 @@
+using System;
+using System.Reflection;
+using System.Threading;
+using System.Windows.Forms;
+using C1.Win.C1List;
+using Xunit;
+using LCL = LCRComm.clsLCPAPI;
+
+namespace EZCommand.Tests
+{
+    // The Registration pages connected to the LCR stand-in: each page's own jobs, its Apply
+    // (Save) and Restore (Clear), and what the register computes or refuses.
+    public class RegistrationTests
+    {
+        private static Control Page(frmMain main, string strPage, string strTab)
+        {
+            var tabs = Ez.Find<TabControl>(main, "tabRegistration");
+            tabs.SelectedTab = Ez.Find<TabPage>(main, strTab);
+            Application.DoEvents();
+            return Ez.Find<Control>(main, strPage);
+        }
+
+        private static string Status(frmMain main)
+        {
+            return Ez.Find<TextBox>(main, "lblStatus").Text;
+        }
+
+        private static void Unlock(string strPassword)
+        {
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, strPassword));
+            Assert.True(Ez.Lcr.RetrieveSecurityLevel());
+        }
+
+        [Fact]
+        public void PresetsFromGrossAndFromPriceWithAndWithoutPOS()
+        {
+            frmMain main = Ez.Open("presets");
+            Ez.Connect(main);
+            Control page = Page(main, "uclPresetAndDelivery1", "tbpPresetAndDelivery");
+
+            // a key in the gross preset asks for the preset pair, written when it is left
+            var gross = Ez.Find<TextBox>(page, "txtRegPDGrossPreset");
+            gross.Text = "7";
+            clsVariables._clsFields.ctlWalk_KeyDown(gross, new KeyEventArgs(Keys.D7));
+            Ez.Call(page, "txtRegPDGrossPreset_Leave", gross, EventArgs.Empty);
+            Assert.Equal("7.0", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.GROSS_PRESET));
+            Assert.Equal("0.0", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.NET_PRESET));
+
+            // Restore reads the register again
+            gross.Text = "99";
+            ((SystemFrameworkCS.ifcUserControl)page).Clear(true);
+            Assert.Equal("7.0", gross.Text);
+
+            // price 100 at 2.50 + 0.50 a unit and 10 % tax buys 30.3 units (truncated to the
+            // register's one decimal): with POS the register works it out, without the program
+            Unlock("1");
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.PER_UNIT_PRICE, "2.5"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.PER_UNIT_TAX, "0.5"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.PERCENT_TAX, "10"));
+            foreach (bool blnPOS in new[] { true, false })
+            {
+                typeof(LCRComm.LCRComm).GetField("_blnPOSInstalled", BindingFlags.Instance | BindingFlags.NonPublic).SetValue(Ez.Lcr, blnPOS);
+                Ez.Find<TextBox>(page, "txtRegPDPricePerUnit").Text = "2.5";
+                Ez.Find<TextBox>(page, "txtRegPDTaxPerUnit").Text = "0.5";
+                Ez.Find<TextBox>(page, "txtRegPDPercentTax").Text = "10";
+                Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.GROSS_PRESET, "0"));
+                var price = Ez.Find<TextBox>(page, "txtRegPDPricePreset");
+                price.Text = "100";
+                Ez.Call(page, "txtRegPDPricePreset_KeyDown", price, EventArgs.Empty);
+                Ez.Call(page, "txtRegPDPricePreset_Leave", price, EventArgs.Empty);
+                Assert.Equal("30.3", gross.Text);
+                Assert.Equal("30.3", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.GROSS_PRESET));
+            }
+            Ez.Close(main);
+        }
+
+        [Fact]
+        public void GeneralSetupSetsTheClockAndAWrongDateIsRefused()
+        {
+            frmMain main = Ez.Open("general");
+            Ez.Connect(main);
+            Control page = Page(main, "uclGeneralSetup1", "tbpGeneralSetup");
+            // fields 20 and 21: the date and the time, which the page flags itself
+            Ez.Find<Control>(page, "dtpRegGSTime").Text = "10:30:00";
+            Ez.Lcr.FieldChanged[21] = 1;
+            ((SystemFrameworkCS.ifcUserControl)page).Save();
+            Assert.StartsWith("10:30", Ez.Lcr.LCPGetField((LCL.LCR_FIELDS)21));
+            Assert.Equal("Successfully wrote General Setup fields to the LCR", Status(main));
+
+            // the register refuses a 13th month: the page says so and keeps the change pending
+            Ez.Find<Control>(page, "dtpRegGSDate").Text = "13/45/26";
+            Ez.Lcr.FieldChanged[20] = 1;
+            ((SystemFrameworkCS.ifcUserControl)page).Save();
+            Assert.StartsWith("Red fields", Status(main));
+            Assert.Equal(1, Ez.Lcr.FieldChanged[20]);
+            Ez.Close(main);
+        }
+
+        [Fact]
+        public void SystemSetupTemperatureOffsetAndNodeAddress()
+        {
+            frmMain main = Ez.Open("system");
+            Ez.Connect(main);
+            Control page = Page(main, "uclSystemSetup1", "tbpSystemSetup");
+            Unlock("2");
+            Ez.Find<TextBox>(page, "txtRegSSTemperature").Text = "70.0";
+            Ez.Call(page, "btnRegSSSendTemperature_Click", null, EventArgs.Empty);
+            Assert.Equal("10.0", Ez.Find<TextBox>(page, "txtRegSSTemperatureOffset").Text);
+
+            Ez.Find<TextBox>(page, "txtNewNode").Text = "17";
+            Ez.Call(page, "btnNewNode_Click", null, EventArgs.Empty);
+            Application.DoEvents();
+            Assert.Equal(17, Ez.Lcr.Node);
+            Assert.EndsWith("(Node 17)", Ez.Find<StatusStrip>(main, "sbrMain").Items["sllStatus"].Text);
+            Ez.Close(main);
+        }
+
+        [Fact]
+        public void CalibrationSelectionCompensationProvingAndLinearization()
+        {
+            frmMain main = Ez.Open("calibration");
+            Ez.Connect(main);
+            Control page = Page(main, "uclCalibrationSetup1", "tbpCalibrationSetup");
+            Unlock("2");
+
+            // the calibration list is read from the register when it opens; choosing 3 loads it
+            var calibration = Ez.Find<C1Combo>(page, "cboRegCSCalibrationNumber");
+            Ez.Call(page, "cboRegCSCalibrationNumber_BeforeOpen", calibration, new System.ComponentModel.CancelEventArgs());
+            Assert.Equal(16, calibration.ListCount);
+            calibration.SelectedIndex = 2;
+            Assert.Equal("\u0002", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.LCRF_CalibrationNumber_NE));
+            Assert.Equal(3, clsVariables._clsConfiguration.ProductNumber);
+
+            Ez.Find<C1Combo>(page, "cboRegCSCompensationType").SelectedIndex = 1;
+            Assert.False(Ez.Lcr.LCPCalibrationCompensationIsNone());
+
+            // a proving run: the register's K-factor follows the prover against its meter
+            Ez.Call(page, "btnRegCSBeginCalibration_Click", null, EventArgs.Empty);
+            Thread.Sleep(1500);
+            Ez.Call(page, "btnRegCSEndCalibration_Click", null, EventArgs.Empty);
+            Ez.Find<TextBox>(page, "txtRegCSProverQuantity").Text = "1.00";
+            Ez.Call(page, "btnRegCSSendProverQuantity_Click", null, EventArgs.Empty);
+            double dblFactor = Convert.ToDouble(Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.CALCULATED_METER_FACTOR));
+            Assert.InRange(dblFactor, 0.5, 0.8);
+            Assert.Equal(100 / dblFactor, Convert.ToDouble(Ez.Find<TextBox>(page, "txtRegCSPulsePerUnit").Text), 0);
+
+            // linearization point 3: its % error from the linear prover quantity
+            Ez.Find<C1Combo>(page, "cboRegCSPointNumber").SelectedIndex = 2;
+            Assert.Equal("\u0002", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.SELECTED_LINEARIZATION_POINT_NUMBER));
+            Ez.Find<TextBox>(page, "txtRegCSLinearProverQuantity").Text = "2.00";
+            Ez.Call(page, "btnRegCSSendLinearProverQuantity_Click", null, EventArgs.Empty);
+            Assert.Equal((1 / dblFactor - 2) / 2 * 100, Convert.ToDouble(Ez.Find<TextBox>(page, "txtRegCSPercentError").Text), 1);
+            Ez.Close(main);
+        }
+
+        [Fact]
+        public void SecurityLevelsFactoryResetAndLeavingFactoryMode()
+        {
+            frmMain main = Ez.Open("security");
+            Ez.Connect(main);
+            Ez.Find<Button>(main, "btnRun").PerformClick();
+            Control diagnostics = Page(main, "uclDiagnostics1", "tbpDiagnostics");
+            Assert.True(Ez.Lcr.RetrieveDeliveryStatus());
+            ((uclDiagnostics)diagnostics).UpdateBitFields();
+            Assert.Equal("Yes", Ez.Find<TextBox>(diagnostics, "txtRegDiagFlowActive").Text);
+            Ez.Find<Button>(main, "btnPrint").PerformClick();
+
+            Control page = Page(main, "uclSecurity1", "tbpSecurity");
+            Ez.Find<TextBox>(page, "txtRegSecUserKey").Text = "2";
+            Ez.Lcr.FieldChanged[(int)LCL.LCR_FIELDS.LCR_FIELD_PASSWORD] = 1;
+            ((SystemFrameworkCS.ifcUserControl)page).Save();
+            Assert.True(Ez.Lcr.RetrieveSecurityLevel());
+            Assert.Equal(3, Ez.Lcr.CurrentSecurity);
+            clsVariables._clsFields.CheckFieldSecurity(page.Controls);   // as the live refresh does
+
+            // a reset leaves a new register in factory mode; leaving the page ends it
+            Ez.Find<C1Combo>(page, "cboRegSecLCRReset").SelectedIndex = 0;
+            Ez.Lcr.FieldChanged[(int)LCL.LCR_FIELDS.LCRF_LCRReset_FL] = 1;
+            ((SystemFrameworkCS.ifcUserControl)page).Save();
+            Assert.Equal(1, Ez.Find<C1Combo>(page, "cboRegSecLCRReset").SelectedIndex);
+            Assert.True(Ez.Lcr.RetrieveSecurityLevel());
+            Assert.Equal(4, Ez.Lcr.CurrentSecurity);
+            Page(main, "uclGeneralSetup1", "tbpGeneralSetup");
+            Assert.True(Ez.Lcr.RetrieveSecurityLevel());
+            Assert.Equal(1, Ez.Lcr.CurrentSecurity);
+            Ez.Close(main);
+        }
+    }
+}
