@@ -245,12 +245,11 @@ namespace EZCommand
 
                             if (sdrFields.Length > 0)
                             {
-                                // Fields of char type are stored in the XML as a byte value. They
-                                // are converted back to a single character before the switch
-                                // parses them.
+                                // Fields of char type are stored in the XML as a byte value,
+                                // which the switch parses as a number.
                                 if (clsVariablesCS._clsLCRComm.FieldType[intConfigurationFields[j]] == intCharFieldType)
                                 {
-                                    strConversion = Convert.ToChar(Convert.ToByte(sdrFields[0]["Value"])).ToString();
+                                    strConversion = Convert.ToByte(sdrFields[0]["Value"]).ToString();
                                 }
                                 else
                                 {
@@ -394,7 +393,7 @@ namespace EZCommand
                                     {
                                         if (clsVariablesCS._clsLCRComm.FieldType[intCorrectionFields[j]] == intCharFieldType)
                                         {
-                                            strConversion = Convert.ToChar(Convert.ToByte(sdrFields[0]["Value"])).ToString();
+                                            strConversion = Convert.ToByte(sdrFields[0]["Value"]).ToString();
                                         }
                                         else
                                         {
@@ -433,7 +432,7 @@ namespace EZCommand
                                 {
                                     if (clsVariablesCS._clsLCRComm.FieldType[intProductFields[j]] == intCharFieldType)
                                     {
-                                        strConversion = Convert.ToChar(Convert.ToByte(sdrFields[0]["Value"])).ToString();
+                                        strConversion = Convert.ToByte(sdrFields[0]["Value"]).ToString();
                                     }
                                     else
                                     {
@@ -448,7 +447,7 @@ namespace EZCommand
                                     {
                                         if (clsVariablesCS._clsLCRComm.FieldType[intProductFields[j]] == intCharFieldType)
                                         {
-                                            strConversion = Convert.ToChar(Convert.ToByte(sdrFields[0]["Value"])).ToString();
+                                            strConversion = Convert.ToByte(sdrFields[0]["Value"]).ToString();
                                         }
                                         else
                                         {

@@ -143,8 +143,11 @@ namespace EZCommand.Tests
             // connected, the save reads every page's fields from the register, then exports .lcr
             main.ConfigurationSave(false);
             Assert.Contains("<Value>TRUCK 9</Value>", File.ReadAllText(strXml));
-            Assert.True(new FileInfo(Path.ChangeExtension(strXml, ".lcr")).Length >
-                System.Runtime.InteropServices.Marshal.SizeOf(typeof(SLF.clsSLF.ConfigSLFRecord)));
+            // its one record closes the file: list fields go in as their numbers
+            byte[] bytFile = File.ReadAllBytes(Path.ChangeExtension(strXml, ".lcr"));
+            byte[] bytRecord = bytFile.Skip(bytFile.Length - System.Runtime.InteropServices.Marshal.SizeOf(typeof(SLF.clsSLF.ConfigSLFRecord))).ToArray();
+            var record = (SLF.clsSLF.ConfigSLFRecord)ManagedSLF.SLFFile.DeSerialize(ref bytRecord, typeof(SLF.clsSLF.ConfigSLFRecord));
+            Assert.Equal(1, record.decimals);
 
             // the register changes; Update LCR - All puts the saved configuration back
             Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.METER_ID, "OTHER"));
