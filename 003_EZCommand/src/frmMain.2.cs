@@ -514,6 +514,7 @@ namespace EZCommand
 						if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.POSInstalled)
 						{
 							mimFileUpdateLCRPOS.Visible = true;
+                            savePOSConfigurationToolStripMenuItem.Visible = true;
 							// With fewer than three tabs the POS tab was taken out earlier, so it
 							// is put back, and flash software is moved after it so that it stays
 							// the last tab.

@@ -203,11 +203,13 @@ namespace EZCommand.Tests
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, "5"));
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, "FREIGHT"));
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP, "4"));
+            Assert.True(LCR.LCPSetField((LCL.LCR_FIELDS)141, "1"));     // Lock Price, as the field file tags it
             string file = Path.Combine(Path.GetTempPath(), "pos-" + Guid.NewGuid() + ".xml");
             clsVariables._clsConfiguration.FQN = file;
             _main.ConfigurationSave(true);
             var saved = new System.Data.DataSet();
             saved.ReadXml(file);
+            Assert.Equal("1", saved.Tables["POS"].Select("ID = '141'")[0]["Value"]);
             Assert.Equal(new[] { "FREIGHT", "4" }, saved.Tables["POSMISC"].Select("Group = '6' AND ID IN ('133', '135')", "ID").Select(r => r["Value"]).ToArray());
 
             // the register changed since, then the file is sent back: POS settings only
