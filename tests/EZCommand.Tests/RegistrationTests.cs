@@ -46,6 +46,15 @@ namespace EZCommand.Tests
             Assert.Equal("7.0", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.GROSS_PRESET));
             Assert.Equal("0.0", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.NET_PRESET));
 
+            // the product list summarises each product the register keeps; choosing one selects it
+            var product = Ez.Find<C1Combo>(page, "cboRegPDProduct");
+            Ez.Call(page, "cboRegPDProduct_BeforeOpen", product, new System.ComponentModel.CancelEventArgs());
+            Assert.Equal(16, product.ListCount);
+            Assert.Equal("PRODUCT", product.GetItemText(15, 2));
+            product.SelectedIndex = 2;
+            Assert.Equal("\u0002", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.PRODUCT_NUMBER));
+            Assert.Equal(3, clsVariables._clsConfiguration.ProductNumber);
+
             // Restore reads the register again
             gross.Text = "99";
             ((SystemFrameworkCS.ifcUserControl)page).Clear(true);
