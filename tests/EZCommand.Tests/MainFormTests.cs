@@ -180,6 +180,14 @@ namespace EZCommand.Tests
             Ez.Call(main, "mimEditUndo_Click", null, EventArgs.Empty);
             Assert.NotEqual("11", box.Text);
 
+            // Help > About, and Tools > Setup Communication, which first drops the link
+            using (Ez.CloseWhenShown<frmAbout>())
+                Ez.Call(main, "mimHelpAbout_Click", null, EventArgs.Empty);
+            Ez.Connect(main);
+            Ez.Call(main, "mimToolsConfigureCommPort_Click", null, EventArgs.Empty);
+            Assert.False(Ez.Lcr.IsConnected);
+            Application.OpenForms.OfType<frmSetupCommunication>().Single().Close();
+
             // Tools: Diagnostic Logging and Refresh Enabled keep their state for the next start
             foreach (string strItem in new[] { "mimToolsOptions", "mimToolsRefreshEnabled" })
             {
