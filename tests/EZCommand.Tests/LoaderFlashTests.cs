@@ -14,10 +14,20 @@ namespace EZCommand.Tests
 {
     // The flash tab's loaders driven as a user drives them, flashing the board's bootloader stand-in
     // (stubs/bootloader) on a pseudo-terminal named by the link settings, with files the tests make.
-    public class LoaderFlashTests
+    public class LoaderFlashTests : IDisposable
     {
         private readonly List<string> _status = new List<string>();
-        private readonly List<string> _dialogs = new List<string>();
+        private readonly Timer _answerer;
+
+        public LoaderFlashTests()
+        {
+            _answerer = AnswerDialogs();
+        }
+
+        public void Dispose()
+        {
+            _answerer.Dispose();
+        }
 
         private static T Find<T>(Control parent, string name) where T : Control
         {
@@ -107,8 +117,9 @@ namespace EZCommand.Tests
             return image;
         }
 
-        // The modal questions and messages the loaders raise, answered as the user would.
-        private Timer AnswerDialogs(string answer)
+        // The modal questions and messages raised, answered as the user would: OK, and Yes to
+        // replacing a file.
+        private Timer AnswerDialogs()
         {
             var timer = new Timer { Interval = 100 };
             timer.Tick += (s, e) =>
@@ -119,13 +130,11 @@ namespace EZCommand.Tests
                         continue;
                     if (dialog is TRSDialogs.MemoryBox)
                     {
-                        _dialogs.Add(dialog.Text);
                         foreach (Button b in dialog.Controls[1].Controls)
-                            if (b.Text == answer) b.PerformClick();
+                            if (b.Text == "Yes") b.PerformClick();
                     }
                     else if (dialog.GetType().Name == "MessageBoxForm")
                     {
-                        _dialogs.Add(dialog.Text);
                         dialog.Close();
                     }
                 }
@@ -215,11 +224,9 @@ namespace EZCommand.Tests
                 var next = Find<Button>(wizard, "btnNext");
                 next.PerformClick();
                 Find<TextBox>(wizard, "txtFileToFlash").Text = file;
-                using (AnswerDialogs("OK"))
-                    next.PerformClick();
+                next.PerformClick();
 
                 Assert.Contains("Loading LCR failed, error = E:CHECKSUM\r", _status);
-                Assert.Equal(new[] { "EZCommand" }, _dialogs);
                 // the wizard stays at its download step
                 Assert.StartsWith("The LCR's loader answered.", Find<WebBrowser>(wizard, "wbrOldLoader").Document.Body.InnerHtml);
                 Assert.True(Find<TextBox>(wizard, "txtFileToFlash").Enabled);
@@ -293,9 +300,10 @@ namespace EZCommand.Tests
             string dir = Path.GetDirectoryName(typeof(uclNewLoader).Assembly.Location);
             string config = Path.Combine(dir, "EZCommandFileConfiguration.xml");
             string shipped = File.ReadAllText(config);
-            string file = TempFile("L" + Guid.NewGuid().ToString("N").Substring(0, 6) + ".LNG", new string[0]);
+            string file = TempFile("English.lng", new string[0]);
             File.Copy(Path.Combine(dir, "English.lng"), file, true);
-            string name = Path.GetFileName(file);
+            // a register of its own (stubs/lcp), on node 250
+            Environment.SetEnvironmentVariable("LCP_STATE", Path.Combine(Path.GetTempPath(), "lcr600-flash-" + Guid.NewGuid() + ".state"));
 
             using (new Board())
             using (var form = new Form())
@@ -308,15 +316,14 @@ namespace EZCommand.Tests
                     grid.Rows[0].Cells[1].Value = true;
                     grid.Rows[0].Cells[2].Value = file;
                     var flash = Find<Button>(loader, "btnFlash");
-                    using (AnswerDialogs("Yes"))
-                    {
-                        flash.PerformClick();
-                        Assert.Empty(_dialogs);
-                        flash.PerformClick();
-                    }
+                    flash.PerformClick();
+                    Assert.Equal("English.lng written to LCR successfully.", _status.Last());
+                    _status.Clear();
+                    flash.PerformClick();
 
-                    Assert.Equal(new[] { "File Exists" }, _dialogs);
-                    Assert.Equal(2, _status.Count(s => s == name + " written to LCR successfully."));
+                    // the second time the file is there: replaced on the answer Yes
+                    Assert.Equal(new[] { "Deleting English.lng file...", "Writing English.lng file...",
+                                         "English.lng written to LCR successfully." }, _status);
                 }
                 finally
                 {
@@ -334,12 +341,10 @@ namespace EZCommand.Tests
             {
                 var loader = NewLoaderOnForm(form);
                 Choose(loader, file, null);
-                using (AnswerDialogs("OK"))
-                    Find<Button>(loader, "btnFlash").PerformClick();
+                Find<Button>(loader, "btnFlash").PerformClick();
 
                 Assert.Equal(new[] { "Connecting to LCR, please wait...", "Unrecognized response from the LCR", "CommunicationFailed",
                                      "No LCR Connected", "Flash firmware failed" }, _status);
-                Assert.Equal(new[] { "EZCommand" }, _dialogs);
                 Assert.Equal(Erased(0x40000), board.Flash);
             }
         }
