@@ -211,7 +211,7 @@ static void load_files(FILE *fp)
         free(files[i].recs);
         memset(&files[i], 0, sizeof files[i]);
     }
-    for (i = 0; i < MAX_FILES && fread(&files[i], sizeof files[i], 1, fp) == 1; i++) {
+    for (i = 0; fp && i < MAX_FILES && fread(&files[i], sizeof files[i], 1, fp) == 1; i++) {
         files[i].handles = 0;
         files[i].recs = malloc((size_t)files[i].recsize * (files[i].nrec + 1));
         if (!files[i].recs || fread(files[i].recs, files[i].recsize, files[i].nrec, fp) != (size_t)files[i].nrec) {
@@ -238,11 +238,15 @@ static void ensure_loaded(void)
             def_of[field_table[i].id] = &field_table[i];
     strcpy(state_path, path);
     set_defaults();
-    if ((fp = fopen(state_path, "rb")) != NULL) {
-        if (fread(&dev, sizeof dev, 1, fp) != 1 || dev.version != 1) set_defaults();
-        else load_files(fp);
+    /* a new or unreadable state file gives a new register, with no files of the one before */
+    fp = fopen(state_path, "rb");
+    if (fp && (fread(&dev, sizeof dev, 1, fp) != 1 || dev.version != 1)) {
+        set_defaults();
         fclose(fp);
+        fp = NULL;
     }
+    load_files(fp);
+    if (fp) fclose(fp);
     dev.level = 1;      /* a register starts at delivery level */
     memset(&run, 0, sizeof run);
     run.sw = SW_STOP;
