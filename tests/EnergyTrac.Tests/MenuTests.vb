@@ -60,7 +60,7 @@ Public Class MenuTests
     <Fact>
     Public Sub WithEveryPrimaryTableFilledNoWarningComesAndAMissingInstanceFailsTheChecks()
         Dim tables = {"tblMstCustomer", "tblMstSalesTax", "tblMstTerms", "tblMstItemMaster1", "tblMstLocation"}
-        Dim keys = {"cust_id", "chrSalesTaxID", "chrTermsCode", "chrItemID", "chrLocationID"}
+        Dim keys = {"cust_id", "chrSalesTaxID", "chrTermsCode", "initm", "bp_no"}
         Dim serverFound, databaseFound As Boolean
         For k As Integer = 0 To 4
             StandIn.Execute("INSERT INTO " & tables(k) & " (" & keys(k) & ") VALUES (@p0)", "~1")

@@ -24,7 +24,7 @@ Public Class RenroRiaDatabaseTests
     <Fact>
     Public Sub CheckPrimaryTablesReturnsItsSixCountsThroughOutputParameters()
         Dim tables = {"tblMstCustomer", "tblMstSalesTax", "tblMstTerms", "tblMstItemMaster1", "tblMstLocation", "tblMstFuelTax"}
-        Dim keys = {"cust_id", "chrSalesTaxID", "chrTermsCode", "chrItemID", "chrLocationID", "chrFuelTaxID"}
+        Dim keys = {"cust_id", "chrSalesTaxID", "chrTermsCode", "initm", "bp_no", "chrFuelTaxID"}
         Dim transfer As New RenroRia.clsFileTransfer
         Dim before(5), after(5) As Integer, msg As String = ""
         Assert.True(transfer.CheckPrimaryTables(before(0), before(1), before(2), before(3), before(4), before(5), msg))
