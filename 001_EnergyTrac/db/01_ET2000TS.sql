@@ -1039,6 +1039,24 @@ CREATE TABLE IF NOT EXISTS tblViewTempTs1 (
   Used CHAR(15) NULL
 );
 
+-- A receipt of payment's print lines (UpdateReceiptPrintDetail fills it for one ticket,
+-- GetReceiptPrintDetail reads it back).
+CREATE TABLE IF NOT EXISTS tblReceiptPrintDetail (
+  intKey INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  TicketID CHAR(15) NULL,
+  BillingDate DATETIME NULL,
+  BillingTime CHAR(5) NULL,
+  CoopName CHAR(35) NULL,
+  CoopAddr1 CHAR(35) NULL,
+  CoopAddr2 CHAR(35) NULL,
+  Driver CHAR(40) NULL,
+  CustomerName CHAR(50) NULL,
+  CustomerAddr1 CHAR(35) NULL,
+  CustomerCityStZip CHAR(40) NULL,
+  DetailLine CHAR(80) NULL,
+  TicketComment VARCHAR(240) NULL
+);
+
 -- Label/value lines of a customer's route view.
 CREATE TABLE IF NOT EXISTS tblMstCustomerRouteTemp (
   intKey INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

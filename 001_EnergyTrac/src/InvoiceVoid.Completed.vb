@@ -6,13 +6,16 @@ Partial Public Class InvoiceVoid
 #Region " Form Events "
     ''' <summary>
     ''' Runs the job the caller named in ReprintType once the form is on screen. A type with no
-    ''' job here ("Delivery Document", "Receipts", "ReprintBillOfLading") leaves the form open
-    ''' with its Close button.
+    ''' job here ("ReprintBillOfLading") leaves the form open with its Close button.
     ''' </summary>
     Private Sub InvoiceVoid_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Select Case strReprintType
             Case "Invoices"
                 VoidInvoices()
+            Case "Delivery Document"
+                VoidDeliveryDocuments()
+            Case "Receipts"
+                VoidReceipts()
             Case "ReprintInvoices"
                 ReprintInvoices()
             Case "ReprintReceipts"

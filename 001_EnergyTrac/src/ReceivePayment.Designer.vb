@@ -28,6 +28,7 @@ Partial Class ReceivePayment
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.lblReceiptList = New DevExpress.XtraEditors.LabelControl()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -99,15 +100,26 @@ Partial Class ReceivePayment
         Me.lblTitle.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
         Me.lblTitle.Location = New System.Drawing.Point(24, 89)
         Me.lblTitle.Name = "lblTitle"
-        Me.lblTitle.Size = New System.Drawing.Size(300, 23)
+        Me.lblTitle.Size = New System.Drawing.Size(600, 23)
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "Receive a Payment"
+        '
+        'lblReceiptList
+        '
+        Me.lblReceiptList.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.lblReceiptList.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblReceiptList.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblReceiptList.Location = New System.Drawing.Point(24, 126)
+        Me.lblReceiptList.Name = "lblReceiptList"
+        Me.lblReceiptList.Size = New System.Drawing.Size(739, 389)
+        Me.lblReceiptList.TabIndex = 5
         '
         'ReceivePayment
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
+        Me.Controls.Add(Me.lblReceiptList)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
@@ -133,4 +145,5 @@ Partial Class ReceivePayment
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
     Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblReceiptList As DevExpress.XtraEditors.LabelControl
 End Class

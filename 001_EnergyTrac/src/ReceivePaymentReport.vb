@@ -32,8 +32,10 @@ Public Class ReceivePaymentReport
                 XrLine6.Visible = False
             End If
         Next
-        If Not IsDBNull(objET2000TSDataSetDaily.Rows(2).Item("CardType")) Then
-            XrLabel8.Text = objET2000TSDataSetDaily.Rows(2).Item("CardType")
+        ' The check or card number is the receipt's own, on every row; a receipt of one line has
+        ' no third row to read it from.
+        If Not IsDBNull(objET2000TSDataSetDaily.Rows(0).Item("CardType")) Then
+            XrLabel8.Text = objET2000TSDataSetDaily.Rows(0).Item("CardType")
         End If
 
         ' The comment shown is taken from the first row only, split at each line break into one
