@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MenuBeginDay
-    Inherits Energy_Trac._Base
+    Inherits _Base
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -19,52 +19,213 @@ Partial Class MenuBeginDay
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
+        Me.components = New System.ComponentModel.Container
+
+        Me.lblHeader = New DevExpress.XtraEditors.LabelControl
+        Me.btnBillingDateOdometer = New DevExpress.XtraEditors.SimpleButton
+        Me.btnVehicleInspection = New DevExpress.XtraEditors.SimpleButton
+        Me.btnLPHosePipingCheck = New DevExpress.XtraEditors.SimpleButton
+        Me.btnLPCheckList = New DevExpress.XtraEditors.SimpleButton
+        Me.btnRouteSelection = New DevExpress.XtraEditors.SimpleButton
+        Me.btnRouteViewPrint = New DevExpress.XtraEditors.SimpleButton
         Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
-        Me.Bar1 = New DevExpress.XtraBars.Bar()
-        Me.btnClose = New DevExpress.XtraBars.BarLargeButtonItem()
-        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
-        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
-        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
-        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
-        Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.Bar1 = New DevExpress.XtraBars.Bar
+        Me.btnReturn = New DevExpress.XtraBars.BarLargeButtonItem
+        Me.btnAbout = New DevExpress.XtraBars.BarLargeButtonItem
+        Me.btnHelp = New DevExpress.XtraBars.BarLargeButtonItem
+        Me.Bar3 = New DevExpress.XtraBars.Bar
+        Me.lblVersion = New DevExpress.XtraBars.BarStaticItem
+        Me.lblCopyright = New DevExpress.XtraBars.BarStaticItem
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl
+        Me.lblCompany = New DevExpress.XtraEditors.LabelControl
+        Me.lblTime = New DevExpress.XtraEditors.LabelControl
+        Me.lblDate = New DevExpress.XtraEditors.LabelControl
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'lblHeader
+        '
+        Me.lblHeader.Appearance.Font = New System.Drawing.Font("Tahoma", 16.0!)
+        Me.lblHeader.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblHeader.Location = New System.Drawing.Point(201, 105)
+        Me.lblHeader.Name = "lblHeader"
+        Me.lblHeader.Size = New System.Drawing.Size(420, 25)
+        Me.lblHeader.TabIndex = 23
+        Me.lblHeader.Text = "Begin Day Procedure && Route Selection"
+        '
+        'btnBillingDateOdometer
+        '
+        Me.btnBillingDateOdometer.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnBillingDateOdometer.Appearance.Options.UseFont = True
+        Me.btnBillingDateOdometer.Appearance.Options.UseTextOptions = True
+        Me.btnBillingDateOdometer.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnBillingDateOdometer.Image = My.Resources.Resources.BeginDay
+        Me.btnBillingDateOdometer.Location = New System.Drawing.Point(201, 170)
+        Me.btnBillingDateOdometer.LookAndFeel.SkinName = "Office Silver"
+        Me.btnBillingDateOdometer.Name = "btnBillingDateOdometer"
+        Me.btnBillingDateOdometer.Size = New System.Drawing.Size(397, 48)
+        Me.btnBillingDateOdometer.TabIndex = 0
+        Me.btnBillingDateOdometer.TabStop = False
+        Me.btnBillingDateOdometer.Text = "  Update Billing Date && Odometer"
+        '
+        'btnVehicleInspection
+        '
+        Me.btnVehicleInspection.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnVehicleInspection.Appearance.Options.UseFont = True
+        Me.btnVehicleInspection.Appearance.Options.UseTextOptions = True
+        Me.btnVehicleInspection.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnVehicleInspection.Image = My.Resources.Resources.Inspection
+        Me.btnVehicleInspection.Location = New System.Drawing.Point(201, 224)
+        Me.btnVehicleInspection.LookAndFeel.SkinName = "Office Silver"
+        Me.btnVehicleInspection.Name = "btnVehicleInspection"
+        Me.btnVehicleInspection.Size = New System.Drawing.Size(397, 48)
+        Me.btnVehicleInspection.TabIndex = 1
+        Me.btnVehicleInspection.TabStop = False
+        Me.btnVehicleInspection.Text = "  Perform Vehicle Inspection"
+        '
+        'btnLPHosePipingCheck
+        '
+        Me.btnLPHosePipingCheck.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnLPHosePipingCheck.Appearance.Options.UseFont = True
+        Me.btnLPHosePipingCheck.Appearance.Options.UseTextOptions = True
+        Me.btnLPHosePipingCheck.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnLPHosePipingCheck.Image = My.Resources.Resources.SystemCheck
+        Me.btnLPHosePipingCheck.Location = New System.Drawing.Point(201, 278)
+        Me.btnLPHosePipingCheck.LookAndFeel.SkinName = "Office Silver"
+        Me.btnLPHosePipingCheck.Name = "btnLPHosePipingCheck"
+        Me.btnLPHosePipingCheck.Size = New System.Drawing.Size(397, 48)
+        Me.btnLPHosePipingCheck.TabIndex = 2
+        Me.btnLPHosePipingCheck.TabStop = False
+        Me.btnLPHosePipingCheck.Text = "  Perform LP Hose && Piping System Check"
+        '
+        'btnLPCheckList
+        '
+        Me.btnLPCheckList.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnLPCheckList.Appearance.Options.UseFont = True
+        Me.btnLPCheckList.Appearance.Options.UseTextOptions = True
+        Me.btnLPCheckList.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnLPCheckList.Image = My.Resources.Resources.SystemCheck
+        Me.btnLPCheckList.Location = New System.Drawing.Point(201, 332)
+        Me.btnLPCheckList.LookAndFeel.SkinName = "Office Silver"
+        Me.btnLPCheckList.Name = "btnLPCheckList"
+        Me.btnLPCheckList.Size = New System.Drawing.Size(397, 48)
+        Me.btnLPCheckList.TabIndex = 3
+        Me.btnLPCheckList.TabStop = False
+        Me.btnLPCheckList.Text = "  LP Per Transfer, Daily && Monthly Check List"
+        '
+        'btnRouteSelection
+        '
+        Me.btnRouteSelection.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnRouteSelection.Appearance.Options.UseFont = True
+        Me.btnRouteSelection.Appearance.Options.UseTextOptions = True
+        Me.btnRouteSelection.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnRouteSelection.Image = My.Resources.Resources.Routes
+        Me.btnRouteSelection.Location = New System.Drawing.Point(201, 386)
+        Me.btnRouteSelection.LookAndFeel.SkinName = "Office Silver"
+        Me.btnRouteSelection.Name = "btnRouteSelection"
+        Me.btnRouteSelection.Size = New System.Drawing.Size(397, 48)
+        Me.btnRouteSelection.TabIndex = 4
+        Me.btnRouteSelection.TabStop = False
+        Me.btnRouteSelection.Text = "  Degree Day Route Selection"
+        '
+        'btnRouteViewPrint
+        '
+        Me.btnRouteViewPrint.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnRouteViewPrint.Appearance.Options.UseFont = True
+        Me.btnRouteViewPrint.Appearance.Options.UseTextOptions = True
+        Me.btnRouteViewPrint.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnRouteViewPrint.Image = My.Resources.Resources.Print
+        Me.btnRouteViewPrint.Location = New System.Drawing.Point(201, 440)
+        Me.btnRouteViewPrint.LookAndFeel.SkinName = "Office Silver"
+        Me.btnRouteViewPrint.Name = "btnRouteViewPrint"
+        Me.btnRouteViewPrint.Size = New System.Drawing.Size(397, 48)
+        Me.btnRouteViewPrint.TabIndex = 5
+        Me.btnRouteViewPrint.TabStop = False
+        Me.btnRouteViewPrint.Text = "  View && Print Route List"
         '
         'BarManager1
         '
         Me.BarManager1.AllowCustomization = False
         Me.BarManager1.AllowQuickCustomization = False
         Me.BarManager1.AllowShowToolbarsPopup = False
-        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1})
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1, Me.Bar3})
         Me.BarManager1.DockControls.Add(Me.barDockControlTop)
         Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
         Me.BarManager1.DockControls.Add(Me.barDockControlRight)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnClose})
-        Me.BarManager1.MaxItemId = 1
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnReturn, Me.btnAbout, Me.lblVersion, Me.lblCopyright, Me.btnHelp})
+        Me.BarManager1.MaxItemId = 5
+        Me.BarManager1.StatusBar = Me.Bar3
         '
         'Bar1
         '
         Me.Bar1.BarItemHorzIndent = 15
         Me.Bar1.BarItemVertIndent = 5
-        Me.Bar1.BarName = "Tools"
+        Me.Bar1.BarName = "Menu"
         Me.Bar1.DockCol = 0
         Me.Bar1.DockRow = 0
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnReturn), New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.btnAbout, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph), New DevExpress.XtraBars.LinkPersistInfo(Me.btnHelp)})
         Me.Bar1.OptionsBar.AllowQuickCustomization = False
         Me.Bar1.OptionsBar.DrawDragBorder = False
         Me.Bar1.OptionsBar.UseWholeRow = True
         Me.Bar1.Text = "Tools"
         '
-        'btnClose
+        'btnReturn
         '
-        Me.btnClose.Caption = "Close"
-        Me.btnClose.Id = 0
-        Me.btnClose.LargeGlyph = My.Resources.Resources.Close
-        Me.btnClose.Name = "btnClose"
+        Me.btnReturn.Caption = "Return"
+        Me.btnReturn.Id = 0
+        Me.btnReturn.LargeGlyph = My.Resources.Resources.ReturnMenu
+        Me.btnReturn.Name = "btnReturn"
+        '
+        'btnAbout
+        '
+        Me.btnAbout.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnAbout.Caption = "About"
+        Me.btnAbout.Id = 1
+        Me.btnAbout.LargeGlyph = My.Resources.Resources.About
+        Me.btnAbout.Name = "btnAbout"
+        '
+        'btnHelp
+        '
+        Me.btnHelp.Glyph = My.Resources.Resources.Help
+        Me.btnHelp.Id = 4
+        Me.btnHelp.Name = "btnHelp"
+        '
+        'Bar3
+        '
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.lblVersion), New DevExpress.XtraBars.LinkPersistInfo(Me.lblCopyright)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'lblVersion
+        '
+        Me.lblVersion.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.lblVersion.Caption = "Energy Trac 4.0.1.101206"
+        Me.lblVersion.Id = 2
+        Me.lblVersion.Name = "lblVersion"
+        Me.lblVersion.TextAlignment = System.Drawing.StringAlignment.Near
+        '
+        'lblCopyright
+        '
+        Me.lblCopyright.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.lblCopyright.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.lblCopyright.Caption = "© Example Company"
+        Me.lblCopyright.Id = 3
+        Me.lblCopyright.Name = "lblCopyright"
+        Me.lblCopyright.TextAlignment = System.Drawing.StringAlignment.Near
         '
         'barDockControlTop
         '
@@ -77,60 +238,110 @@ Partial Class MenuBeginDay
         '
         Me.barDockControlBottom.CausesValidation = False
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 527)
-        Me.barDockControlBottom.Size = New System.Drawing.Size(784, 0)
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 505)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(784, 22)
         '
         'barDockControlLeft
         '
         Me.barDockControlLeft.CausesValidation = False
         Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
         Me.barDockControlLeft.Location = New System.Drawing.Point(0, 65)
-        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 462)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 440)
         '
         'barDockControlRight
         '
         Me.barDockControlRight.CausesValidation = False
         Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
         Me.barDockControlRight.Location = New System.Drawing.Point(784, 65)
-        Me.barDockControlRight.Size = New System.Drawing.Size(0, 462)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 440)
         '
-        'lblTitle
+        'lblCompany
         '
-        Me.lblTitle.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
-        Me.lblTitle.Location = New System.Drawing.Point(24, 89)
-        Me.lblTitle.Name = "lblTitle"
-        Me.lblTitle.Size = New System.Drawing.Size(300, 23)
-        Me.lblTitle.TabIndex = 4
-        Me.lblTitle.Text = "Begin Day Procedure && Route Selection"
+        Me.lblCompany.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.lblCompany.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.lblCompany.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.lblCompany.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblCompany.Location = New System.Drawing.Point(35, 135)
+        Me.lblCompany.Name = "lblCompany"
+        Me.lblCompany.Size = New System.Drawing.Size(715, 23)
+        Me.lblCompany.TabIndex = 35
+        Me.lblCompany.Text = "Company Name"
+        '
+        'lblTime
+        '
+        Me.lblTime.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.lblTime.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.lblTime.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.lblTime.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblTime.Location = New System.Drawing.Point(640, 105)
+        Me.lblTime.Name = "lblTime"
+        Me.lblTime.Size = New System.Drawing.Size(110, 23)
+        Me.lblTime.TabIndex = 37
+        Me.lblTime.Text = "10:15 AM"
+        '
+        'lblDate
+        '
+        Me.lblDate.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.lblDate.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.lblDate.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.lblDate.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblDate.Location = New System.Drawing.Point(35, 105)
+        Me.lblDate.Name = "lblDate"
+        Me.lblDate.Size = New System.Drawing.Size(124, 23)
+        Me.lblDate.TabIndex = 36
+        Me.lblDate.Text = "06/01/2011"
         '
         'MenuBeginDay
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
-        Me.Controls.Add(Me.lblTitle)
+        Me.Controls.Add(Me.lblTime)
+        Me.Controls.Add(Me.lblDate)
+        Me.Controls.Add(Me.lblCompany)
+        Me.Controls.Add(Me.lblHeader)
+        Me.Controls.Add(Me.btnRouteViewPrint)
+        Me.Controls.Add(Me.btnRouteSelection)
+        Me.Controls.Add(Me.btnLPCheckList)
+        Me.Controls.Add(Me.btnLPHosePipingCheck)
+        Me.Controls.Add(Me.btnVehicleInspection)
+        Me.Controls.Add(Me.btnBillingDateOdometer)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlTop)
         Me.KeyPreview = True
-        LookAndFeel.SkinName = "Dashboard Blue"
-        LookAndFeel.UseDefaultLookAndFeel = False
+        Me.LookAndFeel.SkinName = "Dashboard Blue"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "MenuBeginDay"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Begin Day Procedure & Route Selection"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnBillingDateOdometer As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnVehicleInspection As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLPHosePipingCheck As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLPCheckList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnRouteSelection As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnRouteViewPrint As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents btnClose As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnReturn As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
     Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnAbout As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents lblVersion As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblCopyright As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblCompany As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTime As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnHelp As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

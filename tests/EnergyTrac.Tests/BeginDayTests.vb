@@ -1,0 +1,148 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Begin Day: the menu and the screens it opens, over ET2000TS. The settings a test changes (in
+''' tblMstConfig and in the program's configuration) are put back afterwards.
+''' </summary>
+Public Class BeginDayTests
+    Implements IClassFixture(Of StandIn)
+
+    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day"}
+
+    ''' <summary>The program's configuration (its module Startup is not public).</summary>
+    Friend Shared ReadOnly Property objConfiguration As RenroRia.clsConfiguration
+        Get
+            Return CType(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Opens the begin-day menu as the main menu does, presses the named button, acts once on each
+    ''' screen of a type given as it shows, and answers the project's message boxes in order
+    ''' ("Yes", "OK", or "OK:text" to type a value first; Cancel once they run out). Returns the
+    ''' messages shown.
+    ''' </summary>
+    Friend Shared Function RunMenu(button As String, screens As Dictionary(Of Type, Action(Of Form)), ParamArray answers() As String) As List(Of String)
+        Dim texts As New List(Of String), seen As New HashSet(Of Form)
+        Using menu As New Energy_Trac.MenuBeginDay, watch As New Timer With {.Interval = 100}
+            AddHandler watch.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms
+                        If Not f.Visible OrElse seen.Contains(f) Then Continue For
+                        If TypeOf f Is Energy_Trac.MessageBox Then
+                            seen.Add(f)
+                            texts.Add(f.Controls("lblMessage").Text)
+                            Dim answer() As String = If(texts.Count <= answers.Length, answers(texts.Count - 1), "Cancel").Split(New Char() {":"c}, 2)
+                            If answer.Length > 1 Then f.Controls("txtInput").Text = answer(1)
+                            f.DialogResult = CType([Enum].Parse(GetType(DialogResult), answer(0)), DialogResult)
+                            Exit For
+                        ElseIf screens IsNot Nothing AndAlso screens.ContainsKey(f.GetType()) Then
+                            seen.Add(f)
+                            Dim screen As Form = f
+                            f.BeginInvoke(New MethodInvoker(Sub() screens(screen.GetType())(screen)))
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            AddHandler menu.Shown, Sub() menu.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 DirectCast(menu.Controls.Find(button, True)(0), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                                                                                 menu.Close()
+                                                                             End Sub))
+            watch.Start()
+            Application.Run(menu)
+        End Using
+        Return texts
+    End Function
+
+    ''' <summary>Clicks a toolbar button of a screen as the user does.</summary>
+    Friend Shared Sub ClickBar(screen As Form, name As String)
+        DirectCast(screen.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(screen), DevExpress.XtraBars.BarItem).PerformClick()
+    End Sub
+
+    Friend Shared Function Field(screen As Form, name As String) As Control
+        Return screen.Controls.Find(name, True)(0)
+    End Function
+
+    Friend Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Runs the test with the day's settings put back afterwards, in the table and in memory.</summary>
+    Friend Shared Sub KeepingSettings(test As Action)
+        Dim saved(Keys.Length - 1) As Object
+        For k As Integer = 0 To Keys.Length - 1
+            saved(k) = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", Keys(k))
+        Next
+        With objConfiguration
+            Dim billingDate As Date = .BillingDate, odometer As String = .OdometerReading, beginDay As String = .BeginDay, endDay As String = .EndDay
+            Dim reconcile As String = .MeterReconcilation, meterType As Integer = .MeterType, meters As Integer = .NumberOfMeters
+            Try
+                test()
+            Finally
+                For k As Integer = 0 To Keys.Length - 1
+                    StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p1 WHERE chrID = @p0", Keys(k), saved(k))
+                Next
+                .BillingDate = billingDate : .OdometerReading = odometer : .BeginDay = beginDay : .EndDay = endDay
+                .MeterReconcilation = reconcile : .MeterType = meterType : .NumberOfMeters = meters
+            End Try
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub BillingDateOdometerSavesTheNewDayAndTheTypedTotalizersAsTheBeginDayMeterRecord()
+        KeepingSettings(
+            Sub()
+                With objConfiguration
+                    .BillingDate = Date.Today.AddDays(-1) : .OdometerReading = "1000" : .BeginDay = "F" : .EndDay = "T"
+                    .MeterReconcilation = "Y" : .MeterType = 0 : .NumberOfMeters = 2
+                End With
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.BillingDateOdometer), Sub(f)
+                                                                      Field(f, "txtNewOdometerReading").Text = "1500"
+                                                                      ClickBar(f, "btnSave")
+                                                                  End Sub}}
+                    Dim texts = RunMenu("btnBillingDateOdometer", screens, "Yes", "OK:17345", "OK:234567")
+
+                    Assert.Equal(3, texts.Count)
+                    Assert.Equal("1500", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'odometer_reading'"))
+                    Assert.Equal(Date.Today, CDate(Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'bill_date'")))
+                    Assert.Equal("T", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'begin_day'"))
+                    Assert.Equal("F", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 17345 AND TotalizerRegister2 = 234567 AND MeterRecordDate = CURDATE()")))
+                Finally
+                    StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 17345")
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AClosedDayRefusesTheLastBillingDateAgainAndKeepsTheChecklistsClosed()
+        KeepingSettings(
+            Sub()
+                With objConfiguration
+                    .BillingDate = Date.Today : .OdometerReading = "1000" : .BeginDay = "F" : .EndDay = "T" : .MeterReconcilation = "N"
+                End With
+                Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                    {GetType(Energy_Trac.BillingDateOdometer), Sub(f)
+                                                                  Field(f, "dtmNewBillingDate").Text = Date.Today.ToShortDateString()
+                                                                  ClickBar(f, "btnSave")
+                                                                  f.Close()
+                                                              End Sub}}
+                Dim texts = RunMenu("btnBillingDateOdometer", screens, "Yes", "OK")
+                Assert.Equal("The date entered is the same as the previously used billing date. Please try again.", texts(1))
+                Assert.Equal("T", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
+
+                ' Until the billing date is updated, the checklists kept under it are refused.
+                texts = RunMenu("btnVehicleInspection", Nothing, "OK")
+                Assert.Equal({"You must update the billing date before you can continue."}, texts)
+            End Sub)
+    End Sub
+End Class
