@@ -35,4 +35,118 @@ BEGIN
       chrType, TicketNo, StartGallons1, EndGallons1, TotalizerRegister1, ItemId1, chrMeterSaleTicket1, NOW());
 END //
 
+-- The vehicle inspection (DVIR) of the billing date: how many are recorded for the date.
+CREATE OR REPLACE PROCEDURE CheckVehicleInspectionRecord(IN dtBillingDate DATETIME, OUT intRecordCount INT)
+BEGIN
+  SELECT COUNT(*) INTO intRecordCount FROM tblVehicleInspection v WHERE DATE(v.dtBillingDate) = DATE(dtBillingDate);
+END //
+
+-- The driver's inspection row for the date, with its time and the odometer.
+CREATE OR REPLACE PROCEDURE InsertVehicleInspectionRecord(IN dtBillingDate DATETIME, IN tmInspectionTime CHAR(5),
+    IN chrLocNo CHAR(3), IN numOdometer DECIMAL(10,0))
+BEGIN
+  INSERT INTO tblVehicleInspection (dtBillingDate, chrLocNo, tmInspectionTime, numOdometer)
+  VALUES (DATE(dtBillingDate), chrLocNo, tmInspectionTime, numOdometer);
+END //
+
+-- One column of the driver's inspection: a check box takes bitValue, a text box its text (with the
+-- quotes the caller doubled for a literal made single again).
+CREATE OR REPLACE PROCEDURE UpdateVehicleInspectionData(IN dtBillingDate DATETIME, IN chrLocNo CHAR(3),
+    IN bitValue CHAR(1), IN chrColumnName CHAR(50), IN chrTextValue CHAR(120))
+BEGIN
+  DECLARE col VARCHAR(64);
+  DECLARE typ VARCHAR(64);
+  SELECT COLUMN_NAME, DATA_TYPE INTO col, typ FROM information_schema.COLUMNS
+  WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = 'tblVehicleInspection' AND COLUMN_NAME = TRIM(chrColumnName);
+  SET @sql = CONCAT('UPDATE tblVehicleInspection SET `', col, '` = ? WHERE DATE(dtBillingDate) = DATE(?) AND chrLocNo = ?');
+  SET @v = IF(typ = 'tinyint', bitValue = '1', REPLACE(chrTextValue, '''''', '''')), @d = dtBillingDate, @l = chrLocNo;
+  PREPARE st FROM @sql;
+  EXECUTE st USING @v, @d, @l;
+  DEALLOCATE PREPARE st;
+END //
+
+-- The inspection as the screen and the report read it, with the company's name and address.
+CREATE OR REPLACE PROCEDURE GetVehicleInspectionData(IN dtBillingDate DATETIME, IN chrLocNo CHAR(3),
+    IN chrCoopName CHAR(30), IN chrCoopAdr1 CHAR(30), IN chrCoopAdr2 CHAR(30))
+BEGIN
+  SELECT v.chrLocNo AS loc_no, v.dtBillingDate AS insp_date, v.tmInspectionTime AS insp_time, v.numOdometer AS odometer,
+         v.air_comp, v.battery, v.body, v.brakeacces, v.brake, v.clutch, v.driveline, v.engine, v.exhaust, v.fuel_leak,
+         v.oil_leak, v.coolant, v.fire_ext, v.faxle, v.fuel_tanks, v.heater, v.horn, v.lights, v.gauges, v.mirrors,
+         v.mud_flaps, v.oil_press, v.placards, v.radiator, v.rear_end, v.safety, v.springs, v.steering, v.tachograph,
+         v.tanks, v.tires, v.transmisn, v.hoses, v.wheels, v.windows, v.wipers, v.other, v.no_defect, v.remarks,
+         v.truckID, chrCoopName AS CoopName, chrCoopAdr1 AS CoopAddr1, chrCoopAdr2 AS CoopAddr2
+  FROM tblVehicleInspection v
+  WHERE DATE(v.dtBillingDate) = DATE(dtBillingDate) AND v.chrLocNo = chrLocNo;
+END //
+
+-- The truck inspected, kept as the truck's setting.
+CREATE OR REPLACE PROCEDURE UpdateTruckID(IN chrTruckID CHAR(30))
+BEGIN
+  UPDATE tblMstConfig SET chrParamValue = TRIM(chrTruckID) WHERE chrID = 'truckID';
+END //
+
+-- The LP hose and piping check of the billing date (one a day).
+CREATE OR REPLACE PROCEDURE CheckHosePipingInspectionRecord(IN dtBillingDate DATETIME, OUT intRecordCount INT)
+BEGIN
+  SELECT COUNT(*) INTO intRecordCount FROM tblHosePipingInspection WHERE DATE(currentdate) = DATE(dtBillingDate);
+END //
+
+CREATE OR REPLACE PROCEDURE InsertHosePipingInspectionRecord(IN dtBillingDate DATETIME)
+BEGIN
+  INSERT INTO tblHosePipingInspection (currentdate) VALUES (DATE(dtBillingDate));
+END //
+
+CREATE OR REPLACE PROCEDURE GetHosePipingInspectionData(IN dtBillingDate DATETIME)
+BEGIN
+  SELECT * FROM tblHosePipingInspection WHERE DATE(currentdate) = DATE(dtBillingDate);
+END //
+
+-- One column of the check: a check box takes bitValue, a text or date box its text.
+CREATE OR REPLACE PROCEDURE UpdateHosePipingInspectionData(IN dtBillingDate DATETIME, IN chrTextValue CHAR(50),
+    IN chrColumnName CHAR(50), IN bitValue CHAR(1))
+BEGIN
+  DECLARE col VARCHAR(64);
+  DECLARE typ VARCHAR(64);
+  SELECT COLUMN_NAME, DATA_TYPE INTO col, typ FROM information_schema.COLUMNS
+  WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = 'tblHosePipingInspection' AND COLUMN_NAME = TRIM(chrColumnName);
+  SET @sql = CONCAT('UPDATE tblHosePipingInspection SET `', col, '` = ? WHERE DATE(currentdate) = DATE(?)');
+  SET @v = CASE WHEN typ = 'tinyint' THEN bitValue = '1'
+                WHEN typ = 'datetime' THEN IF(TRIM(chrTextValue) LIKE '%/%', STR_TO_DATE(SUBSTRING_INDEX(TRIM(chrTextValue), ' ', 1), '%m/%d/%Y'), NULLIF(TRIM(chrTextValue), ''))
+                ELSE REPLACE(chrTextValue, '''''', '''') END, @d = dtBillingDate;
+  PREPARE st FROM @sql;
+  EXECUTE st USING @v, @d;
+  DEALLOCATE PREPARE st;
+END //
+
+-- The LP per transfer, daily and monthly checklist of the billing date and driver.
+CREATE OR REPLACE PROCEDURE CheckTranDayMonthInspectionRecord(IN dtbillingDate DATETIME, IN chrLocation CHAR(3), OUT intRecordCount INT)
+BEGIN
+  SELECT COUNT(*) INTO intRecordCount FROM tblTranDayMonthInspection
+  WHERE DATE(currentdate) = DATE(dtbillingDate) AND location = chrLocation;
+END //
+
+CREATE OR REPLACE PROCEDURE InsertTranDayMonthInspectionRecord(IN dtbillingDate DATETIME, IN chrLocation CHAR(3))
+BEGIN
+  INSERT INTO tblTranDayMonthInspection (currentdate, location, currenttime)
+  VALUES (DATE(dtbillingDate), chrLocation, DATE_FORMAT(NOW(), '%H:%i:%s'));
+END //
+
+CREATE OR REPLACE PROCEDURE GetTranDayMonthInspectionData(IN dtbillingDate DATETIME, IN chrLocation CHAR(3))
+BEGIN
+  SELECT * FROM tblTranDayMonthInspection WHERE DATE(currentdate) = DATE(dtbillingDate) AND location = chrLocation;
+END //
+
+CREATE OR REPLACE PROCEDURE UpdateTranDayMonthInspectionData(IN dtbillingDate DATETIME, IN chrLocation CHAR(3),
+    IN chrColumnName CHAR(50), IN bitvalue CHAR(1))
+BEGIN
+  DECLARE col VARCHAR(64);
+  SELECT COLUMN_NAME INTO col FROM information_schema.COLUMNS
+  WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = 'tblTranDayMonthInspection' AND COLUMN_NAME = TRIM(chrColumnName);
+  SET @sql = CONCAT('UPDATE tblTranDayMonthInspection SET `', col, '` = ? WHERE DATE(currentdate) = DATE(?) AND location = ?');
+  SET @v = bitvalue = '1', @d = dtbillingDate, @l = chrLocation;
+  PREPARE st FROM @sql;
+  EXECUTE st USING @v, @d, @l;
+  DEALLOCATE PREPARE st;
+END //
+
 DELIMITER ;

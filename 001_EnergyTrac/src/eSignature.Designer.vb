@@ -22,7 +22,10 @@ Partial Class eSignature
         Me.components = New System.ComponentModel.Container()
         Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar1 = New DevExpress.XtraBars.Bar()
+        Me.btnSave = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnClear = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnClose = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.InkSecureSignature1 = New Global.SignaturePad.SignaturePad()
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
@@ -42,8 +45,8 @@ Partial Class eSignature
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
         Me.BarManager1.DockControls.Add(Me.barDockControlRight)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnClose})
-        Me.BarManager1.MaxItemId = 1
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnSave, Me.btnClear, Me.btnClose})
+        Me.BarManager1.MaxItemId = 3
         '
         'Bar1
         '
@@ -53,11 +56,25 @@ Partial Class eSignature
         Me.Bar1.DockCol = 0
         Me.Bar1.DockRow = 0
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnSave), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClear), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose)})
         Me.Bar1.OptionsBar.AllowQuickCustomization = False
         Me.Bar1.OptionsBar.DrawDragBorder = False
         Me.Bar1.OptionsBar.UseWholeRow = True
         Me.Bar1.Text = "Tools"
+        '
+        'btnSave
+        '
+        Me.btnSave.Caption = "Accept"
+        Me.btnSave.Id = 1
+        Me.btnSave.LargeGlyph = My.Resources.Resources.Save
+        Me.btnSave.Name = "btnSave"
+        '
+        'btnClear
+        '
+        Me.btnClear.Caption = "Clear"
+        Me.btnClear.Id = 2
+        Me.btnClear.LargeGlyph = My.Resources.Resources.Undo
+        Me.btnClear.Name = "btnClear"
         '
         'btnClose
         '
@@ -77,7 +94,7 @@ Partial Class eSignature
         '
         Me.barDockControlBottom.CausesValidation = False
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 260)
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 290)
         Me.barDockControlBottom.Size = New System.Drawing.Size(484, 0)
         '
         'barDockControlLeft
@@ -103,11 +120,19 @@ Partial Class eSignature
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "e-Signature"
         '
+        'InkSecureSignature1
+        '
+        Me.InkSecureSignature1.Location = New System.Drawing.Point(24, 122)
+        Me.InkSecureSignature1.Name = "InkSecureSignature1"
+        Me.InkSecureSignature1.Size = New System.Drawing.Size(436, 150)
+        Me.InkSecureSignature1.TabIndex = 5
+        '
         'eSignature
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(484, 260)
+        Me.ClientSize = New System.Drawing.Size(484, 290)
+        Me.Controls.Add(Me.InkSecureSignature1)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
@@ -130,7 +155,10 @@ Partial Class eSignature
     End Sub
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnSave As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnClear As DevExpress.XtraBars.BarLargeButtonItem
     Friend WithEvents btnClose As DevExpress.XtraBars.BarLargeButtonItem
+    Public WithEvents InkSecureSignature1 As Global.SignaturePad.SignaturePad
     Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl

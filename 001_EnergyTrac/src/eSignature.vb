@@ -1,18 +1,10 @@
 ''' <summary>
 ''' The signature capture dialog. The caller sets Title (who signs) and reads
-''' InkSecureSignature1.Value after it closes. The signature pad is not written yet: the dialog
-''' shows its title and Close, and Value stays empty.
+''' InkSecureSignature1.Value after it closes. Accept leaves the signature as the image
+''' "&lt;signer&gt;sign.jpeg" in the program folder ("Completed By:" signs as "Completed"), where the
+''' reports overlay it and the callers' ClearSign deletes it; Close leaves Value empty.
 ''' </summary>
 Public Class eSignature
-
-    ''' <summary>
-    ''' What the signature pad captured; empty until something is signed.
-    ''' </summary>
-    Public Class SignaturePad
-        Public Value As String = ""
-    End Class
-
-    Public InkSecureSignature1 As New SignaturePad
 
     Public Property Title() As String
         Get
@@ -24,7 +16,21 @@ Public Class eSignature
         End Set
     End Property
 
+    Private Sub btnSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSave.ItemClick
+        If InkSecureSignature1.Value = "" Then
+            MessageBox.Show("Please sign before accepting.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        InkSecureSignature1.SaveImage(Application.StartupPath & "\" & Replace(Title, " By:", "").Trim & "sign.jpeg")
+        Me.Close()
+    End Sub
+
+    Private Sub btnClear_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClear.ItemClick
+        InkSecureSignature1.Clear()
+    End Sub
+
     Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick
+        InkSecureSignature1.Clear()
         Me.Close()
     End Sub
 End Class

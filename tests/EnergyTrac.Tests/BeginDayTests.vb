@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 Public Class BeginDayTests
     Implements IClassFixture(Of StandIn)
 
-    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day"}
+    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID"}
 
     ''' <summary>The program's configuration (its module Startup is not public).</summary>
     Friend Shared ReadOnly Property objConfiguration As RenroRia.clsConfiguration
@@ -80,19 +80,14 @@ Public Class BeginDayTests
         For k As Integer = 0 To Keys.Length - 1
             saved(k) = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", Keys(k))
         Next
-        With objConfiguration
-            Dim billingDate As Date = .BillingDate, odometer As String = .OdometerReading, beginDay As String = .BeginDay, endDay As String = .EndDay
-            Dim reconcile As String = .MeterReconcilation, meterType As Integer = .MeterType, meters As Integer = .NumberOfMeters
-            Try
-                test()
-            Finally
-                For k As Integer = 0 To Keys.Length - 1
-                    StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p1 WHERE chrID = @p0", Keys(k), saved(k))
-                Next
-                .BillingDate = billingDate : .OdometerReading = odometer : .BeginDay = beginDay : .EndDay = endDay
-                .MeterReconcilation = reconcile : .MeterType = meterType : .NumberOfMeters = meters
-            End Try
-        End With
+        Try
+            test()
+        Finally
+            For k As Integer = 0 To Keys.Length - 1
+                StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p1 WHERE chrID = @p0", Keys(k), saved(k))
+            Next
+            objConfiguration.LaptopConfiguration()
+        End Try
     End Sub
 
     <Fact>
@@ -143,6 +138,73 @@ Public Class BeginDayTests
                 ' Until the billing date is updated, the checklists kept under it are refused.
                 texts = RunMenu("btnVehicleInspection", Nothing, "OK")
                 Assert.Equal({"You must update the billing date before you can continue."}, texts)
+            End Sub)
+    End Sub
+
+    ''' <summary>Sets the settings given (key, value, ...) in the table and reloads them as the program does.</summary>
+    Friend Shared Sub SetSettings(ParamArray pairs() As String)
+        For k As Integer = 0 To pairs.Length - 1 Step 2
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p1 WHERE chrID = @p0", pairs(k), pairs(k + 1))
+        Next
+        objConfiguration.LaptopConfiguration()
+    End Sub
+
+    ''' <summary>Signs the pad of the signature screen with the mouse, then accepts.</summary>
+    Friend Shared Sub Sign(screen As Form)
+        Dim pad As Control = Field(screen, "InkSecureSignature1")
+        Dim press = Sub(name As String, x As Integer, y As Integer) pad.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pad, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        press("OnMouseDown", 10, 40)
+        press("OnMouseMove", 60, 20)
+        press("OnMouseMove", 120, 70)
+        ClickBar(screen, "btnSave")
+    End Sub
+
+    ''' <summary>Whether the main menu's gate lets Invoicing through for the vehicle inspection.</summary>
+    Friend Shared Function InspectionDone() As Boolean
+        Using menu As New Energy_Trac.Menu
+            GetType(Energy_Trac.Menu).GetMethod("Inspection", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(menu, Nothing)
+            Return CBool(GetType(Energy_Trac.Menu).GetField("boolInspectionDone", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(menu))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub VehicleInspectionIsSavedSignedPrintedAndFiledAndOpensTheInvoicingGate()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17spool")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        KeepingSettings(
+            Sub()
+                SetSettings("bill_date", Date.Today.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_vip", "Y", "Printer Name", "N17Printer")
+                StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'N17'")
+                Dim pdf As String = Path.Combine(Application.StartupPath, "VehInspection", objConfiguration.ValidateFileName("Vehicle Inspection " & Date.Today.ToShortDateString.Replace("/", "~") & ".pdf"))
+                If File.Exists(pdf) Then File.Delete(pdf)
+                If Directory.Exists(spool) Then Directory.Delete(spool, True)
+                Try
+                    Assert.False(InspectionDone())
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.PerformVehicleInspection), Sub(f)
+                                                                           Field(f, "txtTruckID").Text = "T17"
+                                                                           Field(f, "txtComment").Text = "Left mirror loose"
+                                                                           DirectCast(Field(f, "chkNoDefects"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                           DirectCast(Field(f, "chkMirrors"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                           ClickBar(f, "btnSave")
+                                                                       End Sub},
+                        {GetType(Energy_Trac.eSignature), AddressOf Sign}}
+                    Dim texts = RunMenu("btnVehicleInspection", screens, "Yes")
+
+                    Assert.Equal({"Are you sure this information is correct?"}, texts)
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = CURDATE() AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
+                    Assert.Equal("T17", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'truckID'"))
+                    Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Driversign.jpeg")))
+                    Assert.True(File.Exists(pdf))
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Assert.Contains("T17", File.ReadAllText(printed(0)))
+                    ' The main menu's gate now lets Invoicing through.
+                    Assert.True(InspectionDone())
+                Finally
+                    StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'N17'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
             End Sub)
     End Sub
 End Class
