@@ -149,4 +149,83 @@ BEGIN
   DEALLOCATE PREPARE st;
 END //
 
+-- The locations that have routes (the route selection's location list).
+CREATE OR REPLACE PROCEDURE GetRoutesLocations()
+BEGIN
+  SELECT DISTINCT CONCAT(TRIM(l.bp_no), ' - ', IFNULL(TRIM(l.bpname), '')) AS `Display-Location Name`, l.bp_no,
+         l.bp_no AS chrLocationID, l.bpname
+  FROM tblMstLocation l JOIN tblMstRoutes r ON r.bp_no = l.bp_no;
+END //
+
+-- The routes of a location ('*' all), one row a driver, route type and route; rmrte carries
+-- "type~route" as the selection splits it. The driver's own routes come first.
+CREATE OR REPLACE PROCEDURE GetRouteList(IN chrDriverID CHAR(3), IN chrLoc CHAR(3))
+BEGIN
+  SELECT MIN(r.intKey) AS intKey, CONCAT(IFNULL(TRIM(r.dmrtpr), ''), '~', TRIM(r.rmrte)) AS rmrte, r.dmdriv,
+         MAX(l.bpname) AS bpname, r.dmrtpr,
+         r.dmdriv AS `Display-dmdriv`, MAX(IFNULL(TRIM(l.bpname), '')) AS `Display-Names`,
+         CONCAT(IFNULL(TRIM(r.dmrtpr), ''), ' ', TRIM(r.rmrte)) AS `Display-dmrtpr`
+  FROM tblMstRoutes r LEFT JOIN tblMstLocation l ON l.bp_no = r.bp_no
+  WHERE TRIM(chrLoc) = '*' OR r.bp_no = chrLoc
+  GROUP BY r.dmdriv, r.dmrtpr, r.rmrte
+  ORDER BY r.dmdriv <> chrDriverID, r.dmdriv, r.dmrtpr, r.rmrte;
+END //
+
+-- How many stops the day's driver routes hold.
+CREATE OR REPLACE PROCEDURE GetRouteListCount(OUT intRowCount INT)
+BEGIN
+  SELECT COUNT(*) INTO intRowCount FROM tblDriverRoutes;
+END //
+
+CREATE OR REPLACE PROCEDURE DeleteDriverRoutes()
+BEGIN
+  DELETE FROM tblDriverRoutes;
+END //
+
+-- The day's driver routes: the stops of the routes selected (the caller's conditions on dmdriv,
+-- dmrtpr and rmrte) within the degree-day range; will call 1 all tanks, 2 all but will call, 3 only.
+CREATE OR REPLACE PROCEDURE InsertDriverRoutes(IN chrDmDriv VARCHAR(500), IN chrDmrTpr VARCHAR(500), IN chrRmRte VARCHAR(500),
+    IN intMinDDay INT, IN intMaxDDay INT, IN intWillCall INT, IN chrHostType CHAR(30))
+BEGIN
+  SET @sql = CONCAT('INSERT INTO tblDriverRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmcomm, dmndd) ',
+                    'SELECT dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmcomm, dmndd FROM tblMstRoutes WHERE ',
+                    chrDmDriv, chrDmrTpr, chrRmRte, ' AND IFNULL(dmndd, 0) BETWEEN ? AND ?',
+                    ' AND (? = 1 OR (? = 2 AND IFNULL(ddwill, '''') <> ''Y'') OR (? = 3 AND ddwill = ''Y''))');
+  SET @mn = intMinDDay, @mx = intMaxDDay, @w = intWillCall;
+  PREPARE st FROM @sql;
+  EXECUTE st USING @mn, @mx, @w, @w, @w;
+  DEALLOCATE PREPARE st;
+END //
+
+-- The day's stops as lines under the route view's heading; sort 1 route sequence, 2 customer.
+CREATE OR REPLACE PROCEDURE GetRouteView(IN intWillCall INT, IN chrHostType CHAR(30), IN chrSortOrder CHAR(1))
+BEGIN
+  SELECT CONCAT(RPAD(TRIM(d.rmrte), 6, ' '), RPAD(IFNULL(d.dmrtsq, ''), 10, ' '), RPAD(TRIM(d.dmpat), 11, ' '),
+                RPAD(LEFT(CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)), 25), 26, ' '), RPAD(IFNULL(d.dmtank, ''), 6, ' '),
+                RPAD(IFNULL(d.dmtsze, ''), 6, ' '), RPAD(IFNULL(TRIM(d.dmcomm), ''), 7, ' '), RPAD(IFNULL(d.dmndd, ''), 8, ' '),
+                RPAD(IFNULL(m.ddgal, ''), 4, ' '), IFNULL(m.dmdate, ''))
+         AS `Route           Cust ID    Name                      Tank  Size  Comm   DDay    Gal Date       Credit`
+  FROM tblDriverRoutes d
+  LEFT JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank
+  LEFT JOIN tblMstCustomer c ON c.cust_id = d.dmpat
+  WHERE intWillCall = 1 OR (intWillCall = 2 AND IFNULL(m.ddwill, '') <> 'Y') OR (intWillCall = 3 AND m.ddwill = 'Y')
+  ORDER BY IF(chrSortOrder = '2', d.dmpat, ''), d.rmrte, d.dmrtsq, d.dmpat, d.dmtank;
+END //
+
+-- The day's stops for the view's grid (table "Table", keyed by intKey) with each stop's delivery
+-- address and instructions below it.
+CREATE OR REPLACE PROCEDURE GetRouteViewMasterDetailGrid(IN intWillCall INT, IN chrHostType CHAR(30), IN chrSortOrder CHAR(1))
+BEGIN
+  SELECT m.intKey, d.rmrte AS Route, d.dmrtsq AS Seq, d.dmpat AS `Cust ID`, CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)) AS Name,
+         d.dmtank AS Tank, d.dmtsze AS Size, d.dmcomm AS Comm, d.dmndd AS DDay, m.ddgal AS Gal, m.dmdate AS `Date`
+  FROM tblDriverRoutes d
+  JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank
+  LEFT JOIN tblMstCustomer c ON c.cust_id = d.dmpat
+  WHERE intWillCall = 1 OR (intWillCall = 2 AND IFNULL(m.ddwill, '') <> 'Y') OR (intWillCall = 3 AND m.ddwill = 'Y')
+  ORDER BY IF(chrSortOrder = '2', d.dmpat, ''), d.rmrte, d.dmrtsq, d.dmpat, d.dmtank;
+  SELECT m.intKey, m.deladdr AS `Delivery Address`, m.specinstructions AS Instructions
+  FROM tblDriverRoutes d
+  JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank;
+END //
+
 DELIMITER ;

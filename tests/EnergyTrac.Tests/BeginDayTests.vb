@@ -28,8 +28,13 @@ Public Class BeginDayTests
         Using menu As New Energy_Trac.MenuBeginDay, watch As New Timer With {.Interval = 100}
             AddHandler watch.Tick,
                 Sub()
-                    For Each f As Form In Application.OpenForms
-                        If Not f.Visible OrElse seen.Contains(f) Then Continue For
+                    ' Only the screen on top acts (a screen waits while the dialog it opened is up).
+                    Dim top As Form = Nothing
+                    For Each open As Form In Application.OpenForms
+                        If open.Visible Then top = open
+                    Next
+                    For Each f As Form In If(top Is Nothing, New Form() {}, New Form() {top})
+                        If seen.Contains(f) Then Continue For
                         If TypeOf f Is Energy_Trac.MessageBox Then
                             seen.Add(f)
                             texts.Add(f.Controls("lblMessage").Text)
@@ -206,5 +211,58 @@ Public Class BeginDayTests
                     Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
                 End Try
             End Sub)
+    End Sub
+
+    ''' <summary>The grid view (a component, not a control) of a screen.</summary>
+    Friend Shared Function View(screen As Form, name As String) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return DirectCast(screen.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(screen), DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    <Fact>
+    Public Sub RouteSelectionKeepsTheStopsOfTheRoutesSelectedAsTheDaysDriverRoutes()
+        StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname) VALUES ('N17', 'North Seventeen')")
+        For Each c In {"N17C1", "N17C2", "N17C3"}
+            StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname) VALUES (@p0, @p1)", c, "Name " & c)
+        Next
+        Dim stops = {({"N1", "1", "N17C1", "100"}), ({"N1", "2", "N17C2", "200"}), ({"N2", "1", "N17C3", "300"}), ({"N3", "1", "N17C1", "400"})}
+        For Each st In stops
+            StandIn.Execute("INSERT INTO tblMstRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmndd, bp_no) VALUES ('N17', 'A', @p0, @p1, @p2, 1, @p3, 'N17')", st(0), st(1), st(2), st(3))
+        Next
+        StandIn.Execute("DELETE FROM tblDriverRoutes")
+        Try
+            Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(Energy_Trac.Lookup), Sub(f)
+                                                  Dim gv = View(f, "grvLookup")
+                                                  For i As Integer = 0 To gv.RowCount - 1
+                                                      If Trim(gv.GetDataRow(i)("bp_no").ToString) = "N17" Then
+                                                          gv.GetDataRow(i)("Select") = True
+                                                          gv.FocusedRowHandle = i
+                                                      End If
+                                                  Next
+                                                  ClickBar(f, "btnSelect")
+                                              End Sub},
+                {GetType(Energy_Trac.DegreeDayRoute), Sub(f)
+                                                          Dim gv = View(f, "GridView1")
+                                                          For i As Integer = 0 To gv.RowCount - 1
+                                                              If {"A~N1", "A~N2"}.Contains(Trim(gv.GetDataRow(i)("rmrte").ToString)) Then gv.GetDataRow(i)("Select") = True
+                                                          Next
+                                                          ClickBar(f, "btnEndRouteSelection")
+                                                          DirectCast(Field(f, "radSelectTanksToInclude"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 0
+                                                          DirectCast(Field(f, "radSelectRouteSortingOrder"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 0
+                                                          ClickBar(f, "btnSave")
+                                                          ClickBar(f, "btnClose")
+                                                      End Sub}}
+            Dim texts = RunMenu("btnRouteSelection", screens, "OK")
+
+            Assert.Single(texts)
+            Assert.StartsWith("You are saving the data with the following choices.", texts(0))
+            Assert.Equal(3, CInt(BeginDayTests.Scalar("SELECT COUNT(*) FROM tblDriverRoutes WHERE dmdriv = 'N17' AND rmrte IN ('N1', 'N2')")))
+            Assert.Equal(3, CInt(BeginDayTests.Scalar("SELECT COUNT(*) FROM tblDriverRoutes")))
+        Finally
+            StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
+            StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
+            StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
+            StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no = 'N17'")
+        End Try
     End Sub
 End Class
