@@ -1,0 +1,193 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Transfers and line flushes (Invoicing › Inter-Department Transfer), loading the tank wagon at a
+''' bulk plant and reprinting its bill of lading (Load Fuel), as the menus open them. The truck is
+''' Q01, the bulk plant Q02, the items Q20A and Q20B.
+''' </summary>
+Public Class TransferLoadTests
+    Implements IClassFixture(Of StandIn)
+
+    Private Shared ReadOnly Spool As String = Path.Combine(Path.GetTempPath(), "Q20spool")
+    Private Const Printer As String = "Q20PRN"
+
+    Private Shared ReadOnly Property Config As RenroRia.clsConfiguration
+        Get
+            Return CType(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
+        End Get
+    End Property
+
+    ''' <summary>The rows and settings every test here starts from (the settings only in memory).</summary>
+    Private Shared Sub Prepare()
+        Cleanup()
+        StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc, epa_group) VALUES ('Q20A', 'Q20 Diesel', 'UN1202, Diesel Fuel, 3, PG III'), ('Q20B', 'Q20 Gasoline', 'UN1203, Gasoline, 3, PG II')")
+        StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname, city, state) VALUES ('Q01', 'Q20 Truck', NULL, NULL), ('Q02', 'Q20 Bulk Plant', 'Quincy', 'IL')")
+        Config.LaptopConfiguration()
+        Config.DriverID = "Q01"
+        Config.DriverName = "Quinn"
+        Config.TransferID = "Q20T00010"
+        Config.BillOfLadingID = "Q20L00010"
+        Config.BillingDate = Date.Today
+        Config.PrinterName = Printer
+        Config.NumberOfMeters = 0
+        Config.MeterType = 0
+        Config.MeterReconcilation = "N"
+        Config.ShowShortCutKey = False
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", Spool)
+        If Directory.Exists(Spool) Then Directory.Delete(Spool, True)
+        For Each folder In {"Transfers", "BOL"}
+            For Each folderPath In {Path.Combine(Application.StartupPath, folder), Filed(folder)}
+                If Directory.Exists(folderPath) Then
+                    For Each f In Directory.GetFiles(folderPath, "Q20*", SearchOption.AllDirectories)
+                        File.Delete(f)
+                    Next
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>The folder PrintArchive files into (the base directory and the name, as it joins them).</summary>
+    Private Shared Function Filed(folder As String) As String
+        Return AppDomain.CurrentDomain.BaseDirectory & folder
+    End Function
+
+    Private Shared Sub Cleanup()
+        StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'Q20%'")
+        StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'Q01'")
+        StandIn.Execute("DELETE FROM tblBillOfLadingDetail WHERE ticket_no LIKE 'Q20%'")
+        StandIn.Execute("DELETE FROM tblBillOfLading WHERE ticket_no LIKE 'Q20%'")
+        StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID LIKE 'Q20%'")
+        StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '0' WHERE chrID IN ('last_tran', 'last_ladr') AND chrParamValue LIKE 'Q20%'")
+        StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'Q20%'")
+        StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('Q01', 'Q02')")
+    End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Member(target As Object, name As String) As Object
+        Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
+    End Function
+
+    ''' <summary>
+    ''' Runs the menu form and, while it runs, answers what comes up as a user would: each project
+    ''' message box takes the next answer (its text is kept), each lookup the next pick (the row
+    ''' holding that value, ticked and chosen), and otherwise the next step runs once it returns True.
+    ''' </summary>
+    Private Shared Function Drive(menu As Form, answers As DialogResult(), picks As String(), steps As Func(Of Boolean)()) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim a As New Queue(Of DialogResult)(answers), p As New Queue(Of String)(picks), s As New Queue(Of Func(Of Boolean))(steps)
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    timer.Stop()
+                    Try
+                        If Date.Now > deadline Then
+                            Application.Exit()
+                            Return
+                        End If
+                        For Each f As Form In Application.OpenForms
+                            If Not f.Visible Then Continue For
+                            If TypeOf f Is Energy_Trac.MessageBox Then
+                                texts.Add(f.Controls("lblMessage").Text)
+                                f.DialogResult = If(a.Count > 0, a.Dequeue(), DialogResult.OK)
+                                Return
+                            End If
+                            If TypeOf f Is Energy_Trac.Lookup Then
+                                Dim view As Object = Member(f, "grvLookup")
+                                Dim table As DataTable = CType(CType(Member(f, "grdLookUp"), Object).DataSource, DataTable)
+                                Dim pick As String = If(p.Count > 0, p.Dequeue(), "")
+                                For r As Integer = 0 To view.RowCount - 1
+                                    Dim row As DataRow = view.GetDataRow(r)
+                                    If row.ItemArray.Any(Function(v) Not IsDBNull(v) AndAlso CStr(v).Trim = pick) Then
+                                        view.FocusedRowHandle = r
+                                        row("Select") = True
+                                    End If
+                                Next
+                                Member(f, "btnSelect").PerformClick()
+                                Return
+                            End If
+                        Next
+                        If s.Count > 0 AndAlso s.Peek()() Then s.Dequeue()
+                        If s.Count = 0 Then menu.Close()
+                    Finally
+                        timer.Start()
+                    End Try
+                End Sub
+            timer.Start()
+            Application.Run(menu)
+        End Using
+        Return texts
+    End Function
+
+    Private Shared Function Shown(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>A step that clicks a menu button once the menu is on top.</summary>
+    Private Shared Function ClickMenu(menu As Form, button As String) As Func(Of Boolean)
+        Return Function()
+                   If Not menu.Visible OrElse Application.OpenForms.Count > 1 Then Return False
+                   menu.BeginInvoke(New MethodInvoker(Sub() CType(Member(menu, button), Button).PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A step that waits for the menu to be on top again (the screen it opened closed).</summary>
+    Private Shared Function BackTo(menu As Form) As Func(Of Boolean)
+        Return Function() Application.OpenForms.Count = 1
+    End Function
+
+    ''' <summary>Steps that enter quantities (and add the next item) on the transfer screen, then save.</summary>
+    Private Shared Function TicketSteps(quantities As String()) As Func(Of Boolean)()
+        Dim steps As New List(Of Func(Of Boolean))
+        For k As Integer = 0 To quantities.Length - 1
+            Dim q As String = quantities(k), last As Boolean = k = quantities.Length - 1
+            steps.Add(Function()
+                          Dim t = Shown(Of Energy_Trac.TransferTicketWrite)()
+                          If t Is Nothing OrElse Application.OpenForms.Count > 2 Then Return False
+                          CType(Member(t, "txtQuantity"), Control).Text = q
+                          t.BeginInvoke(New MethodInvoker(Sub() Member(t, If(last, "btnSave", "btnAdd")).PerformClick()))
+                          Return True
+                      End Function)
+        Next
+        Return steps.ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ATransferOfTwoItemsFromTheTruckIsSavedPrintedAndFiled()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket")}
+                steps.AddRange(TicketSteps({"100", "25.5"}))
+                steps.Add(BackTo(menu))
+                ' Source Q01 (the truck), destination Q02, items Q20A then Q20B; the save is confirmed.
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q02", "Q20A", "Q20B"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            ' Out of the truck: positive quantities, the truck's inventory goes down by what left.
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20A' AND from_loc = 'Q01' AND to_loc = 'Q02' AND tran_type = 'TRN'")))
+            Assert.Equal(25.5D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20B'")))
+            Assert.Equal(-25.5D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
+            Assert.Equal("Q20T00011", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'")))
+            Assert.Equal("Q20T00011", Config.TransferID)
+            ' Printed to the spool and filed in Transfers\.
+            Dim printed As String = File.ReadAllText(Directory.GetFiles(Path.Combine(Spool, Printer)).Single())
+            Assert.Contains("INTER-COMPANY TRANSFER", printed)
+            Assert.Contains("Q20 Gasoline", printed)
+            Assert.Single(Directory.GetFiles(Filed("Transfers"), "Q20T00011_Q01 - Transfer *.prn"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+End Class
