@@ -23,6 +23,8 @@ Partial Public Class InvoiceVoid
                 ReprintTransfersLineFlush()
             Case "VoidTransferTicket"
                 VoidTransfersLineFlushPdf()
+            Case "ReprintBillOfLading"
+                ReprintBillOfLading()
             Case "Sales Journal"
                 PrintMTDGalReport()
         End Select

@@ -28,7 +28,13 @@ Partial Class TankwagonLoadViaBulkPlant
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.btnSave = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAdd = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.grdInventory = New DevExpress.XtraGrid.GridControl()
+        Me.grvInventory = New DevExpress.XtraGrid.Views.Grid.GridView()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grdInventory, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grvInventory, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'BarManager1
@@ -42,8 +48,8 @@ Partial Class TankwagonLoadViaBulkPlant
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
         Me.BarManager1.DockControls.Add(Me.barDockControlRight)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnClose})
-        Me.BarManager1.MaxItemId = 1
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnClose, Me.btnSave, Me.btnAdd})
+        Me.BarManager1.MaxItemId = 3
         '
         'Bar1
         '
@@ -53,7 +59,7 @@ Partial Class TankwagonLoadViaBulkPlant
         Me.Bar1.DockCol = 0
         Me.Bar1.DockRow = 0
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSave, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAdd, True)})
         Me.Bar1.OptionsBar.AllowQuickCustomization = False
         Me.Bar1.OptionsBar.DrawDragBorder = False
         Me.Bar1.OptionsBar.UseWholeRow = True
@@ -65,6 +71,14 @@ Partial Class TankwagonLoadViaBulkPlant
         Me.btnClose.Id = 0
         Me.btnClose.LargeGlyph = My.Resources.Resources.Close
         Me.btnClose.Name = "btnClose"
+        Me.btnSave.Caption = "Save/Print"
+        Me.btnSave.Id = 1
+        Me.btnSave.LargeGlyph = My.Resources.Resources.Save
+        Me.btnSave.Name = "btnSave"
+        Me.btnAdd.Caption = "Add"
+        Me.btnAdd.Glyph = My.Resources.Resources.Add
+        Me.btnAdd.Id = 2
+        Me.btnAdd.Name = "btnAdd"
         '
         'barDockControlTop
         '
@@ -102,12 +116,28 @@ Partial Class TankwagonLoadViaBulkPlant
         Me.lblTitle.Size = New System.Drawing.Size(300, 23)
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "Load Tankwagon via Bulk Plant"
+        Me.grdInventory.Location = New System.Drawing.Point(24, 126)
+        Me.grdInventory.MainView = Me.grvInventory
+        Me.grdInventory.MenuManager = Me.BarManager1
+        Me.grdInventory.Name = "grdInventory"
+        Me.grdInventory.Size = New System.Drawing.Size(736, 380)
+        Me.grdInventory.TabIndex = 5
+        Me.grdInventory.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvInventory})
+        Me.grvInventory.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvInventory.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grvInventory.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvInventory.Appearance.Row.Options.UseFont = True
+        Me.grvInventory.GridControl = Me.grdInventory
+        Me.grvInventory.Name = "grvInventory"
+        Me.grvInventory.OptionsView.ShowGroupPanel = False
+        Me.grvInventory.OptionsView.ShowIndicator = False
         '
         'TankwagonLoadViaBulkPlant
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
+        Me.Controls.Add(Me.grdInventory)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
@@ -121,6 +151,8 @@ Partial Class TankwagonLoadViaBulkPlant
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Load Tankwagon via Bulk Plant"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdInventory, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grvInventory, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -133,4 +165,8 @@ Partial Class TankwagonLoadViaBulkPlant
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
     Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSave As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnAdd As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents grdInventory As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grvInventory As DevExpress.XtraGrid.Views.Grid.GridView
 End Class
