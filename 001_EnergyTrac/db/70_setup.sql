@@ -283,24 +283,10 @@ BEGIN
   UPDATE tblMstItemPrice SET postprice = numPostedPrice WHERE bp_no = chrLocNo AND initm = chrItemNo;
 END //
 
--- The items one may pick (favourite items, substitute items, meter product codes).
-CREATE OR REPLACE PROCEDURE GetItems(IN chrDriverID CHAR(3), IN chrSelectType CHAR(10),
-    IN chrLowestFuelID CHAR(35))
-BEGIN
-  SELECT initm, indesc, salact FROM tblMstItemMaster1 ORDER BY initm;
-END //
-
 -- Favourite items.
 CREATE OR REPLACE PROCEDURE GetFavoriteItemsEdit()
 BEGIN
   SELECT intSortOrder, chrItemID, chrItemDesc FROM tblFavoriteItems ORDER BY intSortOrder, chrItemID;
-END //
-
-CREATE OR REPLACE PROCEDURE GetFavoriteItemsList(IN chrDriverID CHAR(3))
-BEGIN
-  SELECT f.chrItemID, COALESCE(i.indesc, f.chrItemDesc) AS indesc, i.salact, f.intSortOrder
-  FROM tblFavoriteItems f LEFT JOIN tblMstItemMaster1 i ON i.initm = f.chrItemID
-  ORDER BY f.intSortOrder, f.chrItemID;
 END //
 
 CREATE OR REPLACE PROCEDURE DeleteFavoriteItems()
