@@ -304,10 +304,10 @@ namespace EZCommand
                                     case (int)clsLCPAPI.LCR_FIELDS.FLOW_DIRECTION:
                                         configSLFRecord.flowDirection = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)clsLCPAPI.LCR_FIELDS.PRESET_TYPE:
+                                    case (int)clsLCPAPI.LCR_FIELDS.LCRF_PresetsAllowed_DL:
                                         configSLFRecord.presetsAllowed = Convert.ToByte(strConversion);
                                         break;
-                                    case (int)clsLCPAPI.LCR_FIELDS.ACTION:
+                                    case (int)clsLCPAPI.LCR_FIELDS.PRESET_TYPE:
                                         configSLFRecord.presetType = Convert.ToByte(strConversion);
                                         break;
                                     case (int)clsLCPAPI.LCR_FIELDS.PRINT_STYLE:

@@ -173,7 +173,7 @@ static void set_defaults(void)
 {
     int i, f, s;
     memset(&dev, 0, sizeof dev);
-    dev.version = 1;
+    dev.version = 2;
     dev.node = 250;
     dev.level = 1;
     strcpy(dev.password[0], "1");
@@ -240,7 +240,7 @@ static void ensure_loaded(void)
     set_defaults();
     /* a new or unreadable state file gives a new register, with no files of the one before */
     fp = fopen(state_path, "rb");
-    if (fp && (fread(&dev, sizeof dev, 1, fp) != 1 || dev.version != 1)) {
+    if (fp && (fread(&dev, sizeof dev, 1, fp) != 1 || dev.version != 2)) {
         set_defaults();
         fclose(fp);
         fp = NULL;

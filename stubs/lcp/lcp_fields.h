@@ -1,6 +1,6 @@
 /* Stands in for the field catalogue of an LCR600 register: one row per field number, the same
- * numbering as LCRComm.clsLCPAPI.LCR_FIELDS (005_LCRComm/src/LCRComm/clsLCPAPI.cs), with the
- * field's type code, security level, the index bank it is kept per, and its value on a new
+ * numbering as LCRComm.clsLCPAPI.LCR_FIELDS (005_LCRComm/src/LCRComm/clsLCPAPI.cs: RenroRia's
+ * LCRF_ numbers where RenroRia numbers the field), with the field's type code, security level, the index bank it is kept per, and its value on a new
  * register. Security 9 = never editable, 11 = not used on this register. */
 #ifndef LCP_FIELDS_H
 #define LCP_FIELDS_H
@@ -10,104 +10,104 @@ enum bank { B_X, B_G, B_C, B_L, B_P, B_T, B_I, B_D, B_DI, B_V, B_VI, B_M, B_B, B
 
 struct field_def { int id; int type; int security; enum bank bank; const char *deflt; };
 
-#define F_LCRF_STATUS_REQUEST 0
-#define F_LCRF_SECURITY_REQUEST 1
-#define F_LCRF_Software_NE 2
-#define F_BOOT_VERSION 3
-#define F_LCRF_DeviceType_AB 4
-#define F_LCR_CODE 5
-#define F_LCRF_FeaturesActivated 6
-#define F_LCR_OPTIONS_FIELD 7
-#define F_LCRF_DateFormat_UL 8
-#define F_LCRF_Decimals_WM 9
-#define F_LCRF_TicketRequired_WM 10
-#define F_LCRF_PresetsAllowed_DL 11
-#define F_PRESET_TYPE 12
-#define F_LCRF_Security_UL 13
-#define F_LCRF_FactoryKey_AE 14
-#define F_LCRF_LCRReset_FL 15
-#define F_LCR_FIELD_PASSWORD 16
-#define F_PASSWORD_OLD_1 17
-#define F_PASSWORD_CHANGE_1 18
-#define F_PASSWORD_OLD_2 19
+#define F_LCRF_STATUS_REQUEST 138
+#define F_LCRF_SECURITY_REQUEST 144
+#define F_LCRF_Software_NE 60
+#define F_BOOT_VERSION 145
+#define F_LCRF_DeviceType_AB 150
+#define F_LCR_CODE 151
+#define F_LCRF_FeaturesActivated 152
+#define F_LCR_OPTIONS_FIELD 153
+#define F_LCRF_DateFormat_UL 19
+#define F_LCRF_Decimals_WM 39
+#define F_LCRF_TicketRequired_WM 37
+#define F_LCRF_PresetsAllowed_DL 85
+#define F_PRESET_TYPE 27
+#define F_LCRF_Security_UL 73
+#define F_LCRF_FactoryKey_AE 74
+#define F_LCRF_LCRReset_FL 82
+#define F_LCR_FIELD_PASSWORD 72
+#define F_PASSWORD_OLD_1 154
+#define F_PASSWORD_CHANGE_1 155
+#define F_PASSWORD_OLD_2 156
 #define F_DATE 20
 #define F_TIME 21
-#define F_LCP_FIELD_Diag_Reg 22
-#define F_PASSWORD_CHANGE_2 23
-#define F_LCR_MACHINEID_STRING_FIELD 24
-#define F_LCR_MACHINE_TIMEOUT_FIELD 25
-#define F_PRODUCT_NUMBER 26
-#define F_LCRF_POSProductNumber 29
-#define F_LCRF_POSProductCalibration 30
-#define F_LCRF_CalibrationNumber_NE 31
-#define F_SELECTED_LINEARIZATION_POINT_NUMBER 32
-#define F_POS_TAX_CATEGORY_NUMBER 33
-#define F_LCRF_POSTaxCategory 34
-#define F_LCRF_POSCashDiscountNumber 35
-#define F_POSCashInterval 36
-#define F_LCRF_POSVolumeDiscountNumber 37
-#define F_POS_VOL_INTERVAL 38
-#define F_LCRF_POSMiscChargeNumber 39
-#define F_GROSS_PRESET 45
-#define F_NET_PRESET 46
-#define F_LCRF_PricePreset 42
-#define F_BATCH_PRESET 43
-#define F_AUTO_BATCH_PRESET 44
-#define F_PRESET_COUNTER 40
-#define F_PRODUCT_COUNT 41
-#define F_GROSS_TOTALIZER_PRESET 47
-#define F_NET_TOTALIZER_PRESET 48
-#define F_GROSS_VOLUME 49
-#define F_NET_VOLUME 50
-#define F_FLOW_RATE_NOW 51
-#define F_GROSS_TOTALIZER 52
-#define F_NET_TOTALIZER 53
-#define F_TICKET_NUMBER 54
-#define F_SALE_NUMBER 55
-#define F_ODOMETER 56
-#define F_CODE 57
-#define F_NAME 58
-#define F_TYPE 59
-#define F_LCRF_CompensationType_WM 60
-#define F_COMP_PARAM 61
-#define F_BASE_TEMP 62
-#define F_CAL_SUB_QUANTITY 63
-#define F_LCRF_ProverQty_WM 64
-#define F_PROVER_VOLUME 65
-#define F_LINEAR_PROVER_VOLUME 66
-#define F_LINEARIZE_TYPE 67
-#define F_METER_FACTOR_PERCENT_CHANGE 68
-#define F_CALCULATED_METER_FACTOR 69
-#define F_PROVER_VARIATION_PERCENT 70
-#define F_VOLUME_CORRECTION_FACTOR 71
-#define F_MASS_CORRECTION_FACTOR 72
-#define F_VAPOR_PRESSURE_EQUILIBRIUM_RATIO 73
-#define F_PRODUCT_TEMPERATURE_ACCURACY 74
-#define F_PER_UNIT_PRICE 75
-#define F_PER_UNIT_TAX 76
-#define F_PERCENT_TAX 77
-#define F_AUX_MULTIPLIER 78
-#define F_PULSES_UNIT 79
-#define F_GROSS_PRESET_POINT 80
-#define F_NET_PRESET_POINT 81
-#define F_GROSS_TOTAL_OUTPUT 82
-#define F_NET_TOTAL_OUTPUT 83
-#define F_S1_CLOSE_POINT 84
-#define F_AUX_UNITS_TYPE 85
+#define F_LCP_FIELD_Diag_Reg 64
+#define F_PASSWORD_CHANGE_2 157
+#define F_LCR_MACHINEID_STRING_FIELD 158
+#define F_LCR_MACHINE_TIMEOUT_FIELD 159
+#define F_PRODUCT_NUMBER 0
+#define F_LCRF_POSProductNumber 161
+#define F_LCRF_POSProductCalibration 162
+#define F_LCRF_CalibrationNumber_NE 50
+#define F_SELECTED_LINEARIZATION_POINT_NUMBER 51
+#define F_POS_TAX_CATEGORY_NUMBER 163
+#define F_LCRF_POSTaxCategory 165
+#define F_LCRF_POSCashDiscountNumber 175
+#define F_POSCashInterval 219
+#define F_LCRF_POSVolumeDiscountNumber 220
+#define F_POS_VOL_INTERVAL 221
+#define F_LCRF_POSMiscChargeNumber 222
+#define F_GROSS_PRESET 5
+#define F_NET_PRESET 6
+#define F_LCRF_PricePreset 225
+#define F_BATCH_PRESET 226
+#define F_AUTO_BATCH_PRESET 227
+#define F_PRESET_COUNTER 223
+#define F_PRODUCT_COUNT 224
+#define F_GROSS_TOTALIZER_PRESET 228
+#define F_NET_TOTALIZER_PRESET 229
+#define F_GROSS_VOLUME 2
+#define F_NET_VOLUME 3
+#define F_FLOW_RATE_NOW 4
+#define F_GROSS_TOTALIZER 17
+#define F_NET_TOTALIZER 18
+#define F_TICKET_NUMBER 23
+#define F_SALE_NUMBER 22
+#define F_ODOMETER 12
+#define F_CODE 1
+#define F_NAME 11
+#define F_TYPE 94
+#define F_LCRF_CompensationType_WM 57
+#define F_COMP_PARAM 58
+#define F_BASE_TEMP 59
+#define F_CAL_SUB_QUANTITY 47
+#define F_LCRF_ProverQty_WM 46
+#define F_PROVER_VOLUME 46
+#define F_LINEAR_PROVER_VOLUME 54
+#define F_LINEARIZE_TYPE 55
+#define F_METER_FACTOR_PERCENT_CHANGE 230
+#define F_CALCULATED_METER_FACTOR 231
+#define F_PROVER_VARIATION_PERCENT 232
+#define F_VOLUME_CORRECTION_FACTOR 233
+#define F_MASS_CORRECTION_FACTOR 234
+#define F_VAPOR_PRESSURE_EQUILIBRIUM_RATIO 235
+#define F_PRODUCT_TEMPERATURE_ACCURACY 236
+#define F_PER_UNIT_PRICE 61
+#define F_PER_UNIT_TAX 62
+#define F_PERCENT_TAX 63
+#define F_AUX_MULTIPLIER 48
+#define F_PULSES_UNIT 47
+#define F_GROSS_PRESET_POINT 5
+#define F_NET_PRESET_POINT 6
+#define F_GROSS_TOTAL_OUTPUT 17
+#define F_NET_TOTAL_OUTPUT 18
+#define F_S1_CLOSE_POINT 26
+#define F_AUX_UNITS_TYPE 49
 #define F_AUX_PULSE_OUT 86
 #define F_AUX2_PULSE_OUT 87
-#define F_LCR_CAL_DATACORRECTION_POINTS_DENOMINATOR_FIELD 88
-#define F_LCR_CAL_LCR_AT_20MA_FIELD 89
-#define F_LCR_CAL_NUM_DATACORRECTIONPOINTS_FIELD 90
-#define F_LCR_FIELD_PREH_CAL_HIGH 91
-#define F_LCR_FIELD_PREH_CAL_LOW 92
-#define F_FLOW_RATE 93
-#define F_PCT_ERROR 94
-#define F_LCRF_LinearProverQty_WM 95
-#define F_LCR_FIELD_LINEARIZATION_AS_FOUND_INPUT 96
-#define F_LCR_FIELD_LINEARIZATION_AS_FOUND_OUTPUT 97
-#define F_f_Val_Unit 98
-#define F_FIELD_ntrans_POSProduct_u32_ProductCode 99
+#define F_LCR_CAL_DATACORRECTION_POINTS_DENOMINATOR_FIELD 237
+#define F_LCR_CAL_LCR_AT_20MA_FIELD 238
+#define F_LCR_CAL_NUM_DATACORRECTIONPOINTS_FIELD 239
+#define F_LCR_FIELD_PREH_CAL_HIGH 240
+#define F_LCR_FIELD_PREH_CAL_LOW 241
+#define F_FLOW_RATE 52
+#define F_PCT_ERROR 53
+#define F_LCRF_LinearProverQty_WM 54
+#define F_LCR_FIELD_LINEARIZATION_AS_FOUND_INPUT 242
+#define F_LCR_FIELD_LINEARIZATION_AS_FOUND_OUTPUT 243
+#define F_f_Val_Unit 244
+#define F_FIELD_ntrans_POSProduct_u32_ProductCode 245
 #define F_FIELD_ntrans_POSProduct_u8_Name 100
 #define F_POS_PRODUCT_TAX_CATEGORY 101
 #define F_POS_PRODUCT_DISCOUNT_CATEGORY 102
@@ -148,30 +148,30 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_LCR_FIELD_CONFIG_POS_ALL_SETPOINT2ACTION 141
 #define F_LCR_FIELD_CONFIG_POS_ALL_INDEXBIASAPPLICATION 142
 #define F_LCR_FIELD_CONFIG_POS_ALL_CUSTOMINDEXUNITS 143
-#define F_LCR_FIELD_SS_TEMP_OFFSET 144
-#define F_LCRF_Temp_WM 145
+#define F_LCR_FIELD_SS_TEMP_OFFSET 34
+#define F_LCRF_Temp_WM 33
 #define F_DEVICE_NETWORK_NODE_ADDRESS 146
 #define F_LCR_AIR_DELAY_FLOAT_FIELD 147
 #define F_COMPUTER_BAUD_RATE 148
-#define F_COMPUTER_BAUD_RATE_SELECTION 105
-#define F_LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD 106
+#define F_COMPUTER_BAUD_RATE_SELECTION 246
+#define F_LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD 247
 #define F_ACTION 149
-#define F_HEADER 150
-#define F_PULSES_DISTANCE 151
-#define F_LOW_FLOW_TIME 152
-#define F_FLOW_DIRECTION 153
-#define F_PRINT_STYLE 154
-#define F_PRINT_GROSS 155
-#define F_PULSE_OUTPUT 156
-#define F_QUANTITY_UNITS 157
-#define F_RATE_UNIT 158
-#define F_RESIDUAL 159
-#define F_TEMPERATURE_SCALE 160
-#define F_VOLUME_CORRECTED 161
-#define F_METER_ID 162
-#define F_UNIT_ID 163
+#define F_HEADER 29
+#define F_PULSES_DISTANCE 9
+#define F_LOW_FLOW_TIME 25
+#define F_FLOW_DIRECTION 40
+#define F_PRINT_STYLE 56
+#define F_PRINT_GROSS 31
+#define F_PULSE_OUTPUT 28
+#define F_QUANTITY_UNITS 38
+#define F_RATE_UNIT 41
+#define F_RESIDUAL 8
+#define F_TEMPERATURE_SCALE 35
+#define F_VOLUME_CORRECTED 32
+#define F_METER_ID 36
+#define F_UNIT_ID 24
 #define F_METERING_MODE 164
-#define F_LANGUAGE 165
+#define F_LANGUAGE 99
 #define F_SECONDS_TO_SSMETER_TIMEOUT_1 166
 #define F_SECONDS_TO_SSMETER_TIMEOUT_2 167
 #define F_SECONDS_TO_SSMETER_TIMEOUT_3 168
@@ -181,7 +181,7 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_DRIFT_CHECK 172
 #define F_SS_METER_INPUT_MODE 173
 #define F_SS_MTF_TEMPERATURE 174
-#define F_SERIAL_NUMBER_1 175
+#define F_SERIAL_NUMBER_1 80
 #define F_SERIAL_NUMBER_2 176
 #define F_SERIAL_NUMBER_3 177
 #define F_SERIAL_NUMBER_4 178
@@ -227,111 +227,75 @@ struct field_def { int id; int type; int security; enum bank bank; const char *d
 #define F_LCR_FIELD_TRAFO_IPADDRESS 218
 
 static const struct field_def field_table[] = {
-    {  0,  0,  9, B_X, ""}, /* LCRF_STATUS_REQUEST */
-    {  1,  0,  9, B_X, ""}, /* LCRF_SECURITY_REQUEST */
-    {  2,  0,  9, B_G, "SR600V2.14"}, /* LCRF_Software_NE */
-    {  3,  0,  9, B_G, "B1.11"}, /* BOOT_VERSION */
-    {  4, 50,  3, B_G, "6"}, /* LCRF_DeviceType_AB */
-    {  5,  0,  9, B_G, "SR6"}, /* LCR_CODE */
-    {  6,  4,  9, B_G, "1"}, /* LCRF_FeaturesActivated */
-    {  7,  4,  4, B_G, "0"}, /* LCR_OPTIONS_FIELD */
-    {  8, 50,  2, B_G, "0"}, /* LCRF_DateFormat_UL */
-    {  9, 50,  3, B_G, "1"}, /* LCRF_Decimals_WM */
-    { 10, 50,  3, B_G, "0"}, /* LCRF_TicketRequired_WM */
-    { 11, 50,  3, B_G, "3"}, /* LCRF_PresetsAllowed_DL */
-    { 12, 50,  2, B_G, "0"}, /* PRESET_TYPE */
-    { 13, 50,  3, B_G, "0"}, /* LCRF_Security_UL */
-    { 14,  0,  4, B_G, ""}, /* LCRF_FactoryKey_AE */
-    { 15, 50,  3, B_G, "1"}, /* LCRF_LCRReset_FL */
-    { 16,  0,  0, B_G, ""}, /* LCR_FIELD_PASSWORD */
-    { 17,  0,  2, B_G, ""}, /* PASSWORD_OLD_1 */
-    { 18,  0,  2, B_G, ""}, /* PASSWORD_CHANGE_1 */
-    { 19,  0,  3, B_G, ""}, /* PASSWORD_OLD_2 */
+    {  0, 50,  1, B_SC, "0"}, /* PRODUCT_NUMBER */
+    {  1,  1,  2, B_C, "1"}, /* CODE */
+    {  2,  5,  9, B_G, "0"}, /* GROSS_VOLUME */
+    {  3,  5,  9, B_G, "0"}, /* NET_VOLUME */
+    {  4, 91,  9, B_G, "0"}, /* FLOW_RATE_NOW */
+    {  5,  5,  1, B_G, "0"}, /* GROSS_PRESET */
+    {  6,  5,  1, B_G, "0"}, /* NET_PRESET */
+    {  8,  5,  2, B_G, "0"}, /* RESIDUAL */
+    {  9, 92,  3, B_G, "0"}, /* PULSES_DISTANCE */
+    { 11,  0,  2, B_C, "PRODUCT"}, /* NAME */
+    { 12,  4,  2, B_G, "0"}, /* ODOMETER */
+    { 17,  5,  9, B_G, "0"}, /* GROSS_TOTALIZER */
+    { 18,  5,  9, B_G, "0"}, /* NET_TOTALIZER */
+    { 19, 50,  2, B_G, "0"}, /* LCRF_DateFormat_UL */
     { 20,  2,  1, B_G, ""}, /* DATE */
     { 21,  3,  1, B_G, ""}, /* TIME */
-    { 22, 50,  0, B_G, "0"}, /* LCP_FIELD_Diag_Reg */
-    { 23,  0,  3, B_G, ""}, /* PASSWORD_CHANGE_2 */
-    { 24,  0,  2, B_G, "LCR-1"}, /* LCR_MACHINEID_STRING_FIELD */
-    { 25,  1,  2, B_G, "30"}, /* LCR_MACHINE_TIMEOUT_FIELD */
-    { 26, 50,  1, B_SC, "0"}, /* PRODUCT_NUMBER */
-    { 29,  1,  1, B_SP, "1"}, /* LCRF_POSProductNumber */
-    { 30, 50,  2, B_P, "0"}, /* LCRF_POSProductCalibration */
-    { 31, 50,  1, B_SC, "0"}, /* LCRF_CalibrationNumber_NE */
-    { 32, 50,  1, B_SL, "0"}, /* SELECTED_LINEARIZATION_POINT_NUMBER */
-    { 33, 50,  1, B_ST, "0"}, /* POS_TAX_CATEGORY_NUMBER */
-    { 34, 50,  1, B_SI, "0"}, /* LCRF_POSTaxCategory */
-    { 35, 50,  1, B_SD, "0"}, /* LCRF_POSCashDiscountNumber */
-    { 36, 50,  1, B_SDI, "0"}, /* POSCashInterval */
-    { 37, 50,  1, B_SV, "0"}, /* LCRF_POSVolumeDiscountNumber */
-    { 38, 50,  1, B_SVI, "0"}, /* POS_VOL_INTERVAL */
-    { 39, 50,  1, B_SM, "0"}, /* LCRF_POSMiscChargeNumber */
-    { 45,  5,  1, B_G, "0"}, /* GROSS_PRESET */
-    { 46,  5,  1, B_G, "0"}, /* NET_PRESET */
-    { 42, 92,  1, B_G, "0"}, /* LCRF_PricePreset */
-    { 43,  5,  1, B_G, "0"}, /* BATCH_PRESET */
-    { 44,  5,  2, B_G, "0"}, /* AUTO_BATCH_PRESET */
-    { 40,  4,  9, B_G, "0"}, /* PRESET_COUNTER */
-    { 41, 50,  9, B_G, "16"}, /* PRODUCT_COUNT */
-    { 47,  5,  4, B_G, "0"}, /* GROSS_TOTALIZER_PRESET */
-    { 48,  5,  4, B_G, "0"}, /* NET_TOTALIZER_PRESET */
-    { 49,  5,  9, B_G, "0"}, /* GROSS_VOLUME */
-    { 50,  5,  9, B_G, "0"}, /* NET_VOLUME */
-    { 51, 91,  9, B_G, "0"}, /* FLOW_RATE_NOW */
-    { 52,  5,  9, B_G, "0"}, /* GROSS_TOTALIZER */
-    { 53,  5,  9, B_G, "0"}, /* NET_TOTALIZER */
-    { 54,  4,  2, B_G, "0"}, /* TICKET_NUMBER */
-    { 55,  4,  2, B_G, "0"}, /* SALE_NUMBER */
-    { 56,  4,  2, B_G, "0"}, /* ODOMETER */
-    { 57,  1,  2, B_C, "1"}, /* CODE */
-    { 58,  0,  2, B_C, "PRODUCT"}, /* NAME */
-    { 59, 50,  3, B_C, "0"}, /* TYPE */
-    { 60, 50,  3, B_C, "0"}, /* LCRF_CompensationType_WM */
-    { 61, 94,  3, B_C, "0"}, /* COMP_PARAM */
-    { 62, 91,  3, B_C, "60"}, /* BASE_TEMP */
-    { 63, 94,  3, B_C, "100"}, /* CAL_SUB_QUANTITY */
-    { 64, 92,  3, B_C, "0"}, /* LCRF_ProverQty_WM */
-    { 65, 92,  3, B_C, "0"}, /* PROVER_VOLUME */
-    { 66, 92,  3, B_C, "0"}, /* LINEAR_PROVER_VOLUME */
-    { 67, 50,  3, B_C, "0"}, /* LINEARIZE_TYPE */
-    { 68, 93,  9, B_C, "0"}, /* METER_FACTOR_PERCENT_CHANGE */
-    { 69, 94,  9, B_C, "1"}, /* CALCULATED_METER_FACTOR */
-    { 70, 93,  9, B_C, "0"}, /* PROVER_VARIATION_PERCENT */
-    { 71, 94,  9, B_C, "1"}, /* VOLUME_CORRECTION_FACTOR */
-    { 72, 94,  9, B_C, "1"}, /* MASS_CORRECTION_FACTOR */
-    { 73, 94,  3, B_C, "0"}, /* VAPOR_PRESSURE_EQUILIBRIUM_RATIO */
-    { 74,  6,  3, B_C, "0.5"}, /* PRODUCT_TEMPERATURE_ACCURACY */
-    { 75, 84,  2, B_C, "0"}, /* PER_UNIT_PRICE */
-    { 76, 84,  2, B_C, "0"}, /* PER_UNIT_TAX */
-    { 77, 82,  2, B_C, "0"}, /* PERCENT_TAX */
-    { 78, 94,  3, B_C, "1"}, /* AUX_MULTIPLIER */
-    { 79, 92,  3, B_C, "100"}, /* PULSES_UNIT */
-    { 80,  5,  2, B_C, "0"}, /* GROSS_PRESET_POINT */
-    { 81,  5,  2, B_C, "0"}, /* NET_PRESET_POINT */
-    { 82,  5,  3, B_C, "0"}, /* GROSS_TOTAL_OUTPUT */
-    { 83,  5,  3, B_C, "0"}, /* NET_TOTAL_OUTPUT */
-    { 84,  5,  2, B_C, "0"}, /* S1_CLOSE_POINT */
-    { 85, 50,  3, B_C, "0"}, /* AUX_UNITS_TYPE */
+    { 22,  4,  2, B_G, "0"}, /* SALE_NUMBER */
+    { 23,  4,  2, B_G, "0"}, /* TICKET_NUMBER */
+    { 24,  0,  2, B_G, ""}, /* UNIT_ID */
+    { 25,  1,  2, B_G, "0"}, /* LOW_FLOW_TIME */
+    { 26,  5,  2, B_C, "0"}, /* S1_CLOSE_POINT */
+    { 27, 50,  2, B_G, "0"}, /* PRESET_TYPE */
+    { 28, 50,  3, B_G, "0"}, /* PULSE_OUTPUT */
+    { 29,  0,  2, B_G, ""}, /* HEADER */
+    { 31, 50,  2, B_G, "0"}, /* PRINT_GROSS */
+    { 32, 50,  2, B_G, "0"}, /* VOLUME_CORRECTED */
+    { 33, 91,  3, B_G, "0"}, /* LCRF_Temp_WM */
+    { 34, 91,  9, B_G, "0"}, /* LCR_FIELD_SS_TEMP_OFFSET */
+    { 35, 50,  3, B_G, "0"}, /* TEMPERATURE_SCALE */
+    { 36,  0,  2, B_G, ""}, /* METER_ID */
+    { 37, 50,  3, B_G, "0"}, /* LCRF_TicketRequired_WM */
+    { 38, 50,  3, B_G, "0"}, /* QUANTITY_UNITS */
+    { 39, 50,  3, B_G, "1"}, /* LCRF_Decimals_WM */
+    { 40, 50,  3, B_G, "0"}, /* FLOW_DIRECTION */
+    { 41, 50,  3, B_G, "0"}, /* RATE_UNIT */
+    { 46, 92,  3, B_C, "0"}, /* LCRF_ProverQty_WM */
+    { 47, 94,  3, B_C, "100"}, /* CAL_SUB_QUANTITY */
+    { 48, 94,  3, B_C, "1"}, /* AUX_MULTIPLIER */
+    { 49, 50,  3, B_C, "0"}, /* AUX_UNITS_TYPE */
+    { 50, 50,  1, B_SC, "0"}, /* LCRF_CalibrationNumber_NE */
+    { 51, 50,  1, B_SL, "0"}, /* SELECTED_LINEARIZATION_POINT_NUMBER */
+    { 52, 91,  3, B_L, "0"}, /* FLOW_RATE */
+    { 53, 93,  3, B_L, "0"}, /* PCT_ERROR */
+    { 54, 92,  3, B_L, "0"}, /* LCRF_LinearProverQty_WM */
+    { 55, 50,  3, B_C, "0"}, /* LINEARIZE_TYPE */
+    { 56, 50,  2, B_G, "0"}, /* PRINT_STYLE */
+    { 57, 50,  3, B_C, "0"}, /* LCRF_CompensationType_WM */
+    { 58, 94,  3, B_C, "0"}, /* COMP_PARAM */
+    { 59, 91,  3, B_C, "60"}, /* BASE_TEMP */
+    { 60,  0,  9, B_G, "SR600V2.14"}, /* LCRF_Software_NE */
+    { 61, 84,  2, B_C, "0"}, /* PER_UNIT_PRICE */
+    { 62, 84,  2, B_C, "0"}, /* PER_UNIT_TAX */
+    { 63, 82,  2, B_C, "0"}, /* PERCENT_TAX */
+    { 64, 50,  0, B_G, "0"}, /* LCP_FIELD_Diag_Reg */
+    { 72,  0,  0, B_G, ""}, /* LCR_FIELD_PASSWORD */
+    { 73, 50,  3, B_G, "0"}, /* LCRF_Security_UL */
+    { 74,  0,  4, B_G, ""}, /* LCRF_FactoryKey_AE */
+    { 80,  4,  9, B_G, "1001"}, /* SERIAL_NUMBER_1 */
+    { 82, 50,  3, B_G, "1"}, /* LCRF_LCRReset_FL */
+    { 85, 50,  3, B_G, "3"}, /* LCRF_PresetsAllowed_DL */
     { 86, 50,  3, B_C, "0"}, /* AUX_PULSE_OUT */
     { 87, 50,  3, B_C, "0"}, /* AUX2_PULSE_OUT */
-    { 88,  1,  3, B_C, "1"}, /* LCR_CAL_DATACORRECTION_POINTS_DENOMINATOR_FIELD */
-    { 89, 92,  3, B_C, "0"}, /* LCR_CAL_LCR_AT_20MA_FIELD */
-    { 90, 50,  3, B_C, "0"}, /* LCR_CAL_NUM_DATACORRECTIONPOINTS_FIELD */
-    { 91, 92,  3, B_C, "0"}, /* LCR_FIELD_PREH_CAL_HIGH */
-    { 92, 92,  3, B_C, "0"}, /* LCR_FIELD_PREH_CAL_LOW */
-    { 93, 91,  3, B_L, "0"}, /* FLOW_RATE */
-    { 94, 93,  3, B_L, "0"}, /* PCT_ERROR */
-    { 95, 92,  3, B_L, "0"}, /* LCRF_LinearProverQty_WM */
-    { 96, 92,  3, B_L, "0"}, /* LCR_FIELD_LINEARIZATION_AS_FOUND_INPUT */
-    { 97, 92,  3, B_L, "0"}, /* LCR_FIELD_LINEARIZATION_AS_FOUND_OUTPUT */
-    { 98, 93,  2, B_P, "0"}, /* f_Val_Unit */
-    { 99,  4,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u32_ProductCode */
+    { 94, 50,  3, B_C, "0"}, /* TYPE */
+    { 99, 50,  2, B_G, "0"}, /* LANGUAGE */
     {100,  0,  2, B_P, ""}, /* FIELD_ntrans_POSProduct_u8_Name */
     {101, 50,  2, B_P, "0"}, /* POS_PRODUCT_TAX_CATEGORY */
     {102, 50,  2, B_P, "0"}, /* POS_PRODUCT_DISCOUNT_CATEGORY */
     {103, 50,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u16_CashDiscountID */
     {104, 50,  2, B_P, "0"}, /* POS_PRODUCT_PLU_STATE */
-    {105, 50,  2, B_SB, "0"}, /* COMPUTER_BAUD_RATE_SELECTION */
-    {106, 50,  2, B_SA, "0"}, /* LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD */
     {107, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE */
     {108, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_ALARMACTIONS */
     {109, 50,  2, B_P, "0"}, /* LCR_FIELD_CONFIG_POS_PROD_INDEXBIASAPPLICATION */
@@ -362,33 +326,33 @@ static const struct field_def field_table[] = {
     {135, 50,  2, B_M, "0"}, /* LCR_FIELD_MISC_CHARGE_TAX_GROUP */
     {136, 50,  2, B_M, "0"}, /* POS_MISC_PLU_STATE */
     {137, 50,  2, B_M, "0"}, /* LCR_FIELD_CONFIG_POS_MISC_INDEXUNITS */
+    {138,  0,  9, B_X, ""}, /* LCRF_STATUS_REQUEST */
     {139, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_INPUTSOURCE */
     {140, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_SETPOINT1ACTION */
     {141, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_SETPOINT2ACTION */
     {142, 50,  2, B_G, "0"}, /* LCR_FIELD_CONFIG_POS_ALL_INDEXBIASAPPLICATION */
     {143,  0,  2, B_G, ""}, /* LCR_FIELD_CONFIG_POS_ALL_CUSTOMINDEXUNITS */
-    {144, 91,  9, B_G, "0"}, /* LCR_FIELD_SS_TEMP_OFFSET */
-    {145, 91,  3, B_G, "0"}, /* LCRF_Temp_WM */
+    {144,  0,  9, B_X, ""}, /* LCRF_SECURITY_REQUEST */
+    {145,  0,  9, B_G, "B1.11"}, /* BOOT_VERSION */
     {146, 50,  2, B_G, "250"}, /* DEVICE_NETWORK_NODE_ADDRESS */
     {147, 91,  2, B_A, "0"}, /* LCR_AIR_DELAY_FLOAT_FIELD */
     {148, 50,  2, B_B, "2"}, /* COMPUTER_BAUD_RATE */
     {149, 50,  2, B_G, "0"}, /* ACTION */
-    {150,  0,  2, B_G, ""}, /* HEADER */
-    {151, 92,  3, B_G, "0"}, /* PULSES_DISTANCE */
-    {152,  1,  2, B_G, "0"}, /* LOW_FLOW_TIME */
-    {153, 50,  3, B_G, "0"}, /* FLOW_DIRECTION */
-    {154, 50,  2, B_G, "0"}, /* PRINT_STYLE */
-    {155, 50,  2, B_G, "0"}, /* PRINT_GROSS */
-    {156, 50,  3, B_G, "0"}, /* PULSE_OUTPUT */
-    {157, 50,  3, B_G, "0"}, /* QUANTITY_UNITS */
-    {158, 50,  3, B_G, "0"}, /* RATE_UNIT */
-    {159,  5,  2, B_G, "0"}, /* RESIDUAL */
-    {160, 50,  3, B_G, "0"}, /* TEMPERATURE_SCALE */
-    {161, 50,  2, B_G, "0"}, /* VOLUME_CORRECTED */
-    {162,  0,  2, B_G, ""}, /* METER_ID */
-    {163,  0,  2, B_G, ""}, /* UNIT_ID */
+    {150, 50,  3, B_G, "6"}, /* LCRF_DeviceType_AB */
+    {151,  0,  9, B_G, "SR6"}, /* LCR_CODE */
+    {152,  4,  9, B_G, "1"}, /* LCRF_FeaturesActivated */
+    {153,  4,  4, B_G, "0"}, /* LCR_OPTIONS_FIELD */
+    {154,  0,  2, B_G, ""}, /* PASSWORD_OLD_1 */
+    {155,  0,  2, B_G, ""}, /* PASSWORD_CHANGE_1 */
+    {156,  0,  3, B_G, ""}, /* PASSWORD_OLD_2 */
+    {157,  0,  3, B_G, ""}, /* PASSWORD_CHANGE_2 */
+    {158,  0,  2, B_G, "LCR-1"}, /* LCR_MACHINEID_STRING_FIELD */
+    {159,  1,  2, B_G, "30"}, /* LCR_MACHINE_TIMEOUT_FIELD */
+    {161,  1,  1, B_SP, "1"}, /* LCRF_POSProductNumber */
+    {162, 50,  2, B_P, "0"}, /* LCRF_POSProductCalibration */
+    {163, 50,  1, B_ST, "0"}, /* POS_TAX_CATEGORY_NUMBER */
     {164, 50,  3, B_G, "0"}, /* METERING_MODE */
-    {165, 50,  2, B_G, "0"}, /* LANGUAGE */
+    {165, 50,  1, B_SI, "0"}, /* LCRF_POSTaxCategory */
     {166,  1,  2, B_G, "0"}, /* SECONDS_TO_SSMETER_TIMEOUT_1 */
     {167,  1,  2, B_G, "0"}, /* SECONDS_TO_SSMETER_TIMEOUT_2 */
     {168,  1,  2, B_G, "0"}, /* SECONDS_TO_SSMETER_TIMEOUT_3 */
@@ -398,7 +362,7 @@ static const struct field_def field_table[] = {
     {172, 50,  3, B_G, "0"}, /* DRIFT_CHECK */
     {173, 50,  3, B_G, "0"}, /* SS_METER_INPUT_MODE */
     {174, 91,  3, B_G, "0"}, /* SS_MTF_TEMPERATURE */
-    {175,  4,  9, B_G, "1001"}, /* SERIAL_NUMBER_1 */
+    {175, 50,  1, B_SD, "0"}, /* LCRF_POSCashDiscountNumber */
     {176,  4,  9, B_G, "0"}, /* SERIAL_NUMBER_2 */
     {177,  4,  9, B_G, "0"}, /* SERIAL_NUMBER_3 */
     {178,  4,  9, B_G, "0"}, /* SERIAL_NUMBER_4 */
@@ -442,8 +406,37 @@ static const struct field_def field_table[] = {
     {216,  4, 11, B_X, "0"}, /* LCR_FIELD_SDI12_IP_ADDRESS */
     {217,  4, 11, B_X, "0"}, /* LCR_FIELD_AW_LAN_IP */
     {218,  4, 11, B_X, "0"}, /* LCR_FIELD_TRAFO_IPADDRESS */
+    {219, 50,  1, B_SDI, "0"}, /* POSCashInterval */
+    {220, 50,  1, B_SV, "0"}, /* LCRF_POSVolumeDiscountNumber */
+    {221, 50,  1, B_SVI, "0"}, /* POS_VOL_INTERVAL */
+    {222, 50,  1, B_SM, "0"}, /* LCRF_POSMiscChargeNumber */
+    {223,  4,  9, B_G, "0"}, /* PRESET_COUNTER */
+    {224, 50,  9, B_G, "16"}, /* PRODUCT_COUNT */
+    {225, 92,  1, B_G, "0"}, /* LCRF_PricePreset */
+    {226,  5,  1, B_G, "0"}, /* BATCH_PRESET */
+    {227,  5,  2, B_G, "0"}, /* AUTO_BATCH_PRESET */
+    {228,  5,  4, B_G, "0"}, /* GROSS_TOTALIZER_PRESET */
+    {229,  5,  4, B_G, "0"}, /* NET_TOTALIZER_PRESET */
+    {230, 93,  9, B_C, "0"}, /* METER_FACTOR_PERCENT_CHANGE */
+    {231, 94,  9, B_C, "1"}, /* CALCULATED_METER_FACTOR */
+    {232, 93,  9, B_C, "0"}, /* PROVER_VARIATION_PERCENT */
+    {233, 94,  9, B_C, "1"}, /* VOLUME_CORRECTION_FACTOR */
+    {234, 94,  9, B_C, "1"}, /* MASS_CORRECTION_FACTOR */
+    {235, 94,  3, B_C, "0"}, /* VAPOR_PRESSURE_EQUILIBRIUM_RATIO */
+    {236,  6,  3, B_C, "0.5"}, /* PRODUCT_TEMPERATURE_ACCURACY */
+    {237,  1,  3, B_C, "1"}, /* LCR_CAL_DATACORRECTION_POINTS_DENOMINATOR_FIELD */
+    {238, 92,  3, B_C, "0"}, /* LCR_CAL_LCR_AT_20MA_FIELD */
+    {239, 50,  3, B_C, "0"}, /* LCR_CAL_NUM_DATACORRECTIONPOINTS_FIELD */
+    {240, 92,  3, B_C, "0"}, /* LCR_FIELD_PREH_CAL_HIGH */
+    {241, 92,  3, B_C, "0"}, /* LCR_FIELD_PREH_CAL_LOW */
+    {242, 92,  3, B_L, "0"}, /* LCR_FIELD_LINEARIZATION_AS_FOUND_INPUT */
+    {243, 92,  3, B_L, "0"}, /* LCR_FIELD_LINEARIZATION_AS_FOUND_OUTPUT */
+    {244, 93,  2, B_P, "0"}, /* f_Val_Unit */
+    {245,  4,  2, B_P, "0"}, /* FIELD_ntrans_POSProduct_u32_ProductCode */
+    {246, 50,  2, B_SB, "0"}, /* COMPUTER_BAUD_RATE_SELECTION */
+    {247, 50,  2, B_SA, "0"}, /* LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD */
 };
 
-#define NUM_FIELDS 219
+#define NUM_FIELDS 248
 
 #endif

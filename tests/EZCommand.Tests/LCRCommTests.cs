@@ -88,6 +88,31 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void FieldsAskedForByTheMeterInterfaceNumbers()
+        {
+            var lcr = NewLCRComm();
+            lcr.FieldLength[(int)LCL.LCR_FIELDS.ODOMETER] = 10;
+            lcr.FieldLength[(int)LCL.LCR_FIELDS.TICKET_NUMBER] = 10;
+            Assert.True(lcr.LCRConnect(250, false));
+            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, "1"));
+            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.ODOMETER, "4711"));
+            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.TICKET_NUMBER, "38"));
+            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.METER_ID, "TRUCK 12"));
+            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.DATE_FORMAT, "1"));
+
+            // RenroRia's clsMeterInterface asks by its LCRF_ numbers: LCRF_Odometer_UL = 12,
+            // LCRF_TicketNumber_WM = 23, LCRF_MeterID_WM = 36, LCRF_DateFormat_UL = 19, LCRF_Software_NE = 60
+            Assert.Equal("4711", lcr.LCPGetField((LCL.LCR_FIELDS)12));
+            Assert.Equal("38", lcr.LCPGetField((LCL.LCR_FIELDS)23));
+            Assert.Equal("TRUCK 12", lcr.LCPGetField((LCL.LCR_FIELDS)36));
+            Assert.Equal("\u0001", lcr.LCPGetField((LCL.LCR_FIELDS)19));
+            Assert.Equal("SR600V2.14", lcr.LCPGetField((LCL.LCR_FIELDS)60));
+            Assert.Equal(0, _failures);
+            Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, ""));
+            lcr.LCRDisconnect(250);
+        }
+
+        [Fact]
         public void NotConnected()
         {
             var lcr = NewLCRComm();

@@ -165,6 +165,54 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void ConfigurationExportTakesEachFieldFromItsOwnRow()
+        {
+            frmMain main = Ez.Open("export");
+            Ez.Connect(main);
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, "2"));
+            var values = new[]
+            {
+                Tuple.Create(LCL.LCR_FIELDS.DATE_FORMAT, "1"), Tuple.Create(LCL.LCR_FIELDS.DECIMAL_POINT, "2"),
+                Tuple.Create(LCL.LCR_FIELDS.TICKET_NUMBER, "41"), Tuple.Create(LCL.LCR_FIELDS.SALE_NUMBER, "52"),
+                Tuple.Create(LCL.LCR_FIELDS.ODOMETER, "12345"), Tuple.Create(LCL.LCR_FIELDS.LCRF_PresetsAllowed_DL, "2"),
+                Tuple.Create(LCL.LCR_FIELDS.PRESET_TYPE, "1"), Tuple.Create(LCL.LCR_FIELDS.CODE, "7"),
+                Tuple.Create(LCL.LCR_FIELDS.NAME, "DIESEL"), Tuple.Create(LCL.LCR_FIELDS.TYPE, "1"),
+                Tuple.Create(LCL.LCR_FIELDS.COMP_TYPE, "3"), Tuple.Create(LCL.LCR_FIELDS.COMP_PARAM, "0.5"),
+                Tuple.Create(LCL.LCR_FIELDS.BASE_TEMP, "15"), Tuple.Create(LCL.LCR_FIELDS.PULSES_UNIT, "123.5"),
+                Tuple.Create(LCL.LCR_FIELDS.AUX_MULTIPLIER, "2.5"), Tuple.Create(LCL.LCR_FIELDS.S1_CLOSE_POINT, "9"),
+                Tuple.Create(LCL.LCR_FIELDS.AUX_UNITS_TYPE, "4"), Tuple.Create(LCL.LCR_FIELDS.AUX_PULSE_OUT, "1"),
+                Tuple.Create(LCL.LCR_FIELDS.AUX2_PULSE_OUT, "2"), Tuple.Create(LCL.LCR_FIELDS.LINEARIZE_TYPE, "1"),
+                Tuple.Create(LCL.LCR_FIELDS.PER_UNIT_PRICE, "3.25"), Tuple.Create(LCL.LCR_FIELDS.PER_UNIT_TAX, "0.75"),
+                Tuple.Create(LCL.LCR_FIELDS.PERCENT_TAX, "6.5"),
+            };
+            foreach (var value in values)
+                Assert.True(Ez.Lcr.LCPSetField(value.Item1, value.Item2), value.Item1.ToString());
+            // the product's price and taxes come into the configuration as the Preset and Delivery page reads them
+            ((ifcUserControl)Ez.Find<Control>(main, "uclPresetAndDelivery1")).Clear(true);
+            string strXml = Path.Combine(Path.GetTempPath(), "ezexp-" + Guid.NewGuid() + ".xml");
+            clsVariables._clsConfiguration.FQN = strXml;
+
+            main.ConfigurationSave(false);
+            byte[] bytFile = File.ReadAllBytes(Path.ChangeExtension(strXml, ".lcr"));
+            byte[] bytRecord = bytFile.Skip(bytFile.Length - System.Runtime.InteropServices.Marshal.SizeOf(typeof(SLF.clsSLF.ConfigSLFRecord))).ToArray();
+            var record = (SLF.clsSLF.ConfigSLFRecord)ManagedSLF.SLFFile.DeSerialize(ref bytRecord, typeof(SLF.clsSLF.ConfigSLFRecord));
+            Assert.Equal(new object[] { 1, 2, 41, 52, 12345f, 2, 1 },
+                         new object[] { (int)record.dateFormat, (int)record.decimals, record.ticketNumber, record.saleNumber,
+                                        record.odometer, (int)record.presetsAllowed, (int)record.presetType });
+            // a volume goes in as the saved value times 10 ^ (2 - decimals)
+            var saved = new System.Data.DataSet();
+            saved.ReadXml(strXml);
+            int s1Close = (int)double.Parse(saved.Tables["CALIBRATION"].Select("Group = '1' AND ID = '" + (int)LCL.LCR_FIELDS.S1_CLOSE_POINT + "'")[0]["Value"].ToString());
+            SLF.clsSLF.ConfigProductRecord product = record.product[0];
+            Assert.Equal(new object[] { "7", "DIESEL", 1, 3, 0.5f, 15f, 123.5f, 2.5f, s1Close, 4, 1, 2, 1, 3.25f, 0.75f, 6.5f },
+                         new object[] { product.code, product.name, (int)product.type, (int)product.compType, product.compParam,
+                                        product.baseTemp, product.pulsesPerUnit, product.auxMult, product.s1Close,
+                                        (int)product.auxUnit, (int)product.aux1State, (int)product.aux2State,
+                                        (int)product.linearize, product.pricePerUnit, product.taxPerUnit, product.percentTax });
+            Ez.Close(main);
+        }
+
+        [Fact]
         public void EditMenuCutPasteUndoAndTheToolsSettings()
         {
             frmMain main = Ez.Open("edit");

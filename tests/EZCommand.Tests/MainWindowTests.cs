@@ -27,9 +27,9 @@ namespace EZCommand.Tests
             Assert.Equal(3, Find<TabControl>(main, "tabFlashSoftware").TabPages.Count);
 
             // the first page is tagged from the field file, its lists filled from the language file
-            Assert.Equal("45|VOLUME|NONE", Find<TextBox>(main, "txtRegPDGrossPreset").Tag);
+            Assert.Equal("5|VOLUME|NONE", Find<TextBox>(main, "txtRegPDGrossPreset").Tag);
             var presetType = Find<C1Combo>(main, "cboRegGSPresetType");
-            Assert.Equal("12|LIST|GENERAL", presetType.Tag);
+            Assert.Equal("27|LIST|GENERAL", presetType.Tag);
             Assert.Equal(2, presetType.ListCount);
             Assert.Equal("Auto Batch", presetType.GetItemText(1, 0));
             main.Dispose();
