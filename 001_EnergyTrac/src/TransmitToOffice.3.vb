@@ -47,11 +47,12 @@ Partial Public Class TransmitToOffice
                         lblTransmitMessage.Text += "Extracting Data Zip file..... Please wait" & vbNewLine
                         WriteLog(System.DateTime.Now & ": Extracting Data Zip file..... Please wait")
                         ' FastZip treats the filter as a name pattern, so each pass takes entries
-                        ' whose names contain dbf, txt or xml; anything else stays in the archive.
+                        ' whose names contain dbf, txt, xml or dat; anything else stays in the archive.
                         ' Overwrite.Always replaces files left from a previous receive.
                         objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "dbf", "", False)
                         objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "txt", "", False)
                         objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "xml", "", False)
+                        objZipCopy.ExtractZip(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(strFileName), Trim(Startup.objConfiguration.LocalReceiveDirectory), FastZip.Overwrite.Always, Nothing, "dat", "", False)
                         ' DoEvents keeps the form repainting during this synchronous work on the
                         ' UI thread. It also lets clicks and other input run before the step
                         ' finishes.
@@ -194,6 +195,109 @@ Partial Public Class TransmitToOffice
             WriteLog("Transmit/Receive files: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         End Try
     End Sub
+    ''' <summary>
+    ''' Loads each received file into its master table: SourceTable.xml (a DataSet's XML), SourceTable.txt
+    ''' (a header line of column names, then one row a line, quoted fields separated by commas, or by
+    ''' tabs in a tab file) or SourceTable.dat (quoted comma-separated fields in the table's column
+    ''' order, no header). The rows go into the work table named SourceTable, then the
+    ''' UpdateMasterTables* procedure moves them into TableName.
+    ''' </summary>
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim strMsg As String = ""
+        For Each drTable As DataRow In dsSendReceive.Tables("tblSendReceive").Select()
+            Try
+                LoadReceiveFile(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(drTable("SourceTable")), Trim(drTable("SourceTable")), Trim(drTable("TableName")))
+            Catch ex As Exception
+                WriteLog("Transmit/Receive files: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            End Try
+        Next
+        If Not objclsFileTransfer.UpdateCustomerIncludeExclude(Trim(Startup.objConfiguration.StateInEx), Trim(Startup.objConfiguration.StateInExOnly), Trim(Startup.objConfiguration.CustNumLimit), Trim(Startup.objConfiguration.GreaterLessLimit), strMsg) Then
+            WriteLog("Transmit/Receive files: Error Message:" & strMsg)
+        End If
+        ' CaseSend waits on this flag for the load to finish.
+        blnBackgroundThread = True
+    End Sub
+
+    Private Sub LoadReceiveFile(ByVal strFile As String, ByVal strSource As String, ByVal strDest As String)
+        Dim dsWork As New DataSet, dsFile As New DataSet, strMsg As String = ""
+        Dim strColumns As New List(Of String), lstRows As New List(Of String())
+        Dim strLines() As String, chrSep As Char = ","c, blnDat As Boolean = False
+        If File.Exists(strFile & ".xml") Then
+            dsFile.ReadXml(strFile & ".xml")
+            If dsFile.Tables.Count = 0 Then Exit Sub
+            For Each dc As DataColumn In dsFile.Tables(0).Columns
+                strColumns.Add(dc.ColumnName)
+            Next
+            For Each dr As DataRow In dsFile.Tables(0).Rows
+                lstRows.Add(Array.ConvertAll(dr.ItemArray, Function(o) If(IsDBNull(o), Nothing, CStr(o))))
+            Next
+        ElseIf File.Exists(strFile & ".txt") Then
+            strLines = File.ReadAllLines(strFile & ".txt")
+            If strLines.Length = 0 Then Exit Sub
+            If strLines(0).Contains(vbTab) Then chrSep = ControlChars.Tab
+            strColumns.AddRange(SplitReceiveLine(strLines(0), chrSep))
+            For intLine As Integer = 1 To strLines.Length - 1
+                If strLines(intLine).Trim <> "" Then lstRows.Add(SplitReceiveLine(strLines(intLine), chrSep))
+            Next
+        ElseIf File.Exists(strFile & ".dat") Then
+            blnDat = True
+            For Each strLine As String In File.ReadAllLines(strFile & ".dat")
+                If strLine.Trim <> "" Then lstRows.Add(SplitReceiveLine(strLine, ","c))
+            Next
+        Else
+            Exit Sub
+        End If
+        ' The work table gives the columns a file may fill; any other column of the file is left out.
+        If Not objclsFileTransfer.GetDataSet("SELECT * FROM " & strSource & " WHERE 1 = 0", CommandType.Text, Nothing, dsWork, strMsg, "tblWork") Then Throw New Exception(strMsg)
+        If blnDat Then
+            For Each dc As DataColumn In dsWork.Tables("tblWork").Columns
+                strColumns.Add(dc.ColumnName)
+            Next
+        End If
+        If Not objclsFileTransfer.ExecuteNonQuery("DELETE FROM " & strSource, CommandType.Text, Nothing, strMsg) Then Throw New Exception(strMsg)
+        Dim intColumns As Integer = 0
+        For Each strRow As String() In lstRows
+            Dim strNames As New List(Of String), sqlParams As New List(Of SqlClient.SqlParameter)
+            For intCol As Integer = 0 To Math.Min(strRow.Length, strColumns.Count) - 1
+                If dsWork.Tables("tblWork").Columns.Contains(strColumns(intCol)) Then
+                    strNames.Add(dsWork.Tables("tblWork").Columns(strColumns(intCol)).ColumnName)
+                    sqlParams.Add(New SqlClient.SqlParameter("@p" & sqlParams.Count, If(strRow(intCol) Is Nothing, CObj(DBNull.Value), strRow(intCol))))
+                End If
+            Next
+            intColumns = Math.Max(intColumns, strNames.Count)
+            If strNames.Count = 0 Then Continue For
+            If Not objclsFileTransfer.ExecuteNonQuery("INSERT INTO " & strSource & " (" & String.Join(",", strNames) & ") VALUES (" & String.Join(",", sqlParams.ConvertAll(Function(p) p.ParameterName)) & ")", CommandType.Text, sqlParams.ToArray(), strMsg) Then Throw New Exception(strMsg)
+        Next
+        If blnDat Then
+            If Not objclsFileTransfer.UpdateMasterTablesDatFile(strSource, strDest, strDest, intColumns, strMsg) Then Throw New Exception(strMsg)
+        ElseIf chrSep = ControlChars.Tab Then
+            If Not objclsFileTransfer.UpdateMasterTablesTab(strSource, strDest, strColumns.Contains("chrStatusCode"), strColumns.Contains("chrBookingTaxable"), strColumns.Contains("chrLastPaymentDate"), strColumns.Contains("addr1"), strColumns.Contains("chrSalesTaxID"), strMsg) Then Throw New Exception(strMsg)
+        Else
+            If Not objclsFileTransfer.UpdateMasterTables(strSource, strDest, strMsg) Then Throw New Exception(strMsg)
+        End If
+    End Sub
+
+    ''' <summary>Splits a line of a received file into its fields; a field may be quoted ("" is a quote inside one).</summary>
+    Private Function SplitReceiveLine(ByVal strLine As String, ByVal chrSep As Char) As String()
+        Dim lstFields As New List(Of String), sbField As New System.Text.StringBuilder, blnQuoted As Boolean = False
+        For intChar As Integer = 0 To strLine.Length - 1
+            Dim chrThis As Char = strLine(intChar)
+            If chrThis = """"c Then
+                If blnQuoted AndAlso intChar + 1 < strLine.Length AndAlso strLine(intChar + 1) = """"c Then
+                    sbField.Append(""""c) : intChar += 1
+                Else
+                    blnQuoted = Not blnQuoted
+                End If
+            ElseIf chrThis = chrSep AndAlso Not blnQuoted Then
+                lstFields.Add(sbField.ToString.Trim) : sbField.Length = 0
+            Else
+                sbField.Append(chrThis)
+            End If
+        Next
+        lstFields.Add(sbField.ToString.Trim)
+        Return lstFields.ToArray()
+    End Function
+
     Private Sub ProcessCustomerUpdateTable()
         Try
 

@@ -72,7 +72,7 @@ Partial Public Class TransmitToOffice
         End Try
     End Sub
 
-    Private Sub btnModem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnModem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnModem.ItemClick
         lblTransmitMessage.Text = Trim("Ready to begin file transfer...... Please wait.")
         WriteLog(Date.Now() & ":  Ready to begin file transfer...... Please wait.")
         WriteLog(Date.Now() & ":  Transfer Method : Modem.")

@@ -210,7 +210,7 @@ Partial Public Class TransmitToOffice
 #End Region
 
     'used when background worker completes
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         LabelControl1.Visible = False
         ProgressBarControl2.Hide()
         MarqueeProgressBarControl1.Visible = False

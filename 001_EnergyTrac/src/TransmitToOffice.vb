@@ -19,6 +19,36 @@ Partial Public Class TransmitToOffice
     Friend WithEvents lblTransmitList As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lblTransmitList1 As DevExpress.XtraEditors.LabelControl
 
+    Private Sub TransmitToOffice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            objclsFileTransfer = New RenroRia.clsFileTransfer
+            dsSendReceive = New DataSet
+            sbFileString = New System.Text.StringBuilder
+            fiLocal = New System.IO.FileInfo(Trim(objConfiguration.LocalReceiveDirectory) & "\psrupdat.zip")
+            If objConfiguration.ShowShortCutKey = True Then
+                btnClose.Caption = "Esc - " & btnClose.Caption
+                btnHelp.Caption = "F1 - " & btnHelp.Caption
+            End If
+            ' ProcessType, set by the File Transfer menu, names the job the form runs.
+            Select Case strProcessType
+                Case "Send"
+                    Send_To_Office()
+                Case "ReSend"
+                    Resend_To_Office()
+                Case "Receive"
+                    Receive_From_Office()
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog("Transmit/Receive files: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        End Try
+    End Sub
+
+    Private Sub TransmitToOffice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape AndAlso btnClose.Enabled Then btnClose.PerformClick()
+        If e.KeyCode = Keys.F1 Then btnHelp.PerformClick()
+    End Sub
+
     Public Sub Send_To_Office()
         Try
             WriteLog(Date.Now & ":  Transfer Type : Transmit.")
