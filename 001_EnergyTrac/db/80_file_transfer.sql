@@ -81,14 +81,12 @@ BEGIN
     AND (intNoOFColumns IS NULL OR d.ORDINAL_POSITION <= intNoOFColumns);
 END //
 
--- A received file in full: the master table's rows become the work table's, and the work table
--- is emptied.
+-- A received file: its rows are added to the master table, each replacing the row with its key,
+-- and the work table is emptied.
 CREATE OR REPLACE PROCEDURE UpdateMasterTables(IN chrSrcTableName CHAR(30), IN chrDestTableName CHAR(30))
 BEGIN
   CALL GetReceiveColumns(chrSrcTableName, chrDestTableName, NULL, @cols);
-  SET @sql = CONCAT('DELETE FROM ', TRIM(chrDestTableName));
-  PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
-  SET @sql = CONCAT('INSERT INTO ', TRIM(chrDestTableName), ' (', @cols, ') SELECT ', @cols, ' FROM ', TRIM(chrSrcTableName));
+  SET @sql = CONCAT('REPLACE INTO ', TRIM(chrDestTableName), ' (', @cols, ') SELECT ', @cols, ' FROM ', TRIM(chrSrcTableName));
   PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
   SET @sql = CONCAT('DELETE FROM ', TRIM(chrSrcTableName));
   PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
@@ -120,7 +118,7 @@ BEGIN
 END //
 
 -- A .dat file, whose lines carry the first intNoOFColumns columns of the master table (or view)
--- chrDestViewName: those columns of the work table's rows become the master table's rows.
+-- chrDestViewName: the master table's rows are deleted and the work table's take their place.
 CREATE OR REPLACE PROCEDURE UpdateMasterTablesDatFile(IN chrSrcTableName CHAR(30), IN chrDestTableName CHAR(30),
     IN chrDestViewName CHAR(30), IN intNoOFColumns INT)
 BEGIN

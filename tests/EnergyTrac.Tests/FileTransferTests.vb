@@ -1,0 +1,184 @@
+Imports System.IO.Compression
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Main menu › 6 File Transfer: receive from the office, transmit, delete the local data file,
+''' through the mapped office drive (stubs/office, the office folder $ET_OFFICE).
+''' </summary>
+Public Class FileTransferTests
+    Implements IClassFixture(Of StandIn)
+
+    ''' <summary>A folder of the test's own, holding the office share \\officehost\driver01.</summary>
+    Private Shared Function Configure() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "etT" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(Path.Combine(dir, "office/officehost/driver01"))
+        Environment.SetEnvironmentVariable("ET_OFFICE", Path.Combine(dir, "office"))
+        Return dir
+    End Function
+
+    ''' <summary>Points the running configuration (read again by the menu) at the test's folders and share.</summary>
+    Private Shared Sub SetFolders(dir As String)
+        With DirectCast(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
+            .LocalSendDirectory = dir & "/send"
+            .LocalReceiveDirectory = dir & "/receive"
+            .alnovik_send = dir & "/send/"
+            .alnovik_resend = dir & "/resend/"
+            .alnovik_psr = dir & "/psr/"
+            .alnovik_prgupdat = dir & "/prgupdat/"
+            .alnovik_commo = dir & "/commo/"
+            .UseDriveMapping = "Y"
+            .UseVPN = "N"
+            .DmDriveLetter = dir & "/Z"
+            .DmServerIp = "\\officehost"
+            .DmDirectory = "\driver01"
+            .DmUserName = ""
+            .DmUserPwd = ""
+            .DriverID = "T26"
+            .AutoResendSave = "N"
+            .ConsolodationSwitch = "N"
+            .BillingDate = Date.Today
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Opens File Transfer, clicks the menu's button, on TransmitToOffice the transport button (if
+    ''' any), answers every message box (Yes/OK) and returns their texts once the menu closes.
+    ''' </summary>
+    Private Shared Function Run(dir As String, menuButton As String, transport As String) As List(Of String)
+        Dim texts As New List(Of String), clicked As Boolean = False, watch As Stopwatch = Stopwatch.StartNew()
+        Using menu As New Energy_Trac.MenuFileTransfer, timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms
+                        If TypeOf f Is Energy_Trac.MessageBox AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                            texts.Add(f.Controls("lblMessage").Text)
+                            f.DialogResult = DirectCast(f.Controls.Find("btnButton1", True)(0), IButtonControl).DialogResult
+                            Return
+                        End If
+                    Next
+                    For Each f As Form In Application.OpenForms
+                        If TypeOf f Is Energy_Trac.TransmitToOffice AndAlso f.Visible Then
+                            If transport IsNot Nothing AndAlso Not clicked Then
+                                clicked = True
+                                Dim btn = DirectCast(f.GetType().GetProperty(transport, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DevExpress.XtraBars.BarItem)
+                                f.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
+                            ElseIf watch.Elapsed.TotalSeconds > 180 Then
+                                f.Close()
+                            End If
+                            Return
+                        End If
+                    Next
+                End Sub
+            AddHandler menu.Shown, Sub() menu.BeginInvoke(New MethodInvoker(
+                Sub()
+                    SetFolders(dir)
+                    Dim b = DirectCast(menu.GetType().GetProperty(menuButton, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), Control)
+                    b.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
+                    menu.Close()
+                End Sub))
+            timer.Start()
+            Application.Run(menu)
+        End Using
+        Return texts
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Writes psrupdat.zip into the office share with the given files.</summary>
+    Private Shared Sub MakePsrupdat(dir As String, files As Dictionary(Of String, String))
+        Using zip As ZipArchive = ZipFile.Open(Path.Combine(dir, "office/officehost/driver01/psrupdat.zip"), ZipArchiveMode.Create)
+            For Each kv In files
+                Using w As New StreamWriter(zip.CreateEntry(kv.Key).Open())
+                    w.Write(kv.Value)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReceiveLoadsEachFileFormatIntoItsMasterTable()
+        Dim dir As String = Configure()
+        StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, chrStatusCode) VALUES ('T26C2', 'Old', 'H')")
+        MakePsrupdat(dir, New Dictionary(Of String, String) From {
+            {"etcust.txt", "cust_id" & vbTab & "lname" & vbTab & "fname" & vbTab & "state" & vbCrLf &
+                           "T26C1" & vbTab & "Tiller" & vbTab & "Ann" & vbTab & "IA" & vbCrLf &
+                           "T26C2" & vbTab & "Tanner" & vbTab & "Bob" & vbTab & "NE" & vbCrLf},
+            {"etstax.txt", "chrSalesTaxID,chrDescription" & vbCrLf & """T26S"",""Iowa, state""" & vbCrLf},
+            {"etterms.xml", "<NewDataSet><etterms><chrTermsCode>T6</chrTermsCode><chrDescription>Net 26</chrDescription></etterms></NewDataSet>"},
+            {"etloc.txt", "bp_no,bpname" & vbCrLf & """T26"",""Yard T""" & vbCrLf},
+            {"etitm1.xml", "<NewDataSet><etitm1><initm>T26ITEM</initm><indesc>Diesel T</indesc></etitm1></NewDataSet>"},
+            {"etftax.dat", """T26F"",""Fuel tax T""" & vbCrLf}})
+        Try
+            Dim texts = Run(dir, "btnReceiveFromOffice", "btnNetwork")
+
+            Assert.DoesNotContain(texts, Function(t) t.StartsWith("Primary table(s) without records"))
+            Assert.Contains(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
+            ' tab file: rows added or updated, the status code the file does not carry kept
+            Assert.Equal("Tiller", Scalar("SELECT lname FROM tblMstCustomer WHERE cust_id = 'T26C1'"))
+            Assert.Equal("Tanner|NE|H", Scalar("SELECT CONCAT_WS('|', lname, state, chrStatusCode) FROM tblMstCustomer WHERE cust_id = 'T26C2'"))
+            Assert.Equal("Iowa, state", Scalar("SELECT chrDescription FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'"))
+            Assert.Equal("Net 26", Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = 'T6'"))
+            Assert.Equal("Yard T", Scalar("SELECT bpname FROM tblMstLocation WHERE bp_no = 'T26'"))
+            Assert.Equal("Diesel T", Scalar("SELECT indesc FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'"))
+            Assert.Equal("Fuel tax T", Scalar("SELECT chrDescription FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'"))
+            ' the unpacked files are removed, the zip kept for the next receive
+            Assert.Empty(Directory.GetFiles(dir & "/receive", "*.txt"))
+            Assert.True(File.Exists(dir & "/receive/psrupdat.zip"))
+            Assert.False(File.Exists(dir & "/Z"))
+        Finally
+            StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'T26%'")
+            StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
+            StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode = 'T6'")
+            StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no = 'T26'")
+            StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'")
+            StandIn.Execute("DELETE FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReceiveWithNoPsrupdatAtTheOfficeLoadsNothing()
+        Dim dir As String = Configure()
+        Dim texts = Run(dir, "btnReceiveFromOffice", "btnNetwork")
+
+        Assert.Equal({"The receive from office operation has completed. Click Ok to return to the menu."}, texts.ToArray())
+        Assert.False(File.Exists(dir & "/receive/psrupdat.zip"))
+    End Sub
+
+    <Fact>
+    Public Sub TransmitSendsTheDriverFilesToTheOfficeAndKeepsThemForResend()
+        Dim dir As String = Configure()
+        StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tran_type, item_no, quantity, from_loc, to_loc, tdate, driver_no) VALUES ('T26000001', 'TRANSFER', 'T26ITEM', 125.5, 'T26', 'T27', @p0, 'T26')", Date.Today)
+        Try
+            Dim texts = Run(dir, "btnTransmit", "btnNetwork")
+
+            Dim name As String = Date.Today.ToString("yyMMdd") & "TRN.T26"
+            Dim sent As String = File.ReadAllText(Path.Combine(dir, "office/officehost/driver01", name))
+            Assert.Contains("""T26000001"",""TRANSFER"",""T26ITEM"",125.5", sent)
+            Assert.Contains("""" & Date.Today.ToString("MM/dd/yyyy") & """", sent)
+            Assert.Equal(sent, File.ReadAllText(Path.Combine(dir, "resend", name)))
+            Assert.Empty(Directory.GetFiles(dir & "/send", "*.T26"))
+        Finally
+            StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no = 'T26000001'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteLocalDataFileRemovesPsrupdat()
+        Dim dir As String = Configure()
+        Directory.CreateDirectory(dir & "/receive")
+        File.WriteAllText(dir & "/receive/psrupdat.zip", "")
+        Dim texts = Run(dir, "btnDeleteLocalFile", Nothing)
+
+        Assert.Equal("The local data file has been deleted.", texts.Last())
+        Assert.False(File.Exists(dir & "/receive/psrupdat.zip"))
+    End Sub
+End Class
