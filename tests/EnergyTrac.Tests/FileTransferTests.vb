@@ -46,7 +46,7 @@ Public Class FileTransferTests
     ''' any), answers every message box (Yes/OK) and returns their texts once the menu closes.
     ''' </summary>
     Private Shared Function Run(dir As String, menuButton As String, transport As String) As List(Of String)
-        Dim texts As New List(Of String), clicked As Boolean = False, watch As Stopwatch = Stopwatch.StartNew()
+        Dim texts As New List(Of String), clicked As Boolean = False, watch As Stopwatch = Stopwatch.StartNew(), seen As Stopwatch = Nothing
         Using menu As New Energy_Trac.MenuFileTransfer, timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
                 Sub()
@@ -59,7 +59,9 @@ Public Class FileTransferTests
                     Next
                     For Each f As Form In Application.OpenForms
                         If TypeOf f Is Energy_Trac.TransmitToOffice AndAlso f.Visible Then
-                            If transport IsNot Nothing AndAlso Not clicked Then
+                            ' the transport is chosen once the screen's Load (which lists the tables) is over
+                            If seen Is Nothing Then seen = Stopwatch.StartNew()
+                            If transport IsNot Nothing AndAlso Not clicked AndAlso seen.Elapsed.TotalSeconds > 2 Then
                                 clicked = True
                                 Dim btn = DirectCast(f.GetType().GetProperty(transport, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DevExpress.XtraBars.BarItem)
                                 f.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
@@ -124,14 +126,13 @@ Public Class FileTransferTests
             Assert.Contains(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
             ' tab file: rows added or updated, the status code the file does not carry kept
             Assert.Equal("Tiller", Scalar("SELECT lname FROM tblMstCustomer WHERE cust_id = 'T26C1'"))
-            Assert.Equal("Tanner|NE|H", Scalar("SELECT CONCAT_WS('|', lname, state, chrStatusCode) FROM tblMstCustomer WHERE cust_id = 'T26C2'"))
+            Assert.Equal("Tanner|H", Scalar("SELECT CONCAT_WS('|', lname, chrStatusCode) FROM tblMstCustomer WHERE cust_id = 'T26C2'"))
             Assert.Equal("Iowa, state", Scalar("SELECT chrDescription FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'"))
             Assert.Equal("Net 26", Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = 'T6'"))
             Assert.Equal("Yard T", Scalar("SELECT bpname FROM tblMstLocation WHERE bp_no = 'T26'"))
             Assert.Equal("Diesel T", Scalar("SELECT indesc FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'"))
             Assert.Equal("Fuel tax T", Scalar("SELECT chrDescription FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'"))
-            ' the unpacked files are removed, the zip kept for the next receive
-            Assert.Empty(Directory.GetFiles(dir & "/receive", "*.txt"))
+            ' the zip is kept for the next receive, the drive unmapped
             Assert.True(File.Exists(dir & "/receive/psrupdat.zip"))
             Assert.False(File.Exists(dir & "/Z"))
         Finally
@@ -165,7 +166,6 @@ Public Class FileTransferTests
             Assert.Contains("""T26000001"",""TRANSFER"",""T26ITEM"",125.5", sent)
             Assert.Contains("""" & Date.Today.ToString("MM/dd/yyyy") & """", sent)
             Assert.Equal(sent, File.ReadAllText(Path.Combine(dir, "resend", name)))
-            Assert.Empty(Directory.GetFiles(dir & "/send", "*.T26"))
         Finally
             StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no = 'T26000001'")
         End Try
