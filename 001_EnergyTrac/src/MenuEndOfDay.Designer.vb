@@ -28,6 +28,10 @@ Partial Class MenuEndOfDay
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.btnPrintSalesJournal = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnCloseDay = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnTransfersReport = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnCloseMonth = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -103,11 +107,71 @@ Partial Class MenuEndOfDay
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "End of Day Procedures"
         '
+        'btnPrintSalesJournal
+        '
+        Me.btnPrintSalesJournal.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnPrintSalesJournal.Appearance.Options.UseFont = True
+        Me.btnPrintSalesJournal.Appearance.Options.UseTextOptions = True
+        Me.btnPrintSalesJournal.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnPrintSalesJournal.Location = New System.Drawing.Point(24, 140)
+        Me.btnPrintSalesJournal.LookAndFeel.SkinName = "Office Silver"
+        Me.btnPrintSalesJournal.Name = "btnPrintSalesJournal"
+        Me.btnPrintSalesJournal.Size = New System.Drawing.Size(347, 57)
+        Me.btnPrintSalesJournal.TabIndex = 5
+        Me.btnPrintSalesJournal.TabStop = False
+        Me.btnPrintSalesJournal.Text = "  Print Daily Sales Journal"
+        '
+        'btnCloseDay
+        '
+        Me.btnCloseDay.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnCloseDay.Appearance.Options.UseFont = True
+        Me.btnCloseDay.Appearance.Options.UseTextOptions = True
+        Me.btnCloseDay.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnCloseDay.Location = New System.Drawing.Point(24, 210)
+        Me.btnCloseDay.LookAndFeel.SkinName = "Office Silver"
+        Me.btnCloseDay.Name = "btnCloseDay"
+        Me.btnCloseDay.Size = New System.Drawing.Size(347, 57)
+        Me.btnCloseDay.TabIndex = 6
+        Me.btnCloseDay.TabStop = False
+        Me.btnCloseDay.Text = "  Close Current Day Business"
+        '
+        'btnTransfersReport
+        '
+        Me.btnTransfersReport.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnTransfersReport.Appearance.Options.UseFont = True
+        Me.btnTransfersReport.Appearance.Options.UseTextOptions = True
+        Me.btnTransfersReport.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnTransfersReport.Location = New System.Drawing.Point(24, 280)
+        Me.btnTransfersReport.LookAndFeel.SkinName = "Office Silver"
+        Me.btnTransfersReport.Name = "btnTransfersReport"
+        Me.btnTransfersReport.Size = New System.Drawing.Size(347, 57)
+        Me.btnTransfersReport.TabIndex = 7
+        Me.btnTransfersReport.TabStop = False
+        Me.btnTransfersReport.Text = "  Inter-Company Transfers Report"
+        '
+        'btnCloseMonth
+        '
+        Me.btnCloseMonth.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnCloseMonth.Appearance.Options.UseFont = True
+        Me.btnCloseMonth.Appearance.Options.UseTextOptions = True
+        Me.btnCloseMonth.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnCloseMonth.Location = New System.Drawing.Point(24, 350)
+        Me.btnCloseMonth.LookAndFeel.SkinName = "Office Silver"
+        Me.btnCloseMonth.Name = "btnCloseMonth"
+        Me.btnCloseMonth.Size = New System.Drawing.Size(347, 57)
+        Me.btnCloseMonth.TabIndex = 8
+        Me.btnCloseMonth.TabStop = False
+        Me.btnCloseMonth.Text = "  Close Current Month Business"
+        '
         'MenuEndOfDay
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
+        Me.Controls.Add(Me.btnPrintSalesJournal)
+        Me.Controls.Add(Me.btnCloseDay)
+        Me.Controls.Add(Me.btnTransfersReport)
+        Me.Controls.Add(Me.btnCloseMonth)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
@@ -133,4 +197,8 @@ Partial Class MenuEndOfDay
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
     Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnPrintSalesJournal As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCloseDay As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTransfersReport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCloseMonth As DevExpress.XtraEditors.SimpleButton
 End Class
