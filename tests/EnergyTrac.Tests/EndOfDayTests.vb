@@ -1,0 +1,207 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Main menu › 4 End of Day Procedures over the SQL Server stand-in: the day's sales journal,
+''' closing the day and the month. Each test makes its own day of rows (driver R21, billing date
+''' 2/21/2021, items R21-*) and removes them.
+''' </summary>
+Public Class EndOfDayTests
+    Implements IClassFixture(Of StandIn)
+
+    Private Shared ReadOnly Day As New Date(2021, 2, 21)
+
+    ''' <summary>The program's one configuration object (Startup.objConfiguration).</summary>
+    Private Shared Function Config() As RenroRia.clsConfiguration
+        Return CType(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
+    End Function
+
+    ''' <summary>
+    ''' Opens End of Day as the main menu does, clicks the button named, answers every box Yes (its
+    ''' text kept), closes the close screens once their steps are done, and returns the texts.
+    ''' </summary>
+    Private Shared Function RunMenu(button As String) As List(Of String)
+        Dim shown As New List(Of String)
+        Using menu As New Energy_Trac.MenuEndOfDay, watch As New Timer With {.Interval = 100}
+            AddHandler watch.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms
+                        If TypeOf f Is Energy_Trac.MessageBox AndAlso f.Visible Then
+                            shown.Add(f.Controls.Find("lblMessage", True)(0).Text)
+                            f.DialogResult = DialogResult.Yes
+                            Exit Sub
+                        End If
+                    Next
+                    For Each f As Form In Application.OpenForms
+                        Dim list = f.Controls.Find("lblCloseList", True)
+                        If (TypeOf f Is Energy_Trac.CloseCurrentDayBusiness AndAlso list(0).Text.Contains("Backing up database")) OrElse
+                           (TypeOf f Is Energy_Trac.CloseCurrentMonthBusiness AndAlso list(0).Text.Contains("Process is complete.")) Then
+                            f.Close()
+                            Exit Sub
+                        End If
+                    Next
+                End Sub
+            AddHandler menu.Shown, Sub() menu.BeginInvoke(New MethodInvoker(
+                Sub()
+                    DirectCast(menu.Controls.Find(button, True)(0), Button).PerformClick()
+                    menu.Close()
+                End Sub))
+            watch.Start()
+            Application.Run(menu)
+        End Using
+        Return shown
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The day: 1000 gallons of R21-DSL yesterday, 500 loaded; invoices of 100 (cash, 300.00) and
+    ''' 50 gallons (charge, 150.00), a check receipt of 75.00, a transfer of 20 gallons; the day
+    ''' open (BeginDay T, EndDay F).
+    ''' </summary>
+    Private Shared Sub MakeDay(spool As String)
+        Cleanup()
+        StandIn.Execute("INSERT INTO tblTankInventory (chrDriverID, item_no, beg_inv, loaded, end_inv) VALUES ('R21', 'R21-DSL', 1000, 500, 1330)")
+        StandIn.Execute("INSERT INTO tblDrvBillingHeader (ticket_no, bdate, driver_no, patr_no, pay_type, amount) VALUES ('R21000001', @p0, 'R21', 'R21CUST', 'C', 300), ('R21000002', @p0, 'R21', 'R21CUST', NULL, 150)", Day)
+        StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, item_no, quantity, amount) VALUES ('R21000001', @p0, 'R21-DSL', 100, 300), ('R21000002', @p0, 'R21-DSL', 50, 150)", Day)
+        StandIn.Execute("INSERT INTO tblDrvReceipts (ticket_no, patr_no, sdate, amount, pay_type, chrPayTypeDesc) VALUES ('R21000003', 'R21CUST', @p0, 75, 'K', 'Check')", Day)
+        StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, item_no, quantity, from_loc, to_loc, tdate) VALUES ('R21000004', 'R21-DSL', 20, 'R21', 'R2B', @p0)", Day)
+        With Config()
+            .DriverID = "R21"
+            .DriverName = "Driver R21"
+            .BillingDate = Day
+            .PrinterName = "R21Journal"
+            .BeginDay = "T"
+            .EndDay = "F"
+        End With
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+    End Sub
+
+    Private Shared Sub Cleanup()
+        StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'R21'")
+        StandIn.Execute("DELETE FROM tblDrvBillingHeader WHERE ticket_no LIKE 'R21%'")
+        StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no LIKE 'R21%'")
+        StandIn.Execute("DELETE FROM tblDrvReceipts WHERE ticket_no LIKE 'R21%'")
+        StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'R21%'")
+        StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'R21'")
+        StandIn.Execute("DELETE FROM tblMTDGallons WHERE chrDriverID = 'R21'")
+    End Sub
+
+    Private Shared Function Spooled(spool As String) As String
+        Return String.Join("", Directory.GetFiles(Path.Combine(spool, "R21Journal")).Select(Function(f) File.ReadAllText(f)))
+    End Function
+
+    <Fact>
+    Public Sub PrintDailySalesJournalPrintsTheDayAndFilesItInSalesJournal()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim filed As String = Path.Combine(Application.StartupPath, "SalesJournal", "Sales Journal " & Day.ToShortDateString.Replace("/", "~") & ".pdf")
+        MakeDay(spool)
+        Try
+            If File.Exists(filed) Then File.Delete(filed)
+            Assert.Empty(RunMenu("btnPrintSalesJournal"))
+            Dim text As String = Spooled(spool)
+            Assert.Contains("R21000001", text)
+            Assert.Contains("R21000003", text)
+            Assert.Contains("R21000004", text)
+            Assert.True(File.Exists(filed))
+            ' Each item's measured inventory (none entered: its book end) is stored for the close.
+            Assert.Equal(1330D, CDec(Scalar("SELECT actualinv FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
+        Finally
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheJournalTotalsComeFromTheDaysRowsAndTheMeasuredInventory()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        MakeDay(spool)
+        ' 1325 measured: 5 gallons short of the book's 1330.
+        StandIn.Execute("UPDATE tblTankInventory SET actualinv = 1325 WHERE chrDriverID = 'R21'")
+        ' A voided invoice counts nowhere.
+        StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, item_no, quantity, amount, void) VALUES ('R21000009', @p0, 'R21-DSL', 999, 999, 1)", Day)
+        Try
+            RunMenu("btnPrintSalesJournal")
+            Dim lines = Spooled(spool).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) System.Text.RegularExpressions.Regex.Replace(l.Trim(), "\s+", " ")).ToList()
+            For Each expected In {"Total sales: 2 150.00 450.00", "Total receipts: 1 75.00", "Total transfers: 1 20.00",
+                                  "Balance yesterday 1,000.00", "Amount loaded 500.00", "Total sales 150.00", "Total transfers 20.00",
+                                  "Total accounted for 170.00", "Balance end of day 1,330.00", "Actual inventory 1,325.00", "Over/Short -5.00",
+                                  "Sales paid C 300.00", "Check 75.00", "Total remittance 375.00"}
+                Assert.Contains(expected, lines)
+            Next
+            Assert.Equal(-5D, CDec(Scalar("SELECT daily_lg FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
+        Finally
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CloseCurrentDayCarriesTheInventoryClearsTheRoutesAndASecondCloseIsRefused()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        MakeDay(spool)
+        StandIn.Execute("UPDATE tblTankInventory SET actualinv = 1325 WHERE chrDriverID = 'R21'")
+        StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, rmrte, dmpat) VALUES ('R21', 'R21', 'R21CUST')")
+        Try
+            RunMenu("btnCloseDay")
+            ' The measured 1325 opens the next day; the day's movements start again.
+            Assert.Equal(1325D, CDec(Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
+            Assert.Equal(0D, CDec(Scalar("SELECT loaded FROM tblTankInventory WHERE chrDriverID = 'R21'")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDriverRoutes WHERE dmdriv = 'R21'")))
+            Assert.Equal("F", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'begin_day'")))
+            Assert.Equal("T", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'end_day'")))
+            Assert.Equal("N", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'inspection_done'")))
+            Assert.Equal("T", Config().EndDay)
+            ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
+            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu("btnCloseDay"))
+            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu("btnCloseMonth"))
+        Finally
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CloseCurrentMonthPurgesWhatWasSentClosesTheDayAndBacksUp()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim resend As String = Directory.CreateDirectory(Path.Combine(spool, "resend")).FullName & "/"
+        MakeDay(spool)
+        StandIn.Execute("UPDATE tblDrvReceipts SET transmitd = 1 WHERE ticket_no = 'R21000003'")
+        StandIn.Execute("INSERT INTO tblMTDGallons (chrDriverID, item_no, dtMonth, sale_gals) VALUES ('R21', 'R21-DSL', @p0, 150)", Day)
+        With Config()
+            .DatabaseName = "R21-ET2000TS.bak"
+            .alnovik_resend = resend
+            .alnovik_resend_save = resend & "save/"
+        End With
+        Dim backup As String = Path.Combine(Application.StartupPath, "R21-ET2000TS.bak")
+        Dim zip As String = Path.Combine(Application.StartupPath, "BackFiles.zip")
+        Try
+            If File.Exists(backup) Then File.Delete(backup)
+            If File.Exists(zip) Then File.Delete(zip)
+            Dim shown = RunMenu("btnCloseMonth")
+            Assert.Equal(2, shown.Count)
+            Assert.All(shown, Sub(s) Assert.EndsWith("Do you want to continue?", s))
+            ' Sent rows go, rows not yet sent stay; the month's gallons start again.
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvReceipts WHERE ticket_no = 'R21000003'")))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingHeader WHERE ticket_no LIKE 'R21%'")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblMTDGallons WHERE chrDriverID = 'R21'")))
+            ' The day is closed too, with the database backup and the files' zip.
+            Assert.Equal(1330D, CDec(Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
+            Assert.Equal("T", Config().EndDay)
+            Assert.Contains("tblDrvBillingHeader", File.ReadAllText(backup))
+            Assert.True(File.Exists(zip))
+        Finally
+            Cleanup()
+            If File.Exists(backup) Then File.Delete(backup)
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+End Class
