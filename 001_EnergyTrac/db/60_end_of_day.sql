@@ -197,7 +197,10 @@ BEGIN
             UNION ALL
             SELECT amount FROM tblDrvReceipts WHERE void = 0 AND DATE(sdate) = d) p;
   END IF;
+  -- The month of the billing date up to it; the MTD summary alone (a month's first day given)
+  -- the whole month, and no rows at all when the month has none.
   IF FIND_IN_SET('MTD', chrSections) OR bitMTDPrint THEN
+    IF chrSections = 'MTD' THEN SET d = LAST_DAY(d); END IF;
     INSERT INTO tmpSalesJournal (DetailLine) VALUES (''), (CONCAT('MONTH TO DATE GALLONS ', DATE_FORMAT(d, '%m/01/%Y'), ' - ', DATE_FORMAT(d, '%m/%d/%Y'))),
       (CONCAT(RPAD('Item', 16, ' '), LPAD('Sold', 14, ' '), LPAD('Transferred', 14, ' ')));
     INSERT INTO tmpSalesJournal (DetailLine)
@@ -208,6 +211,7 @@ BEGIN
             SELECT item_no, 0, quantity FROM tblDrvTransfers
             WHERE void = 0 AND DATE(tdate) BETWEEN DATE_FORMAT(d, '%Y-%m-01') AND d AND item_no IS NOT NULL) g
       GROUP BY g.item_no ORDER BY g.item_no;
+    IF chrSections = 'MTD' AND ROW_COUNT() <= 0 THEN DELETE FROM tmpSalesJournal; END IF;
   END IF;
   SELECT j.intKey, chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2,
          DATE_FORMAT(d, '%m/%d/%Y') AS BillingDate, chrBillingTime AS BillingTime, chrDriver AS Driver,
@@ -357,7 +361,7 @@ BEGIN
   DECLARE t CHAR(30);
   DECLARE c CURSOR FOR SELECT l.TableName FROM tblSendReceiveList l
     JOIN information_schema.COLUMNS k ON k.TABLE_SCHEMA = DATABASE() AND k.TABLE_NAME = l.TableName AND k.COLUMN_NAME = 'transmitd'
-    WHERE l.TableType = chrSendReceiveType AND l.chrHostType IN ('', chrHostType);
+    WHERE l.TableType = chrSendReceiveType AND l.chrHostType IN ('', IFNULL(chrHostType, ''));
   DECLARE CONTINUE HANDLER FOR NOT FOUND SET done = 1;
   DROP TEMPORARY TABLE IF EXISTS tmpSendReceiveCount;
   CREATE TEMPORARY TABLE tmpSendReceiveCount (TableName CHAR(30) PRIMARY KEY, RecordCount INT);
@@ -371,7 +375,7 @@ BEGIN
   CLOSE c;
   SELECT l.TableType, l.TableName, l.TableDesc, l.SourceTable, IFNULL(n.RecordCount, 0) AS RecordCount, l.OutputFile
   FROM tblSendReceiveList l LEFT JOIN tmpSendReceiveCount n ON n.TableName = l.TableName
-  WHERE l.TableType = chrSendReceiveType AND l.chrHostType IN ('', chrHostType)
+  WHERE l.TableType = chrSendReceiveType AND l.chrHostType IN ('', IFNULL(chrHostType, ''))
   ORDER BY l.intSortOrder, l.intID;
   DROP TEMPORARY TABLE tmpSendReceiveCount;
 END //
@@ -384,8 +388,8 @@ BEGIN
   DECLARE t CHAR(30);
   DECLARE dcol CHAR(30);
   DECLARE cols TEXT;
-  SELECT TableName INTO t FROM tblSendReceiveList
-  WHERE TableType = chrSendReceiveType AND TableName = TRIM(chrTableName) AND chrHostType IN ('', chrHostType) LIMIT 1;
+  SELECT l.TableName INTO t FROM tblSendReceiveList l
+  WHERE l.TableType = chrSendReceiveType AND l.TableName = TRIM(chrTableName) AND l.chrHostType IN ('', IFNULL(chrHostType, '')) LIMIT 1;
   SELECT COLUMN_NAME INTO dcol FROM information_schema.COLUMNS
   WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = t AND COLUMN_NAME IN ('bdate', 'sdate', 'tdate', 'dtBillingDate', 'load_date', 'MeterRecordDate')
   ORDER BY FIELD(COLUMN_NAME, 'bdate', 'sdate', 'tdate', 'dtBillingDate', 'load_date', 'MeterRecordDate') LIMIT 1;

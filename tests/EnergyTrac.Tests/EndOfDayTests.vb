@@ -17,25 +17,27 @@ Public Class EndOfDayTests
     End Function
 
     ''' <summary>
-    ''' Opens End of Day as the main menu does, clicks the button named, answers every box Yes (its
-    ''' text kept), closes the close screens once their steps are done, and returns the texts.
+    ''' Opens the menu as the main menu (or Setup) does, clicks the button named, answers every box
+    ''' Yes (its text kept; an input box first gets the next of the inputs), closes each job's
+    ''' screen once its work is done, and returns the texts shown.
     ''' </summary>
-    Private Shared Function RunMenu(button As String) As List(Of String)
+    Private Shared Function RunMenu(menu As Form, button As String, ParamArray inputs() As String) As List(Of String)
         Dim shown As New List(Of String)
-        Using menu As New Energy_Trac.MenuEndOfDay, watch As New Timer With {.Interval = 100}
+        Dim pending As New Queue(Of String)(inputs)
+        Using shownMenu As Form = menu, watch As New Timer With {.Interval = 100}
             AddHandler watch.Tick,
                 Sub()
                     For Each f As Form In Application.OpenForms
                         If TypeOf f Is Energy_Trac.MessageBox AndAlso f.Visible Then
                             shown.Add(f.Controls.Find("lblMessage", True)(0).Text)
+                            Dim input = f.Controls.Find("txtInput", True)(0)
+                            If input.Visible AndAlso pending.Count > 0 Then input.Text = pending.Dequeue()
                             f.DialogResult = DialogResult.Yes
                             Exit Sub
                         End If
                     Next
                     For Each f As Form In Application.OpenForms
-                        Dim list = f.Controls.Find("lblCloseList", True)
-                        If (TypeOf f Is Energy_Trac.CloseCurrentDayBusiness AndAlso list(0).Text.Contains("Backing up database")) OrElse
-                           (TypeOf f Is Energy_Trac.CloseCurrentMonthBusiness AndAlso list(0).Text.Contains("Process is complete.")) Then
+                        If Done(f) Then
                             f.Close()
                             Exit Sub
                         End If
@@ -50,6 +52,17 @@ Public Class EndOfDayTests
             Application.Run(menu)
         End Using
         Return shown
+    End Function
+
+    ''' <summary>Whether a job's screen has finished its work (what it shows at its end; the reprint screen once no box is open).</summary>
+    Private Shared Function Done(f As Form) As Boolean
+        Dim text = Function(name As String) f.Controls.Find(name, True)(0).Text
+        If TypeOf f Is Energy_Trac.CloseCurrentDayBusiness Then Return text("lblCloseList").Contains("Backing up database")
+        If TypeOf f Is Energy_Trac.CloseCurrentMonthBusiness Then Return text("lblCloseList").Contains("Process is complete.")
+        If TypeOf f Is Energy_Trac.RebuildSalesJournal Then Return text("lblSalesJournalMessage").ToLower().Contains("to exit")
+        If TypeOf f Is Energy_Trac.RebuildDriverFile Then Return text("lblRebuildMessage").StartsWith("Processed") OrElse text("lblRebuildMessage").StartsWith("Press Close")
+        If TypeOf f Is Energy_Trac.InvoiceVoid Then Return f.Visible
+        Return False
     End Function
 
     Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
@@ -106,7 +119,7 @@ Public Class EndOfDayTests
         MakeDay(spool)
         Try
             If File.Exists(filed) Then File.Delete(filed)
-            Assert.Empty(RunMenu("btnPrintSalesJournal"))
+            Assert.Empty(RunMenu(New Energy_Trac.MenuEndOfDay, "btnPrintSalesJournal"))
             Dim text As String = Spooled(spool)
             Assert.Contains("R21000001", text)
             Assert.Contains("R21000003", text)
@@ -129,7 +142,7 @@ Public Class EndOfDayTests
         ' A voided invoice counts nowhere.
         StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, item_no, quantity, amount, void) VALUES ('R21000009', @p0, 'R21-DSL', 999, 999, 1)", Day)
         Try
-            RunMenu("btnPrintSalesJournal")
+            RunMenu(New Energy_Trac.MenuEndOfDay, "btnPrintSalesJournal")
             Dim lines = Spooled(spool).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) System.Text.RegularExpressions.Regex.Replace(l.Trim(), "\s+", " ")).ToList()
             For Each expected In {"Total sales: 2 150.00 450.00", "Total receipts: 1 75.00", "Total transfers: 1 20.00",
                                   "Balance yesterday 1,000.00", "Amount loaded 500.00", "Total sales 150.00", "Total transfers 20.00",
@@ -151,7 +164,7 @@ Public Class EndOfDayTests
         StandIn.Execute("UPDATE tblTankInventory SET actualinv = 1325 WHERE chrDriverID = 'R21'")
         StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, rmrte, dmpat) VALUES ('R21', 'R21', 'R21CUST')")
         Try
-            RunMenu("btnCloseDay")
+            RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay")
             ' The measured 1325 opens the next day; the day's movements start again.
             Assert.Equal(1325D, CDec(Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
             Assert.Equal(0D, CDec(Scalar("SELECT loaded FROM tblTankInventory WHERE chrDriverID = 'R21'")))
@@ -161,8 +174,8 @@ Public Class EndOfDayTests
             Assert.Equal("N", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'inspection_done'")))
             Assert.Equal("T", Config().EndDay)
             ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
-            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu("btnCloseDay"))
-            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu("btnCloseMonth"))
+            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
+            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth"))
         Finally
             Cleanup()
             Directory.Delete(spool, True)
@@ -186,7 +199,7 @@ Public Class EndOfDayTests
         Try
             If File.Exists(backup) Then File.Delete(backup)
             If File.Exists(zip) Then File.Delete(zip)
-            Dim shown = RunMenu("btnCloseMonth")
+            Dim shown = RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth")
             Assert.Equal(2, shown.Count)
             Assert.All(shown, Sub(s) Assert.EndsWith("Do you want to continue?", s))
             ' Sent rows go, rows not yet sent stay; the month's gallons start again.
@@ -201,6 +214,81 @@ Public Class EndOfDayTests
         Finally
             Cleanup()
             If File.Exists(backup) Then File.Delete(backup)
+            If File.Exists(zip) Then File.Delete(zip)
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReprintSalesJournalPrintsTheMonthsGallonSummary()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        MakeDay(spool)
+        Try
+            Dim shown = RunMenu(New Energy_Trac.MenuReprintRebuild, "btnCustomerInvoicing", "2", "2021")
+            Assert.Equal({"Enter the month for the report", "Enter the year for the report"}, shown)
+            Dim lines = Spooled(spool).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) System.Text.RegularExpressions.Regex.Replace(l.Trim(), "\s+", " ")).ToList()
+            Assert.Contains("MONTH TO DATE GALLONS 02/01/2021 - 02/28/2021", lines)
+            Assert.Contains("R21-DSL 150.00 20.00", lines)
+        Finally
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RebuildSalesJournalMakesThePastDaysJournalAgainAndFilesIt()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim psr As String = Directory.CreateDirectory(Path.Combine(spool, "psr")).FullName & "/"
+        ' Filed where PrintArchive files it: the application base directory joined to "SalesJournal\".
+        Dim filed As String = AppDomain.CurrentDomain.BaseDirectory & "SalesJournal/Sales Journal " & Day.ToShortDateString.Replace("/", "~") & ".prn"
+        MakeDay(spool)
+        Config().alnovik_psr = psr
+        Config().LocalSendDirectory = Directory.CreateDirectory(Path.Combine(spool, "send")).FullName
+        ' The truck's fixed resend folder (c:\alnovik\resend\, which Mono takes below the current folder).
+        Dim fixedResend As String = Directory.CreateDirectory(Path.Combine(Directory.GetCurrentDirectory(), "c:", "alnovik", "resend")).FullName
+        Try
+            If File.Exists(filed) Then File.Delete(filed)
+            Dim shown = RunMenu(New Energy_Trac.MenuReprintRebuild, "SimpleButton1", "02/21/2021")
+            Assert.True(shown.Count = 2, String.Join(" | ", shown))
+            Assert.Equal({"Enter the date you want to rebuild as MM/DD/YYYY.", "Do you want to re-print this sales journal?"}, shown)
+            ' Gallons (GL), receipts (PA) in the office's folder; sales and receipts together filed as the day's journal.
+            Assert.Matches("R21-DSL +150\.00 +20\.00", File.ReadAllText(psr & "210221GL.R21"))
+            Assert.Contains("Total receipts: 1", File.ReadAllText(psr & "210221PA.R21"))
+            Assert.Contains("Total sales: 2", File.ReadAllText(filed))
+            Assert.Contains("R21000003", File.ReadAllText(filed))
+            Assert.Contains("R21000001", Spooled(spool))
+            Assert.Contains("Total receipts: 1", File.ReadAllText(Path.Combine(spool, "send", "210221ZI.R21")))
+        Finally
+            File.Delete(Path.Combine(fixedResend, "210221ZI.R21"))
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RebuildDriverFilesWritesThePastDaysSendFiles()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim send As String = Directory.CreateDirectory(Path.Combine(spool, "send")).FullName
+        Dim resend As String = Directory.CreateDirectory(Path.Combine(spool, "resend")).FullName & "/"
+        MakeDay(spool)
+        With Config()
+            .LocalSendDirectory = send
+            .alnovik_resend = resend
+            .alnovik_psr = Directory.CreateDirectory(Path.Combine(spool, "psr")).FullName & "/"
+        End With
+        Try
+            Dim shown = RunMenu(New Energy_Trac.MenuReprintRebuild, "btnInterDepartmentTransfer", "02/21/2021")
+            Assert.Equal(2, shown.Count)
+            Assert.EndsWith("Do you want to continue?", shown(1))
+            Dim receipts As String = File.ReadAllText(Path.Combine(send, "210221RCP.R21"))
+            Assert.StartsWith("""R21000003"",""R21CUST"",""02/21/2021""", receipts)
+            Assert.Contains("""R21000001""", File.ReadAllText(Path.Combine(send, "210221HDR.R21")))
+            Assert.Contains("""R21000004""", File.ReadAllText(Path.Combine(send, "210221TRN.R21")))
+            Assert.Equal(receipts, File.ReadAllText(resend & "210221RCP.R21"))
+            ' Tables with no rows of that day make no file.
+            Assert.False(File.Exists(Path.Combine(send, "210221BOL.R21")))
+        Finally
+            Cleanup()
             Directory.Delete(spool, True)
         End Try
     End Sub
