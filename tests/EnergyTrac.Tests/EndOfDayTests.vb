@@ -108,6 +108,19 @@ Public Class EndOfDayTests
         StandIn.Execute("DELETE FROM tblMTDGallons WHERE chrDriverID = 'R21'")
     End Sub
 
+    ''' <summary>The settings a close changes, to put back as they were (the database is shared).</summary>
+    Private Shared ReadOnly Flags As String() = {"begin_day", "end_day", "inspection_done", "last_backup_date"}
+
+    Private Shared Function SaveFlags() As Object()
+        Return Flags.Select(Function(id) Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)).ToArray()
+    End Function
+
+    Private Shared Sub RestoreFlags(saved As Object())
+        For k As Integer = 0 To Flags.Length - 1
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = @p1", saved(k), Flags(k))
+        Next
+    End Sub
+
     Private Shared Function Spooled(spool As String) As String
         Return String.Join("", Directory.GetFiles(Path.Combine(spool, "R21Journal")).Select(Function(f) File.ReadAllText(f)))
     End Function
@@ -163,6 +176,7 @@ Public Class EndOfDayTests
         MakeDay(spool)
         StandIn.Execute("UPDATE tblTankInventory SET actualinv = 1325 WHERE chrDriverID = 'R21'")
         StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, rmrte, dmpat) VALUES ('R21', 'R21', 'R21CUST')")
+        Dim saved = SaveFlags()
         Try
             RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay")
             ' The measured 1325 opens the next day; the day's movements start again.
@@ -177,6 +191,7 @@ Public Class EndOfDayTests
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth"))
         Finally
+            RestoreFlags(saved)
             Cleanup()
             Directory.Delete(spool, True)
         End Try
@@ -196,6 +211,7 @@ Public Class EndOfDayTests
         End With
         Dim backup As String = Path.Combine(Application.StartupPath, "R21-ET2000TS.bak")
         Dim zip As String = Path.Combine(Application.StartupPath, "BackFiles.zip")
+        Dim saved = SaveFlags()
         Try
             If File.Exists(backup) Then File.Delete(backup)
             If File.Exists(zip) Then File.Delete(zip)
@@ -212,6 +228,7 @@ Public Class EndOfDayTests
             Assert.Contains("tblDrvBillingHeader", File.ReadAllText(backup))
             Assert.True(File.Exists(zip))
         Finally
+            RestoreFlags(saved)
             Cleanup()
             If File.Exists(backup) Then File.Delete(backup)
             If File.Exists(zip) Then File.Delete(zip)
