@@ -25,13 +25,6 @@ BEGIN
   WHERE tblTankInventory.chrDriverID = chrDriverID AND item_no = chrItemID;
 END //
 
--- 'End' closes the day (begin_day F, end_day T); 'Begin' opens one (begin_day T, end_day F).
-CREATE OR REPLACE PROCEDURE UpdateBeginEndDayFlags(IN chrType CHAR(10))
-BEGIN
-  UPDATE tblMstConfig SET chrParamValue = IF(TRIM(chrType) = 'Begin', 'T', 'F') WHERE chrID = 'begin_day';
-  UPDATE tblMstConfig SET chrParamValue = IF(TRIM(chrType) = 'Begin', 'F', 'T') WHERE chrID = 'end_day';
-END //
-
 -- The next day starts without a truck inspection.
 CREATE OR REPLACE PROCEDURE UpdateInspectionFlag()
 BEGIN

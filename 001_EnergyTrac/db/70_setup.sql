@@ -372,10 +372,4 @@ BEGIN
   ORDER BY x.intKey;
 END //
 
--- Backup Database: today as the last backup date.
-CREATE OR REPLACE PROCEDURE UpdateLastBackupDate()
-BEGIN
-  UPDATE tblMstConfig SET chrParamValue = DATE_FORMAT(CURDATE(), '%m/%d/%Y') WHERE chrID = 'last_backup_date';
-END //
-
 DELIMITER ;

@@ -26,15 +26,6 @@ CREATE TABLE IF NOT EXISTS etroute LIKE tblMstRoutes;
 
 DELIMITER //
 
--- The tables to send or receive, in list order; a row for host '' serves every host.
-CREATE OR REPLACE PROCEDURE GetSendReceiveData(IN chrSendReceiveType CHAR(10), IN chrHostType CHAR(10))
-BEGIN
-  SELECT TableType, TableName, TableDesc, SourceTable, 0 AS RecordCount, OutputFile
-  FROM tblSendReceiveList l
-  WHERE l.TableType = TRIM(chrSendReceiveType) AND l.chrHostType IN ('', TRIM(chrHostType))
-  ORDER BY l.intSortOrder, l.intID;
-END //
-
 -- How many rows a listed driver table holds to send.
 CREATE OR REPLACE PROCEDURE GetSendReceiveCount(IN chrTableName CHAR(30), OUT intRecordCount INT)
 BEGIN
