@@ -118,6 +118,7 @@ Public Class DataViewPrint
                     If Not objclsDisplayFile.GetTermsCodesView(strDriverID, dsDataSet, strErrMsg) Then
                         Throw New Exception(strErrMsg)
                     End If
+                    dsDataSet.Tables("Table").TableName = "tblSchema"
                     ' An empty result is treated as an error, so the form closes instead of
                     ' showing an empty grid.
                     If dsDataSet.Tables("tblSchema").Rows.Count = 0 Then
@@ -128,6 +129,7 @@ Public Class DataViewPrint
                     If Not objclsDisplayFile.GetInventoryView(strDriverID, dsDataSet, strErrMsg) Then
                         Throw New Exception(strErrMsg)
                     End If
+                    dsDataSet.Tables("Table").TableName = "tblSchema"
                     If dsDataSet.Tables("tblSchema").Rows.Count = 0 Then
                         Throw New Exception("No Data Found.")
                     End If
@@ -137,6 +139,7 @@ Public Class DataViewPrint
                     If Not objclsDisplayFile.GetAvailableDiscountsView(strDriverID, dsDataSet, strErrMsg) Then
                         Throw New Exception(strErrMsg)
                     End If
+                    dsDataSet.Tables("Table").TableName = "tblSchema"
                     If dsDataSet.Tables("tblSchema").Rows.Count = 0 Then
                         Throw New Exception("No Data Found.")
                     End If

@@ -28,6 +28,11 @@ Partial Class MenuCustomerInfo
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.btnViewAccount = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnViewNotes = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnViewBookings = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnViewSplits = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnViewSpecialPricing = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -103,12 +108,87 @@ Partial Class MenuCustomerInfo
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "View Customer Info"
         '
+        'btnViewAccount
+        '
+        Me.btnViewAccount.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnViewAccount.Appearance.Options.UseFont = True
+        Me.btnViewAccount.Appearance.Options.UseTextOptions = True
+        Me.btnViewAccount.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnViewAccount.Location = New System.Drawing.Point(36, 130)
+        Me.btnViewAccount.LookAndFeel.SkinName = "Office Silver"
+        Me.btnViewAccount.Name = "btnViewAccount"
+        Me.btnViewAccount.Size = New System.Drawing.Size(344, 57)
+        Me.btnViewAccount.TabIndex = 5
+        Me.btnViewAccount.TabStop = False
+        Me.btnViewAccount.Text = "  View Customer Account"
+        '
+        'btnViewNotes
+        '
+        Me.btnViewNotes.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnViewNotes.Appearance.Options.UseFont = True
+        Me.btnViewNotes.Appearance.Options.UseTextOptions = True
+        Me.btnViewNotes.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnViewNotes.Location = New System.Drawing.Point(36, 200)
+        Me.btnViewNotes.LookAndFeel.SkinName = "Office Silver"
+        Me.btnViewNotes.Name = "btnViewNotes"
+        Me.btnViewNotes.Size = New System.Drawing.Size(344, 57)
+        Me.btnViewNotes.TabIndex = 6
+        Me.btnViewNotes.TabStop = False
+        Me.btnViewNotes.Text = "  View Customer Notes"
+        '
+        'btnViewBookings
+        '
+        Me.btnViewBookings.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnViewBookings.Appearance.Options.UseFont = True
+        Me.btnViewBookings.Appearance.Options.UseTextOptions = True
+        Me.btnViewBookings.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnViewBookings.Location = New System.Drawing.Point(36, 270)
+        Me.btnViewBookings.LookAndFeel.SkinName = "Office Silver"
+        Me.btnViewBookings.Name = "btnViewBookings"
+        Me.btnViewBookings.Size = New System.Drawing.Size(344, 57)
+        Me.btnViewBookings.TabIndex = 7
+        Me.btnViewBookings.TabStop = False
+        Me.btnViewBookings.Text = "  View Customer Bookings"
+        '
+        'btnViewSplits
+        '
+        Me.btnViewSplits.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnViewSplits.Appearance.Options.UseFont = True
+        Me.btnViewSplits.Appearance.Options.UseTextOptions = True
+        Me.btnViewSplits.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnViewSplits.Location = New System.Drawing.Point(36, 340)
+        Me.btnViewSplits.LookAndFeel.SkinName = "Office Silver"
+        Me.btnViewSplits.Name = "btnViewSplits"
+        Me.btnViewSplits.Size = New System.Drawing.Size(344, 57)
+        Me.btnViewSplits.TabIndex = 8
+        Me.btnViewSplits.TabStop = False
+        Me.btnViewSplits.Text = "  View Customer Splits"
+        '
+        'btnViewSpecialPricing
+        '
+        Me.btnViewSpecialPricing.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnViewSpecialPricing.Appearance.Options.UseFont = True
+        Me.btnViewSpecialPricing.Appearance.Options.UseTextOptions = True
+        Me.btnViewSpecialPricing.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnViewSpecialPricing.Location = New System.Drawing.Point(36, 410)
+        Me.btnViewSpecialPricing.LookAndFeel.SkinName = "Office Silver"
+        Me.btnViewSpecialPricing.Name = "btnViewSpecialPricing"
+        Me.btnViewSpecialPricing.Size = New System.Drawing.Size(344, 57)
+        Me.btnViewSpecialPricing.TabIndex = 9
+        Me.btnViewSpecialPricing.TabStop = False
+        Me.btnViewSpecialPricing.Text = "  View Customer Special Pricing"
+        '
         'MenuCustomerInfo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
         Me.Controls.Add(Me.lblTitle)
+        Me.Controls.Add(Me.btnViewAccount)
+        Me.Controls.Add(Me.btnViewNotes)
+        Me.Controls.Add(Me.btnViewBookings)
+        Me.Controls.Add(Me.btnViewSplits)
+        Me.Controls.Add(Me.btnViewSpecialPricing)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
@@ -133,4 +213,9 @@ Partial Class MenuCustomerInfo
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
     Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnViewAccount As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewNotes As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewBookings As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewSplits As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewSpecialPricing As DevExpress.XtraEditors.SimpleButton
 End Class
