@@ -19,16 +19,26 @@ Partial Class CustomerHistory
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
+        Me.components = New System.ComponentModel.Container
         Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
-        Me.Bar1 = New DevExpress.XtraBars.Bar()
-        Me.btnClose = New DevExpress.XtraBars.BarLargeButtonItem()
-        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
-        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
-        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
-        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
-        Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.Bar1 = New DevExpress.XtraBars.Bar
+        Me.btnClose = New DevExpress.XtraBars.BarLargeButtonItem
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl
+        Me.grdView = New DevExpress.XtraGrid.GridControl
+        Me.grvView = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.grdItems = New DevExpress.XtraGrid.GridControl
+        Me.grvItems = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.grdComments = New DevExpress.XtraGrid.GridControl
+        Me.grvComments = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.lblTitle = New DevExpress.XtraEditors.LabelControl
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grdView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grdComments, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grvView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'BarManager1
@@ -97,32 +107,107 @@ Partial Class CustomerHistory
         'lblTitle
         '
         Me.lblTitle.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
-        Me.lblTitle.Location = New System.Drawing.Point(24, 89)
+        Me.lblTitle.Location = New System.Drawing.Point(6, 70)
         Me.lblTitle.Name = "lblTitle"
-        Me.lblTitle.Size = New System.Drawing.Size(300, 23)
+        Me.lblTitle.Size = New System.Drawing.Size(700, 23)
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "Customer History"
+        '
+        'grdView
+        '
+        Me.grdView.Location = New System.Drawing.Point(3, 100)
+        Me.grdView.MainView = Me.grvView
+        Me.grdView.MenuManager = Me.BarManager1
+        Me.grdView.Name = "grdView"
+        Me.grdView.Size = New System.Drawing.Size(778, 210)
+        Me.grdView.TabIndex = 0
+        Me.grdView.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvView})
+        '
+        'grvView
+        '
+        Me.grvView.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grvView.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvView.Appearance.Row.Options.UseFont = True
+        Me.grvView.GridControl = Me.grdView
+        Me.grvView.Name = "grvView"
+        Me.grvView.OptionsBehavior.Editable = False
+        Me.grvView.OptionsBehavior.ReadOnly = True
+        Me.grvView.OptionsView.ShowGroupPanel = False
+        Me.grvView.OptionsView.ShowIndicator = False
+        '
+        'grdItems
+        '
+        Me.grdItems.Location = New System.Drawing.Point(3, 314)
+        Me.grdItems.MainView = Me.grvItems
+        Me.grdItems.MenuManager = Me.BarManager1
+        Me.grdItems.Name = "grdItems"
+        Me.grdItems.Size = New System.Drawing.Size(518, 210)
+        Me.grdItems.TabIndex = 1
+        Me.grdItems.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvItems})
+        '
+        'grvItems
+        '
+        Me.grvItems.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvItems.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grvItems.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvItems.Appearance.Row.Options.UseFont = True
+        Me.grvItems.GridControl = Me.grdItems
+        Me.grvItems.Name = "grvItems"
+        Me.grvItems.OptionsBehavior.Editable = False
+        Me.grvItems.OptionsBehavior.ReadOnly = True
+        Me.grvItems.OptionsView.ShowGroupPanel = False
+        Me.grvItems.OptionsView.ShowIndicator = False
+        '
+        'grdComments
+        '
+        Me.grdComments.Location = New System.Drawing.Point(524, 314)
+        Me.grdComments.MainView = Me.grvComments
+        Me.grdComments.MenuManager = Me.BarManager1
+        Me.grdComments.Name = "grdComments"
+        Me.grdComments.Size = New System.Drawing.Size(257, 210)
+        Me.grdComments.TabIndex = 2
+        Me.grdComments.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvComments})
+        '
+        'grvComments
+        '
+        Me.grvComments.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvComments.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grvComments.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.grvComments.Appearance.Row.Options.UseFont = True
+        Me.grvComments.GridControl = Me.grdComments
+        Me.grvComments.Name = "grvComments"
+        Me.grvComments.OptionsBehavior.Editable = False
+        Me.grvComments.OptionsBehavior.ReadOnly = True
+        Me.grvComments.OptionsView.ShowGroupPanel = False
+        Me.grvComments.OptionsView.ShowIndicator = False
         '
         'CustomerHistory
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
+        Me.Controls.Add(Me.grdComments)
+        Me.Controls.Add(Me.grdItems)
+        Me.Controls.Add(Me.grdView)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlTop)
         Me.KeyPreview = True
-        LookAndFeel.SkinName = "Dashboard Blue"
-        LookAndFeel.UseDefaultLookAndFeel = False
+        Me.LookAndFeel.SkinName = "Dashboard Blue"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "CustomerHistory"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Customer History"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdComments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grvView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
@@ -132,5 +217,11 @@ Partial Class CustomerHistory
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents grdView As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grvView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grdItems As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grvItems As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdComments As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grvComments As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

@@ -28,6 +28,9 @@ Partial Class MenuCertificates
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.lblTitle = New DevExpress.XtraEditors.LabelControl()
+        Me.btnCertificates = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnForms = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnMSDS = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -103,12 +106,57 @@ Partial Class MenuCertificates
         Me.lblTitle.TabIndex = 4
         Me.lblTitle.Text = "Certificates && Forms"
         '
+        'btnCertificates
+        '
+        Me.btnCertificates.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnCertificates.Appearance.Options.UseFont = True
+        Me.btnCertificates.Appearance.Options.UseTextOptions = True
+        Me.btnCertificates.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnCertificates.Location = New System.Drawing.Point(36, 130)
+        Me.btnCertificates.LookAndFeel.SkinName = "Office Silver"
+        Me.btnCertificates.Name = "btnCertificates"
+        Me.btnCertificates.Size = New System.Drawing.Size(344, 57)
+        Me.btnCertificates.TabIndex = 5
+        Me.btnCertificates.TabStop = False
+        Me.btnCertificates.Text = "  Certificates"
+        '
+        'btnForms
+        '
+        Me.btnForms.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnForms.Appearance.Options.UseFont = True
+        Me.btnForms.Appearance.Options.UseTextOptions = True
+        Me.btnForms.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnForms.Location = New System.Drawing.Point(36, 200)
+        Me.btnForms.LookAndFeel.SkinName = "Office Silver"
+        Me.btnForms.Name = "btnForms"
+        Me.btnForms.Size = New System.Drawing.Size(344, 57)
+        Me.btnForms.TabIndex = 6
+        Me.btnForms.TabStop = False
+        Me.btnForms.Text = "  Forms"
+        '
+        'btnMSDS
+        '
+        Me.btnMSDS.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnMSDS.Appearance.Options.UseFont = True
+        Me.btnMSDS.Appearance.Options.UseTextOptions = True
+        Me.btnMSDS.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnMSDS.Location = New System.Drawing.Point(36, 270)
+        Me.btnMSDS.LookAndFeel.SkinName = "Office Silver"
+        Me.btnMSDS.Name = "btnMSDS"
+        Me.btnMSDS.Size = New System.Drawing.Size(344, 57)
+        Me.btnMSDS.TabIndex = 7
+        Me.btnMSDS.TabStop = False
+        Me.btnMSDS.Text = "  MSDS Sheets"
+        '
         'MenuCertificates
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 527)
         Me.Controls.Add(Me.lblTitle)
+        Me.Controls.Add(Me.btnCertificates)
+        Me.Controls.Add(Me.btnForms)
+        Me.Controls.Add(Me.btnMSDS)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
@@ -119,7 +167,7 @@ Partial Class MenuCertificates
         Me.Name = "MenuCertificates"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Certificates & Forms"
+        Me.Text = "Certificates && Forms"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -133,4 +181,7 @@ Partial Class MenuCertificates
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
     Friend WithEvents lblTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnCertificates As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnForms As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMSDS As DevExpress.XtraEditors.SimpleButton
 End Class

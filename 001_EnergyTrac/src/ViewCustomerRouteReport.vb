@@ -2,7 +2,7 @@ Imports DevExpress.XtraReports.UI
 
 ''' <summary>
 ''' The customer route report printed from the customer route screen for the host, customer and
-''' route customer chosen there. Its detail is not laid out yet: the report prints its title only.
+''' route customer chosen there: the customer's tanks on today's routes (GetCustomerRouteView).
 ''' </summary>
 Public Class ViewCustomerRouteReport
     Private strHostName As String
@@ -15,5 +15,10 @@ Public Class ViewCustomerRouteReport
         Me.strHostName = strHostName
         Me.strCustomerID = strCustomerID
         Me.strRouteCustomerID = strRouteCustomerID
+        Dim dsCustomerTankInfo As DataSet = Nothing, strErrMsg As String = ""
+        Using objCustomer As New RenroRia.clsCustomer
+            If Not objCustomer.GetCustomerRouteView(strHostName, strCustomerID, strRouteCustomerID, dsCustomerTankInfo, strErrMsg) Then Throw New Exception(strErrMsg)
+        End Using
+        Me.DataSource = dsCustomerTankInfo
     End Sub
 End Class
