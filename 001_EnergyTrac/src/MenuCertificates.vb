@@ -3,8 +3,8 @@ Imports System.IO
 ''' <summary>
 ''' The certificates, forms and MSDS sheets the office sends with the program update, each kind in
 ''' the folder its setting names (prgupdat_certificates, prgupdat_fixedcertificates,
-''' prgupdat_msds). A button lists its folder's documents; the one picked opens in the program the
-''' system opens that kind of file with (a PDF viewer).
+''' prgupdat_msds). A button lists its folder's documents; the one picked opens in the PDF viewer
+''' (AcroRd32.exe).
 ''' </summary>
 Public Class MenuCertificates
 
@@ -52,7 +52,7 @@ Public Class MenuCertificates
                 frmLookup.FormText = strTitle
                 frmLookup.ShowDialog()
             End Using
-            If objConfiguration.ListItemSelected Then Process.Start(objConfiguration.ListReturnValue)
+            If objConfiguration.ListItemSelected Then Process.Start("AcroRd32.exe", """" & objConfiguration.ListReturnValue & """")
         Catch ex As Exception
             Energy_Trac.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
