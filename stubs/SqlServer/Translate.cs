@@ -37,6 +37,8 @@ namespace SqlServerStandIn
         {
             sql = Regex.Replace(sql, @"\[([^\]]*)\]", "`$1`");
             sql = Regex.Replace(sql, @"(\w+)\.\.(\w+)", "$1.$2");
+            // dbo is SQL Server's default schema; MariaDB has none (dbo.tblViewTempTs1 is tblViewTempTs1).
+            sql = Regex.Replace(sql, @"(?<![\w.`])`?dbo`?\.(?=[`\w])", "", RegexOptions.IgnoreCase);
             sql = Regex.Replace(sql, @"(?<![.\w`])(sysobjects|sysdatabases)\b", "master.$1", RegexOptions.IgnoreCase);
             // T-SQL runs INSERT statements that only a line break separates (MenuFileTransfer's import).
             sql = Regex.Replace(sql, @"(?<=\))[ \t]*\r?\n(?=\s*INSERT\s+INTO\s)", ";\n", RegexOptions.IgnoreCase);
