@@ -3,51 +3,6 @@
 USE ET2000TS;
 DELIMITER //
 
--- Customers whose number or name holds the search text (CustomerSearch's grid).
-CREATE OR REPLACE PROCEDURE GetCustomerList(IN chrCriteria CHAR(100))
-BEGIN
-  SELECT '' AS SelectId, c.cust_id,
-         TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS `Customer Name`,
-         c.addr1, c.city, c.state
-  FROM tblMstCustomer c
-  WHERE c.cust_id LIKE CONCAT('%', TRIM(chrCriteria), '%')
-     OR CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname)) LIKE CONCAT('%', TRIM(chrCriteria), '%')
-     OR CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)) LIKE CONCAT('%', TRIM(chrCriteria), '%')
-  ORDER BY c.lname, c.fname;
-END //
-
--- A customer's detail as label/value lines (the Customer screen, Customer Inquire).
-CREATE OR REPLACE PROCEDURE GetCustomerInquireMain(IN chrCustID CHAR(10))
-BEGIN
-  SELECT l.chrLabel, l.chrValue FROM (
-    SELECT 1 AS n, 'Customer #' AS chrLabel, c.cust_id AS chrValue FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 2, 'Name', TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 3, 'Address', IFNULL(c.addr1, '') FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 4, '', IFNULL(c.addr2, '') FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 5, 'City/St/Zip', CONCAT_WS(' ', TRIM(c.city), TRIM(c.state), TRIM(c.zip)) FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 6, 'Phone', IFNULL(c.phone, '') FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 7, 'Department', CONCAT_WS(' - ', TRIM(c.bldept), TRIM(l.bpname)) FROM tblMstCustomer c LEFT JOIN tblMstLocation l ON l.bp_no = c.bldept WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 8, 'Terms', CONCAT_WS(' - ', TRIM(c.terms), TRIM(t.chrDescription)) FROM tblMstCustomer c LEFT JOIN tblMstTerms t ON t.chrTermsCode = c.terms WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 9, 'Credit Limit', IFNULL(FORMAT(c.cr, 2), '') FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-    UNION ALL SELECT 10, 'Cash Only', IFNULL(c.cshonl, '') FROM tblMstCustomer c WHERE c.cust_id = chrCustID
-  ) l ORDER BY l.n;
-END //
-
--- A customer's accounts receivable as label/value lines.
-CREATE OR REPLACE PROCEDURE GetCustomerARSummary(IN chrCustID CHAR(10))
-BEGIN
-  SELECT l.chrLabel, l.chrValue FROM (
-    SELECT 1 AS n, 'Current Balance' AS chrLabel, FORMAT(IFNULL(a.currentbal, 0), 2) AS chrValue FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 2, 'Payment Due', FORMAT(IFNULL(a.cpay, 0), 2) FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 3, '31-60 Days', FORMAT(IFNULL(a.d31, 0), 2) FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 4, '61-90 Days', FORMAT(IFNULL(a.d61, 0), 2) FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 5, 'Over 90 Days', FORMAT(IFNULL(a.d91, 0), 2) FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 6, 'Budget', FORMAT(IFNULL(a.budget, 0), 2) FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 7, 'Last Payment', CONCAT_WS(' ', TRIM(a.chrLastPaymentAmt), TRIM(a.chrLastPaymentDate)) FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID
-    UNION ALL SELECT 8, 'Payments Today', FORMAT(IFNULL(SUM(r.amount), 0), 2) FROM tblDrvReceipts r WHERE r.patr_no = chrCustID AND r.void = 0
-  ) l ORDER BY l.n;
-END //
-
 -- The name, address, billing department and terms a receipt of payment is made out with.
 CREATE OR REPLACE PROCEDURE GetCustomerNameForRecriptofpayment(IN chrCNumber CHAR(15))
 BEGIN
@@ -141,15 +96,6 @@ BEGIN
   ORDER BY p.intKey;
 END //
 
--- The number a ticket of the type was written under, kept as the type's last number.
-CREATE OR REPLACE PROCEDURE UpdateTicketNumber(IN chrTicketID CHAR(9), IN chrType CHAR(10))
-BEGIN
-  INSERT IGNORE INTO tblTicketNumbers (chrType, chrTicketID, dtUsed) VALUES (chrType, chrTicketID, NOW());
-  UPDATE tblMstConfig SET chrParamValue = chrTicketID
-  WHERE chrID = CASE chrType WHEN 'Transfer' THEN 'last_tran' WHEN 'LFPA' THEN 'last_tran' WHEN 'BOL' THEN 'last_ladr'
-                             WHEN 'Invoice' THEN 'last_tick' WHEN 'DelDoc' THEN 'last_deld' WHEN 'Receipt' THEN 'last_rpay' END;
-END //
-
 -- Invoices not voided nor sent to the office yet.
 CREATE OR REPLACE PROCEDURE GetVoidInvoiceList()
 BEGIN
@@ -168,12 +114,6 @@ BEGIN
   UPDATE tblDrvBillingDetail SET void = 1 WHERE ticket_no = chrTicketID;
   UPDATE tblDrvSalesTax SET void = 1 WHERE ticket_no = chrTicketID;
   UPDATE tblDrvSalesDiscount SET void = 1 WHERE ticket_no = chrTicketID;
-END //
-
--- The meter readings kept for a ticket of the type (INV, TRN, LFT).
-CREATE OR REPLACE PROCEDURE DeleteMeterRecord(IN TicketNo CHAR(15), IN BillingDate CHAR(50), IN trantype CHAR(3))
-BEGIN
-  DELETE FROM tblMeterRecord WHERE tblMeterRecord.TicketNo = TicketNo AND Type = trantype;
 END //
 
 -- Delivery documents not voided nor sent to the office yet.
