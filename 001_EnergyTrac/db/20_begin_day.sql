@@ -228,4 +228,51 @@ BEGIN
   JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank;
 END //
 
+-- The day's stops for the printed route list (table tblRoutePrint, one column a field), without
+-- the delivery addresses and special instructions.
+CREATE OR REPLACE PROCEDURE GetRouteViewNoDS(IN intWillCall INT, IN chrHostType CHAR(30), IN chrSortOrder CHAR(1))
+BEGIN
+  SELECT TRIM(d.rmrte) AS Route, TRIM(d.dmpat) AS `Cust ID`, CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)) AS Name,
+         d.dmtank AS Tank, d.dmtsze AS Size, TRIM(d.dmcomm) AS Comm, d.dmndd AS DDay, m.ddwill AS W, m.ddgal AS Gal,
+         m.dmdate AS `Date`, m.ddkfac AS KFac, TRIM(m.dmcoun) AS Co, c.chrStatusCode AS Credit
+  FROM tblDriverRoutes d
+  LEFT JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank
+  LEFT JOIN tblMstCustomer c ON c.cust_id = d.dmpat
+  WHERE intWillCall = 1 OR (intWillCall = 2 AND IFNULL(m.ddwill, '') <> 'Y') OR (intWillCall = 3 AND m.ddwill = 'Y')
+  ORDER BY IF(chrSortOrder = '2', d.dmpat, ''), d.rmrte, d.dmrtsq, d.dmpat, d.dmtank;
+END //
+
+-- The same with each stop's delivery address and special instructions.
+CREATE OR REPLACE PROCEDURE GetRouteViewDS(IN intWillCall INT, IN chrHostType CHAR(30), IN chrSortOrder CHAR(1))
+BEGIN
+  SELECT TRIM(d.rmrte) AS Route, TRIM(d.dmpat) AS `Cust ID`, CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)) AS Name,
+         d.dmtank AS Tank, d.dmtsze AS Size, TRIM(d.dmcomm) AS Comm, d.dmndd AS DDay, m.ddwill AS W, m.ddgal AS Gal,
+         m.dmdate AS `Date`, m.ddkfac AS KFac, TRIM(m.dmcoun) AS Co, c.chrStatusCode AS Credit,
+         TRIM(m.deladdr) AS `Delivery Address`, TRIM(m.specinstructions) AS `Special Instructions`
+  FROM tblDriverRoutes d
+  LEFT JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank
+  LEFT JOIN tblMstCustomer c ON c.cust_id = d.dmpat
+  WHERE intWillCall = 1 OR (intWillCall = 2 AND IFNULL(m.ddwill, '') <> 'Y') OR (intWillCall = 3 AND m.ddwill = 'Y')
+  ORDER BY IF(chrSortOrder = '2', d.dmpat, ''), d.rmrte, d.dmrtsq, d.dmpat, d.dmtank;
+END //
+
+-- The route list reports' rows: the address and the instructions cut into the report's lines.
+CREATE OR REPLACE PROCEDURE GetRouteViewDSXr(IN intWillCall INT, IN chrHostType CHAR(30), IN chrSortOrder CHAR(1))
+BEGIN
+  SELECT TRIM(d.rmrte) AS Route, TRIM(d.dmpat) AS `Cust ID`, CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)) AS Name,
+         d.dmtank AS Tank, d.dmtsze AS Size, TRIM(d.dmcomm) AS Comm, d.dmndd AS DDay, m.ddwill AS W, m.ddgal AS Gal,
+         m.dmdate AS `Date`, m.ddkfac AS KFac, TRIM(m.dmcoun) AS Co, c.chrStatusCode AS Credit, m.intKey AS intkey,
+         NULLIF(TRIM(SUBSTRING(m.deladdr, 1, 30)), '') AS `Delivery Address`,
+         NULLIF(TRIM(SUBSTRING(m.specinstructions, 1, 40)), '') AS `Special Instructions`,
+         NULLIF(TRIM(SUBSTRING(m.deladdr, 31, 30)), '') AS `Delivery Address1`,
+         NULLIF(TRIM(SUBSTRING(m.deladdr, 61, 30)), '') AS `Delivery Address2`,
+         NULLIF(TRIM(SUBSTRING(m.specinstructions, 41, 40)), '') AS `Special Instructions1`,
+         NULLIF(TRIM(SUBSTRING(m.specinstructions, 81, 40)), '') AS `Special Instructions2`
+  FROM tblDriverRoutes d
+  LEFT JOIN tblMstRoutes m ON m.dmdriv = d.dmdriv AND m.rmrte = d.rmrte AND m.dmpat = d.dmpat AND m.dmtank <=> d.dmtank
+  LEFT JOIN tblMstCustomer c ON c.cust_id = d.dmpat
+  WHERE intWillCall = 1 OR (intWillCall = 2 AND IFNULL(m.ddwill, '') <> 'Y') OR (intWillCall = 3 AND m.ddwill = 'Y')
+  ORDER BY IF(chrSortOrder = '2', d.dmpat, ''), d.rmrte, d.dmrtsq, d.dmpat, d.dmtank;
+END //
+
 DELIMITER ;

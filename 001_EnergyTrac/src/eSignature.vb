@@ -17,10 +17,6 @@ Public Class eSignature
     End Property
 
     Private Sub btnSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSave.ItemClick
-        If InkSecureSignature1.Value = "" Then
-            MessageBox.Show("Please sign before accepting.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
         InkSecureSignature1.SaveImage(Application.StartupPath & "\" & Replace(Title, " By:", "").Trim & "sign.jpeg")
         Me.Close()
     End Sub

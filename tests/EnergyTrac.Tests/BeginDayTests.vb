@@ -8,6 +8,9 @@ Imports System.Windows.Forms
 Public Class BeginDayTests
     Implements IClassFixture(Of StandIn)
 
+    ''' <summary>The billing date of the checklist tests, one no other area uses (the checklists are one a day).</summary>
+    Friend Shared ReadOnly Day17 As New Date(2017, 1, 17)
+
     Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID"}
 
     ''' <summary>The program's configuration (its module Startup is not public).</summary>
@@ -178,9 +181,9 @@ Public Class BeginDayTests
         Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
         KeepingSettings(
             Sub()
-                SetSettings("bill_date", Date.Today.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_vip", "Y", "Printer Name", "N17Printer")
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_vip", "Y", "Printer Name", "N17Printer")
                 StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'N17'")
-                Dim pdf As String = Path.Combine(Application.StartupPath, "VehInspection", objConfiguration.ValidateFileName("Vehicle Inspection " & Date.Today.ToShortDateString.Replace("/", "~") & ".pdf"))
+                Dim pdf As String = Path.Combine(Application.StartupPath, "VehInspection", objConfiguration.ValidateFileName("Vehicle Inspection " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
                 If File.Exists(pdf) Then File.Delete(pdf)
                 If Directory.Exists(spool) Then Directory.Delete(spool, True)
                 Try
@@ -197,7 +200,7 @@ Public Class BeginDayTests
                     Dim texts = RunMenu("btnVehicleInspection", screens, "Yes")
 
                     Assert.Equal({"Are you sure this information is correct?"}, texts)
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = CURDATE() AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = '2017-01-17' AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
                     Assert.Equal("T17", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'truckID'"))
                     Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Driversign.jpeg")))
                     Assert.True(File.Exists(pdf))
@@ -264,5 +267,43 @@ Public Class BeginDayTests
             StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
             StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no = 'N17'")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RouteListPrintsTheDaysStopsToThePrinter()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17routes")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, fname) VALUES ('N17C4', 'Northcott', 'Nell')")
+        StandIn.Execute("INSERT INTO tblMstRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd, ddgal, ddkfac, dmcoun, deladdr, specinstructions, bp_no) VALUES ('N17', 'A', 'N4', 1, 'N17C4', 1, 500, 2400, 180.5, 4.25, 'NORTH', '17 Birch Lane', 'Dog in yard', 'N17')")
+        StandIn.Execute("DELETE FROM tblDriverRoutes")
+        StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd) VALUES ('N17', 'A', 'N4', 1, 'N17C4', 1, 500, 2400)")
+        If Directory.Exists(spool) Then Directory.Delete(spool, True)
+        KeepingSettings(
+            Sub()
+                SetSettings("Printer Name", "N17Printer")
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.DegreeDayRouteViewPrint), Sub(f)
+                                                                           ClickBar(f, "btnPrint")
+                                                                           f.Close()
+                                                                       End Sub}}
+                    ' No: the route list without the delivery addresses and special instructions.
+                    Dim texts = RunMenu("btnRouteViewPrint", screens, "No")
+
+                    Assert.Equal({"Do you want to print delivery addresses" & vbCrLf & "and special instructions?"}, texts)
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Dim text As String = File.ReadAllText(printed(0))
+                    Assert.Contains("N17C4", text)
+                    Assert.Contains("Northcott Nell", text)
+                    Assert.Contains("180.5", text)
+                    Assert.DoesNotContain("Birch Lane", text)
+                Finally
+                    StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
     End Sub
 End Class
