@@ -91,9 +91,10 @@ BEGIN
   SELECT COUNT(*) INTO intRecordCount FROM tblHosePipingInspection WHERE DATE(currentdate) = DATE(dtBillingDate);
 END //
 
+-- The hose test date starts at the billing date (the screen shows it and steps it a day at a time).
 CREATE OR REPLACE PROCEDURE InsertHosePipingInspectionRecord(IN dtBillingDate DATETIME)
 BEGIN
-  INSERT INTO tblHosePipingInspection (currentdate) VALUES (DATE(dtBillingDate));
+  INSERT INTO tblHosePipingInspection (currentdate, hosedate) VALUES (DATE(dtBillingDate), DATE(dtBillingDate));
 END //
 
 CREATE OR REPLACE PROCEDURE GetHosePipingInspectionData(IN dtBillingDate DATETIME)
@@ -128,7 +129,7 @@ END //
 CREATE OR REPLACE PROCEDURE InsertTranDayMonthInspectionRecord(IN dtbillingDate DATETIME, IN chrLocation CHAR(3))
 BEGIN
   INSERT INTO tblTranDayMonthInspection (currentdate, location, currenttime)
-  VALUES (DATE(dtbillingDate), chrLocation, DATE_FORMAT(NOW(), '%H:%i:%s'));
+  VALUES (DATE(dtbillingDate), chrLocation, DATE_FORMAT(NOW(), '%H:%i'));
 END //
 
 CREATE OR REPLACE PROCEDURE GetTranDayMonthInspectionData(IN dtbillingDate DATETIME, IN chrLocation CHAR(3))

@@ -11,7 +11,7 @@ Public Class BeginDayTests
     ''' <summary>The billing date of the checklist tests, one no other area uses (the checklists are one a day).</summary>
     Friend Shared ReadOnly Day17 As New Date(2017, 1, 17)
 
-    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID"}
+    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID", "lp_item1", "e_sign_lp_piping_Check", "e_sign_daily_month_check"}
 
     ''' <summary>The program's configuration (its module Startup is not public).</summary>
     Friend Shared ReadOnly Property objConfiguration As RenroRia.clsConfiguration
@@ -130,6 +130,7 @@ Public Class BeginDayTests
     Public Sub AClosedDayRefusesTheLastBillingDateAgainAndKeepsTheChecklistsClosed()
         KeepingSettings(
             Sub()
+                SetSettings("bill_date", Date.Today.ToString("MM/dd/yyyy"), "begin_day", "F", "end_day", "T")
                 With objConfiguration
                     .BillingDate = Date.Today : .OdometerReading = "1000" : .BeginDay = "F" : .EndDay = "T" : .MeterReconcilation = "N"
                 End With
@@ -302,6 +303,85 @@ Public Class BeginDayTests
                     StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
                     StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
                     StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LPHosePipingCheckIsSavedSignedPrintedAndFiled()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17hose")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        KeepingSettings(
+            Sub()
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "lp_item1", "N17LP", "e_sign_lp_piping_Check", "Y", "Printer Name", "N17Printer")
+                StandIn.Execute("DELETE FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0", Day17)
+                Dim pdf As String = Path.Combine(Application.StartupPath, "HosePipeCheck", objConfiguration.ValidateFileName("HosePipe Check " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
+                If File.Exists(pdf) Then File.Delete(pdf)
+                If Directory.Exists(spool) Then Directory.Delete(spool, True)
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.PerformLPHosePipingSystemCheck), Sub(f)
+                                                                                 Field(f, "txtTruckTankNumber").Text = "TT17"
+                                                                                 Field(f, "txtDateTested").Text = "03/01/2016"
+                                                                                 Field(f, "txtHoseAssemblyIdNumber").Text = "HA-17"
+                                                                                 DirectCast(Field(f, "radOkDefect01"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 1
+                                                                                 Field(f, "txtExplain01").Text = "Cover worn"
+                                                                                 DirectCast(Field(f, "radOkDefect02"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 0
+                                                                                 ClickBar(f, "btnSave")
+                                                                             End Sub},
+                        {GetType(Energy_Trac.eSignature), AddressOf Sign}}
+                    Dim texts = RunMenu("btnLPHosePipingCheck", screens, "Yes")
+
+                    Assert.Equal({"Are you sure this information is correct?"}, texts)
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0 AND TRIM(trcktnknum) = 'TT17' AND TRIM(hoseidnum) = 'HA-17' AND delhose1o = 0 AND delhose1d = 1 AND delhose1ex = 'Cover worn' AND delhose2o = 1 AND delhose2d = 0", Day17)))
+                    Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Person Performing Inspectionsign.jpeg")))
+                    Assert.True(File.Exists(pdf))
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Assert.Contains("TT17", File.ReadAllText(printed(0)))
+                    Assert.Contains("Cover worn", File.ReadAllText(printed(0)))
+                Finally
+                    StandIn.Execute("DELETE FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0", Day17)
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LPPerTransferDailyMonthlyCheckListIsSavedSignedPrintedAndFiled()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17lpcheck")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        KeepingSettings(
+            Sub()
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "lp_item1", "N17LP", "e_sign_daily_month_check", "Y", "Printer Name", "N17Printer")
+                StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
+                Dim pdf As String = Path.Combine(Application.StartupPath, "LPCheck", objConfiguration.ValidateFileName("LPCheck " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
+                If File.Exists(pdf) Then File.Delete(pdf)
+                If Directory.Exists(spool) Then Directory.Delete(spool, True)
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.LPPerTransferDailyMonthlyCheckList), Sub(f)
+                                                                                     DirectCast(Field(f, "chkVerify1"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     DirectCast(Field(f, "chkVerify3"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     ' Leaving the page saves it; the save writes the page shown.
+                                                                                     ClickBar(f, "btnDailyMonthly")
+                                                                                     DirectCast(Field(f, "chkVerify6"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     DirectCast(Field(f, "chkVerify9"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     ClickBar(f, "btnSave")
+                                                                                 End Sub},
+                        {GetType(Energy_Trac.eSignature), AddressOf Sign}}
+                    Dim texts = RunMenu("btnLPCheckList", screens, "Yes")
+
+                    Assert.Equal({"Are you sure this information is correct?"}, texts)
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblTranDayMonthInspection WHERE location = 'N17' AND DATE(currentdate) = @p0 AND pertrans1 = 1 AND pertrans2 = 0 AND pertrans3 = 1 AND daily = 1 AND monthly1 = 0 AND monthly3 = 1", Day17)))
+                    Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Completedsign.jpeg")))
+                    Assert.True(File.Exists(pdf))
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Assert.Contains("Date of Inspection: " & Day17.ToString("MM/dd/yyyy"), File.ReadAllText(printed(0)))
+                Finally
+                    StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
                     Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
                 End Try
             End Sub)
