@@ -53,7 +53,9 @@ namespace DevExpress.XtraEditors.Mask
         public string Format(string text)
         {
             if (MaskType != MaskType.Numeric || string.IsNullOrEmpty(text)) return text;
-            return decimal.TryParse(text, out var d) ? d.ToString(EditMask) : text;
+            if (!decimal.TryParse(text, out var d)) return text;
+            // "d" (whole digits) is a format of whole numbers only: the number is taken as one.
+            return EditMask.StartsWith("d", StringComparison.OrdinalIgnoreCase) ? ((long)decimal.Truncate(d)).ToString(EditMask) : d.ToString(EditMask);
         }
     }
 }
