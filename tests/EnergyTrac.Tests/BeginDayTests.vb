@@ -11,7 +11,7 @@ Public Class BeginDayTests
     ''' <summary>The billing date of the checklist tests, one no other area uses (the checklists are one a day).</summary>
     Friend Shared ReadOnly Day17 As New Date(2017, 1, 17)
 
-    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID", "lp_item1", "e_sign_lp_piping_Check", "e_sign_daily_month_check"}
+    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID", "lp_item1", "e_sign_lp_piping_Check", "e_sign_daily_month_check", "DevXpress Reports"}
 
     ''' <summary>The program's configuration (its module Startup is not public).</summary>
     Friend Shared ReadOnly Property objConfiguration As RenroRia.clsConfiguration
@@ -382,6 +382,40 @@ Public Class BeginDayTests
                     Assert.Contains("Date of Inspection: " & Day17.ToString("MM/dd/yyyy"), File.ReadAllText(printed(0)))
                 Finally
                     StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutReportsTheRouteListGoesAsTextWithTheDeliveryAddressesAsked()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17routetext")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, fname) VALUES ('N17C5', 'Norris', 'Noel')")
+        StandIn.Execute("INSERT INTO tblMstRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd, deladdr, specinstructions, bp_no) VALUES ('N17', 'A', 'N5', 1, 'N17C5', 2, 250, 1900, '5 Cedar Court', 'Call ahead', 'N17')")
+        StandIn.Execute("DELETE FROM tblDriverRoutes")
+        StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd) VALUES ('N17', 'A', 'N5', 1, 'N17C5', 2, 250, 1900)")
+        If Directory.Exists(spool) Then Directory.Delete(spool, True)
+        KeepingSettings(
+            Sub()
+                SetSettings("Printer Name", "N17Printer", "DevXpress Reports", "N")
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.DegreeDayRouteViewPrint), Sub(f)
+                                                                           ClickBar(f, "btnPrint")
+                                                                           f.Close()
+                                                                       End Sub}}
+                    RunMenu("btnRouteViewPrint", screens, "Yes")
+
+                    Dim text As String = File.ReadAllText(Directory.GetFiles(Path.Combine(spool, "N17Printer")).Single())
+                    Assert.Contains("ROUTE LIST", text)
+                    Assert.Contains("Norris Noel", text)
+                    Assert.Contains("5 Cedar Court", text)
+                    Assert.Contains("Call ahead", text)
+                Finally
+                    StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
                     Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
                 End Try
             End Sub)
