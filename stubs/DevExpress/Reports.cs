@@ -289,8 +289,8 @@ namespace DevExpress.XtraReports.UI
         public bool ShowPrintStatusDialog { get; set; } = true;
         public string Version { get; set; } = "";
 
-        int Columns => (int)(((Landscape ? PageHeight : PageWidth) - Margins.Left - Margins.Right) * Cpi / 100);
-        int LinesPerPage => Math.Max(10, (int)(((Landscape ? PageWidth : PageHeight) - Margins.Top - Margins.Bottom) * Lpi / 100));
+        int Columns => (int)(((Landscape ? Math.Max(PageWidth, PageHeight) : PageWidth) - Margins.Left - Margins.Right) * Cpi / 100);
+        int LinesPerPage => Math.Max(10, (int)(((Landscape ? Math.Min(PageWidth, PageHeight) : PageHeight) - Margins.Top - Margins.Bottom) * Lpi / 100));
 
         /// <summary>Fills the data source, binds the rows and lays the pages out.</summary>
         public void CreateDocument() { document = Layout(); }
