@@ -1,0 +1,383 @@
+-- ET2000TS: the procedures of Invoice a Customer (Invoice, clsInvoice): the customer's status,
+-- credit and taxes, the items' prices, taxes and discounts, the invoice's lines, tax and discount
+-- lines, the truck's inventory, the ticket numbers, the ticket comment, and the printed invoice
+-- and delivery document.
+USE ET2000TS;
+DELIMITER //
+
+-- The customer's name, first name then last name.
+CREATE OR REPLACE PROCEDURE GetCustomerName(IN chrCustomerId CHAR(15), OUT chrCustomerName CHAR(50))
+BEGIN
+  SELECT TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) INTO chrCustomerName
+  FROM tblMstCustomer c WHERE c.cust_id = chrCustomerId;
+END //
+
+-- The customer's state.
+CREATE OR REPLACE PROCEDURE GetCustomerStateName(IN cust_id CHAR(10), OUT state CHAR(2))
+BEGIN
+  SELECT c.state INTO state FROM tblMstCustomer c WHERE c.cust_id = cust_id;
+END //
+
+-- The customer's status code (blank when none).
+CREATE OR REPLACE PROCEDURE GetCustomerStatusCode(IN chrCustomerID CHAR(10), OUT chrStatusCode CHAR(1))
+BEGIN
+  SELECT IFNULL(c.chrStatusCode, '') INTO chrStatusCode FROM tblMstCustomer c WHERE c.cust_id = chrCustomerID;
+END //
+
+-- Whether the customer pays cash only, with the credit limit and lien flag.
+CREATE OR REPLACE PROCEDURE GetCustomerCashOnlyStatus(IN chrCustomerID CHAR(10), OUT decCredit DECIMAL(14,2),
+    OUT chrLien CHAR(1))
+BEGIN
+  SELECT IFNULL(c.cr, 0), c.lien INTO decCredit, chrLien FROM tblMstCustomer c WHERE c.cust_id = chrCustomerID;
+  SELECT c.cust_id, IFNULL(c.cshonl, 'N') AS cshonl, IFNULL(c.cr, 0) AS cr, c.lien
+  FROM tblMstCustomer c WHERE c.cust_id = chrCustomerID;
+END //
+
+-- The customer's receivable balance and the part over 90 days.
+CREATE OR REPLACE PROCEDURE GetCustomerARBalance(IN chrCustID CHAR(10), OUT decBalance DECIMAL(14,2),
+    OUT decOver90 DECIMAL(14,2))
+BEGIN
+  SET decBalance = 0, decOver90 = 0;
+  SELECT IFNULL(a.currentbal, 0), IFNULL(a.d91, 0) INTO decBalance, decOver90
+  FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID;
+  SELECT a.cust_id, a.currentbal, a.cpay, a.d31, a.d61, a.d91 FROM tblMstCustomerAR a WHERE a.cust_id = chrCustID;
+END //
+
+-- The customer's sales tax status (tax: Y taxable, N exempt).
+CREATE OR REPLACE PROCEDURE GetCustomerTaxStatus(IN chrCustomerID CHAR(15), OUT chrCustomerStatus CHAR(1))
+BEGIN
+  SELECT c.tax INTO chrCustomerStatus FROM tblMstCustomer c WHERE c.cust_id = chrCustomerID;
+END //
+
+-- Over the credit limit when the receivable balance and this invoice pass the customer's limit
+-- (a limit of 0 is no limit).
+CREATE OR REPLACE PROCEDURE CheckCreditLimit(IN chrCustomerID CHAR(10), IN decInvoiceTotal DECIMAL(14,2),
+    OUT bitOverCredit BOOLEAN)
+BEGIN
+  SELECT IFNULL(c.cr, 0) > 0 AND IFNULL(a.currentbal, 0) + decInvoiceTotal > c.cr INTO bitOverCredit
+  FROM tblMstCustomer c LEFT JOIN tblMstCustomerAR a ON a.cust_id = c.cust_id
+  WHERE c.cust_id = chrCustomerID;
+  SET bitOverCredit = IFNULL(bitOverCredit, 0);
+END //
+
+-- The items a driver sells: item, "item description" shown, unit, item and description.
+CREATE OR REPLACE PROCEDURE GetItems(IN chrDriverID CHAR(3), IN chrLowestFuelID CHAR(35), IN chrSelectType CHAR(10))
+BEGIN
+  SELECT i.initm, CONCAT(TRIM(i.initm), ' ', TRIM(IFNULL(i.indesc, ''))) AS `Display-Item Description`,
+         i.uom, i.initm AS chrItemID, i.indesc
+  FROM tblMstItemMaster1 i ORDER BY IFNULL(i.intSortOrder, 0), i.initm;
+END //
+
+-- The price of an item for a customer: the customer's special price, else the booking price
+-- when booked, else the customer's price level (1-6) at the driver's location, else the posted
+-- price; with the customer's lien flag, the customer's (else the item's) terms, and whether the
+-- item is taxable.
+CREATE OR REPLACE PROCEDURE GetItemPrice(IN chrDriverID CHAR(3), IN chrCustomerID CHAR(10), IN chrItemID CHAR(15),
+    IN bitBooking BOOLEAN, OUT chrItemPrice CHAR(10), OUT chrLien CHAR(1), OUT chrTerms CHAR(2),
+    IN bitConsignment BOOLEAN, OUT chrTaxable CHAR(1))
+BEGIN
+  DECLARE lvl CHAR(1);
+  DECLARE price DECIMAL(14,4);
+  DECLARE posted DECIMAL(14,4);
+  SELECT c.prclvl, c.lien, c.terms INTO lvl, chrLien, chrTerms FROM tblMstCustomer c WHERE c.cust_id = chrCustomerID;
+  SELECT IFNULL(NULLIF(TRIM(chrTerms), ''), i.trm), IFNULL(i.tax, 'N') INTO chrTerms, chrTaxable
+  FROM tblMstItemMaster1 i WHERE i.initm = chrItemID;
+  SELECT s.custprice INTO price FROM tblMstSpecialPricing s
+  WHERE s.cust_id = chrCustomerID AND s.initm = chrItemID AND (s.bp_no = '' OR s.bp_no = chrDriverID)
+    AND (s.dtExpires IS NULL OR s.dtExpires >= CURDATE())
+  ORDER BY s.bp_no DESC LIMIT 1;
+  IF price IS NULL AND bitBooking THEN
+    SELECT b.bkprice INTO price FROM tblMstBookings b WHERE b.cust_id = chrCustomerID AND b.initm = chrItemID
+    ORDER BY b.intKey LIMIT 1;
+  END IF;
+  IF price IS NULL THEN
+    SELECT CASE lvl WHEN '1' THEN p.price1 WHEN '2' THEN p.price2 WHEN '3' THEN p.price3 WHEN '4' THEN p.price4
+                    WHEN '5' THEN p.price5 WHEN '6' THEN p.price6 END, p.postprice INTO price, posted
+    FROM tblMstItemPrice p WHERE p.bp_no = chrDriverID AND p.initm = chrItemID;
+    SET price = IFNULL(NULLIF(price, 0), posted);
+  END IF;
+  IF price IS NULL THEN
+    SET posted = NULL;
+    SELECT CASE lvl WHEN '1' THEN i.price1 WHEN '2' THEN i.price2 WHEN '3' THEN i.price3 WHEN '4' THEN i.price4
+                    WHEN '5' THEN i.price5 WHEN '6' THEN i.price6 END, i.postprice INTO price, posted
+    FROM tblMstItemMaster1 i WHERE i.initm = chrItemID;
+    SET price = IFNULL(NULLIF(price, 0), posted);
+  END IF;
+  SET chrItemPrice = CAST(ROUND(IFNULL(price, 0), 4) AS CHAR(10));
+END //
+
+-- Whether an item is taxable (Y/N).
+CREATE OR REPLACE PROCEDURE GetItemTaxableValue(IN chrDriverID CHAR(3), IN chrItemID CHAR(15), OUT chrTaxableValue CHAR(1))
+BEGIN
+  SELECT IFNULL(i.tax, 'N') INTO chrTaxableValue FROM tblMstItemMaster1 i WHERE i.initm = chrItemID;
+END //
+
+-- The discounts of an item at the driver's location (or at every location).
+CREATE OR REPLACE PROCEDURE GetItemDiscounts(IN chrDriverID CHAR(3), IN chrItemID CHAR(15))
+BEGIN
+  SELECT d.dsitem, d.dsdesc, d.dsamt, d.dsqty, d.dsprt, d.dspord, d.dsdesc1, d.dsamt1, d.dsacct
+  FROM tblMstDiscounts d
+  WHERE d.dsitem = chrItemID AND (d.dsloc IS NULL OR TRIM(d.dsloc) = '' OR d.dsloc = chrDriverID)
+  ORDER BY d.intKey;
+END //
+
+-- The sales taxes: code, description, state, county, city, rate, account.
+CREATE OR REPLACE PROCEDURE GetSalesTaxList()
+BEGIN
+  SELECT s.chrSalesTaxID, s.chrDescription, s.chrState, s.chrStateName, s.chrCounty, s.chrCity, s.decRate, s.chrAcct
+  FROM tblMstSalesTax s ORDER BY s.chrSalesTaxID;
+END //
+
+-- An invoice line (clsInvoice.InsertInvoiceDetail).
+CREATE OR REPLACE PROCEDURE InsertInvoiceDetail(
+    IN chrTicketID CHAR(9),
+    IN decTankNo CHAR(4),
+    IN dtBillingDate DATETIME,
+    IN decAmount DECIMAL(14,4),
+    IN decQuantity DECIMAL(14,4),
+    IN decUnitPrice DECIMAL(14,4),
+    IN chrUOM CHAR(10),
+    IN chrDescription CHAR(30),
+    IN decTankFull DECIMAL(14,4),
+    IN chrRecType CHAR(1),
+    IN chrDriverID CHAR(3),
+    IN chrPayType CHAR(4),
+    IN decDiscountPU DECIMAL(14,4),
+    IN chrTermCode CHAR(2),
+    IN chrSalesAcct CHAR(13),
+    IN chrItemID CHAR(15),
+    IN chrCardNo CHAR(19),
+    IN chrDiscountDesc1 CHAR(35),
+    IN decDiscountPU1 DECIMAL(14,4),
+    IN decDiscountAmount1 DECIMAL(14,4),
+    IN chrDiscountDesc2 CHAR(35),
+    IN decDiscountPU2 DECIMAL(14,4),
+    IN decDiscountAmount2 DECIMAL(14,4),
+    IN chrDiscountDesc3 CHAR(35),
+    IN decDiscountPU3 DECIMAL(14,4),
+    IN decDiscountAmount3 DECIMAL(14,4),
+    IN decDiscAvail DECIMAL(14,4),
+    IN chrSplitLocation CHAR(3),
+    IN chrSplitLot CHAR(5),
+    IN chrDetOrTax CHAR(1),
+    IN chrLegend CHAR(2),
+    IN chrTermsDesc CHAR(25),
+    IN decPpdApplied DECIMAL(14,4),
+    IN bitVoid BOOLEAN,
+    IN bitTransmited BOOLEAN,
+    IN chrDiscountAcct CHAR(5),
+    IN chrSalesTaxAcct CHAR(5),
+    IN decAmountTaxed DECIMAL(14,4),
+    IN chrSalesTaxID CHAR(5),
+    IN chrFuelTaxID CHAR(2),
+    IN intPBKey INT,
+    IN chrStatusCode CHAR(1),
+    IN chrComment CHAR(30),
+    IN chrFullType CHAR(1),
+    IN dblSalesTaxRate DECIMAL(14,6),
+    IN chrCustomerID CHAR(10))
+BEGIN
+  INSERT INTO tblDrvBillingDetail (ticket_no, tank_no, sdate, amount, quantity, unit_price, uom, description, tankfull, rec_type, loc_no, pay_type, disc_pu, term_code, sales_acct, item_no, card_no, discdesc1, discpu1, discamt1, discdesc2, discpu2, discamt2, discdesc3, discpu3, discamt3, discavail, s_loc, s_lot, detlortax, legend, trm_desc, ppdapplied, void, transmitd, disc_acct, stax_acct, amt_taxed, sales_tax_id, fuel_tax_id, pb_key, chrStatusCode, chrComment, chrFullType, dblSalesTaxRate, patr_no)
+  VALUES (chrTicketID, decTankNo, dtBillingDate, decAmount, decQuantity, decUnitPrice, chrUOM, chrDescription, decTankFull, chrRecType, chrDriverID, chrPayType, decDiscountPU, chrTermCode, chrSalesAcct, chrItemID, chrCardNo, chrDiscountDesc1, decDiscountPU1, decDiscountAmount1, chrDiscountDesc2, decDiscountPU2, decDiscountAmount2, chrDiscountDesc3, decDiscountPU3, decDiscountAmount3, decDiscAvail, chrSplitLocation, chrSplitLot, chrDetOrTax, chrLegend, chrTermsDesc, decPpdApplied, bitVoid, bitTransmited, chrDiscountAcct, chrSalesTaxAcct, decAmountTaxed, chrSalesTaxID, chrFuelTaxID, intPBKey, chrStatusCode, chrComment, chrFullType, dblSalesTaxRate, chrCustomerID);
+  -- The ticket's header row: made by its first line, its amount the sum of the lines.
+  IF NOT EXISTS (SELECT 1 FROM tblDrvBillingHeader h WHERE h.ticket_no = chrTicketID) THEN
+    INSERT INTO tblDrvBillingHeader (rec_type, ticket_no, bdate, btime, tran_type, patr_no, tank_no, driver_no,
+                                     loc_no, term_code, pay_type, card_no, amount, tax_amount, ok_to_bill)
+    VALUES (chrRecType, chrTicketID, dtBillingDate, DATE_FORMAT(NOW(), '%H:%i'), 'INV', chrCustomerID, decTankNo,
+            chrDriverID, chrDriverID, chrTermCode, chrPayType, chrCardNo, 0, 0, 'Y');
+  END IF;
+  UPDATE tblDrvBillingHeader h SET h.amount = h.amount + IFNULL(decAmount, 0) WHERE h.ticket_no = chrTicketID;
+END //
+
+-- A sales or fuel tax line of a ticket; its amount is the ticket's tax.
+CREATE OR REPLACE PROCEDURE InsertSalesTax(
+    IN chrTicketID CHAR(9),
+    IN decTankNo CHAR(4),
+    IN dtBillingDate DATETIME,
+    IN decAmount DECIMAL(14,4),
+    IN decQuantity DECIMAL(14,4),
+    IN decUnitPrice DECIMAL(14,4),
+    IN chrUOM CHAR(10),
+    IN chrDescription CHAR(30),
+    IN decTankFull DECIMAL(14,4),
+    IN chrRecType CHAR(1),
+    IN chrDriverID CHAR(3),
+    IN chrPayType CHAR(4),
+    IN decDiscountPU DECIMAL(14,4),
+    IN chrTermCode CHAR(2),
+    IN chrSalesAcct CHAR(13),
+    IN chrItemID CHAR(15),
+    IN chrCardNo CHAR(19),
+    IN chrDiscountDesc1 CHAR(35),
+    IN decDiscountPU1 DECIMAL(14,4),
+    IN decDiscountAmount1 DECIMAL(14,4),
+    IN chrDiscountDesc2 CHAR(35),
+    IN decDiscountPU2 DECIMAL(14,4),
+    IN decDiscountAmount2 DECIMAL(14,4),
+    IN chrDiscountDesc3 CHAR(35),
+    IN decDiscountPU3 DECIMAL(14,4),
+    IN decDiscountAmount3 DECIMAL(14,4),
+    IN decDiscAvail DECIMAL(14,4),
+    IN chrSplitLocation CHAR(3),
+    IN chrSplitLot CHAR(5),
+    IN chrDetOrTax CHAR(1),
+    IN chrLegend CHAR(2),
+    IN chrTermsDesc CHAR(25),
+    IN decPpdApplied DECIMAL(14,4),
+    IN bitVoid BOOLEAN,
+    IN bitTransmited BOOLEAN,
+    IN chrDiscountAcct CHAR(5),
+    IN chrSalesTaxAcct CHAR(5),
+    IN decAmountTaxed DECIMAL(14,4),
+    IN chrSalesTaxID CHAR(5),
+    IN chrFuelTaxID CHAR(2),
+    IN intPBKey INT,
+    IN chrStatusCode CHAR(1),
+    IN chrComment CHAR(30),
+    IN chrFullType CHAR(1),
+    IN dblSalesTaxRate DECIMAL(14,6),
+    IN chrCustomerID CHAR(10))
+BEGIN
+  INSERT INTO tblDrvSalesTax (ticket_no, tank_no, sdate, amount, quantity, unit_price, uom, description, tankfull, rec_type, loc_no, pay_type, disc_pu, term_code, sales_acct, item_no, card_no, discdesc1, discpu1, discamt1, discdesc2, discpu2, discamt2, discdesc3, discpu3, discamt3, discavail, s_loc, s_lot, detlortax, legend, trm_desc, ppdapplied, void, transmitd, disc_acct, stax_acct, amt_taxed, sales_tax_id, fuel_tax_id, pb_key, chrStatusCode, chrComment, chrFullType, dblSalesTaxRate, patr_no)
+  VALUES (chrTicketID, decTankNo, dtBillingDate, decAmount, decQuantity, decUnitPrice, chrUOM, chrDescription, decTankFull, chrRecType, chrDriverID, chrPayType, decDiscountPU, chrTermCode, chrSalesAcct, chrItemID, chrCardNo, chrDiscountDesc1, decDiscountPU1, decDiscountAmount1, chrDiscountDesc2, decDiscountPU2, decDiscountAmount2, chrDiscountDesc3, decDiscountPU3, decDiscountAmount3, decDiscAvail, chrSplitLocation, chrSplitLot, chrDetOrTax, chrLegend, chrTermsDesc, decPpdApplied, bitVoid, bitTransmited, chrDiscountAcct, chrSalesTaxAcct, decAmountTaxed, chrSalesTaxID, chrFuelTaxID, intPBKey, chrStatusCode, chrComment, chrFullType, dblSalesTaxRate, chrCustomerID);
+  UPDATE tblDrvBillingHeader h SET h.tax_amount = h.tax_amount + IFNULL(decAmount, 0) WHERE h.ticket_no = chrTicketID;
+END //
+
+-- A discount line of a ticket (amount negative for a discount); the ticket's amount takes it.
+CREATE OR REPLACE PROCEDURE InsertCashDiscount(
+    IN chrTicketID CHAR(9),
+    IN decTankNo CHAR(4),
+    IN dtBillingDate DATETIME,
+    IN decAmount DECIMAL(14,4),
+    IN decQuantity DECIMAL(14,4),
+    IN decUnitPrice DECIMAL(14,4),
+    IN chrUOM CHAR(10),
+    IN chrDescription CHAR(30),
+    IN decTankFull DECIMAL(14,4),
+    IN chrRecType CHAR(1),
+    IN chrDriverID CHAR(3),
+    IN chrPayType CHAR(4),
+    IN decDiscountPU DECIMAL(14,4),
+    IN chrTermCode CHAR(2),
+    IN chrSalesAcct CHAR(13),
+    IN chrItemID CHAR(15),
+    IN chrCardNo CHAR(19),
+    IN chrDiscountDesc1 CHAR(35),
+    IN decDiscountPU1 DECIMAL(14,4),
+    IN decDiscountAmount1 DECIMAL(14,4),
+    IN chrDiscountDesc2 CHAR(35),
+    IN decDiscountPU2 DECIMAL(14,4),
+    IN decDiscountAmount2 DECIMAL(14,4),
+    IN chrDiscountDesc3 CHAR(35),
+    IN decDiscountPU3 DECIMAL(14,4),
+    IN decDiscountAmount3 DECIMAL(14,4),
+    IN decDiscAvail DECIMAL(14,4),
+    IN chrSplitLocation CHAR(3),
+    IN chrSplitLot CHAR(5),
+    IN chrDetOrTax CHAR(1),
+    IN chrLegend CHAR(2),
+    IN chrTermsDesc CHAR(25),
+    IN decPpdApplied DECIMAL(14,4),
+    IN bitVoid BOOLEAN,
+    IN bitTransmited BOOLEAN,
+    IN chrDiscountAcct CHAR(5),
+    IN chrSalesTaxAcct CHAR(5),
+    IN decAmountTaxed DECIMAL(14,4),
+    IN chrSalesTaxID CHAR(5),
+    IN chrFuelTaxID CHAR(2),
+    IN intPBKey INT,
+    IN chrStatusCode CHAR(1),
+    IN chrComment CHAR(30),
+    IN chrFullType CHAR(1),
+    IN chrCustomerID CHAR(10))
+BEGIN
+  INSERT INTO tblDrvSalesDiscount (ticket_no, tank_no, sdate, amount, quantity, unit_price, uom, description, tankfull, rec_type, loc_no, pay_type, disc_pu, term_code, sales_acct, item_no, card_no, discdesc1, discpu1, discamt1, discdesc2, discpu2, discamt2, discdesc3, discpu3, discamt3, discavail, s_loc, s_lot, detlortax, legend, trm_desc, ppdapplied, void, transmitd, disc_acct, stax_acct, amt_taxed, sales_tax_id, fuel_tax_id, pb_key, chrStatusCode, chrComment, chrFullType, patr_no)
+  VALUES (chrTicketID, decTankNo, dtBillingDate, decAmount, decQuantity, decUnitPrice, chrUOM, chrDescription, decTankFull, chrRecType, chrDriverID, chrPayType, decDiscountPU, chrTermCode, chrSalesAcct, chrItemID, chrCardNo, chrDiscountDesc1, decDiscountPU1, decDiscountAmount1, chrDiscountDesc2, decDiscountPU2, decDiscountAmount2, chrDiscountDesc3, decDiscountPU3, decDiscountAmount3, decDiscAvail, chrSplitLocation, chrSplitLot, chrDetOrTax, chrLegend, chrTermsDesc, decPpdApplied, bitVoid, bitTransmited, chrDiscountAcct, chrSalesTaxAcct, decAmountTaxed, chrSalesTaxID, chrFuelTaxID, intPBKey, chrStatusCode, chrComment, chrFullType, chrCustomerID);
+  UPDATE tblDrvBillingHeader h SET h.amount = h.amount + IFNULL(decAmount, 0) WHERE h.ticket_no = chrTicketID;
+END //
+
+-- What the truck sold: a bulk item's sold gallons and end inventory, else the carried item's quantity.
+CREATE OR REPLACE PROCEDURE UpdateSoldInventory(IN chrDriverID CHAR(3), IN chrItemID CHAR(15), IN decQuantity DECIMAL(14,4))
+BEGIN
+  IF EXISTS (SELECT 1 FROM tblTankInventory t WHERE t.chrDriverID = chrDriverID AND t.item_no = chrItemID) THEN
+    UPDATE tblTankInventory t SET t.sold = t.sold + decQuantity, t.end_inv = t.end_inv - decQuantity
+    WHERE t.chrDriverID = chrDriverID AND t.item_no = chrItemID;
+  ELSE
+    UPDATE tblItemInventory t SET t.decQuantity = t.decQuantity - decQuantity
+    WHERE t.chrDriverID = chrDriverID AND t.chrItemID = chrItemID;
+  END IF;
+END //
+
+-- A ticket number taken: kept by type, and the type's last number in the settings.
+CREATE OR REPLACE PROCEDURE UpdateTicketNumber(IN chrTicketID CHAR(9), IN chrType CHAR(10))
+BEGIN
+  REPLACE INTO tblTicketNumbers (chrType, chrTicketID, dtUsed) VALUES (chrType, chrTicketID, NOW());
+  UPDATE tblMstConfig SET chrParamValue = chrTicketID
+  WHERE chrID = CASE chrType WHEN 'Invoice' THEN 'last_tick' WHEN 'DelDoc' THEN 'last_deld'
+                             WHEN 'Receipt' THEN 'last_rpay' WHEN 'BOL' THEN 'last_ladr' ELSE 'last_tran' END;
+END //
+
+-- The sales tax used last, offered first on the next invoice.
+CREATE OR REPLACE PROCEDURE UpdateLastUsedSalesTax(IN chrLastUsedSalesTax CHAR(30))
+BEGIN
+  UPDATE tblMstConfig SET chrParamValue = chrLastUsedSalesTax WHERE chrID = 'last_used_sales_tax';
+END //
+
+-- A route stop served: the customer's tank leaves the day's route.
+CREATE OR REPLACE PROCEDURE DeleteFromRouteTable(IN chrCustomerID CHAR(10), IN chrTankID CHAR(5))
+BEGIN
+  DELETE FROM tblDriverRoutes WHERE dmpat = chrCustomerID AND (TRIM(chrTankID) = '' OR dmtank = chrTankID);
+END //
+
+-- The comment of a ticket, by comment type (INV invoice, DEL delivery document ...).
+CREATE OR REPLACE PROCEDURE InsertInvoiceComment(IN chrTicketNo CHAR(9), IN chrCommentType CHAR(3), IN chrComment CHAR(240))
+BEGIN
+  REPLACE INTO tblDrvTicketComments (ticket_no, chrCommentType, chrComment, dtBillingDate)
+  VALUES (chrTicketNo, chrCommentType, chrComment, NOW());
+END //
+
+CREATE OR REPLACE PROCEDURE GetComment(IN chrTicketNumber VARCHAR(50), IN chrCommentType VARCHAR(3), OUT chrComment VARCHAR(200))
+BEGIN
+  SELECT t.chrComment INTO chrComment FROM tblDrvTicketComments t
+  WHERE t.ticket_no = chrTicketNumber AND t.chrCommentType = chrCommentType;
+  SET chrComment = IFNULL(chrComment, '');
+END //
+
+-- The comment type the ticket prints.
+CREATE OR REPLACE PROCEDURE UpdateTicketCommentType(IN chrCommentType CHAR(3), IN chrTicketID CHAR(10))
+BEGIN
+  UPDATE tblDrvBillingHeader SET chrCommentType = chrCommentType WHERE ticket_no = chrTicketID;
+END //
+
+-- The printed invoice (XtraReport4): one row per line of the ticket, each with the heading, the
+-- customer, the totals, the ticket message and comment. Legend T = taxable.
+CREATE OR REPLACE PROCEDURE GetInvoicePrintDetailXR(IN chrDriverID CHAR(3), IN chrDriverName CHAR(30), IN chrTicketNo CHAR(9),
+    IN chrCoopName CHAR(35), IN chrCoopAddr1 CHAR(35), IN chrCoopAddr2 CHAR(35), IN chrBillingTime CHAR(5),
+    IN chrCustomerID CHAR(10), IN decInvoiceSubTotal DECIMAL(14,4), IN decSalesTaxOn DECIMAL(14,4),
+    IN decSalesTax DECIMAL(14,4), IN decInvoiceTotal DECIMAL(14,4), IN bitShowTank BOOLEAN,
+    IN chrCommentType VARCHAR(3), IN chrFirstInvoiceNumber CHAR(9))
+BEGIN
+  SELECT chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2, chrTicketNo AS TicketNo,
+         d.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT(TRIM(chrDriverID), ' ', TRIM(chrDriverName)) AS Driver,
+         c.cust_id AS CustomerID, TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS CustomerName,
+         IFNULL(c.addr1, '') AS CustomerAddr1, IFNULL(c.addr2, '') AS CustomerAddr2,
+         CONCAT(TRIM(IFNULL(c.city, '')), ' ', IFNULL(c.state, ''), ' ', IFNULL(c.zip, '')) AS CustomerCityStZip,
+         FORMAT(decInvoiceSubTotal, 2) AS InvoiceSubTotal, FORMAT(decSalesTaxOn, 2) AS SalesTaxOn,
+         FORMAT(decSalesTax, 2) AS SalesTax, FORMAT(decInvoiceTotal, 2) AS InvoiceTotal,
+         d.item_no AS ItemID, d.intKey AS DetailLine,
+         IFNULL((SELECT m.vchrParamValue FROM tblMstConfig m WHERE m.chrID = 'tick_msg'), '') AS TicketMessage,
+         IFNULL((SELECT t.chrComment FROM tblDrvTicketComments t WHERE t.ticket_no = chrTicketNo
+                 AND t.chrCommentType = chrCommentType), '') AS TicketComment,
+         d.intKey, IFNULL(d.term_code, '') AS Term,
+         CONCAT(RPAD(TRIM(d.item_no), 10, ' '), RPAD(TRIM(d.description), 26, ' '),
+                LPAD(FORMAT(d.unit_price, 4), 10, ' '), LPAD(FORMAT(d.amount, 2), 12, ' '),
+                IF(bitShowTank AND d.tank_no IS NOT NULL AND TRIM(d.tank_no) <> '', CONCAT('  Tank ', TRIM(d.tank_no)), '')) AS Description,
+         IFNULL(d.legend, '') AS Legend, FORMAT(d.quantity, 2) AS Quantity,
+         IF(d.discamt1 <> 0, CONCAT(TRIM(d.discdesc1), ' ', FORMAT(d.discamt1, 2)), '') AS ItemMessage,
+         '' AS MeterStamp1, '' AS MeterStamp11, '' AS MeterStamp2, '' AS MeterStamp21
+  FROM tblDrvBillingDetail d LEFT JOIN tblMstCustomer c ON c.cust_id = chrCustomerID
+  WHERE d.ticket_no = chrTicketNo
+  ORDER BY d.intKey;
+END //
+
+DELIMITER ;
