@@ -130,4 +130,54 @@ Public Class InvoiceTests
             Cleanup("OCUST2")
         End Try
     End Sub
+    <Fact>
+    Public Sub PricesComeFromSpecialPriceThenLevelThenPostedAndCreditIsOverOnlyPastANonZeroLimit()
+        MakeRows("OCUST3", 400)
+        StandIn.Execute("INSERT INTO tblMstSpecialPricing (cust_id, initm, bp_no, custprice) VALUES ('OCUST3', 'OI2', '', 8.75)")
+        StandIn.Execute("UPDATE tblMstCustomer SET terms = 'O1' WHERE cust_id = 'OCUST3'")
+        Try
+            Dim inv As New RenroRia.clsInvoice, price As String = "", lien As String = "", terms As String = "", taxable As String = "", msg As String = "", over As Boolean
+            Assert.True(inv.GetItemPrice("O18", "OCUST3", "OI2", False, price, lien, terms, False, taxable, msg))
+            Assert.Equal(8.75, Val(price))
+            Assert.Equal("O1", terms.Trim())
+            Assert.Equal("N", taxable.Trim())
+            Assert.True(inv.GetItemPrice("O18", "OCUST3", "OI1", False, price, lien, terms, False, taxable, msg))
+            Assert.Equal(2.5, Val(price))
+            Assert.Equal("Y", taxable.Trim())
+            StandIn.Execute("UPDATE tblMstCustomer SET prclvl = '5' WHERE cust_id = 'OCUST3'")
+            Assert.True(inv.GetItemPrice("O18", "OCUST3", "OI1", False, price, lien, terms, False, taxable, msg))
+            Assert.Equal(3.0, Val(price))
+            ' Balance 100: a 300.00 invoice reaches the 400 limit, 300.01 passes it; a limit of 0 is none.
+            Assert.True(inv.CheckCreditLimit("OCUST3", 300, over, msg))
+            Assert.False(over)
+            Assert.True(inv.CheckCreditLimit("OCUST3", 300.01, over, msg))
+            Assert.True(over)
+            StandIn.Execute("UPDATE tblMstCustomer SET cr = 0 WHERE cust_id = 'OCUST3'")
+            Assert.True(inv.CheckCreditLimit("OCUST3", 100000, over, msg))
+            Assert.False(over)
+        Finally
+            StandIn.Execute("DELETE FROM tblMstSpecialPricing WHERE cust_id = 'OCUST3'")
+            Cleanup("OCUST3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ATaxExemptCustomerGetsNoTaxLineAndADiscountNeedsItsMinimumQuantity()
+        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        MakeRows("OCUST4", 0)
+        StandIn.Execute("UPDATE tblMstCustomer SET tax = 'N' WHERE cust_id = 'OCUST4'")
+        Try
+            RunInvoice("OCUST4", {{"OI1", "40"}})
+            Assert.Equal(100D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST4'")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvSalesDiscount WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(100D, CDec(Scalar("SELECT amount FROM tblDrvBillingHeader WHERE ticket_no = 'O18A00042'")))
+            For Each f In Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_*.pdf")
+                File.Delete(f)
+            Next
+        Finally
+            Cleanup("OCUST4")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
 End Class
