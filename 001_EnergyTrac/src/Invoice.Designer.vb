@@ -32,13 +32,14 @@ Partial Class Invoice
         Me.btnAdd = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnUndo = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnComment = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnDelDoc = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnMeter = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.lblCustomer = New DevExpress.XtraEditors.LabelControl()
         Me.lblItem = New DevExpress.XtraEditors.LabelControl()
         Me.cboItem = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.lblQuantity = New DevExpress.XtraEditors.LabelControl()
         Me.txtQuantity = New DevExpress.XtraEditors.TextEdit()
-        Me.lblComment = New DevExpress.XtraEditors.LabelControl()
-        Me.txtComment = New DevExpress.XtraEditors.TextEdit()
+        Me.lblNotes = New DevExpress.XtraEditors.LabelControl()
         Me.grdItemList = New DevExpress.XtraGrid.GridControl()
         Me.grvItemList = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colItemID = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -65,8 +66,8 @@ Partial Class Invoice
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
         Me.BarManager1.DockControls.Add(Me.barDockControlRight)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnClose, Me.btnSave, Me.btnAdd, Me.btnUndo, Me.btnComment})
-        Me.BarManager1.MaxItemId = 5
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnClose, Me.btnSave, Me.btnAdd, Me.btnUndo, Me.btnComment, Me.btnDelDoc, Me.btnMeter})
+        Me.BarManager1.MaxItemId = 7
         '
         'Bar1
         '
@@ -76,7 +77,7 @@ Partial Class Invoice
         Me.Bar1.DockCol = 0
         Me.Bar1.DockRow = 0
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnSave), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAdd), New DevExpress.XtraBars.LinkPersistInfo(Me.btnUndo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnComment), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnSave), New DevExpress.XtraBars.LinkPersistInfo(Me.btnDelDoc), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAdd), New DevExpress.XtraBars.LinkPersistInfo(Me.btnMeter), New DevExpress.XtraBars.LinkPersistInfo(Me.btnUndo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnComment), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClose)})
         Me.Bar1.OptionsBar.AllowQuickCustomization = False
         Me.Bar1.OptionsBar.DrawDragBorder = False
         Me.Bar1.OptionsBar.UseWholeRow = True
@@ -115,6 +116,18 @@ Partial Class Invoice
         Me.btnComment.Caption = "Comment"
         Me.btnComment.Id = 4
         Me.btnComment.Name = "btnComment"
+        '
+        'btnDelDoc
+        '
+        Me.btnDelDoc.Caption = "Delivery Document"
+        Me.btnDelDoc.Id = 5
+        Me.btnDelDoc.Name = "btnDelDoc"
+        '
+        'btnMeter
+        '
+        Me.btnMeter.Caption = "Meter"
+        Me.btnMeter.Id = 6
+        Me.btnMeter.Name = "btnMeter"
         '
         'barDockControlTop
         '
@@ -190,20 +203,12 @@ Partial Class Invoice
         Me.txtQuantity.Size = New System.Drawing.Size(120, 20)
         Me.txtQuantity.TabIndex = 1
         '
-        'lblComment
+        'lblNotes
         '
-        Me.lblComment.Location = New System.Drawing.Point(24, 170)
-        Me.lblComment.Name = "lblComment"
-        Me.lblComment.Size = New System.Drawing.Size(60, 13)
-        Me.lblComment.TabIndex = 8
-        Me.lblComment.Text = "Comment"
-        '
-        'txtComment
-        '
-        Me.txtComment.Location = New System.Drawing.Point(90, 167)
-        Me.txtComment.Name = "txtComment"
-        Me.txtComment.Size = New System.Drawing.Size(506, 20)
-        Me.txtComment.TabIndex = 2
+        Me.lblNotes.Location = New System.Drawing.Point(24, 170)
+        Me.lblNotes.Name = "lblNotes"
+        Me.lblNotes.Size = New System.Drawing.Size(736, 13)
+        Me.lblNotes.TabIndex = 8
         '
         'grdItemList
         '
@@ -292,8 +297,7 @@ Partial Class Invoice
         Me.ClientSize = New System.Drawing.Size(784, 527)
         Me.Controls.Add(Me.lblTotals)
         Me.Controls.Add(Me.grdItemList)
-        Me.Controls.Add(Me.txtComment)
-        Me.Controls.Add(Me.lblComment)
+        Me.Controls.Add(Me.lblNotes)
         Me.Controls.Add(Me.txtQuantity)
         Me.Controls.Add(Me.lblQuantity)
         Me.Controls.Add(Me.cboItem)
@@ -335,8 +339,9 @@ Partial Class Invoice
     Friend WithEvents cboItem As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents lblQuantity As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtQuantity As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblComment As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtComment As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNotes As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnDelDoc As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnMeter As DevExpress.XtraBars.BarLargeButtonItem
     Friend WithEvents grdItemList As DevExpress.XtraGrid.GridControl
     Friend WithEvents grvItemList As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents colItemID As DevExpress.XtraGrid.Columns.GridColumn

@@ -18,23 +18,31 @@ Public Class InvoiceTests
         End Using
     End Function
 
-    ''' <summary>A customer of state OH, two items (OI1 taxed with a discount of 0.10 a unit, OI2 not taxed), a 6% OH sales tax.</summary>
+    ''' <summary>A customer of state OH, two items (OI1 taxed with a discount of 0.10 a unit and an OH fuel tax of
+    ''' 0.20 a gallon (tax OF), OI2 not taxed), a 6% OH sales tax (rate 0.06).</summary>
     Private Shared Sub MakeRows(customer As String, credit As Decimal)
         Cleanup(customer)
         StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, fname, state, tax, prclvl, cr) VALUES (@p0, 'Oakes', 'Olga', 'OH', 'Y', '2', @p1)", customer, credit)
         StandIn.Execute("INSERT INTO tblMstCustomerAR (cust_id, currentbal) VALUES (@p0, 100)", customer)
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc, uom, tax, postprice, price2) VALUES ('OI1', 'O Fuel Oil', 'GAL', 'Y', 3, 2.5), ('OI2', 'O Filter', 'EA', 'N', 10, NULL)")
         StandIn.Execute("INSERT INTO tblMstDiscounts (dsloc, dsitem, dsdesc, dsamt, dsqty) VALUES ('', 'OI1', 'O Volume discount', 0.10, 50)")
-        StandIn.Execute("INSERT INTO tblMstSalesTax (chrSalesTaxID, chrDescription, chrState, chrStateName, decRate, chrAcct) VALUES ('OTX', 'O tax', 'OH', 'Ohio', 6, '4000')")
+        StandIn.Execute("INSERT INTO tblMstSalesTax (chrSalesTaxID, chrDescription, chrState, chrStateName, decRate, chrAcct) VALUES ('OTX', 'O tax', 'OH', 'Ohio', 0.06, '4000')")
+        StandIn.Execute("INSERT INTO tblMstFuelTax (chrFuelTaxID, chrDescription, state, tax_ledger, tax_amount) VALUES ('OF', 'O Fuel tax', 'OH', '4100', 0.20)")
+        StandIn.Execute("INSERT INTO tblMstFuelTaxItems (item_no, state, tax_no, exempt) VALUES ('OI1', 'OH', 'OF', 'N')")
         StandIn.Execute("INSERT INTO tblTankInventory (chrDriverID, item_no, end_inv) VALUES ('O18', 'OI1', 1000)")
         StandIn.Execute("INSERT INTO tblItemInventory (chrDriverID, chrItemID, decQuantity) VALUES ('O18', 'OI2', 50)")
     End Sub
 
     Private Shared Sub Cleanup(customer As String)
-        For Each t In {"tblDrvBillingDetail", "tblDrvSalesTax", "tblDrvSalesDiscount", "tblDrvBillingHeader"}
-            StandIn.Execute("DELETE FROM " & t & " WHERE ticket_no LIKE 'O18A%'")
+        For Each t In {"tblDrvBillingDetail", "tblDrvSalesTax", "tblDrvSalesDiscount", "tblDrvBillingHeader", "tblDrvDelDocHeader", "tblDrvDelDocDetail", "tblDrvDelDocTaxes", "tblDrvDelDocSplits", "tblDrvTicketComments"}
+            StandIn.Execute("DELETE FROM " & t & " WHERE ticket_no LIKE 'O18%'")
         Next
-        StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID LIKE 'O18A%'")
+        StandIn.Execute("DELETE FROM tblMeterRecord WHERE TicketNo LIKE 'O18%'")
+        StandIn.Execute("DELETE FROM tblRecentCustomers WHERE cust_id = @p0", customer)
+        StandIn.Execute("DELETE FROM tblMstFuelTax WHERE chrFuelTaxID = 'OF'")
+        StandIn.Execute("DELETE FROM tblMstFuelTaxItems WHERE tax_no = 'OF'")
+        StandIn.Execute("DELETE FROM tblMstFuelTaxExempt WHERE tax_no = 'OF'")
+        StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID LIKE 'O18%'")
         StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id = @p0", customer)
         StandIn.Execute("DELETE FROM tblMstCustomerAR WHERE cust_id = @p0", customer)
         StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm IN ('OI1', 'OI2')")
@@ -44,40 +52,75 @@ Public Class InvoiceTests
         StandIn.Execute("DELETE FROM tblItemInventory WHERE chrDriverID = 'O18'")
     End Sub
 
+    Private Shared Function Cfg() As RenroRia.clsConfiguration
+        Return DirectCast(GetType(Energy_Trac.Invoice).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
+    End Function
+
+    ''' <summary>The truck O18's settings for a test (in memory only).</summary>
+    Private Shared Sub SetUpTruck()
+        Dim c = Cfg()
+        c.DriverID = "O18" : c.BillingDate = Date.Today : c.DevExpressReports = "Y" : c.PrinterName = "OInvoicePrinter"
+        c.NoOfCopyInvoice = "2" : c.InvoiceID = "O18A00041" : c.DeliveryDocID = "O18D00000" : c.LastUsedSalesTax = ""
+        c.PrintTermsOnInvoice = "N" : c.FuelTaxIncluded = "N" : c.NumberOfMeters = 0
+    End Sub
+
     ''' <summary>
-    ''' Opens Invoice as CustomerRoute's Create Invoice does, adds each (item, quantity), saves, and
-    ''' answers the message boxes with the answers given in order (Yes once they run out); returns
-    ''' the texts of the boxes.
+    ''' A timer that answers each project MessageBox with the answers given in order (Yes once they
+    ''' run out), noting its text, and hands each other form named in handlers to its handler once.
     ''' </summary>
-    Private Shared Function RunInvoice(customer As String, lines As String(,), ParamArray answers() As DialogResult) As List(Of String)
+    Private Shared Function Watch(texts As List(Of String), handlers As Dictionary(Of String, Action(Of Form)), answers() As DialogResult) As Timer
+        Dim done As New HashSet(Of Form)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If TypeOf f Is Energy_Trac.MessageBox AndAlso f.Visible Then
+                                       texts.Add(f.Controls.Find("lblMessage", True)(0).Text)
+                                       f.DialogResult = If(texts.Count <= answers.Length, answers(texts.Count - 1), DialogResult.Yes)
+                                       Exit For
+                                   ElseIf f.Visible AndAlso handlers IsNot Nothing AndAlso handlers.ContainsKey(f.GetType().Name) AndAlso done.Add(f) Then
+                                       handlers(f.GetType().Name)(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        Return t
+    End Function
+
+    ''' <summary>Adds each (item, quantity) on the Invoice screen, writes the comment through the Comment button when one is given, then clicks the save button named.</summary>
+    Private Shared Sub FillAndSave(frm As Form, lines As String(,), comment As String, saveButton As String)
+        Dim item = DirectCast(frm.Controls.Find("cboItem", True)(0), DevExpress.XtraEditors.ComboBoxEdit)
+        For k As Integer = 0 To lines.GetUpperBound(0)
+            For i As Integer = 0 To item.Properties.Items.Count - 1
+                If CStr(item.Properties.Items(i)).StartsWith(lines(k, 0) & " ") Then item.SelectedIndex = i
+            Next
+            frm.Controls.Find("txtQuantity", True)(0).Text = lines(k, 1)
+            Bar(frm, "btnAdd").PerformClick()
+        Next
+        If comment IsNot Nothing Then Bar(frm, "btnComment").PerformClick()
+        Bar(frm, saveButton).PerformClick()
+        If Not frm.IsDisposed Then frm.BeginInvoke(New MethodInvoker(AddressOf frm.Close))
+    End Sub
+
+    ''' <summary>The Comment dialog: types the comment and saves it.</summary>
+    Private Shared Function CommentHandler(comment As String) As Dictionary(Of String, Action(Of Form))
+        Return New Dictionary(Of String, Action(Of Form)) From {{"Comment", Sub(f)
+                                                                                 f.Controls.Find("txtComment", True)(0).Text = comment
+                                                                                 f.BeginInvoke(New MethodInvoker(Sub() Bar(f, "btnSave").PerformClick()))
+                                                                             End Sub}}
+    End Function
+
+    ''' <summary>
+    ''' Opens Invoice as CustomerRoute's Create Invoice does, adds each (item, quantity), writes the
+    ''' comment if given, clicks the save button named (btnSave, btnDelDoc) and answers the message
+    ''' boxes with the answers given in order (Yes once they run out); returns the texts of the boxes.
+    ''' </summary>
+    Private Shared Function RunInvoice(customer As String, lines As String(,), Optional saveButton As String = "btnSave", Optional comment As String = Nothing, Optional answers() As DialogResult = Nothing) As List(Of String)
         Dim texts As New List(Of String)
-        Dim cfg = DirectCast(GetType(Energy_Trac.Invoice).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
-        cfg.DriverID = "O18" : cfg.BillingDate = Date.Today : cfg.DevExpressReports = "Y" : cfg.PrinterName = "OInvoicePrinter"
-        cfg.NoOfCopyInvoice = "2" : cfg.InvoiceID = "O18A00041" : cfg.LastUsedSalesTax = ""
-        cfg.RouteDirect = True : cfg.RouteDirectCustomer = customer : cfg.EditFormName = "Invoice"
-        Using frm As New Energy_Trac.Invoice, watch As New Timer With {.Interval = 100}
-            AddHandler watch.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms
-                                           If TypeOf f Is Energy_Trac.MessageBox AndAlso f.Visible Then
-                                               texts.Add(f.Controls.Find("lblMessage", True)(0).Text)
-                                               f.DialogResult = If(texts.Count <= answers.Length, answers(texts.Count - 1), DialogResult.Yes)
-                                               Exit For
-                                           End If
-                                       Next
-                                   End Sub
-            AddHandler frm.Shown, Sub()
-                                      Dim item = DirectCast(frm.Controls.Find("cboItem", True)(0), DevExpress.XtraEditors.ComboBoxEdit)
-                                      For k As Integer = 0 To lines.GetUpperBound(0)
-                                          For i As Integer = 0 To item.Properties.Items.Count - 1
-                                              If CStr(item.Properties.Items(i)).StartsWith(lines(k, 0) & " ") Then item.SelectedIndex = i
-                                          Next
-                                          frm.Controls.Find("txtQuantity", True)(0).Text = lines(k, 1)
-                                          Bar(frm, "btnAdd").PerformClick()
-                                      Next
-                                      Bar(frm, "btnSave").PerformClick()
-                                      If Not frm.IsDisposed Then frm.BeginInvoke(New MethodInvoker(AddressOf frm.Close))
-                                  End Sub
-            watch.Start()
+        Dim c = Cfg()
+        c.RouteDirect = True : c.RouteDirectCustomer = customer : c.EditFormName = "Invoice"
+        Using frm As New Energy_Trac.Invoice, t = Watch(texts, CommentHandler(comment), If(answers, {}))
+            AddHandler frm.Shown, Sub() FillAndSave(frm, lines, comment, saveButton)
+            t.Start()
             frm.ShowInTaskbar = False
             frm.ShowDialog()
         End Using
@@ -88,12 +131,33 @@ Public Class InvoiceTests
         Return DirectCast(frm.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm), DevExpress.XtraBars.BarItem)
     End Function
 
-    <Fact>
-    Public Sub RouteCustomerInvoicedWithTwoItemsWritesLinesTaxDiscountInventoryTicketAndFilesAndPrintsTheInvoice()
+    Private Shared Function Spooled(spool As String) As String
+        Return String.Join(vbLf, Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Select(Function(f) File.ReadAllText(f)))
+    End Function
+
+    Private Shared Function NewSpool() As String
         Dim spool As String = Path.Combine(Path.GetTempPath(), "o-spool-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        Return spool
+    End Function
+
+    Private Shared Sub DeleteFiles(folder As String, pattern As String)
+        If Directory.Exists(Path.Combine(Application.StartupPath, folder)) Then
+            For Each f In Directory.GetFiles(Path.Combine(Application.StartupPath, folder), pattern)
+                File.Delete(f)
+            Next
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub RouteCustomerInvoicedWithTwoItemsWritesLinesTaxesDiscountInventoryTicketAndFilesAndPrintsTheInvoice()
+        Dim spool = NewSpool()
         Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
-        MakeRows("OCUST1", 0)
+        MakeRows("OCUST1", 1000)
+        StandIn.Execute("INSERT INTO tblMstTerms (chrTermsCode, chrDescription, trpct, trtype, trdays) VALUES ('O1', 'O 2% 10 days', 2, 'D', 10)")
+        StandIn.Execute("UPDATE tblMstCustomer SET terms = 'O1' WHERE cust_id = 'OCUST1'")
+        SetUpTruck()
+        Cfg().PrintTermsOnInvoice = "Y"
         Try
             Dim texts = RunInvoice("OCUST1", {{"OI1", "100"}, {"OI2", "2"}})
             Assert.Contains("Is this information correct?", texts)
@@ -101,19 +165,171 @@ Public Class InvoiceTests
             Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST1'")))
             Assert.Equal(250D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI1'")))
             Assert.Equal(20D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI2'")))
-            ' The discount: 0.10 a gallon over 50 gallons; the tax: 6% of OI1 less its discount.
+            ' The discount: 0.10 a gallon over 50 gallons; the fuel tax 0.20 a gallon; the sales tax: 0.06 of OI1's amount.
             Assert.Equal(-10D, CDec(Scalar("SELECT amount FROM tblDrvSalesDiscount WHERE ticket_no = 'O18A00042'")))
-            Assert.Equal(14.4D, CDec(Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(20D, CDec(Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND fuel_tax_id = 'OF'")))
+            Assert.Equal(15D, CDec(Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND sales_tax_id = 'OTX'")))
             Assert.Equal(900D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
             Assert.Equal(48D, CDec(Scalar("SELECT decQuantity FROM tblItemInventory WHERE chrDriverID = 'O18' AND chrItemID = 'OI2'")))
             Assert.Equal("O18A00042", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")).Trim())
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id = 'OCUST1'")))
             Dim filed = Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_Olga Oakes *.pdf")
             Assert.Single(filed)
             Assert.Equal(2, Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Length)
-            Assert.Contains("274.40", String.Join("", Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Select(Function(f) File.ReadAllText(f))))
-            File.Delete(filed(0))
+            ' 250 + 20 - 10 + 20 fuel tax + 15 sales tax; the terms line: 2% of the lines' 270.00.
+            Assert.Contains("295.00", Spooled(spool))
+            Assert.Contains("deduct 5.40 if paid within 10 days", Spooled(spool))
         Finally
+            DeleteFiles("Invoice", "O18A00042_*")
+            StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode = 'O1'")
             Cleanup("OCUST1")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub F7InvoicesTheCustomerChosenInTheSearchWithTheCommentWrittenInTheCommentDialog()
+        Dim spool = NewSpool()
+        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        MakeRows("OCUST5", 1000)
+        StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'O18'")
+        StandIn.Execute("INSERT INTO tblVehicleInspection (dtBillingDate, chrLocNo) VALUES (CURDATE(), 'O18')")
+        Dim texts As New List(Of String)
+        Try
+            Using menu As New Energy_Trac.Menu
+                Dim handlers = CommentHandler("O back door")
+                handlers.Add("CustomerSearch", Sub(f)
+                                                   f.Controls.Find("txtFindCustomer", True)(0).Text = "OCUST5"
+                                                   DirectCast(f.Controls.Find("btnSearch", True)(0), Button).PerformClick()
+                                                   DirectCast(f.Controls.Find("btnSelectCustomer", True)(0), Button).PerformClick()
+                                               End Sub)
+                handlers.Add("Invoice", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() FillAndSave(f, {{"OI2", "3"}}, "O back door", "btnSave"))))
+                Using t = Watch(texts, handlers, {})
+                    AddHandler menu.Shown, Sub()
+                                               ' The day begun and the truck's settings; the inspection row lets F7 through.
+                                               SetUpTruck()
+                                               Cfg().BeginDay = "T" : Cfg().EndDay = "F" : Cfg().ShowShortCutKey = True
+                                               GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, {New KeyEventArgs(Keys.F7)})
+                                               menu.BeginInvoke(New MethodInvoker(AddressOf menu.Close))
+                                           End Sub
+                    t.Start()
+                    Application.Run(menu)
+                End Using
+            End Using
+            Assert.Contains("Is this information correct?", texts)
+            Assert.Equal(30D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST5' AND item_no = 'OI2'")))
+            Assert.Equal("O back door", CStr(Scalar("SELECT chrComment FROM tblDrvTicketComments WHERE ticket_no = 'O18A00042' AND chrCommentType = 'INV'")))
+            Assert.Equal("INV", CStr(Scalar("SELECT chrCommentType FROM tblDrvBillingHeader WHERE ticket_no = 'O18A00042'")))
+            Assert.Single(Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_Olga Oakes *.pdf"))
+            Assert.Contains("O back door", Spooled(spool))
+        Finally
+            DeleteFiles("Invoice", "O18A00042_*")
+            StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'O18'")
+            Cleanup("OCUST5")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
+
+    ''' <summary>Clicks the customer invoicing menu's button named and ticks the ticket in the list the InvoiceVoid screen offers.</summary>
+    Private Shared Function RunMenuButton(button As String, ticket As String) As String
+        Dim texts As New List(Of String)
+        Dim shown As String = ""
+        Dim handlers As New Dictionary(Of String, Action(Of Form)) From {
+            {"Lookup", Sub(f)
+                           Dim view = DirectCast(f.GetType().GetProperty("grvLookup", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DevExpress.XtraGrid.Views.Grid.GridView)
+                           For i As Integer = 0 To view.RowCount - 1
+                               If CStr(view.GetDataRow(i)("ticket_no")).Trim() = ticket Then
+                                   view.GetDataRow(i)("Select") = True
+                                   view.FocusedRowHandle = i
+                                   shown = CStr(view.GetDataRow(i)("TicketDesc"))
+                               End If
+                           Next
+                           Bar(f, "btnSelect").PerformClick()
+                       End Sub},
+            {"InvoiceVoid", Sub(f) f.BeginInvoke(New MethodInvoker(AddressOf f.Close))}}
+        Using menu As New Energy_Trac.MenuCustomerInvoice, t = Watch(texts, handlers, {})
+            AddHandler menu.Shown, Sub()
+                                       DirectCast(menu.Controls.Find(button, True)(0), Button).PerformClick()
+                                       menu.BeginInvoke(New MethodInvoker(AddressOf menu.Close))
+                                   End Sub
+            t.Start()
+            Application.Run(menu)
+        End Using
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub TheInvoiceIsFoundToReprintAndToVoidAndTheVoidMovesItsDocumentToVoid()
+        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        NewSpool()
+        MakeRows("OCUST8", 1000)
+        SetUpTruck()
+        Try
+            RunInvoice("OCUST8", {{"OI2", "1"}})
+            Assert.StartsWith("O18A00042", RunMenuButton("btnReprintInvoice", "O18A00042"))
+            Assert.Contains("Olga Oakes", RunMenuButton("btnVoidInvoice", "O18A00042"))
+            Assert.True(CBool(Scalar("SELECT void FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")))
+            Assert.Empty(Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_*"))
+            Assert.Single(Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice", "Void"), "O18A00042_Olga Oakes *.pdf"))
+        Finally
+            DeleteFiles("Invoice", "O18A00042_*")
+            DeleteFiles(Path.Combine("Invoice", "Void"), "O18A00042_*")
+            Cleanup("OCUST8")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ADeliveryDocumentWritesItsHeaderLinesTaxesAndSplitAndIsFiledAndPrintedWithItsMeterStamp()
+        Dim spool = NewSpool()
+        Dim lastDelDoc As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_deld'")
+        MakeRows("OCUST6", 1000)
+        StandIn.Execute("DELETE FROM tblMstSplits WHERE splot = 'OLOT'")
+        StandIn.Execute("INSERT INTO tblMstSplits (splot, spcust, sploc, spprct, spbook) VALUES ('OLOT', 'OCUST6', '', 60, 'N'), ('OLOT', 'OCUST7', '', 40, 'Y')")
+        ' The reading the meter dialog records for the delivery document it will be.
+        StandIn.Execute("INSERT INTO tblMeterRecord (MeterRecordDate, meterRecordTime, StartGallons, EndGallons, TotalizerRegister, MeterDriverNumber, MeterNumber, ItemID, Type, TicketNo) VALUES (CURDATE(), '08:15', 0, 100, 12345.6, 'O18', 1, 'OI1', 'DEL', 'O18D00001')")
+        SetUpTruck()
+        Cfg().PriceDeliveryDocument = "Y" : Cfg().PrintDelDocTotals = "Y"
+        Try
+            RunInvoice("OCUST6", {{"OI1", "100"}, {"OI2", "2"}}, "btnDelDoc")
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvDelDocHeader WHERE ticket_no = 'O18D00001' AND patr_no = 'OCUST6' AND item_no = 'OI1'")))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblDrvDelDocDetail WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal(25D, CDec(Scalar("SELECT SUM(amount) FROM tblDrvDelDocTaxes WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal("OCUST7", CStr(Scalar("SELECT patr2 FROM tblDrvDelDocSplits WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal(40D, CDec(Scalar("SELECT patr2share FROM tblDrvDelDocSplits WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST6'")))
+            Assert.Equal("O18D00001", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_deld'")).Trim())
+            Assert.Equal(900D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
+            Assert.Single(Directory.GetFiles(Path.Combine(Application.StartupPath, "DelDoc"), "O18D00001_Olga Oakes *.pdf"))
+            Assert.Contains("Del Doc #: O18D00001", Spooled(spool))
+            Assert.Contains("Totalizer 12,345.6", Spooled(spool))
+            Assert.Contains("295.00", Spooled(spool))
+        Finally
+            DeleteFiles("DelDoc", "O18D00001_*")
+            StandIn.Execute("DELETE FROM tblMstSplits WHERE splot = 'OLOT'")
+            Cleanup("OCUST6")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_deld'", If(lastDelDoc, DBNull.Value))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WithDevXpressReportsOffTheInvoiceIsATextTicketPrintedAndKept()
+        Dim spool = NewSpool()
+        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        MakeRows("OCUST9", 1000)
+        SetUpTruck()
+        Cfg().DevExpressReports = "N"
+        Try
+            RunInvoice("OCUST9", {{"OI1", "10"}})
+            Assert.Contains("Invoice #: O18A00042", Spooled(spool))
+            Assert.Contains("O Fuel tax", Spooled(spool))
+            Assert.Equal(2, Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Length)
+            ' Kept where PrintArchive keeps it: the program's base directory & "Invoice\".
+            Dim kept = Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory & "Invoice\", "O18A00042_Olga Oakes *.prn")
+            Assert.Single(kept)
+            File.Delete(kept(0))
+        Finally
+            Cleanup("OCUST9")
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
         End Try
     End Sub
@@ -121,8 +337,9 @@ Public Class InvoiceTests
     <Fact>
     Public Sub OverTheCreditLimitAskedAndDeclinedAndAnEmptyQuantityRefusedWriteNothing()
         MakeRows("OCUST2", 150)
+        SetUpTruck()
         Try
-            Dim texts = RunInvoice("OCUST2", {{"OI1", ""}, {"OI1", "100"}}, DialogResult.OK, DialogResult.No)
+            Dim texts = RunInvoice("OCUST2", {{"OI1", ""}, {"OI1", "100"}}, answers:={DialogResult.OK, DialogResult.No})
             Assert.Equal("The quantity is not a number. If there is no amount required, enter a zero. Please try again.", texts(0))
             Assert.Equal("This customer is over the credit limit. Do you want to continue?", texts(1))
             Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST2'")))
@@ -131,7 +348,7 @@ Public Class InvoiceTests
         End Try
     End Sub
     <Fact>
-    Public Sub PricesComeFromSpecialPriceThenLevelThenPostedAndCreditIsOverOnlyPastANonZeroLimit()
+    Public Sub PricesComeFromSpecialPriceThenLevelThenPostedAndCreditIsOverPastTheLimit()
         MakeRows("OCUST3", 400)
         StandIn.Execute("INSERT INTO tblMstSpecialPricing (cust_id, initm, bp_no, custprice) VALUES ('OCUST3', 'OI2', '', 8.75)")
         StandIn.Execute("UPDATE tblMstCustomer SET terms = 'O1' WHERE cust_id = 'OCUST3'")
@@ -147,12 +364,16 @@ Public Class InvoiceTests
             StandIn.Execute("UPDATE tblMstCustomer SET prclvl = '5' WHERE cust_id = 'OCUST3'")
             Assert.True(inv.GetItemPrice("O18", "OCUST3", "OI1", False, price, lien, terms, False, taxable, msg))
             Assert.Equal(3.0, Val(price))
-            ' Balance 100: a 300.00 invoice reaches the 400 limit, 300.01 passes it; a limit of 0 is none.
+            ' Balance 100: a 300.00 invoice reaches the 400 limit, 300.01 passes it; a limit of 0 is passed by
+            ' any invoice, and a customer with no limit recorded is never over.
             Assert.True(inv.CheckCreditLimit("OCUST3", 300, over, msg))
             Assert.False(over)
             Assert.True(inv.CheckCreditLimit("OCUST3", 300.01, over, msg))
             Assert.True(over)
             StandIn.Execute("UPDATE tblMstCustomer SET cr = 0 WHERE cust_id = 'OCUST3'")
+            Assert.True(inv.CheckCreditLimit("OCUST3", 0.01, over, msg))
+            Assert.True(over)
+            StandIn.Execute("UPDATE tblMstCustomer SET cr = NULL WHERE cust_id = 'OCUST3'")
             Assert.True(inv.CheckCreditLimit("OCUST3", 100000, over, msg))
             Assert.False(over)
         Finally
@@ -162,10 +383,12 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub ATaxExemptCustomerGetsNoTaxLineAndADiscountNeedsItsMinimumQuantity()
+    Public Sub AnExemptCustomerGetsNoSalesOrFuelTaxLineAndADiscountNeedsItsMinimumQuantity()
         Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST4", 0)
         StandIn.Execute("UPDATE tblMstCustomer SET tax = 'N' WHERE cust_id = 'OCUST4'")
+        StandIn.Execute("INSERT INTO tblMstFuelTaxExempt (patr_no, item_no, state, tax_no) VALUES ('OCUST4', 'OI1', 'OH', 'OF')")
+        SetUpTruck()
         Try
             RunInvoice("OCUST4", {{"OI1", "40"}})
             Assert.Equal(100D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST4'")))
@@ -177,6 +400,37 @@ Public Class InvoiceTests
             Next
         Finally
             Cleanup("OCUST4")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ASubstituteIsBilledAsItsSaleItemAtTheBookingsPriceTermsAndLocationAndAFuelTaxInThePriceAddsNoLine()
+        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        NewSpool()
+        MakeRows("OCUST10", 1000)
+        StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc, uom, tax, postprice) VALUES ('OI3', 'O Dyed fuel', 'GAL', 'Y', 4)")
+        StandIn.Execute("INSERT INTO tblSubstituteItems (chrSubstituteItem, chrSaleItem) VALUES ('OI3', 'OI1')")
+        StandIn.Execute("INSERT INTO tblItemInventory (chrDriverID, chrItemID, decQuantity) VALUES ('O18', 'OI3', 500)")
+        StandIn.Execute("INSERT INTO tblMstBookings (cust_id, initm, bp_no, term, bkprice, BkdAmt, AmtDel) VALUES ('OCUST10', 'OI1', 'OBP', 'O2', 2, 500, 100)")
+        SetUpTruck()
+        Cfg().FuelTaxIncluded = "Y"
+        Try
+            RunInvoice("OCUST10", {{"OI3", "10"}})
+            Assert.Equal(20D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI1'")))
+            Assert.Equal("O2", CStr(Scalar("SELECT term_code FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")).Trim())
+            Assert.Equal("OBP", CStr(Scalar("SELECT s_loc FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")).Trim())
+            Assert.Equal(CDec(Scalar("SELECT intKey FROM tblMstBookings WHERE cust_id = 'OCUST10'")), CDec(Scalar("SELECT pb_key FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND fuel_tax_id = 'OF'")))
+            ' The truck gave the item delivered.
+            Assert.Equal(490D, CDec(Scalar("SELECT decQuantity FROM tblItemInventory WHERE chrDriverID = 'O18' AND chrItemID = 'OI3'")))
+            Assert.Equal(1000D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
+        Finally
+            DeleteFiles("Invoice", "O18A00042_*")
+            StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm = 'OI3'")
+            StandIn.Execute("DELETE FROM tblSubstituteItems WHERE chrSubstituteItem = 'OI3'")
+            StandIn.Execute("DELETE FROM tblMstBookings WHERE cust_id = 'OCUST10'")
+            Cleanup("OCUST10")
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
         End Try
     End Sub
