@@ -131,6 +131,11 @@ Public Class InvoiceTests
         Return DirectCast(frm.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm), DevExpress.XtraBars.BarItem)
     End Function
 
+    ''' <summary>A button's click, as a mouse click raises it.</summary>
+    Private Shared Sub Click(button As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Spooled(spool As String) As String
         Return String.Join(vbLf, Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Select(Function(f) File.ReadAllText(f)))
     End Function
@@ -200,10 +205,11 @@ Public Class InvoiceTests
                 Dim handlers = CommentHandler("O back door")
                 handlers.Add("CustomerSearch", Sub(f)
                                                    f.Controls.Find("txtFindCustomer", True)(0).Text = "OCUST5"
-                                                   DirectCast(f.Controls.Find("btnSearch", True)(0), Button).PerformClick()
-                                                   DirectCast(f.Controls.Find("btnSelectCustomer", True)(0), Button).PerformClick()
+                                                   Click(f.Controls.Find("btnSearch", True)(0))
+                                                   Click(f.Controls.Find("btnSelectCustomer", True)(0))
                                                End Sub)
-                handlers.Add("Invoice", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() FillAndSave(f, {{"OI2", "3"}}, "O back door", "btnSave"))))
+                ' Invoice asks for its customer while it loads; its lines go in once it is shown.
+                handlers.Add("Invoice", Sub(f) AddHandler f.Shown, Sub() FillAndSave(f, {{"OI2", "3"}}, "O back door", "btnSave"))
                 Using t = Watch(texts, handlers, {})
                     AddHandler menu.Shown, Sub()
                                                ' The day begun and the truck's settings; the inspection row lets F7 through.
@@ -245,11 +251,14 @@ Public Class InvoiceTests
                                End If
                            Next
                            Bar(f, "btnSelect").PerformClick()
-                       End Sub},
-            {"InvoiceVoid", Sub(f) f.BeginInvoke(New MethodInvoker(AddressOf f.Close))}}
+                           ' The screen closes once its job is done with the pick.
+                           For Each o As Form In Application.OpenForms
+                               If TypeOf o Is Energy_Trac.InvoiceVoid Then o.BeginInvoke(New MethodInvoker(AddressOf o.Close))
+                           Next
+                       End Sub}}
         Using menu As New Energy_Trac.MenuCustomerInvoice, t = Watch(texts, handlers, {})
             AddHandler menu.Shown, Sub()
-                                       DirectCast(menu.Controls.Find(button, True)(0), Button).PerformClick()
+                                       Click(menu.Controls.Find(button, True)(0))
                                        menu.BeginInvoke(New MethodInvoker(AddressOf menu.Close))
                                    End Sub
             t.Start()
