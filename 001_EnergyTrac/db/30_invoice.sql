@@ -60,12 +60,12 @@ BEGIN
   SET bitOverCredit = IFNULL(bitOverCredit, 0);
 END //
 
--- The items a driver sells: item, "item description" shown, unit, item and description.
+-- The items a driver sells: item, "item description" shown, sales account, item, description, unit.
 CREATE OR REPLACE PROCEDURE GetItems(IN chrDriverID CHAR(3), IN chrLowestFuelID CHAR(35), IN chrSelectType CHAR(10))
 BEGIN
-  SELECT i.initm, CONCAT(TRIM(i.initm), ' ', TRIM(IFNULL(i.indesc, ''))) AS `Display-Item Description`,
-         i.uom, i.initm AS chrItemID, i.indesc
-  FROM tblMstItemMaster1 i ORDER BY IFNULL(i.intSortOrder, 0), i.initm;
+  SELECT initm, CONCAT(RTRIM(initm), ' ', IFNULL(RTRIM(indesc), '')) AS `Display-Item Description`,
+         salact, initm AS chrItemID, indesc, uom
+  FROM tblMstItemMaster1 ORDER BY IFNULL(intSortOrder, 2147483647), initm;
 END //
 
 -- The price of an item for a customer: the customer's special price, else the booking price

@@ -39,6 +39,11 @@ Public Class Invoice
 
     Private Sub Invoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            If objConfiguration.ShowShortCutKey = True Then
+                btnSave.Caption = "F2 - " & btnSave.Caption
+                btnAdd.Caption = "F6 - " & btnAdd.Caption
+                btnClose.Caption = "Esc - " & btnClose.Caption
+            End If
             CreateInvoiceTable()
             LoadItems()
             ' The route hands its customer on through RouteDirectCustomer; any other caller leaves
@@ -171,7 +176,7 @@ Public Class Invoice
                 Exit Sub
             End If
             Dim drItem As DataRow = dsItems.Tables("tblGetItems").Rows(cboItem.SelectedIndex)
-            AddLine(Trim(drItem("initm").ToString), Trim(drItem("indesc").ToString), Trim(drItem("uom").ToString), CDbl(txtQuantity.Text), "")
+            AddLine(Trim(drItem("initm").ToString), Trim(drItem("indesc").ToString), ItemUOM(drItem), CDbl(txtQuantity.Text), "")
             cboItem.SelectedIndex = -1
             txtQuantity.Text = ""
         Catch ex As Exception
@@ -179,6 +184,14 @@ Public Class Invoice
             WriteLog("Invoice: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The item's unit, where the item list gives one.
+    ''' </summary>
+    Private Function ItemUOM(ByVal drItem As DataRow) As String
+        If drItem.Table.Columns.Contains("uom") Then Return Trim(drItem("uom").ToString)
+        Return ""
+    End Function
 
     ''' <summary>
     ''' A line for an item: an item with a substitute cross-reference is billed as its sale item
@@ -635,7 +648,7 @@ Public Class Invoice
                     Next
                     Dim strUOM As String = ""
                     For Each drItem As DataRow In dsItems.Tables("tblGetItems").Select("initm = '" & Trim(arrResults(0)).Replace("'", "''") & "'")
-                        strUOM = Trim(drItem("uom").ToString)
+                        strUOM = ItemUOM(drItem)
                     Next
                     AddLine(Trim(arrResults(0)), Trim(arrResults(1)), strUOM, dblMeterAmount, (intRecord + 1).ToString)
                 End If
