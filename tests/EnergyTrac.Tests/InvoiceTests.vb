@@ -42,6 +42,7 @@ Public Class InvoiceTests
         StandIn.Execute("DELETE FROM tblMstFuelTax WHERE chrFuelTaxID = 'OF'")
         StandIn.Execute("DELETE FROM tblMstFuelTaxItems WHERE tax_no = 'OF'")
         StandIn.Execute("DELETE FROM tblMstFuelTaxExempt WHERE tax_no = 'OF'")
+        StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '' WHERE chrID = 'last_used_sales_tax' AND chrParamValue = 'OTX'")
         StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID LIKE 'O18%'")
         StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id = @p0", customer)
         StandIn.Execute("DELETE FROM tblMstCustomerAR WHERE cust_id = @p0", customer)
