@@ -12,14 +12,6 @@ BEGIN
   FROM tblMstLocation ORDER BY bp_no;
 END //
 
--- The items the driver may choose (initm, the lookup's text, sales account, item and description).
-CREATE OR REPLACE PROCEDURE GetItems(IN chrDriverID CHAR(3), IN chrLowestFuelID CHAR(35), IN chrSelectType CHAR(10))
-BEGIN
-  SELECT initm, CONCAT(RTRIM(initm), ' ', IFNULL(RTRIM(indesc), '')) AS `Display-Item Description`,
-         salact, initm AS chrItemID, indesc
-  FROM tblMstItemMaster1 ORDER BY IFNULL(intSortOrder, 2147483647), initm;
-END //
-
 -- The driver's favourite items, first in the item lists (item, its text "item description").
 CREATE OR REPLACE PROCEDURE GetFavoriteItemsList(IN chrDriverID CHAR(3))
 BEGIN
@@ -54,15 +46,6 @@ BEGIN
   INSERT INTO tblTankInventory (chrDriverID, item_no, transferred, end_inv)
   VALUES (chrDriverID, chrItemID, decQuantity, -decQuantity)
   ON DUPLICATE KEY UPDATE transferred = transferred + decQuantity, end_inv = end_inv - decQuantity;
-END //
-
--- The ticket number taken; the last of its type is kept in the settings.
-CREATE OR REPLACE PROCEDURE UpdateTicketNumber(IN chrTicketID CHAR(9), IN chrType CHAR(10))
-BEGIN
-  INSERT IGNORE INTO tblTicketNumbers (chrType, chrTicketID, dtUsed) VALUES (chrType, chrTicketID, NOW());
-  UPDATE tblMstConfig SET chrParamValue = chrTicketID
-  WHERE chrID = CASE chrType WHEN 'Transfer' THEN 'last_tran' WHEN 'LFPA' THEN 'last_tran' WHEN 'BOL' THEN 'last_ladr'
-                             WHEN 'Invoice' THEN 'last_tick' WHEN 'DelDoc' THEN 'last_deld' WHEN 'Receipt' THEN 'last_rpay' END;
 END //
 
 -- A transfer's printout: one row per line (a heading, then each item), the header fields on each.

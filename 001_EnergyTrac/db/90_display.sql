@@ -116,13 +116,6 @@ BEGIN
   ORDER BY p.cust_id, p.initm;
 END //
 
--- A customer's notes, in line order.
-CREATE OR REPLACE PROCEDURE GetCustomerNotes(IN chrCustomerID CHAR(15))
-BEGIN
-  SELECT n.intLine AS `Line`, n.comment AS Note FROM tblMstCustomerNotes n
-  WHERE n.cust_id = chrCustomerID ORDER BY n.intLine;
-END //
-
 -- The customer with its account (CustomerReport).
 CREATE OR REPLACE PROCEDURE CustomerReportXr(IN chrCustomerID CHAR(10))
 BEGIN
@@ -177,18 +170,6 @@ BEGIN
 END //
 
 -- ---- F9 Customer: the search ----
-
-CREATE OR REPLACE PROCEDURE GetCustomerList(IN chrCriteria CHAR(100))
-BEGIN
-  SELECT '' AS SelectId, c.cust_id,
-         TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS `Customer Name`,
-         c.addr1, c.city, c.state
-  FROM tblMstCustomer c
-  WHERE c.cust_id LIKE CONCAT('%', TRIM(chrCriteria), '%')
-     OR CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname)) LIKE CONCAT('%', TRIM(chrCriteria), '%')
-     OR CONCAT_WS(' ', TRIM(c.lname), TRIM(c.fname)) LIKE CONCAT('%', TRIM(chrCriteria), '%')
-  ORDER BY c.lname, c.fname;
-END //
 
 -- The recent customers, newest first.
 CREATE OR REPLACE PROCEDURE GetRecentCustomerList()
