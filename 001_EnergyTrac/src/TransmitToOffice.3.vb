@@ -395,9 +395,9 @@ Partial Public Class TransmitToOffice
                 For intfileindex = 0 To fiUpdate.Length - 1
                     ' alnovik_send gets no separator added, unlike LocalReceiveDirectory, so the
                     ' setting must end with a backslash.
-                    If File.Exists(Startup.objConfiguration.alnovik_send & Trim(fiUpdate(intfileindex).ToString)) Then
+                    If File.Exists(Startup.objConfiguration.alnovik_send & Trim(fiUpdate(intfileindex).Name)) Then
 
-                        File.Delete(Startup.objConfiguration.alnovik_send & Trim(fiUpdate(intfileindex).ToString))
+                        File.Delete(Startup.objConfiguration.alnovik_send & Trim(fiUpdate(intfileindex).Name))
                     End If
                 Next intfileindex
             Else
@@ -408,18 +408,18 @@ Partial Public Class TransmitToOffice
                 diUpdate = New DirectoryInfo(Trim(Startup.objConfiguration.LocalReceiveDirectory & "\"))
                 fiUpdate = diUpdate.GetFiles(strFileType)
                 For intfileindex = 0 To fiUpdate.Length - 1
-                    If File.Exists(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).ToString)) Then
+                    If File.Exists(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).Name)) Then
 
-                        File.Delete(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).ToString))
+                        File.Delete(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).Name))
                     End If
                 Next intfileindex
                 strFileType = "*.txt"
                 diUpdate = New DirectoryInfo(Trim(Startup.objConfiguration.LocalReceiveDirectory & "\"))
                 fiUpdate = diUpdate.GetFiles(strFileType)
                 For intfileindex = 0 To fiUpdate.Length - 1
-                    If File.Exists(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).ToString)) Then
+                    If File.Exists(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).Name)) Then
 
-                        File.Delete(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).ToString))
+                        File.Delete(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).Name))
                     End If
                     Application.DoEvents()
                     Me.Refresh()
@@ -430,9 +430,9 @@ Partial Public Class TransmitToOffice
                 diUpdate = New DirectoryInfo(Trim(Startup.objConfiguration.LocalReceiveDirectory & "\"))
                 fiUpdate = diUpdate.GetFiles(strFileType)
                 For intfileindex = 0 To fiUpdate.Length - 1
-                    If File.Exists(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).ToString)) Then
+                    If File.Exists(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).Name)) Then
 
-                        File.Delete(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).ToString))
+                        File.Delete(Trim(Startup.objConfiguration.LocalReceiveDirectory) & "\" & Trim(fiUpdate(intfileindex).Name))
                     End If
                 Next intfileindex
                 Application.DoEvents()

@@ -442,8 +442,8 @@ Partial Public Class TransmitToOffice
                     For intDeleteCount = 0 To fiArray.Length - 1
                         ' The folder path is joined directly to the file name, so alnovik_send
                         ' and alnovik_resend must end with a path separator.
-                        If File.Exists(objConfiguration.alnovik_send & Trim(fiArray(intDeleteCount).ToString())) = True Then
-                            File.Delete(objConfiguration.alnovik_send & Trim(fiArray(intDeleteCount).ToString()))
+                        If File.Exists(objConfiguration.alnovik_send & Trim(fiArray(intDeleteCount).Name)) = True Then
+                            File.Delete(objConfiguration.alnovik_send & Trim(fiArray(intDeleteCount).Name))
                         End If
                     Next
                     ' The lookup returns the selected values as one string separated by "!", and
@@ -459,7 +459,7 @@ Partial Public Class TransmitToOffice
 
                         For intDeleteCount = 0 To fiArray.Length - 1
                             ' Existing files of the same name in the send folder are overwritten.
-                            File.Copy(objConfiguration.alnovik_resend & Trim(fiArray(intDeleteCount).ToString()), objConfiguration.alnovik_send & Trim(fiArray(intDeleteCount).ToString()), True)
+                            File.Copy(objConfiguration.alnovik_resend & Trim(fiArray(intDeleteCount).Name), objConfiguration.alnovik_send & Trim(fiArray(intDeleteCount).Name), True)
                         Next
                     Next
                     GetReSendFiles = True

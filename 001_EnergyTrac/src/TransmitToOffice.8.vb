@@ -304,7 +304,7 @@ Partial Public Class TransmitToOffice
 					dirTemp = New DirectoryInfo(Trim(objConfiguration.LocalSendDirectory) & "\")
 					Dim filinfo As FileInfo() = dirTemp.GetFiles(strSource)
 					For intLoop = 0 To filinfo.Length - 1
-						File.Delete(Trim(objConfiguration.LocalSendDirectory) & "\" & filinfo(intLoop).ToString)
+						File.Delete(Trim(objConfiguration.LocalSendDirectory) & "\" & filinfo(intLoop).Name)
 					Next
 
 					Dim strSource1 As String
@@ -313,7 +313,7 @@ Partial Public Class TransmitToOffice
 					dirTemp1 = New DirectoryInfo(Trim(objConfiguration.LocalSendDirectory) & "\")
 					Dim filinfo1 As FileInfo() = dirTemp1.GetFiles(strSource1)
 					For intloop1 = 0 To filinfo1.Length - 1
-						File.Delete(Trim(objConfiguration.LocalSendDirectory) & "\" & filinfo1(intloop1).ToString)
+						File.Delete(Trim(objConfiguration.LocalSendDirectory) & "\" & filinfo1(intloop1).Name)
 					Next
 
 					lblTransmitMessage.Text = "The receive from office process has completed....."

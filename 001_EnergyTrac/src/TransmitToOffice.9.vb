@@ -422,7 +422,7 @@ Partial Public Class TransmitToOffice
                     'Delete each pdf file.
                     If filelist.Length - 1 >= 0 Then
                         For intloop1 = 0 To filelist.Length - 1
-                            System.IO.File.Delete(Trim(objConfiguration.LocalSendDirectory) & "\" & filelist(intloop1).ToString)
+                            System.IO.File.Delete(Trim(objConfiguration.LocalSendDirectory) & "\" & filelist(intloop1).Name)
                         Next
                     End If
 
@@ -437,7 +437,7 @@ Partial Public Class TransmitToOffice
                     If filelist.Length - 1 >= 0 Then
                         For intloop1 = 0 To filelist.Length - 1
 
-                            System.IO.File.Delete(targetDirectory & filelist(intloop1).ToString)
+                            System.IO.File.Delete(targetDirectory & filelist(intloop1).Name)
                         Next
                     End If
 

@@ -43,9 +43,10 @@ Public Class FileTransferTests
 
     ''' <summary>
     ''' Opens File Transfer, clicks the menu's button, on TransmitToOffice the transport button (if
-    ''' any), answers every message box (Yes/OK) and returns their texts once the menu closes.
+    ''' any), answers every message box (Yes/OK), in a lookup ticks the row whose file is pick, and
+    ''' returns the message texts once the menu closes.
     ''' </summary>
-    Private Shared Function Run(dir As String, menuButton As String, transport As String) As List(Of String)
+    Private Shared Function Run(dir As String, menuButton As String, transport As String, Optional pick As String = Nothing) As List(Of String)
         Dim texts As New List(Of String), clicked As Boolean = False, watch As Stopwatch = Stopwatch.StartNew(), seen As Stopwatch = Nothing
         Using menu As New Energy_Trac.MenuFileTransfer, timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
@@ -54,6 +55,17 @@ Public Class FileTransferTests
                         If TypeOf f Is Energy_Trac.MessageBox AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
                             texts.Add(f.Controls("lblMessage").Text)
                             f.DialogResult = DirectCast(f.Controls.Find("btnButton1", True)(0), IButtonControl).DialogResult
+                            Return
+                        End If
+                    Next
+                    For Each f As Form In Application.OpenForms
+                        If TypeOf f Is Energy_Trac.Lookup AndAlso f.Visible Then
+                            Dim view As Object = Member(f, "grvLookup")
+                            For r As Integer = 0 To view.RowCount - 1
+                                Dim row As DataRow = view.GetDataRow(r)
+                                If CStr(row("Display-FileName")) = pick Then row("Select") = True
+                            Next
+                            Member(f, "btnSelect").PerformClick()
                             Return
                         End If
                     Next
@@ -83,6 +95,10 @@ Public Class FileTransferTests
             Application.Run(menu)
         End Using
         Return texts
+    End Function
+
+    Private Shared Function Member(target As Object, name As String) As Object
+        Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
     End Function
 
     Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
@@ -169,6 +185,28 @@ Public Class FileTransferTests
         Finally
             StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no = 'T26000001'")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RetransmitSendsTheDayPickedFromTheResendFolder()
+        Dim dir As String = Configure()
+        Directory.CreateDirectory(dir & "/resend")
+        Directory.CreateDirectory(dir & "/send")
+        File.WriteAllText(dir & "/resend/261201TRN.T26", """T26000002""")
+        File.WriteAllText(dir & "/resend/261201INV.T26", """T26000003""")
+        File.WriteAllText(dir & "/resend/261130TRN.T26", """T26000001""")
+        File.WriteAllText(dir & "/send/261129TRN.T26", "")
+        Dim texts = Run(dir, "btnRetransmit", "btnNetwork", "261201TRN.T26")
+
+        ' the picked file's day goes (every file of it), the send folder is emptied, the resend folder kept
+        Dim office As String = Path.Combine(dir, "office/officehost/driver01")
+        Assert.Empty(texts)
+        Assert.Equal("""T26000002""", File.ReadAllText(Path.Combine(office, "261201TRN.T26")))
+        Assert.True(File.Exists(Path.Combine(office, "261201INV.T26")))
+        Assert.False(File.Exists(Path.Combine(office, "261130TRN.T26")))
+        Assert.False(File.Exists(Path.Combine(office, "261129TRN.T26")))
+        Assert.Empty(Directory.GetFiles(dir & "/send"))
+        Assert.Equal(3, Directory.GetFiles(dir & "/resend").Length)
     End Sub
 
     <Fact>
