@@ -148,9 +148,22 @@ Public Class FileTransferTests
             Assert.Equal("Yard T", Scalar("SELECT bpname FROM tblMstLocation WHERE bp_no = 'T26'"))
             Assert.Equal("Diesel T", Scalar("SELECT indesc FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'"))
             Assert.Equal("Fuel tax T", Scalar("SELECT chrDescription FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'"))
-            ' the zip is kept for the next receive, the drive unmapped
-            Assert.True(File.Exists(dir & "/receive/psrupdat.zip"))
+            ' the zip is kept for the next receive, the unzipped .txt/.xml files removed, the drive unmapped
+            Assert.Equal({dir & "/receive/etftax.dat", dir & "/receive/psrupdat.zip"}, Directory.GetFiles(dir & "/receive").OrderBy(Function(f) f).ToArray())
             Assert.False(File.Exists(dir & "/Z"))
+            ' F9 Customer finds the received customers
+            Dim found As DataTable = Nothing
+            Using search As New Energy_Trac.CustomerSearch
+                AddHandler search.Shown, Sub() search.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        DirectCast(Member(search, "txtFindCustomer"), Control).Text = "T26C"
+                        DirectCast(Member(search, "btnSearch"), Button).PerformClick()
+                        found = DirectCast(DirectCast(Member(search, "grdFindCustomer"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                        search.Close()
+                    End Sub))
+                search.ShowDialog()
+            End Using
+            Assert.Equal({"Ann Tiller", "Bob Tanner"}, found.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Customer Name"))).OrderBy(Function(n) n).ToArray())
         Finally
             StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'T26%'")
             StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
