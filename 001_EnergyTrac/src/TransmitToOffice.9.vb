@@ -268,7 +268,7 @@ Partial Public Class TransmitToOffice
             'Check to see if the application needs to be updated
             If blnUpdateApp Then
                 ofiEnergyTracMSI = New IO.FileInfo(Application.StartupPath & "\ETUpdate.msi")
-                nfiEnergyTracMSI = New IO.FileInfo(objConfiguration.LocalReceiveDirectory & "ETUpdate.msi")
+                nfiEnergyTracMSI = New IO.FileInfo(objConfiguration.LocalReceiveDirectory & "\ETUpdate.msi")
 
                 'Test to see if the file needs to be downloaded again because it is not the most recent version or the file does not exist.
                 If nfiEnergyTracMSI.Exists Then
@@ -280,7 +280,7 @@ Partial Public Class TransmitToOffice
                         End If
                     Else
                         'No file exists download the most recent file again.
-                        System.IO.File.Copy(objConfiguration.LocalReceiveDirectory & "ETUpdate.msi", Application.StartupPath & "\ETUpdate.msi", True)
+                        System.IO.File.Copy(objConfiguration.LocalReceiveDirectory & "\ETUpdate.msi", Application.StartupPath & "\ETUpdate.msi", True)
                     End If
                 End If
 

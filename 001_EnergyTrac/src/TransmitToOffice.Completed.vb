@@ -92,6 +92,10 @@ Partial Public Class TransmitToOffice
                         intCopied += 1
                     End If
                 Next
+                ' The office's program package on the drive is what the version check compares
+                ' with the installed version (blnUpdateApp, read once the received files are loaded).
+                fiFilesmsi = New DirectoryInfo(Trim(strDrive)).GetFiles("ETUpdate.msi")
+                GetEnergyTracVersionNumber(blnUpdateApp)
             Else
                 For Each strFile As String In Directory.GetFiles(Trim(objConfiguration.LocalSendDirectory), "*." & Trim(objConfiguration.DriverID))
                     File.Copy(strFile, Path.Combine(Trim(strDrive), Path.GetFileName(strFile)), True)

@@ -18,7 +18,7 @@ Public Class FileTransferTests
     End Function
 
     ''' <summary>Points the running configuration (read again by the menu) at the test's folders and share.</summary>
-    Private Shared Sub SetFolders(dir As String)
+    Private Shared Sub SetFolders(dir As String, drive As String)
         With DirectCast(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
             .LocalSendDirectory = dir & "/send"
             .LocalReceiveDirectory = dir & "/receive"
@@ -29,7 +29,7 @@ Public Class FileTransferTests
             .alnovik_commo = dir & "/commo/"
             .UseDriveMapping = "Y"
             .UseVPN = "N"
-            .DmDriveLetter = dir & "/Z"
+            .DmDriveLetter = If(drive, dir & "/Z")
             .DmServerIp = "\\officehost"
             .DmDirectory = "\driver01"
             .DmUserName = ""
@@ -46,7 +46,7 @@ Public Class FileTransferTests
     ''' any), answers every message box (Yes/OK), in a lookup ticks the row whose file is pick, and
     ''' returns the message texts once the menu closes.
     ''' </summary>
-    Private Shared Function Run(dir As String, menuButton As String, transport As String, Optional pick As String = Nothing) As List(Of String)
+    Private Shared Function Run(dir As String, menuButton As String, transport As String, Optional pick As String = Nothing, Optional drive As String = Nothing, Optional seconds As Integer = 180) As List(Of String)
         Dim texts As New List(Of String), clicked As Boolean = False, watch As Stopwatch = Stopwatch.StartNew(), seen As Stopwatch = Nothing
         Using menu As New Energy_Trac.MenuFileTransfer, timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
@@ -77,7 +77,7 @@ Public Class FileTransferTests
                                 clicked = True
                                 Dim btn = DirectCast(f.GetType().GetProperty(transport, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DevExpress.XtraBars.BarItem)
                                 f.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
-                            ElseIf watch.Elapsed.TotalSeconds > 180 Then
+                            ElseIf watch.Elapsed.TotalSeconds > seconds Then
                                 f.Close()
                             End If
                             Return
@@ -86,7 +86,7 @@ Public Class FileTransferTests
                 End Sub
             AddHandler menu.Shown, Sub() menu.BeginInvoke(New MethodInvoker(
                 Sub()
-                    SetFolders(dir)
+                    SetFolders(dir, drive)
                     Dim b = DirectCast(menu.GetType().GetProperty(menuButton, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), Control)
                     b.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
                     menu.Close()
@@ -181,6 +181,33 @@ Public Class FileTransferTests
 
         Assert.Equal({"The receive from office operation has completed. Click Ok to return to the menu."}, texts.ToArray())
         Assert.False(File.Exists(dir & "/receive/psrupdat.zip"))
+    End Sub
+
+    <Fact>
+    Public Sub ReceiveWithANewerProgramPackageRunsItInsteadOfFinishing()
+        Dim dir As String = Configure()
+        Dim installed As String = Path.Combine(Application.StartupPath, "ETUpdate.msi")
+        Dim version As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
+        MakePsrupdat(dir, New Dictionary(Of String, String) From {{"etstax.txt", "chrSalesTaxID,chrDescription" & vbCrLf & """T26S"",""Iowa""" & vbCrLf}})
+        File.WriteAllText(Path.Combine(dir, "office/officehost/driver01/ETUpdate.msi"), "Property" & vbTab & "Value" & vbLf & "ProductVersion" & vbTab & "2.1.7" & vbLf)
+        Try
+            ' 2.1.6 installed: the package's 2.1.7 is newer, so it is copied beside the program and run
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '2.1.6' WHERE chrID = 'versionnumber'")
+            Dim texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:", seconds:=60)
+            Assert.DoesNotContain(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
+            Assert.Equal(File.ReadAllText(dir & "/receive/ETUpdate.msi"), File.ReadAllText(installed))
+            File.Delete(installed)
+
+            ' 2.1.7 installed: nothing newer, the receive finishes
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '2.1.7' WHERE chrID = 'versionnumber'")
+            texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:")
+            Assert.Contains(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
+            Assert.False(File.Exists(installed))
+        Finally
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'versionnumber'", version)
+            StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
+            File.Delete(installed)
+        End Try
     End Sub
 
     <Fact>
