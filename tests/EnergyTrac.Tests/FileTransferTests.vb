@@ -18,7 +18,7 @@ Public Class FileTransferTests
     End Function
 
     ''' <summary>Points the running configuration (read again by the menu) at the test's folders and share.</summary>
-    Private Shared Sub SetFolders(dir As String)
+    Private Shared Sub SetFolders(dir As String, drive As String)
         With DirectCast(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
             .LocalSendDirectory = dir & "/send"
             .LocalReceiveDirectory = dir & "/receive"
@@ -29,7 +29,7 @@ Public Class FileTransferTests
             .alnovik_commo = dir & "/commo/"
             .UseDriveMapping = "Y"
             .UseVPN = "N"
-            .DmDriveLetter = dir & "/Z"
+            .DmDriveLetter = If(drive, dir & "/Z")
             .DmServerIp = "\\officehost"
             .DmDirectory = "\driver01"
             .DmUserName = ""
@@ -43,9 +43,10 @@ Public Class FileTransferTests
 
     ''' <summary>
     ''' Opens File Transfer, clicks the menu's button, on TransmitToOffice the transport button (if
-    ''' any), answers every message box (Yes/OK) and returns their texts once the menu closes.
+    ''' any), answers every message box (Yes/OK), in a lookup ticks the row whose file is pick, and
+    ''' returns the message texts once the menu closes.
     ''' </summary>
-    Private Shared Function Run(dir As String, menuButton As String, transport As String) As List(Of String)
+    Private Shared Function Run(dir As String, menuButton As String, transport As String, Optional pick As String = Nothing, Optional drive As String = Nothing, Optional seconds As Integer = 180) As List(Of String)
         Dim texts As New List(Of String), clicked As Boolean = False, watch As Stopwatch = Stopwatch.StartNew(), seen As Stopwatch = Nothing
         Using menu As New Energy_Trac.MenuFileTransfer, timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
@@ -58,6 +59,17 @@ Public Class FileTransferTests
                         End If
                     Next
                     For Each f As Form In Application.OpenForms
+                        If TypeOf f Is Energy_Trac.Lookup AndAlso f.Visible Then
+                            Dim view As Object = Member(f, "grvLookup")
+                            For r As Integer = 0 To view.RowCount - 1
+                                Dim row As DataRow = view.GetDataRow(r)
+                                If CStr(row("Display-FileName")) = pick Then row("Select") = True
+                            Next
+                            Member(f, "btnSelect").PerformClick()
+                            Return
+                        End If
+                    Next
+                    For Each f As Form In Application.OpenForms
                         If TypeOf f Is Energy_Trac.TransmitToOffice AndAlso f.Visible Then
                             ' the transport is chosen once the screen's Load (which lists the tables) is over
                             If seen Is Nothing Then seen = Stopwatch.StartNew()
@@ -65,7 +77,7 @@ Public Class FileTransferTests
                                 clicked = True
                                 Dim btn = DirectCast(f.GetType().GetProperty(transport, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DevExpress.XtraBars.BarItem)
                                 f.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
-                            ElseIf watch.Elapsed.TotalSeconds > 180 Then
+                            ElseIf watch.Elapsed.TotalSeconds > seconds Then
                                 f.Close()
                             End If
                             Return
@@ -74,7 +86,7 @@ Public Class FileTransferTests
                 End Sub
             AddHandler menu.Shown, Sub() menu.BeginInvoke(New MethodInvoker(
                 Sub()
-                    SetFolders(dir)
+                    SetFolders(dir, drive)
                     Dim b = DirectCast(menu.GetType().GetProperty(menuButton, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), Control)
                     b.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
                     menu.Close()
@@ -83,6 +95,10 @@ Public Class FileTransferTests
             Application.Run(menu)
         End Using
         Return texts
+    End Function
+
+    Private Shared Function Member(target As Object, name As String) As Object
+        Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
     End Function
 
     Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
@@ -132,9 +148,22 @@ Public Class FileTransferTests
             Assert.Equal("Yard T", Scalar("SELECT bpname FROM tblMstLocation WHERE bp_no = 'T26'"))
             Assert.Equal("Diesel T", Scalar("SELECT indesc FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'"))
             Assert.Equal("Fuel tax T", Scalar("SELECT chrDescription FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'"))
-            ' the zip is kept for the next receive, the drive unmapped
-            Assert.True(File.Exists(dir & "/receive/psrupdat.zip"))
+            ' the zip is kept for the next receive, the unzipped .txt/.xml files removed, the drive unmapped
+            Assert.Equal({dir & "/receive/etftax.dat", dir & "/receive/psrupdat.zip"}, Directory.GetFiles(dir & "/receive").OrderBy(Function(f) f).ToArray())
             Assert.False(File.Exists(dir & "/Z"))
+            ' F9 Customer finds the received customers
+            Dim found As DataTable = Nothing
+            Using search As New Energy_Trac.CustomerSearch
+                AddHandler search.Shown, Sub() search.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        DirectCast(Member(search, "txtFindCustomer"), Control).Text = "T26C"
+                        DirectCast(Member(search, "btnSearch"), Button).PerformClick()
+                        found = DirectCast(DirectCast(Member(search, "grdFindCustomer"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                        search.Close()
+                    End Sub))
+                search.ShowDialog()
+            End Using
+            Assert.Equal({"Ann Tiller", "Bob Tanner"}, found.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Customer Name"))).OrderBy(Function(n) n).ToArray())
         Finally
             StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'T26%'")
             StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
@@ -155,6 +184,33 @@ Public Class FileTransferTests
     End Sub
 
     <Fact>
+    Public Sub ReceiveWithANewerProgramPackageRunsItInsteadOfFinishing()
+        Dim dir As String = Configure()
+        Dim installed As String = Path.Combine(Application.StartupPath, "ETUpdate.msi")
+        Dim version As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
+        MakePsrupdat(dir, New Dictionary(Of String, String) From {{"etstax.txt", "chrSalesTaxID,chrDescription" & vbCrLf & """T26S"",""Iowa""" & vbCrLf}})
+        File.WriteAllText(Path.Combine(dir, "office/officehost/driver01/ETUpdate.msi"), "Property" & vbTab & "Value" & vbLf & "ProductVersion" & vbTab & "2.1.7" & vbLf)
+        Try
+            ' 2.1.6 installed: the package's 2.1.7 is newer, so it is copied beside the program and run
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '2.1.6' WHERE chrID = 'versionnumber'")
+            Dim texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:", seconds:=60)
+            Assert.DoesNotContain(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
+            Assert.Equal(File.ReadAllText(dir & "/receive/ETUpdate.msi"), File.ReadAllText(installed))
+            File.Delete(installed)
+
+            ' 2.1.7 installed: nothing newer, the receive finishes
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '2.1.7' WHERE chrID = 'versionnumber'")
+            texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:")
+            Assert.Contains(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
+            Assert.False(File.Exists(installed))
+        Finally
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'versionnumber'", version)
+            StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
+            File.Delete(installed)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TransmitSendsTheDriverFilesToTheOfficeAndKeepsThemForResend()
         Dim dir As String = Configure()
         StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tran_type, item_no, quantity, from_loc, to_loc, tdate, driver_no) VALUES ('T26000001', 'TRANSFER', 'T26ITEM', 125.5, 'T26', 'T27', @p0, 'T26')", Date.Today)
@@ -169,6 +225,28 @@ Public Class FileTransferTests
         Finally
             StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no = 'T26000001'")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RetransmitSendsTheDayPickedFromTheResendFolder()
+        Dim dir As String = Configure()
+        Directory.CreateDirectory(dir & "/resend")
+        Directory.CreateDirectory(dir & "/send")
+        File.WriteAllText(dir & "/resend/261201TRN.T26", """T26000002""")
+        File.WriteAllText(dir & "/resend/261201INV.T26", """T26000003""")
+        File.WriteAllText(dir & "/resend/261130TRN.T26", """T26000001""")
+        File.WriteAllText(dir & "/send/261129TRN.T26", "")
+        Dim texts = Run(dir, "btnRetransmit", "btnNetwork", "261201TRN.T26")
+
+        ' the picked file's day goes (every file of it), the send folder is emptied, the resend folder kept
+        Dim office As String = Path.Combine(dir, "office/officehost/driver01")
+        Assert.Empty(texts)
+        Assert.Equal("""T26000002""", File.ReadAllText(Path.Combine(office, "261201TRN.T26")))
+        Assert.True(File.Exists(Path.Combine(office, "261201INV.T26")))
+        Assert.False(File.Exists(Path.Combine(office, "261130TRN.T26")))
+        Assert.False(File.Exists(Path.Combine(office, "261129TRN.T26")))
+        Assert.Empty(Directory.GetFiles(dir & "/send"))
+        Assert.Equal(3, Directory.GetFiles(dir & "/resend").Length)
     End Sub
 
     <Fact>
