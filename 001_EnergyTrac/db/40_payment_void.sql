@@ -69,12 +69,16 @@ END //
 
 -- The receipt as ReceivePaymentReport prints it: the company and driver passed in, the customer,
 -- the department and terms the payment goes to, the amount, the discount allowed and their total.
+-- The report reads the amount as ` AMOUNT` (a leading space): MariaDB drops it from an alias but
+-- keeps it in a table's column, so the rows are put in a work table and read from there.
 CREATE OR REPLACE PROCEDURE GETReceiptPrintDetailXR(IN chrTicketNo CHAR(9), IN chrCoopName CHAR(35),
     IN chrCoopAddr1 CHAR(35), IN chrCoopAddr2 CHAR(35), IN dtBillingDate DATETIME, IN chrBillingTime CHAR(5),
     IN chrDriver CHAR(40), IN chrPayType CHAR(1), IN chrCheckCardNo CHAR(40), IN chrCustomerID CHAR(10),
     IN chrDriverID CHAR(3), IN chrCommentType CHAR(3))
 BEGIN
-  SELECT p.ticket_no AS TicketID, dtBillingDate AS BillingDate, chrBillingTime AS BillingTime,
+  DROP TEMPORARY TABLE IF EXISTS tmpReceiptPrintXR;
+  CREATE TEMPORARY TABLE tmpReceiptPrintXR AS
+  SELECT p.intKey, p.ticket_no AS TicketID, dtBillingDate AS BillingDate, chrBillingTime AS BillingTime,
          chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2, chrDriver AS Driver,
          TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS CustomerName,
          IFNULL(c.addr1, '') AS CustomerAddr1, IFNULL(c.addr2, '') AS CustomerAddr2,
@@ -85,15 +89,20 @@ BEGIN
          IFNULL(p.chrPayTypeDesc, '') AS payType, IFNULL(p.chrCheckCardNo, '') AS CardType,
          p.loc_no AS DEPT, IFNULL(l.bpname, '') AS `DEPARTMENT NAME'`,
          p.term_code AS TERMS, IFNULL(t.chrDescription, '') AS `TERMS DESCRIPTION`,
-         FORMAT(p.amount, 2) AS ` AMOUNT`,
+         FORMAT(p.amount, 2) AS AMOUNT,
          FORMAT(IFNULL((SELECT SUM(d.amount) FROM tblDrvReceipts d WHERE d.ticket_no = p.ticket_no AND d.rec_type = 'D'), 0), 2) AS DisCount,
          FORMAT(IFNULL((SELECT SUM(d.amount) FROM tblDrvReceipts d WHERE d.ticket_no = p.ticket_no), 0), 2) AS `TOTAL AMOUNT`
   FROM tblDrvReceipts p
   LEFT JOIN tblMstCustomer c ON c.cust_id = p.patr_no
   LEFT JOIN tblMstLocation l ON l.bp_no = p.loc_no
   LEFT JOIN tblMstTerms t ON t.chrTermsCode = p.term_code
-  WHERE p.ticket_no = chrTicketNo AND p.rec_type = 'P'
-  ORDER BY p.intKey;
+  WHERE p.ticket_no = chrTicketNo AND p.rec_type = 'P';
+  ALTER TABLE tmpReceiptPrintXR CHANGE AMOUNT ` AMOUNT` VARCHAR(20);
+  SELECT TicketID, BillingDate, BillingTime, CoopName, CoopAddr1, CoopAddr2, Driver, CustomerName, CustomerAddr1,
+         CustomerAddr2, CustomerCityStZip, DetailLine, TicketComment, payType, CardType, DEPT, `DEPARTMENT NAME'`,
+         TERMS, `TERMS DESCRIPTION`, ` AMOUNT`, DisCount, `TOTAL AMOUNT`
+  FROM tmpReceiptPrintXR ORDER BY intKey;
+  DROP TEMPORARY TABLE tmpReceiptPrintXR;
 END //
 
 -- Invoices not voided nor sent to the office yet.
