@@ -110,7 +110,10 @@ CREATE OR REPLACE PROCEDURE GetVoidInvoiceList()
 BEGIN
   SELECT d.ticket_no, MIN(d.sdate) AS sdate,
          CONCAT_WS(' ', TRIM(d.ticket_no), TRIM(CONCAT_WS(' ', TRIM(MAX(c.fname)), TRIM(MAX(c.lname)))),
-                   DATE_FORMAT(MIN(d.sdate), '%m/%d/%Y')) AS TicketDesc
+                   DATE_FORMAT(MIN(d.sdate), '%m/%d/%Y')) AS TicketDesc,
+         d.ticket_no AS `Display-Ticket #`,
+         CONCAT_WS(' ', TRIM(CONCAT_WS(' ', TRIM(MAX(c.fname)), TRIM(MAX(c.lname)))),
+                   DATE_FORMAT(MIN(d.sdate), '%m/%d/%Y')) AS `Display-TicketDesc`
   FROM tblDrvBillingDetail d LEFT JOIN tblMstCustomer c ON c.cust_id = d.patr_no
   WHERE d.void = 0 AND d.transmitd = 0
   GROUP BY d.ticket_no ORDER BY d.ticket_no;
@@ -130,7 +133,10 @@ CREATE OR REPLACE PROCEDURE GetVoidDeliveryDocumentList()
 BEGIN
   SELECT h.ticket_no, MIN(h.sdate) AS bdate,
          CONCAT_WS(' ', TRIM(h.ticket_no), TRIM(CONCAT_WS(' ', TRIM(MAX(c.fname)), TRIM(MAX(c.lname)))),
-                   DATE_FORMAT(MIN(h.sdate), '%m/%d/%Y')) AS TicketDesc
+                   DATE_FORMAT(MIN(h.sdate), '%m/%d/%Y')) AS TicketDesc,
+         h.ticket_no AS `Display-Ticket #`,
+         CONCAT_WS(' ', TRIM(CONCAT_WS(' ', TRIM(MAX(c.fname)), TRIM(MAX(c.lname)))),
+                   DATE_FORMAT(MIN(h.sdate), '%m/%d/%Y')) AS `Display-TicketDesc`
   FROM tblDrvDelDocHeader h LEFT JOIN tblMstCustomer c ON c.cust_id = h.patr_no
   WHERE h.void = 0 AND h.transmitd = 0
   GROUP BY h.ticket_no ORDER BY h.ticket_no;
@@ -149,7 +155,10 @@ CREATE OR REPLACE PROCEDURE GetVoidReceiptsList()
 BEGIN
   SELECT r.ticket_no, MIN(r.sdate) AS sdate,
          CONCAT_WS(' ', TRIM(r.ticket_no), TRIM(CONCAT_WS(' ', TRIM(MAX(c.fname)), TRIM(MAX(c.lname)))),
-                   FORMAT(SUM(r.amount), 2), DATE_FORMAT(MIN(r.sdate), '%m/%d/%Y')) AS TicketDesc
+                   FORMAT(SUM(r.amount), 2), DATE_FORMAT(MIN(r.sdate), '%m/%d/%Y')) AS TicketDesc,
+         r.ticket_no AS `Display-Ticket #`,
+         CONCAT_WS(' ', TRIM(CONCAT_WS(' ', TRIM(MAX(c.fname)), TRIM(MAX(c.lname)))),
+                   FORMAT(SUM(r.amount), 2), DATE_FORMAT(MIN(r.sdate), '%m/%d/%Y')) AS `Display-TicketDesc`
   FROM tblDrvReceipts r LEFT JOIN tblMstCustomer c ON c.cust_id = r.patr_no
   WHERE r.void = 0 AND r.transmitd = 0
   GROUP BY r.ticket_no ORDER BY r.ticket_no;
