@@ -309,9 +309,23 @@ namespace DevExpress.XtraReports.UI
         {
             get
             {
-                if (DataSource is DataSet ds) return DataMember.Length > 0 && ds.Tables.Contains(DataMember) ? ds.Tables[DataMember] : ds.Tables.Count > 0 ? ds.Tables[0] : null;
+                string member = DataMember.Length > 0 ? DataMember : BoundTable(Bands);
+                if (DataSource is DataSet ds) return ds.Tables.Contains(member) ? ds.Tables[member] : ds.Tables.Count > 0 ? ds.Tables[0] : null;
                 return DataSource as DataTable ?? (DataSource as DataView)?.Table;
             }
+        }
+
+        /// <summary>With no DataMember, the table the controls' bindings name ("Table.field").</summary>
+        static string BoundTable(IEnumerable<XRControl> controls)
+        {
+            foreach (var c in controls)
+            {
+                var b = c.DataBindings.FirstOrDefault(x => (x.DataMember ?? "").Contains('.'));
+                if (b != null) return b.DataMember.Substring(0, b.DataMember.IndexOf('.'));
+                string inner = BoundTable(c.Controls);
+                if (inner.Length > 0) return inner;
+            }
+            return "";
         }
 
         /// <summary>An empty bound table is filled once through the DataAdapter: an IDataAdapter fills the

@@ -36,20 +36,30 @@ Public Class TransferLoadTests
         Config.ShowShortCutKey = False
         Environment.SetEnvironmentVariable("SPOOL_ROOT", Spool)
         If Directory.Exists(Spool) Then Directory.Delete(Spool, True)
+        ' PrintArchive files into the base directory and the folder's name joined as they are; the
+        ' program's base directory ends in a separator and is its start-up path, the test host's is
+        ' neither, so here that name ("...DebugTransfers") is linked to the folder the re-print and
+        ' the void read (Transfers beside the start-up path).
+        Dim transfers As String = Path.Combine(Application.StartupPath, "Transfers")
+        Directory.CreateDirectory(transfers)
+        If Filed("Transfers") <> transfers & Path.DirectorySeparatorChar Then
+            Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("sh", "-c '[ -L ""$1"" ] || { rm -rf ""$1""; ln -s ""$2"" ""$1""; }' sh """ & Filed("Transfers").TrimEnd("/"c) & """ """ & transfers & """") With {.UseShellExecute = False})
+                p.WaitForExit()
+            End Using
+        End If
         For Each folder In {"Transfers", "BOL"}
-            For Each folderPath In {Path.Combine(Application.StartupPath, folder), Filed(folder)}
-                If Directory.Exists(folderPath) Then
-                    For Each f In Directory.GetFiles(folderPath, "Q20*", SearchOption.AllDirectories)
-                        File.Delete(f)
-                    Next
-                End If
-            Next
+            Dim folderPath As String = Path.Combine(Application.StartupPath, folder)
+            If Directory.Exists(folderPath) Then
+                For Each f In Directory.GetFiles(folderPath, "Q20*", SearchOption.AllDirectories)
+                    File.Delete(f)
+                Next
+            End If
         Next
     End Sub
 
     ''' <summary>The folder PrintArchive files into (the base directory and the name, as it joins them).</summary>
     Private Shared Function Filed(folder As String) As String
-        Return AppDomain.CurrentDomain.BaseDirectory & folder
+        Return AppDomain.CurrentDomain.BaseDirectory & folder & "/"
     End Function
 
     Private Shared Sub Cleanup()
@@ -142,9 +152,16 @@ Public Class TransferLoadTests
                End Function
     End Function
 
-    ''' <summary>A step that waits for the menu to be on top again (the screen it opened closed).</summary>
+    ''' <summary>
+    ''' A step that waits for the menu to be on top again (the screen it opened closed), seen on two
+    ''' ticks so that the screen's modal loop has ended before the menu is closed.
+    ''' </summary>
     Private Shared Function BackTo(menu As Form) As Func(Of Boolean)
-        Return Function() Application.OpenForms.Count = 1
+        Dim seen As Integer = 0
+        Return Function()
+                   seen = If(Application.OpenForms.Count = 1, seen + 1, 0)
+                   Return seen > 1
+               End Function
     End Function
 
     ''' <summary>Steps that enter quantities (and add the next item) on the transfer screen, then save.</summary>
@@ -182,12 +199,220 @@ Public Class TransferLoadTests
             Assert.Equal("Q20T00011", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'")))
             Assert.Equal("Q20T00011", Config.TransferID)
             ' Printed to the spool and filed in Transfers\.
-            Dim printed As String = File.ReadAllText(Directory.GetFiles(Path.Combine(Spool, Printer)).Single())
+            Dim printed As String = SpoolFiles().Single()
             Assert.Contains("INTER-COMPANY TRANSFER", printed)
             Assert.Contains("Q20 Gasoline", printed)
-            Assert.Single(Directory.GetFiles(Filed("Transfers"), "Q20T00011_Q01 - Transfer *.prn"))
+            Assert.Single(Directory.GetFiles(DocumentFolder("Transfers"), "Q20T00011_Q01 - Transfer *.prn"))
         Finally
             Cleanup()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ALineFlushIsRecordedOnTheTruckPrintedAndFiled()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnRecordLineFlushPumpAround")}
+                steps.AddRange(TicketSteps({"40"}))
+                steps.Add(BackTo(menu))
+                ' The driver Q01 (no destination: the product goes round to where it came from), item Q20A.
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q20A"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            ' A line flush (LFH) from and to the truck: into the truck counts negative; the inventory stays.
+            Assert.Equal(-40D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20A' AND from_loc = 'Q01' AND to_loc = 'Q01' AND to_sub_loc = 'LFH' AND tran_type = 'LFH'")))
+            Assert.Null(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01'"))
+            Assert.Contains("LINE FLUSH/PUMP AROUND", SpoolFiles().Single())
+            Assert.Single(Directory.GetFiles(DocumentFolder("Transfers"), "Q20T00011_Q01 - Line Flush *.prn"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AWrittenTransferIsReprintedFromTransfers()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket")}
+                steps.AddRange(TicketSteps({"12"}))
+                steps.Add(ClickMenu(menu, "btnReprintTransferTicket"))
+                steps.Add(Closed("Transfer Ticket reprint complete"))
+                steps.Add(BackTo(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q02", "Q20A", "Q20T00011"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            ' The filed copy, marked as a re-print, goes to the printer again.
+            Dim printed = SpoolFiles()
+            Assert.Equal(2, printed.Length)
+            Assert.DoesNotContain("*****RE-PRINT*****", printed(0))
+            Assert.Contains("*****RE-PRINT*****", printed(1))
+            Assert.Contains("INTER-COMPANY TRANSFER", printed(1))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ALineFlushIsVoidedWithItsMeterRecordAndFiledUnderVoid()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnRecordLineFlushPumpAround")}
+                steps.AddRange(TicketSteps({"7"}))
+                ' The line flush's meter reading (as a metered line flush keeps it), then 6 Void Line Flush.
+                steps.Add(Function()
+                              If Application.OpenForms.Count > 1 Then Return False
+                              StandIn.Execute("INSERT INTO tblMeterRecord (TicketNo, Type, ItemID, EndGallons) VALUES ('Q20T00011', 'LFT', 'Q20A', 7)")
+                              Return True
+                          End Function)
+                steps.Add(ClickMenu(menu, "btnVoidLineFlushTicket"))
+                steps.Add(Closed("voids complete"))
+                steps.Add(BackTo(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q20A", "Q20T00011"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND void = 1")))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE TicketNo = 'Q20T00011'")))
+            ' Moved into Transfers\Void with the VOID banner and printed so.
+            Assert.Empty(Directory.GetFiles(DocumentFolder("Transfers"), "Q20T00011_*"))
+            Dim voided As String = Directory.GetFiles(Path.Combine(DocumentFolder("Transfers"), "Void"), "Q20T00011_Q01 - Line Flush *.prn").Single()
+            Assert.Contains("*****VOID*****", File.ReadAllText(voided))
+            Dim printed = SpoolFiles()
+            Assert.Equal(2, printed.Length)
+            Assert.Contains("*****VOID*****", printed(1))
+        Finally
+            StandIn.Execute("DELETE FROM tblMeterRecord WHERE TicketNo LIKE 'Q20%'")
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ATransferWithNoQuantityGivesTheNotANumberMessage()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket")}
+                steps.AddRange(TicketSteps({""}))
+                ' Still on the screen after the message: closing it asks whether to drop the transfer.
+                steps.Add(Function()
+                              Dim t = Shown(Of Energy_Trac.TransferTicketWrite)()
+                              If t Is Nothing OrElse Application.OpenForms.Count > 2 Then Return False
+                              t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnClose").PerformClick()))
+                              Return True
+                          End Function)
+                steps.Add(BackTo(menu))
+                Dim texts = Drive(menu, {DialogResult.OK, DialogResult.Yes}, {"Q01", "Q02", "Q20A"}, steps.ToArray())
+                Assert.Equal("The quantity is not a number. If there is no amount required, enter a zero. Please try again.", texts(0))
+                Assert.StartsWith("The transfer data has not been saved.", texts(1))
+            End Using
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no LIKE 'Q20%'")))
+            Assert.Empty(SpoolFiles())
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TwoProductsAreLoadedAtTheBulkPlantAndTheBillOfLadingPrintedAndFiled()
+        Prepare()
+        StandIn.Execute("INSERT INTO tblTankInventory (chrDriverID, item_no, end_inv) VALUES ('Q01', 'Q20A', 100)")
+        Try
+            Using menu As New Energy_Trac.MenuLoadFuel
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnLoadTankwagon"), AddItem(), LoadAndSave()}
+                steps.Add(BackTo(menu))
+                ' Bulk plant Q02, item Q20B added to the truck; the save is confirmed.
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q02", "Q20B"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            ' Q20A: 100 on the truck, 500 loaded, 20 returned; Q20B new, 300 loaded.
+            Assert.Equal("100.00 500.00 20.00 580.00 Q02 Q20L00011", CStr(Scalar("SELECT CONCAT_WS(' ', beg_inv, loaded, returned, end_inv, bp_no, ticket_no) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
+            Assert.Equal(300D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
+            Assert.Equal("Q02", CStr(Scalar("SELECT bp_no FROM tblBillOfLading WHERE ticket_no = 'Q20L00011' AND chrDriverID = 'Q01'")))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblBillOfLadingDetail WHERE ticket_no = 'Q20L00011'")))
+            Assert.Equal("Q20L00011", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")))
+            ' Printed and filed as PDF in BOL\.
+            Dim printed As String = SpoolFiles().Single()
+            Assert.Contains("BILL OF LADING", printed)
+            Assert.Contains("Q20 Gasoline", printed)
+            Assert.Contains("UN1202, Diesel Fuel, 3, PG III", printed)
+            Assert.Single(Directory.GetFiles(DocumentFolder("BOL"), "Q20L00011_Q02 - Bill of Lading *.pdf"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ABillOfLadingIsListedAndReprintedFromBOL()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuLoadFuel
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnLoadTankwagon"), AddItem(), LoadAndSave()}
+                steps.Add(ClickMenu(menu, "btnReprintBillOfLading"))
+                steps.Add(Closed("Bill of Lading reprint complete"))
+                steps.Add(BackTo(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q02", "Q20B", "Q20L00011"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            ' A PDF goes to the printer only when it is one of the installed printers.
+            Dim installed As Boolean = Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(Printer)
+            Assert.Equal(If(installed, 2, 1), SpoolFiles().Length)
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ''' <summary>The load screen's Add: item Q20B onto the truck.</summary>
+    Private Shared Function AddItem() As Func(Of Boolean)
+        Return Function()
+                   Dim t = Shown(Of Energy_Trac.TankwagonLoadViaBulkPlant)()
+                   If t Is Nothing OrElse Application.OpenForms.Count > 2 OrElse CType(Member(t, "grdInventory"), Object).DataSource Is Nothing Then Return False
+                   t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnAdd").PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>The loaded and returned amounts entered in the grid (Q20A 500 and 20, Q20B 300), then Save/Print.</summary>
+    Private Shared Function LoadAndSave() As Func(Of Boolean)
+        Return Function()
+                   Dim t = Shown(Of Energy_Trac.TankwagonLoadViaBulkPlant)()
+                   If t Is Nothing OrElse Application.OpenForms.Count > 2 Then Return False
+                   Dim table As DataTable = CType(CType(Member(t, "grdInventory"), Object).DataSource, DataTable)
+                   If table.Select("[Item No] = 'Q20B'").Length = 0 Then Return False
+                   For Each row As DataRow In table.Rows
+                       Select Case Trim(CStr(row("Item No")))
+                           Case "Q20A"
+                               row("Loaded") = 500D
+                               row("Returned") = 20D
+                           Case "Q20B"
+                               row("Loaded") = 300D
+                       End Select
+                   Next
+                   t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnSave").PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A step that closes the re-print/void screen once its message reads the text.</summary>
+    Private Shared Function Closed(text As String) As Func(Of Boolean)
+        Return Function()
+                   Dim v = Shown(Of Energy_Trac.InvoiceVoid)()
+                   If v Is Nothing OrElse Application.OpenForms.Count > 2 OrElse Not CType(Member(v, "lblVoidMessage"), Control).Text.Contains(text) Then Return False
+                   v.BeginInvoke(New MethodInvoker(Sub() Member(v, "btnClose").PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>The documents the printer got, oldest first.</summary>
+    Private Shared Function SpoolFiles() As String()
+        Dim folder As String = Path.Combine(Spool, Printer)
+        If Not Directory.Exists(folder) Then Return {}
+        Return Directory.GetFiles(folder).OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
+    End Function
+
+    ''' <summary>A job's document folder beside the start-up path.</summary>
+    Private Shared Function DocumentFolder(name As String) As String
+        Return Path.Combine(Application.StartupPath, name)
+    End Function
 End Class
