@@ -355,9 +355,13 @@ Public Class TransferLoadTests
                 Dim texts = Drive(menu, {DialogResult.Yes}, {"Q02", "Q20B", "Q20L00011"}, steps.ToArray())
                 Assert.Equal({"Is this information correct?"}, texts)
             End Using
-            ' A PDF goes to the printer only when it is one of the installed printers.
+            ' A PDF goes to the printer (as it was filed) only when it is one of the installed printers.
             Dim installed As Boolean = Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(Printer)
             Assert.Equal(If(installed, 2, 1), SpoolFiles().Length)
+            If installed Then
+                Dim bol As String = Directory.GetFiles(DocumentFolder("BOL"), "Q20L00011_Q02 - Bill of Lading *.pdf").Single()
+                Assert.Equal(File.ReadAllBytes(bol), File.ReadAllBytes(Directory.GetFiles(Path.Combine(Spool, Printer)).OrderBy(Function(f) f).Last()))
+            End If
         Finally
             Cleanup()
         End Try
