@@ -8,7 +8,10 @@ Imports System.Windows.Forms
 Public Class BeginDayTests
     Implements IClassFixture(Of StandIn)
 
-    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID"}
+    ''' <summary>The billing date of the checklist tests, one no other area uses (the checklists are one a day).</summary>
+    Friend Shared ReadOnly Day17 As New Date(2017, 1, 17)
+
+    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID", "lp_item1", "e_sign_lp_piping_Check", "e_sign_daily_month_check", "DevXpress Reports"}
 
     ''' <summary>The program's configuration (its module Startup is not public).</summary>
     Friend Shared ReadOnly Property objConfiguration As RenroRia.clsConfiguration
@@ -127,6 +130,7 @@ Public Class BeginDayTests
     Public Sub AClosedDayRefusesTheLastBillingDateAgainAndKeepsTheChecklistsClosed()
         KeepingSettings(
             Sub()
+                SetSettings("bill_date", Date.Today.ToString("MM/dd/yyyy"), "begin_day", "F", "end_day", "T")
                 With objConfiguration
                     .BillingDate = Date.Today : .OdometerReading = "1000" : .BeginDay = "F" : .EndDay = "T" : .MeterReconcilation = "N"
                 End With
@@ -178,9 +182,9 @@ Public Class BeginDayTests
         Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
         KeepingSettings(
             Sub()
-                SetSettings("bill_date", Date.Today.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_vip", "Y", "Printer Name", "N17Printer")
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_vip", "Y", "Printer Name", "N17Printer")
                 StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'N17'")
-                Dim pdf As String = Path.Combine(Application.StartupPath, "VehInspection", objConfiguration.ValidateFileName("Vehicle Inspection " & Date.Today.ToShortDateString.Replace("/", "~") & ".pdf"))
+                Dim pdf As String = Path.Combine(Application.StartupPath, "VehInspection", objConfiguration.ValidateFileName("Vehicle Inspection " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
                 If File.Exists(pdf) Then File.Delete(pdf)
                 If Directory.Exists(spool) Then Directory.Delete(spool, True)
                 Try
@@ -197,7 +201,7 @@ Public Class BeginDayTests
                     Dim texts = RunMenu("btnVehicleInspection", screens, "Yes")
 
                     Assert.Equal({"Are you sure this information is correct?"}, texts)
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = CURDATE() AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = '2017-01-17' AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
                     Assert.Equal("T17", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'truckID'"))
                     Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Driversign.jpeg")))
                     Assert.True(File.Exists(pdf))
@@ -264,5 +268,156 @@ Public Class BeginDayTests
             StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
             StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no = 'N17'")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RouteListPrintsTheDaysStopsToThePrinter()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17routes")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, fname) VALUES ('N17C4', 'Northcott', 'Nell')")
+        StandIn.Execute("INSERT INTO tblMstRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd, ddgal, ddkfac, dmcoun, deladdr, specinstructions, bp_no) VALUES ('N17', 'A', 'N4', 1, 'N17C4', 1, 500, 2400, 180.5, 4.25, 'NORTH', '17 Birch Lane', 'Dog in yard', 'N17')")
+        StandIn.Execute("DELETE FROM tblDriverRoutes")
+        StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd) VALUES ('N17', 'A', 'N4', 1, 'N17C4', 1, 500, 2400)")
+        If Directory.Exists(spool) Then Directory.Delete(spool, True)
+        KeepingSettings(
+            Sub()
+                SetSettings("Printer Name", "N17Printer")
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.DegreeDayRouteViewPrint), Sub(f)
+                                                                           ClickBar(f, "btnPrint")
+                                                                           f.Close()
+                                                                       End Sub}}
+                    ' No: the route list without the delivery addresses and special instructions.
+                    Dim texts = RunMenu("btnRouteViewPrint", screens, "No")
+
+                    Assert.Equal({"Do you want to print delivery addresses" & vbCrLf & "and special instructions?"}, texts)
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Dim text As String = File.ReadAllText(printed(0))
+                    Assert.Contains("N17C4", text)
+                    Assert.Contains("Northcott Nell", text)
+                    Assert.Contains("180.5", text)
+                    Assert.DoesNotContain("Birch Lane", text)
+                Finally
+                    StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LPHosePipingCheckIsSavedSignedPrintedAndFiled()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17hose")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        KeepingSettings(
+            Sub()
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "lp_item1", "N17LP", "e_sign_lp_piping_Check", "Y", "Printer Name", "N17Printer")
+                StandIn.Execute("DELETE FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0", Day17)
+                Dim pdf As String = Path.Combine(Application.StartupPath, "HosePipeCheck", objConfiguration.ValidateFileName("HosePipe Check " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
+                If File.Exists(pdf) Then File.Delete(pdf)
+                If Directory.Exists(spool) Then Directory.Delete(spool, True)
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.PerformLPHosePipingSystemCheck), Sub(f)
+                                                                                 Field(f, "txtTruckTankNumber").Text = "TT17"
+                                                                                 Field(f, "txtDateTested").Text = "03/01/2016"
+                                                                                 Field(f, "txtHoseAssemblyIdNumber").Text = "HA-17"
+                                                                                 DirectCast(Field(f, "radOkDefect01"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 1
+                                                                                 Field(f, "txtExplain01").Text = "Cover worn"
+                                                                                 DirectCast(Field(f, "radOkDefect02"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 0
+                                                                                 ClickBar(f, "btnSave")
+                                                                             End Sub},
+                        {GetType(Energy_Trac.eSignature), AddressOf Sign}}
+                    Dim texts = RunMenu("btnLPHosePipingCheck", screens, "Yes")
+
+                    Assert.Equal({"Are you sure this information is correct?"}, texts)
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0 AND TRIM(trcktnknum) = 'TT17' AND TRIM(hoseidnum) = 'HA-17' AND delhose1o = 0 AND delhose1d = 1 AND delhose1ex = 'Cover worn' AND delhose2o = 1 AND delhose2d = 0", Day17)))
+                    Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Person Performing Inspectionsign.jpeg")))
+                    Assert.True(File.Exists(pdf))
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Assert.Contains("TT17", File.ReadAllText(printed(0)))
+                    Assert.Contains("Cover worn", File.ReadAllText(printed(0)))
+                Finally
+                    StandIn.Execute("DELETE FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0", Day17)
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LPPerTransferDailyMonthlyCheckListIsSavedSignedPrintedAndFiled()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17lpcheck")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        KeepingSettings(
+            Sub()
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "lp_item1", "N17LP", "e_sign_daily_month_check", "Y", "Printer Name", "N17Printer")
+                StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
+                Dim pdf As String = Path.Combine(Application.StartupPath, "LPCheck", objConfiguration.ValidateFileName("LPCheck " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
+                If File.Exists(pdf) Then File.Delete(pdf)
+                If Directory.Exists(spool) Then Directory.Delete(spool, True)
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.LPPerTransferDailyMonthlyCheckList), Sub(f)
+                                                                                     DirectCast(Field(f, "chkVerify1"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     DirectCast(Field(f, "chkVerify3"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     ' Leaving the page saves it; the save writes the page shown.
+                                                                                     ClickBar(f, "btnDailyMonthly")
+                                                                                     DirectCast(Field(f, "chkVerify6"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     DirectCast(Field(f, "chkVerify9"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                     ClickBar(f, "btnSave")
+                                                                                 End Sub},
+                        {GetType(Energy_Trac.eSignature), AddressOf Sign}}
+                    Dim texts = RunMenu("btnLPCheckList", screens, "Yes")
+
+                    Assert.Equal({"Are you sure this information is correct?"}, texts)
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblTranDayMonthInspection WHERE location = 'N17' AND DATE(currentdate) = @p0 AND pertrans1 = 1 AND pertrans2 = 0 AND pertrans3 = 1 AND daily = 1 AND monthly1 = 0 AND monthly3 = 1", Day17)))
+                    Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Completedsign.jpeg")))
+                    Assert.True(File.Exists(pdf))
+                    Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
+                    Assert.Single(printed)
+                    Assert.Contains("Date of Inspection: " & Day17.ToString("MM/dd/yyyy"), File.ReadAllText(printed(0)))
+                Finally
+                    StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutReportsTheRouteListGoesAsTextWithTheDeliveryAddressesAsked()
+        Dim spool As String = Path.Combine(Path.GetTempPath(), "N17routetext")
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
+        StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, fname) VALUES ('N17C5', 'Norris', 'Noel')")
+        StandIn.Execute("INSERT INTO tblMstRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd, deladdr, specinstructions, bp_no) VALUES ('N17', 'A', 'N5', 1, 'N17C5', 2, 250, 1900, '5 Cedar Court', 'Call ahead', 'N17')")
+        StandIn.Execute("DELETE FROM tblDriverRoutes")
+        StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, dmrtpr, rmrte, dmrtsq, dmpat, dmtank, dmtsze, dmndd) VALUES ('N17', 'A', 'N5', 1, 'N17C5', 2, 250, 1900)")
+        If Directory.Exists(spool) Then Directory.Delete(spool, True)
+        KeepingSettings(
+            Sub()
+                SetSettings("Printer Name", "N17Printer", "DevXpress Reports", "N")
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.DegreeDayRouteViewPrint), Sub(f)
+                                                                           ClickBar(f, "btnPrint")
+                                                                           f.Close()
+                                                                       End Sub}}
+                    RunMenu("btnRouteViewPrint", screens, "Yes")
+
+                    Dim text As String = File.ReadAllText(Directory.GetFiles(Path.Combine(spool, "N17Printer")).Single())
+                    Assert.Contains("ROUTE LIST", text)
+                    Assert.Contains("Norris Noel", text)
+                    Assert.Contains("5 Cedar Court", text)
+                    Assert.Contains("Call ahead", text)
+                Finally
+                    StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
+                    StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id LIKE 'N17%'")
+                    Environment.SetEnvironmentVariable("SPOOL_ROOT", Nothing)
+                End Try
+            End Sub)
     End Sub
 End Class
