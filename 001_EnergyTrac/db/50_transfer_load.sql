@@ -81,9 +81,17 @@ BEGIN
   GROUP BY ticket_no ORDER BY ticket_no DESC;
 END //
 
--- Voids a transfer of the billing date.
+-- Voids a transfer of the billing date; what a transfer (TRN) moved on or off the driver's truck
+-- is put back (each line's quantity as UpdateTransferInventory took it).
 CREATE OR REPLACE PROCEDURE UpdateVoidedTransfers(IN chrTicketID CHAR(9), IN dtBillingDate DATETIME, IN chrDriverID CHAR(3))
 BEGIN
+  UPDATE tblTankInventory i
+         JOIN (SELECT t.item_no, SUM(t.quantity) AS quantity FROM tblDrvTransfers t
+               WHERE t.ticket_no = chrTicketID AND DATE(t.tdate) = DATE(dtBillingDate) AND t.void = 0
+                 AND t.tran_type = 'TRN' AND (t.from_loc = chrDriverID OR t.to_loc = chrDriverID)
+               GROUP BY t.item_no) v ON v.item_no = i.item_no
+  SET i.transferred = i.transferred - v.quantity, i.end_inv = i.end_inv + v.quantity
+  WHERE i.chrDriverID = chrDriverID;
   UPDATE tblDrvTransfers SET void = 1 WHERE ticket_no = chrTicketID AND DATE(tdate) = DATE(dtBillingDate);
 END //
 

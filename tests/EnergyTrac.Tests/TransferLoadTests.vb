@@ -289,6 +289,26 @@ Public Class TransferLoadTests
     End Sub
 
     <Fact>
+    Public Sub AVoidedTransferPutsBackWhatItTookOffTheTruck()
+        Prepare()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket")}
+                steps.AddRange(TicketSteps({"100"}))
+                steps.Add(ClickMenu(menu, "btnVoidTransferTicket"))
+                steps.Add(Closed("voids complete"))
+                steps.Add(BackTo(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q02", "Q20A", "Q20T00011"}, steps.ToArray())
+                Assert.Equal({"Is this information correct?"}, texts)
+            End Using
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND void = 1")))
+            Assert.Equal("0.00 0.00", CStr(Scalar("SELECT CONCAT_WS(' ', transferred, end_inv) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ATransferWithNoQuantityGivesTheNotANumberMessage()
         Prepare()
         Try
