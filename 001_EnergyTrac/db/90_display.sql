@@ -60,18 +60,18 @@ END //
 
 -- ---- Customer info ----
 
--- Bookings at a location ('*' every location), kept in tblViewTempTs1 for the bookings report.
+-- Bookings at a location ('*' every location), kept in tblViewTempTs1 for the bookings report
+-- (its typed table holds the location number, 10 characters at most).
 CREATE OR REPLACE PROCEDURE GetCustomerBookingsView(IN chrDriverID CHAR(3), IN chrLocation CHAR(3))
 BEGIN
   DELETE FROM tblViewTempTs1;
   INSERT INTO tblViewTempTs1 (`Cust #`, `Item#`, Description, Location, term, BkdAmt, AmtDel, PpdAmt, Used)
-  SELECT b.cust_id, b.initm, i.indesc, CONCAT_WS(' ', TRIM(b.bp_no), TRIM(l.bpname)),
+  SELECT b.cust_id, b.initm, i.indesc, TRIM(b.bp_no),
          CONCAT_WS(' ', TRIM(b.term), TRIM(t.chrDescription)),
          FORMAT(IFNULL(b.BkdAmt, 0), 2), FORMAT(IFNULL(b.AmtDel, 0), 2),
          FORMAT(IFNULL(b.PpdAmt, 0), 2), FORMAT(IFNULL(b.Used, 0), 2)
   FROM tblMstBookings b
   LEFT JOIN tblMstItemMaster1 i ON i.initm = b.initm
-  LEFT JOIN tblMstLocation l ON l.bp_no = b.bp_no
   LEFT JOIN tblMstTerms t ON t.chrTermsCode = b.term
   WHERE TRIM(chrLocation) IN ('', '*') OR b.bp_no = chrLocation
   ORDER BY b.cust_id, b.initm;
@@ -235,11 +235,6 @@ BEGIN
   ORDER BY h.bdate DESC, h.ticket_no DESC;
 END //
 
-CREATE OR REPLACE PROCEDURE GetCustomerSalesViewTicket(IN chrCustomerID CHAR(15))
-BEGIN
-  SELECT DISTINCT h.ticket_no AS `Ticket #` FROM tblDrvBillingHeader h
-  WHERE h.patr_no = chrCustomerID ORDER BY h.ticket_no DESC;
-END //
 
 CREATE OR REPLACE PROCEDURE GetCustomerSalesViewComment(IN chrCustomerID CHAR(15))
 BEGIN

@@ -1,8 +1,8 @@
 Imports RenroRia
 
 ''' <summary>
-''' The customer history view, opened from the customer search for the customer chosen there
-''' (objConfiguration.ListReturnValue): the customer's tickets, their items and their comments.
+''' The customer history view, opened with the customer search (as "CustomerInquireInv") for the customer chosen
+''' before it (objConfiguration.ListReturnValue): the customer's tickets, their items and their comments.
 ''' </summary>
 Public Class CustomerHistory
 

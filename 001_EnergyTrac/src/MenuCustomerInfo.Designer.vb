@@ -33,6 +33,7 @@ Partial Class MenuCustomerInfo
         Me.btnViewBookings = New DevExpress.XtraEditors.SimpleButton()
         Me.btnViewSplits = New DevExpress.XtraEditors.SimpleButton()
         Me.btnViewSpecialPricing = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnViewHistory = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -82,7 +83,7 @@ Partial Class MenuCustomerInfo
         '
         Me.barDockControlBottom.CausesValidation = False
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 527)
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 567)
         Me.barDockControlBottom.Size = New System.Drawing.Size(784, 0)
         '
         'barDockControlLeft
@@ -90,14 +91,14 @@ Partial Class MenuCustomerInfo
         Me.barDockControlLeft.CausesValidation = False
         Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
         Me.barDockControlLeft.Location = New System.Drawing.Point(0, 65)
-        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 462)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 502)
         '
         'barDockControlRight
         '
         Me.barDockControlRight.CausesValidation = False
         Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
         Me.barDockControlRight.Location = New System.Drawing.Point(784, 65)
-        Me.barDockControlRight.Size = New System.Drawing.Size(0, 462)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 502)
         '
         'lblTitle
         '
@@ -178,17 +179,32 @@ Partial Class MenuCustomerInfo
         Me.btnViewSpecialPricing.TabStop = False
         Me.btnViewSpecialPricing.Text = "  View Customer Special Pricing"
         '
+        'btnViewHistory
+        '
+        Me.btnViewHistory.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.btnViewHistory.Appearance.Options.UseFont = True
+        Me.btnViewHistory.Appearance.Options.UseTextOptions = True
+        Me.btnViewHistory.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.btnViewHistory.Location = New System.Drawing.Point(36, 480)
+        Me.btnViewHistory.LookAndFeel.SkinName = "Office Silver"
+        Me.btnViewHistory.Name = "btnViewHistory"
+        Me.btnViewHistory.Size = New System.Drawing.Size(344, 57)
+        Me.btnViewHistory.TabIndex = 10
+        Me.btnViewHistory.TabStop = False
+        Me.btnViewHistory.Text = "  View Customer History"
+        '
         'MenuCustomerInfo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(784, 527)
+        Me.ClientSize = New System.Drawing.Size(784, 567)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.btnViewAccount)
         Me.Controls.Add(Me.btnViewNotes)
         Me.Controls.Add(Me.btnViewBookings)
         Me.Controls.Add(Me.btnViewSplits)
         Me.Controls.Add(Me.btnViewSpecialPricing)
+        Me.Controls.Add(Me.btnViewHistory)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
@@ -218,4 +234,5 @@ Partial Class MenuCustomerInfo
     Friend WithEvents btnViewBookings As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnViewSplits As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnViewSpecialPricing As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnViewHistory As DevExpress.XtraEditors.SimpleButton
 End Class

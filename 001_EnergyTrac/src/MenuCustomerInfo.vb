@@ -3,7 +3,7 @@ Imports RenroRia
 ''' <summary>
 ''' The customer information menu of Display Files. Each button opens the data viewer (FuelTax)
 ''' with its selection name; the account and the notes are a customer's, picked first from the
-''' customer list.
+''' customer list; the history is the chosen customer's, opened with the customer search.
 ''' </summary>
 Public Class MenuCustomerInfo
 
@@ -14,6 +14,7 @@ Public Class MenuCustomerInfo
             btnViewBookings.Text = " 3 - " & btnViewBookings.Text
             btnViewSplits.Text = " 4 - " & btnViewSplits.Text
             btnViewSpecialPricing.Text = " 5 - " & btnViewSpecialPricing.Text
+            btnViewHistory.Text = " 6 - " & btnViewHistory.Text
             btnClose.Caption = "Esc - " & btnClose.Caption
         End If
     End Sub
@@ -25,6 +26,7 @@ Public Class MenuCustomerInfo
             If e.KeyCode = Keys.D3 Or e.KeyCode = Keys.NumPad3 Then btnViewBookings.PerformClick()
             If e.KeyCode = Keys.D4 Or e.KeyCode = Keys.NumPad4 Then btnViewSplits.PerformClick()
             If e.KeyCode = Keys.D5 Or e.KeyCode = Keys.NumPad5 Then btnViewSpecialPricing.PerformClick()
+            If e.KeyCode = Keys.D6 Or e.KeyCode = Keys.NumPad6 Then btnViewHistory.PerformClick()
             If e.KeyCode = Keys.Escape Then btnClose.PerformClick()
         End If
     End Sub
@@ -84,6 +86,25 @@ Public Class MenuCustomerInfo
 
     Private Sub btnViewSpecialPricing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpecialPricing.Click
         ShowView("View Special Pricing")
+    End Sub
+
+    ''' <summary>
+    ''' The chosen customer's history opens with the customer search (CustomerSearch_Load, under
+    ''' the name "CustomerInquireInv"); the name is cleared again so the next search opens alone.
+    ''' </summary>
+    Private Sub btnViewHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewHistory.Click
+        Dim frmSearch As New CustomerSearch
+        Try
+            If Not SelectCustomer() Then Exit Sub
+            objConfiguration.EditFormName = "CustomerInquireInv"
+            frmSearch.ShowInTaskbar = False
+            frmSearch.ShowDialog()
+        Catch ex As Exception
+            Energy_Trac.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            objConfiguration.EditFormName = ""
+            frmSearch.Dispose()
+        End Try
     End Sub
 
     Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick

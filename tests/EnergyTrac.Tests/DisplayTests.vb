@@ -214,7 +214,7 @@ Public Class DisplayTests
     End Sub
 
     <Fact>
-    Public Sub CustomerBookingsAtTheChosenLocationSplitsAndSpecialPricesShowAndSpecialPricesPrint()
+    Public Sub CustomerBookingsAtTheChosenLocationSplitsAndSpecialPricesShowAndBookingsAndSpecialPricesPrint()
         Dim views As New Dictionary(Of String, DataTable), messages As New List(Of String)
         Using menu As New Energy_Trac.MenuCustomerInfo
             For Each button In {"btnViewBookings", "btnViewSplits", "btnViewSpecialPricing"}
@@ -235,6 +235,7 @@ Public Class DisplayTests
         Assert.True(Has(views("btnViewSplits"), "Bob Uxley"))
         Assert.True(Has(views("btnViewSpecialPricing"), "2.8990"))
         Assert.Contains("Bob Uxley", Spooled("ViewSpecialPricingReport"))
+        Assert.Contains("U27 Heating Oil", Spooled("ViewCustomerBookingsReport"))
     End Sub
 
     <Fact>
@@ -328,23 +329,39 @@ Public Class DisplayTests
     End Sub
 
     <Fact>
-    Public Sub CustomerHistoryShowsTheCustomersTicketsItemsAndComments()
+    Public Sub CustomerHistoryOpensWithTheSearchForTheChosenCustomer()
         Dim tickets As DataTable = Nothing, items As DataTable = Nothing, comments As DataTable = Nothing
-        SetConfig("ListReturnValue", "U27A")
-        Using history As New Energy_Trac.CustomerHistory
-            Drive(Sub() history.ShowDialog(),
+        Dim title As String = Nothing, searched As Boolean
+        Dim read = Sub(history As Form)
+                       title = DirectCast(Part(history, "lblTitle"), Control).Text
+                       tickets = Rows(history, "grdView")
+                       items = Rows(history, "grdItems")
+                       comments = Rows(history, "grdComments")
+                       history.Close()
+                   End Sub
+        Using menu As New Energy_Trac.MenuCustomerInfo
+            Press(menu, "btnViewHistory",
                   Sub(f)
-                      If TypeOf f Is Energy_Trac.CustomerHistory Then
-                          tickets = Rows(f, "grdView")
-                          items = Rows(f, "grdItems")
-                          comments = Rows(f, "grdComments")
-                          CloseForm(f)
+                      If TypeOf f Is Energy_Trac.Lookup Then
+                          Pick(f, "U27A")
+                      ElseIf TypeOf f Is Energy_Trac.CustomerHistory Then
+                          read(f)
+                      ElseIf TypeOf f Is Energy_Trac.CustomerSearch Then
+                          searched = True
+                          For Each history In Application.OpenForms.OfType(Of Energy_Trac.CustomerHistory)().ToList()
+                              read(history)
+                          Next
+                          f.Close()
                       End If
                   End Sub, New List(Of String))
         End Using
+        Assert.True(searched)
+        Assert.Equal("Customer History: U27A", title)
         Assert.True(Has(tickets, "U27000001"))
         Assert.True(Has(items, "U27 Heating Oil"))
         Assert.True(Has(comments, "U27 left at door"))
+        ' The name is cleared, so the next customer search opens without a history.
+        Assert.Equal("", Config.GetType().GetProperty("EditFormName").GetValue(Config, Nothing))
     End Sub
 
     <Fact>
