@@ -38,6 +38,8 @@ END //
 CREATE OR REPLACE PROCEDURE GetDriverRouteList()
 BEGIN
   SELECT CONCAT_WS(' ', r.rmrte, r.dmrtsq, r.dmpat, c.lname, c.fname) AS route,
+         CONCAT_WS(' ', r.rmrte, r.dmrtsq) AS `Display-Route`,
+         CONCAT_WS(' ', r.dmpat, TRIM(c.fname), TRIM(c.lname)) AS `Display-Customer`,
          r.dmdriv, r.dmrtpr, r.rmrte, r.dmrtsq, r.dmpat, r.dmtank, r.dmtsze, r.dmcomm, r.dmndd,
          c.lname, c.fname
   FROM tblDriverRoutes r LEFT JOIN tblMstCustomer c ON c.cust_id = r.dmpat

@@ -93,6 +93,9 @@ Public Class FuelTax
         drLoc("bp_no") = "*"
         drLoc("bpname") = "All Locations"
         tblLocations.Rows.InsertAt(drLoc, 0)
+        ' The list shows its "Display-" columns.
+        tblLocations.Columns.Add("Display-Location", GetType(String), "bp_no")
+        tblLocations.Columns.Add("Display-Name", GetType(String), "bpname")
         Using frmLookup As New Lookup
             frmLookup.LookupDataTable = tblLocations
             frmLookup.DisplayMember = "bpname"

@@ -34,6 +34,9 @@ Public Class MenuCertificates
             Dim tblDocuments As New DataTable
             tblDocuments.Columns.Add("Document")
             tblDocuments.Columns.Add("Path")
+            ' The list shows its "Display-" columns.
+            tblDocuments.Columns.Add("Display-Document", GetType(String), "Document")
+            tblDocuments.Columns.Add("Display-File", GetType(String), "Path")
             If Trim(strFolder) <> "" AndAlso Directory.Exists(strFolder) Then
                 For Each strFile As String In Directory.GetFiles(strFolder)
                     tblDocuments.Rows.Add(Path.GetFileNameWithoutExtension(strFile), strFile)

@@ -39,6 +39,9 @@ Public Class MenuCustomerInfo
         Using objCustomer As New clsCustomer, frmLookup As New Lookup
             If Not objCustomer.Customer_GetList("", dsCustomerList, strErrMsg) Then Throw New Exception(strErrMsg)
             If dsCustomerList.Tables("CustomerList").Rows.Count = 0 Then Throw New Exception("No Data Found.")
+            ' The list shows its "Display-" columns.
+            dsCustomerList.Tables("CustomerList").Columns.Add("Display-Customer #", GetType(String), "cust_id")
+            dsCustomerList.Tables("CustomerList").Columns.Add("Display-Customer Name", GetType(String), "[Customer Name]")
             frmLookup.LookupDataTable = dsCustomerList.Tables("CustomerList")
             frmLookup.DisplayMember = "Customer Name"
             frmLookup.ValueMember = "cust_id"

@@ -16,6 +16,9 @@ Public Class TankWagonInventory
                 grdView.DataSource = dsInventory.Tables("InventoryList")
                 grdItems.DataSource = dsInventory.Tables("tblInventory")
                 grvView.BestFitColumns()
+                grvItems.Columns("chrItemID").Caption = "Item No"
+                grvItems.Columns("chrItemDesc").Caption = "Description"
+                grvItems.Columns("decQuantity").Caption = "Quantity"
                 grvItems.BestFitColumns()
             Catch ex As Exception
                 Energy_Trac.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
