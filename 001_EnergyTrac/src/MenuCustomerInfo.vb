@@ -93,20 +93,20 @@ Public Class MenuCustomerInfo
 
     ''' <summary>
     ''' The chosen customer's history opens with the customer search (CustomerSearch_Load, under
-    ''' the name "CustomerInquireInv"); the name is cleared again so the next search opens alone.
+    ''' the name "CustomerInquireInv"), both left open beside this menu; the name is cleared again
+    ''' so the next search opens alone.
     ''' </summary>
     Private Sub btnViewHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewHistory.Click
-        Dim frmSearch As New CustomerSearch
         Try
             If Not SelectCustomer() Then Exit Sub
             objConfiguration.EditFormName = "CustomerInquireInv"
+            Dim frmSearch As New CustomerSearch
             frmSearch.ShowInTaskbar = False
-            frmSearch.ShowDialog()
+            frmSearch.Show()
         Catch ex As Exception
             Energy_Trac.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             objConfiguration.EditFormName = ""
-            frmSearch.Dispose()
         End Try
     End Sub
 

@@ -330,38 +330,23 @@ Public Class DisplayTests
 
     <Fact>
     Public Sub CustomerHistoryOpensWithTheSearchForTheChosenCustomer()
-        Dim tickets As DataTable = Nothing, items As DataTable = Nothing, comments As DataTable = Nothing
-        Dim title As String = Nothing, searched As Boolean
-        Dim read = Sub(history As Form)
-                       title = DirectCast(Part(history, "lblTitle"), Control).Text
-                       tickets = Rows(history, "grdView")
-                       items = Rows(history, "grdItems")
-                       comments = Rows(history, "grdComments")
-                       history.Close()
-                   End Sub
         Using menu As New Energy_Trac.MenuCustomerInfo
-            Press(menu, "btnViewHistory",
-                  Sub(f)
-                      If TypeOf f Is Energy_Trac.Lookup Then
-                          Pick(f, "U27A")
-                      ElseIf TypeOf f Is Energy_Trac.CustomerHistory Then
-                          read(f)
-                      ElseIf TypeOf f Is Energy_Trac.CustomerSearch Then
-                          searched = True
-                          For Each history In Application.OpenForms.OfType(Of Energy_Trac.CustomerHistory)().ToList()
-                              read(history)
-                          Next
-                          f.Close()
-                      End If
-                  End Sub, New List(Of String))
+            Press(menu, "btnViewHistory", Sub(f) If TypeOf f Is Energy_Trac.Lookup Then Pick(f, "U27A"), New List(Of String))
         End Using
-        Assert.True(searched)
-        Assert.Equal("Customer History: U27A", title)
-        Assert.True(Has(tickets, "U27000001"))
-        Assert.True(Has(items, "U27 Heating Oil"))
-        Assert.True(Has(comments, "U27 left at door"))
-        ' The name is cleared, so the next customer search opens without a history.
-        Assert.Equal("", Config.GetType().GetProperty("EditFormName").GetValue(Config, Nothing))
+        Dim search = Application.OpenForms.OfType(Of Energy_Trac.CustomerSearch)().SingleOrDefault()
+        Dim history = Application.OpenForms.OfType(Of Energy_Trac.CustomerHistory)().SingleOrDefault()
+        Try
+            Assert.NotNull(search)
+            Assert.Equal("Customer History: U27A", DirectCast(Part(history, "lblTitle"), Control).Text)
+            Assert.True(Has(Rows(history, "grdView"), "U27000001"))
+            Assert.True(Has(Rows(history, "grdItems"), "U27 Heating Oil"))
+            Assert.True(Has(Rows(history, "grdComments"), "U27 left at door"))
+            ' The name is cleared, so the next customer search opens without a history.
+            Assert.Equal("", Config.GetType().GetProperty("EditFormName").GetValue(Config, Nothing))
+        Finally
+            If history IsNot Nothing Then history.Close()
+            If search IsNot Nothing Then search.Close()
+        End Try
     End Sub
 
     <Fact>
