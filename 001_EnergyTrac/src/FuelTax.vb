@@ -69,6 +69,10 @@ Public Class FuelTax
                 Energy_Trac.MessageBox.Show("No Data Found.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             grdView.DataSource = dsDisplay.Tables(strTable)
+            If strTable = "tblARinformation" Then
+                grvView.Columns("chrLabel").Caption = "Account"
+                grvView.Columns("chrValue").Caption = "Value"
+            End If
             grvView.BestFitColumns()
         Catch ex As Exception
             Energy_Trac.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
