@@ -69,6 +69,10 @@ Public Class FuelTax
                 Energy_Trac.MessageBox.Show("No Data Found.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             grdView.DataSource = dsDisplay.Tables(strTable)
+            If strTable = "tblARinformation" Then
+                grvView.Columns("chrLabel").Caption = "Account"
+                grvView.Columns("chrValue").Caption = "Value"
+            End If
             grvView.BestFitColumns()
         Catch ex As Exception
             Energy_Trac.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -93,6 +97,9 @@ Public Class FuelTax
         drLoc("bp_no") = "*"
         drLoc("bpname") = "All Locations"
         tblLocations.Rows.InsertAt(drLoc, 0)
+        ' The list shows its "Display-" columns.
+        tblLocations.Columns.Add("Display-Location", GetType(String), "bp_no")
+        tblLocations.Columns.Add("Display-Name", GetType(String), "bpname")
         Using frmLookup As New Lookup
             frmLookup.LookupDataTable = tblLocations
             frmLookup.DisplayMember = "bpname"
