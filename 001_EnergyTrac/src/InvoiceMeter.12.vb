@@ -147,8 +147,8 @@ Partial Public Class InvoiceMeter
             ' missing, the Bitmap constructor throws and the catch ends Load with a warning,
             ' skipping the refresh.
             If objConfiguration.MeterType = 1 Then
-                picGasoline.Image = New Bitmap(Application.StartupPath & "\SLS.bmp")
-                picDistillate.Image = New Bitmap(Application.StartupPath & "\SLS.bmp")
+                picGasoline.Image = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "SLS.bmp"))
+                picDistillate.Image = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "SLS.bmp"))
             End If
 
             Me.Refresh()

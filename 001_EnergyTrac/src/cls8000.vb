@@ -227,7 +227,7 @@ Public Class cls8000
             InvoiceMeter.picGasoline.Visible = True 'added
             ' New Bitmap throws if midcom8000.bmp is missing from the program folder, and nothing
             ' here catches it.
-            InvoiceMeter.picGasoline.Image = New Bitmap(Application.StartupPath & "\midcom8000.bmp") 'added
+            InvoiceMeter.picGasoline.Image = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "midcom8000.bmp")) 'added
             InvoiceMeter.picGasoline.Refresh() 'added
         End If
 
@@ -235,7 +235,7 @@ Public Class cls8000
             InvoiceMeter.lblDistillatePicture.Visible = True 'added
             InvoiceMeter.lblDistillatePicture.Refresh() 'added
             InvoiceMeter.picDistillate.Visible = True 'added
-            InvoiceMeter.picDistillate.Image = New Bitmap(Application.StartupPath & "\midcom8000.bmp") 'added
+            InvoiceMeter.picDistillate.Image = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "midcom8000.bmp")) 'added
             InvoiceMeter.picDistillate.Refresh() 'added
         End If
 
@@ -1403,7 +1403,7 @@ Public Class cls8000
                 InvoiceMeter.lblGasolinePicture.Visible = True 'added
                 InvoiceMeter.lblGasolinePicture.Refresh() 'added
                 InvoiceMeter.picGasoline.Visible = True 'added
-                InvoiceMeter.picGasoline.Image = New Bitmap(Application.StartupPath & "\midcom8000.bmp") 'added
+                InvoiceMeter.picGasoline.Image = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "midcom8000.bmp")) 'added
                 InvoiceMeter.picGasoline.Refresh() 'added
             End If
 
@@ -1411,7 +1411,7 @@ Public Class cls8000
                 InvoiceMeter.lblDistillatePicture.Visible = True 'added
                 InvoiceMeter.lblDistillatePicture.Refresh() 'added
                 InvoiceMeter.picDistillate.Visible = True 'added
-                InvoiceMeter.picDistillate.Image = New Bitmap(Application.StartupPath & "\midcom8000.bmp") 'added
+                InvoiceMeter.picDistillate.Image = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "midcom8000.bmp")) 'added
                 InvoiceMeter.picDistillate.Refresh() 'added
             End If
 

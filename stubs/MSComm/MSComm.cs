@@ -113,6 +113,13 @@ namespace AxMSCommLib
             }
         }
 
+        // The characters waiting to be read; setting 0 empties the receive buffer.
+        public short InBufferCount
+        {
+            get { Fill(); return (short)pending.Length; }
+            set { if (value == 0) { Fill(); pending = ""; } }
+        }
+
         public object Output
         {
             set

@@ -1,0 +1,229 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' The truck's meters: a metered transfer (Invoicing › Inter-Department Transfer) through
+''' InvoiceMeter on the meter stand-in (stubs/meter) for each meter type, as the menu opens it. The
+''' truck is V01, the destination V02, the items V22A (meter 1) and V22B (meter 2). The meter
+''' settings (mtr_if_typ, mtr_if_num) are set in the program's configuration only, and put back.
+''' </summary>
+Public Class MeterTests
+    Implements IClassFixture(Of StandIn)
+
+    Private Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "V22meter")
+
+    Private Shared ReadOnly Property Config As RenroRia.clsConfiguration
+        Get
+            Return CType(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
+        End Get
+    End Property
+
+    Private Shared Sub Prepare(meterType As Integer, meters As Integer)
+        Cleanup()
+        StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc) VALUES ('V22A', 'V22 Gasoline'), ('V22B', 'V22 Diesel')")
+        StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname) VALUES ('V01', 'V22 Truck'), ('V02', 'V22 Depot')")
+        Config.LaptopConfiguration()
+        Config.DriverID = "V01"
+        Config.TransferID = "V22T00010"
+        Config.BillingDate = Date.Today
+        Config.PrinterName = "V22PRN"
+        Config.MeterType = meterType
+        Config.NumberOfMeters = meters
+        Config.GenericOptions = "N"
+        Config.LowestFuelID = "V22A"
+        Config.HighestFuelItem = "V22B"
+        Config.MeterReconcilation = "N"
+        Config.ShowShortCutKey = False
+        Environment.SetEnvironmentVariable("SPOOL_ROOT", Path.Combine(Work, "spool"))
+        If Directory.Exists(Work) Then Directory.Delete(Work, True)
+        Directory.CreateDirectory(Work)
+        ' The meter screens load their pictures from the program's folder, here the test host's.
+        For Each picture In {"SLS.bmp", "midcom8000.bmp"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, picture), Path.Combine(Application.StartupPath, picture), True)
+        Next
+    End Sub
+
+    Private Shared Sub Cleanup()
+        StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'V22%'")
+        StandIn.Execute("DELETE FROM tblMeterRecord WHERE TicketNo LIKE 'V22%'")
+        StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'V01'")
+        StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID LIKE 'V22%'")
+        StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '0' WHERE chrID = 'last_tran' AND chrParamValue LIKE 'V22%'")
+        StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'V22%'")
+        StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('V01', 'V02')")
+    End Sub
+
+    ''' <summary>Starts the meter stand-in of the type on a port of its own, where MSComm's COM1 opens.</summary>
+    Private Shared Function StartMeter(meterType As Integer) As Process
+        Dim port As String = Path.Combine(Work, "ttyMeter")
+        Dim p As Process = Process.Start(New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "meter"),
+            $"{port} {Path.Combine(Work, "meter.state")} -t {meterType} -r 50") With {.UseShellExecute = False})
+        For i As Integer = 1 To 50
+            If File.Exists(port) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Environment.SetEnvironmentVariable("MSCOMM_COM1", port)
+        Return p
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Member(target As Object, name As String) As Object
+        Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
+    End Function
+
+    ''' <summary>
+    ''' Runs the menu form and answers what comes up as a user would: each project message box the
+    ''' next answer (its text is kept), each lookup the next pick, otherwise the next step once it
+    ''' returns True.
+    ''' </summary>
+    Private Shared Function Drive(menu As Form, answers As DialogResult(), picks As String(), steps As Func(Of Boolean)()) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim a As New Queue(Of DialogResult)(answers), p As New Queue(Of String)(picks), s As New Queue(Of Func(Of Boolean))(steps)
+        Dim deadline As Date = Date.Now.AddSeconds(240)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    timer.Stop()
+                    Try
+                        If Date.Now > deadline Then
+                            Application.Exit()
+                            Return
+                        End If
+                        For Each f As Form In Application.OpenForms
+                            If Not f.Visible Then Continue For
+                            If TypeOf f Is Energy_Trac.MessageBox Then
+                                texts.Add(f.Controls("lblMessage").Text)
+                                File.AppendAllText("/tmp/v22texts.log", f.Controls("lblMessage").Text & vbLf) 'DEBUG
+                                f.DialogResult = If(a.Count > 0, a.Dequeue(), DialogResult.OK)
+                                Return
+                            End If
+                            If TypeOf f Is Energy_Trac.Lookup Then
+                                Dim view As Object = Member(f, "grvLookup")
+                                Dim pick As String = If(p.Count > 0, p.Dequeue(), "")
+                                For r As Integer = 0 To view.RowCount - 1
+                                    Dim row As DataRow = view.GetDataRow(r)
+                                    If row.ItemArray.Any(Function(v) Not IsDBNull(v) AndAlso CStr(v).Trim = pick) Then
+                                        view.FocusedRowHandle = r
+                                        row("Select") = True
+                                    End If
+                                Next
+                                Member(f, "btnSelect").PerformClick()
+                                Return
+                            End If
+                        Next
+                        If s.Count > 0 AndAlso s.Peek()() Then s.Dequeue() : File.AppendAllText("/tmp/v22texts.log", "step done, left " & s.Count & " visible " & String.Join(",", Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).Select(Function(x) x.Name)) & vbLf) 'DEBUG
+                        If s.Count = 0 Then menu.Close()
+                    Finally
+                        timer.Start()
+                    End Try
+                End Sub
+            timer.Start()
+            Application.Run(menu)
+        End Using
+        Return texts
+    End Function
+
+    ''' <summary>A step that types the preset into the meter screen's box and presses Enter, once the screen asks (ActionFlag).</summary>
+    Private Shared Function Preset(box As String, flag As Integer, value As String) As Func(Of Boolean)
+        Return Function()
+                   Dim m = Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().FirstOrDefault(Function(f) f.Visible)
+                   If m Is Nothing OrElse Energy_Trac.InvoiceMeter.ActionFlag <> flag OrElse Visible() > 3 Then Return False
+                   Dim text As Control = CType(Member(m, box), Control)
+                   If Not text.Visible Then Return False
+                   text.Text = value
+                   m.BeginInvoke(New MethodInvoker(Sub() m.GetType().GetMethod(box & "_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {text, New KeyEventArgs(Keys.Enter)})))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Steps that save the transfer once the meter screen has closed, then wait for the menu.</summary>
+    Private Shared Function Save(menu As Form) As Func(Of Boolean)()
+        Return {Function()
+                    Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
+                    If t Is Nothing OrElse Visible() > 2 Then Return False
+                    t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnSave").PerformClick()))
+                    Return True
+                End Function,
+                Function() Visible() = 1}
+    End Function
+
+    ''' <summary>A step that adds a line on the transfer screen once it is on top.</summary>
+    Private Shared Function Add() As Func(Of Boolean)
+        Return Function()
+                   Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
+                   If t Is Nothing OrElse Visible() > 2 Then Return False
+                   t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnAdd").PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    Private Shared Function Visible() As Integer
+        Return Application.OpenForms.Cast(Of Form)().Count(Function(f) f.Visible)
+    End Function
+
+    Private Shared Function ClickMenu(menu As Form, button As String) As Func(Of Boolean)
+        Return Function()
+                   If Not menu.Visible OrElse Visible() > 1 Then Return False
+                   menu.BeginInvoke(New MethodInvoker(Sub() CType(Member(menu, button), Button).PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub SmartLinkTransferOfTwoProductsIsPresetDeliveredAndRecorded()
+        Prepare(1, 2)
+        Dim meter As Process = StartMeter(1)
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket"), Preset("txtGasoline", 2, "100"), Preset("txtDistillate", 3, "100")}
+                steps.AddRange(Save(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
+                Assert.Equal({"Is this a metered delivery?", "Press  Enter or 'Y' if correct or an 'N' to re-do" & vbCrLf & "Is Information Correct?", "You may opt to cancel the metered delivery due to, for example, a meter malfunction. If you choose to cancel, you may still create a manual invoice or transfer.  " & vbCrLf & "Do you want to accept this metered delivery?", "Is this information correct?"}, texts)
+            End Using
+            ' Both registers ran to their preset: the transfer lines, and the meter row with the totalizers after it.
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+        Finally
+            meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MidCom8000TransferOfTwoProductsRunsOneMeterDeliveryEach()
+        Prepare(4, 1)
+        Dim meter As Process = StartMeter(4)
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket"), Preset("txtGasoline", 2, "100"), Add(), Preset("txtGasoline", 2, "100")}
+                steps.AddRange(Save(menu))
+                ' Each delivery: metered, the presets confirmed; the SmartLink's preset echo, which the
+                ' 8000 does not give, is not re-entered.
+                Dim delivery = {DialogResult.Yes, DialogResult.Yes, DialogResult.No}
+                Dim texts = Drive(menu, delivery.Concat(delivery).Concat({DialogResult.Yes}).ToArray(), {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
+                Assert.Equal("Is this information correct?", texts.Last())
+            End Using
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            ' Both through meter 1: its totalizer grew by each delivery.
+            Assert.Equal("V22A|100.00|100.00,V22B|100.00|200.00", CStr(Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister) ORDER BY intMeterRecordID) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+        Finally
+            meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+End Class
