@@ -1,7 +1,8 @@
 /* Stands in for the truck's meter interface on its serial port (EnergyTrac's MSComm1, see
- * stubs/MSComm): a two-register meter with a MID:COM SmartLink, an eCount or a MID:COM 8000 in
- * front, answering that interface's commands as EnergyTrac sends and parses them. It makes a
- * pseudo-terminal and links its name to PORT (point $MSCOMM_COM1 at PORT). Each register runs a
+ * stubs/MSComm): a two-register meter with a MID:COM SmartLink or a MID:COM 8000 in front,
+ * answering that interface's commands as EnergyTrac sends and parses them (an eCount, meter type
+ * 3, is not answered yet). It makes a pseudo-terminal and links its name to PORT (point
+ * $MSCOMM_COM1 at PORT). Each register runs a
  * delivery up to its preset at RATE units a second (-r, default 10); its totalizer grows by each
  * finished delivery and is kept, in hundredths, in STATE.
  *
@@ -11,20 +12,17 @@
  *                   and time MMDDYYHHMM, per register a 10-character name and 8 digits in
  *                   hundredths: 47 characters); F finishes the delivery into the totalizers; T
  *                   the totalizers (register 1 at 30-37, register 2 at 46-53, tenths); O off.
- *   -t 3 eCount     Chr(31) and Chr(2) / Chr(3) selects register 1 / 2; lines ending in CR:
- *                   E01<preset>1<nn> presets (tenths; E0100000001 none) and starts, K reads the
- *                   status, N the delivery, T the totalizer, X0 ends the delivery.
  *   -t 4 8000       lines ending in CR LF: 1 / 2 select the register, P<8 digits> the preset
  *                   (tenths), GOGO resets and starts ("R"; "D" once the preset is reached), Q
  *                   the delivery (CR-separated lines: date, time and net volume at 21-30, ...,
  *                   sale number), T (at once, with or without the line's end) the totalizers
  *                   (tenths, register 1 at 4-13, 2 at 16-25), Z ends the delivery.
  *
- * A delivery with no preset runs until it is read (M), ended (Z, X0) or the meter is switched
+ * A delivery with no preset runs until it is read (M), ended (Z) or the meter is switched
  * off (O). Text arriving after a pause of half a second starts a new line, as the interfaces
  * drop a partial command after their time-out.
  *
- * usage: meter PORT STATE [-t 1|3|4] [-r rate] */
+ * usage: meter PORT STATE [-t 1|4] [-r rate] */
 #define _GNU_SOURCE
 #include <errno.h>
 #include <fcntl.h>
@@ -203,31 +201,6 @@ static void m8000(const char *line)
     }
 }
 
-/* ---- eCount: Chr(31) and a register byte select; lines end in CR ---- */
-
-static int escape;
-
-static void ecount(const char *line)
-{
-    char reply[128];
-    Register *r = &reg[selected];
-    flow(r);
-    if (line[0] == 'E' && strlen(line) >= 11) {
-        char p[6];
-        memcpy(p, line + 3, 5); p[5] = 0;
-        start(selected, atol(p) * 10);
-    } else if (line[0] == 'K') {
-        snprintf(reply, sizeof reply, "K%c%c\r", r->running ? 'R' : r->done ? 'D' : 'I', r->preset ? 'P' : 'N');
-        send_text(reply);
-    } else if (line[0] == 'N') {
-        snprintf(reply, sizeof reply, "N%08ld\r", r->delivered / 10);
-        send_text(reply);
-    } else if (line[0] == 'T') {
-        snprintf(reply, sizeof reply, "T%010ld\r", (total[selected] + r->delivered) / 10);
-        send_text(reply);
-    } else if (!strcmp(line, "X0")) finish(selected);
-}
-
 int main(int argc, char **argv)
 {
     static char line[512];
@@ -240,10 +213,10 @@ int main(int argc, char **argv)
     while ((opt = getopt(argc, argv, "t:r:")) != -1) {
         if (opt == 't') type = atoi(optarg);
         else if (opt == 'r') rate = atof(optarg);
-        else { fprintf(stderr, "usage: %s PORT STATE [-t 1|3|4] [-r rate]\n", argv[0]); return 2; }
+        else { fprintf(stderr, "usage: %s PORT STATE [-t 1|4] [-r rate]\n", argv[0]); return 2; }
     }
-    if (argc - optind != 2 || (type != 1 && type != 3 && type != 4) || rate <= 0) {
-        fprintf(stderr, "usage: %s PORT STATE [-t 1|3|4] [-r rate]\n", argv[0]);
+    if (argc - optind != 2 || (type != 1 && type != 4) || rate <= 0) {
+        fprintf(stderr, "usage: %s PORT STATE [-t 1|4] [-r rate]\n", argv[0]);
         return 2;
     }
     state_path = argv[optind + 1];
@@ -275,13 +248,11 @@ int main(int argc, char **argv)
         for (i = 0; i < n; i++) {
             char c = (char)in[i];
             if (type == 1) { smartlink(c); continue; }
-            if (type == 3 && escape) { if (c == 2 || c == 3) selected = c - 1; escape = 0; continue; }
-            if (type == 3 && c == 31) { escape = 1; continue; }
             /* the 8000 answers T at once, with or without the line's end */
             if (type == 4 && c == 'T' && line_len == 0) { m8000("T"); continue; }
             if (c == '\r' || c == '\n') {
                 line[line_len] = 0;
-                if (line_len) { if (type == 4) m8000(line); else ecount(line); }
+                if (line_len) m8000(line);
                 line_len = 0;
             } else if (line_len < sizeof line - 1) line[line_len++] = c;
         }

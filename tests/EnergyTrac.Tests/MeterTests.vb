@@ -19,6 +19,8 @@ Public Class MeterTests
     End Property
 
     Private Shared Sub Prepare(meterType As Integer, meters As Integer)
+        ' The procedures loaded again, as other test runs on the shared database load theirs.
+        Dim reload As New StandIn()
         Cleanup()
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc) VALUES ('V22A', 'V22 Gasoline'), ('V22B', 'V22 Diesel')")
         StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname) VALUES ('V01', 'V22 Truck'), ('V02', 'V22 Depot')")
@@ -102,7 +104,6 @@ Public Class MeterTests
                             If Not f.Visible Then Continue For
                             If TypeOf f Is Energy_Trac.MessageBox Then
                                 texts.Add(f.Controls("lblMessage").Text)
-                                File.AppendAllText("/tmp/v22texts.log", f.Controls("lblMessage").Text & vbLf) 'DEBUG
                                 f.DialogResult = If(a.Count > 0, a.Dequeue(), DialogResult.OK)
                                 Return
                             End If
@@ -120,7 +121,7 @@ Public Class MeterTests
                                 Return
                             End If
                         Next
-                        If s.Count > 0 AndAlso s.Peek()() Then s.Dequeue() : File.AppendAllText("/tmp/v22texts.log", "step done, left " & s.Count & " visible " & String.Join(",", Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).Select(Function(x) x.Name)) & vbLf) 'DEBUG
+                        If s.Count > 0 AndAlso s.Peek()() Then s.Dequeue()
                         If s.Count = 0 Then menu.Close()
                     Finally
                         timer.Start()
@@ -139,6 +140,8 @@ Public Class MeterTests
                    If m Is Nothing OrElse Energy_Trac.InvoiceMeter.ActionFlag <> flag OrElse Visible() > 3 Then Return False
                    Dim text As Control = CType(Member(m, box), Control)
                    If Not text.Visible Then Return False
+                   ' The item lookup that follows reads GetMeterItems as db/95_meters.sql has it.
+                   Dim reload As New StandIn()
                    text.Text = value
                    m.BeginInvoke(New MethodInvoker(Sub() m.GetType().GetMethod(box & "_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {text, New KeyEventArgs(Keys.Enter)})))
                    Return True
@@ -222,6 +225,69 @@ Public Class MeterTests
         Finally
             meter.Kill()
             meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BillingDateReadsTheSmartLinkTotalizersIntoTheBeginDayRecord()
+        Prepare(1, 2)
+        File.WriteAllText(Path.Combine(Work, "meter.state"), "1234560 7890 0 0")
+        Dim meter As Process = StartMeter(1)
+        BeginDayTests.KeepingSettings(
+            Sub()
+                With Config
+                    .BillingDate = Date.Today.AddDays(-1) : .OdometerReading = "1000" : .BeginDay = "F" : .EndDay = "T" : .MeterReconcilation = "Y"
+                End With
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.BillingDateOdometer), Sub(f)
+                                                                      BeginDayTests.Field(f, "txtNewOdometerReading").Text = "1500"
+                                                                      BeginDayTests.ClickBar(f, "btnSave")
+                                                                  End Sub}}
+                    BeginDayTests.RunMenu("btnBillingDateOdometer", screens, "Yes")
+                    ' The totalizers in tenths from the T reply: 12345.6 and 78.9 gallons.
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = 1 AND TotalizerRegister = 12345.6 AND TotalizerRegister2 = 78.9 AND MeterRecordDate = CURDATE()")))
+                Finally
+                    StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 12345.6")
+                    meter.Kill()
+                    meter.WaitForExit()
+                    Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+                    Cleanup()
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoSmartLinkAtThePortTheMeterScreenSaysSoAndReturnsToTheTicket()
+        Prepare(1, 2)
+        Environment.SetEnvironmentVariable("MSCOMM_COM1", Path.Combine(Work, "nothing"))
+        Try
+            Dim said As String = ""
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                ' Once the screen has given up on the SmartLink, Enter takes the Return choice.
+                Dim gaveUp As Func(Of Boolean) =
+                    Function()
+                        Dim m = Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().FirstOrDefault(Function(f) f.Visible)
+                        If m Is Nothing OrElse Energy_Trac.InvoiceMeter.ActionFlag <> 1 Then Return False
+                        said = CType(Member(m, "lblGasoline"), Control).Text
+                        m.BeginInvoke(New MethodInvoker(Sub() m.GetType().GetMethod("txtGasoline_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {Member(m, "txtGasoline"), New KeyEventArgs(Keys.Enter)})))
+                        Return True
+                    End Function
+                Dim close As Func(Of Boolean) =
+                    Function()
+                        Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
+                        If t Is Nothing OrElse Visible() > 2 Then Return False
+                        t.Close()
+                        Return True
+                    End Function
+                Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.OK, DialogResult.Yes}, {"V01", "V02"}, {ClickMenu(menu, "btnWriteTransferTicket"), gaveUp, close, Function() Visible() = 1})
+                Assert.Equal("Is this a metered delivery?", texts(0))
+                Assert.StartsWith("Open Port ", texts(1))
+            End Using
+            Assert.StartsWith("Cannot get a response from the Smartlink...", said)
+        Finally
             Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
             Cleanup()
         End Try
