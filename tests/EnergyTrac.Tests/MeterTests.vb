@@ -19,8 +19,6 @@ Public Class MeterTests
     End Property
 
     Private Shared Sub Prepare(meterType As Integer, meters As Integer)
-        ' The procedures loaded again, as other test runs on the shared database load theirs.
-        Dim reload As New StandIn()
         Cleanup()
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc) VALUES ('V22A', 'V22 Gasoline'), ('V22B', 'V22 Diesel')")
         StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname) VALUES ('V01', 'V22 Truck'), ('V02', 'V22 Depot')")
@@ -140,8 +138,6 @@ Public Class MeterTests
                    If m Is Nothing OrElse Energy_Trac.InvoiceMeter.ActionFlag <> flag OrElse Visible() > 3 Then Return False
                    Dim text As Control = CType(Member(m, box), Control)
                    If Not text.Visible Then Return False
-                   ' The item lookup that follows reads GetMeterItems as db/95_meters.sql has it.
-                   Dim reload As New StandIn()
                    text.Text = value
                    m.BeginInvoke(New MethodInvoker(Sub() m.GetType().GetMethod(box & "_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {text, New KeyEventArgs(Keys.Enter)})))
                    Return True
@@ -164,6 +160,8 @@ Public Class MeterTests
         Return Function()
                    Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
                    If t Is Nothing OrElse Visible() > 2 Then Return False
+                   ' The meter screen it opens reads GetMeterItems as db/95_meters.sql has it.
+                   Dim reload As New StandIn()
                    t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnAdd").PerformClick()))
                    Return True
                End Function
@@ -173,9 +171,11 @@ Public Class MeterTests
         Return Application.OpenForms.Cast(Of Form)().Count(Function(f) f.Visible)
     End Function
 
+    ''' <summary>A step that clicks a menu button once the menu is on top (the procedures loaded again first, as other test runs on the shared database load theirs).</summary>
     Private Shared Function ClickMenu(menu As Form, button As String) As Func(Of Boolean)
         Return Function()
                    If Not menu.Visible OrElse Visible() > 1 Then Return False
+                   Dim reload As New StandIn()
                    menu.BeginInvoke(New MethodInvoker(Sub() CType(Member(menu, button), Button).PerformClick()))
                    Return True
                End Function
@@ -230,11 +230,17 @@ Public Class MeterTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub BillingDateReadsTheSmartLinkTotalizersIntoTheBeginDayRecord()
-        Prepare(1, 2)
+    ''' <summary>
+    ''' Sets the next billing day with the meter of the type holding totalizers of 12345.60 and 78.90
+    ''' gallons: the screen reads them (in tenths) into the day's "BD" meter record.
+    ''' </summary>
+    <Theory>
+    <InlineData(1)>
+    <InlineData(4)>
+    Public Sub BillingDateReadsTheMeterTotalizersIntoTheBeginDayRecord(meterType As Integer)
+        Prepare(meterType, 2)
         File.WriteAllText(Path.Combine(Work, "meter.state"), "1234560 7890 0 0")
-        Dim meter As Process = StartMeter(1)
+        Dim meter As Process = StartMeter(meterType)
         BeginDayTests.KeepingSettings(
             Sub()
                 With Config
@@ -247,8 +253,7 @@ Public Class MeterTests
                                                                       BeginDayTests.ClickBar(f, "btnSave")
                                                                   End Sub}}
                     BeginDayTests.RunMenu("btnBillingDateOdometer", screens, "Yes")
-                    ' The totalizers in tenths from the T reply: 12345.6 and 78.9 gallons.
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = 1 AND TotalizerRegister = 12345.6 AND TotalizerRegister2 = 78.9 AND MeterRecordDate = CURDATE()")))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = @p0 AND TotalizerRegister = 12345.6 AND TotalizerRegister2 = 78.9 AND MeterRecordDate = CURDATE()", meterType)))
                 Finally
                     StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 12345.6")
                     meter.Kill()
