@@ -2,8 +2,8 @@
 // MSCommLib constants: the members the code uses, over System.IO.Ports.SerialPort. CommPort n opens
 // the device named by the environment variable MSCOMM_COM<n> if set, else COM<n> on Windows and
 // /dev/ttyS<n-1> elsewhere. Received text raises OnComm (comEvReceive) on the form's thread once
-// RThreshold characters wait, as the control does. A pseudo-terminal (a meter stand-in made with
-// socat) has no modem lines, which Mono's SerialPort insists on setting; such a device is opened
+// RThreshold characters wait, as the control does. A pseudo-terminal (the meter stand-in of
+// stubs/meter) has no modem lines, which Mono's SerialPort insists on setting; such a device is opened
 // and read directly instead.
 using System;
 using System.ComponentModel;
