@@ -125,16 +125,6 @@ BEGIN
   DELETE FROM tblMeterRecord WHERE tblMeterRecord.TicketNo = TicketNo AND Type = trantype;
 END //
 
--- The items a meter may deliver: the fuels from the lowest to the highest fuel item.
-CREATE OR REPLACE PROCEDURE GetMeterItems(IN chrDriverID CHAR(3), IN chrLowestFuelID CHAR(35), IN chrHighestFuelID CHAR(35), IN chrSelectType CHAR(10))
-BEGIN
-  SELECT initm, indesc, CONCAT(RTRIM(initm), ' ', IFNULL(RTRIM(indesc), '')) AS `Display-Item Description`
-  FROM tblMstItemMaster1
-  WHERE (IFNULL(chrLowestFuelID, '') IN ('', 'None') OR initm >= chrLowestFuelID)
-    AND (IFNULL(chrHighestFuelID, '') IN ('', 'None') OR initm <= chrHighestFuelID)
-  ORDER BY initm;
-END //
-
 -- The product code an item has on a meter.
 CREATE OR REPLACE PROCEDURE GetMeterProductCode(IN Item CHAR(20), IN meterno INT, OUT MeterProductcode CHAR(20))
 BEGIN
