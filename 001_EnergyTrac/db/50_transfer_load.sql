@@ -81,9 +81,17 @@ BEGIN
   GROUP BY ticket_no ORDER BY ticket_no DESC;
 END //
 
--- Voids a transfer of the billing date.
+-- Voids a transfer of the billing date; what a transfer (TRN) moved on or off the driver's truck
+-- is put back (each line's quantity as UpdateTransferInventory took it).
 CREATE OR REPLACE PROCEDURE UpdateVoidedTransfers(IN chrTicketID CHAR(9), IN dtBillingDate DATETIME, IN chrDriverID CHAR(3))
 BEGIN
+  UPDATE tblTankInventory i
+         JOIN (SELECT t.item_no, SUM(t.quantity) AS quantity FROM tblDrvTransfers t
+               WHERE t.ticket_no = chrTicketID AND DATE(t.tdate) = DATE(dtBillingDate) AND t.void = 0
+                 AND t.tran_type = 'TRN' AND (t.from_loc = chrDriverID OR t.to_loc = chrDriverID)
+               GROUP BY t.item_no) v ON v.item_no = i.item_no
+  SET i.transferred = i.transferred - v.quantity, i.end_inv = i.end_inv + v.quantity
+  WHERE i.chrDriverID = chrDriverID;
   UPDATE tblDrvTransfers SET void = 1 WHERE ticket_no = chrTicketID AND DATE(tdate) = DATE(dtBillingDate);
 END //
 
@@ -115,16 +123,6 @@ END //
 CREATE OR REPLACE PROCEDURE DeleteMeterRecord(IN TicketNo CHAR(15), IN BillingDate CHAR(50), IN trantype CHAR(3))
 BEGIN
   DELETE FROM tblMeterRecord WHERE tblMeterRecord.TicketNo = TicketNo AND Type = trantype;
-END //
-
--- The items a meter may deliver: the fuels from the lowest to the highest fuel item.
-CREATE OR REPLACE PROCEDURE GetMeterItems(IN chrDriverID CHAR(3), IN chrLowestFuelID CHAR(35), IN chrHighestFuelID CHAR(35), IN chrSelectType CHAR(10))
-BEGIN
-  SELECT initm, indesc, CONCAT(RTRIM(initm), ' ', IFNULL(RTRIM(indesc), '')) AS `Display-Item Description`
-  FROM tblMstItemMaster1
-  WHERE (IFNULL(chrLowestFuelID, '') IN ('', 'None') OR initm >= chrLowestFuelID)
-    AND (IFNULL(chrHighestFuelID, '') IN ('', 'None') OR initm <= chrHighestFuelID)
-  ORDER BY initm;
 END //
 
 -- The product code an item has on a meter.
