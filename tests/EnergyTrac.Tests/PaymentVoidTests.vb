@@ -60,11 +60,14 @@ Public Class PaymentVoidTests
     Private Shared Function RunMenu(button As String, answer As Action(Of Form)) As List(Of String)
         Dim messages As New List(Of String)
         Dim seen As New HashSet(Of Form), closed As New HashSet(Of Form)
+        Dim clock = Stopwatch.StartNew()
         Using menu As New Energy_Trac.MenuCustomerInvoice, watch As New Timer With {.Interval = 100}
             AddHandler watch.Tick,
                 Sub()
                     Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible)
                     If f Is Nothing Then Exit Sub
+                    ' A job that stops short of done (an error shown) is closed form by form after 30 seconds.
+                    If clock.Elapsed.TotalSeconds > 30 Then f.BeginInvoke(New MethodInvoker(AddressOf f.Close)) : Exit Sub
                     If (TypeOf f Is Energy_Trac.InvoiceVoid AndAlso f.Controls.Find("lblVoidMessage", True)(0).Text.Contains("complete")) OrElse
                        (TypeOf f Is Energy_Trac.ReceivePayment AndAlso f.Controls.Find("lblTitle", True)(0).Text.Contains("received")) Then
                         If closed.Add(f) Then f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
