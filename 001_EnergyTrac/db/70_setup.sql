@@ -304,8 +304,9 @@ END //
 -- Meter product codes.
 CREATE OR REPLACE PROCEDURE GetMeterProductDetails(IN driverId CHAR(3))
 BEGIN
-  SELECT meterno AS `Meter#`, Inv_Item, Meter_Product_Code FROM tblMeterProductCode
-  ORDER BY meterno, Inv_Item;
+  SELECT m.Inv_Item, m.meterno AS `Meter#`, m.Meter_Product_Code, i.indesc
+  FROM tblMeterProductCode m LEFT JOIN tblMstItemMaster1 i ON i.initm = m.Inv_Item
+  ORDER BY m.meterno, m.Inv_Item;
 END //
 
 CREATE OR REPLACE PROCEDURE UpdateItemDetails(IN Inv_Item CHAR(20), IN meterno INT,

@@ -1,5 +1,5 @@
--- Clear Test Transaction (ClearET): empties the driver's transaction tables, the tickets,
--- receipts, transfers, bills of lading and meter records; the office's master tables and the
+-- Clear Test Transaction (ClearET): empties the transaction tables of the driver, the tickets,
+-- receipts, transfers, bills of lading and meter records. The master tables of the office and the
 -- settings stay. ClearET runs each statement of this file in turn.
 DELETE FROM tblDrvBillingDetail;
 DELETE FROM tblDrvBillingHeader;

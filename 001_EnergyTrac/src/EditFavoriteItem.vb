@@ -404,7 +404,7 @@ Public Class EditFavoriteItem
 
             Call LoadItems()
             Dim colCaption As String = "Item"
-            objLookup.DisplayMember = "indesc"
+            objLookup.DisplayMember = "Display-Item Description"
             objLookup.ValueMember = "initm"
             objLookup.ColumnCaption = colCaption
             objLookup.FormText = "Item Selection"

@@ -240,7 +240,7 @@ Public Class EditProductCodes
                 MessageBox.Show("There is no items found in the list. Please add an item.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 LoadItems()
                 objLookUp.LookupDataTable = dsMeterCode.Tables("tblGetItems")
-                objLookUp.DisplayMember = "indesc"
+                objLookUp.DisplayMember = "Display-Item Description"
                 objLookUp.ValueMember = "initm"
                 objLookUp.FormText = "Load Item Selection"
                 objLookUp.ShowDialog()
@@ -330,7 +330,7 @@ Public Class EditProductCodes
             lblItemNumber.Focus()
             LoadItems()
             objLookUp.LookupDataTable = dsMeterCode.Tables("tblGetItems")
-            objLookUp.DisplayMember = "indesc"
+            objLookUp.DisplayMember = "Display-Item Description"
             objLookUp.ValueMember = "initm"
             objLookUp.FormText = "Load Item Selection"
             objLookUp.ShowDialog()
