@@ -360,7 +360,7 @@ CREATE OR REPLACE PROCEDURE GetInvoicePrintDetailXR(IN chrDriverID CHAR(3), IN c
     IN chrCommentType VARCHAR(3), IN chrFirstInvoiceNumber CHAR(9))
 BEGIN
   SELECT chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2, chrTicketNo AS TicketNo,
-         d.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT(TRIM(chrDriverID), ' ', TRIM(chrDriverName)) AS Driver,
+         d.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT_WS(' ', TRIM(chrDriverID), TRIM(chrDriverName)) AS Driver,
          c.cust_id AS CustomerID, TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS CustomerName,
          IFNULL(c.addr1, '') AS CustomerAddr1, IFNULL(c.addr2, '') AS CustomerAddr2,
          CONCAT(TRIM(IFNULL(c.city, '')), ' ', IFNULL(c.state, ''), ' ', IFNULL(c.zip, '')) AS CustomerCityStZip,
@@ -600,7 +600,7 @@ CREATE OR REPLACE PROCEDURE GetDelDocPrintDetailxr(IN chrDriverID CHAR(3), IN ch
     IN chrCommentType VARCHAR(3), IN chrPrintExtendedPrice CHAR(1), IN chrFirstInvoiceNumber CHAR(9), IN chrPrintFuelTaxes CHAR(1))
 BEGIN
   SELECT chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2, chrTicketNo AS TicketNo,
-         l.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT(TRIM(chrDriverID), ' ', TRIM(chrDriverName)) AS Driver,
+         l.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT_WS(' ', TRIM(chrDriverID), TRIM(chrDriverName)) AS Driver,
          c.cust_id AS CustomerID, TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS CustomerName,
          IFNULL(c.addr1, '') AS CustomerAddr1, IFNULL(c.addr2, '') AS CustomerAddr2,
          CONCAT(TRIM(IFNULL(c.city, '')), ' ', IFNULL(c.state, ''), ' ', IFNULL(c.zip, '')) AS CustomerCityStZip,

@@ -344,11 +344,10 @@ Public Class Invoice
                 Exit Sub
             End If
             If Not objclsInvoice.CheckCreditLimit(strCustomerID, dblTotal, blnOverCredit, strErrmsg) Then Throw New Exception(strErrmsg)
+            ' A customer over the credit limit is invoiced all the same; the invoice prints the over
+            ' credit message when print_credit_message is Y.
             objConfiguration.CreditMessage = ""
-            If blnOverCredit Then
-                If MessageBox.Show("This customer is over the credit limit. Do you want to continue?", "Warning!", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No Then Exit Sub
-                If objConfiguration.PrintCreditMessage = "Y" Then objConfiguration.CreditMessage = "*** OVER CREDIT LIMIT ***"
-            End If
+            If blnOverCredit And objConfiguration.PrintCreditMessage = "Y" Then objConfiguration.CreditMessage = "*** OVER CREDIT LIMIT ***"
             If MessageBox.Show("Is this information correct?", "Warning!", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No Then Exit Sub
             Me.Cursor = Cursors.WaitCursor
             blnDelDoc = blnDelivery
@@ -504,7 +503,8 @@ Public Class Invoice
 
     ''' <summary>
     ''' The terms lines the invoice prints (when print_terms_on_invoice is Y): the discount or
-    ''' charge each terms code of the lines gives, and the terms message.
+    ''' charge each terms code of the lines gives, the total less the terms deduction, and the
+    ''' terms message.
     ''' </summary>
     Private Sub SetTermsMessage()
         Dim strTermsMessage As String = ""
@@ -518,6 +518,10 @@ Public Class Invoice
                 strLines &= Trim(drTerms("termsname").ToString) & vbCrLf
             Next
         End If
+        ' The ticket's terms deduction (its type D terms) leaves the total paid within the terms.
+        Dim dblDeduction As Double
+        If Not objclsInvoice.GetTermsDeduction(objConfiguration.DriverID, strTicketID, dblDeduction, strErrmsg) Then Throw New Exception(strErrmsg)
+        If dblDeduction <> 0 Then strLines &= "Total less terms discount: " & Format(dblTotal - dblDeduction, "0.00") & vbCrLf
         If Trim(strTermsMessage) <> "" Then strLines &= Trim(strTermsMessage)
         objConfiguration.DisplayTermsMessage = strLines.TrimEnd(vbCr, vbLf)
     End Sub
@@ -599,6 +603,7 @@ Public Class Invoice
         objWriter.WriteLine("Invoice Total : " & Format(dblTotal, "0.00"))
         If objConfiguration.DisplayTermsMessage <> "" Then objWriter.WriteLine(objConfiguration.DisplayTermsMessage)
         objConfiguration.DisplayTermsMessage = ""
+        If Not blnDelDoc AndAlso objConfiguration.CreditMessage <> "" Then objWriter.WriteLine(objConfiguration.CreditMessage)
         If strComment <> "" Then objWriter.WriteLine(strComment)
         objWriter.Close()
         For i As Integer = 1 To Math.Max(1, CInt(Val(objConfiguration.NoOfCopyInvoice)))

@@ -527,7 +527,7 @@ Partial Public Class clsInvoice
     ''' Runs GetTermsDeduction for one driver and ticket and reads the deduction from an output
     ''' parameter. Returns True on success, or False with strErrMsg set.
     ''' </summary>
-    Public Function GetTermsDeduction(ByVal strDriverID As String, ByVal strTicketID As String, ByVal dblReturnValue As Double, ByRef strErrMsg As String) As Boolean
+    Public Function GetTermsDeduction(ByVal strDriverID As String, ByVal strTicketID As String, ByRef dblReturnValue As Double, ByRef strErrMsg As String) As Boolean
         Try
             Dim strProcedureName As String
             Dim objParameter(2) As SqlParameter

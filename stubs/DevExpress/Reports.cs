@@ -366,6 +366,9 @@ namespace DevExpress.XtraReports.UI
                 Grow(y + 1);
                 for (int i = 0; i < s.Length; i++) if (x + i >= 0 && x + i < width) Lines[y][x + i] = s[i];
             }
+            /// <summary>Whether s at (x, y) would write over text already there.</summary>
+            public bool Taken(int x, int y, string s) =>
+                y < Lines.Count && Enumerable.Range(0, s.Length).Any(i => s[i] != ' ' && x + i >= 0 && x + i < width && Lines[y][x + i] != ' ');
             public List<string> Text() => Lines.Select(l => new string(l).TrimEnd()).ToList();
         }
 
@@ -446,12 +449,12 @@ namespace DevExpress.XtraReports.UI
             string a = c.TextAlignment.ToString();
             if (a.StartsWith("Middle")) top += Math.Max(0, (h - wrapped.Count) / 2);
             else if (a.StartsWith("Bottom")) top += Math.Max(0, h - wrapped.Count);
-            for (int i = 0; i < wrapped.Count; i++)
-            {
-                string s = wrapped[i].Length > inner ? wrapped[i].Substring(0, inner) : wrapped[i];
-                int left = cx + pad + (a.EndsWith("Right") ? inner - s.Length : a.EndsWith("Center") ? (inner - s.Length) / 2 : 0);
-                canvas.Put(left, top + i, s);
-            }
+            var parts = wrapped.Select(t => t.Length > inner ? t.Substring(0, inner) : t)
+                               .Select(s => (left: cx + pad + (a.EndsWith("Right") ? inner - s.Length : a.EndsWith("Center") ? (inner - s.Length) / 2 : 0), s)).ToList();
+            // Controls less than a text line apart would round onto one line: the later one goes
+            // down to the first line where it writes over nothing.
+            while (parts.Select((p, i) => canvas.Taken(p.left, top + i, p.s)).Any(t => t)) top++;
+            for (int i = 0; i < parts.Count; i++) canvas.Put(parts[i].left, top + i, parts[i].s);
         }
 
         List<string> RenderBand(Band band, object row, int page, int pages)

@@ -62,7 +62,7 @@ Public Class InvoiceTests
         Dim c = Cfg()
         c.DriverID = "O18" : c.BillingDate = Date.Today : c.DevExpressReports = "Y" : c.PrinterName = "OInvoicePrinter"
         c.NoOfCopyInvoice = "2" : c.InvoiceID = "O18A00041" : c.DeliveryDocID = "O18D00000" : c.LastUsedSalesTax = ""
-        c.PrintTermsOnInvoice = "N" : c.FuelTaxIncluded = "N" : c.NumberOfMeters = 0
+        c.PrintTermsOnInvoice = "N" : c.FuelTaxIncluded = "N" : c.NumberOfMeters = 0 : c.PrintCreditMessage = "Y"
     End Sub
 
     ''' <summary>
@@ -182,9 +182,13 @@ Public Class InvoiceTests
             Dim filed = Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_Olga Oakes *.pdf")
             Assert.Single(filed)
             Assert.Equal(2, Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Length)
-            ' 250 + 20 - 10 + 20 fuel tax + 15 sales tax; the terms line: 2% of the lines' 270.00.
+            ' 250 + 20 - 10 + 20 fuel tax + 15 sales tax; the terms line: 2% of the lines' 270.00, which the total less.
+            Assert.Contains("Invoice #: O18A00042", Spooled(spool))
             Assert.Contains("295.00", Spooled(spool))
             Assert.Contains("deduct 5.40 if paid within 10 days", Spooled(spool))
+            Assert.Contains("Total less terms discount: 289.60", Spooled(spool))
+            ' Under the credit limit the invoice carries no credit message.
+            Assert.DoesNotContain("OVER CREDIT LIMIT", Spooled(spool))
         Finally
             DeleteFiles("Invoice", "O18A00042_*")
             StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode = 'O1'")
@@ -345,16 +349,37 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub OverTheCreditLimitAskedAndDeclinedAndAnEmptyQuantityRefusedWriteNothing()
+    Public Sub AnEmptyQuantityIsRefusedAndACustomerOverTheCreditLimitIsInvoicedWithTheCreditMessagePrinted()
+        Dim spool = NewSpool()
+        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST2", 150)
         SetUpTruck()
         Try
-            Dim texts = RunInvoice("OCUST2", {{"OI1", ""}, {"OI1", "100"}}, answers:={DialogResult.OK, DialogResult.No})
+            Dim texts = RunInvoice("OCUST2", {{"OI1", ""}, {"OI1", "100"}}, answers:={DialogResult.OK})
             Assert.Equal("The quantity is not a number. If there is no amount required, enter a zero. Please try again.", texts(0))
-            Assert.Equal("This customer is over the credit limit. Do you want to continue?", texts(1))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST2'")))
+            Assert.Equal("Is this information correct?", texts(1))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST2'")))
+            ' Balance 100 and this invoice pass the limit of 150: print_credit_message Y prints the over credit message.
+            Assert.Contains("*** OVER CREDIT LIMIT ***", Spooled(spool))
         Finally
+            DeleteFiles("Invoice", "O18A00042_*")
             Cleanup("OCUST2")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheTermsDeductionIsTheDiscountTermsPercentOfTheirLinesOnly()
+        StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode IN ('O3', 'O4')")
+        StandIn.Execute("INSERT INTO tblMstTerms (chrTermsCode, chrDescription, trpct, trtype, trdays) VALUES ('O3', 'O 2% 10 days', 2, 'D', 10), ('O4', 'O 1% charge', 1, 'C', 30)")
+        StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, patr_no, amount, rec_type, term_code) VALUES ('O18T00001', 'OCUST11', 150, 'I', 'O3'), ('O18T00001', 'OCUST11', 100, 'I', 'O4'), ('O18T00001', 'OCUST11', -10, 'D', 'O3')")
+        Try
+            Dim inv As New RenroRia.clsInvoice, deduction As Double, msg As String = ""
+            Assert.True(inv.GetTermsDeduction("O18", "O18T00001", deduction, msg))
+            Assert.Equal(3.0, deduction)
+        Finally
+            StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no = 'O18T00001'")
+            StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode IN ('O3', 'O4')")
         End Try
     End Sub
     <Fact>
