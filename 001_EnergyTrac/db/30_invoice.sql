@@ -370,21 +370,23 @@ BEGIN
          IFNULL((SELECT m.vchrParamValue FROM tblMstConfig m WHERE m.chrID = 'tick_msg'), '') AS TicketMessage,
          IFNULL((SELECT t.chrComment FROM tblDrvTicketComments t WHERE t.ticket_no = chrTicketNo
                  AND t.chrCommentType = chrCommentType), '') AS TicketComment,
-         d.intKey, IFNULL(d.term_code, '') AS Term,
-         CONCAT(RPAD(TRIM(d.item_no), 10, ' '), RPAD(TRIM(d.description), 26, ' '),
-                LPAD(FORMAT(d.unit_price, 4), 10, ' '), LPAD(FORMAT(d.amount, 2), 12, ' '),
-                IF(bitShowTank AND d.tank_no IS NOT NULL AND TRIM(d.tank_no) <> '', CONCAT('  Tank ', TRIM(d.tank_no)), '')) AS Description,
+         d.intKey, IFNULL(d.term_code, '') AS Term, IFNULL(t.chrDescription, '') AS `Terms Description`,
+         TRIM(d.item_no) AS `Item #`, TRIM(d.description) AS Description,
          IFNULL(d.legend, '') AS Legend, FORMAT(d.quantity, 2) AS Quantity,
+         FORMAT(d.unit_price, 4) AS `Unit Price`, FORMAT(d.amount, 2) AS `Item Total`,
+         IF(bitShowTank, IFNULL(TRIM(d.tank_no), ''), '') AS `Tank #`,
+         IF(bitShowTank AND IFNULL(d.tankfull, 0) <> 0, FORMAT(d.tankfull, 1), '') AS `%Full/Gal`,
          IF(d.discamt1 <> 0, CONCAT(TRIM(d.discdesc1), ' ', FORMAT(d.discamt1, 2)), '') AS ItemMessage,
          '' AS MeterStamp1, '' AS MeterStamp11, '' AS MeterStamp2, '' AS MeterStamp21
   FROM (SELECT b.intKey * 2 AS intKey, b.sdate, b.item_no, b.description, b.unit_price, b.amount, b.tank_no, b.term_code,
-               b.legend, b.quantity, b.discamt1, b.discdesc1
+               b.legend, b.quantity, b.discamt1, b.discdesc1, b.tankfull
         FROM tblDrvBillingDetail b WHERE b.ticket_no = chrTicketNo
         UNION ALL
         -- The fuel tax lines print below the items.
-        SELECT 1000000000 + f.intKey, f.sdate, '', f.description, f.unit_price, f.amount, '', '', '', f.quantity, 0, ''
+        SELECT 1000000000 + f.intKey, f.sdate, '', f.description, f.unit_price, f.amount, '', '', '', f.quantity, 0, '', 0
         FROM tblDrvSalesTax f WHERE f.ticket_no = chrTicketNo AND IFNULL(TRIM(f.fuel_tax_id), '') <> '') d
   LEFT JOIN tblMstCustomer c ON c.cust_id = chrCustomerID
+  LEFT JOIN tblMstTerms t ON t.chrTermsCode = d.term_code
   ORDER BY d.intKey;
 END //
 
