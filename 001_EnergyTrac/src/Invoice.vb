@@ -560,11 +560,12 @@ Public Class Invoice
     End Sub
 
     ''' <summary>
-    ''' "ticket_customer billing date" (slashes as ~), with the document folder made when missing.
+    ''' "ticket_customer billing date" (slashes as ~), with the document folder and its Void\
+    ''' (where the void job moves the document) made when missing.
     ''' </summary>
     Private Function TicketFileName(ByVal strFolder As String) As String
-        If Not System.IO.Directory.Exists(Application.StartupPath & "\" & strFolder) Then
-            System.IO.Directory.CreateDirectory(Application.StartupPath & "\" & strFolder)
+        If Not System.IO.Directory.Exists(Application.StartupPath & "\" & strFolder & "\Void") Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "\" & strFolder & "\Void")
         End If
         Return objConfiguration.ValidateFileName(strTicketID & "_" & strCustomerName & Space(1) & Replace(objConfiguration.BillingDate.ToShortDateString, "/", "~", 1, -1, CompareMethod.Text))
     End Function

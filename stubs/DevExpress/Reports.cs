@@ -420,7 +420,7 @@ namespace DevExpress.XtraReports.UI
                     }
                     return;
                 case XRPanel p:
-                    foreach (var child in p.Controls) Place(canvas, child, x, y, row, page, pages);
+                    foreach (var child in p.Controls.OrderBy(k => k.LocationFloat.Y)) Place(canvas, child, x, y, row, page, pages);
                     return;
                 case XRSubreport s:
                     if (s.ReportSource == null) return;
@@ -428,7 +428,9 @@ namespace DevExpress.XtraReports.UI
                     for (int i = 0; i < lines.Count; i++) canvas.Put(cx, cy + i, lines[i].Length > w ? lines[i].Substring(0, w) : lines[i]);
                     return;
                 case XRLine _:
-                    canvas.Put(cx, cy + h / 2, new string('-', w));
+                    string dashes = new string('-', w);
+                    while (canvas.Taken(cx, cy + h / 2, dashes)) cy++;
+                    canvas.Put(cx, cy + h / 2, dashes);
                     return;
                 case XRPictureBox _:
                     return;
@@ -451,8 +453,9 @@ namespace DevExpress.XtraReports.UI
             else if (a.StartsWith("Bottom")) top += Math.Max(0, h - wrapped.Count);
             var parts = wrapped.Select(t => t.Length > inner ? t.Substring(0, inner) : t)
                                .Select(s => (left: cx + pad + (a.EndsWith("Right") ? inner - s.Length : a.EndsWith("Center") ? (inner - s.Length) / 2 : 0), s)).ToList();
-            // Controls less than a text line apart would round onto one line: the later one goes
-            // down to the first line where it writes over nothing.
+            // Controls less than a text line apart would round onto one line, and a grown label
+            // reaches the next control: controls go top first (RenderBand), and a lower one (text
+            // here, a line above) goes down to the first line where it writes over nothing.
             while (parts.Select((p, i) => canvas.Taken(p.left, top + i, p.s)).Any(t => t)) top++;
             for (int i = 0; i < parts.Count; i++) canvas.Put(parts[i].left, top + i, parts[i].s);
         }
@@ -461,7 +464,7 @@ namespace DevExpress.XtraReports.UI
         {
             if (band == null || !band.RaiseBeforePrint() || !band.Visible) return new List<string>();
             var canvas = new Canvas(Math.Max(Columns, 1), Row(band.HeightF));
-            foreach (var c in band.Controls) Place(canvas, c, 0, 0, row, page, pages);
+            foreach (var c in band.Controls.OrderBy(k => k.LocationFloat.Y)) Place(canvas, c, 0, 0, row, page, pages);
             return canvas.Text();
         }
 
