@@ -360,7 +360,7 @@ CREATE OR REPLACE PROCEDURE GetInvoicePrintDetailXR(IN chrDriverID CHAR(3), IN c
     IN chrCommentType VARCHAR(3), IN chrFirstInvoiceNumber CHAR(9))
 BEGIN
   SELECT chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2, chrTicketNo AS TicketNo,
-         d.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT(TRIM(chrDriverID), ' ', TRIM(chrDriverName)) AS Driver,
+         d.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT_WS(' ', TRIM(chrDriverID), TRIM(chrDriverName)) AS Driver,
          c.cust_id AS CustomerID, TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS CustomerName,
          IFNULL(c.addr1, '') AS CustomerAddr1, IFNULL(c.addr2, '') AS CustomerAddr2,
          CONCAT(TRIM(IFNULL(c.city, '')), ' ', IFNULL(c.state, ''), ' ', IFNULL(c.zip, '')) AS CustomerCityStZip,
@@ -370,21 +370,23 @@ BEGIN
          IFNULL((SELECT m.vchrParamValue FROM tblMstConfig m WHERE m.chrID = 'tick_msg'), '') AS TicketMessage,
          IFNULL((SELECT t.chrComment FROM tblDrvTicketComments t WHERE t.ticket_no = chrTicketNo
                  AND t.chrCommentType = chrCommentType), '') AS TicketComment,
-         d.intKey, IFNULL(d.term_code, '') AS Term,
-         CONCAT(RPAD(TRIM(d.item_no), 10, ' '), RPAD(TRIM(d.description), 26, ' '),
-                LPAD(FORMAT(d.unit_price, 4), 10, ' '), LPAD(FORMAT(d.amount, 2), 12, ' '),
-                IF(bitShowTank AND d.tank_no IS NOT NULL AND TRIM(d.tank_no) <> '', CONCAT('  Tank ', TRIM(d.tank_no)), '')) AS Description,
+         d.intKey, IFNULL(d.term_code, '') AS Term, IFNULL(t.chrDescription, '') AS `Terms Description`,
+         TRIM(d.item_no) AS `Item #`, TRIM(d.description) AS Description,
          IFNULL(d.legend, '') AS Legend, FORMAT(d.quantity, 2) AS Quantity,
+         FORMAT(d.unit_price, 4) AS `Unit Price`, FORMAT(d.amount, 2) AS `Item Total`,
+         IF(bitShowTank, IFNULL(TRIM(d.tank_no), ''), '') AS `Tank #`,
+         IF(bitShowTank AND IFNULL(d.tankfull, 0) <> 0, FORMAT(d.tankfull, 1), '') AS `%Full/Gal`,
          IF(d.discamt1 <> 0, CONCAT(TRIM(d.discdesc1), ' ', FORMAT(d.discamt1, 2)), '') AS ItemMessage,
          '' AS MeterStamp1, '' AS MeterStamp11, '' AS MeterStamp2, '' AS MeterStamp21
   FROM (SELECT b.intKey * 2 AS intKey, b.sdate, b.item_no, b.description, b.unit_price, b.amount, b.tank_no, b.term_code,
-               b.legend, b.quantity, b.discamt1, b.discdesc1
+               b.legend, b.quantity, b.discamt1, b.discdesc1, b.tankfull
         FROM tblDrvBillingDetail b WHERE b.ticket_no = chrTicketNo
         UNION ALL
         -- The fuel tax lines print below the items.
-        SELECT 1000000000 + f.intKey, f.sdate, '', f.description, f.unit_price, f.amount, '', '', '', f.quantity, 0, ''
+        SELECT 1000000000 + f.intKey, f.sdate, '', f.description, f.unit_price, f.amount, '', '', '', f.quantity, 0, '', 0
         FROM tblDrvSalesTax f WHERE f.ticket_no = chrTicketNo AND IFNULL(TRIM(f.fuel_tax_id), '') <> '') d
   LEFT JOIN tblMstCustomer c ON c.cust_id = chrCustomerID
+  LEFT JOIN tblMstTerms t ON t.chrTermsCode = d.term_code
   ORDER BY d.intKey;
 END //
 
@@ -600,7 +602,7 @@ CREATE OR REPLACE PROCEDURE GetDelDocPrintDetailxr(IN chrDriverID CHAR(3), IN ch
     IN chrCommentType VARCHAR(3), IN chrPrintExtendedPrice CHAR(1), IN chrFirstInvoiceNumber CHAR(9), IN chrPrintFuelTaxes CHAR(1))
 BEGIN
   SELECT chrCoopName AS CoopName, chrCoopAddr1 AS CoopAddr1, chrCoopAddr2 AS CoopAddr2, chrTicketNo AS TicketNo,
-         l.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT(TRIM(chrDriverID), ' ', TRIM(chrDriverName)) AS Driver,
+         l.sdate AS BillingDate, chrBillingTime AS BillingTime, CONCAT_WS(' ', TRIM(chrDriverID), TRIM(chrDriverName)) AS Driver,
          c.cust_id AS CustomerID, TRIM(CONCAT_WS(' ', TRIM(c.fname), TRIM(c.lname))) AS CustomerName,
          IFNULL(c.addr1, '') AS CustomerAddr1, IFNULL(c.addr2, '') AS CustomerAddr2,
          CONCAT(TRIM(IFNULL(c.city, '')), ' ', IFNULL(c.state, ''), ' ', IFNULL(c.zip, '')) AS CustomerCityStZip,
