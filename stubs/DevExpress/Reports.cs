@@ -380,6 +380,9 @@ namespace DevExpress.XtraReports.UI
                 Grow(y + 1);
                 for (int i = 0; i < s.Length; i++) if (x + i >= 0 && x + i < width) Lines[y][x + i] = s[i];
             }
+            /// <summary>Whether s at (x, y) would write over text already there.</summary>
+            public bool Taken(int x, int y, string s) =>
+                y < Lines.Count && Enumerable.Range(0, s.Length).Any(i => s[i] != ' ' && x + i >= 0 && x + i < width && Lines[y][x + i] != ' ');
             public List<string> Text() => Lines.Select(l => new string(l).TrimEnd()).ToList();
         }
 
@@ -431,7 +434,7 @@ namespace DevExpress.XtraReports.UI
                     }
                     return;
                 case XRPanel p:
-                    foreach (var child in p.Controls) Place(canvas, child, x, y, row, page, pages);
+                    foreach (var child in p.Controls.OrderBy(k => k.LocationFloat.Y)) Place(canvas, child, x, y, row, page, pages);
                     return;
                 case XRSubreport s:
                     if (s.ReportSource == null) return;
@@ -439,7 +442,9 @@ namespace DevExpress.XtraReports.UI
                     for (int i = 0; i < lines.Count; i++) canvas.Put(cx, cy + i, lines[i].Length > w ? lines[i].Substring(0, w) : lines[i]);
                     return;
                 case XRLine _:
-                    canvas.Put(cx, cy + h / 2, new string('-', w));
+                    string dashes = new string('-', w);
+                    while (canvas.Taken(cx, cy + h / 2, dashes)) cy++;
+                    canvas.Put(cx, cy + h / 2, dashes);
                     return;
                 case XRPictureBox _:
                     return;
@@ -460,19 +465,20 @@ namespace DevExpress.XtraReports.UI
             string a = c.TextAlignment.ToString();
             if (a.StartsWith("Middle")) top += Math.Max(0, (h - wrapped.Count) / 2);
             else if (a.StartsWith("Bottom")) top += Math.Max(0, h - wrapped.Count);
-            for (int i = 0; i < wrapped.Count; i++)
-            {
-                string s = wrapped[i].Length > inner ? wrapped[i].Substring(0, inner) : wrapped[i];
-                int left = cx + pad + (a.EndsWith("Right") ? inner - s.Length : a.EndsWith("Center") ? (inner - s.Length) / 2 : 0);
-                canvas.Put(left, top + i, s);
-            }
+            var parts = wrapped.Select(t => t.Length > inner ? t.Substring(0, inner) : t)
+                               .Select(s => (left: cx + pad + (a.EndsWith("Right") ? inner - s.Length : a.EndsWith("Center") ? (inner - s.Length) / 2 : 0), s)).ToList();
+            // Controls less than a text line apart would round onto one line, and a grown label
+            // reaches the next control: controls go top first (RenderBand), and a lower one (text
+            // here, a line above) goes down to the first line where it writes over nothing.
+            while (parts.Select((p, i) => canvas.Taken(p.left, top + i, p.s)).Any(t => t)) top++;
+            for (int i = 0; i < parts.Count; i++) canvas.Put(parts[i].left, top + i, parts[i].s);
         }
 
         List<string> RenderBand(Band band, object row, int page, int pages)
         {
             if (band == null || !band.RaiseBeforePrint() || !band.Visible) return new List<string>();
             var canvas = new Canvas(Math.Max(Columns, 1), Row(band.HeightF));
-            foreach (var c in band.Controls) Place(canvas, c, 0, 0, row, page, pages);
+            foreach (var c in band.Controls.OrderBy(k => k.LocationFloat.Y)) Place(canvas, c, 0, 0, row, page, pages);
             return canvas.Text();
         }
 
