@@ -14,7 +14,8 @@ Public Class PaymentVoidTests
 
     Public Sub New()
         Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
-        Config.PrinterName = "P19Printer"
+        ' A PDF prints only on a printer Mono lists as installed: the CUPS queue .ci/run makes.
+        Config.PrinterName = "S25Printer"
         Config.BillingDate = Date.Today
         Config.MeterType = 0
         Config.ShowShortCutKey = False
@@ -125,9 +126,15 @@ Public Class PaymentVoidTests
     End Function
 
     Private Function Spooled() As String
-        Dim printer = Path.Combine(spool, "P19Printer")
+        Dim printer = Path.Combine(spool, "S25Printer")
         If Not Directory.Exists(printer) Then Return ""
         Return String.Join(vbLf, Directory.GetFiles(printer).Select(Function(p) File.ReadAllText(p)))
+    End Function
+
+    ''' <summary>Whether the spool holds a print of exactly the file's bytes.</summary>
+    Private Function SpoolHolds(filed As String) As Boolean
+        Dim printer = Path.Combine(spool, "S25Printer")
+        Return Directory.Exists(printer) AndAlso Directory.GetFiles(printer).Any(Function(p) File.ReadAllBytes(p).SequenceEqual(File.ReadAllBytes(filed)))
     End Function
 
     Private Shared Sub AddCustomer(id As String)
@@ -189,6 +196,7 @@ Public Class PaymentVoidTests
             Assert.Contains(expected, printed)
             Assert.Contains("Pat Payer", printed)
             Assert.Contains("125.50", printed)
+            Assert.Contains("128.00", printed)
         Finally
             RemoveCustomer(cust)
             StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID = @p0", expected)
@@ -227,12 +235,11 @@ Public Class PaymentVoidTests
     <Fact>
     Public Sub ReprintAReceiptPrintsItsFileAgain()
         Dim tk As String = Ticket()
-        Dim filed As String = Path.Combine(Folder("Payment"), FileName(tk, ".prn"))
-        Directory.CreateDirectory(Folder("Payment"))
-        File.WriteAllText(filed, "RECEIPT OF PAYMENT " & tk & vbCrLf)
+        Dim filed As String = Path.Combine(Folder("Payment"), FileName(tk, ".pdf"))
+        MakePdf(filed)
         Try
             RunMenu("btnReprintReceivePayment", Sub(f) PickInLookup(f, tk))
-            Assert.Contains("RECEIPT OF PAYMENT " & tk, Spooled())
+            Assert.True(SpoolHolds(filed))
         Finally
             File.Delete(filed)
         End Try
@@ -241,12 +248,11 @@ Public Class PaymentVoidTests
     <Fact>
     Public Sub ReprintAnInvoicePrintsItsFileAgain()
         Dim tk As String = Ticket()
-        Dim filed As String = Path.Combine(Folder("Invoice"), FileName(tk, ".prn"))
-        Directory.CreateDirectory(Folder("Invoice"))
-        File.WriteAllText(filed, "INVOICE " & tk & vbCrLf)
+        Dim filed As String = Path.Combine(Folder("Invoice"), FileName(tk, ".pdf"))
+        MakePdf(filed)
         Try
             RunMenu("btnReprintInvoice", Sub(f) PickInLookup(f, tk))
-            Assert.Contains("INVOICE " & tk, Spooled())
+            Assert.True(SpoolHolds(filed))
         Finally
             File.Delete(filed)
         End Try
@@ -277,6 +283,7 @@ Public Class PaymentVoidTests
             Assert.Equal(1, CInt(Query("SELECT MIN(void) FROM tblDrvReceipts WHERE ticket_no = @p0", tk).Rows(0)(0)))
             Assert.False(File.Exists(Path.Combine(Folder("Payment"), FileName(tk, ".pdf"))))
             Assert.True(File.Exists(Path.Combine(Folder("Payment"), "Void", FileName(tk, ".pdf"))))
+            Assert.True(SpoolHolds(Path.Combine(Folder("Payment"), "Void", FileName(tk, ".pdf"))))
         Finally
             StandIn.Execute("DELETE FROM tblDrvReceipts WHERE ticket_no = @p0", tk)
             File.Delete(Path.Combine(Folder("Payment"), "Void", FileName(tk, ".pdf")))
@@ -296,6 +303,7 @@ Public Class PaymentVoidTests
             Assert.Equal(1, CInt(Query("SELECT MIN(void) FROM tblDrvDelDocDetail WHERE ticket_no = @p0", tk).Rows(0)(0)))
             Assert.False(File.Exists(Path.Combine(Folder("DelDoc"), FileName(tk, ".pdf"))))
             Assert.True(File.Exists(Path.Combine(Folder("DelDoc"), "Void", FileName(tk, ".pdf"))))
+            Assert.True(SpoolHolds(Path.Combine(Folder("DelDoc"), "Void", FileName(tk, ".pdf"))))
         Finally
             StandIn.Execute("DELETE FROM tblDrvDelDocHeader WHERE ticket_no = @p0", tk)
             StandIn.Execute("DELETE FROM tblDrvDelDocDetail WHERE ticket_no = @p0", tk)
@@ -317,6 +325,7 @@ Public Class PaymentVoidTests
             Assert.Equal(0, CInt(Query("SELECT COUNT(*) FROM tblMeterRecord WHERE TicketNo = @p0", tk).Rows(0)(0)))
             Assert.False(File.Exists(Path.Combine(Folder("Invoice"), FileName(tk, ".pdf"))))
             Assert.True(File.Exists(Path.Combine(Folder("Invoice"), "Void", FileName(tk, ".pdf"))))
+            Assert.True(SpoolHolds(Path.Combine(Folder("Invoice"), "Void", FileName(tk, ".pdf"))))
         Finally
             StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no = @p0", tk)
             File.Delete(Path.Combine(Folder("Invoice"), "Void", FileName(tk, ".pdf")))
