@@ -1233,6 +1233,23 @@ namespace EZCommand
         }
 
         /// <summary>
+        /// The fields of a page's controls, which the live refresh reads (LCRComm.RefreshSet) while
+        /// the page is shown.
+        /// </summary>
+        public clsLCPAPI.LCR_FIELDS[] FindRefreshFieldIDs(Control.ControlCollection ccnWalk)
+        {
+            System.Collections.Generic.List<clsLCPAPI.LCR_FIELDS> lstFields = new System.Collections.Generic.List<clsLCPAPI.LCR_FIELDS>();
+            foreach (Control ct in ccnWalk)
+            {
+                if (ct.Tag != null)
+                    lstFields.Add((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(ct.Tag.ToString().Split('|')[0].Split(',')[0]));
+                else if (ct.Name.StartsWith("gbx") || ct.Name.StartsWith("pnl") || ct.Name.StartsWith("ucl"))
+                    lstFields.AddRange(FindRefreshFieldIDs(ct.Controls));
+            }
+            return lstFields.ToArray();
+        }
+
+        /// <summary>
         /// Searches the clsField object for the corresponding ID
         /// </summary>
         /// <param name="intFieldID">The control ID to find</param>

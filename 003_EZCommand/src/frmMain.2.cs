@@ -819,6 +819,8 @@ namespace EZCommand
 						clsVariables._clsFields.CheckFieldSecurity(uclSecurity1.Controls);
 						break;
 				}
+				// The live refresh reads the fields the page now shows.
+				SystemFrameworkCS.clsVariablesCS._clsLCRComm.RefreshSet = clsVariables._clsFields.FindRefreshFieldIDs(tabRegistration.SelectedTab.Controls);
 
 			}
 			catch (Exception ex)

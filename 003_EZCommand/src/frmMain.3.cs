@@ -245,6 +245,8 @@ namespace EZCommand
                         clsVariables._clsFields.CheckFieldSecurity(uclPOSPriceUpdate1.Controls);
                         break;
                 }
+                // The live refresh reads the fields the page now shows.
+                clsVariablesCS._clsLCRComm.RefreshSet = clsVariables._clsFields.FindRefreshFieldIDs(tabPOSSettings.SelectedTab.Controls);
             }
             catch (Exception exception)
             {

@@ -320,9 +320,13 @@ namespace EZCommand
                 // ShowDialog blocks this method until the dialog is closed, by the user or by
                 // ConfigurationSaveCompleted calling OperationComplete.
                 _frmProgress.ShowDialog(this);
-                _frmProgress.EventUserCancel -= _frmProgress_EventUserCancel;
-                _frmProgress.Dispose();
-                _frmProgress = null;
+                // ConfigurationSaveCompleted has already released the dialog when the save ran to its end.
+                if (_frmProgress != null)
+                {
+                    _frmProgress.EventUserCancel -= _frmProgress_EventUserCancel;
+                    _frmProgress.Dispose();
+                    _frmProgress = null;
+                }
 
             }
             catch (Exception ex)

@@ -150,6 +150,7 @@ static int slot_of(int f)
     case B_M: return byte_of(F_LCRF_POSMiscChargeNumber);
     case B_B: return byte_of(F_COMPUTER_BAUD_RATE_SELECTION);
     case B_A: return byte_of(F_LCR_AUTO_QUANTITY_AIR_DELAY_FLOAT_FIELD);
+    case B_H: return byte_of(F_HEADER);
     default: return 0;
     }
 }
@@ -161,6 +162,7 @@ static int selector_max(enum bank b)
 {
     switch (b) {
     case B_SC: return 15; case B_SL: case B_SI: case B_SB: case B_SA: return 9; case B_SP: return 100;
+    case B_SH: return 11;
     case B_SDI: case B_SVI: return 3;
     case B_ST: case B_SD: case B_SV: case B_SM: return 16;
     default: return -1;

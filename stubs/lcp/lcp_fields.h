@@ -5,8 +5,8 @@
 #ifndef LCP_FIELDS_H
 #define LCP_FIELDS_H
 
-enum bank { B_X, B_G, B_C, B_L, B_P, B_T, B_I, B_D, B_DI, B_V, B_VI, B_M, B_B, B_A,
-            B_SC, B_SL, B_SP, B_ST, B_SI, B_SD, B_SDI, B_SV, B_SVI, B_SM, B_SB, B_SA };
+enum bank { B_X, B_G, B_C, B_L, B_P, B_T, B_I, B_D, B_DI, B_V, B_VI, B_M, B_B, B_A, B_H,
+            B_SC, B_SL, B_SP, B_ST, B_SI, B_SD, B_SDI, B_SV, B_SVI, B_SM, B_SB, B_SA, B_SH };
 
 struct field_def { int id; int type; int security; enum bank bank; const char *deflt; };
 
@@ -250,7 +250,8 @@ static const struct field_def field_table[] = {
     { 26,  5,  2, B_C, "0"}, /* S1_CLOSE_POINT */
     { 27, 50,  2, B_G, "0"}, /* PRESET_TYPE */
     { 28, 50,  3, B_G, "0"}, /* PULSE_OUTPUT */
-    { 29,  0,  2, B_G, ""}, /* HEADER */
+    { 29, 50,  1, B_SH, "0"}, /* LCRF_Header_AE: the ticket header line shown in 30 */
+    { 30,  0,  2, B_H, ""}, /* HEADER (LCRF_TicketHeaderLine_UL) */
     { 31, 50,  2, B_G, "0"}, /* PRINT_GROSS */
     { 32, 50,  2, B_G, "0"}, /* VOLUME_CORRECTED */
     { 33, 91,  3, B_G, "0"}, /* LCRF_Temp_WM */

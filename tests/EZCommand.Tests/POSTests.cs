@@ -197,6 +197,32 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void SaveConfigurationKeepsEachPOSProductsDetailsAndUpdateSendsThemBack()
+        {
+            // product 7's input source on the register; the register stays on product 3
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.PRODUCT, "7"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE, "2"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.PRODUCT, "3"));
+            string file = Path.Combine(Path.GetTempPath(), "posprod-" + Guid.NewGuid() + ".xml");
+            clsVariables._clsConfiguration.FQN = file;
+            _main.ConfigurationSave(true);
+            var saved = new System.Data.DataSet();
+            saved.ReadXml(file);
+            int input = (int)LCL.LCR_FIELDS.LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE;
+            Assert.Equal("2", saved.Tables["POSPRODUCT"].Select("Group = '7' AND ID = '" + input + "'")[0]["Value"]);
+            Assert.Equal("0", saved.Tables["POSPRODUCT"].Select("Group = '8' AND ID = '" + input + "'")[0]["Value"]);
+            Assert.Equal("\u0003\u0000", LCR.LCPGetField(LCL.LCR_FIELDS.PRODUCT));
+
+            // the register changed since; Update LCR - POS puts the saved details back
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.PRODUCT, "7"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE, "0"));
+            using (Ez.CloseWhenShown<frmMessage>())
+                Assert.True(clsVariables._clsConfiguration.WriteConfigurationToLCR(_main, true, false));
+            Assert.Equal("\u0002", Read(LCL.LCR_FIELDS.LCR_FIELD_CONFIG_POS_PROD_INPUTSOURCE, LCL.LCR_FIELDS.PRODUCT, 7));
+            File.Delete(file);
+        }
+
+        [Fact]
         public void SavePOSThenUpdateLCRPOS()
         {
             // a misc charge on the register, saved with the POS settings to a configuration file

@@ -1,4 +1,5 @@
 using System;
+using System.Linq;
 using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
@@ -80,6 +81,108 @@ namespace EZCommand.Tests
                 Assert.Equal("30.3", gross.Text);
                 Assert.Equal("30.3", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.GROSS_PRESET));
             }
+            Ez.Close(main);
+        }
+
+        // Application events until the condition holds or the seconds run out
+        private static bool PumpUntil(Func<bool> condition, int intSeconds)
+        {
+            DateTime dtmEnd = DateTime.Now.AddSeconds(intSeconds);
+            while (!condition() && DateTime.Now < dtmEnd)
+            {
+                Application.DoEvents();
+                Thread.Sleep(20);
+            }
+            return condition();
+        }
+
+        [Fact]
+        public void GrossCountsUpOnPresetAndDeliveryWithRefreshEnabled()
+        {
+            frmMain main = Ez.Open("live");
+            Ez.Connect(main);
+            var refresh = (ToolStripMenuItem)typeof(frmMain).GetField("mimToolsRefreshEnabled", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(main);
+            refresh.Checked = true;
+            Ez.Call(main, "mimToolsRefreshEnabled_Click", null, EventArgs.Empty);
+            try
+            {
+                Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.GROSS_PRESET, "500"));
+                Control page = Page(main, "uclPresetAndDelivery1", "tbpPresetAndDelivery");
+                var gross = Ez.Find<TextBox>(page, "txtRegPDGrossDelivery");
+
+                Ez.Find<Button>(main, "btnRun").PerformClick();
+                Assert.True(PumpUntil(() => gross.Text != "" && Convert.ToDouble(gross.Text) > 0, 10), gross.Text);
+                double dblFirst = Convert.ToDouble(gross.Text);
+                Assert.True(PumpUntil(() => Convert.ToDouble(gross.Text) > dblFirst, 10), gross.Text);
+
+                Ez.Find<Button>(main, "btnStop").PerformClick();
+                Ez.Find<Button>(main, "btnPrint").PerformClick();
+            }
+            finally
+            {
+                // the setting is kept for the next start: the other tests start with it off
+                refresh.Checked = false;
+                Ez.Call(main, "mimToolsRefreshEnabled_Click", null, EventArgs.Empty);
+                Ez.Close(main);
+            }
+        }
+
+        [Fact]
+        public void HeaderLinesWrittenAndReadBackAfterReconnecting()
+        {
+            frmMain main = Ez.Open("header");
+            Ez.Connect(main);
+            Unlock("2");
+            Control page = Page(main, "uclGeneralSetup1", "tbpGeneralSetup");
+            string[] lines = { "ACME FUEL", "12 MAIN ST", "SPRINGFIELD" };
+            for (int i = 0; i < 3; i++)
+            {
+                var line = Ez.Find<TextBox>(page, "txtRegGSHeaderText" + (i + 1));
+                line.Text = lines[i];
+                clsVariables._clsConfiguration.ctlWalk_Leave(line, EventArgs.Empty);
+            }
+            ((SystemFrameworkCS.ifcUserControl)page).Save();
+            Assert.Equal("Successfully wrote General Setup fields to the LCR", Status(main));
+            // each line is its own on the register: field 29 picks the line field 30 shows
+            Assert.True(Ez.Lcr.LCPSetField((LCL.LCR_FIELDS)29, "2"));
+            Assert.Equal("SPRINGFIELD", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.HEADER));
+
+            Ez.Call(main, "mimFileDisconnectLCR_Click", null, EventArgs.Empty);
+            foreach (int i in new[] { 1, 2 })
+                Ez.Find<TextBox>(page, "txtRegGSHeaderText" + (i + 1)).Text = "";
+            Ez.Connect(main);
+            Page(main, "uclSystemSetup1", "tbpSystemSetup");
+            Page(main, "uclGeneralSetup1", "tbpGeneralSetup");
+            Assert.Equal(lines, Enumerable.Range(1, 3).Select(i => Ez.Find<TextBox>(page, "txtRegGSHeaderText" + i).Text).ToArray());
+            Assert.Equal("", Ez.Find<TextBox>(page, "txtRegGSHeaderText4").Text);
+            Ez.Close(main);
+        }
+
+        [Fact]
+        public void ProductInformationShowsTheRegistersPOSProduct()
+        {
+            frmMain main = Ez.Open("prodinfo");
+            Ez.Connect(main);
+            Unlock("1");
+            // POS product 1 (the register's selected product) uses calibration 3 and tax category 2
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.LCRF_POSProductCalibration, "2"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.POS_PRODUCT_TAX_CATEGORY, "1"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.FIELD_ntrans_POSProduct_u8_Name, "DIESEL"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.LCRF_CalibrationNumber_NE, "2"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.NAME, "ULSD"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.LCRF_CalibrationNumber_NE, "0"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.POS_TAX_CATEGORY_NUMBER, "1"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.POS_TAX_CATEGORY_NAME, "STATE"));
+
+            // connecting again shows them: Preset and Delivery is the page the window opens on
+            Ez.Call(main, "mimFileDisconnectLCR_Click", null, EventArgs.Empty);
+            Ez.Connect(main);
+            Control page = Ez.Find<Control>(main, "uclPresetAndDelivery1");
+            Assert.Equal(new[] { "DIESEL", "3", "ULSD", "2", "STATE" },
+                         new[] { "txtRegPDProductName", "cboRegPDCalibrationNumber", "txtRegPDCalibrationName",
+                                 "cboRegPDTaxCategoryNumber", "txtRegPDTaxCategoryName" }.Select(n => Ez.Find<Control>(page, n).Text).ToArray());
+            // the lookups put back the calibration the register had selected
+            Assert.Equal("\u0000", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.LCRF_CalibrationNumber_NE));
             Ez.Close(main);
         }
 

@@ -76,7 +76,7 @@ namespace LCRComm
                         string strTAG = ctlWalk.Tag.ToString().Split('|')[0];
                         intTAG = Int32.Parse(strTAG.Split(',')[0]);
 
-                        // Product calibration: the product part of the tag selects the product
+                        // Header line: the line part of the tag selects the line (field 29)
                         // first, as WriteDataToLCR does.
                         if ( intTAG == 30 )
                         {

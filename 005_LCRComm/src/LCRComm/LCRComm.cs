@@ -1024,7 +1024,7 @@ namespace LCRComm
                                 // then field 30 itself is written below. If the write to field 29
                                 // fails, the whole write returns LW_FAIL. A tag with no ",product"
                                 // part throws here, which also returns LW_FAIL.
-                                if ( intTAG == 30 )  // Product Calibration
+                                if ( intTAG == 30 )  // Header line: 29 selects the line
                                 {
                                     strTAG = "29";
                                     string strProduct = ctlWalk.Tag.ToString().Split('|')[0];
@@ -1167,7 +1167,7 @@ namespace LCRComm
                                         } // End if ((ctlWalk.Visible) && (ctlWalk.Enabled))
                                     }
                                 }
-                                else if (intTAG != (int)clsLCPAPI.LCR_FIELDS.LCRF_POSProductCalibration) // Special case
+                                else if (intTAG != (int)clsLCPAPI.LCR_FIELDS.HEADER) // Special case
                                 {
                                     // A failed write leaves FieldChanged set, so the next call
                                     // retries that field.
@@ -1180,7 +1180,7 @@ namespace LCRComm
                     // This flag is cleared once, after the whole walk, instead of per control.
                     // That way every control carrying this field ID is written in the pass, even
                     // after the first one succeeds.
-                    FieldChanged[(Int32)clsLCPAPI.LCR_FIELDS.LCRF_POSProductCalibration] = 0;
+                    FieldChanged[(Int32)clsLCPAPI.LCR_FIELDS.HEADER] = 0;
 
                     if (blnError == true)
                     {

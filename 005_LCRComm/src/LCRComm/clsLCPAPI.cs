@@ -365,7 +365,7 @@ namespace LCRComm
             COMPUTER_BAUD_RATE = 148,
             COMPUTER_BAUD_RATE_SELECTION = 246,
             ACTION = 149,
-            HEADER = 29,
+            HEADER = 30,    // a ticket header line: LCRF_TicketHeaderLine_UL, the line selected in LCRF_Header_AE (29)
             PULSES_DISTANCE = 9,
             LOW_FLOW_TIME = 25,
             FLOW_DIRECTION = 40,
