@@ -861,6 +861,12 @@ namespace EZCommand
                                             continue;       // move on to next general setting
                                         }
                                     }
+                                    // A header line is read with its line selected in field 29, as the page reads it.
+                                    else if ((intFieldID == clsLCPAPI.LCR_FIELDS.HEADER) &&
+                                             (clsVariablesCS._clsLCRComm.LCPSetField((clsLCPAPI.LCR_FIELDS)29, strTag.Split('|')[0].Split(',')[1]) == false))
+                                    {
+                                        continue;
+                                    }
 
                                     // Retrieve Field Data
                                     strValue = clsVariablesCS._clsLCRComm.LCPGetField(intFieldID);

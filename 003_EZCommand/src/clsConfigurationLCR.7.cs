@@ -780,6 +780,12 @@ namespace EZCommand
 							}
 						}
 
+						// A header line is written with its line selected in field 29, the part of the ID after the comma.
+						if (Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]) == ((int)clsLCPAPI.LCR_FIELDS.HEADER))
+						{
+							clsVariablesCS._clsLCRComm.LCPSetField((clsLCPAPI.LCR_FIELDS)29, myRow["ID"].ToString().Split(',')[1], out strError);
+						}
+
 						// Must make sure download wasn't canceled
 						if (_blnCancel == true)
 						{

@@ -155,6 +155,57 @@ namespace EZCommand.Tests
             Page(main, "uclGeneralSetup1", "tbpGeneralSetup");
             Assert.Equal(lines, Enumerable.Range(1, 3).Select(i => Ez.Find<TextBox>(page, "txtRegGSHeaderText" + i).Text).ToArray());
             Assert.Equal("", Ez.Find<TextBox>(page, "txtRegGSHeaderText4").Text);
+
+            // Save Configuration keeps each line; Update LCR - All puts each back on its own line
+            string strXml = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "ezhdr-" + Guid.NewGuid() + ".xml");
+            clsVariables._clsConfiguration.FQN = strXml;
+            main.ConfigurationSave(false);
+            var saved = new System.Data.DataSet();
+            saved.ReadXml(strXml);
+            Assert.Equal(lines, new[] { "30,0", "30,1", "30,2" }.Select(id => saved.Tables["GENERAL"].Select("ID = '" + id + "'")[0]["Value"].ToString()).ToArray());
+            Assert.True(Ez.Lcr.LCPSetField((LCL.LCR_FIELDS)29, "1"));
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.HEADER, "OTHER"));
+            using (Ez.CloseWhenShown<frmMessage>())
+                Ez.Call(main, "mimFileUpdateLCRAll_Click", null, EventArgs.Empty);
+            Assert.True(Ez.Lcr.LCPSetField((LCL.LCR_FIELDS)29, "1"));
+            Assert.Equal("12 MAIN ST", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.HEADER));
+            Ez.Close(main);
+        }
+
+        [Fact]
+        public void SaveConfigurationWhileConnectedKeepsTheRegistersUnitID()
+        {
+            frmMain main = Ez.Open("unitid");
+            Ez.Connect(main);
+            Unlock("2");
+            Assert.True(Ez.Lcr.LCPSetField(LCL.LCR_FIELDS.UNIT_ID, "U42"));
+            string strXml = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "ezunit-" + Guid.NewGuid() + ".xml");
+            clsVariables._clsConfiguration.FQN = strXml;
+            Control page = Page(main, "uclGeneralSetup1", "tbpGeneralSetup");
+
+            // U77 typed and left, not applied: the page warns it cannot go to the file
+            var unit = Ez.Find<TextBox>(page, "txtRegGSUnitID");
+            unit.Text = "U77";
+            bool blnWarned = false;
+            using (var closer = new System.Windows.Forms.Timer { Interval = 200 })
+            {
+                closer.Tick += (o, e) =>
+                {
+                    foreach (Form frm in Application.OpenForms.Cast<Form>().Where(f => f.Text == "Important Message").ToArray())
+                    {
+                        blnWarned = true;
+                        frm.Close();
+                    }
+                };
+                closer.Start();
+                clsVariables._clsConfiguration.ctlWalk_Leave(unit, EventArgs.Empty);
+            }
+            Assert.True(blnWarned);
+            Ez.Call(main, "mimFileSave_Click", null, EventArgs.Empty);
+            var saved = new System.Data.DataSet();
+            saved.ReadXml(strXml);
+            Assert.Equal("U42", saved.Tables["GENERAL"].Select("ID = '" + (int)LCL.LCR_FIELDS.UNIT_ID + "'")[0]["Value"]);
+            Assert.Equal("U77", unit.Text);
             Ez.Close(main);
         }
 
