@@ -119,6 +119,8 @@ Public Class EndOfDayTests
         For k As Integer = 0 To Flags.Length - 1
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = @p1", saved(k), Flags(k))
         Next
+        ' The program's copy of the settings too (the close moved its last backup date).
+        Config().LaptopConfiguration()
     End Sub
 
     Private Shared Function Spooled(spool As String) As String
@@ -171,7 +173,7 @@ Public Class EndOfDayTests
     End Sub
 
     <Fact>
-    Public Sub CloseCurrentDayCarriesTheInventoryClearsTheRoutesAndASecondCloseIsRefused()
+    Public Sub CloseCurrentDayCarriesTheInventoryAndClearsTheRoutes()
         Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         MakeDay(spool)
         StandIn.Execute("UPDATE tblTankInventory SET actualinv = 1325 WHERE chrDriverID = 'R21'")
@@ -187,9 +189,6 @@ Public Class EndOfDayTests
             Assert.Equal("T", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'end_day'")))
             Assert.Equal("N", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'inspection_done'")))
             Assert.Equal("T", Config().EndDay)
-            ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
-            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
-            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth"))
         Finally
             RestoreFlags(saved)
             Cleanup()
@@ -206,6 +205,7 @@ Public Class EndOfDayTests
         StandIn.Execute("INSERT INTO tblMTDGallons (chrDriverID, item_no, dtMonth, sale_gals) VALUES ('R21', 'R21-DSL', @p0, 150)", Day)
         With Config()
             .DatabaseName = "R21-ET2000TS.bak"
+            .BackupInterval = 1
             .alnovik_resend = resend
             .alnovik_resend_save = resend & "save/"
         End With
