@@ -21,6 +21,7 @@ Public Class TransferLoadTests
     ''' <summary>The rows and settings every test here starts from (the settings only in memory).</summary>
     Private Shared Sub Prepare()
         Cleanup()
+        Numbers = {Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'"), Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")}
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc, epa_group) VALUES ('Q20A', 'Q20 Diesel', 'UN1202, Diesel Fuel, 3, PG III'), ('Q20B', 'Q20 Gasoline', 'UN1203, Gasoline, 3, PG II')")
         StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname, city, state) VALUES ('Q01', 'Q20 Truck', NULL, NULL), ('Q02', 'Q20 Bulk Plant', 'Quincy', 'IL')")
         Config.LaptopConfiguration()
@@ -62,12 +63,16 @@ Public Class TransferLoadTests
         Return AppDomain.CurrentDomain.BaseDirectory & folder & "/"
     End Function
 
+    Private Shared Numbers As Object()
+
     Private Shared Sub Cleanup()
         StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'Q01'")
         StandIn.Execute("DELETE FROM tblBillOfLadingDetail WHERE ticket_no LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblBillOfLading WHERE ticket_no LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblTicketNumbers WHERE chrTicketID LIKE 'Q20%'")
+        ' The transfer and bill of lading numbers the tests took are put back as they were.
+        If Numbers IsNot Nothing Then StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = CASE chrID WHEN 'last_tran' THEN @p0 ELSE @p1 END WHERE chrID IN ('last_tran', 'last_ladr')", Numbers(0), Numbers(1))
         StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '0' WHERE chrID IN ('last_tran', 'last_ladr') AND chrParamValue LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('Q01', 'Q02')")
