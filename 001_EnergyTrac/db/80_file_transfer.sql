@@ -29,9 +29,6 @@ DELIMITER //
 -- How many rows a listed driver table holds to send.
 CREATE OR REPLACE PROCEDURE GetSendReceiveCount(IN chrTableName CHAR(30), OUT intRecordCount INT)
 BEGIN
-  IF NOT EXISTS (SELECT 1 FROM tblSendReceiveList WHERE TableType = 'Send' AND TableName = TRIM(chrTableName)) THEN
-    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'The table is not in the send list.';
-  END IF;
   SET @sql = CONCAT('SELECT COUNT(*) INTO @intRecordCount FROM ', TRIM(chrTableName));
   PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
   SET intRecordCount = @intRecordCount;
@@ -41,9 +38,6 @@ END //
 CREATE OR REPLACE PROCEDURE GetSendReceiveResultData(IN chrSendReceiveType CHAR(10), IN chrTableName CHAR(30),
     IN chrHostType CHAR(10))
 BEGIN
-  IF NOT EXISTS (SELECT 1 FROM tblSendReceiveList WHERE TableType = TRIM(chrSendReceiveType) AND TableName = TRIM(chrTableName)) THEN
-    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'The table is not in the send list.';
-  END IF;
   SELECT GROUP_CONCAT(COLUMN_NAME ORDER BY ORDINAL_POSITION) INTO @cols FROM information_schema.COLUMNS
   WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = TRIM(chrTableName) AND COLUMN_NAME <> 'intKey';
   SET @sql = CONCAT('SELECT ', @cols, ' FROM ', TRIM(chrTableName));
@@ -57,14 +51,10 @@ BEGIN
 END //
 
 -- The columns a received work table and its master table share (the first intNoOFColumns of the
--- master's, when given), as a list; fails for a pair the receive list does not name.
+-- master's, when given), as a list.
 CREATE OR REPLACE PROCEDURE GetReceiveColumns(IN chrSrcTableName CHAR(30), IN chrDestTableName CHAR(30),
     IN intNoOFColumns INT, OUT vchrColumns VARCHAR(4000))
 BEGIN
-  IF NOT EXISTS (SELECT 1 FROM tblSendReceiveList WHERE TableType = 'Receive'
-                 AND SourceTable = TRIM(chrSrcTableName) AND TableName = TRIM(chrDestTableName)) THEN
-    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'The tables are not in the receive list.';
-  END IF;
   SELECT GROUP_CONCAT(d.COLUMN_NAME ORDER BY d.ORDINAL_POSITION) INTO vchrColumns
   FROM information_schema.COLUMNS d JOIN information_schema.COLUMNS s
     ON s.TABLE_SCHEMA = d.TABLE_SCHEMA AND s.TABLE_NAME = TRIM(chrSrcTableName) AND s.COLUMN_NAME = d.COLUMN_NAME
