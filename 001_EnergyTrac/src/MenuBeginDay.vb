@@ -2,7 +2,9 @@ Imports System.IO
 
 ''' <summary>
 ''' The begin-day menu, in the order the day takes: billing date and odometer, the vehicle
-''' inspection, the two LP checklists, then route selection and the route list.
+''' inspection, the two LP checklists, then route selection and the route list. The checklists are
+''' kept under the billing date, so they wait until the billing date is updated; the LP checklists
+''' are offered only when LP items are set up.
 ''' </summary>
 Public Class MenuBeginDay
     Inherits _Base
@@ -36,6 +38,13 @@ Public Class MenuBeginDay
             lblCompany.Text = Startup.objConfiguration.prptCoopName
             lblVersion.Caption = "Energy Trac Version: " & Startup.objConfiguration.VersionNumber
             lblDate.Text = DateTime.Now.Date()
+            ' Without an LP item the truck carries no LP, and the LP checklists are not offered.
+            Dim hasLP As Boolean = False
+            For Each lp As String In New String() {Startup.objConfiguration.LPItem1, Startup.objConfiguration.LPItem2, Startup.objConfiguration.LPItem3, Startup.objConfiguration.LPItem4, Startup.objConfiguration.LPItem5, Startup.objConfiguration.LPItem6, Startup.objConfiguration.LPItem7, Startup.objConfiguration.LPItem8, Startup.objConfiguration.LPItem9, Startup.objConfiguration.LPItem10, Startup.objConfiguration.LPItem11, Startup.objConfiguration.LPItem12, Startup.objConfiguration.StandardLPItem}
+                If Trim(lp & "") <> "" Then hasLP = True
+            Next
+            btnLPHosePipingCheck.Enabled = hasLP
+            btnLPCheckList.Enabled = hasLP
             If Startup.objConfiguration.ShowShortCutKey = True Then
                 btnBillingDateOdometer.Text = " 1 - " & btnBillingDateOdometer.Text
                 btnVehicleInspection.Text = " 2 - " & btnVehicleInspection.Text
@@ -52,6 +61,18 @@ Public Class MenuBeginDay
             Call WriteLog("Menu BeginDay: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The billing date counts as not updated in the state the main menu's gate reads: EndDay "T"
+    ''' and BeginDay "F".
+    ''' </summary>
+    Private Function BillingDateUpdated() As Boolean
+        If Startup.objConfiguration.EndDay = "T" And Startup.objConfiguration.BeginDay = "F" Then
+            MessageBox.Show("You must update the billing date before you can continue.", "Access Denied", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+        End If
+        Return True
+    End Function
 
     Private Sub OpenForm(ByVal frm As Form)
         Try
@@ -71,15 +92,15 @@ Public Class MenuBeginDay
     End Sub
 
     Private Sub btnVehicleInspection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVehicleInspection.Click
-        OpenForm(New PerformVehicleInspection)
+        If BillingDateUpdated() Then OpenForm(New PerformVehicleInspection)
     End Sub
 
     Private Sub btnLPHosePipingCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLPHosePipingCheck.Click
-        OpenForm(New PerformLPHosePipingSystemCheck)
+        If BillingDateUpdated() Then OpenForm(New PerformLPHosePipingSystemCheck)
     End Sub
 
     Private Sub btnLPCheckList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLPCheckList.Click
-        OpenForm(New LPPerTransferDailyMonthlyCheckList)
+        If BillingDateUpdated() Then OpenForm(New LPPerTransferDailyMonthlyCheckList)
     End Sub
 
     Private Sub btnRouteSelection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRouteSelection.Click

@@ -11,7 +11,7 @@ Public Class BeginDayTests
     ''' <summary>The billing date of the checklist tests, one no other area uses (the checklists are one a day).</summary>
     Friend Shared ReadOnly Day17 As New Date(2017, 1, 17)
 
-    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID", "e_sign_lp_piping_Check", "e_sign_daily_month_check", "DevXpress Reports"}
+    Private Shared ReadOnly Keys() As String = {"bill_date", "odometer_reading", "begin_day", "end_day", "loc_no", "e_sign_vip", "Printer Name", "truckID", "lp_item1", "e_sign_lp_piping_Check", "e_sign_daily_month_check", "DevXpress Reports"}
 
     ''' <summary>The program's configuration (its module Startup is not public).</summary>
     Friend Shared ReadOnly Property objConfiguration As RenroRia.clsConfiguration
@@ -127,7 +127,7 @@ Public Class BeginDayTests
     End Sub
 
     <Fact>
-    Public Sub AClosedDayRefusesTheLastBillingDateAgain()
+    Public Sub AClosedDayRefusesTheLastBillingDateAgainAndKeepsTheChecklistsClosed()
         KeepingSettings(
             Sub()
                 SetSettings("bill_date", Date.Today.ToString("MM/dd/yyyy"), "begin_day", "F", "end_day", "T")
@@ -143,6 +143,10 @@ Public Class BeginDayTests
                 Dim texts = RunMenu("btnBillingDateOdometer", screens, "Yes", "OK")
                 Assert.Equal("The date entered is the same as the previously used billing date. Please try again.", texts(1))
                 Assert.Equal("T", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
+
+                ' Until the billing date is updated, the checklists kept under it are refused.
+                texts = RunMenu("btnVehicleInspection", Nothing, "OK")
+                Assert.Equal({"You must update the billing date before you can continue."}, texts)
             End Sub)
     End Sub
 
@@ -309,7 +313,7 @@ Public Class BeginDayTests
         Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
         KeepingSettings(
             Sub()
-                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_lp_piping_Check", "Y", "Printer Name", "N17Printer")
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "lp_item1", "N17LP", "e_sign_lp_piping_Check", "Y", "Printer Name", "N17Printer")
                 StandIn.Execute("DELETE FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0", Day17)
                 Dim pdf As String = Path.Combine(Application.StartupPath, "HosePipeCheck", objConfiguration.ValidateFileName("HosePipe Check " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
                 If File.Exists(pdf) Then File.Delete(pdf)
@@ -349,7 +353,7 @@ Public Class BeginDayTests
         Environment.SetEnvironmentVariable("SPOOL_ROOT", spool)
         KeepingSettings(
             Sub()
-                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "e_sign_daily_month_check", "Y", "Printer Name", "N17Printer")
+                SetSettings("bill_date", Day17.ToString("MM/dd/yyyy"), "begin_day", "T", "end_day", "F", "loc_no", "N17", "lp_item1", "N17LP", "e_sign_daily_month_check", "Y", "Printer Name", "N17Printer")
                 StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
                 Dim pdf As String = Path.Combine(Application.StartupPath, "LPCheck", objConfiguration.ValidateFileName("LPCheck " & Day17.ToShortDateString.Replace("/", "~") & ".pdf"))
                 If File.Exists(pdf) Then File.Delete(pdf)

@@ -173,7 +173,7 @@ Public Class EndOfDayTests
     End Sub
 
     <Fact>
-    Public Sub CloseCurrentDayCarriesTheInventoryAndClearsTheRoutes()
+    Public Sub CloseCurrentDayCarriesTheInventoryClearsTheRoutesAndASecondCloseIsRefused()
         Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         MakeDay(spool)
         StandIn.Execute("UPDATE tblTankInventory SET actualinv = 1325 WHERE chrDriverID = 'R21'")
@@ -189,6 +189,9 @@ Public Class EndOfDayTests
             Assert.Equal("T", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'end_day'")))
             Assert.Equal("N", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'inspection_done'")))
             Assert.Equal("T", Config().EndDay)
+            ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
+            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
+            Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth"))
         Finally
             RestoreFlags(saved)
             Cleanup()
