@@ -365,33 +365,33 @@ Partial Public Class InvoiceMeter
                 If device = 1 Then
                     lblGasolinePicture.Visible = True
                     picGasoline.Visible = True
-                    picGasoline.Image = New System.Drawing.Bitmap(Application.StartupPath & "\run.bmp")
+                    picGasoline.Image = New System.Drawing.Bitmap(System.IO.Path.Combine(Application.StartupPath, "run.bmp"))
                 Else
                     lblDistillatePicture.Visible = True
                     picDistillate.Visible = True
-                    picDistillate.Image = New System.Drawing.Bitmap(Application.StartupPath & "\run.bmp")
+                    picDistillate.Image = New System.Drawing.Bitmap(System.IO.Path.Combine(Application.StartupPath, "run.bmp"))
                 End If
             ElseIf Not strStatus(0) = "Set" And strStatus(1) = "Set" Then
                 GetSwitchStatus = 2
                 If device = 1 Then
                     lblGasolinePicture.Visible = True
                     picGasoline.Visible = True
-                    picGasoline.Image = New System.Drawing.Bitmap(Application.StartupPath & "\stop.bmp")
+                    picGasoline.Image = New System.Drawing.Bitmap(System.IO.Path.Combine(Application.StartupPath, "stop.bmp"))
                 Else
                     lblDistillatePicture.Visible = True
                     picDistillate.Visible = True
-                    picDistillate.Image = New System.Drawing.Bitmap(Application.StartupPath & "\stop.bmp")
+                    picDistillate.Image = New System.Drawing.Bitmap(System.IO.Path.Combine(Application.StartupPath, "stop.bmp"))
                 End If
             ElseIf strStatus(0) = "Set" And strStatus(1) = "Set" Then
                 GetSwitchStatus = 3
                 If device = 1 Then
                     lblGasolinePicture.Visible = True
                     picGasoline.Visible = True
-                    picGasoline.Image = New System.Drawing.Bitmap(Application.StartupPath & "\print.bmp")
+                    picGasoline.Image = New System.Drawing.Bitmap(System.IO.Path.Combine(Application.StartupPath, "print.bmp"))
                 Else
                     lblDistillatePicture.Visible = True
                     picDistillate.Visible = True
-                    picDistillate.Image = New System.Drawing.Bitmap(Application.StartupPath & "\print.bmp")
+                    picDistillate.Image = New System.Drawing.Bitmap(System.IO.Path.Combine(Application.StartupPath, "print.bmp"))
                 End If
             End If
 

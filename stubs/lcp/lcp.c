@@ -5,8 +5,10 @@
  * commands that drive a delivery, the values it computes, and the SLF files it keeps.
  *
  * The register's settings and files are kept in the file named by LCP_STATE (default
- * ~/.lcp/lcr600.state), loaded on first use and written back when a session closes. Built into
- * liblcp.so; the three DLL names are mapped to it by LCRComm.dll.config. */
+ * ~/.lcp/lcr600.state), loaded on first use and written back when a session closes; a new register
+ * answers on node LCP_NODE (default 250) and delivers LCP_FLOW units a second (default 1). What its printer prints is added to the state file's name
+ * with ".printer" (~/.lcp/lcr600.state.printer). Built into liblcp.so; the three DLL names are
+ * mapped to it by LCRComm.dll.config, and LCLCP32.dll and LCLP0232.dll by RenroRia.dll.config. */
 #include <math.h>
 #include <stdint.h>
 #include <stdio.h>
@@ -39,7 +41,8 @@ enum { CMD_RUN, CMD_STOP, CMD_END_DELIVERY, CMD_PRINT, CMD_START_CAL, CMD_END_CA
 
 #define FSZ 32          /* bytes kept per field value */
 #define MAXSLOT 170     /* largest bank: 17 tax categories x 10 tax IDs */
-#define FLOW_PER_SEC 1.0    /* the pump delivers one unit a second */
+#define FLOW_PER_SEC (getenv("LCP_FLOW") && atof(getenv("LCP_FLOW")) > 0 ? atof(getenv("LCP_FLOW")) : 1.0)
+                            /* the pump delivers one unit a second, or LCP_FLOW */
 #define PROBE_TEMP 60.0     /* what the temperature probe reads before the offset */
 #define PRINT_SECONDS 2.0
 #define MAX_FILES 32
@@ -174,7 +177,7 @@ static void set_defaults(void)
     int i, f, s;
     memset(&dev, 0, sizeof dev);
     dev.version = 2;
-    dev.node = 250;
+    dev.node = getenv("LCP_NODE") && atoi(getenv("LCP_NODE")) >= 1 && atoi(getenv("LCP_NODE")) <= 250 ? atoi(getenv("LCP_NODE")) : 250;
     dev.level = 1;
     strcpy(dev.password[0], "1");
     strcpy(dev.password[1], "2");
@@ -665,6 +668,11 @@ EXPORT u8 LCP02Open(u8 minDevice, u8 maxDevice, u8 *numDevices, u8 *devices)
 {
     ensure_loaded();
     *numDevices = 0;
+    /* opened without an LCPInstall: the serial link at the register's own baud rate */
+    if (!link_.have_link) {
+        link_.have_link = 1;
+        link_.baud = byte_of(F_COMPUTER_BAUD_RATE);
+    }
     if (!link_.have_link || link_.ip) return RA_OPEN;
     if (dev.node < minDevice || dev.node > maxDevice || !answers(dev.node)) return RA_NODEVICES;
     *numDevices = 1;
@@ -809,6 +817,79 @@ EXPORT u8 LCP02IPActivatePumpAndPrint(u8 node, const void *ip, u8 mode)
     ensure_loaded();
     if ((rc = reach(node)) != OK) return rc;
     return run.active ? RG_BADSTATE : OK;
+}
+
+/* LCLP0232.dll, the serial forms: the node alone names the register */
+
+EXPORT u8 LCP02MustGetDeliveryStatus(u8 node, LCRStatus *status, u8 *devStatus, long long entryDelay, long long exitDelay)
+{
+    return LCP02IPMustGetDeliveryStatus(node, NULL, status, devStatus, (int)entryDelay, (int)exitDelay);
+}
+
+EXPORT u8 LCP02MustGetStatus(u8 node, LCRStatus *status, u8 *devStatus, long long entryDelay, long long exitDelay)
+{
+    return LCP02IPMustGetDeliveryStatus(node, NULL, status, devStatus, (int)entryDelay, (int)exitDelay);
+}
+
+/* the value goes to the caller in its own size; a text up to its terminator */
+EXPORT u8 LCP02GetField(u8 node, u8 field, u8 *data, u8 *devStatus, u8 mode)
+{
+    u8 value[FSZ], rc;
+    (void)mode;
+    ensure_loaded();
+    if ((rc = LCP02IPMustGetField(node, NULL, field, value, devStatus, 0, 0)) != OK) return rc;
+    memcpy(data, value, def_of[field]->type == 0 ? strnlen((char *)value, FSZ - 1) + 1 : (size_t)value_size(field));
+    return OK;
+}
+
+EXPORT u8 LCP02MustGetField(u8 node, u8 field, u8 *data, u8 *devStatus, long long entryDelay, long long exitDelay)
+{
+    (void)entryDelay; (void)exitDelay;
+    return LCP02GetField(node, field, data, devStatus, 0);
+}
+
+EXPORT u8 LCP02SetField(u8 node, u8 field, const u8 *data, u8 *devStatus, u8 mode)
+{
+    u8 value[FSZ] = {0};
+    ensure_loaded();
+    if (data && field < NUM_FIELDS && def_of[field])
+        memcpy(value, data, def_of[field]->type == 0 ? strnlen((const char *)data, FSZ - 1) : (size_t)value_size(field));
+    return LCP02IPSetField(node, NULL, field, data ? value : NULL, devStatus, mode);
+}
+
+EXPORT u8 LCP02MustSetField(u8 node, u8 field, const u8 *data, u8 *devStatus, long long entryDelay, long long exitDelay)
+{
+    (void)entryDelay; (void)exitDelay;
+    return LCP02SetField(node, field, data, devStatus, 0);
+}
+
+EXPORT u8 LCP02IssueCommand(u8 node, u8 cmd, u8 mode)
+{
+    return LCP02IPIssueCommand(node, NULL, cmd, mode);
+}
+
+EXPORT long long LCP02FieldSize(u8 field)
+{
+    ensure_loaded();
+    return field < NUM_FIELDS && def_of[field] ? value_size(field) : 0;
+}
+
+/* the register's printer: the text, up to its length or first zero, added to the printer file */
+EXPORT u8 LCP02MustPrint(u8 node, const u8 *text, long long textLen, long long entryDelay, long long exitDelay)
+{
+    char path[600];
+    FILE *fp;
+    u8 rc;
+    (void)entryDelay; (void)exitDelay;
+    ensure_loaded();
+    if ((rc = reach(node)) != OK) return rc;
+    save();     /* makes the state file's folder */
+    snprintf(path, sizeof path, "%s.printer", state_path);
+    if ((fp = fopen(path, "ab")) == NULL) return RA_DEVICE;
+    fwrite(text, 1, strnlen((const char *)text, (size_t)textLen), fp);
+    fclose(fp);
+    print_ticket(0x02);
+    return OK;
 }
 
 /* LCLCPF32.dll: the LCR600 file server */
