@@ -19,6 +19,10 @@ reg="${MONO_REGISTRY_PATH:-/etc/mono/registry}/LocalMachine/software/microsoft/m
 [ -f "$reg/values.xml" ] || { mkdir -p "$reg" && printf '%s\n' '<values>' \
   '<value name="InstalledInstances" type="string-array"><string>MSSQLSERVER</string><string>ENERGYTRAC</string></value>' \
   '</values>' > "$reg/values.xml"; }
+# and, as on every Windows machine, the processor's identifier (RenroRia's meter log reads it).
+cpu="${MONO_REGISTRY_PATH:-/etc/mono/registry}/LocalMachine/hardware/description/system/centralprocessor/0"
+[ -f "$cpu/values.xml" ] || { mkdir -p "$cpu" && printf '%s\n' '<values>' \
+  "<value name=\"Identifier\" type=\"string\">$(uname -m | sed 's/x86_64/Intel64/') Family 6</value>" '</values>' > "$cpu/values.xml"; }
 
 if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
   exe=stubs/SqlServer/bin/Debug/SqlServer.exe
