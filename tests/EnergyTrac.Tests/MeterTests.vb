@@ -66,36 +66,6 @@ Public Class MeterTests
         Return p
     End Function
 
-    ''' <summary>
-    ''' The LCR register (stubs/lcp, loaded into this process through RenroRia's Declares): a new one
-    ''' of this test's own on node 1, where the code looks for register 1, pumping fast.
-    ''' </summary>
-    Private Shared Sub StartRegister()
-        Environment.SetEnvironmentVariable("LCP_STATE", Path.Combine(Work, "lcr600.state"))
-        Environment.SetEnvironmentVariable("LCP_NODE", "1")
-        Environment.SetEnvironmentVariable("LCP_FLOW", "1000")
-        ' RenroRia's meter log goes to Windows' Program Files folder, which Mono finds under the current folder.
-        Directory.CreateDirectory("C:/Program Files (x86)/braneTra/Energy Trac/Meterlogs")
-    End Sub
-
-    ''' <summary>
-    ''' A step of the driver at the register: once its delivery has reached the preset (100 gallons,
-    ''' 1000 tenths) and the screen has seen it run, the switch is turned to end the delivery.
-    ''' </summary>
-    Private Shared Function TurnToPrint() As Func(Of Boolean)
-        Return Function()
-                   Dim m = Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().FirstOrDefault(Function(f) f.Visible)
-                   If m Is Nothing OrElse CType(Member(m, "lblMessage"), Control).Text <> "Delivery in Progress....." Then Return False
-                   Return Val(RenroRia.clsMeterInterface.GetMeterGrossAmount(1)) >= 1000 AndAlso RenroRia.clsMeterInterface.LCP02IssueCommand(1, 2, 0) = 0
-               End Function
-    End Function
-
-    ''' <summary>What the register's printer has printed.</summary>
-    Private Shared Function RegisterPrinted() As String
-        Dim printer As String = Path.Combine(Work, "lcr600.state.printer")
-        Return If(File.Exists(printer), File.ReadAllText(printer), "")
-    End Function
-
     Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
             For i As Integer = 0 To values.Length - 1
@@ -324,48 +294,6 @@ Public Class MeterTests
             Assert.StartsWith("Cannot get a response from the Smartlink...", said)
         Finally
             Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
-            Cleanup()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Run here, this writes both lines (100 each), the meter rows (totalizers 100 and 200) and the
-    ''' ticket on the register's printer, but Application.Run of the menu does not return after the
-    ''' LCR print under Mono (its Close no longer ends the loop), so it is skipped for now.
-    ''' </summary>
-    <Fact(Skip:="the menu's message loop does not end after the LCR print under Mono (see summary)")>
-    Public Sub LcrTransferOfTwoProductsRunsOneRegisterDeliveryEach()
-        Prepare(2, 1)
-        StartRegister()
-        Try
-            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
-                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket"), Preset("txtGasoline", 2, "100"), TurnToPrint(), Add(), Preset("txtGasoline", 2, "100"), TurnToPrint()}
-                steps.Add(Save(menu)(0))
-                ' The screens' timer stops once the ticket has gone to the register's printer, so the
-                ' menu is closed from here when the saved ticket is printed (or after 4 minutes).
-                Dim watch As New Threading.Thread(
-                    Sub()
-                        Dim deadline As Date = Date.Now.AddMinutes(4)
-                        Do Until Date.Now > deadline OrElse (CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'V22T00011'")) = 2 AndAlso RegisterPrinted().Contains("V22B"))
-                            Threading.Thread.Sleep(500)
-                        Loop
-                        Threading.Thread.Sleep(2000)
-                        menu.BeginInvoke(New MethodInvoker(Sub() menu.Close()))
-                    End Sub) With {.IsBackground = True}
-                watch.Start()
-                ' Each delivery: metered; the register keeps its product code and name (set only at a
-                ' higher security level), which the screen reports; the presets confirmed.
-                Dim delivery = {DialogResult.Yes, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes}
-                Dim texts = Drive(menu, delivery.Concat(delivery).Concat({DialogResult.Yes}).ToArray(), {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
-                Assert.Equal("LCR Set Field Command error (Product Code #1), rc= 35", texts(1))
-                Assert.Equal("Is this information correct?", texts.Last())
-            End Using
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
-            Assert.Equal("V22A|100.00|100.00,V22B|100.00|200.00", CStr(Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister) ORDER BY intMeterRecordID) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
-            ' The ticket went to the register's printer.
-            Assert.Contains("INTER-COMPANY TRANSFER", RegisterPrinted())
-        Finally
             Cleanup()
         End Try
     End Sub
