@@ -320,13 +320,9 @@ namespace EZCommand
                 // ShowDialog blocks this method until the dialog is closed, by the user or by
                 // ConfigurationSaveCompleted calling OperationComplete.
                 _frmProgress.ShowDialog(this);
-                // ConfigurationSaveCompleted has already released the dialog when the save ran to its end.
-                if (_frmProgress != null)
-                {
-                    _frmProgress.EventUserCancel -= _frmProgress_EventUserCancel;
-                    _frmProgress.Dispose();
-                    _frmProgress = null;
-                }
+                _frmProgress.EventUserCancel -= _frmProgress_EventUserCancel;
+                _frmProgress.Dispose();
+                _frmProgress = null;
 
             }
             catch (Exception ex)
@@ -463,8 +459,8 @@ namespace EZCommand
         }
 
         /// <summary>
-        /// Runs after the worker ends, whether it finished, was cancelled or threw. It closes and
-        /// releases the progress dialog and disposes the worker.
+        /// Runs after the worker ends, whether it finished, was cancelled or threw. It closes the
+        /// progress dialog and disposes the worker.
         /// </summary>
         void ConfigurationSaveCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
@@ -478,12 +474,11 @@ namespace EZCommand
                     ucl_UpdateStatus("Configuration save to disk cancelled", false, false, true);
                 }
 
+                // Only closed here: ConfigurationSave releases the dialog once ShowDialog returns.
+                // Disposed inside its own modal loop, it can leave Mono's ShowDialog waiting for good.
                 if (_frmProgress != null)
                 {
                     _frmProgress.OperationComplete();
-                    _frmProgress.EventUserCancel -= _frmProgress_EventUserCancel;
-                    _frmProgress.Dispose();
-                    _frmProgress = null;
                 }
 
                 worker.Dispose();
