@@ -728,7 +728,7 @@ namespace EZCommand
                 _frmProgress.ShowDialog(l_frmMain);
 
                 // The cancel handler is removed before the form is disposed, so the form holds no
-                // reference back to this object; ConfigurationSendCompleted may have done so.
+                // reference back to this object.
                 if (_frmProgress != null)
                 {
                 _frmProgress.EventUserCancel -= new frmProgress.dlgEventUserCancel(_frmProgress_EventUserCancel);

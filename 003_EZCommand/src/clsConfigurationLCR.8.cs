@@ -25,14 +25,11 @@ namespace EZCommand
 				if( e.Cancelled )
 					StatusDisplay( "Configuration download to LCR cancelled", false, false, true );
 
-				// The form is unhooked from its cancel handler before it is disposed and cleared,
-				// so a later cancel cannot reach the closed form.
+				// Only closed here: WriteConfigurationToLCR releases the form once ShowDialog returns.
+				// Disposed inside its own modal loop, it can leave Mono's ShowDialog waiting for good.
 				if( _frmProgress != null )
 				{
 					_frmProgress.OperationComplete();
-					_frmProgress.EventUserCancel -= new frmProgress.dlgEventUserCancel( _frmProgress_EventUserCancel );
-					_frmProgress.Dispose();
-					_frmProgress = null;
 				}
 
 				bw.Dispose();
