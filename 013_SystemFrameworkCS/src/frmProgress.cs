@@ -73,12 +73,13 @@ namespace SystemFrameworkCS {
         }
 
         /// <summary>
-        /// Closes the dialog, also when the job ends before the dialog is shown.
+        /// Closes the dialog, also when the job ends before the dialog is shown (OnShown closes it
+        /// then: closed before its modal loop starts, Mono disposes the form and ShowDialog throws).
         /// </summary>
         public void OperationComplete() {
             lock (_objLock) {
                 _blnComplete = true;
-                if (!IsHandleCreated) return;
+                if (!IsHandleCreated || !Visible) return;
             }
             if (InvokeRequired) BeginInvoke(new MethodInvoker(Close));
             else Close();
