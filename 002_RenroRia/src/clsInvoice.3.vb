@@ -400,7 +400,7 @@ Partial Public Class clsInvoice
             parameters(1).Value = strItemID
             ' The parameter is output only, so no input value is given. The size has no effect on
             ' an Int parameter.
-            parameters(2) = New SqlParameter("@intInventoryCount ", SqlDbType.Int, 30)
+            parameters(2) = New SqlParameter("@intInventoryCount", SqlDbType.Int, 30)
             parameters(2).Direction = ParameterDirection.Output
 
             If Not ExecuteNonQuery(strProcName,
