@@ -222,7 +222,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL : Implements IDisposable
 
             ReDim sqlParams(0)
 
-            sqlParams(0) = New SqlParameter("@intInvoiceCount ", SqlDbType.Int)
+            sqlParams(0) = New SqlParameter("@intInvoiceCount", SqlDbType.Int)
             ' This is an output-only parameter: no value is sent, and the count is read after the
             ' call.
             sqlParams(0).Direction = ParameterDirection.Output

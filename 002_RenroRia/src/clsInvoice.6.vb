@@ -471,7 +471,7 @@ Partial Public Class clsInvoice
 		Try
 			Dim strSQL As String = ""
 			Dim cmdToExecute As SqlCommand
-			Dim arParams(2) As SqlClient.SqlParameter
+			Dim arParams(1) As SqlClient.SqlParameter
 			strSQL = "GetReuseSplitData"
 
 			arParams(0) = New SqlClient.SqlParameter("@chrTicketID", SqlDbType.Char, 9)
@@ -503,7 +503,7 @@ Partial Public Class clsInvoice
 		Try
 			Dim strSQL As String = ""
 			Dim cmdToExecute As SqlCommand
-			Dim arParams(2) As SqlClient.SqlParameter
+			Dim arParams(1) As SqlClient.SqlParameter
 			strSQL = "GetReuseSalesTaxData"
 
 			arParams(0) = New SqlClient.SqlParameter("@chrSalesTaxID", SqlDbType.Char, 2)
