@@ -118,15 +118,18 @@ BEGIN
       TotalizerRegister2, MeterSaleTicket2, MeterProduct1, MeterProduct2, NOW());
 END //
 
--- A ticket's comment of one type: the comment row, and its text back in chrTicketComment.
-CREATE OR REPLACE PROCEDURE GetTicketComment(IN chrCommentType CHAR(3), INOUT chrTicketComment CHAR(240),
+-- The comment of a type on a ticket (blank when none), with its row; the billing date narrows it
+-- when given.
+CREATE OR REPLACE PROCEDURE GetTicketComment(IN chrCommentType CHAR(3), INOUT chrTicketComment VARCHAR(240),
     IN chrTicketNo CHAR(9), IN dtBillingDate DATETIME)
 BEGIN
   SET chrTicketComment = '';
   SELECT IFNULL(t.chrComment, '') INTO chrTicketComment FROM tblDrvTicketComments t
-  WHERE t.ticket_no = chrTicketNo AND t.chrCommentType = chrCommentType;
+  WHERE t.ticket_no = chrTicketNo AND t.chrCommentType = chrCommentType
+    AND (dtBillingDate IS NULL OR DATE(t.dtBillingDate) = DATE(dtBillingDate)) LIMIT 1;
   SELECT t.ticket_no, t.chrCommentType, t.chrComment, t.dtBillingDate FROM tblDrvTicketComments t
-  WHERE t.ticket_no = chrTicketNo AND t.chrCommentType = chrCommentType;
+  WHERE t.ticket_no = chrTicketNo AND t.chrCommentType = chrCommentType
+    AND (dtBillingDate IS NULL OR DATE(t.dtBillingDate) = DATE(dtBillingDate));
 END //
 
 -- The voided invoices among a list of tickets (ticket numbers separated by commas, quoted or not).

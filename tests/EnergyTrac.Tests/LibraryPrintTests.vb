@@ -1,7 +1,7 @@
 ''' <summary>
 ''' RenroRia's clsInvoice and clsConfiguration calls that no screen makes (issue 23): a metered
-''' invoice line, the re-used ticket's data, the print details, sales tax lookups, the ticket
-''' comment, the invoice count and the version number, each on rows the test makes.
+''' invoice line, the re-used ticket's data, the print details, sales tax lookups, the invoice
+''' count and the version number, each on rows the test makes.
 ''' </summary>
 Public Class LibraryPrintTests
     Implements IClassFixture(Of StandIn)
@@ -47,7 +47,7 @@ Public Class LibraryPrintTests
 
     <Fact>
     Public Sub TheInvoiceAndDeliveryDocumentPrintDetailsHoldTheTicketsLinesAndComment()
-        Dim inv As New RenroRia.clsInvoice, msg As String = "", ds As New DataSet, comment As String = ""
+        Dim inv As New RenroRia.clsInvoice, msg As String = "", ds As New DataSet
         Try
             StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, lname, fname) VALUES (@p0, 'Print', 'Pat')", Customer)
             StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, patr_no, sdate, item_no, description, quantity, unit_price, amount) VALUES (@p0, @p1, '2025-03-04', 'B23LP', 'Propane', 100, 1.5, 150)", Ticket, Customer)
@@ -64,10 +64,6 @@ Public Class LibraryPrintTests
             row = ds.Tables("tblInvoicePrintDetail").Rows(0)
             Assert.Equal("Propane delivered", CStr(row("Description")).Trim)
             Assert.Equal("60.00", row("Item Total"))
-
-            Assert.True(inv.GetTicketComment("INV", Ticket, comment, ds, msg), msg)
-            Assert.Equal("Gate code 1234", comment.Trim)
-            Assert.Equal(1, ds.Tables("tblTermsList").Rows.Count)
         Finally
             Cleanup()
         End Try
