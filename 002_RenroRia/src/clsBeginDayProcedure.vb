@@ -479,9 +479,9 @@ Public Class clsBeginDayProcedure
             Dim strSql As String = "UpdateRouteLastUsed"
 
             Dim arSqlParams(1) As SqlParameter
-            arSqlParams(0) = New SqlParameter("@chrLocNo", SqlDbType.Char, 1)
+            arSqlParams(0) = New SqlParameter("@chrLastRouteOrder", SqlDbType.Char, 1)
             arSqlParams(0).Value = strLastRouteOrder
-            arSqlParams(1) = New SqlParameter("@chrLocNo", SqlDbType.Char, 1)
+            arSqlParams(1) = New SqlParameter("@chrLastTanksToInclude", SqlDbType.Char, 1)
             arSqlParams(1).Value = strLastTanksToInclude
 
             If ExecuteNonQuery(strSql, CommandType.StoredProcedure, arSqlParams, strErrMsg, 0) = False Then
