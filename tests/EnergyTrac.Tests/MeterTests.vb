@@ -10,15 +10,15 @@ Imports System.Windows.Forms
 Public Class MeterTests
     Implements IClassFixture(Of StandIn)
 
-    Private Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "V22meter")
+    Friend Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "V22meter")
 
-    Private Shared ReadOnly Property Config As RenroRia.clsConfiguration
+    Friend Shared ReadOnly Property Config As RenroRia.clsConfiguration
         Get
             Return CType(GetType(Energy_Trac.Menu).Assembly.GetType("Energy_Trac.Startup").GetField("objConfiguration").GetValue(Nothing), RenroRia.clsConfiguration)
         End Get
     End Property
 
-    Private Shared Sub Prepare(meterType As Integer, meters As Integer)
+    Friend Shared Sub Prepare(meterType As Integer, meters As Integer)
         Cleanup()
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc) VALUES ('V22A', 'V22 Gasoline'), ('V22B', 'V22 Diesel')")
         StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname) VALUES ('V01', 'V22 Truck'), ('V02', 'V22 Depot')")
@@ -43,7 +43,7 @@ Public Class MeterTests
         Next
     End Sub
 
-    Private Shared Sub Cleanup()
+    Friend Shared Sub Cleanup()
         StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'V22%'")
         StandIn.Execute("DELETE FROM tblMeterRecord WHERE TicketNo LIKE 'V22%'")
         StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'V01'")
@@ -66,7 +66,7 @@ Public Class MeterTests
         Return p
     End Function
 
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+    Friend Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
             For i As Integer = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, values(i))
@@ -76,7 +76,7 @@ Public Class MeterTests
         End Using
     End Function
 
-    Private Shared Function Member(target As Object, name As String) As Object
+    Friend Shared Function Member(target As Object, name As String) As Object
         Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
     End Function
 
@@ -85,7 +85,7 @@ Public Class MeterTests
     ''' next answer (its text is kept), each lookup the next pick, otherwise the next step once it
     ''' returns True.
     ''' </summary>
-    Private Shared Function Drive(menu As Form, answers As DialogResult(), picks As String(), steps As Func(Of Boolean)()) As List(Of String)
+    Friend Shared Function Drive(menu As Form, answers As DialogResult(), picks As String(), steps As Func(Of Boolean)()) As List(Of String)
         Dim texts As New List(Of String)
         Dim a As New Queue(Of DialogResult)(answers), p As New Queue(Of String)(picks), s As New Queue(Of Func(Of Boolean))(steps)
         Dim deadline As Date = Date.Now.AddSeconds(240)
@@ -132,7 +132,7 @@ Public Class MeterTests
     End Function
 
     ''' <summary>A step that types the preset into the meter screen's box and presses Enter, once the screen asks (ActionFlag).</summary>
-    Private Shared Function Preset(box As String, flag As Integer, value As String) As Func(Of Boolean)
+    Friend Shared Function Preset(box As String, flag As Integer, value As String) As Func(Of Boolean)
         Return Function()
                    Dim m = Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().FirstOrDefault(Function(f) f.Visible)
                    If m Is Nothing OrElse Energy_Trac.InvoiceMeter.ActionFlag <> flag OrElse Visible() > 3 Then Return False
@@ -144,19 +144,25 @@ Public Class MeterTests
                End Function
     End Function
 
-    ''' <summary>Steps that save the transfer once the meter screen has closed, then wait for the menu.</summary>
-    Private Shared Function Save(menu As Form) As Func(Of Boolean)()
+    ''' <summary>
+    ''' Steps that save the transfer once the meter screen has closed, then wait for the menu: the
+    ''' transfer screen's dialog has returned (the menu disposes it), not only closed, as a tick can
+    ''' come while its loop ends, where the menu's Close would not end Application.Run.
+    ''' </summary>
+    Friend Shared Function Save(menu As Form) As Func(Of Boolean)()
+        Dim saved As Form = Nothing
         Return {Function()
                     Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
                     If t Is Nothing OrElse Visible() > 2 Then Return False
+                    saved = t
                     t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnSave").PerformClick()))
                     Return True
                 End Function,
-                Function() Visible() = 1}
+                Function() Visible() = 1 AndAlso saved.IsDisposed}
     End Function
 
     ''' <summary>A step that adds a line on the transfer screen once it is on top.</summary>
-    Private Shared Function Add() As Func(Of Boolean)
+    Friend Shared Function Add() As Func(Of Boolean)
         Return Function()
                    Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
                    If t Is Nothing OrElse Visible() > 2 Then Return False
@@ -167,12 +173,12 @@ Public Class MeterTests
                End Function
     End Function
 
-    Private Shared Function Visible() As Integer
+    Friend Shared Function Visible() As Integer
         Return Application.OpenForms.Cast(Of Form)().Count(Function(f) f.Visible)
     End Function
 
     ''' <summary>A step that clicks a menu button once the menu is on top (the procedures loaded again first, as other test runs on the shared database load theirs).</summary>
-    Private Shared Function ClickMenu(menu As Form, button As String) As Func(Of Boolean)
+    Friend Shared Function ClickMenu(menu As Form, button As String) As Func(Of Boolean)
         Return Function()
                    If Not menu.Visible OrElse Visible() > 1 Then Return False
                    Dim reload As New StandIn()
