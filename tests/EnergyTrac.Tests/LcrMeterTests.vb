@@ -63,4 +63,49 @@ Public Class LcrMeterTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A delivery at the register itself (its preset in tenths, run and end), as the day before
+    ''' left its totalizer.
+    ''' </summary>
+    Private Shared Sub DeliverAtTheRegister(tenths As Integer)
+        Dim count As Byte, devices(10) As Byte, status As Byte
+        Assert.Equal(0, CInt(RenroRia.clsMeterInterface.LCP02Open(1, 2, count, devices(0))))
+        Dim preset As Byte() = BitConverter.GetBytes(tenths)
+        Assert.Equal(0, CInt(RenroRia.clsMeterInterface.LCP02SetField(1, 5, preset(0), status, 0)))
+        Assert.Equal(0, CInt(RenroRia.clsMeterInterface.LCP02IssueCommand(1, 0, 0)))
+        Do Until Val(RenroRia.clsMeterInterface.GetMeterGrossAmount(1)) >= tenths
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal(0, CInt(RenroRia.clsMeterInterface.LCP02IssueCommand(1, 2, 0)))
+        RenroRia.clsMeterInterface.LCP02Close()
+    End Sub
+
+    ''' <summary>
+    ''' Sets the next billing day with the LCR register (node 1) holding a totalizer of 1234.5
+    ''' gallons and no register on node 2: the screen reads them into the day's "BD" meter record.
+    ''' </summary>
+    <Fact>
+    Public Sub BillingDateReadsTheLcrTotalizersIntoTheBeginDayRecord()
+        MeterTests.Prepare(2, 2)
+        StartRegister()
+        DeliverAtTheRegister(12345)
+        BeginDayTests.KeepingSettings(
+            Sub()
+                With MeterTests.Config
+                    .BillingDate = Date.Today.AddDays(-1) : .OdometerReading = "1000" : .BeginDay = "F" : .EndDay = "T" : .MeterReconcilation = "Y"
+                End With
+                Try
+                    Dim screens As New Dictionary(Of Type, Action(Of Form)) From {
+                        {GetType(Energy_Trac.BillingDateOdometer), Sub(f)
+                                                                      BeginDayTests.Field(f, "txtNewOdometerReading").Text = "1500"
+                                                                      BeginDayTests.ClickBar(f, "btnSave")
+                                                                  End Sub}}
+                    BeginDayTests.RunMenu("btnBillingDateOdometer", screens, "Yes")
+                    Assert.Equal(1, CInt(MeterTests.Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = 2 AND TotalizerRegister = 1234.5 AND TotalizerRegister2 = 0 AND MeterRecordDate = CURDATE()")))
+                Finally
+                    StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 1234.5")
+                    MeterTests.Cleanup()
+                End Try
+            End Sub)
+    End Sub
 End Class
