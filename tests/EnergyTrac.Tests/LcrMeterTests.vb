@@ -108,4 +108,39 @@ Public Class LcrMeterTests
                 End Try
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Invoicing › Inter-Department Transfer › 2 Re-print with the LCR: the transfer ticket filed in
+    ''' Transfers\ (as the save files it, marked as a re-print) is chosen and goes to the register's
+    ''' printer, not to the printer named in the settings.
+    ''' </summary>
+    <Fact>
+    Public Sub AFiledTransferTicketIsReprintedOnTheRegistersPrinter()
+        MeterTests.Prepare(2, 1)
+        StartRegister()
+        Dim filed As String = Path.Combine(Application.StartupPath, "Transfers", "V22T00011_V01 - Transfer " & Date.Today.ToString("M~d~yyyy") & ".prn")
+        Directory.CreateDirectory(Path.GetDirectoryName(filed))
+        File.WriteAllText(filed, "*****RE-PRINT*****" & vbCrLf & "INTER-COMPANY TRANSFER" & vbCrLf & "Ticket #: V22T00011" & vbCrLf & "  V22A            V22 Gasoline                           100.00  V01   V02" & vbCrLf & Chr(12) & vbCrLf & Chr(&H1A))
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim screen As Form = Nothing
+                Dim closeWhenDone As Func(Of Boolean) =
+                    Function()
+                        screen = Application.OpenForms.OfType(Of Energy_Trac.InvoiceVoid)().FirstOrDefault(Function(f) f.Visible)
+                        If screen Is Nothing OrElse MeterTests.Visible() > 2 OrElse Not CType(MeterTests.Member(screen, "lblVoidMessage"), Control).Text.Contains("Transfer Ticket reprint complete") Then Return False
+                        screen.BeginInvoke(New MethodInvoker(Sub() MeterTests.Member(screen, "btnClose").PerformClick()))
+                        Return True
+                    End Function
+                Dim texts = MeterTests.Drive(menu, {}, {"V22T00011"}, {MeterTests.ClickMenu(menu, "btnReprintTransferTicket"), closeWhenDone, Function() MeterTests.Visible() = 1 AndAlso screen.IsDisposed})
+                Assert.Empty(texts)
+            End Using
+            Dim printed As String = RegisterPrinted()
+            Assert.Contains("*****RE-PRINT*****" & vbCrLf & "INTER-COMPANY TRANSFER" & vbCrLf & "Ticket #: V22T00011" & vbCrLf, printed)
+            Assert.DoesNotContain(ChrW(&H1A).ToString(), printed)
+            Assert.False(Directory.Exists(Path.Combine(MeterTests.Work, "spool")))
+        Finally
+            File.Delete(filed)
+            MeterTests.Cleanup()
+        End Try
+    End Sub
 End Class
