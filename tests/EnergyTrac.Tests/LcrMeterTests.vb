@@ -8,12 +8,17 @@ Imports System.Windows.Forms
 Public Class LcrMeterTests
     Implements IClassFixture(Of StandIn)
 
+    ''' <summary>The state file of the register this test runs on, where its printer's file is named.</summary>
+    Private Shared State As String
+
     ''' <summary>
     ''' The LCR register: a new one of this test's own on node 1, where the code looks for register
-    ''' 1, pumping fast.
+    ''' 1, pumping fast. The stand-in keeps a register while its state file's name stays the same,
+    ''' so each test names a new one.
     ''' </summary>
     Private Shared Sub StartRegister()
-        Environment.SetEnvironmentVariable("LCP_STATE", Path.Combine(MeterTests.Work, "lcr600.state"))
+        State = Path.Combine(MeterTests.Work, "lcr600-" & Date.Now.Ticks & ".state")
+        Environment.SetEnvironmentVariable("LCP_STATE", State)
         Environment.SetEnvironmentVariable("LCP_NODE", "1")
         Environment.SetEnvironmentVariable("LCP_FLOW", "1000")
         ' RenroRia's meter log goes to Windows' Program Files folder, which Mono finds under the current folder.
@@ -34,7 +39,7 @@ Public Class LcrMeterTests
 
     ''' <summary>What the register's printer has printed.</summary>
     Private Shared Function RegisterPrinted() As String
-        Dim printer As String = Path.Combine(MeterTests.Work, "lcr600.state.printer")
+        Dim printer As String = State & ".printer"
         Return If(File.Exists(printer), File.ReadAllText(printer), "")
     End Function
 
