@@ -50,7 +50,17 @@ Public Class LcrMeterTests
         Try
             Using menu As New Energy_Trac.MenuInterDepartmentTransfer
                 Dim steps As New List(Of Func(Of Boolean)) From {MeterTests.ClickMenu(menu, "btnWriteTransferTicket"), MeterTests.Preset("txtGasoline", 2, "100"), TurnToPrint(), MeterTests.Add(), MeterTests.Preset("txtGasoline", 2, "100"), TurnToPrint()}
+                ' The menu is closed once the transfer screen's dialog has returned (the menu disposes
+                ' it), not only closed: the LCR print holds the screen past a tick of the steps, which
+                ' then comes while the dialog's loop ends, and the menu closed there leaves
+                ' Application.Run running.
+                Dim transfer As Form = Nothing
+                steps.Add(Function()
+                              transfer = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault()
+                              Return transfer IsNot Nothing
+                          End Function)
                 steps.AddRange(MeterTests.Save(menu))
+                steps.Add(Function() transfer.IsDisposed)
                 ' Each delivery: metered; the register keeps its product code and name (set only at a
                 ' higher security level), which the screen reports; the presets confirmed.
                 Dim delivery = {DialogResult.Yes, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes}

@@ -144,21 +144,15 @@ Public Class MeterTests
                End Function
     End Function
 
-    ''' <summary>
-    ''' Steps that save the transfer once the meter screen has closed, then wait for the menu: the
-    ''' transfer screen's dialog has returned (the menu disposes it), not only closed, as a tick can
-    ''' come while its loop ends, where the menu's Close would not end Application.Run.
-    ''' </summary>
+    ''' <summary>Steps that save the transfer once the meter screen has closed, then wait for the menu.</summary>
     Friend Shared Function Save(menu As Form) As Func(Of Boolean)()
-        Dim saved As Form = Nothing
         Return {Function()
                     Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
                     If t Is Nothing OrElse Visible() > 2 Then Return False
-                    saved = t
                     t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnSave").PerformClick()))
                     Return True
                 End Function,
-                Function() Visible() = 1 AndAlso saved.IsDisposed}
+                Function() Visible() = 1}
     End Function
 
     ''' <summary>A step that adds a line on the transfer screen once it is on top.</summary>
