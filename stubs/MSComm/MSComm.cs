@@ -30,7 +30,8 @@ namespace AxMSCommLib
 {
     public class AxMSComm : Control, ISupportInitialize
     {
-        static readonly Encoding Ansi = Encoding.GetEncoding(28591);
+        // Text mode converts with the ANSI code page (1252), which VB's Asc maps back to the bytes.
+        static readonly Encoding Ansi = Encoding.GetEncoding(1252);
         readonly SerialPort port = new SerialPort();
         readonly Timer poll = new Timer { Interval = 10 };
         string pending = "";

@@ -1,8 +1,7 @@
 /* Stands in for the truck's meter interface on its serial port (EnergyTrac's MSComm1, see
- * stubs/MSComm): a two-register meter with a MID:COM SmartLink or a MID:COM 8000 in front,
- * answering that interface's commands as EnergyTrac sends and parses them (an eCount, meter type
- * 3, is not answered yet). It makes a pseudo-terminal and links its name to PORT (point
- * $MSCOMM_COM1 at PORT). Each register runs a
+ * stubs/MSComm): a two-register meter with a MID:COM SmartLink, an eCount or a MID:COM 8000 in
+ * front, answering that interface's commands as EnergyTrac sends and parses them. It makes a
+ * pseudo-terminal and links its name to PORT (point $MSCOMM_COM1 at PORT). Each register runs a
  * delivery up to its preset at RATE units a second (-r, default 10); its totalizer grows by each
  * finished delivery and is kept, in hundredths, in STATE.
  *
@@ -12,6 +11,18 @@
  *                   and time MMDDYYHHMM, per register a 10-character name and 8 digits in
  *                   hundredths: 47 characters); F finishes the delivery into the totalizers; T
  *                   the totalizers (register 1 at 30-37, register 2 at 46-53, tenths); O off.
+ *   -t 3 eCount     bytes 31 2 / 31 3 select register 1 / 2; then one command, no line end:
+ *                   P the product list ("P", codes 01-99, "|"); E<product 2><preset 5, tenths>
+ *                   <3> enters host mode and starts the delivery ("E|"); J the status, six
+ *                   bytes: flags (128 host mode, 64 ticket pending, 32 delivery active, 16
+ *                   flowing, 8 valves open, 4 preset), the delivered volume in BCD (digits
+ *                   1-2, 3-4, 5-6, then the tenths in the high half) and 0; at the preset the
+ *                   flow stops, the valves close a second later and a second after that the
+ *                   delivery ends into the totalizer with its ticket pending; K stops the flow
+ *                   ("K|"), N ends the delivery ("N|"); T the delivery record (fields at 2
+ *                   start and 14 end time MMDDYYHHMM, 26 product, 30 truck, 36 driver, 42
+ *                   sale number, 50 net and 60 gross volume, 70 totalizer, in hundredths, 8
+ *                   digits); X0 takes the ticket and leaves host mode ("X1|").
  *   -t 4 8000       lines ending in CR LF: 1 / 2 select the register, P<8 digits> the preset
  *                   (tenths), GOGO resets and starts ("R"; "D" once the preset is reached), Q
  *                   the delivery (CR-separated lines: date, time and net volume at 21-30, ...,
@@ -22,7 +33,7 @@
  * off (O). Text arriving after a pause of half a second starts a new line, as the interfaces
  * drop a partial command after their time-out.
  *
- * usage: meter PORT STATE [-t 1|4] [-r rate] */
+ * usage: meter PORT STATE [-t 1|3|4] [-r rate] */
 #define _GNU_SOURCE
 #include <errno.h>
 #include <fcntl.h>
@@ -42,6 +53,11 @@ typedef struct {
     int done;         /* a delivery waits to be read */
     double started;   /* clock at start */
     long sale;        /* sale number of the last delivery */
+    int phase;        /* eCount: 0 idle, 1 flowing, 2 valves closing, 3 stopped, 4 ticket pending */
+    double phase_at;  /* eCount: clock when the phase began */
+    int host;         /* eCount: in host mode */
+    char product[3];  /* eCount: product code of the delivery */
+    time_t ended;     /* eCount: end of the last delivery */
 } Register;
 
 static Register reg[3];
@@ -176,6 +192,93 @@ static void smartlink(char c)
     }
 }
 
+/* ---- eCount: a byte pair selects the register, then one command ---- */
+
+/* the delivery goes into the totalizer, its ticket pending until the host takes it (X0) */
+static void end_delivery(Register *r, int n)
+{
+    stop(n);
+    total[n] += r->delivered;
+    r->sale++;
+    r->phase = 4;
+    r->ended = time(NULL);
+    save_state();
+}
+
+static void ecount_update(int n)
+{
+    Register *r = &reg[n];
+    if (r->phase == 1 && flow(r)) { r->phase = 2; r->phase_at = now(); }
+    if (r->phase == 2 && now() - r->phase_at >= 1) { r->phase = 3; r->phase_at = now(); }
+    if (r->phase == 3 && r->preset > 0 && r->delivered >= r->preset && now() - r->phase_at >= 1) end_delivery(r, n);
+}
+
+static int bcd(long v) { return (int)((v / 10 % 10) << 4 | v % 10); }
+
+static void ecount(const char *cmd)
+{
+    Register *r = &reg[selected];
+    char reply[256], start_at[16], end_at[16];
+    unsigned char status[6];
+    int i, flags;
+    long tenths;
+    ecount_update(selected);
+    switch (cmd[0]) {
+    case 'P':
+        strcpy(reply, "P");
+        for (i = 1; i <= 99; i++) sprintf(reply + strlen(reply), "%02d", i);
+        strcat(reply, "|");
+        send_text(reply);
+        break;
+    case 'E':
+        memcpy(r->product, cmd + 1, 2);
+        r->product[2] = 0;
+        { char preset[6]; memcpy(preset, cmd + 3, 5); preset[5] = 0; start(selected, atol(preset) * 10); }
+        r->host = 1;
+        r->phase = 1;
+        send_text("E|");
+        break;
+    case 'J':
+        flags = (r->host ? 128 : 0) | (r->phase == 4 ? 64 : 0) | (r->phase >= 1 && r->phase <= 3 ? 32 : 0) |
+                (r->phase == 1 ? 16 : 0) | (r->phase == 1 || r->phase == 2 ? 8 : 0) | (r->phase && r->preset ? 4 : 0);
+        tenths = r->delivered / 10;
+        status[0] = (unsigned char)flags;
+        status[1] = (unsigned char)bcd(tenths / 100000);
+        status[2] = (unsigned char)bcd(tenths / 1000);
+        status[3] = (unsigned char)bcd(tenths / 10);
+        status[4] = (unsigned char)(tenths % 10 << 4);
+        status[5] = 0;
+        usleep(20000);
+        if (write(master, status, 6) < 0) perror("meter");
+        break;
+    case 'K':
+        if (r->phase == 1 || r->phase == 2) { stop(selected); r->phase = 3; r->phase_at = now(); }
+        send_text("K|");
+        break;
+    case 'N':
+        if (r->phase >= 1 && r->phase <= 3) end_delivery(r, selected);
+        send_text("N|");
+        break;
+    case 'T':
+        {
+            time_t t = (time_t)r->started;
+            strftime(start_at, sizeof start_at, "%m%d%y%H%M", localtime(&t));
+            t = r->ended ? r->ended : time(NULL);
+            strftime(end_at, sizeof end_at, "%m%d%y%H%M", localtime(&t));
+        }
+        snprintf(reply, sizeof reply, "T%-10s  %-10s  %-2s  %-4s  %-4s  %06ld  %08ld  %08ld  %08ld|",
+                 r->started ? start_at : "", r->started ? end_at : "", r->product, "", "", r->sale,
+                 r->delivered, r->delivered, total[selected]);
+        send_text(reply);
+        break;
+    case 'X':
+        if (r->phase == 4) { r->phase = 0; r->delivered = r->preset = 0; }
+        r->host = 0;
+        send_text("X1|");
+        break;
+    }
+}
+
 /* ---- 8000: lines ---- */
 
 static void m8000(const char *line)
@@ -213,10 +316,10 @@ int main(int argc, char **argv)
     while ((opt = getopt(argc, argv, "t:r:")) != -1) {
         if (opt == 't') type = atoi(optarg);
         else if (opt == 'r') rate = atof(optarg);
-        else { fprintf(stderr, "usage: %s PORT STATE [-t 1|4] [-r rate]\n", argv[0]); return 2; }
+        else { fprintf(stderr, "usage: %s PORT STATE [-t 1|3|4] [-r rate]\n", argv[0]); return 2; }
     }
-    if (argc - optind != 2 || (type != 1 && type != 4) || rate <= 0) {
-        fprintf(stderr, "usage: %s PORT STATE [-t 1|4] [-r rate]\n", argv[0]);
+    if (argc - optind != 2 || (type != 1 && type != 3 && type != 4) || rate <= 0) {
+        fprintf(stderr, "usage: %s PORT STATE [-t 1|3|4] [-r rate]\n", argv[0]);
         return 2;
     }
     state_path = argv[optind + 1];
@@ -240,6 +343,8 @@ int main(int argc, char **argv)
         if (type == 4)
             for (i = 1; i <= 2; i++)
                 if (flow(&reg[i])) send_text("D\r\n");
+        if (type == 3)
+            for (i = 1; i <= 2; i++) ecount_update(i);
         if (ready <= 0) continue;
         ssize_t n = read(master, in, sizeof in);
         if (n < 0) { if (errno == EINTR || errno == EIO || errno == EAGAIN) { usleep(10000); continue; } break; }
@@ -248,6 +353,17 @@ int main(int argc, char **argv)
         for (i = 0; i < n; i++) {
             char c = (char)in[i];
             if (type == 1) { smartlink(c); continue; }
+            if (type == 3) {
+                if (c == 31) { line_len = 0; line[line_len++] = c; continue; }
+                if (line_len == 1 && line[0] == 31) { selected = c == 3 ? 2 : 1; line_len = 0; continue; }
+                line[line_len++] = c;
+                line[line_len] = 0;
+                if (strchr("PJKNT", line[0]) || (line[0] == 'E' && line_len == 11) || (line[0] == 'X' && line_len == 2)) {
+                    ecount(line);
+                    line_len = 0;
+                } else if (!strchr("EX", line[0]) || line_len >= 11) line_len = 0;
+                continue;
+            }
             /* the 8000 answers T at once, with or without the line's end */
             if (type == 4 && c == 'T' && line_len == 0) { m8000("T"); continue; }
             if (c == '\r' || c == '\n') {

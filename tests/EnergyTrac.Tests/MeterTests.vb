@@ -53,11 +53,15 @@ Public Class MeterTests
         StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('V01', 'V02')")
     End Sub
 
-    ''' <summary>Starts the meter stand-in of the type on a port of its own, where MSComm's COM1 opens.</summary>
+    ''' <summary>
+    ''' Starts the meter stand-in of the type on a port of its own, where MSComm's COM1 opens. The
+    ''' eCount's deliveries run slower: the screen presets both meters (some ten seconds) before it
+    ''' first asks their status, and a delivery already ended by then is never seen starting.
+    ''' </summary>
     Private Shared Function StartMeter(meterType As Integer) As Process
         Dim port As String = Path.Combine(Work, "ttyMeter")
         Dim p As Process = Process.Start(New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "meter"),
-            $"{port} {Path.Combine(Work, "meter.state")} -t {meterType} -r 50") With {.UseShellExecute = False})
+            $"{port} {Path.Combine(Work, "meter.state")} -t {meterType} -r {If(meterType = 3, 5, 50)}") With {.UseShellExecute = False})
         For i As Integer = 1 To 50
             If File.Exists(port) Then Exit For
             Threading.Thread.Sleep(100)
@@ -205,6 +209,29 @@ Public Class MeterTests
     End Sub
 
     <Fact>
+    Public Sub ECountTransferOfTwoProductsIsPresetDeliveredAndRecorded()
+        Prepare(3, 2)
+        Dim meter As Process = StartMeter(3)
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket"), Preset("txtGasoline", 2, "100"), Preset("txtDistillate", 3, "100")}
+                steps.AddRange(Save(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
+                Assert.Equal("Is this information correct?", texts.Last())
+            End Using
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            ' The readings from the status replies, the totalizers (hundredths) from the delivery records.
+            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+        Finally
+            meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MidCom8000TransferOfTwoProductsRunsOneMeterDeliveryEach()
         Prepare(4, 1)
         Dim meter As Process = StartMeter(4)
@@ -236,6 +263,7 @@ Public Class MeterTests
     ''' </summary>
     <Theory>
     <InlineData(1)>
+    <InlineData(3)>
     <InlineData(4)>
     Public Sub BillingDateReadsTheMeterTotalizersIntoTheBeginDayRecord(meterType As Integer)
         Prepare(meterType, 2)
