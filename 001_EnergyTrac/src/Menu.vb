@@ -273,6 +273,8 @@ Public Class Menu
                 ' An Allow Read rule for "everyone" is added to the program folder's access list
                 ' before exit. If SetAccessControl fails, control jumps to the outer Catch. That
                 ' skips the meter shutdown and Application.Exit, and the application stays open.
+                ' Where the platform keeps no such lists (Mono), the folder's own permissions stand.
+                Try
                 Dim directoryInfo As DirectoryInfo = New DirectoryInfo(Application.StartupPath)
                 Dim directorySecurity As System.Security.AccessControl.DirectorySecurity = directoryInfo.GetAccessControl
                 Dim userAccount As String
@@ -281,6 +283,8 @@ Public Class Menu
               System.Security.AccessControl.AccessControlType.Allow))
                 'then set the access control on the object
                 directoryInfo.SetAccessControl(directorySecurity)
+                Catch ex As PlatformNotSupportedException
+                End Try
                 ' Meter shutdown is offered only for MeterType 1 and only when the driver answers
                 ' Yes.
                 If objConfiguration.MeterType = 1 Then

@@ -10,7 +10,9 @@
  *                   answered with the six digits; M stops and reads both registers ("M", date
  *                   and time MMDDYYHHMM, per register a 10-character name and 8 digits in
  *                   hundredths: 47 characters); F finishes the delivery into the totalizers; T
- *                   the totalizers (register 1 at 30-37, register 2 at 46-53, tenths); O off.
+ *                   the totalizers (register 1 at 30-37, register 2 at 46-53, tenths); O switches
+ *                   the SmartLink off (answered "O"; the deliveries go into the totalizers, the
+ *                   port's link is removed and the stand-in ends).
  *   -t 3 eCount     bytes 31 2 / 31 3 select register 1 / 2; then one command, no line end:
  *                   P the product list ("P", codes 01-99, "|"); E<product 2><preset 5, tenths>
  *                   <3> enters host mode and starts the delivery ("E|"); J the status, six
@@ -64,7 +66,7 @@ static Register reg[3];
 static long total[3];            /* totalizers, hundredths */
 static int master = -1, type = 1, selected = 1;
 static double rate = 10.0;
-static const char *state_path;
+static const char *state_path, *port_path;
 
 static double now(void)
 {
@@ -188,7 +190,11 @@ static void smartlink(char c)
                  (total[1] + reg[1].delivered) / 10, "REG 2", (total[2] + reg[2].delivered) / 10);
         send_text(reply);
         break;
-    case 'O': stop(1); stop(2); send_text("O\r\n"); break;
+    case 'O':
+        /* switched off: what was delivered is kept, the port goes and the stand-in ends */
+        finish(1); finish(2); send_text("O\r\n");
+        unlink(port_path);
+        exit(0);
     }
 }
 
@@ -323,6 +329,7 @@ int main(int argc, char **argv)
         return 2;
     }
     state_path = argv[optind + 1];
+    port_path = argv[optind];
     load_state();
 
     master = posix_openpt(O_RDWR | O_NOCTTY);

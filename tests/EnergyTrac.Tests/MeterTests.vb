@@ -292,6 +292,36 @@ Public Class MeterTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Exiting the main menu with SmartLink meters, the driver closing them: the "O" sent switches
+    ''' the SmartLink off (the stand-in keeps its totalizers and ends).
+    ''' </summary>
+    <Fact>
+    Public Sub ExitingTheMainMenuSwitchesTheSmartLinkOff()
+        Prepare(1, 2)
+        Dim meter As Process = StartMeter(1)
+        Try
+            Using menu As New Energy_Trac.Menu
+                Dim exitClicked As Func(Of Boolean) =
+                    Function()
+                        If Not menu.Visible OrElse Visible() > 1 Then Return False
+                        menu.BeginInvoke(New MethodInvoker(Sub() GetType(Energy_Trac.Menu).GetMethod("btnExit_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, {Nothing, Nothing})))
+                        Return True
+                    End Function
+                ' A warning of empty primary tables may come first; the exit then ends the menu's loop.
+                Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {}, {exitClicked, Function() False})
+                Assert.StartsWith("You have MID:COM meters and should close", texts.Last())
+            End Using
+            Assert.True(meter.WaitForExit(5000))
+            Assert.False(File.Exists(Path.Combine(Work, "ttyMeter")))
+        Finally
+            If Not meter.HasExited Then meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub WithNoSmartLinkAtThePortTheMeterScreenSaysSoAndReturnsToTheTicket()
         Prepare(1, 2)
