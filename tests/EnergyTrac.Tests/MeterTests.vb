@@ -231,6 +231,35 @@ Public Class MeterTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The eCount's six-byte status reply during a delivery (flowing), as MSComm hands it on (ANSI text): the volume's BCD
+    ''' digits read into meter 1's reading, from the highest byte to the tenths, a leading zero
+    ''' dropped, and a reading of 303000 gallons or more taken as none.
+    ''' </summary>
+    <Theory>
+    <InlineData("BC01234560", "12345.6")>
+    <InlineData("BC00009850", "98.5")>
+    <InlineData("BC00000050", ".5")>
+    <InlineData("BC30300000", "0.0")>
+    Public Sub ECountStatusReplyReadsTheVolumeDigits(reply As String, reading As String)
+        Dim bytes As Byte() = Enumerable.Range(0, 5).Select(Function(i) Convert.ToByte(reply.Substring(i * 2, 2), 16)).Concat({CByte(0)}).ToArray()
+        Using screen As New Energy_Trac.InvoiceMeter
+            Try
+                RenroRia.clsMeterInterface.strReturnValue = Text.Encoding.GetEncoding(1252).GetString(bytes)
+                RenroRia.clsMeterInterface.boolStatusRequest = True
+                RenroRia.clsMeterInterface.boolMeter1Active = True
+                Energy_Trac.InvoiceMeter.intMeterTypeEcount = 1
+                GetType(Energy_Trac.InvoiceMeter).GetMethod("PollCommDevice", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, {Member(screen, "MSComm1")})
+                Assert.Equal(reading, RenroRia.clsMeterInterface.strMeterReading1)
+            Finally
+                RenroRia.clsMeterInterface.boolStatusRequest = False
+                RenroRia.clsMeterInterface.boolMeter1Active = False
+                Energy_Trac.InvoiceMeter.intMeterTypeEcount = 0
+                RenroRia.clsMeterInterface.strReturnValue = ""
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MidCom8000TransferOfTwoProductsRunsOneMeterDeliveryEach()
         Prepare(4, 1)
