@@ -53,11 +53,15 @@ Public Class MeterTests
         StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('V01', 'V02')")
     End Sub
 
-    ''' <summary>Starts the meter stand-in of the type on a port of its own, where MSComm's COM1 opens.</summary>
+    ''' <summary>
+    ''' Starts the meter stand-in of the type on a port of its own, where MSComm's COM1 opens. The
+    ''' eCount's deliveries run slower: the screen presets both meters (some ten seconds) before it
+    ''' first asks their status, and a delivery already ended by then is never seen starting.
+    ''' </summary>
     Private Shared Function StartMeter(meterType As Integer) As Process
         Dim port As String = Path.Combine(Work, "ttyMeter")
         Dim p As Process = Process.Start(New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "meter"),
-            $"{port} {Path.Combine(Work, "meter.state")} -t {meterType} -r 50") With {.UseShellExecute = False})
+            $"{port} {Path.Combine(Work, "meter.state")} -t {meterType} -r {If(meterType = 3, 5, 50)}") With {.UseShellExecute = False})
         For i As Integer = 1 To 50
             If File.Exists(port) Then Exit For
             Threading.Thread.Sleep(100)
@@ -205,6 +209,58 @@ Public Class MeterTests
     End Sub
 
     <Fact>
+    Public Sub ECountTransferOfTwoProductsIsPresetDeliveredAndRecorded()
+        Prepare(3, 2)
+        Dim meter As Process = StartMeter(3)
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket"), Preset("txtGasoline", 2, "100"), Preset("txtDistillate", 3, "100")}
+                steps.AddRange(Save(menu))
+                Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
+                Assert.Equal("Is this information correct?", texts.Last())
+            End Using
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            ' The readings from the status replies, the totalizers (hundredths) from the delivery records.
+            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+        Finally
+            meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The eCount's six-byte status reply during a delivery (flowing), as MSComm hands it on (ANSI text): the volume's BCD
+    ''' digits read into meter 1's reading, from the highest byte to the tenths, a leading zero
+    ''' dropped, and a reading of 303000 gallons or more taken as none.
+    ''' </summary>
+    <Theory>
+    <InlineData("BC01234560", "12345.6")>
+    <InlineData("BC00009850", "98.5")>
+    <InlineData("BC00000050", ".5")>
+    <InlineData("BC30300000", "0.0")>
+    Public Sub ECountStatusReplyReadsTheVolumeDigits(reply As String, reading As String)
+        Dim bytes As Byte() = Enumerable.Range(0, 5).Select(Function(i) Convert.ToByte(reply.Substring(i * 2, 2), 16)).Concat({CByte(0)}).ToArray()
+        Using screen As New Energy_Trac.InvoiceMeter
+            Try
+                RenroRia.clsMeterInterface.strReturnValue = Text.Encoding.GetEncoding(1252).GetString(bytes)
+                RenroRia.clsMeterInterface.boolStatusRequest = True
+                RenroRia.clsMeterInterface.boolMeter1Active = True
+                Energy_Trac.InvoiceMeter.intMeterTypeEcount = 1
+                GetType(Energy_Trac.InvoiceMeter).GetMethod("PollCommDevice", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, {Member(screen, "MSComm1")})
+                Assert.Equal(reading, RenroRia.clsMeterInterface.strMeterReading1)
+            Finally
+                RenroRia.clsMeterInterface.boolStatusRequest = False
+                RenroRia.clsMeterInterface.boolMeter1Active = False
+                Energy_Trac.InvoiceMeter.intMeterTypeEcount = 0
+                RenroRia.clsMeterInterface.strReturnValue = ""
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MidCom8000TransferOfTwoProductsRunsOneMeterDeliveryEach()
         Prepare(4, 1)
         Dim meter As Process = StartMeter(4)
@@ -236,6 +292,7 @@ Public Class MeterTests
     ''' </summary>
     <Theory>
     <InlineData(1)>
+    <InlineData(3)>
     <InlineData(4)>
     Public Sub BillingDateReadsTheMeterTotalizersIntoTheBeginDayRecord(meterType As Integer)
         Prepare(meterType, 2)
@@ -262,6 +319,36 @@ Public Class MeterTests
                     Cleanup()
                 End Try
             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Exiting the main menu with SmartLink meters, the driver closing them: the "O" sent switches
+    ''' the SmartLink off (the stand-in keeps its totalizers and ends).
+    ''' </summary>
+    <Fact>
+    Public Sub ExitingTheMainMenuSwitchesTheSmartLinkOff()
+        Prepare(1, 2)
+        Dim meter As Process = StartMeter(1)
+        Try
+            Using menu As New Energy_Trac.Menu
+                Dim exitClicked As Func(Of Boolean) =
+                    Function()
+                        If Not menu.Visible OrElse Visible() > 1 Then Return False
+                        menu.BeginInvoke(New MethodInvoker(Sub() GetType(Energy_Trac.Menu).GetMethod("btnExit_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, {Nothing, Nothing})))
+                        Return True
+                    End Function
+                ' A warning of empty primary tables may come first; the exit then ends the menu's loop.
+                Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {}, {exitClicked, Function() False})
+                Assert.StartsWith("You have MID:COM meters and should close", texts.Last())
+            End Using
+            Assert.True(meter.WaitForExit(5000))
+            Assert.False(File.Exists(Path.Combine(Work, "ttyMeter")))
+        Finally
+            If Not meter.HasExited Then meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
     End Sub
 
     <Fact>
