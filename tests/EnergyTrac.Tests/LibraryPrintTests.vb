@@ -1,7 +1,7 @@
 ''' <summary>
 ''' RenroRia's clsInvoice and clsConfiguration calls that no screen makes (issue 23): a metered
 ''' invoice line, the re-used ticket's data, the print details, sales tax lookups, the invoice
-''' count and the version number, each on rows the test makes.
+''' count, the version number, a meter record and the day's meter reconciliation, each on rows the test makes.
 ''' </summary>
 Public Class LibraryPrintTests
     Implements IClassFixture(Of StandIn)
@@ -114,6 +114,30 @@ Public Class LibraryPrintTests
         Finally
             StandIn.Execute("DELETE FROM tblDrvBillingHeader WHERE ticket_no LIKE 'B23I%'")
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'versionnumber'", version)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AMeterRecordIsReadByItsTypeAndTheDaysReconciliationShowsEachMetersDifference()
+        Dim inv As New RenroRia.clsInvoice, eod As New RenroRia.clsEndOfDay, ds As New DataSet, msg As String = ""
+        Try
+            ' Begin day at 1000 and 500; a transfer of 100 and 40 that moved the totalizers 100 and 45.
+            StandIn.Execute("INSERT INTO tblMeterRecord (MeterRecordDate, TicketNo, Type, TotalizerRegister, TotalizerRegister2) VALUES ('2011-03-05', 'B23BD', 'BD', 1000, 500)")
+            StandIn.Execute("INSERT INTO tblMeterRecord (MeterRecordDate, TicketNo, Type, ItemID, StartGallons, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) " &
+                            "VALUES ('2011-03-05', 'B23T2', 'TRN', 'B23A', 0, 100, 1100, 'B23B', 40, 545)")
+            Dim id As Integer = CInt(Scalar("SELECT intMeterRecordID FROM tblMeterRecord WHERE TicketNo = 'B23T2'"))
+            Assert.True(inv.GetMeterRecord(id, "TRN", ds, msg), msg)
+            Assert.Equal("B23A", CStr(ds.Tables("tblMeterRecord").Rows.Cast(Of DataRow).Single()("ItemID")))
+            Dim other As New DataSet
+            Assert.True(inv.GetMeterRecord(id, "INV", other, msg), msg)
+            Assert.Equal(0, other.Tables("tblMeterRecord").Rows.Count)
+
+            Assert.True(eod.GetPrintdetailmeterReconcilation1("3/5/2011", ds, msg), msg)
+            Assert.True(eod.GetPrintdetailmeterReconcilation2("3/5/2011", ds, msg), msg)
+            Assert.Equal({"BD|0.00", "TRN|0.00"}, ds.Tables("tblPrintDetailMeterReconcilation1").Rows.Cast(Of DataRow).Select(Function(r) r("Type") & "|" & CDec(r("Difference")).ToString("0.00")).ToArray)
+            Assert.Equal({"BD|0.00", "TRN|5.00"}, ds.Tables("tblPrintDetailMeterReconcilation2").Rows.Cast(Of DataRow).Select(Function(r) r("Type") & "|" & CDec(r("Difference")).ToString("0.00")).ToArray)
+        Finally
+            Cleanup()
         End Try
     End Sub
 End Class
