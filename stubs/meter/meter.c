@@ -15,7 +15,9 @@
  *                   port's link is removed and the stand-in ends).
  *   -t 3 eCount     bytes 31 2 / 31 3 select register 1 / 2; then one command, no line end:
  *                   P the product list ("P", codes 01-99, "|"); E<product 2><preset 5, tenths>
- *                   <3> enters host mode and starts the delivery ("E|"); J the status, six
+ *                   <3> enters host mode and authorizes the delivery ("E|"), which starts
+ *                   flowing at the next status request (the driver pumps once the screen
+ *                   waits for the delivery); J the status, six
  *                   bytes: flags (128 host mode, 64 ticket pending, 32 delivery active, 16
  *                   flowing, 8 valves open, 4 preset), the delivered volume in BCD (digits
  *                   1-2, 3-4, 5-6, then the tenths in the high half) and 0; at the preset the
@@ -55,7 +57,7 @@ typedef struct {
     int done;         /* a delivery waits to be read */
     double started;   /* clock at start */
     long sale;        /* sale number of the last delivery */
-    int phase;        /* eCount: 0 idle, 1 flowing, 2 valves closing, 3 stopped, 4 ticket pending */
+    int phase;        /* eCount: 0 idle, 1 flowing, 2 valves closing, 3 stopped, 4 ticket pending, 5 authorized */
     double phase_at;  /* eCount: clock when the phase began */
     int host;         /* eCount: in host mode */
     char product[3];  /* eCount: product code of the delivery */
@@ -239,12 +241,14 @@ static void ecount(const char *cmd)
     case 'E':
         memcpy(r->product, cmd + 1, 2);
         r->product[2] = 0;
-        { char preset[6]; memcpy(preset, cmd + 3, 5); preset[5] = 0; start(selected, atol(preset) * 10); }
+        { char preset[6]; memcpy(preset, cmd + 3, 5); preset[5] = 0; r->preset = atol(preset) * 10; }
+        r->delivered = 0;
         r->host = 1;
-        r->phase = 1;
+        r->phase = 5;
         send_text("E|");
         break;
     case 'J':
+        if (r->phase == 5) { start(selected, r->preset); r->phase = 1; }
         flags = (r->host ? 128 : 0) | (r->phase == 4 ? 64 : 0) | (r->phase >= 1 && r->phase <= 3 ? 32 : 0) |
                 (r->phase == 1 ? 16 : 0) | (r->phase == 1 || r->phase == 2 ? 8 : 0) | (r->phase && r->preset ? 4 : 0);
         tenths = r->delivered / 10;
@@ -278,7 +282,7 @@ static void ecount(const char *cmd)
         send_text(reply);
         break;
     case 'X':
-        if (r->phase == 4) { r->phase = 0; r->delivered = r->preset = 0; }
+        if (r->phase == 4 || r->phase == 5) { r->phase = 0; r->delivered = r->preset = 0; }
         r->host = 0;
         send_text("X1|");
         break;
