@@ -7,7 +7,8 @@
  * The register's settings and files are kept in the file named by LCP_STATE (default
  * ~/.lcp/lcr600.state), loaded on first use and written back when a session closes; a new register
  * answers on node LCP_NODE (default 250) and delivers LCP_FLOW units a second (default 1). What its printer prints is added to the state file's name
- * with ".printer" (~/.lcp/lcr600.state.printer). Built into liblcp.so; the three DLL names are
+ * with ".printer" (~/.lcp/lcr600.state.printer); a file named with ".switch" turns the driver's switch to
+ * PRINT. Built into liblcp.so; the three DLL names are
  * mapped to it by LCRComm.dll.config, and LCLCP32.dll and LCLP0232.dll by RenroRia.dll.config. */
 #include <math.h>
 #include <stdint.h>
@@ -308,14 +309,26 @@ static void print_ticket(u8 kind)
 
 static int printing(void) { return now() < run.print_until; }
 
+/* The driver's switch at the register: a file named as the state file with ".switch" turns it to
+ * PRINT (e.g. `touch ~/.lcp/lcr600.state.switch`), ending the delivery as END DELIVERY does. */
+static u8 command(u8 cmd);
+static void driver_switch(void)
+{
+    char path[600];
+    snprintf(path, sizeof path, "%s.switch", state_path);
+    if (remove(path) == 0 && run.active) command(CMD_END_DELIVERY);
+}
+
 static u8 machine_status(void)
 {
+    driver_switch();
     advance();
     return run.sw | run.state | (printing() ? 0x08 : 0);
 }
 
 static void fill_status(LCRStatus *st)
 {
+    driver_switch();
     advance();
     st->deliveryCode = (run.active ? 0x0400 : 0) | (run.flowing ? 0x0008 | 0x0004 : 0);  /* 0x4 flow active */
     st->deliveryStatus = 0;
