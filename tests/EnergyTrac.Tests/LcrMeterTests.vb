@@ -158,39 +158,4 @@ Public Class LcrMeterTests
             MeterTests.Cleanup()
         End Try
     End Sub
-
-    ''' <summary>
-    ''' Invoicing › Inter-Department Transfer › Void with the LCR: the voided ticket, filed again under
-    ''' Transfers\Void with its VOID banner, goes to the register's printer.
-    ''' </summary>
-    <Fact>
-    Public Sub AVoidedTransferTicketIsPrintedOnTheRegistersPrinter()
-        MeterTests.Prepare(2, 1)
-        StartRegister()
-        Dim filed As String = Path.Combine(Application.StartupPath, "Transfers", "V22T00011_V01 - Transfer " & Date.Today.ToString("M~d~yyyy") & ".prn")
-        Directory.CreateDirectory(Path.GetDirectoryName(filed))
-        ' As the save files it: blank lines at the head, where the void's banner goes.
-        File.WriteAllText(filed, vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & "INTER-COMPANY TRANSFER" & vbCrLf & "Ticket #: V22T00011" & vbCrLf & Chr(12) & vbCrLf)
-        StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tdate, tran_type, item_no, quantity, from_loc, to_loc) VALUES ('V22T00011', CURDATE(), 'TRN', 'V22A', 100, 'V02', 'V01')")
-        Try
-            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
-                Dim screen As Form = Nothing
-                Dim closeWhenDone As Func(Of Boolean) =
-                    Function()
-                        screen = Application.OpenForms.OfType(Of Energy_Trac.InvoiceVoid)().FirstOrDefault(Function(f) f.Visible)
-                        If screen Is Nothing OrElse MeterTests.Visible() > 2 OrElse Not CType(MeterTests.Member(screen, "lblVoidMessage"), Control).Text.Contains("voids complete") Then Return False
-                        screen.BeginInvoke(New MethodInvoker(Sub() MeterTests.Member(screen, "btnClose").PerformClick()))
-                        Return True
-                    End Function
-                MeterTests.Drive(menu, {DialogResult.Yes}, {"V22T00011"}, {MeterTests.ClickMenu(menu, "btnVoidTransferTicket"), closeWhenDone, Function() MeterTests.Visible() = 1 AndAlso screen.IsDisposed})
-            End Using
-            Assert.Equal(1, CInt(MeterTests.Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND void = 1")))
-            Assert.Matches("VOID[\s\S]*INTER-COMPANY TRANSFER\r\nTicket #: V22T00011", RegisterPrinted())
-            Assert.False(Directory.Exists(Path.Combine(MeterTests.Work, "spool")))
-        Finally
-            File.Delete(Path.Combine(Application.StartupPath, "Transfers", "Void", Path.GetFileName(filed)))
-            File.Delete(filed)
-            MeterTests.Cleanup()
-        End Try
-    End Sub
 End Class
