@@ -72,21 +72,11 @@ Public Class BeginDayTests
         Return screen.Controls.Find(name, True)(0)
     End Function
 
-    Friend Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Runs the test with the day's settings put back afterwards, in the table and in memory.</summary>
     Friend Shared Sub KeepingSettings(test As Action)
         Dim saved(Keys.Length - 1) As Object
         For k As Integer = 0 To Keys.Length - 1
-            saved(k) = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", Keys(k))
+            saved(k) = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", Keys(k))
         Next
         Try
             test()
@@ -115,11 +105,11 @@ Public Class BeginDayTests
                     Dim texts = RunMenu("btnBillingDateOdometer", screens, "Yes", "OK:17345", "OK:234567")
 
                     Assert.Equal(3, texts.Count)
-                    Assert.Equal("1500", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'odometer_reading'"))
-                    Assert.Equal(Date.Today, CDate(Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'bill_date'")))
-                    Assert.Equal("T", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'begin_day'"))
-                    Assert.Equal("F", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 17345 AND TotalizerRegister2 = 234567 AND MeterRecordDate = CURDATE()")))
+                    Assert.Equal("1500", StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'odometer_reading'"))
+                    Assert.Equal(Date.Today, CDate(StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'bill_date'")))
+                    Assert.Equal("T", StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'begin_day'"))
+                    Assert.Equal("F", StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
+                    Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 17345 AND TotalizerRegister2 = 234567 AND MeterRecordDate = CURDATE()")))
                 Finally
                     StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 17345")
                 End Try
@@ -142,7 +132,7 @@ Public Class BeginDayTests
                                                               End Sub}}
                 Dim texts = RunMenu("btnBillingDateOdometer", screens, "Yes", "OK")
                 Assert.Equal("The date entered is the same as the previously used billing date. Please try again.", texts(1))
-                Assert.Equal("T", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
+                Assert.Equal("T", StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'end_day'"))
 
                 ' Until the billing date is updated, the checklists kept under it are refused.
                 texts = RunMenu("btnVehicleInspection", Nothing, "OK")
@@ -201,8 +191,8 @@ Public Class BeginDayTests
                     Dim texts = RunMenu("btnVehicleInspection", screens, "Yes")
 
                     Assert.Equal({"Are you sure this information is correct?"}, texts)
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = '2017-01-17' AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
-                    Assert.Equal("T17", Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'truckID'"))
+                    Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblVehicleInspection WHERE chrLocNo = 'N17' AND DATE(dtBillingDate) = '2017-01-17' AND no_defect = 1 AND mirrors = 1 AND brake = 0 AND TRIM(truckID) = 'T17' AND remarks = 'Left mirror loose'")))
+                    Assert.Equal("T17", StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = 'truckID'"))
                     Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Driversign.jpeg")))
                     Assert.True(File.Exists(pdf))
                     Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
@@ -260,8 +250,8 @@ Public Class BeginDayTests
 
             Assert.Single(texts)
             Assert.StartsWith("You are saving the data with the following choices.", texts(0))
-            Assert.Equal(3, CInt(BeginDayTests.Scalar("SELECT COUNT(*) FROM tblDriverRoutes WHERE dmdriv = 'N17' AND rmrte IN ('N1', 'N2')")))
-            Assert.Equal(3, CInt(BeginDayTests.Scalar("SELECT COUNT(*) FROM tblDriverRoutes")))
+            Assert.Equal(3, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDriverRoutes WHERE dmdriv = 'N17' AND rmrte IN ('N1', 'N2')")))
+            Assert.Equal(3, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDriverRoutes")))
         Finally
             StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'N17'")
             StandIn.Execute("DELETE FROM tblMstRoutes WHERE dmdriv = 'N17'")
@@ -333,7 +323,7 @@ Public Class BeginDayTests
                     Dim texts = RunMenu("btnLPHosePipingCheck", screens, "Yes")
 
                     Assert.Equal({"Are you sure this information is correct?"}, texts)
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0 AND TRIM(trcktnknum) = 'TT17' AND TRIM(hoseidnum) = 'HA-17' AND delhose1o = 0 AND delhose1d = 1 AND delhose1ex = 'Cover worn' AND delhose2o = 1 AND delhose2d = 0", Day17)))
+                    Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblHosePipingInspection WHERE DATE(currentdate) = @p0 AND TRIM(trcktnknum) = 'TT17' AND TRIM(hoseidnum) = 'HA-17' AND delhose1o = 0 AND delhose1d = 1 AND delhose1ex = 'Cover worn' AND delhose2o = 1 AND delhose2d = 0", Day17)))
                     Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Person Performing Inspectionsign.jpeg")))
                     Assert.True(File.Exists(pdf))
                     Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))
@@ -373,7 +363,7 @@ Public Class BeginDayTests
                     Dim texts = RunMenu("btnLPCheckList", screens, "Yes")
 
                     Assert.Equal({"Are you sure this information is correct?"}, texts)
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblTranDayMonthInspection WHERE location = 'N17' AND DATE(currentdate) = @p0 AND pertrans1 = 1 AND pertrans2 = 0 AND pertrans3 = 1 AND daily = 1 AND monthly1 = 0 AND monthly3 = 1", Day17)))
+                    Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblTranDayMonthInspection WHERE location = 'N17' AND DATE(currentdate) = @p0 AND pertrans1 = 1 AND pertrans2 = 0 AND pertrans3 = 1 AND daily = 1 AND monthly1 = 0 AND monthly3 = 1", Day17)))
                     Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Completedsign.jpeg")))
                     Assert.True(File.Exists(pdf))
                     Dim printed = Directory.GetFiles(Path.Combine(spool, "N17Printer"))

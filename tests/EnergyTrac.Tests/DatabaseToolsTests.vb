@@ -33,8 +33,8 @@ Public Class DatabaseToolsTests
                 Dim shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "btnMigrate"), DialogResult.OK)
                 Assert.Equal({"Migration completed successfully."}, shown)
             End Using
-            Assert.Equal("Net 10", Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~1"))
-            Assert.Equal("Net 20", Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~2"))
+            Assert.Equal("Net 10", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~1"))
+            Assert.Equal("Net 20", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~2"))
             Assert.Equal("INVOICE 1", File.ReadAllText(Path.Combine(installed, "Invoice/2024/INV1.PRN")))
             Dim log As String = File.ReadAllText(Path.Combine(installed, "MigrationLog.txt"))
             Assert.Contains("tblMstTerms: 2 row(s) copied from ET2000.", log)
@@ -63,7 +63,7 @@ Public Class DatabaseToolsTests
                 Dim shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "SimpleButton1"), DialogResult.Yes, DialogResult.OK)
                 Assert.Equal("Restore of ET2000TS Complete!", shown.Last())
             End Using
-            Assert.Equal("Before the backup", Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~R"))
+            Assert.Equal("Before the backup", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~R"))
         Finally
             StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode = @p0", "~R")
             File.Delete(backup)
@@ -72,7 +72,7 @@ Public Class DatabaseToolsTests
 
     <Fact>
     Public Sub ARestoreWithoutAUsableBackupSaysSoAndKeepsET2000TS()
-        Dim rows As Object = Scalar("SELECT COUNT(*) FROM tblMstConfig")
+        Dim rows As Object = StandIn.Scalar("SELECT COUNT(*) FROM tblMstConfig")
         Using form As New WindowsApplication1.RestoreETDB
             form.Show()
             ' Nothing browsed, and no default file where the OS name gives none.
@@ -85,7 +85,7 @@ Public Class DatabaseToolsTests
             Assert.StartsWith("Microsoft.SqlServer.Management.Smo.SmoException: Restore failed for Server", shown.Last())
             Assert.Contains("Cannot open backup device", shown.Last())
         End Using
-        Assert.Equal(rows, Scalar("SELECT COUNT(*) FROM tblMstConfig"))
+        Assert.Equal(rows, StandIn.Scalar("SELECT COUNT(*) FROM tblMstConfig"))
     End Sub
 
     ''' <summary>Runs SQL on the legacy database ET2000 through the stand-in.</summary>
@@ -98,15 +98,4 @@ Public Class DatabaseToolsTests
             cmd.ExecuteNonQuery()
         End Using
     End Sub
-
-    ''' <summary>Reads one value from ET2000TS through the stand-in.</summary>
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 End Class

@@ -65,16 +65,6 @@ Public Class EndOfDayTests
         Return False
     End Function
 
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>
     ''' The day: 1000 gallons of R21-DSL yesterday, 500 loaded; invoices of 100 (cash, 300.00) and
     ''' 50 gallons (charge, 150.00), a check receipt of 75.00, a transfer of 20 gallons; the day
@@ -112,7 +102,7 @@ Public Class EndOfDayTests
     Private Shared ReadOnly Flags As String() = {"begin_day", "end_day", "inspection_done", "last_backup_date"}
 
     Private Shared Function SaveFlags() As Object()
-        Return Flags.Select(Function(id) Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)).ToArray()
+        Return Flags.Select(Function(id) StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)).ToArray()
     End Function
 
     Private Shared Sub RestoreFlags(saved As Object())
@@ -141,7 +131,7 @@ Public Class EndOfDayTests
             Assert.Contains("R21000004", text)
             Assert.True(File.Exists(filed))
             ' Each item's measured inventory (none entered: its book end) is stored for the close.
-            Assert.Equal(1330D, CDec(Scalar("SELECT actualinv FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
+            Assert.Equal(1330D, CDec(StandIn.Scalar("SELECT actualinv FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
         Finally
             Cleanup()
             Directory.Delete(spool, True)
@@ -165,7 +155,7 @@ Public Class EndOfDayTests
                                   "Sales paid C 300.00", "Check 75.00", "Total remittance 375.00"}
                 Assert.Contains(expected, lines)
             Next
-            Assert.Equal(-5D, CDec(Scalar("SELECT daily_lg FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
+            Assert.Equal(-5D, CDec(StandIn.Scalar("SELECT daily_lg FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
         Finally
             Cleanup()
             Directory.Delete(spool, True)
@@ -182,12 +172,12 @@ Public Class EndOfDayTests
         Try
             RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay")
             ' The measured 1325 opens the next day; the day's movements start again.
-            Assert.Equal(1325D, CDec(Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
-            Assert.Equal(0D, CDec(Scalar("SELECT loaded FROM tblTankInventory WHERE chrDriverID = 'R21'")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDriverRoutes WHERE dmdriv = 'R21'")))
-            Assert.Equal("F", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'begin_day'")))
-            Assert.Equal("T", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'end_day'")))
-            Assert.Equal("N", Trim(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'inspection_done'")))
+            Assert.Equal(1325D, CDec(StandIn.Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
+            Assert.Equal(0D, CDec(StandIn.Scalar("SELECT loaded FROM tblTankInventory WHERE chrDriverID = 'R21'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDriverRoutes WHERE dmdriv = 'R21'")))
+            Assert.Equal("F", Trim(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'begin_day'")))
+            Assert.Equal("T", Trim(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'end_day'")))
+            Assert.Equal("N", Trim(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'inspection_done'")))
             Assert.Equal("T", Config().EndDay)
             ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
@@ -222,11 +212,11 @@ Public Class EndOfDayTests
             Assert.Equal(2, shown.Count)
             Assert.All(shown, Sub(s) Assert.EndsWith("Do you want to continue?", s))
             ' Sent rows go, rows not yet sent stay; the month's gallons start again.
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvReceipts WHERE ticket_no = 'R21000003'")))
-            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingHeader WHERE ticket_no LIKE 'R21%'")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblMTDGallons WHERE chrDriverID = 'R21'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvReceipts WHERE ticket_no = 'R21000003'")))
+            Assert.Equal(2, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvBillingHeader WHERE ticket_no LIKE 'R21%'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblMTDGallons WHERE chrDriverID = 'R21'")))
             ' The day is closed too, with the database backup and the files' zip.
-            Assert.Equal(1330D, CDec(Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
+            Assert.Equal(1330D, CDec(StandIn.Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
             Assert.Equal("T", Config().EndDay)
             Assert.Contains("tblDrvBillingHeader", File.ReadAllText(backup))
             Assert.True(File.Exists(zip))

@@ -101,16 +101,6 @@ Public Class FileTransferTests
         Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
     End Function
 
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Writes psrupdat.zip into the office share with the given files.</summary>
     Private Shared Sub MakePsrupdat(dir As String, files As Dictionary(Of String, String))
         Using zip As ZipArchive = ZipFile.Open(Path.Combine(dir, "office/officehost/driver01/psrupdat.zip"), ZipArchiveMode.Create)
@@ -141,13 +131,13 @@ Public Class FileTransferTests
             Assert.DoesNotContain(texts, Function(t) t.StartsWith("Primary table(s) without records"))
             Assert.Contains(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
             ' tab file: rows added or updated, the status code the file does not carry kept
-            Assert.Equal("Tiller", Scalar("SELECT lname FROM tblMstCustomer WHERE cust_id = 'T26C1'"))
-            Assert.Equal("Tanner|H", Scalar("SELECT CONCAT_WS('|', lname, chrStatusCode) FROM tblMstCustomer WHERE cust_id = 'T26C2'"))
-            Assert.Equal("Iowa, state", Scalar("SELECT chrDescription FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'"))
-            Assert.Equal("Net 26", Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = 'T6'"))
-            Assert.Equal("Yard T", Scalar("SELECT bpname FROM tblMstLocation WHERE bp_no = 'T26'"))
-            Assert.Equal("Diesel T", Scalar("SELECT indesc FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'"))
-            Assert.Equal("Fuel tax T", Scalar("SELECT chrDescription FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'"))
+            Assert.Equal("Tiller", StandIn.Scalar("SELECT lname FROM tblMstCustomer WHERE cust_id = 'T26C1'"))
+            Assert.Equal("Tanner|H", StandIn.Scalar("SELECT CONCAT_WS('|', lname, chrStatusCode) FROM tblMstCustomer WHERE cust_id = 'T26C2'"))
+            Assert.Equal("Iowa, state", StandIn.Scalar("SELECT chrDescription FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'"))
+            Assert.Equal("Net 26", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = 'T6'"))
+            Assert.Equal("Yard T", StandIn.Scalar("SELECT bpname FROM tblMstLocation WHERE bp_no = 'T26'"))
+            Assert.Equal("Diesel T", StandIn.Scalar("SELECT indesc FROM tblMstItemMaster1 WHERE initm = 'T26ITEM'"))
+            Assert.Equal("Fuel tax T", StandIn.Scalar("SELECT chrDescription FROM tblMstFuelTax WHERE chrFuelTaxID = 'T26F'"))
             ' the zip is kept for the next receive, the unzipped .txt/.xml files removed, the drive unmapped
             Assert.Equal({dir & "/receive/etftax.dat", dir & "/receive/psrupdat.zip"}, Directory.GetFiles(dir & "/receive").OrderBy(Function(f) f).ToArray())
             Assert.False(File.Exists(dir & "/Z"))
@@ -187,7 +177,7 @@ Public Class FileTransferTests
     Public Sub ReceiveWithANewerProgramPackageRunsItInsteadOfFinishing()
         Dim dir As String = Configure()
         Dim installed As String = Path.Combine(Application.StartupPath, "ETUpdate.msi")
-        Dim version As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
+        Dim version As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
         MakePsrupdat(dir, New Dictionary(Of String, String) From {{"etstax.txt", "chrSalesTaxID,chrDescription" & vbCrLf & """T26S"",""Iowa""" & vbCrLf}})
         File.WriteAllText(Path.Combine(dir, "office/officehost/driver01/ETUpdate.msi"), "Property" & vbTab & "Value" & vbLf & "ProductVersion" & vbTab & "2.1.7" & vbLf)
         Try

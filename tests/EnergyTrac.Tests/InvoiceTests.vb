@@ -8,16 +8,6 @@ Imports System.Windows.Forms
 Public Class InvoiceTests
     Implements IClassFixture(Of StandIn)
 
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>A customer of state OH, two items (OI1 taxed with a discount of 0.10 a unit and an OH fuel tax of
     ''' 0.20 a gallon (tax OF), OI2 not taxed), a 6% OH sales tax (rate 0.06).</summary>
     Private Shared Sub MakeRows(customer As String, credit As Decimal)
@@ -158,7 +148,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub RouteCustomerInvoicedWithTwoItemsWritesLinesTaxesDiscountInventoryTicketAndFilesAndPrintsTheInvoice()
         Dim spool = NewSpool()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST1", 1000)
         StandIn.Execute("INSERT INTO tblMstTerms (chrTermsCode, chrDescription, trpct, trtype, trdays) VALUES ('O1', 'O 2% 10 days', 2, 'D', 10)")
         StandIn.Execute("UPDATE tblMstCustomer SET terms = 'O1' WHERE cust_id = 'OCUST1'")
@@ -168,17 +158,17 @@ Public Class InvoiceTests
             Dim texts = RunInvoice("OCUST1", {{"OI1", "100"}, {"OI2", "2"}})
             Assert.Contains("Is this information correct?", texts)
             ' Price level 2 gives OI1 2.50 (100 gal = 250.00), OI2 has no level price and takes its posted 10.00.
-            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST1'")))
-            Assert.Equal(250D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI1'")))
-            Assert.Equal(20D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI2'")))
+            Assert.Equal(2, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST1'")))
+            Assert.Equal(250D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI1'")))
+            Assert.Equal(20D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI2'")))
             ' The discount: 0.10 a gallon over 50 gallons; the fuel tax 0.20 a gallon; the sales tax: 0.06 of OI1's amount.
-            Assert.Equal(-10D, CDec(Scalar("SELECT amount FROM tblDrvSalesDiscount WHERE ticket_no = 'O18A00042'")))
-            Assert.Equal(20D, CDec(Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND fuel_tax_id = 'OF'")))
-            Assert.Equal(15D, CDec(Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND sales_tax_id = 'OTX'")))
-            Assert.Equal(900D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
-            Assert.Equal(48D, CDec(Scalar("SELECT decQuantity FROM tblItemInventory WHERE chrDriverID = 'O18' AND chrItemID = 'OI2'")))
-            Assert.Equal("O18A00042", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")).Trim())
-            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id = 'OCUST1'")))
+            Assert.Equal(-10D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvSalesDiscount WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(20D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND fuel_tax_id = 'OF'")))
+            Assert.Equal(15D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND sales_tax_id = 'OTX'")))
+            Assert.Equal(900D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
+            Assert.Equal(48D, CDec(StandIn.Scalar("SELECT decQuantity FROM tblItemInventory WHERE chrDriverID = 'O18' AND chrItemID = 'OI2'")))
+            Assert.Equal("O18A00042", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")).Trim())
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id = 'OCUST1'")))
             Dim filed = Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_Olga Oakes *.pdf")
             Assert.Single(filed)
             Assert.Equal(2, Directory.GetFiles(Path.Combine(spool, "OInvoicePrinter")).Length)
@@ -200,7 +190,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub F7InvoicesTheCustomerChosenInTheSearchWithTheCommentWrittenInTheCommentDialog()
         Dim spool = NewSpool()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST5", 1000)
         StandIn.Execute("DELETE FROM tblVehicleInspection WHERE chrLocNo = 'O18'")
         StandIn.Execute("INSERT INTO tblVehicleInspection (dtBillingDate, chrLocNo) VALUES (CURDATE(), 'O18')")
@@ -228,9 +218,9 @@ Public Class InvoiceTests
                 End Using
             End Using
             Assert.Contains("Is this information correct?", texts)
-            Assert.Equal(30D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST5' AND item_no = 'OI2'")))
-            Assert.Equal("O back door", CStr(Scalar("SELECT chrComment FROM tblDrvTicketComments WHERE ticket_no = 'O18A00042' AND chrCommentType = 'INV'")))
-            Assert.Equal("INV", CStr(Scalar("SELECT chrCommentType FROM tblDrvBillingHeader WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(30D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST5' AND item_no = 'OI2'")))
+            Assert.Equal("O back door", CStr(StandIn.Scalar("SELECT chrComment FROM tblDrvTicketComments WHERE ticket_no = 'O18A00042' AND chrCommentType = 'INV'")))
+            Assert.Equal("INV", CStr(StandIn.Scalar("SELECT chrCommentType FROM tblDrvBillingHeader WHERE ticket_no = 'O18A00042'")))
             Assert.Single(Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_Olga Oakes *.pdf"))
             Assert.Contains("O back door", Spooled(spool))
         Finally
@@ -274,7 +264,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub TheInvoiceIsFoundToReprintAndToVoidAndTheVoidMovesItsDocumentToVoid()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         NewSpool()
         MakeRows("OCUST8", 1000)
         SetUpTruck()
@@ -282,7 +272,7 @@ Public Class InvoiceTests
             RunInvoice("OCUST8", {{"OI2", "1"}})
             Assert.StartsWith("O18A00042", RunMenuButton("btnReprintInvoice", "O18A00042"))
             Assert.Contains("Olga Oakes", RunMenuButton("btnVoidInvoice", "O18A00042"))
-            Assert.True(CBool(Scalar("SELECT void FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")))
+            Assert.True(CBool(StandIn.Scalar("SELECT void FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")))
             Assert.Empty(Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_*"))
             Assert.Single(Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice", "Void"), "O18A00042_Olga Oakes *.pdf"))
         Finally
@@ -296,7 +286,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub ADeliveryDocumentWritesItsHeaderLinesTaxesAndSplitAndIsFiledAndPrintedWithItsMeterStamp()
         Dim spool = NewSpool()
-        Dim lastDelDoc As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_deld'")
+        Dim lastDelDoc As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_deld'")
         MakeRows("OCUST6", 1000)
         StandIn.Execute("DELETE FROM tblMstSplits WHERE splot = 'OLOT'")
         StandIn.Execute("INSERT INTO tblMstSplits (splot, spcust, sploc, spprct, spbook) VALUES ('OLOT', 'OCUST6', '', 60, 'N'), ('OLOT', 'OCUST7', '', 40, 'Y')")
@@ -306,14 +296,14 @@ Public Class InvoiceTests
         Cfg().PriceDeliveryDocument = "Y" : Cfg().PrintDelDocTotals = "Y"
         Try
             RunInvoice("OCUST6", {{"OI1", "100"}, {"OI2", "2"}}, "btnDelDoc")
-            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvDelDocHeader WHERE ticket_no = 'O18D00001' AND patr_no = 'OCUST6' AND item_no = 'OI1'")))
-            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblDrvDelDocDetail WHERE ticket_no = 'O18D00001'")))
-            Assert.Equal(25D, CDec(Scalar("SELECT SUM(amount) FROM tblDrvDelDocTaxes WHERE ticket_no = 'O18D00001'")))
-            Assert.Equal("OCUST7", CStr(Scalar("SELECT patr2 FROM tblDrvDelDocSplits WHERE ticket_no = 'O18D00001'")))
-            Assert.Equal(40D, CDec(Scalar("SELECT patr2share FROM tblDrvDelDocSplits WHERE ticket_no = 'O18D00001'")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST6'")))
-            Assert.Equal("O18D00001", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_deld'")).Trim())
-            Assert.Equal(900D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvDelDocHeader WHERE ticket_no = 'O18D00001' AND patr_no = 'OCUST6' AND item_no = 'OI1'")))
+            Assert.Equal(2, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvDelDocDetail WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal(25D, CDec(StandIn.Scalar("SELECT SUM(amount) FROM tblDrvDelDocTaxes WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal("OCUST7", CStr(StandIn.Scalar("SELECT patr2 FROM tblDrvDelDocSplits WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal(40D, CDec(StandIn.Scalar("SELECT patr2share FROM tblDrvDelDocSplits WHERE ticket_no = 'O18D00001'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST6'")))
+            Assert.Equal("O18D00001", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_deld'")).Trim())
+            Assert.Equal(900D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
             Assert.Single(Directory.GetFiles(Path.Combine(Application.StartupPath, "DelDoc"), "O18D00001_Olga Oakes *.pdf"))
             Assert.Contains("Del Doc #: O18D00001", Spooled(spool))
             Assert.Contains("Totalizer 12,345.6", Spooled(spool))
@@ -329,7 +319,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub WithDevXpressReportsOffTheInvoiceIsATextTicketPrintedAndKept()
         Dim spool = NewSpool()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST9", 1000)
         SetUpTruck()
         Cfg().DevExpressReports = "N"
@@ -351,14 +341,14 @@ Public Class InvoiceTests
     <Fact>
     Public Sub AnEmptyQuantityIsRefusedAndACustomerOverTheCreditLimitIsInvoicedWithTheCreditMessagePrinted()
         Dim spool = NewSpool()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST2", 150)
         SetUpTruck()
         Try
             Dim texts = RunInvoice("OCUST2", {{"OI1", ""}, {"OI1", "100"}}, answers:={DialogResult.OK})
             Assert.Equal("The quantity is not a number. If there is no amount required, enter a zero. Please try again.", texts(0))
             Assert.Equal("Is this information correct?", texts(1))
-            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST2'")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvBillingDetail WHERE patr_no = 'OCUST2'")))
             ' Balance 100 and this invoice pass the limit of 150: print_credit_message Y prints the over credit message.
             Assert.Contains("*** OVER CREDIT LIMIT ***", Spooled(spool))
         Finally
@@ -419,17 +409,17 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub AnExemptCustomerGetsNoSalesOrFuelTaxLineAndADiscountNeedsItsMinimumQuantity()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST4", 0)
         StandIn.Execute("UPDATE tblMstCustomer SET tax = 'N' WHERE cust_id = 'OCUST4'")
         StandIn.Execute("INSERT INTO tblMstFuelTaxExempt (patr_no, item_no, state, tax_no) VALUES ('OCUST4', 'OI1', 'OH', 'OF')")
         SetUpTruck()
         Try
             RunInvoice("OCUST4", {{"OI1", "40"}})
-            Assert.Equal(100D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST4'")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042'")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvSalesDiscount WHERE ticket_no = 'O18A00042'")))
-            Assert.Equal(100D, CDec(Scalar("SELECT amount FROM tblDrvBillingHeader WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST4'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvSalesDiscount WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingHeader WHERE ticket_no = 'O18A00042'")))
             For Each f In Directory.GetFiles(Path.Combine(Application.StartupPath, "Invoice"), "O18A00042_*.pdf")
                 File.Delete(f)
             Next
@@ -441,7 +431,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub ASubstituteIsBilledAsItsSaleItemAtTheBookingsPriceTermsAndLocationAndAFuelTaxInThePriceAddsNoLine()
-        Dim lastTick As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         NewSpool()
         MakeRows("OCUST10", 1000)
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc, uom, tax, postprice) VALUES ('OI3', 'O Dyed fuel', 'GAL', 'Y', 4)")
@@ -452,14 +442,14 @@ Public Class InvoiceTests
         Cfg().FuelTaxIncluded = "Y"
         Try
             RunInvoice("OCUST10", {{"OI3", "10"}})
-            Assert.Equal(20D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI1'")))
-            Assert.Equal("O2", CStr(Scalar("SELECT term_code FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")).Trim())
-            Assert.Equal("OBP", CStr(Scalar("SELECT s_loc FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")).Trim())
-            Assert.Equal(CDec(Scalar("SELECT intKey FROM tblMstBookings WHERE cust_id = 'OCUST10'")), CDec(Scalar("SELECT pb_key FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND fuel_tax_id = 'OF'")))
+            Assert.Equal(20D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND item_no = 'OI1'")))
+            Assert.Equal("O2", CStr(StandIn.Scalar("SELECT term_code FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")).Trim())
+            Assert.Equal("OBP", CStr(StandIn.Scalar("SELECT s_loc FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")).Trim())
+            Assert.Equal(CDec(StandIn.Scalar("SELECT intKey FROM tblMstBookings WHERE cust_id = 'OCUST10'")), CDec(StandIn.Scalar("SELECT pb_key FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'O18A00042' AND fuel_tax_id = 'OF'")))
             ' The truck gave the item delivered.
-            Assert.Equal(490D, CDec(Scalar("SELECT decQuantity FROM tblItemInventory WHERE chrDriverID = 'O18' AND chrItemID = 'OI3'")))
-            Assert.Equal(1000D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
+            Assert.Equal(490D, CDec(StandIn.Scalar("SELECT decQuantity FROM tblItemInventory WHERE chrDriverID = 'O18' AND chrItemID = 'OI3'")))
+            Assert.Equal(1000D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'O18' AND item_no = 'OI1'")))
         Finally
             DeleteFiles("Invoice", "O18A00042_*")
             StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm = 'OI3'")

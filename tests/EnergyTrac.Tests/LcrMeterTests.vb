@@ -68,9 +68,9 @@ Public Class LcrMeterTests
                 Assert.Equal("LCR Set Field Command error (Product Code #1), rc= 35", texts(1))
                 Assert.Equal("Is this information correct?", texts.Last())
             End Using
-            Assert.Equal(100D, CDec(MeterTests.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
-            Assert.Equal(100D, CDec(MeterTests.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
-            Assert.Equal("V22A|100.00|100.00,V22B|100.00|200.00", CStr(MeterTests.Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister) ORDER BY intMeterRecordID) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            Assert.Equal("V22A|100.00|100.00,V22B|100.00|200.00", CStr(StandIn.Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister) ORDER BY intMeterRecordID) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
             ' The ticket went to the register's printer.
             Assert.Contains("INTER-COMPANY TRANSFER", RegisterPrinted())
         Finally
@@ -116,7 +116,7 @@ Public Class LcrMeterTests
                                                                       BeginDayTests.ClickBar(f, "btnSave")
                                                                   End Sub}}
                     BeginDayTests.RunMenu("btnBillingDateOdometer", screens, "Yes")
-                    Assert.Equal(1, CInt(MeterTests.Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = 2 AND TotalizerRegister = 1234.5 AND TotalizerRegister2 = 0 AND MeterRecordDate = CURDATE()")))
+                    Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = 2 AND TotalizerRegister = 1234.5 AND TotalizerRegister2 = 0 AND MeterRecordDate = CURDATE()")))
                 Finally
                     StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 1234.5")
                     MeterTests.Cleanup()

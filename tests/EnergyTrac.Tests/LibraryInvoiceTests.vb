@@ -138,7 +138,7 @@ Public Class LibraryInvoiceTests
         Dim msg As String = ""
         Try
             Assert.True(New RenroRia.clsInvoice().InsertItemCrossReference("XA23I1", "XA23I2", New Date(2025, 3, 4), "XA2300001", msg))
-            Assert.Equal("XA23I1 XA23I2 2025-03-04", BeginDayTests.Scalar("SELECT CONCAT_WS(' ', chrSoldItem, chrSubstituteItem, DATE(dtBillingDate)) FROM tblDrvItemCrossReference WHERE chrTicketID = 'XA2300001'"))
+            Assert.Equal("XA23I1 XA23I2 2025-03-04", StandIn.Scalar("SELECT CONCAT_WS(' ', chrSoldItem, chrSubstituteItem, DATE(dtBillingDate)) FROM tblDrvItemCrossReference WHERE chrTicketID = 'XA2300001'"))
         Finally
             StandIn.Execute("DELETE FROM tblDrvItemCrossReference WHERE chrTicketID = 'XA2300001'")
         End Try
@@ -153,7 +153,7 @@ Public Class LibraryInvoiceTests
             Assert.True(inv.InsertItemdetails(2, "XA23I1", "XA23P", msg), msg)
             Assert.True(inv.CheckItemproductcode(2, "XA23I1", count, msg), msg)
             Assert.Equal(1, count)
-            Assert.Equal("XA23P", BeginDayTests.Scalar("SELECT Meter_Product_Code FROM tblMeterProductCode WHERE Inv_Item = 'XA23I1' AND meterno = 2"))
+            Assert.Equal("XA23P", StandIn.Scalar("SELECT Meter_Product_Code FROM tblMeterProductCode WHERE Inv_Item = 'XA23I1' AND meterno = 2"))
         Finally
             StandIn.Execute("DELETE FROM tblMeterProductCode WHERE Inv_Item = 'XA23I1'")
         End Try
@@ -175,7 +175,7 @@ Public Class LibraryInvoiceTests
 
     <Fact>
     Public Sub GetSpecialPetroItemIsTrueOnlyForAnItemTheSettingsName()
-        Dim saved As Object = BeginDayTests.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'special_petro_item12'")
+        Dim saved As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'special_petro_item12'")
         Dim config As New RenroRia.clsConfiguration
         ' The class's own connection (SetDataComponents) points at the legacy ET2000; the caller hands
         ' it the truck's database.

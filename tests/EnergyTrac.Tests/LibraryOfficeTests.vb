@@ -81,14 +81,14 @@ Public Class LibraryOfficeTests
     <Fact>
     Public Sub LastUsedLocationsAndRouteSettingsAreKeptInTheSettings()
         Dim keys = {"splits_location", "bookings_location", "routes_location", "lastrouteorder", "lasttankstoinclude"}
-        Dim saved = keys.Select(Function(k) BeginDayTests.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", k)).ToArray
+        Dim saved = keys.Select(Function(k) StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", k)).ToArray
         Try
             Dim display As New RenroRia.clsDisplayFile, route As New RenroRia.clsBeginDayProcedure, msg As String = ""
             Assert.True(display.UpdateLastUsedSplitsLocation("XS1", msg), msg)
             Assert.True(display.UpdateLastUsedBookingsLocation("XB1", msg), msg)
             Assert.True(route.UpdateLastUsedRoutesLocation("XR1", msg), msg)
             Assert.True(route.UpdateRouteLastUsed("2", "3", msg), msg)
-            Dim now = keys.Select(Function(k) CStr(BeginDayTests.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = @p0", k))).ToArray
+            Dim now = keys.Select(Function(k) CStr(StandIn.Scalar("SELECT TRIM(chrParamValue) FROM tblMstConfig WHERE chrID = @p0", k))).ToArray
             Assert.Equal({"XS1", "XB1", "XR1", "2", "3"}, now)
         Finally
             For k As Integer = 0 To keys.Length - 1
@@ -121,9 +121,9 @@ Public Class LibraryOfficeTests
         Try
             Dim transfer As New RenroRia.clsFileTransfer, msg As String = ""
             Assert.True(transfer.UpdateCustomerChanges(msg), msg)
-            Assert.Equal(1, CInt(BeginDayTests.Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id IN ('9231C1', 'XC23GONE')")))
-            Assert.Equal(1, CInt(BeginDayTests.Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id = '9231C1'")))
-            Assert.Equal("9231C1", CStr(BeginDayTests.Scalar("SELECT GROUP_CONCAT(TRIM(dmpat)) FROM tblDriverRoutes WHERE dmdriv = 'XC1'")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id IN ('9231C1', 'XC23GONE')")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblRecentCustomers WHERE cust_id = '9231C1'")))
+            Assert.Equal("9231C1", CStr(StandIn.Scalar("SELECT GROUP_CONCAT(TRIM(dmpat)) FROM tblDriverRoutes WHERE dmdriv = 'XC1'")))
         Finally
             StandIn.Execute("DELETE FROM tblRecentCustomers WHERE cust_id IN ('9231C1', 'XC23GONE')")
             StandIn.Execute("DELETE FROM tblDriverRoutes WHERE dmdriv = 'XC1'")

@@ -9,10 +9,6 @@ Public Class LibraryPrintTests
     Private Const Customer As String = "B23C1"
     Private Const Ticket As String = "B23T1"
 
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Return BeginDayTests.Scalar(sql, values)
-    End Function
-
     Private Shared Sub Cleanup()
         For Each table In {"tblDrvBillingDetail", "tblDrvBillingHeader", "tblDrvSalesTax", "tblDrvDelDocDetail", "tblDrvDelDocSplits", "tblDrvTicketComments"}
             StandIn.Execute("DELETE FROM " & table & " WHERE ticket_no LIKE 'B23%'")
@@ -30,8 +26,8 @@ Public Class LibraryPrintTests
             Assert.True(inv.InsertInvoiceDetailwithmeter(Ticket, Customer, "1", New Date(2025, 3, 4), 310.5, 150, 2.07, "GAL", "Heating oil", 80, "I", "B23",
                 "1", 0, "01", "4000", "B23OIL", "", "", 0, 0, "", 0, 0, "", 0, 0, 0, "", "", "D", "T", "", 0, False, False, "", "", 0, "", "", 0,
                 "", "", 0, "", New Date(2025, 3, 4), 1200, 1350, 98765.4, "M-77", "TRK9", "B23", 1, "INV", "07:15", 0, 0, "", "OIL", "", msg), msg)
-            Assert.Equal(310.5D, CDec(Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = @p0 AND item_no = 'B23OIL'", Ticket)))
-            Assert.Equal(150D, CDec(Scalar("SELECT EndGallons - StartGallons FROM tblMeterRecord WHERE TicketNo = @p0 AND Type = 'INV' AND ItemID = 'B23OIL' AND MeterSaleTicket = 'M-77'", Ticket)))
+            Assert.Equal(310.5D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = @p0 AND item_no = 'B23OIL'", Ticket)))
+            Assert.Equal(150D, CDec(StandIn.Scalar("SELECT EndGallons - StartGallons FROM tblMeterRecord WHERE TicketNo = @p0 AND Type = 'INV' AND ItemID = 'B23OIL' AND MeterSaleTicket = 'M-77'", Ticket)))
 
             ' The ticket used again: its lines, its fuel tax lines and how many splits it has.
             StandIn.Execute("INSERT INTO tblDrvSalesTax (ticket_no, patr_no, amount, description, fuel_tax_id) VALUES (@p0, @p1, 12.5, 'State fuel tax', 'F1')", Ticket, Customer)
@@ -101,7 +97,7 @@ Public Class LibraryPrintTests
     <Fact>
     Public Sub TheInvoiceCountCountsTheTicketsAndTheVersionNumberIsSet()
         Dim config As New RenroRia.clsConfiguration, msg As String = "", before As Integer, after As Integer
-        Dim version As Object = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
+        Dim version As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
         Try
             Assert.True(config.CheckInvoiceCount(before, msg), msg)
             StandIn.Execute("INSERT INTO tblDrvBillingHeader (ticket_no, patr_no) VALUES ('B23I1', @p0), ('B23I2', @p0)", Customer)
@@ -110,7 +106,7 @@ Public Class LibraryPrintTests
 
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '' WHERE chrID = 'versionnumber'")
             Assert.True(config.UpdateVersionNumber(msg), msg)
-            Assert.Matches("^\d+\.\d+\.\d+$", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")).Trim)
+            Assert.Matches("^\d+\.\d+\.\d+$", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")).Trim)
         Finally
             StandIn.Execute("DELETE FROM tblDrvBillingHeader WHERE ticket_no LIKE 'B23I%'")
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'versionnumber'", version)
@@ -125,7 +121,7 @@ Public Class LibraryPrintTests
             StandIn.Execute("INSERT INTO tblMeterRecord (MeterRecordDate, TicketNo, Type, TotalizerRegister, TotalizerRegister2) VALUES ('2011-03-05', 'B23BD', 'BD', 1000, 500)")
             StandIn.Execute("INSERT INTO tblMeterRecord (MeterRecordDate, TicketNo, Type, ItemID, StartGallons, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) " &
                             "VALUES ('2011-03-05', 'B23T2', 'TRN', 'B23A', 0, 100, 1100, 'B23B', 40, 545)")
-            Dim id As Integer = CInt(Scalar("SELECT intMeterRecordID FROM tblMeterRecord WHERE TicketNo = 'B23T2'"))
+            Dim id As Integer = CInt(StandIn.Scalar("SELECT intMeterRecordID FROM tblMeterRecord WHERE TicketNo = 'B23T2'"))
             Assert.True(inv.GetMeterRecord(id, "TRN", ds, msg), msg)
             Assert.Equal("B23A", CStr(ds.Tables("tblMeterRecord").Rows.Cast(Of DataRow).Single()("ItemID")))
             Dim other As New DataSet

@@ -70,16 +70,6 @@ Public Class MeterTests
         Return p
     End Function
 
-    Friend Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Friend Shared Function Member(target As Object, name As String) As Object
         Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
     End Function
@@ -197,9 +187,9 @@ Public Class MeterTests
                 Assert.Equal({"Is this a metered delivery?", "Press  Enter or 'Y' if correct or an 'N' to re-do" & vbCrLf & "Is Information Correct?", "You may opt to cancel the metered delivery due to, for example, a meter malfunction. If you choose to cancel, you may still create a manual invoice or transfer.  " & vbCrLf & "Do you want to accept this metered delivery?", "Is this information correct?"}, texts)
             End Using
             ' Both registers ran to their preset: the transfer lines, and the meter row with the totalizers after it.
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
-            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(StandIn.Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
         Finally
             meter.Kill()
             meter.WaitForExit()
@@ -219,10 +209,10 @@ Public Class MeterTests
                 Dim texts = Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
                 Assert.Equal("Is this information correct?", texts.Last())
             End Using
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
             ' The readings from the status replies, the totalizers (hundredths) from the delivery records.
-            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+            Assert.Equal("V22A|100.00|100.00|V22B|100.00|100.00", CStr(StandIn.Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister, ItemID2, EndGallons2, TotalizerRegister2) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
         Finally
             meter.Kill()
             meter.WaitForExit()
@@ -274,10 +264,10 @@ Public Class MeterTests
                 Dim texts = Drive(menu, delivery.Concat(delivery).Concat({DialogResult.Yes}).ToArray(), {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
                 Assert.Equal("Is this information correct?", texts.Last())
             End Using
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
             ' Both through meter 1: its totalizer grew by each delivery.
-            Assert.Equal("V22A|100.00|100.00,V22B|100.00|200.00", CStr(Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister) ORDER BY intMeterRecordID) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
+            Assert.Equal("V22A|100.00|100.00,V22B|100.00|200.00", CStr(StandIn.Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ItemID, EndGallons, TotalizerRegister) ORDER BY intMeterRecordID) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")))
         Finally
             meter.Kill()
             meter.WaitForExit()
@@ -310,7 +300,7 @@ Public Class MeterTests
                                                                       BeginDayTests.ClickBar(f, "btnSave")
                                                                   End Sub}}
                     BeginDayTests.RunMenu("btnBillingDateOdometer", screens, "Yes")
-                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = @p0 AND TotalizerRegister = 12345.6 AND TotalizerRegister2 = 78.9 AND MeterRecordDate = CURDATE()", meterType)))
+                    Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE Type = 'BD' AND MeterNumber = @p0 AND TotalizerRegister = 12345.6 AND TotalizerRegister2 = 78.9 AND MeterRecordDate = CURDATE()", meterType)))
                 Finally
                     StandIn.Execute("DELETE FROM tblMeterRecord WHERE Type = 'BD' AND TotalizerRegister = 12345.6")
                     meter.Kill()

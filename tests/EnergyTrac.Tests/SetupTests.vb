@@ -87,7 +87,7 @@ Public Class SetupTests
     Private Shared Function Keep(ParamArray ids() As String) As Dictionary(Of String, Object)
         Dim kept As New Dictionary(Of String, Object)
         For Each id In ids
-            kept(id) = Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)
+            kept(id) = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)
         Next
         Return kept
     End Function
@@ -129,19 +129,9 @@ Public Class SetupTests
         Return messages
     End Function
 
-    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     <Fact>
     Public Sub ChangeTicketMessageSavesTheMessageAndShowsItWhenOpenedAgain()
-        Dim kept As Object = Scalar("SELECT vchrParamValue FROM tblMstConfig WHERE chrID = 'ticket_message'")
+        Dim kept As Object = StandIn.Scalar("SELECT vchrParamValue FROM tblMstConfig WHERE chrID = 'ticket_message'")
         Try
             RunForm(New Energy_Trac.ChangeTicketMessage, Sub(f)
                                                              CType(Part(f, "MemoTicketMessage"), Control).Text = "S25 Thank you for your business"
@@ -180,7 +170,7 @@ Public Class SetupTests
                                                                pick = "S25SALE"
                                                                CType(Part(f, "btnAddSaleItem"), DevExpress.XtraBars.BarItem).PerformClick()
                                                            End Sub, answer)
-            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblSubstituteItems WHERE chrSubstituteItem = 'S25SUB' AND chrSaleItem = 'S25SALE'")))
+            Assert.Equal(1L, CLng(StandIn.Scalar("SELECT COUNT(*) FROM tblSubstituteItems WHERE chrSubstituteItem = 'S25SUB' AND chrSaleItem = 'S25SALE'")))
 
             ' Opened again, the screen shows the pair; deleting the sale item removes it.
             Dim saleItems As Integer = -1
@@ -196,7 +186,7 @@ Public Class SetupTests
                                                                CType(Part(f, "btnDeleteSaleItem"), DevExpress.XtraBars.BarItem).PerformClick()
                                                            End Sub)
             Assert.Equal(1, saleItems)
-            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM tblSubstituteItems WHERE chrSubstituteItem = 'S25SUB' AND chrSaleItem = 'S25SALE'")))
+            Assert.Equal(0L, CLng(StandIn.Scalar("SELECT COUNT(*) FROM tblSubstituteItems WHERE chrSubstituteItem = 'S25SUB' AND chrSaleItem = 'S25SALE'")))
         Finally
             StandIn.Execute("DELETE FROM tblSubstituteItems WHERE chrSubstituteItem LIKE 'S25%'")
             StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'S25%'")
@@ -285,7 +275,7 @@ Public Class SetupTests
                                                           Click(f, "btnAddItem")
                                                           Click(f, "btnSave")
                                                       End Sub, PickItem(Function() "S25FAV1"))
-            Assert.Equal("Kerosene", CStr(Scalar("SELECT chrItemDesc FROM tblFavoriteItems WHERE chrItemID = 'S25FAV1'")).Trim)
+            Assert.Equal("Kerosene", CStr(StandIn.Scalar("SELECT chrItemDesc FROM tblFavoriteItems WHERE chrItemID = 'S25FAV1'")).Trim)
             Dim shown() As String = Nothing
             RunForm(New Energy_Trac.EditFavoriteItem, Sub(f)
                                                           shown = listed(f)
@@ -318,7 +308,7 @@ Public Class SetupTests
                                                           CType(Part(f, "txtProductCode"), Control).Text = "07"
                                                           Click(f, "btnSave")
                                                       End Sub, PickItem(Function() "S25MTR2"))
-            Assert.Equal("07", CStr(Scalar("SELECT Meter_Product_Code FROM tblMeterProductCode WHERE Inv_Item = 'S25MTR2' AND meterno = 1")).Trim)
+            Assert.Equal("07", CStr(StandIn.Scalar("SELECT Meter_Product_Code FROM tblMeterProductCode WHERE Inv_Item = 'S25MTR2' AND meterno = 1")).Trim)
             Dim shown As String = Nothing
             RunForm(New Energy_Trac.EditProductCodes, Sub(f)
                                                           Dim grv = CType(Part(f, "grvSubstitute"), DevExpress.XtraGrid.Views.Grid.GridView)
@@ -347,7 +337,7 @@ Public Class SetupTests
             Assert.Contains("The database and files have been backed up.  Thank you.....", messages)
             Assert.True(New FileInfo(bak).Length > 0)
             Assert.True(File.Exists(Path.Combine(folder, "BackFiles.zip")))
-            Assert.Equal(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'bill_date'"), Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_backup_date'"))
+            Assert.Equal(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'bill_date'"), StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_backup_date'"))
         Finally
             PutBack(kept)
         End Try
@@ -362,7 +352,7 @@ Public Class SetupTests
                                                                                                                          CType(Part(f, "cboPage1_01"), Control).Text = "N"
                                                                                                                          Click(f, "btnSave")
                                                                                                                      End Sub)
-            Assert.Equal("N", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'prncoopnam'")).Trim)
+            Assert.Equal("N", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'prncoopnam'")).Trim)
             Dim shown As String = Nothing
             RunMenu(New Energy_Trac.MenuSecuredSetup, "btnChangeTicketControls", GetType(Energy_Trac.ChangeTicketControl), Sub(f) shown = CType(Part(f, "cboPage1_01"), Control).Text)
             Assert.Equal("N", shown)
@@ -387,7 +377,7 @@ Public Class SetupTests
                                                                                                                                 Click(f, "btnSave")
                                                                                                                             End Sub)
             Assert.Contains("S25Printer", listed)
-            Assert.Equal("S25Printer", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'Printer Name'")).Trim)
+            Assert.Equal("S25Printer", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'Printer Name'")).Trim)
             Dim shown As String = Nothing
             RunMenu(New Energy_Trac.MenuSecuredSetup, "btnChangePSRConfiguration", GetType(Energy_Trac.ChangePSRConfiguration), Sub(f)
                                                                                                                                 Click(f, "btnPage9")
@@ -403,7 +393,7 @@ Public Class SetupTests
 
     <Fact>
     Public Sub ImportExportConfigurationExportsTheSettingsAndImportsThemBack()
-        Dim id As String = CStr(Scalar("SELECT chrID FROM tblMstConfig WHERE intPageNumber = 21 AND chrParamValue <> '' ORDER BY chrID LIMIT 1")).Trim
+        Dim id As String = CStr(StandIn.Scalar("SELECT chrID FROM tblMstConfig WHERE intPageNumber = 21 AND chrParamValue <> '' ORDER BY chrID LIMIT 1")).Trim
         Dim kept = Keep(id)
         Dim file As String = Path.Combine(Application.StartupPath, "Driver Config", "S25.xml")
         IO.File.Delete(file)
@@ -416,7 +406,7 @@ Public Class SetupTests
                                                                                                         Click(f, "btnImport")
                                                                                                         Click(f, "btnSave")
                                                                                                     End Sub, AnswerFile(file))
-            Assert.Equal(CStr(kept(id)).Trim, CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)).Trim)
+            Assert.Equal(CStr(kept(id)).Trim, CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = @p0", id)).Trim)
         Finally
             PutBack(kept)
         End Try
@@ -427,17 +417,17 @@ Public Class SetupTests
         StandIn.Execute("INSERT IGNORE INTO tblMstItemMaster1 (initm, indesc) VALUES ('S25CLR', 'Kept item')")
         StandIn.Execute("INSERT INTO tblDrvReceipts (ticket_no, patr_no, amount) VALUES ('S25000001', 'S25CUST', 10)")
         StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, item_no, quantity) VALUES ('S25000002', 'S25CLR', 5)")
-        Dim settings As Object = Scalar("SELECT COUNT(*) FROM tblMstConfig")
+        Dim settings As Object = StandIn.Scalar("SELECT COUNT(*) FROM tblMstConfig")
         Try
             Dim messages = RunMenu(New Energy_Trac.MenuSecuredSetup, "btnClearEt", GetType(Energy_Trac.ClearET), Sub(f)
                                                                                                                   CType(Part(f, "chkDbHistory"), DevExpress.XtraEditors.CheckEdit).Checked = True
                                                                                                                   Click(f, "btnClear")
                                                                                                               End Sub)
             Assert.Contains("You have completed the process to Clear Energy Trac tables", messages)
-            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM tblDrvReceipts WHERE ticket_no = 'S25000001'")))
-            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'S25000002'")))
-            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblMstItemMaster1 WHERE initm = 'S25CLR'")))
-            Assert.Equal(settings, Scalar("SELECT COUNT(*) FROM tblMstConfig"))
+            Assert.Equal(0L, CLng(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvReceipts WHERE ticket_no = 'S25000001'")))
+            Assert.Equal(0L, CLng(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'S25000002'")))
+            Assert.Equal(1L, CLng(StandIn.Scalar("SELECT COUNT(*) FROM tblMstItemMaster1 WHERE initm = 'S25CLR'")))
+            Assert.Equal(settings, StandIn.Scalar("SELECT COUNT(*) FROM tblMstConfig"))
         Finally
             StandIn.Execute("DELETE FROM tblDrvReceipts WHERE ticket_no LIKE 'S25%'")
             StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'S25%'")

@@ -25,4 +25,15 @@ Public Class StandIn
             cmd.ExecuteNonQuery()
         End Using
     End Sub
+
+    ''' <summary>The first value a query on ET2000TS gives, with @p0, @p1 … as parameters.</summary>
+    Public Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
 End Class

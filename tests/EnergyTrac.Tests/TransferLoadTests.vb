@@ -21,7 +21,7 @@ Public Class TransferLoadTests
     ''' <summary>The rows and settings every test here starts from (the settings only in memory).</summary>
     Private Shared Sub Prepare()
         Cleanup()
-        Numbers = {Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'"), Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")}
+        Numbers = {StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'"), StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")}
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc, epa_group) VALUES ('Q20A', 'Q20 Diesel', 'UN1202, Diesel Fuel, 3, PG III'), ('Q20B', 'Q20 Gasoline', 'UN1203, Gasoline, 3, PG II')")
         StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname, city, state) VALUES ('Q01', 'Q20 Truck', NULL, NULL), ('Q02', 'Q20 Bulk Plant', 'Quincy', 'IL')")
         Config.LaptopConfiguration()
@@ -77,16 +77,6 @@ Public Class TransferLoadTests
         StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('Q01', 'Q02')")
     End Sub
-
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using conn As New SqlConnection(File.ReadAllText("/EnergyTrac/ETConnectionString.txt")), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function Member(target As Object, name As String) As Object
         Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
@@ -198,10 +188,10 @@ Public Class TransferLoadTests
                 Assert.Equal({"Is this information correct?"}, texts)
             End Using
             ' Out of the truck: positive quantities, the truck's inventory goes down by what left.
-            Assert.Equal(100D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20A' AND from_loc = 'Q01' AND to_loc = 'Q02' AND tran_type = 'TRN'")))
-            Assert.Equal(25.5D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20B'")))
-            Assert.Equal(-25.5D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
-            Assert.Equal("Q20T00011", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'")))
+            Assert.Equal(100D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20A' AND from_loc = 'Q01' AND to_loc = 'Q02' AND tran_type = 'TRN'")))
+            Assert.Equal(25.5D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20B'")))
+            Assert.Equal(-25.5D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
+            Assert.Equal("Q20T00011", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tran'")))
             Assert.Equal("Q20T00011", Config.TransferID)
             ' Printed to the spool and filed in Transfers\.
             Dim printed As String = SpoolFiles().Single()
@@ -226,8 +216,8 @@ Public Class TransferLoadTests
                 Assert.Equal({"Is this information correct?"}, texts)
             End Using
             ' A line flush (LFH) from and to the truck: into the truck counts negative; the inventory stays.
-            Assert.Equal(-40D, CDec(Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20A' AND from_loc = 'Q01' AND to_loc = 'Q01' AND to_sub_loc = 'LFH' AND tran_type = 'LFH'")))
-            Assert.Null(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01'"))
+            Assert.Equal(-40D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND item_no = 'Q20A' AND from_loc = 'Q01' AND to_loc = 'Q01' AND to_sub_loc = 'LFH' AND tran_type = 'LFH'")))
+            Assert.Null(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01'"))
             Assert.Contains("LINE FLUSH/PUMP AROUND", SpoolFiles().Single())
             Assert.Single(Directory.GetFiles(DocumentFolder("Transfers"), "Q20T00011_Q01 - Line Flush *.prn"))
         Finally
@@ -278,8 +268,8 @@ Public Class TransferLoadTests
                 Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q20A", "Q20T00011"}, steps.ToArray())
                 Assert.Equal({"Is this information correct?"}, texts)
             End Using
-            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND void = 1")))
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE TicketNo = 'Q20T00011'")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND void = 1")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblMeterRecord WHERE TicketNo = 'Q20T00011'")))
             ' Moved into Transfers\Void with the VOID banner and printed so.
             Assert.Empty(Directory.GetFiles(DocumentFolder("Transfers"), "Q20T00011_*"))
             Dim voided As String = Directory.GetFiles(Path.Combine(DocumentFolder("Transfers"), "Void"), "Q20T00011_Q01 - Line Flush *.prn").Single()
@@ -306,8 +296,8 @@ Public Class TransferLoadTests
                 Dim texts = Drive(menu, {DialogResult.Yes}, {"Q01", "Q02", "Q20A", "Q20T00011"}, steps.ToArray())
                 Assert.Equal({"Is this information correct?"}, texts)
             End Using
-            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND void = 1")))
-            Assert.Equal("0.00 0.00", CStr(Scalar("SELECT CONCAT_WS(' ', transferred, end_inv) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no = 'Q20T00011' AND void = 1")))
+            Assert.Equal("0.00 0.00", CStr(StandIn.Scalar("SELECT CONCAT_WS(' ', transferred, end_inv) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
         Finally
             Cleanup()
         End Try
@@ -332,7 +322,7 @@ Public Class TransferLoadTests
                 Assert.Equal("The quantity is not a number. If there is no amount required, enter a zero. Please try again.", texts(0))
                 Assert.StartsWith("The transfer data has not been saved.", texts(1))
             End Using
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no LIKE 'Q20%'")))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvTransfers WHERE ticket_no LIKE 'Q20%'")))
             Assert.Empty(SpoolFiles())
         Finally
             Cleanup()
@@ -352,11 +342,11 @@ Public Class TransferLoadTests
                 Assert.Equal({"Is this information correct?"}, texts)
             End Using
             ' Q20A: 100 on the truck, 500 loaded, 20 returned; Q20B new, 300 loaded.
-            Assert.Equal("100.00 500.00 20.00 580.00 Q02 Q20L00011", CStr(Scalar("SELECT CONCAT_WS(' ', beg_inv, loaded, returned, end_inv, bp_no, ticket_no) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
-            Assert.Equal(300D, CDec(Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
-            Assert.Equal("Q02", CStr(Scalar("SELECT bp_no FROM tblBillOfLading WHERE ticket_no = 'Q20L00011' AND chrDriverID = 'Q01'")))
-            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblBillOfLadingDetail WHERE ticket_no = 'Q20L00011'")))
-            Assert.Equal("Q20L00011", CStr(Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")))
+            Assert.Equal("100.00 500.00 20.00 580.00 Q02 Q20L00011", CStr(StandIn.Scalar("SELECT CONCAT_WS(' ', beg_inv, loaded, returned, end_inv, bp_no, ticket_no) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
+            Assert.Equal(300D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
+            Assert.Equal("Q02", CStr(StandIn.Scalar("SELECT bp_no FROM tblBillOfLading WHERE ticket_no = 'Q20L00011' AND chrDriverID = 'Q01'")))
+            Assert.Equal(2, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblBillOfLadingDetail WHERE ticket_no = 'Q20L00011'")))
+            Assert.Equal("Q20L00011", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")))
             ' Printed and filed as PDF in BOL\.
             Dim printed As String = SpoolFiles().Single()
             Assert.Contains("BILL OF LADING", printed)
