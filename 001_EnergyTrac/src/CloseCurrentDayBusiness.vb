@@ -64,6 +64,14 @@ Public Class CloseCurrentDayBusiness
         End Try
     End Sub
 
+    Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick
+        Try
+            Me.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub UpdateBeginEndDayFlags()
         Try
             If objEndOfDay.UpdateBeginEndDayFlags("End", strErrMsg) = False Then

@@ -19,7 +19,8 @@ Public Class EndOfDayTests
     ''' <summary>
     ''' Opens the menu as the main menu (or Setup) does, clicks the button named, answers every box
     ''' Yes (its text kept; an input box first gets the next of the inputs), closes each job's
-    ''' screen once its work is done, and returns the texts shown.
+    ''' screen with its Close button once its work is done (one the button leaves open is told
+    ''' among the texts, then closed), and returns the texts shown.
     ''' </summary>
     Private Shared Function RunMenu(menu As Form, button As String, ParamArray inputs() As String) As List(Of String)
         Dim shown As New List(Of String)
@@ -38,7 +39,13 @@ Public Class EndOfDayTests
                     Next
                     For Each f As Form In Application.OpenForms
                         If Done(f) Then
-                            f.Close()
+                            Dim closed As Boolean = False
+                            AddHandler f.FormClosed, Sub() closed = True
+                            DirectCast(f.GetType().GetProperty("btnClose", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), DevExpress.XtraBars.BarItem).PerformClick()
+                            If Not closed Then
+                                shown.Add(f.Name & ": its Close button left it open")
+                                f.Close()
+                            End If
                             Exit Sub
                         End If
                     Next
@@ -182,6 +189,21 @@ Public Class EndOfDayTests
             ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth"))
+        Finally
+            RestoreFlags(saved)
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CloseCurrentDaysCloseButtonTakesItBackToTheMenu()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        MakeDay(spool)
+        Dim saved = SaveFlags()
+        Try
+            ' No box, and the Close button closed the screen (RunMenu tells one it left open).
+            Assert.Empty(RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
         Finally
             RestoreFlags(saved)
             Cleanup()

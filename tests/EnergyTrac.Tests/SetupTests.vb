@@ -362,6 +362,17 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub ChangeTicketControlsClosesWithItsCloseButton()
+        Dim closed As Boolean = False, byButton As Boolean = False
+        RunMenu(New Energy_Trac.MenuSecuredSetup, "btnChangeTicketControls", GetType(Energy_Trac.ChangeTicketControl), Sub(f)
+                                                                                                                     AddHandler f.FormClosed, Sub() closed = True
+                                                                                                                     Click(f, "btnClose")
+                                                                                                                     byButton = closed
+                                                                                                                 End Sub)
+        Assert.True(byButton)
+    End Sub
+
+    <Fact>
     Public Sub ChangeSystemControlsPicksTheInstalledPrinterReadBackWhenOpenedAgain()
         ' The printer list is Mono's installed printers, CUPS's queues: .ci/run makes S25Printer.
         Dim kept = Keep("Printer Name")
