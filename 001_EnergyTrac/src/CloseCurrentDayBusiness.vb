@@ -12,7 +12,7 @@ Public Class CloseCurrentDayBusiness
         Try
             ' The form has KeyPreview on, so Escape reaches this handler before any focused
             ' control.
-            If Startup.objConfiguration.ShowShortCutKey = False Then
+            If Startup.objConfiguration.ShowShortCutKey = True Then
                 If e.KeyCode = Keys.Escape Then
                     btnClose.PerformClick()
                 End If
