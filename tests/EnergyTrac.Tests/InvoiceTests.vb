@@ -268,6 +268,8 @@ Public Class InvoiceTests
         NewSpool()
         MakeRows("OCUST8", 1000)
         SetUpTruck()
+        ' The VOID mark lies beside EnergyTrac.exe; the void reads it from the host program's folder.
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Void.JPG"), Path.Combine(Application.StartupPath, "Void.JPG"), True)
         Try
             RunInvoice("OCUST8", {{"OI2", "1"}})
             Assert.StartsWith("O18A00042", RunMenuButton("btnReprintInvoice", "O18A00042"))
