@@ -10,7 +10,7 @@ namespace EZCommand.Tests
 {
     // LCRComm as EZCommand drives it, talking to the LCR stand-in (stubs/lcp) over a serial link
     // set up in the registry as Setup Communication leaves it.
-    public class LCRCommTests
+    public class LCRCommTests : IClassFixture<StoredSettings>
     {
         private readonly List<string> _status = new List<string>();
         private int _failures;

@@ -14,7 +14,7 @@ namespace EZCommand.Tests
 {
     // The flash tab's loaders driven as a user drives them, flashing the board's bootloader stand-in
     // (stubs/bootloader) on a pseudo-terminal named by the link settings, with files the tests make.
-    public class LoaderFlashTests : IDisposable
+    public class LoaderFlashTests : IDisposable, IClassFixture<StoredSettings>
     {
         private readonly List<string> _status = new List<string>();
         private readonly Timer _answerer;

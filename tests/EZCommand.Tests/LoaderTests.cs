@@ -9,7 +9,7 @@ namespace EZCommand.Tests
 {
     // The two flash tabs' controls as frmMain places them, each reading the data file shipped
     // beside it.
-    public class LoaderTests
+    public class LoaderTests : IClassFixture<StoredSettings>
     {
         private static T Find<T>(Control parent, string name) where T : Control
         {

@@ -70,7 +70,7 @@ namespace EZCommand.Tests
         }
     }
 
-    public class MainFormTests
+    public class MainFormTests : IClassFixture<StoredSettings>
     {
         private static string Status(frmMain main)
         {

@@ -7,7 +7,7 @@ namespace EZCommand.Tests
 {
     // EZCommand's main window as Program.Main starts it, built from the data files shipped beside
     // EZCommand.exe (EZCommandFields.xml and the language file English.lng).
-    public class MainWindowTests
+    public class MainWindowTests : IClassFixture<StoredSettings>
     {
         private static T Find<T>(Control parent, string name) where T : Control
         {

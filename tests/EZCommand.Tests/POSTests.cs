@@ -13,7 +13,7 @@ namespace EZCommand.Tests
 {
     // The POS Settings pages of EZCommand's main window, connected to the LCR stand-in (stubs/lcp,
     // an LCR600 with the POS feature) over a serial link as Setup Communication leaves it.
-    public class POSTests : IDisposable
+    public class POSTests : IDisposable, IClassFixture<StoredSettings>
     {
         private readonly frmMain _main;
 

@@ -11,7 +11,7 @@ namespace EZCommand.Tests
 {
     // The Registration pages connected to the LCR stand-in: each page's own jobs, its Apply
     // (Save) and Restore (Clear), and what the register computes or refuses.
-    public class RegistrationTests
+    public class RegistrationTests : IClassFixture<StoredSettings>
     {
         private static Control Page(frmMain main, string strPage, string strTab)
         {
