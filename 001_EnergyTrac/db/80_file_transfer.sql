@@ -34,14 +34,20 @@ BEGIN
   SET intRecordCount = @intRecordCount;
 END //
 
--- A listed driver table's rows, every column but the row key (intKey), in the table's order.
+-- A listed driver table's rows not yet sent (transmitd 0; a table without transmitd: all its rows),
+-- every column but the row key (intKey), in the table's order; the rows given are marked sent.
 CREATE OR REPLACE PROCEDURE GetSendReceiveResultData(IN chrSendReceiveType CHAR(10), IN chrTableName CHAR(30),
     IN chrHostType CHAR(10))
 BEGIN
   SELECT GROUP_CONCAT(COLUMN_NAME ORDER BY ORDINAL_POSITION) INTO @cols FROM information_schema.COLUMNS
   WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = TRIM(chrTableName) AND COLUMN_NAME <> 'intKey';
-  SET @sql = CONCAT('SELECT ', @cols, ' FROM ', TRIM(chrTableName));
-  PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
+  SET @sql = CONCAT('SELECT ', @cols, ' FROM ', TRIM(chrTableName), IF(FIND_IN_SET('transmitd', @cols), ' WHERE transmitd = 0 FOR UPDATE', ''));
+  PREPARE stmt FROM @sql; START TRANSACTION; EXECUTE stmt; DEALLOCATE PREPARE stmt;
+  IF FIND_IN_SET('transmitd', @cols) THEN
+    SET @sql = CONCAT('UPDATE ', TRIM(chrTableName), ' SET transmitd = 1 WHERE transmitd = 0');
+    PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
+  END IF;
+  COMMIT;
 END //
 
 -- Every setting (key and value).

@@ -201,9 +201,10 @@ Public Class FileTransferTests
     End Sub
 
     <Fact>
-    Public Sub TransmitSendsTheDriverFilesToTheOfficeAndKeepsThemForResend()
+    Public Sub TransmitSendsTheRowsNotYetSentMarksThemAndKeepsTheFilesForResend()
         Dim dir As String = Configure()
         StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tran_type, item_no, quantity, from_loc, to_loc, tdate, driver_no) VALUES ('T26000001', 'TRANSFER', 'T26ITEM', 125.5, 'T26', 'T27', @p0, 'T26')", Date.Today)
+        StandIn.Execute("INSERT INTO tblTankInventory (chrDriverID, item_no, beg_inv) VALUES ('T26', 'T26ITEM', 900)")
         Try
             Dim texts = Run(dir, "btnTransmit", "btnNetwork")
 
@@ -212,8 +213,38 @@ Public Class FileTransferTests
             Assert.Contains("""T26000001"",""TRANSFER"",""T26ITEM"",125.5", sent)
             Assert.Contains("""" & Date.Today.ToString("MM/dd/yyyy") & """", sent)
             Assert.Equal(sent, File.ReadAllText(Path.Combine(dir, "resend", name)))
+            Assert.True(CBool(StandIn.Scalar("SELECT transmitd FROM tblDrvTransfers WHERE ticket_no = 'T26000001'")))
+
+            ' the next transmit sends only the transfer made since; the tank inventory (no transmitd) goes whole again
+            StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tran_type, item_no, quantity, from_loc, to_loc, tdate, driver_no) VALUES ('T26000002', 'TRANSFER', 'T26ITEM', 7, 'T26', 'T27', @p0, 'T26')", Date.Today)
+            Run(dir, "btnTransmit", "btnNetwork")
+            sent = File.ReadAllText(Path.Combine(dir, "office/officehost/driver01", name))
+            Assert.Contains("""T26000002""", sent)
+            Assert.DoesNotContain("""T26000001""", sent)
+            Assert.Contains("""T26"",""T26ITEM"",900", File.ReadAllText(Path.Combine(dir, "office/officehost/driver01", Date.Today.ToString("yyMMdd") & "INVT.T26")))
         Finally
-            StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no = 'T26000001'")
+            StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no IN ('T26000001', 'T26000002')")
+            StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'T26'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ATransmittedInvoiceIsNoLongerOfferedToVoidAndTheMonthClosePurgesIt()
+        Dim dir As String = Configure()
+        StandIn.Execute("INSERT INTO tblDrvBillingHeader (ticket_no, bdate, driver_no, patr_no, amount) VALUES ('T26000003', @p0, 'T26', 'T26CUST', 30)", Date.Today)
+        StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, patr_no, item_no, quantity, amount) VALUES ('T26000003', @p0, 'T26CUST', 'T26ITEM', 10, 30)", Date.Today)
+        Try
+            Run(dir, "btnTransmit", "btnNetwork")
+
+            Dim ds As New DataSet, msg As String = ""
+            Assert.True(New RenroRia.clsInvoice().GetVoidInvoiceList(ds, msg))
+            Assert.DoesNotContain(ds.Tables("tblVoidInvoiceList").Rows.Cast(Of DataRow), Function(r) Trim(CStr(r("ticket_no"))) = "T26000003")
+            ' Close Current Month's purge (CloseCurrentMonthBusiness calls it so)
+            Assert.True(New RenroRia.clsEndOfDay().DeleteMonthEndData("T26", msg))
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT (SELECT COUNT(*) FROM tblDrvBillingHeader WHERE ticket_no = 'T26000003') + (SELECT COUNT(*) FROM tblDrvBillingDetail WHERE ticket_no = 'T26000003')")))
+        Finally
+            StandIn.Execute("DELETE FROM tblDrvBillingHeader WHERE ticket_no = 'T26000003'")
+            StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no = 'T26000003'")
         End Try
     End Sub
 
