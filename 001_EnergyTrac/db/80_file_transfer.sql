@@ -26,10 +26,11 @@ CREATE TABLE IF NOT EXISTS etroute LIKE tblMstRoutes;
 
 DELIMITER //
 
--- How many rows a listed driver table holds to send.
+-- How many rows a listed driver table holds to send (those GetSendReceiveResultData gives).
 CREATE OR REPLACE PROCEDURE GetSendReceiveCount(IN chrTableName CHAR(30), OUT intRecordCount INT)
 BEGIN
-  SET @sql = CONCAT('SELECT COUNT(*) INTO @intRecordCount FROM ', TRIM(chrTableName));
+  SET @sql = CONCAT('SELECT COUNT(*) INTO @intRecordCount FROM ', TRIM(chrTableName), IF(EXISTS(SELECT 1 FROM information_schema.COLUMNS
+    WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = TRIM(chrTableName) AND COLUMN_NAME = 'transmitd'), ' WHERE transmitd = 0', ''));
   PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
   SET intRecordCount = @intRecordCount;
 END //
