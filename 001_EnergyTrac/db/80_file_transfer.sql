@@ -26,22 +26,29 @@ CREATE TABLE IF NOT EXISTS etroute LIKE tblMstRoutes;
 
 DELIMITER //
 
--- How many rows a listed driver table holds to send.
+-- How many rows a listed driver table holds to send (those GetSendReceiveResultData gives).
 CREATE OR REPLACE PROCEDURE GetSendReceiveCount(IN chrTableName CHAR(30), OUT intRecordCount INT)
 BEGIN
-  SET @sql = CONCAT('SELECT COUNT(*) INTO @intRecordCount FROM ', TRIM(chrTableName));
+  SET @sql = CONCAT('SELECT COUNT(*) INTO @intRecordCount FROM ', TRIM(chrTableName), IF(EXISTS(SELECT 1 FROM information_schema.COLUMNS
+    WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = TRIM(chrTableName) AND COLUMN_NAME = 'transmitd'), ' WHERE transmitd = 0', ''));
   PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
   SET intRecordCount = @intRecordCount;
 END //
 
--- A listed driver table's rows, every column but the row key (intKey), in the table's order.
+-- A listed driver table's rows not yet sent (transmitd 0; a table without transmitd: all its rows),
+-- every column but the row key (intKey), in the table's order; the rows given are marked sent.
 CREATE OR REPLACE PROCEDURE GetSendReceiveResultData(IN chrSendReceiveType CHAR(10), IN chrTableName CHAR(30),
     IN chrHostType CHAR(10))
 BEGIN
   SELECT GROUP_CONCAT(COLUMN_NAME ORDER BY ORDINAL_POSITION) INTO @cols FROM information_schema.COLUMNS
   WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = TRIM(chrTableName) AND COLUMN_NAME <> 'intKey';
-  SET @sql = CONCAT('SELECT ', @cols, ' FROM ', TRIM(chrTableName));
-  PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
+  SET @sql = CONCAT('SELECT ', @cols, ' FROM ', TRIM(chrTableName), IF(FIND_IN_SET('transmitd', @cols), ' WHERE transmitd = 0 FOR UPDATE', ''));
+  PREPARE stmt FROM @sql; START TRANSACTION; EXECUTE stmt; DEALLOCATE PREPARE stmt;
+  IF FIND_IN_SET('transmitd', @cols) THEN
+    SET @sql = CONCAT('UPDATE ', TRIM(chrTableName), ' SET transmitd = 1 WHERE transmitd = 0');
+    PREPARE stmt FROM @sql; EXECUTE stmt; DEALLOCATE PREPARE stmt;
+  END IF;
+  COMMIT;
 END //
 
 -- Every setting (key and value).
