@@ -598,7 +598,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
 
         /// <summary>A click on a check cell whose column edits through a RepositoryItemCheckEdit raises
-        /// the item's Click and CheckedChanged before the new value is posted to the row.</summary>
+        /// the item's Click and CheckedChanged before the new value is posted to the row; once a handler
+        /// has closed and disposed the grid's form, the grid is left alone.</summary>
         void CheckCellClick(object sender, DataGridViewCellEventArgs e)
         {
             if (e.RowIndex < 0 || e.ColumnIndex < 0) return;
@@ -609,7 +610,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             Dgv.CancelEdit();
             focused = e.RowIndex;
             chk.RaiseClick(this);
+            if (Dgv.IsDisposed) return;
             chk.RaiseCheckedChanged(this);
+            if (Dgv.IsDisposed) return;
             if (row != null && !(row[c.FieldName] is bool after && after != before)) row[c.FieldName] = !before;
             Dgv.InvalidateRow(e.RowIndex);
         }

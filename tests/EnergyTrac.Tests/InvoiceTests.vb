@@ -231,6 +231,45 @@ Public Class InvoiceTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TickingTheCustomerInTheSearchsSelectCellInvoicesThatCustomer()
+        NewSpool()
+        Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
+        MakeRows("OCUST12", 1000)
+        SetUpTruck()
+        Cfg().RouteDirect = False : Cfg().EditFormName = ""
+        Dim thrown As Exception = Nothing
+        Dim handlers As New Dictionary(Of String, Action(Of Form)) From {
+            {"CustomerSearch", Sub(f)
+                                   f.Controls.Find("txtFindCustomer", True)(0).Text = "OCUST12"
+                                   Click(f.Controls.Find("btnSearch", True)(0))
+                                   ' The row's Select check box clicked: the grid's content click, as the mouse's release raises it.
+                                   Dim grid = f.Controls.Find("grdFindCustomer", True)(0).Controls.OfType(Of DataGridView)().First()
+                                   Dim check = grid.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index
+                                   Try
+                                       GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(check, 0)})
+                                   Catch ex As TargetInvocationException
+                                       thrown = ex.InnerException
+                                   End Try
+                               End Sub}}
+        Try
+            ' Invoicing › Customer Invoicing & Receipts › 1 Invoice a Customer: the Invoice asks for its customer as it loads.
+            Using frm As New Energy_Trac.Invoice, t = Watch(New List(Of String), handlers, {})
+                AddHandler frm.Shown, Sub() FillAndSave(frm, {{"OI2", "3"}}, Nothing, "btnSave")
+                t.Start()
+                frm.ShowInTaskbar = False
+                frm.ShowDialog()
+            End Using
+            ' The click selected the customer and closed its search; nothing in it failed after that.
+            Assert.Null(thrown)
+            Assert.Equal(30D, CDec(StandIn.Scalar("SELECT amount FROM tblDrvBillingDetail WHERE ticket_no = 'O18A00042' AND patr_no = 'OCUST12' AND item_no = 'OI2'")))
+        Finally
+            DeleteFiles("Invoice", "O18A00042_*")
+            Cleanup("OCUST12")
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
+        End Try
+    End Sub
+
     ''' <summary>Clicks the customer invoicing menu's button named and ticks the ticket in the list the InvoiceVoid screen offers.</summary>
     Private Shared Function RunMenuButton(button As String, ticket As String) As String
         Dim texts As New List(Of String)
