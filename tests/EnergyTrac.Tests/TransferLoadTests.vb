@@ -86,11 +86,14 @@ Public Class TransferLoadTests
     ''' Runs the menu form and, while it runs, answers what comes up as a user would: each project
     ''' message box takes the next answer (its text is kept), each lookup the next pick (the row
     ''' holding that value, ticked and chosen), and otherwise the next step runs once it returns True.
+    ''' With press, a lookup's Select is pressed with the mouse on its bar and released on the next tick
+    ''' where it was pressed, on the bar of the form then there.
     ''' </summary>
-    Private Shared Function Drive(menu As Form, answers As DialogResult(), picks As String(), steps As Func(Of Boolean)()) As List(Of String)
+    Private Shared Function Drive(menu As Form, answers As DialogResult(), picks As String(), steps As Func(Of Boolean)(), Optional press As Boolean = False) As List(Of String)
         Dim texts As New List(Of String)
         Dim a As New Queue(Of DialogResult)(answers), p As New Queue(Of String)(picks), s As New Queue(Of Func(Of Boolean))(steps)
         Dim deadline As Date = Date.Now.AddSeconds(60)
+        Dim pressed As Drawing.Point? = Nothing
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
                 Sub()
@@ -100,6 +103,13 @@ Public Class TransferLoadTests
                             Application.Exit()
                             Return
                         End If
+                        If pressed.HasValue Then
+                            Dim under = Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Visible).SelectMany(Function(o) Strips(o)).LastOrDefault(Function(b) b.RectangleToScreen(b.ClientRectangle).Contains(pressed.Value))
+                            Dim at As Drawing.Point = pressed.Value
+                            If under IsNot Nothing Then under.BeginInvoke(New MethodInvoker(Sub() Mouse(under, at, "OnMouseUp")))
+                            pressed = Nothing
+                            Return
+                        End If
                         For Each f As Form In Application.OpenForms
                             If Not f.Visible Then Continue For
                             If TypeOf f Is Energy_Trac.MessageBox Then
@@ -107,7 +117,8 @@ Public Class TransferLoadTests
                                 f.DialogResult = If(a.Count > 0, a.Dequeue(), DialogResult.OK)
                                 Return
                             End If
-                            If TypeOf f Is Energy_Trac.Lookup Then
+                            ' A box a pressed list shows (over the list) is answered first.
+                            If TypeOf f Is Energy_Trac.Lookup AndAlso Not Application.OpenForms.OfType(Of Energy_Trac.MessageBox)().Any(Function(b) b.Visible) Then
                                 Dim view As Object = Member(f, "grvLookup")
                                 Dim table As DataTable = CType(CType(Member(f, "grdLookUp"), Object).DataSource, DataTable)
                                 Dim pick As String = If(p.Count > 0, p.Dequeue(), "")
@@ -118,7 +129,16 @@ Public Class TransferLoadTests
                                         row("Select") = True
                                     End If
                                 Next
-                                Member(f, "btnSelect").PerformClick()
+                                If press Then
+                                    Dim caption As String = Member(f, "btnSelect").Caption
+                                    Dim bar = Strips(f).First(Function(b) b.Items.Cast(Of ToolStripItem)().Any(Function(i) i.Text = caption))
+                                    Dim bounds = bar.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = caption).Bounds
+                                    Dim at = bar.PointToScreen(New Drawing.Point(bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2))
+                                    pressed = at
+                                    bar.BeginInvoke(New MethodInvoker(Sub() Mouse(bar, at, "OnMouseDown")))
+                                Else
+                                    Member(f, "btnSelect").PerformClick()
+                                End If
                                 Return
                             End If
                         Next
@@ -133,6 +153,24 @@ Public Class TransferLoadTests
         End Using
         Return texts
     End Function
+
+    ''' <summary>The bars (ToolStrips) of a form.</summary>
+    Private Shared Iterator Function Strips(c As Control) As IEnumerable(Of ToolStrip)
+        For Each inner As Control In c.Controls
+            If TypeOf inner Is ToolStrip Then Yield DirectCast(inner, ToolStrip)
+            For Each b In Strips(inner)
+                Yield b
+            Next
+        Next
+    End Function
+
+    ''' <summary>The left button at a screen point of a bar: the pointer moved there, then the press or release (OnMouseDown, OnMouseUp).</summary>
+    Private Shared Sub Mouse(bar As ToolStrip, screen As Drawing.Point, action As String)
+        Dim at = bar.PointToClient(screen)
+        For Each name In {"OnMouseMove", action}
+            GetType(ToolStrip).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(bar, {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+        Next
+    End Sub
 
     Private Shared Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
@@ -377,6 +415,33 @@ Public Class TransferLoadTests
                 Dim bol As String = Directory.GetFiles(DocumentFolder("BOL"), "Q20L00011_Q02 - Bill of Lading *.pdf").Single()
                 Assert.Equal(File.ReadAllBytes(bol), File.ReadAllBytes(Directory.GetFiles(Path.Combine(Spool, Printer)).OrderBy(Function(f) f).Last()))
             End If
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ATransfersListsPickedByPressingSelectLeaveTheTicketOpenWithTheItemAndNoQuestion()
+        Prepare()
+        Try
+            Dim item As String = Nothing
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket")}
+                ' Once the lists are done and their releases landed: the ticket with its item, closed unsaved.
+                steps.Add(Function()
+                              Dim t = Shown(Of Energy_Trac.TransferTicketWrite)()
+                              If t Is Nothing OrElse Application.OpenForms.Count > 2 Then Return False
+                              item = CType(Member(t, "txtItem"), Control).Text
+                              t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnClose").PerformClick()))
+                              Return True
+                          End Function)
+                steps.Add(BackTo(menu))
+                ' Source Q01, destination Q02 (the same list shown again), item Q20A (over the ticket's Save/Print);
+                ' every box answered Yes.
+                Dim texts = Drive(menu, Enumerable.Repeat(DialogResult.Yes, 5).ToArray(), {"Q01", "Q02", "Q20A"}, steps.ToArray(), press:=True)
+                Assert.StartsWith("The transfer data has not been saved.", Assert.Single(texts))
+            End Using
+            Assert.Equal("Q20A", item)
         Finally
             Cleanup()
         End Try
