@@ -356,8 +356,9 @@ namespace DevExpress.XtraReports.UI
         {
             bound = false;
             var b = c.DataBindings.FirstOrDefault(x => x.PropertyName == "Text");
-            if (b == null || row == null) return null;
+            if (b == null) return null;
             bound = true;
+            if (row == null) return null;
             string member = b.DataMember ?? "";
             string prefix = DataMember + ".";
             string field = DataMember.Length > 0 && member.StartsWith(prefix, StringComparison.OrdinalIgnoreCase) ? member.Substring(prefix.Length)
@@ -506,8 +507,8 @@ namespace DevExpress.XtraReports.UI
             var rows = Rows();
             object first = rows != null && rows.Count > 0 ? rows[0] : null;
             int Frame(int page, int pages) =>
-                RenderBand(Bands.OfType<TopMarginBand>().FirstOrDefault(), null, page, pages).Count + RenderBand(Bands.OfType<PageHeaderBand>().FirstOrDefault(), null, page, pages).Count
-                + RenderBand(Bands.OfType<PageFooterBand>().FirstOrDefault(), null, page, pages).Count + RenderBand(Bands.OfType<BottomMarginBand>().FirstOrDefault(), null, page, pages).Count;
+                RenderBand(Bands.OfType<TopMarginBand>().FirstOrDefault(), first, page, pages).Count + RenderBand(Bands.OfType<PageHeaderBand>().FirstOrDefault(), first, page, pages).Count
+                + RenderBand(Bands.OfType<PageFooterBand>().FirstOrDefault(), first, page, pages).Count + RenderBand(Bands.OfType<BottomMarginBand>().FirstOrDefault(), first, page, pages).Count;
             int room = Math.Max(5, LinesPerPage - Frame(1, 1));
             var bodies = new List<List<string>> { new List<string>() };
             foreach (var block in body)
@@ -521,11 +522,11 @@ namespace DevExpress.XtraReports.UI
             for (int i = 0; i < total; i++)
             {
                 var page = new List<string>();
-                page.AddRange(RenderBand(Bands.OfType<TopMarginBand>().FirstOrDefault(), null, i + 1, total));
+                page.AddRange(RenderBand(Bands.OfType<TopMarginBand>().FirstOrDefault(), first, i + 1, total));
                 page.AddRange(RenderBand(Bands.OfType<PageHeaderBand>().FirstOrDefault(), first, i + 1, total));
                 page.AddRange(bodies[i]);
                 page.AddRange(RenderBand(Bands.OfType<PageFooterBand>().FirstOrDefault(), first, i + 1, total));
-                page.AddRange(RenderBand(Bands.OfType<BottomMarginBand>().FirstOrDefault(), null, i + 1, total));
+                page.AddRange(RenderBand(Bands.OfType<BottomMarginBand>().FirstOrDefault(), first, i + 1, total));
                 pagesOut.Add(page);
             }
             return pagesOut;

@@ -163,6 +163,25 @@ Public Class EndOfDayTests
     End Sub
 
     <Fact>
+    Public Sub TheJournalsHeadingPrintsTheCoopsNameAndEmptyAddressLinesNotTheLabelsDesignText()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        MakeDay(spool)
+        Dim coop As String() = {Config().prptCoopName, Config().prptCoopAdr1, Config().prptCoopAdr2}
+        ' The settings coop_name R21 Co-op, coop_adr1 and coop_adr2 empty (in memory).
+        Config().prptCoopName = "R21 Co-op" : Config().prptCoopAdr1 = "" : Config().prptCoopAdr2 = ""
+        Try
+            RunMenu(New Energy_Trac.MenuEndOfDay, "btnPrintSalesJournal")
+            Assert.Contains("R21 Co-op", Spooled(spool))
+            Assert.DoesNotContain("XrLabel", Spooled(spool))
+        Finally
+            Config().prptCoopName = coop(0) : Config().prptCoopAdr1 = coop(1) : Config().prptCoopAdr2 = coop(2)
+            File.Delete(Path.Combine(Application.StartupPath, "SalesJournal", "Sales Journal " & Day.ToShortDateString.Replace("/", "~") & ".pdf"))
+            Cleanup()
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CloseCurrentDayCarriesTheInventoryClearsTheRoutesAndASecondCloseIsRefused()
         Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         MakeDay(spool)
