@@ -196,7 +196,8 @@ Public Class EndOfDayTests
         StandIn.Execute("INSERT INTO tblDriverRoutes (dmdriv, rmrte, dmpat) VALUES ('R21', 'R21', 'R21CUST')")
         Dim saved = SaveFlags()
         Try
-            RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay")
+            ' No box, and its Close button took it back to the menu (RunMenu tells one it left open).
+            Assert.Empty(RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
             ' The measured 1325 opens the next day; the day's movements start again.
             Assert.Equal(1325D, CDec(StandIn.Scalar("SELECT beg_inv FROM tblTankInventory WHERE chrDriverID = 'R21'")))
             Assert.Equal(0D, CDec(StandIn.Scalar("SELECT loaded FROM tblTankInventory WHERE chrDriverID = 'R21'")))
@@ -208,21 +209,6 @@ Public Class EndOfDayTests
             ' Closed: the next Begin Day is asked for, by the day close and the month close alike.
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
             Assert.Equal({"You must update the billing date before you can continue."}, RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth"))
-        Finally
-            RestoreFlags(saved)
-            Cleanup()
-            Directory.Delete(spool, True)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub CloseCurrentDaysCloseButtonTakesItBackToTheMenu()
-        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        MakeDay(spool)
-        Dim saved = SaveFlags()
-        Try
-            ' No box, and the Close button closed the screen (RunMenu tells one it left open).
-            Assert.Empty(RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseDay"))
         Finally
             RestoreFlags(saved)
             Cleanup()
