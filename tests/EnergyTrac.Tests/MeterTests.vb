@@ -22,7 +22,6 @@ Public Class MeterTests
         Cleanup()
         StandIn.Execute("INSERT INTO tblMstItemMaster1 (initm, indesc) VALUES ('V22A', 'V22 Gasoline'), ('V22B', 'V22 Diesel')")
         StandIn.Execute("INSERT INTO tblMstLocation (bp_no, bpname) VALUES ('V01', 'V22 Truck'), ('V02', 'V22 Depot')")
-        Config.LaptopConfiguration()
         Config.DriverID = "V01"
         Config.TransferID = "V22T00010"
         Config.BillingDate = Date.Today
@@ -51,6 +50,8 @@ Public Class MeterTests
         StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '0' WHERE chrID = 'last_tran' AND chrParamValue LIKE 'V22%'")
         StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'V22%'")
         StandIn.Execute("DELETE FROM tblMstLocation WHERE bp_no IN ('V01', 'V02')")
+        ' The meter type and the other settings set in the program's configuration, put back.
+        Config.LaptopConfiguration()
     End Sub
 
     ''' <summary>
