@@ -1,9 +1,18 @@
+Imports System.Windows.Forms
+
 ''' <summary>
 ''' Starts MariaDB and the SQL Server stand-in when they are not running (stubs/SqlServer/start.sh),
 ''' which also puts RenroRia's connection-string file in place, and points Integrated Security at
-''' the NTLM user file the script writes.
+''' the NTLM user file the script writes. At the class's end it takes out of the program's folder
+''' what the class's tests left there.
 ''' </summary>
 Public Class StandIn
+    Implements IDisposable
+
+    ' What lay in the program's folder (the test host's: the program files its documents, logs and
+    ' backups there, and the tests put its pictures there) when the class began.
+    Private ReadOnly found As New HashSet(Of String)(Directory.GetFileSystemEntries(Application.StartupPath, "*", SearchOption.AllDirectories))
+
     Public Sub New()
         Dim root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(StandIn).Assembly.CodeBase).LocalPath), "../../../.."))
         Using p As Process = Process.Start(New ProcessStartInfo("bash", Path.Combine(root, "stubs/SqlServer/start.sh")) With {.UseShellExecute = False})
@@ -36,4 +45,13 @@ Public Class StandIn
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    ''' <summary>Takes out of the program's folder each file and folder the class's tests left there, so
+    ''' that the next class and the next run find the folder as a fresh machine has it.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each entry In Directory.GetFileSystemEntries(Application.StartupPath, "*", SearchOption.AllDirectories)
+            If found.Contains(entry) Then Continue For
+            If Directory.Exists(entry) Then Directory.Delete(entry, True) Else File.Delete(entry)
+        Next
+    End Sub
 End Class
