@@ -450,6 +450,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub AnExemptCustomerGetsNoSalesOrFuelTaxLineAndADiscountNeedsItsMinimumQuantity()
+        NewSpool()
         Dim lastTick As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_tick'")
         MakeRows("OCUST4", 0)
         StandIn.Execute("UPDATE tblMstCustomer SET tax = 'N' WHERE cust_id = 'OCUST4'")
