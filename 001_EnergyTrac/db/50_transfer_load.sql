@@ -160,14 +160,15 @@ BEGIN
   INSERT IGNORE INTO tblTankInventory (chrDriverID, item_no) VALUES (chrDriverID, chrItemID);
 END //
 
--- A load at a bulk plant: inventory before (numOpenInv) and after (numClosInv), loaded and
--- returned add to the day's; the load is kept as a line of its bill of lading.
+-- A load at a bulk plant: inventory after (numClosInv), loaded and returned add to the day's (the
+-- day's beginning inventory stays), the measured inventory is set (0, none, from the load screen);
+-- the load is kept as a line of its bill of lading, with the inventory before (numOpenInv) and after.
 CREATE OR REPLACE PROCEDURE UpdateTankInventory(IN chrDriverID CHAR(3), IN chrItemID CHAR(15), IN chrBpNo CHAR(3),
     IN chrLoadTime CHAR(8), IN dtLoadDate DATETIME, IN numOpenInv DECIMAL(14,2), IN numClosInv DECIMAL(14,2),
     IN numLoaded DECIMAL(14,2), IN numReturned DECIMAL(14,2), IN numActualInv DECIMAL(14,2), IN chrTicketNo CHAR(9))
 BEGIN
   UPDATE tblTankInventory t
-  SET beg_inv = numOpenInv, end_inv = numClosInv, loaded = loaded + numLoaded, returned = returned + numReturned,
+  SET end_inv = numClosInv, loaded = loaded + numLoaded, returned = returned + numReturned,
       actualinv = numActualInv, bp_no = chrBpNo, load_time = chrLoadTime, load_date = dtLoadDate, ticket_no = chrTicketNo
   WHERE t.chrDriverID = chrDriverID AND t.item_no = chrItemID;
   INSERT INTO tblBillOfLadingDetail (ticket_no, item_no, beg_inv, loaded, returned, end_inv)

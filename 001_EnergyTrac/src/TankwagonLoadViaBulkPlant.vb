@@ -144,7 +144,7 @@ Public Class TankwagonLoadViaBulkPlant
                 If dblLoaded <> 0 Or dblReturned <> 0 Then
                     Dim dblOpenInv As Double = If(IsDBNull(dr("Current Inventory")), 0, CDbl(dr("Current Inventory")))
                     Dim dblCloseInv As Double = dblOpenInv + dblLoaded - dblReturned
-                    If Not objBeginDay.UpdateTankInventory(Startup.objConfiguration.DriverID, Trim(CStr(dr("Item No"))), dblOpenInv, dblCloseInv, strTicketNo, strBulkPlant, dtLoadDate, strLoadTime, dblLoaded, dblReturned, dblCloseInv, strErrmsg) Then
+                    If Not objBeginDay.UpdateTankInventory(Startup.objConfiguration.DriverID, Trim(CStr(dr("Item No"))), dblOpenInv, dblCloseInv, strTicketNo, strBulkPlant, dtLoadDate, strLoadTime, dblLoaded, dblReturned, 0, strErrmsg) Then
                         Throw New Exception("An error has occurred updating the tank wagon inventory value.")
                     End If
                 End If

@@ -67,6 +67,7 @@ Public Class TransferLoadTests
 
     Private Shared Sub Cleanup()
         StandIn.Execute("DELETE FROM tblDrvTransfers WHERE ticket_no LIKE 'Q20%'")
+        StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblTankInventory WHERE chrDriverID = 'Q01'")
         StandIn.Execute("DELETE FROM tblBillOfLadingDetail WHERE ticket_no LIKE 'Q20%'")
         StandIn.Execute("DELETE FROM tblBillOfLading WHERE ticket_no LIKE 'Q20%'")
@@ -368,32 +369,60 @@ Public Class TransferLoadTests
     End Sub
 
     <Fact>
-    Public Sub TwoProductsAreLoadedAtTheBulkPlantAndTheBillOfLadingPrintedAndFiled()
-        Prepare()
-        StandIn.Execute("INSERT INTO tblTankInventory (chrDriverID, item_no, end_inv) VALUES ('Q01', 'Q20A', 100)")
-        Try
-            Using menu As New Energy_Trac.MenuLoadFuel
-                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnLoadTankwagon"), AddItem(), LoadAndSave()}
-                steps.Add(BackTo(menu))
-                ' Bulk plant Q02, item Q20B added to the truck; the save is confirmed.
-                Dim texts = Drive(menu, {DialogResult.Yes}, {"Q02", "Q20B"}, steps.ToArray())
-                Assert.Equal({"Is this information correct?"}, texts)
-            End Using
-            ' Q20A: 100 on the truck, 500 loaded, 20 returned; Q20B new, 300 loaded.
-            Assert.Equal("100.00 500.00 20.00 580.00 Q02 Q20L00011", CStr(StandIn.Scalar("SELECT CONCAT_WS(' ', beg_inv, loaded, returned, end_inv, bp_no, ticket_no) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
-            Assert.Equal(300D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
-            Assert.Equal("Q02", CStr(StandIn.Scalar("SELECT bp_no FROM tblBillOfLading WHERE ticket_no = 'Q20L00011' AND chrDriverID = 'Q01'")))
-            Assert.Equal(2, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblBillOfLadingDetail WHERE ticket_no = 'Q20L00011'")))
-            Assert.Equal("Q20L00011", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")))
-            ' Printed and filed as PDF in BOL\.
-            Dim printed As String = SpoolFiles().Single()
-            Assert.Contains("BILL OF LADING", printed)
-            Assert.Contains("Q20 Gasoline", printed)
-            Assert.Contains("UN1202, Diesel Fuel, 3, PG III", printed)
-            Assert.Single(Directory.GetFiles(DocumentFolder("BOL"), "Q20L00011_Q02 - Bill of Lading *.pdf"))
-        Finally
-            Cleanup()
-        End Try
+    Public Sub TwoProductsAreLoadedAtTheBulkPlantTheBillOfLadingPrintedAndFiledAndTheJournalAccountsForEveryGallon()
+        ' The load after the day's sale and transfer, then before them.
+        For Each loadFirst As Boolean In {False, True}
+            Prepare()
+            ' Q20A begins the day at 1000 (as the day close leaves it); a sale of 150 and a transfer of
+            ' 100 take it off the truck as an invoice line and a transfer ticket do.
+            StandIn.Execute("INSERT INTO tblTankInventory (chrDriverID, item_no, beg_inv, open_inv, end_inv) VALUES ('Q01', 'Q20A', 1000, 1000, 1000)")
+            Dim sellAndTransfer = Sub()
+                                      StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, item_no, quantity, amount) VALUES ('Q20I00001', @p0, 'Q20A', 150, 450)", Date.Today)
+                                      StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tran_type, item_no, quantity, from_loc, to_loc, tdate) VALUES ('Q20T00001', 'TRN', 'Q20A', 100, 'Q01', 'Q02', @p0)", Date.Today)
+                                      StandIn.Execute("UPDATE tblTankInventory SET sold = 150, transferred = 100, end_inv = end_inv - 250 WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")
+                                  End Sub
+            Try
+                If Not loadFirst Then sellAndTransfer()
+                Using menu As New Energy_Trac.MenuLoadFuel
+                    Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnLoadTankwagon"), AddItem(), LoadAndSave()}
+                    steps.Add(BackTo(menu))
+                    ' Bulk plant Q02, item Q20B added to the truck; the save is confirmed.
+                    Dim texts = Drive(menu, {DialogResult.Yes}, {"Q02", "Q20B"}, steps.ToArray())
+                    Assert.Equal({"Is this information correct?"}, texts)
+                End Using
+                ' Q20A: 1000 or 750 on the truck, 500 loaded, 20 returned; Q20B new, 300 loaded.
+                Dim before As Integer = If(loadFirst, 1000, 750)
+                Assert.Equal("1000.00 500.00 20.00 " & (before + 480) & ".00 Q02 Q20L00011", CStr(StandIn.Scalar("SELECT CONCAT_WS(' ', beg_inv, loaded, returned, end_inv, bp_no, ticket_no) FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")))
+                Assert.Equal(300D, CDec(StandIn.Scalar("SELECT end_inv FROM tblTankInventory WHERE chrDriverID = 'Q01' AND item_no = 'Q20B'")))
+                Assert.Equal("Q02", CStr(StandIn.Scalar("SELECT bp_no FROM tblBillOfLading WHERE ticket_no = 'Q20L00011' AND chrDriverID = 'Q01'")))
+                Assert.Equal(before & ".00 " & (before + 480) & ".00", CStr(StandIn.Scalar("SELECT CONCAT_WS(' ', beg_inv, end_inv) FROM tblBillOfLadingDetail WHERE ticket_no = 'Q20L00011' AND item_no = 'Q20A'")))
+                Assert.Equal(2, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblBillOfLadingDetail WHERE ticket_no = 'Q20L00011'")))
+                Assert.Equal("Q20L00011", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'last_ladr'")))
+                ' Printed and filed as PDF in BOL\.
+                Dim printed As String = SpoolFiles().Single()
+                Assert.Contains("BILL OF LADING", printed)
+                Assert.Contains("Q20 Gasoline", printed)
+                Assert.Contains("UN1202, Diesel Fuel, 3, PG III", printed)
+                Assert.Single(Directory.GetFiles(DocumentFolder("BOL"), "Q20L00011_Q02 - Bill of Lading *.pdf"))
+
+                If loadFirst Then sellAndTransfer()
+                ' End of Day › Print Daily Sales Journal: nothing over or short whichever came first.
+                Using menu As New Energy_Trac.MenuEndOfDay
+                    Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnPrintSalesJournal"), Function() SpoolFiles().Length = 2, BackTo(menu)}
+                    Assert.Empty(Drive(menu, {}, {}, steps.ToArray()))
+                End Using
+                Dim lines = SpoolFiles().Last().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) System.Text.RegularExpressions.Regex.Replace(l.Trim(), "\s+", " ")).ToList()
+                For Each expected In {"Balance yesterday 1,000.00", "Amount loaded 800.00", "Total sales 150.00", "Total transfers 100.00",
+                                      "Total accounted for 270.00", "Balance end of day 1,530.00", "Actual inventory 1,530.00", "Over/Short 0.00"}
+                    Assert.Contains(expected, lines)
+                Next
+                ' Close Current Day's carry: the next day begins where this one ended.
+                Assert.True(New RenroRia.clsEndOfDay().UpdateClosingInventory("Q01", ""))
+                Assert.Equal("1230.00 300.00", CStr(StandIn.Scalar("SELECT GROUP_CONCAT(beg_inv ORDER BY item_no SEPARATOR ' ') FROM tblTankInventory WHERE chrDriverID = 'Q01'")))
+            Finally
+                Cleanup()
+            End Try
+        Next
     End Sub
 
     <Fact>
