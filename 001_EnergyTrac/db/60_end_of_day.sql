@@ -38,7 +38,8 @@ BEGIN
 END //
 
 -- The month's purge (the list CloseCurrentMonthBusiness shows): the documents already sent to the
--- office, the checklists and meter readings of earlier months, and the month-to-date gallons of
+-- office (a sent ticket's tax and discount lines with it, though AGRIS and SUMMIT are not sent
+-- them), the checklists and meter readings of earlier months, and the month-to-date gallons of
 -- the driver (the beginning of month balances).
 CREATE OR REPLACE PROCEDURE DeleteMonthEndData(IN chrDriverID CHAR(3))
 BEGIN
@@ -54,9 +55,9 @@ BEGIN
   DELETE FROM tblBillOfLading WHERE transmitd = 1;
   DELETE FROM tblDrvReceipts WHERE transmitd = 1;
   DELETE FROM tblDrvBillingDetail WHERE transmitd = 1;
+  DELETE FROM tblDrvSalesDiscount WHERE transmitd = 1 OR ticket_no IN (SELECT ticket_no FROM tblDrvBillingHeader WHERE transmitd = 1);
+  DELETE FROM tblDrvSalesTax WHERE transmitd = 1 OR ticket_no IN (SELECT ticket_no FROM tblDrvBillingHeader WHERE transmitd = 1);
   DELETE FROM tblDrvBillingHeader WHERE transmitd = 1;
-  DELETE FROM tblDrvSalesDiscount WHERE transmitd = 1;
-  DELETE FROM tblDrvSalesTax WHERE transmitd = 1;
   DELETE FROM tblMeterRecord WHERE MeterRecordDate < DATE_FORMAT(CURDATE(), '%Y-%m-01');
   DELETE FROM tblDrvTicketComments WHERE transmitd = 1;
   DELETE FROM tblMTDGallons WHERE tblMTDGallons.chrDriverID = chrDriverID;

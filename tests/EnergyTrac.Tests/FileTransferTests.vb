@@ -233,8 +233,14 @@ Public Class FileTransferTests
         Dim dir As String = Configure()
         StandIn.Execute("INSERT INTO tblDrvBillingHeader (ticket_no, bdate, driver_no, patr_no, amount) VALUES ('T26000003', @p0, 'T26', 'T26CUST', 30)", Date.Today)
         StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, patr_no, item_no, quantity, amount) VALUES ('T26000003', @p0, 'T26CUST', 'T26ITEM', 10, 30)", Date.Today)
+        StandIn.Execute("INSERT INTO tblDrvSalesTax (ticket_no, sdate, amount) VALUES ('T26000003', @p0, 1.8)", Date.Today)
+        StandIn.Execute("INSERT INTO tblDrvSalesDiscount (ticket_no, sdate, amount) VALUES ('T26000003', @p0, -0.3)", Date.Today)
         Try
             Run(dir, "btnTransmit", "btnNetwork")
+            ' AGRIS (as shipped) is not sent the ticket's tax and discount lines; a ticket written since is not sent at all.
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT (SELECT SUM(transmitd) FROM tblDrvSalesTax WHERE ticket_no = 'T26000003') + (SELECT SUM(transmitd) FROM tblDrvSalesDiscount WHERE ticket_no = 'T26000003')")))
+            StandIn.Execute("INSERT INTO tblDrvBillingHeader (ticket_no, bdate, driver_no, patr_no, amount) VALUES ('T26000004', @p0, 'T26', 'T26CUST', 30)", Date.Today)
+            StandIn.Execute("INSERT INTO tblDrvSalesTax (ticket_no, sdate, amount) VALUES ('T26000004', @p0, 1.8)", Date.Today)
 
             Dim ds As New DataSet, msg As String = ""
             Assert.True(New RenroRia.clsInvoice().GetVoidInvoiceList(ds, msg))
@@ -242,9 +248,14 @@ Public Class FileTransferTests
             ' Close Current Month's purge (CloseCurrentMonthBusiness calls it so)
             Assert.True(New RenroRia.clsEndOfDay().DeleteMonthEndData("T26", msg))
             Assert.Equal(0, CInt(StandIn.Scalar("SELECT (SELECT COUNT(*) FROM tblDrvBillingHeader WHERE ticket_no = 'T26000003') + (SELECT COUNT(*) FROM tblDrvBillingDetail WHERE ticket_no = 'T26000003')")))
+            ' the sent ticket's tax and discount lines go with it, the unsent ticket keeps its own
+            Assert.Equal(0, CInt(StandIn.Scalar("SELECT (SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'T26000003') + (SELECT COUNT(*) FROM tblDrvSalesDiscount WHERE ticket_no = 'T26000003')")))
+            Assert.Equal(1, CInt(StandIn.Scalar("SELECT COUNT(*) FROM tblDrvSalesTax WHERE ticket_no = 'T26000004'")))
         Finally
-            StandIn.Execute("DELETE FROM tblDrvBillingHeader WHERE ticket_no = 'T26000003'")
+            StandIn.Execute("DELETE FROM tblDrvBillingHeader WHERE ticket_no IN ('T26000003', 'T26000004')")
             StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no = 'T26000003'")
+            StandIn.Execute("DELETE FROM tblDrvSalesTax WHERE ticket_no IN ('T26000003', 'T26000004')")
+            StandIn.Execute("DELETE FROM tblDrvSalesDiscount WHERE ticket_no = 'T26000003'")
         End Try
     End Sub
 
