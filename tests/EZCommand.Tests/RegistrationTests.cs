@@ -294,7 +294,11 @@ namespace EZCommand.Tests
             Assert.Equal("\u0002", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.LCRF_CalibrationNumber_NE));
             Assert.Equal(3, clsVariables._clsConfiguration.ProductNumber);
 
-            Ez.Find<C1Combo>(page, "cboRegCSCompensationType").SelectedIndex = 1;
+            // the compensation type is a weights & measures field: it unlocks once the live
+            // refresh has read the new security level
+            var compensation = Ez.Find<C1Combo>(page, "cboRegCSCompensationType");
+            Assert.True(PumpUntil(() => compensation.Enabled, 10));
+            compensation.SelectedIndex = 1;
             Assert.False(Ez.Lcr.LCPCalibrationCompensationIsNone());
 
             // a proving run: the register's K-factor follows the prover against its meter
