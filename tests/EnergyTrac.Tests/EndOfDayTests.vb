@@ -137,8 +137,8 @@ Public Class EndOfDayTests
             Assert.Contains("R21000003", text)
             Assert.Contains("R21000004", text)
             Assert.True(File.Exists(filed))
-            ' Each item's measured inventory (none entered: its book end) is stored for the close.
-            Assert.Equal(1330D, CDec(StandIn.Scalar("SELECT actualinv FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
+            ' None measured: the book end is not stored as a measured inventory for the close.
+            Assert.Equal(0D, CDec(StandIn.Scalar("SELECT actualinv FROM tblTankInventory WHERE chrDriverID = 'R21' AND item_no = 'R21-DSL'")))
         Finally
             Cleanup()
             Directory.Delete(spool, True)

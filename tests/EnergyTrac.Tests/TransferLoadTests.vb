@@ -406,19 +406,28 @@ Public Class TransferLoadTests
                 Assert.Single(Directory.GetFiles(DocumentFolder("BOL"), "Q20L00011_Q02 - Bill of Lading *.pdf"))
 
                 If loadFirst Then sellAndTransfer()
-                ' End of Day › Print Daily Sales Journal: nothing over or short whichever came first.
-                Using menu As New Energy_Trac.MenuEndOfDay
-                    Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnPrintSalesJournal"), Function() SpoolFiles().Length = 2, BackTo(menu)}
-                    Assert.Empty(Drive(menu, {}, {}, steps.ToArray()))
-                End Using
-                Dim lines = SpoolFiles().Last().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) System.Text.RegularExpressions.Regex.Replace(l.Trim(), "\s+", " ")).ToList()
-                For Each expected In {"Balance yesterday 1,000.00", "Amount loaded 800.00", "Total sales 150.00", "Total transfers 100.00",
-                                      "Total accounted for 270.00", "Balance end of day 1,530.00", "Actual inventory 1,530.00", "Over/Short 0.00"}
-                    Assert.Contains(expected, lines)
+                ' End of Day › Print Daily Sales Journal: nothing over or short whichever came first;
+                ' with the load last, printed again after one more sale of 10, as nothing was measured.
+                For Each sold As Integer In If(loadFirst, {150}, {150, 160})
+                    If sold = 160 Then
+                        StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, sdate, item_no, quantity, amount) VALUES ('Q20I00002', @p0, 'Q20A', 10, 30)", Date.Today)
+                        StandIn.Execute("UPDATE tblTankInventory SET sold = sold + 10, end_inv = end_inv - 10 WHERE chrDriverID = 'Q01' AND item_no = 'Q20A'")
+                    End If
+                    Dim count As Integer = SpoolFiles().Length
+                    Using menu As New Energy_Trac.MenuEndOfDay
+                        Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnPrintSalesJournal"), Function() SpoolFiles().Length = count + 1, BackTo(menu)}
+                        Assert.Empty(Drive(menu, {}, {}, steps.ToArray()))
+                    End Using
+                    Dim lines = SpoolFiles().Last().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) System.Text.RegularExpressions.Regex.Replace(l.Trim(), "\s+", " ")).ToList()
+                    Dim ending As String = (1680 - sold).ToString("#,##0.00", Globalization.CultureInfo.InvariantCulture)
+                    For Each expected In {"Balance yesterday 1,000.00", "Amount loaded 800.00", "Total sales " & sold & ".00", "Total transfers 100.00",
+                                          "Total accounted for " & (sold + 120) & ".00", "Balance end of day " & ending, "Actual inventory " & ending, "Over/Short 0.00"}
+                        Assert.Contains(expected, lines)
+                    Next
                 Next
                 ' Close Current Day's carry: the next day begins where this one ended.
                 Assert.True(New RenroRia.clsEndOfDay().UpdateClosingInventory("Q01", ""))
-                Assert.Equal("1230.00 300.00", CStr(StandIn.Scalar("SELECT GROUP_CONCAT(beg_inv ORDER BY item_no SEPARATOR ' ') FROM tblTankInventory WHERE chrDriverID = 'Q01'")))
+                Assert.Equal(If(loadFirst, "1230.00", "1220.00") & " 300.00", CStr(StandIn.Scalar("SELECT GROUP_CONCAT(beg_inv ORDER BY item_no SEPARATOR ' ') FROM tblTankInventory WHERE chrDriverID = 'Q01'")))
             Finally
                 Cleanup()
             End Try
