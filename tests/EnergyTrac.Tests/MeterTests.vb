@@ -84,12 +84,16 @@ Public Class MeterTests
         Dim texts As New List(Of String)
         Dim a As New Queue(Of DialogResult)(answers), p As New Queue(Of String)(picks), s As New Queue(Of Func(Of Boolean))(steps)
         Dim deadline As Date = Date.Now.AddSeconds(240)
-        Using timer As New Timer With {.Interval = 100}
+        Using timer As New Timer With {.Interval = 100}, context As New ApplicationContext(menu)
             AddHandler timer.Tick,
                 Sub()
                     timer.Stop()
                     Try
                         If Date.Now > deadline Then
+                            ' Out of time: the forms close and the loop ends. Its quit goes to the foster
+                            ' window, as Mono drops one sent to a menu already gone (after a DoEvents of
+                            ' the program's had taken the menu's own).
+                            context.MainForm = Nothing
                             Application.Exit()
                             Return
                         End If
@@ -121,7 +125,7 @@ Public Class MeterTests
                     End Try
                 End Sub
             timer.Start()
-            Application.Run(menu)
+            Application.Run(context)
         End Using
         Return texts
     End Function
@@ -322,9 +326,12 @@ Public Class MeterTests
         Dim meter As Process = StartMeter(1)
         Try
             Using menu As New Energy_Trac.Menu
+                ' Once the menu has started (its Shown, which runs DoEvents, has returned), as a user waits for it.
+                Dim started As Boolean = False
+                AddHandler menu.Shown, Sub() started = True
                 Dim exitClicked As Func(Of Boolean) =
                     Function()
-                        If Not menu.Visible OrElse Visible() > 1 Then Return False
+                        If Not started OrElse Visible() > 1 Then Return False
                         menu.BeginInvoke(New MethodInvoker(Sub() GetType(Energy_Trac.Menu).GetMethod("btnExit_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, {Nothing, Nothing})))
                         Return True
                     End Function
