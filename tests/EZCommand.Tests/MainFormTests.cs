@@ -26,6 +26,9 @@ namespace EZCommand.Tests
 
         public static LCRComm.LCRComm Lcr { get { return clsVariablesCS._clsLCRComm; } }
 
+        // the window the test opened, closed by its class's Dispose if the test stopped before closing it
+        public static frmMain Opened;
+
         public static frmMain Open(string strState)
         {
             Environment.SetEnvironmentVariable("LCP_STATE", Path.Combine(Path.GetTempPath(), strState + "-" + Guid.NewGuid() + ".state"));
@@ -37,7 +40,7 @@ namespace EZCommand.Tests
                 key.SetValue("Baud", 19200);
             }
             clsFunctions.PreparePeristantSetting();
-            var main = new frmMain();
+            var main = Opened = new frmMain();
             main.Show();
             Application.DoEvents();
             return main;
@@ -52,6 +55,7 @@ namespace EZCommand.Tests
 
         public static void Close(frmMain main)
         {
+            if (main == null || main.IsDisposed) return;
             Lcr.LCRDisconnect(Lcr.Node);
             main.Dispose();
         }
@@ -70,8 +74,13 @@ namespace EZCommand.Tests
         }
     }
 
-    public class MainFormTests : IClassFixture<StoredSettings>
+    public class MainFormTests : IClassFixture<StoredSettings>, IDisposable
     {
+        public void Dispose()
+        {
+            Ez.Close(Ez.Opened);
+        }
+
         private static string Status(frmMain main)
         {
             return Ez.Find<StatusStrip>(main, "sbrMain").Items["sllStatus"].Text;

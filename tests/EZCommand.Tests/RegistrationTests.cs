@@ -11,8 +11,13 @@ namespace EZCommand.Tests
 {
     // The Registration pages connected to the LCR stand-in: each page's own jobs, its Apply
     // (Save) and Restore (Clear), and what the register computes or refuses.
-    public class RegistrationTests : IClassFixture<StoredSettings>
+    public class RegistrationTests : IClassFixture<StoredSettings>, IDisposable
     {
+        public void Dispose()
+        {
+            Ez.Close(Ez.Opened);
+        }
+
         private static Control Page(frmMain main, string strPage, string strTab)
         {
             var tabs = Ez.Find<TabControl>(main, "tabRegistration");
@@ -309,14 +314,18 @@ namespace EZCommand.Tests
             Ez.Call(page, "btnRegCSSendProverQuantity_Click", null, EventArgs.Empty);
             double dblFactor = Convert.ToDouble(Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.CALCULATED_METER_FACTOR));
             Assert.InRange(dblFactor, 0.5, 0.8);
-            Assert.Equal(100 / dblFactor, Convert.ToDouble(Ez.Find<TextBox>(page, "txtRegCSPulsePerUnit").Text), 0);
+            // the factor is read to its 4 places: the register's own lies within half of the 4th,
+            // which moves 1 / factor by up to dblSpread; each figure, a float, is shown to its own
+            // places, allowed a unit of the last
+            double dblSpread = 0.00005 / (dblFactor * (dblFactor - 0.00005));
+            Assert.Equal(100 / dblFactor, Convert.ToDouble(Ez.Find<TextBox>(page, "txtRegCSPulsePerUnit").Text), 100 * dblSpread + 0.0001);
 
             // linearization point 3: its % error from the linear prover quantity
             Ez.Find<C1Combo>(page, "cboRegCSPointNumber").SelectedIndex = 2;
             Assert.Equal("\u0002", Ez.Lcr.LCPGetField(LCL.LCR_FIELDS.SELECTED_LINEARIZATION_POINT_NUMBER));
             Ez.Find<TextBox>(page, "txtRegCSLinearProverQuantity").Text = "2.00";
             Ez.Call(page, "btnRegCSSendLinearProverQuantity_Click", null, EventArgs.Empty);
-            Assert.Equal((1 / dblFactor - 2) / 2 * 100, Convert.ToDouble(Ez.Find<TextBox>(page, "txtRegCSPercentError").Text), 1);
+            Assert.Equal((1 / dblFactor - 2) / 2 * 100, Convert.ToDouble(Ez.Find<TextBox>(page, "txtRegCSPercentError").Text), 50 * dblSpread + 0.001);
             Ez.Close(main);
         }
 
