@@ -377,8 +377,8 @@ namespace EZCommand
                 this.Cursor = Cursors.Default;
 
 				// Runs from finally, so Exit is requested even after an exception or a cancelled
-				// close.
-				Application.Exit();
+				// close; not when the close comes from Exit itself, which closes every form anyway.
+				if (e.CloseReason != CloseReason.ApplicationExitCall) Application.Exit();
 
                 _log.Debug("END: frmMain_FormClosing");
 			}

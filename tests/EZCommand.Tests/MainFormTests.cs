@@ -119,6 +119,37 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void FileExitDisconnectsTheRegisterAndEndsTheMessageLoop()
+        {
+            frmMain main = Ez.Open("exit");
+            Ez.Connect(main);
+            // a close asked for again from within the window's close (which would recurse until the
+            // stack overflows) is stopped by a handler of the test's own, run first, throwing out of it
+            var handler = (FormClosingEventHandler)Delegate.CreateDelegate(typeof(FormClosingEventHandler), main, "frmMain_FormClosing");
+            int intClosings = 0;
+            main.FormClosing -= handler;
+            main.FormClosing += (s, e) => { if (++intClosings > 1) throw new InvalidOperationException("closed again from within its close"); };
+            main.FormClosing += handler;
+            // File > Exit from the window's own message loop, as Program.Main runs it; a loop the
+            // exit leaves running is ended at the deadline, so the test cannot keep the run waiting
+            bool blnLate = false;
+            using (var context = new ApplicationContext(main))
+            using (var tmrExit = new Timer { Interval = 500 })
+            using (var tmrDeadline = new Timer { Interval = 30000 })
+            {
+                tmrExit.Tick += (s, e) => { tmrExit.Stop(); Ez.Call(main, "mimFileExit_Click", null, EventArgs.Empty); };
+                tmrDeadline.Tick += (s, e) => { tmrDeadline.Stop(); blnLate = true; Ez.Close(main); context.MainForm = null; Application.Exit(); };
+                tmrExit.Start();
+                tmrDeadline.Start();
+                Application.Run(context);
+            }
+            Assert.Equal(1, intClosings);
+            Assert.False(blnLate);
+            Assert.True(main.IsDisposed);
+            Assert.False(Ez.Lcr.IsConnected);
+        }
+
+        [Fact]
         public void SearchFindsTheNodeTheRegisterMovedTo()
         {
             frmMain main = Ez.Open("search");

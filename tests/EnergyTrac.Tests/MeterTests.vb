@@ -119,7 +119,12 @@ Public Class MeterTests
                             End If
                         Next
                         If s.Count > 0 AndAlso s.Peek()() Then s.Dequeue()
-                        If s.Count = 0 Then menu.Close()
+                        If s.Count = 0 Then
+                            ' The menu closes and the loop ends, its quit sent to the foster window as at the deadline.
+                            context.MainForm = Nothing
+                            menu.Close()
+                            Application.Exit()
+                        End If
                     Finally
                         timer.Start()
                     End Try
@@ -143,22 +148,33 @@ Public Class MeterTests
                End Function
     End Function
 
-    ''' <summary>Steps that save the transfer once the meter screen has closed, then wait for the menu.</summary>
+    ''' <summary>
+    ''' The transfer screen on top once it shows the metered lines, as a user waits for them. The
+    ''' meter screen closes before its dialog returns (its work may run on in a DoEvents of its
+    ''' own), and the lines come to the ticket only after that.
+    ''' </summary>
+    Friend Shared Function Ticket(lines As Integer) As Energy_Trac.TransferTicketWrite
+        Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
+        If t Is Nothing OrElse Visible() > 2 OrElse Member(t, "grvItemList").RowCount < lines Then Return Nothing
+        Return t
+    End Function
+
+    ''' <summary>Steps that save the transfer once both products' lines are on it, then wait for the menu.</summary>
     Friend Shared Function Save(menu As Form) As Func(Of Boolean)()
         Return {Function()
-                    Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
-                    If t Is Nothing OrElse Visible() > 2 Then Return False
+                    Dim t = Ticket(2)
+                    If t Is Nothing Then Return False
                     t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnSave").PerformClick()))
                     Return True
                 End Function,
                 Function() Visible() = 1}
     End Function
 
-    ''' <summary>A step that adds a line on the transfer screen once it is on top.</summary>
+    ''' <summary>A step that adds a line on the transfer screen once the first line is on it.</summary>
     Friend Shared Function Add() As Func(Of Boolean)
         Return Function()
-                   Dim t = Application.OpenForms.OfType(Of Energy_Trac.TransferTicketWrite)().FirstOrDefault(Function(f) f.Visible)
-                   If t Is Nothing OrElse Visible() > 2 Then Return False
+                   Dim t = Ticket(1)
+                   If t Is Nothing Then Return False
                    ' The meter screen it opens reads GetMeterItems as db/95_meters.sql has it.
                    Dim reload As New StandIn()
                    t.BeginInvoke(New MethodInvoker(Sub() Member(t, "btnAdd").PerformClick()))
