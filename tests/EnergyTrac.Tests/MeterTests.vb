@@ -135,13 +135,17 @@ Public Class MeterTests
         Return texts
     End Function
 
-    ''' <summary>A step that types the preset into the meter screen's box and presses Enter, once the screen asks (ActionFlag).</summary>
+    ''' <summary>
+    ''' A step that types the preset into the meter screen's box and presses Enter, once the screen
+    ''' asks (ActionFlag) and the box has the cursor, as a user types: the screen shows the box and
+    ''' runs a DoEvents of its own (still loading) before it puts the cursor there.
+    ''' </summary>
     Friend Shared Function Preset(box As String, flag As Integer, value As String) As Func(Of Boolean)
         Return Function()
                    Dim m = Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().FirstOrDefault(Function(f) f.Visible)
                    If m Is Nothing OrElse Energy_Trac.InvoiceMeter.ActionFlag <> flag OrElse Visible() > 3 Then Return False
                    Dim text As Control = CType(Member(m, box), Control)
-                   If Not text.Visible Then Return False
+                   If Not text.Visible OrElse Not text.ContainsFocus Then Return False
                    text.Text = value
                    m.BeginInvoke(New MethodInvoker(Sub() m.GetType().GetMethod(box & "_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {text, New KeyEventArgs(Keys.Enter)})))
                    Return True
