@@ -829,7 +829,16 @@ namespace EZCommand
                     }
 
                     this.uclDiagnostics1.UpdateBitFields();
+                    _blnRefreshEvents = true;
                     Application.DoEvents();
+                    _blnRefreshEvents = false;
+
+                    // A close of the window that came during these events is carried out now.
+                    if (_blnCloseAsked)
+                    {
+                        _blnCloseAsked = false;
+                        Close();
+                    }
                 }
             }
             catch (Exception exception)

@@ -58,6 +58,8 @@ namespace EZCommand
 		private TabPage _tpgPOS;
 		private frmProgress _frmProgress;
 		private bool _blnCancel;
+		private bool _blnRefreshEvents;
+		private bool _blnCloseAsked;
 		private _dlgSearchSynchronize searchSynchronizeHandler;
 		private _dlgEnableDisableCalibrationSynchronize enableDisableCalibrationHandler;
 
@@ -309,6 +311,15 @@ namespace EZCommand
 		{
 			TabControlCancelEventArgs rTabControlCancelEventArgs = null;
 
+			// A close that comes while the live refresh runs its DoEvents is carried out once that has
+			// returned (_clsLCRComm_RefreshStatusUpdate): closed in there, the quit that ends the program
+			// would be taken by that DoEvents and lost under Mono, and the program would not end.
+			if (_blnRefreshEvents)
+			{
+				_blnCloseAsked = e.Cancel = true;
+				return;
+			}
+
             try
             {
                 _log.Debug("START: frmMain_FormClosing");
@@ -376,8 +387,8 @@ namespace EZCommand
 			{
                 this.Cursor = Cursors.Default;
 
-				// Runs from finally, so Exit is requested even after an exception or a cancelled
-				// close; not when the close comes from Exit itself, which closes every form anyway.
+				// Runs from finally, so Exit is requested even after an exception or a close a page's
+				// check cancelled; not when the close comes from Exit itself, which closes every form anyway.
 				if (e.CloseReason != CloseReason.ApplicationExitCall) Application.Exit();
 
                 _log.Debug("END: frmMain_FormClosing");

@@ -118,32 +118,52 @@ namespace EZCommand.Tests
             main.Dispose();
         }
 
-        [Fact]
-        public void FileExitDisconnectsTheRegisterAndEndsTheMessageLoop()
+        // File > Exit, and the user closing the window while its live refresh runs the DoEvents
+        // at its end (closed in there, Mono's DoEvents took the quit that ends the loop)
+        [Theory]
+        [InlineData("exit")]
+        [InlineData("close")]
+        public void FileExitOrClosingTheWindowDisconnectsTheRegisterAndEndsTheMessageLoop(string strHow)
         {
-            frmMain main = Ez.Open("exit");
+            frmMain main = Ez.Open(strHow);
+            // the live refresh shows the selector switch from the program's folder, which the
+            // program takes from its entry assembly; here that is the test host
+            typeof(frmMain).GetField("_strFQN", BindingFlags.Instance | BindingFlags.NonPublic).SetValue(main, Path.GetDirectoryName(typeof(frmMain).Assembly.Location));
             Ez.Connect(main);
-            // a close asked for again from within the window's close (which would recurse until the
-            // stack overflows) is stopped by a handler of the test's own, run first, throwing out of it
+            // a close asked for again and again from within the window's close (which would recurse
+            // until the stack overflows; closing the window asks Exit's close once) is stopped by a
+            // handler of the test's own, run first, throwing out of it
             var handler = (FormClosingEventHandler)Delegate.CreateDelegate(typeof(FormClosingEventHandler), main, "frmMain_FormClosing");
-            int intClosings = 0;
+            int intDepth = 0;
             main.FormClosing -= handler;
-            main.FormClosing += (s, e) => { if (++intClosings > 1) throw new InvalidOperationException("closed again from within its close"); };
+            main.FormClosing += (s, e) => { if (++intDepth > 2) throw new InvalidOperationException("closed again from within its close"); };
             main.FormClosing += handler;
-            // File > Exit from the window's own message loop, as Program.Main runs it; a loop the
-            // exit leaves running is ended at the deadline, so the test cannot keep the run waiting
+            main.FormClosing += (s, e) => intDepth--;
+            // from the window's own message loop, as Program.Main runs it; a loop the close leaves
+            // running is ended at the deadline, so the test cannot keep the run waiting
             bool blnLate = false;
             using (var context = new ApplicationContext(main))
             using (var tmrExit = new Timer { Interval = 500 })
             using (var tmrDeadline = new Timer { Interval = 30000 })
             {
-                tmrExit.Tick += (s, e) => { tmrExit.Stop(); Ez.Call(main, "mimFileExit_Click", null, EventArgs.Empty); };
+                tmrExit.Tick += (s, e) =>
+                {
+                    tmrExit.Stop();
+                    if (strHow == "exit")
+                    {
+                        Ez.Call(main, "mimFileExit_Click", null, EventArgs.Empty);
+                        return;
+                    }
+                    // the next refresh writes this field again; the close comes while it runs
+                    TextBox txtCode = Ez.Find<TextBox>(main, "txtRegDiagDeliveryTicketCode");
+                    txtCode.Text = "";
+                    txtCode.TextChanged += (s2, e2) => main.BeginInvoke(new Action(main.Close));
+                };
                 tmrDeadline.Tick += (s, e) => { tmrDeadline.Stop(); blnLate = true; Ez.Close(main); context.MainForm = null; Application.Exit(); };
                 tmrExit.Start();
                 tmrDeadline.Start();
                 Application.Run(context);
             }
-            Assert.Equal(1, intClosings);
             Assert.False(blnLate);
             Assert.True(main.IsDisposed);
             Assert.False(Ez.Lcr.IsConnected);
