@@ -719,6 +719,25 @@ namespace EZCommand
         }
 
         /// <summary>
+        /// The DoEvents that ends each live refresh update. A close of the window that comes while
+        /// it runs is carried out once it has returned, and an update the refresh thread queued
+        /// before the window closed runs none: under Mono, a DoEvents during or after the close
+        /// takes the quit that ends the program, which then never ends.
+        /// </summary>
+        private void RefreshDoEvents()
+        {
+            if (IsDisposed) return;
+            _blnRefreshEvents = true;
+            Application.DoEvents();
+            _blnRefreshEvents = false;
+            if (_blnCloseAsked)
+            {
+                _blnCloseAsked = false;
+                Close();
+            }
+        }
+
+        /// <summary>
         /// Reapplies field security to the visible page after the device's security changes.
         /// </summary>
         private void _clsLCRComm_RefreshSecurity()
@@ -756,7 +775,7 @@ namespace EZCommand
                     {
                         clsVariables._clsFields.CheckFieldSecurity(tpgSelected.Controls);
                     }
-                    Application.DoEvents();
+                    RefreshDoEvents();
                 }
             }
             catch (Exception exception)
@@ -829,16 +848,7 @@ namespace EZCommand
                     }
 
                     this.uclDiagnostics1.UpdateBitFields();
-                    _blnRefreshEvents = true;
-                    Application.DoEvents();
-                    _blnRefreshEvents = false;
-
-                    // A close of the window that came during these events is carried out now.
-                    if (_blnCloseAsked)
-                    {
-                        _blnCloseAsked = false;
-                        Close();
-                    }
+                    RefreshDoEvents();
                 }
             }
             catch (Exception exception)

@@ -311,9 +311,8 @@ namespace EZCommand
 		{
 			TabControlCancelEventArgs rTabControlCancelEventArgs = null;
 
-			// A close that comes while the live refresh runs its DoEvents is carried out once that has
-			// returned (_clsLCRComm_RefreshStatusUpdate): closed in there, the quit that ends the program
-			// would be taken by that DoEvents and lost under Mono, and the program would not end.
+			// A close that comes while a live refresh update runs its DoEvents is carried out once that
+			// has returned (RefreshDoEvents).
 			if (_blnRefreshEvents)
 			{
 				_blnCloseAsked = e.Cancel = true;

@@ -118,11 +118,13 @@ namespace EZCommand.Tests
             main.Dispose();
         }
 
-        // File > Exit, and the user closing the window while its live refresh runs the DoEvents
-        // at its end (closed in there, Mono's DoEvents took the quit that ends the loop)
+        // File > Exit, and the user closing the window while its live refresh runs the DoEvents at
+        // the end of an update, or with an update still queued (closed in there, or before it,
+        // Mono's DoEvents took the quit that ends the loop)
         [Theory]
         [InlineData("exit")]
         [InlineData("close")]
+        [InlineData("queued")]
         public void FileExitOrClosingTheWindowDisconnectsTheRegisterAndEndsTheMessageLoop(string strHow)
         {
             frmMain main = Ez.Open(strHow);
@@ -149,15 +151,23 @@ namespace EZCommand.Tests
                 tmrExit.Tick += (s, e) =>
                 {
                     tmrExit.Stop();
-                    if (strHow == "exit")
-                    {
-                        Ez.Call(main, "mimFileExit_Click", null, EventArgs.Empty);
-                        return;
-                    }
-                    // the next refresh writes this field again; the close comes while it runs
                     TextBox txtCode = Ez.Find<TextBox>(main, "txtRegDiagDeliveryTicketCode");
-                    txtCode.Text = "";
-                    txtCode.TextChanged += (s2, e2) => main.BeginInvoke(new Action(main.Close));
+                    switch (strHow)
+                    {
+                        case "exit":
+                            Ez.Call(main, "mimFileExit_Click", null, EventArgs.Empty);
+                            break;
+                        case "close":
+                            // the next refresh writes this field again; the close comes while it runs
+                            txtCode.Text = "";
+                            txtCode.TextChanged += (s2, e2) => main.BeginInvoke(new Action(main.Close));
+                            break;
+                        default:
+                            // an update the refresh thread queued just before the close runs after it
+                            main.BeginInvoke((Action)Delegate.CreateDelegate(typeof(Action), main, "_clsLCRComm_RefreshStatusUpdate"));
+                            main.Close();
+                            break;
+                    }
                 };
                 tmrDeadline.Tick += (s, e) => { tmrDeadline.Stop(); blnLate = true; Ez.Close(main); context.MainForm = null; Application.Exit(); };
                 tmrExit.Start();
