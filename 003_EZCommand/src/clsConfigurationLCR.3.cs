@@ -487,12 +487,12 @@ namespace EZCommand
                                 case "POSTAXID":
                                     {
                                         strIndexWalk = ctlWalk.Name;
-                                        // As with the intervals, a name ending in "0" through "9"
-                                        // is looked up as Group '1' through '10'. Only the last
-                                        // character is read, so a tenth control would need a name
-                                        // ending in "9".
+                                        // A name ending in "0" through "9" is looked up as Group
+                                        // 'A' through 'J', matching the letter form of the rows.
+                                        // Only the last character is read, so a tenth control
+                                        // would need a name ending in "9".
                                         intRowWalk = Convert.ToInt32(strIndexWalk.Substring(strIndexWalk.Length - 1, 1));
-                                        drwFields = _dstConfiguration.Tables["POSTAXID"].Select("ID = '" + strFields.Split('|')[0] + "'" + " AND Group = '" + Convert.ToString(intRowWalk + 1) + "'" + " AND MasterGroup = '" + _intPOSTaxNumber.ToString() + "'");
+                                        drwFields = _dstConfiguration.Tables["POSTAXID"].Select("ID = '" + strFields.Split('|')[0] + "'" + " AND Group = '" + Convert.ToChar(65 + intRowWalk).ToString() + "'" + " AND MasterGroup = '" + _intPOSTaxNumber.ToString() + "'");
                                         break;
                                     }
 
