@@ -733,7 +733,7 @@ namespace EZCommand
 								if (strValue.StartsWith("ERROR") == false)
 								{
 									// Read-only or disabled date inputs are not overwritten.
-									if (((C1.Win.C1Input.C1DateEdit)ctlGroup[0]).ReadOnly == false && ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ctlGroup[0])).Enabled)
+									if ((ctlGroup[0] is C1.Win.C1Input.C1DateEdit) ? (((C1.Win.C1Input.C1DateEdit)ctlGroup[0]).ReadOnly == false && ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ctlGroup[0])).Enabled) : ctlGroup[0].Enabled)
 									{
 										
 										ctlGroup[0].Text = strValue.Trim('\0');
@@ -1054,11 +1054,11 @@ namespace EZCommand
                                         // rules as combos.
                                         if (clsVariablesCS._clsLCRComm.FieldSecurity[intID] == (int)clsLCPAPI.SETUP_GROUP.SG_HIDDEN)
                                         {
-                                            ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ct)).Enabled = true;
+                                            ct.Enabled = true;
                                         }
                                         else
                                         {
-                                            ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ct)).Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[intID] <= clsVariablesCS._clsLCRComm.CurrentSecurity && clsVariablesCS._clsLCRComm.FieldSecurity[intID] != (int)clsLCPAPI.SETUP_GROUP.SG_NOT_USED;
+                                            ct.Enabled = clsVariablesCS._clsLCRComm.FieldSecurity[intID] <= clsVariablesCS._clsLCRComm.CurrentSecurity && clsVariablesCS._clsLCRComm.FieldSecurity[intID] != (int)clsLCPAPI.SETUP_GROUP.SG_NOT_USED;
                                         }
                                         break;
                                 }
@@ -1343,13 +1343,12 @@ namespace EZCommand
 
 						// First determine if the file holds a specific length.  User defined length
 						// can override selected length
-						bytValue = Convert.ToByte(dt.Rows[intIndex]["MinimumLength"].ToString());
+						bytValue = dt.Rows[intIndex]["MinimumLength"].ToString() == "" ? (byte)0 : Convert.ToByte(dt.Rows[intIndex]["MinimumLength"].ToString());
 
 						// A non-zero MinimumLength overrides the type default. Otherwise, by the
 						// text before any "+": TEXT 18, INTEGER 2, VOLUME 12, LONG 4, DATE and
 						// TIME 9, FFLOAT, SFLOAT and UFLOAT 4, LIST 1, and any other type 0. An
-						// empty MinimumLength makes Convert.ToByte throw, and the whole build
-						// returns false.
+						// empty MinimumLength is treated as 0.
 						if (bytValue == 0)
 						{
 
@@ -1403,7 +1402,7 @@ namespace EZCommand
 						// Determine the min and max for each field
 						if (dt.Rows[intIndex]["Min"].ToString() != "")
 						{
-							clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = Convert.ToDouble(dt.Rows[intIndex]["Min"]);
+							clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = Convert.ToDouble(dt.Rows[intIndex]["Min"]);
 							
 						}
 						else
@@ -1414,21 +1413,21 @@ namespace EZCommand
                             switch (strType.Split('+')[0])
 							{
 								case "INTEGER":
-									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = -32768;
+									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = -32768;
 									break;
 
 								case "LONG":
-									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = -2147483648;
+									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = -2147483648;
 									break;
 
 								case "VOLUME":
 								case "FFLOAT":
 								case "SFLOAT":
-									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = -214748364.8;
+									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = -214748364.8;
 									break;
 
 								case "UFLOAT":
-									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = 0;
+									clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = 0;
 									break;
 									
 							}
@@ -1437,7 +1436,7 @@ namespace EZCommand
 
 						if (dt.Rows[intIndex]["Max"].ToString() != "")
 						{
-							clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = Convert.ToDouble(dt.Rows[intIndex]["Max"]);
+							clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = Convert.ToDouble(dt.Rows[intIndex]["Max"]);
 							
 						}
 						else
@@ -1448,21 +1447,21 @@ namespace EZCommand
                             switch (strType.Split('+')[0])
 							{
 								case "INTEGER":
-									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = 32768;
+									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = 32768;
 									break;
 
 								case "LONG":
-									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = 2147483647;
+									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = 2147483647;
 									break;
 
 								case "VOLUME":
 								case "FFLOAT":
 								case "SFLOAT":
-									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = 214748364.7;
+									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = 214748364.7;
 									break;
 
 								case "UFLOAT":
-									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"])] = 4294967295;
+									clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(dt.Rows[intIndex]["ID"].ToString().Split(',')[0])] = 4294967295;
 									break;
 	
 							}
