@@ -646,13 +646,18 @@ namespace EZCommand
 
 		#region Functions		
 		/// <summary>
-		/// This runs from a timer callback and sets a label directly, with no Invoke.
+		/// This runs from a timer callback and hands the label update to the UI thread.
 		/// </summary>
 		public void DateTimeTimer(object objState)
 		{
 			//Date and Time Timer Handler
 			try
 			{
+                if (this.InvokeRequired)
+                {
+                    this.BeginInvoke(new TimerCallback(DateTimeTimer), new object[] { objState });
+                    return;
+                }
                 sllTime.Text = DateTime.Now.ToString("dd MMM yyyy HH:mm:ss");
 			}
 			catch (Exception ex)
