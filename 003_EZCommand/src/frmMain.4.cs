@@ -323,7 +323,8 @@ namespace EZCommand
                 _frmProgress.EventUserCancel -= _frmProgress_EventUserCancel;
                 _frmProgress.Dispose();
                 _frmProgress = null;
-
+                // A save the user cancelled returns false, so the caller does not go on.
+                return !_bwWriteConfigurationToDisk1.CancellationPending;
             }
             catch (Exception ex)
             {

@@ -211,7 +211,7 @@ namespace EZCommand.Tests
             clsVariables._clsConfiguration.FQN = strXml;
 
             // connected, the save reads every page's fields from the register, then exports .lcr
-            main.ConfigurationSave(false);
+            Assert.True(main.ConfigurationSave(false));
             Assert.Contains("<Value>TRUCK 9</Value>", File.ReadAllText(strXml));
             // its one record closes the file: list fields go in as their numbers
             byte[] bytFile = File.ReadAllBytes(Path.ChangeExtension(strXml, ".lcr"));
