@@ -312,10 +312,10 @@ namespace EZCommand
                 this.txtLCRNodeTo.KeyDown += new KeyEventHandler(txtLCRNodeRange_KeyDown);
 
                 strTemp = SystemFrameworkCS.clsFunctions.ReadPeristantSetting("EZCommand", "Configuration", "LCRNode");
-                // "-1" keeps SpecifiedNode at its default. Any other value must be a whole number
-                // from 0 to 255; empty text, other text or an out-of-range number throws, and the
+                // "-1" or empty text keeps SpecifiedNode at its default. Any other value must be a
+                // whole number from 0 to 255; other text or an out-of-range number throws, and the
                 // setup aborts.
-                if (strTemp != "-1")
+                if (strTemp != "-1" && strTemp != "")
                 {
                     SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode = System.Convert.ToByte(strTemp);
                 }
