@@ -519,6 +519,9 @@ namespace EZCommand
                                 UpdateStatus("Could not set calibration ID in LCR", false, false, true);
                                 return;
                             }
+                            _blnDoNotReload = true;
+                            cboRegCSCalibrationNumber.Text = strEnteredValue;
+                            _blnDoNotReload = false;
                             RetrieveDataFromLCR(this.Controls);
                         }
                     }
@@ -774,11 +777,16 @@ namespace EZCommand
                             //Test to see if we reached the active product ID.
                             if (bytProductID == bytInitialProductID)
                             {
-                                // The loop ends only here, after the initial product ID has been
-                                // set and read, or on cancellation above. An ID whose set fails is
-                                // stepped past without being read.
+                                // The loop ends here, after the initial product ID has been set
+                                // and read, on cancellation above, or when the initial ID's set
+                                // fails below. Any other ID whose set fails is stepped past
+                                // without being read.
                                 break;
                             }
+                        }
+                        else if (bytProductID == bytInitialProductID)
+                        {
+                            break;
                         }
                     }
                 }
