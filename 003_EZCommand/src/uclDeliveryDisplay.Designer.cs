@@ -623,6 +623,10 @@ namespace EZCommand
                     {
                         case DialogResult.Yes:
                             btnDeliverySave_Click(sender, e);
+                            if (_blnDirty == true)
+                            {
+                                return;
+                            }
                             break;
                         case DialogResult.No:
                             break;
@@ -773,7 +777,7 @@ namespace EZCommand
                             break;
                     }
                     
-                    _dstDelivery.Tables["ConfigurationDelivery"].Rows[0]["Value"] = cboDeliveryTemplate.Text;
+                    _dstDelivery.Tables["Template"].Rows[0]["Name"] = cboDeliveryTemplate.Text;
                 }
             }
             catch (Exception ex)
@@ -805,7 +809,7 @@ namespace EZCommand
                 pnlDeliveryDetail.Visible = false;
 
                 _dstDelivery = new DataSet("Delivery");
-                tblConfigurationDeliveryParameters = new DataTable("Delivery");
+                tblConfigurationDeliveryParameters = new DataTable("ConfigurationDelivery");
                 _dstDelivery.Tables.Add(tblConfigurationDeliveryParameters);
                 tblConfigurationDeliveryParameters.Columns.Add("ID", Type.GetType("System.String"));
                 for (int intRow = 0; intRow < 9; intRow++)
@@ -991,7 +995,7 @@ namespace EZCommand
                 _dstDelivery.Clear();
                 _dstDelivery.ReadXml(strFQN);
 
-                cboDeliveryTemplate.Text = _dstDelivery.Tables["ConfigurationDelivery"].Rows[0][0].ToString();
+                cboDeliveryTemplate.Text = _dstDelivery.Tables["Template"].Rows[0]["Name"].ToString();
 
                 if (cboDeliveryTemplate.Text == "Detailed" )
                 {
@@ -1125,6 +1129,7 @@ namespace EZCommand
             catch (Exception ex)
             {
                 _log.ErrorException(ex.Message, ex);
+                throw;
             }
             finally
             {
