@@ -256,6 +256,7 @@ namespace EZCommand
                     if (!_blnRetrievingData)
                     {
                         _blnDoNotReload = true;
+                        cboPOSCashCashDiscountNumber.Text = strCashDiscountNumber;
                         this.RetrieveDataFromLCR(this.Controls);
                         this.LoadCashDiscountData();
                         _blnDoNotReload = false;
