@@ -746,13 +746,13 @@ namespace EZCommand
                 cboPOSProductNumber.Splits[0].DisplayColumns[0].HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center;
                 cboPOSProductNumber.Splits[0].DisplayColumns[0].Style.HorizontalAlignment = AlignHorzEnum.Near;
 
-                cboPOSProductNumber.Columns[1].Caption = "Code";
-                cboPOSProductNumber.Splits[0].DisplayColumns[1].Width = 60;
+                cboPOSProductNumber.Columns[1].Caption = "Name";
+                cboPOSProductNumber.Splits[0].DisplayColumns[1].Width = 125;
                 cboPOSProductNumber.Splits[0].DisplayColumns[1].HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center;
                 cboPOSProductNumber.Splits[0].DisplayColumns[1].Style.HorizontalAlignment = AlignHorzEnum.Near;
 
-                cboPOSProductNumber.Columns[2].Caption = "Name";
-                cboPOSProductNumber.Splits[0].DisplayColumns[2].Width = 125;
+                cboPOSProductNumber.Columns[2].Caption = "Code";
+                cboPOSProductNumber.Splits[0].DisplayColumns[2].Width = 60;
                 cboPOSProductNumber.Splits[0].DisplayColumns[2].HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center;
                 cboPOSProductNumber.Splits[0].DisplayColumns[2].Style.HorizontalAlignment = AlignHorzEnum.Near;
 
@@ -1075,6 +1075,7 @@ namespace EZCommand
             BackgroundWorker oCancel;
             byte bytFirstValue;
             byte bytProductNumber;
+            int intCount = 0;
 
             try
             {
@@ -1102,9 +1103,9 @@ namespace EZCommand
                     bytProductNumber = bytFirstValue;
 
                     // This visits every product number from 1 to 100 once. It starts just after
-                    // the first value and wraps from 100 back to 1. The loop ends only by
-                    // cancellation or by a successful set of the first value again, so the last
-                    // product written to the register is the one it started on.
+                    // the first value and wraps from 100 back to 1. The loop ends by
+                    // cancellation, by a successful set of the first value again, or after 100
+                    // attempts, so the last product written is normally the one it started on.
                     while (true)
                     {
                         // Increment product preset number
@@ -1125,14 +1126,20 @@ namespace EZCommand
                         // Set and load pre-set specified number
                         if (clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.FIELD_ntrans_POSProduct_u16_ID, bytProductNumber.ToString()))
                         {
-                            // The sweep only breaks inside a successful set. If setting the first
-                            // value fails, the loop keeps going round until cancelled.
+                            // A successful set of the first value ends the sweep early. If sets
+                            // fail, the attempt count below still ends it.
                             clsVariables._clsConfiguration.PopulatePOSProductFields(bytProductNumber.ToString(), sender);
 
                             if (bytProductNumber == bytFirstValue)
                             {
                                 break;
                             }
+                        }
+
+                        intCount += 1;
+                        if (intCount >= 100)
+                        {
+                            break;
                         }
                     }
                 }
