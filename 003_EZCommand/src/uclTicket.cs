@@ -1001,6 +1001,10 @@ namespace EZCommand
 
                         case (int)DialogResult.Yes:
                             SaveTicketConfiguration(txtTicketCurrentLayout.Text);
+                            if (_blnDirty == true)
+                            {
+                                return;
+                            }
                             break;
 
                         case (int)DialogResult.Cancel:
@@ -1087,6 +1091,10 @@ namespace EZCommand
 
                         case (int)DialogResult.Yes:
                             SaveTicketConfiguration(txtTicketCurrentLayout.Text);
+                            if (_blnDirty == true)
+                            {
+                                return;
+                            }
                             break;
 
                         case (int)DialogResult.Cancel:
@@ -1868,10 +1876,11 @@ namespace EZCommand
                     if (clsSLF.WriteRecordToFile(slfFile, rcdTicket) == false)
                     {
                         UpdateStatus("Ticket file save failed", false, false, true);
+                        return;
                     }
                 }
 
-                // Reached only when no exception was thrown.
+                // Reached only when no exception was thrown and every record was written.
                 _blnDirty = false;
                 UpdateStatus("Ticket file saved successfully", false, false, false);
             }
