@@ -365,9 +365,10 @@ namespace LCRComm
                 if (_spt.CtsHolding)
                 {
                     _spt.Write(bytMessage, 0, bytMessage.Length);
+                    return true;
                 }
 
-                return true;
+                return false;
             }
             catch (Exception ex)
             {
@@ -494,6 +495,7 @@ namespace LCRComm
                             }
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
+                                _strMessage = "";
                                 _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
                                 _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
@@ -506,6 +508,7 @@ namespace LCRComm
                             }
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
+                                _strMessage = "";
                                 _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
                                 _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
@@ -519,6 +522,7 @@ namespace LCRComm
                             }
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
+                                _strMessage = "";
                                 _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
                                 _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
@@ -545,6 +549,7 @@ namespace LCRComm
                             }
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
+                                _strMessage = "";
                                 _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
                                 _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
