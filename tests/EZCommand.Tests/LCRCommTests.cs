@@ -99,6 +99,9 @@ namespace EZCommand.Tests
             Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.TICKET_NUMBER, "38"));
             Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.METER_ID, "TRUCK 12"));
             Assert.True(lcr.LCPSetField(LCL.LCR_FIELDS.DATE_FORMAT, "1"));
+            // text that is no number is refused, and the register keeps its value
+            Assert.False(lcr.LCPSetField(LCL.LCR_FIELDS.ODOMETER, "47x1", out string error));
+            Assert.Equal("ERROR: Invalid value", error);
 
             // RenroRia's clsMeterInterface asks by its LCRF_ numbers: LCRF_Odometer_UL = 12,
             // LCRF_TicketNumber_WM = 23, LCRF_MeterID_WM = 36, LCRF_DateFormat_UL = 19, LCRF_Software_NE = 60
@@ -123,6 +126,11 @@ namespace EZCommand.Tests
             Assert.False(lcr.LCRConnect(7, true));
             Assert.False(lcr.IsConnected);
             Assert.Contains("LCR connection failed.  LCR Error = 88", _status);
+
+            // a register whose version can't be read is not left connected
+            lcr.FieldLength[(int)LCL.LCR_FIELDS.LCRF_Software_NE] = 0;
+            Assert.False(lcr.LCRConnect(250, false));
+            Assert.False(lcr.IsConnected);
         }
 
         [Fact]

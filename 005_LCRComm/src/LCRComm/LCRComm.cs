@@ -748,12 +748,13 @@ namespace LCRComm
                     } //End if (_strDateFormat != "")
 
                 }
+                LCRDisconnect(bytNode);
             } // End of try block
             catch (Exception ex)
             {
                _log.ErrorException(ex.Message, ex);
-                // LCRDisconnect stores its argument as the node, so a failed connect leaves Node
-                // at 0.
+                // LCRDisconnect stores its argument as the node, so a connect that throws leaves
+                // Node at 0.
                 LCRDisconnect(0);
                UpdateStatus("LCR connection failed.  Error = " + ex.Message, false, false, true);
             } // End of try:catch block
@@ -1451,6 +1452,11 @@ namespace LCRComm
                        // that doesn't have any containment ability (order).
                        //
                        unmanagedData = StringToLCRData(intLCRField, strValue);
+                       if (unmanagedData == IntPtr.Zero)
+                       {
+                          strError = "ERROR: Invalid value";
+                          return false;
+                       }
 
 
                         _log.Info("LCPSetField: " + intLCRField + ", " + strValue);
@@ -2838,6 +2844,7 @@ namespace LCRComm
         //*************************
         public IntPtr StringToLCRData(clsLCPAPI.LCR_FIELDS intField, string strValue)
         {
+            string strOriginal = strValue;
             double dblConverted = 0;
             int intValue = 0;
 
@@ -2979,6 +2986,10 @@ namespace LCRComm
                 //
                 // Now convert the string data into unmanaged pointer data.
                 //
+                if ((strValue == "") && (strOriginal != ""))
+                {
+                    return IntPtr.Zero;
+                }
                 IntPtr unmanagedData = Marshal.AllocHGlobal(strValue.Length);
                 int intindex = 0;
                 for (intindex = 0; intindex < strValue.Length; intindex++)
@@ -2993,7 +3004,7 @@ namespace LCRComm
 
                 // The caller owns the returned buffer and must release it with
                 // Marshal.FreeHGlobal; LCPSetField does this in its finally block. On any
-                // exception, IntPtr.Zero is returned instead.
+                // exception or failed conversion, IntPtr.Zero is returned instead.
                 return unmanagedData;
             }
             catch (Exception ex)
