@@ -164,6 +164,7 @@ namespace NewLoader
         /// of retries.
         /// </summary>
         private bool _blnCancel;
+        private bool _blnFlashSuccess;
         private LCRComm.LCRBootloaderComm _clsBootloaderComm;
         private bool _blnSL200;
         /// <summary>
@@ -2762,6 +2763,7 @@ namespace NewLoader
                 //
                 // Start the process now that the LCR is connected.
                 //
+                _blnFlashSuccess = false;
                 UpdateStatus("Reading firmware file...", true, false, false);
 
                 //
@@ -2887,7 +2889,7 @@ namespace NewLoader
                     _thdFlash = null;
                 }
 
-                return (true);
+                return (_blnFlashSuccess);
             }
             catch (Exception ex)
             {
@@ -2945,6 +2947,7 @@ namespace NewLoader
                 //
                 // Start the process now that the LCR is connected.
                 //
+                _blnFlashSuccess = false;
                 UpdateStatus("Reading ticket file...", true, false, false);
 
                 //
@@ -3000,7 +3003,7 @@ namespace NewLoader
                     _thdFlash = null;
                 }
 
-                return (true);
+                return (_blnFlashSuccess);
             }
             catch (Exception ex)
             {
@@ -3267,7 +3270,7 @@ namespace NewLoader
                 if (blnCreated)
                 {
                     ipFilename = Marshal.StringToHGlobalAnsi(fioCurrent.Name);
-                    ipFilenameTarget = Marshal.AllocHGlobal(1);
+                    ipFilenameTarget = Marshal.AllocHGlobal(2);
                     enmReturnCode = (ReturnCode)LCRComm.LcpFileApi.LCPSLFOpenFile(SystemFrameworkCS.clsVariablesCS._clsLCRComm.SpecifiedNode, 
                                                                                                         fsreqParams, ipFilename, SLFa_READWRITE, ipFilenameTarget);
 
@@ -3558,6 +3561,7 @@ namespace NewLoader
 
                                 if (_blnFlashingFirmware)
                                 {
+                                    _blnFlashSuccess = true;
                                     _log.Info("Programming successful.");
                                     UpdateStatus("Programming successful.", false, false, false);
                                     _blnCancel = true;
@@ -3596,7 +3600,7 @@ namespace NewLoader
                                 //
                                 // Check for an empty buffer.
                                 //
-                                for (intCount = 1; intCount < BLOCK_SIZE; intCount++)
+                                for (intCount = 1; intCount <= BLOCK_SIZE; intCount++)
                                 {
                                     if ((intStartAddress + (intCount - 1) <= intEndAddress) &&
                                         (chrHexFile[intStartAddress + (intCount - 1)] != 255))
@@ -3769,6 +3773,7 @@ namespace NewLoader
                             //
                             if ((strResponse[0] == EXECUTE_COMMAND) || (intErrorCount > RETRY_COUNT))
                             {
+                                _blnFlashSuccess = true;
                                 _log.Info("Programming successful.");
                                 UpdateStatus("Programming successful.", false, false, false);
                                 _blnCancel = true;
@@ -3889,7 +3894,6 @@ namespace NewLoader
                     }
                 }
                 
-                _frmProgress.OperationComplete();
             }
             catch (Exception ex)
             {
@@ -3897,6 +3901,11 @@ namespace NewLoader
             }
             finally
             {
+                if (_frmProgress != null)
+                {
+                    _frmProgress.OperationComplete();
+                }
+
                 _log.Debug("END: FlashToLCR");
             }
         }
@@ -4150,7 +4159,8 @@ namespace NewLoader
                 _log.Debug("START: OpenNewSLFFile");
 
                 blnCreated = false;
-                iprOptReq = Marshal.AllocHGlobal(1);
+                iprOptReq = Marshal.AllocHGlobal(2);
+                Marshal.WriteInt16(iprOptReq, 0);
 
                 shtFileNumber = 0;
 
@@ -4246,9 +4256,10 @@ namespace NewLoader
 
         private void DeleteLCRSLF(object objStartEnd)
         {
-            // Only paces the progress bar. It steps the delete bar every 160 ms until the delete
-            // thread finishes or intRecords + 1 steps have passed; 100 records allow about 16 s of
-            // steps. The finally calls OperationComplete so the delete dialog always closes.
+            // Paces the progress bar. It steps the delete bar every 160 ms until the delete thread
+            // finishes or intRecords + 1 steps have passed; 100 records allow about 16 s of steps.
+            // It then waits for the delete thread, so the dialog stays up until the delete is done.
+            // The finally calls OperationComplete so the delete dialog always closes.
             Object[] unpackedArray = null;
             try
             {
@@ -4264,6 +4275,7 @@ namespace NewLoader
                     delRecords++;
                 }
 
+                _thdDelete1.Join();
                 _thdDelete.Abort();
             }
             catch (Exception ex)

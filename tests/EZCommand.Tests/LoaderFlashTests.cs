@@ -261,6 +261,30 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void FirmwareBlockWithOnlyItsLastByteIsFlashedAndAnUnreadableFileStopsTheFlash()
+        {
+            // the application ends at 0xE000; its second block (0x8000-0xDFFF) holds its last byte only
+            byte[] image = Firmware();
+            image[0x2006] = 0xE0;
+            image[0xDFFF] = 0x5A;
+            string file = S19File("SR00MAIN.s19", image, 0x2000, 0xE000);
+            using (var board = new Board())
+            using (var form = new Form())
+            {
+                var loader = NewLoaderOnForm(form);
+                Choose(loader, file, null);
+                var flash = Find<Button>(loader, "btnFlash");
+                flash.PerformClick();
+                Assert.Equal(0x5A, board.Flash[0xDFFF]);
+                Assert.DoesNotContain("Flash firmware failed", _status);
+
+                Choose(loader, file + ".missing", null);
+                flash.PerformClick();
+                Assert.Equal("Flash firmware failed", _status.Last());
+            }
+        }
+
+        [Fact]
         public void FirmwareAndTicketImageAreFlashed()
         {
             // a legacy ticket image: address table at 0xF800 (labels, delivery, shift, diagnostic
