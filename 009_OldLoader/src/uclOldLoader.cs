@@ -61,6 +61,7 @@ namespace OldLoader
         private bool _bln81547_1;
         private bool _bln813902;
         private COMM_STATE _intState;
+        private int _intWaiting;
 
         private SerialPort _spt;
         private System.Threading.Timer _tmrCommunication;
@@ -271,7 +272,7 @@ namespace OldLoader
                 }
                 else
                 {
-                    if (_strResponse.Contains(_strToCheck))
+                    if (_strResponse.Contains(_strToCheck) && Interlocked.CompareExchange(ref _intWaiting, 0, 1) == 1)
                     {
                         _intState = COMM_STATE.CS_SUCCESS;
                         _strToCheck = "";
@@ -289,9 +290,13 @@ namespace OldLoader
 
         private void _tmrCommunication_Callback(object state)
         {
+            bool blnClaimed = false;
             try
             {
                 _log.Debug("START: _tmrCommunication_Callback");
+                blnClaimed = Interlocked.CompareExchange(ref _intWaiting, 0, 1) == 1;
+                if (!blnClaimed)
+                    return;
 
                 //Check for shortened version firmware
                 if (_strResponse.Length > 8 && _strToCheck.Length > 8)
@@ -325,7 +330,8 @@ namespace OldLoader
                 _log.Debug("END: _tmrCommunication_Callback");
                 // Released in finally so a waiting SerialWriteLine always wakes on timeout, even
                 // if the checks above throw.
-                _smeCommunication.Release();
+                if (blnClaimed)
+                    _smeCommunication.Release();
             }
         }
 
@@ -584,6 +590,8 @@ namespace OldLoader
             {
                 _log.Debug("START: TestBoardConnection");
                 wbrOldLoader.Document.Body.InnerHtml = "Connecting to board @ " + BAUD_81547_1 + "...";
+                _bln81547_1 = false;
+                _bln813902 = false;
 
                 // 115200 is tried first. 57600 is tried only if the port opened at 115200 and got
                 // no ">" reply. On success the port stays open.
@@ -635,9 +643,9 @@ namespace OldLoader
             try
             {
                 _log.Debug("START: DownloadFirmware");
-                // The baud is taken from the flags TestBoardConnection sets, 115200 first. Neither
-                // flag is cleared in this class, so a download without a prior successful connect
-                // step returns false.
+                // The baud is taken from the flags TestBoardConnection sets, 115200 first. Both
+                // flags are cleared at the start of each connect, so a download without a prior
+                // successful connect step returns false.
                 if (_bln81547_1)
                 {
                     if (!SerialPortOpen(BAUD_81547_1))
@@ -898,6 +906,7 @@ namespace OldLoader
                     {
                         _intState = COMM_STATE.CS_WAIT;
                         _strToCheck = strToCheck;
+                        Interlocked.Exchange(ref _intWaiting, 1);
 
                         // True ends the message with a carriage return (13), false with a line
                         // feed (10).
@@ -927,8 +936,8 @@ namespace OldLoader
 
                         _log.Debug("SerialWriteLine: Waiting for response or timeout");
                         // Blocks the calling thread until either _spt_DataReceived sees the
-                        // expected text or the timer fires; both release the same semaphore,
-                        // created with a count of 0 and a maximum of 1.
+                        // expected text or the timer fires; whichever claims _intWaiting first
+                        // releases the semaphore, created with a count of 0 and a maximum of 1.
                         _smeCommunication.WaitOne();
                         // Stops the one-shot timer once woken so it does not fire during the next
                         // exchange.

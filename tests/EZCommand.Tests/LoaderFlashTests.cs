@@ -205,6 +205,37 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void FlashNewConnectsTheNextBoardAtItsOwnSpeed()
+        {
+            byte[] image = Erased(0x10000);
+            image[0x300] = 0x33;
+            string file = HexFile("LCR.hex", image, 0, 0x10000);
+
+            using (var form = new Form())
+            {
+                SystemFrameworkCS.clsVariablesCS._clsLCRComm = new LCRComm.LCRComm();
+                var wizard = new uclOldLoader();
+                wizard.UpdateStatus += (text, wait, bar, error) => _status.Add(text);
+                form.Controls.Add(wizard);
+                form.Show();
+                wizard.Activate();
+                var next = Find<Button>(wizard, "btnNext");
+
+                // an LCR (81547-1) board at 115200, then an LCR II at 57600 in the same session
+                foreach (string options in new[] { "", "-b 57600" })
+                    using (var board = new Board(options))
+                    {
+                        Find<Button>(wizard, "btnFlashNew").PerformClick();
+                        next.PerformClick();
+                        Find<TextBox>(wizard, "txtFileToFlash").Text = file;
+                        next.PerformClick();
+                        Assert.Equal(0x33, board.Flash[0x300]);
+                    }
+                Assert.Equal(2, _status.Count(s => s == "LCR update successful"));
+            }
+        }
+
+        [Fact]
         public void WizardStopsWhenTheBoardRefusesALine()
         {
             byte[] image = Erased(0x10000);
