@@ -585,15 +585,17 @@ namespace SystemFrameworkCS {
 		}
 
 		/// <summary>
-		/// Any port created here stays local, so the caller's reference is still null. The return
-		/// value only reports success.
+		/// Any port created here stays local and is closed again before returning, so the caller's
+		/// reference is still null. The return value only reports success.
 		/// </summary>
 		public static bool SerialPortOpen(SerialPort spt)
 		{
+			bool blnCreated = false;
 			try {
 				_log.Debug("START: SerialPortOpen");
-				if (spt == null) spt = SerialPortCreate();
+				if (spt == null) { spt = SerialPortCreate(); blnCreated = true; }
 				if (!spt.IsOpen) spt.Open();
+				if (blnCreated) spt.Close();
 				return true;
 			} catch (Exception ex) {
 				_log.ErrorException(ex.Message, ex);
@@ -711,9 +713,9 @@ namespace SystemFrameworkCS {
 				fbrFile.Title = strCaption;
 				// Repeats until the name fits 8.3. A name without a dot whose base is longer than
 				// 1 character makes strParts[1] throw, and the method returns "". Cancelling
-				// leaves FileName empty, which makes the FileInfo constructor throw.
+				// returns "".
 				while (true) {
-					fbrFile.ShowDialog();
+					if (fbrFile.ShowDialog() != DialogResult.OK) return "";
 					FileInfo fioNew = new FileInfo(fbrFile.FileName);
 					string[] strParts = fioNew.Name.Split('.');
 					if ((strParts[0].Length > 8) || (strParts[0].Length > 1 && strParts[1].Length > 3)) {
@@ -764,7 +766,7 @@ namespace SystemFrameworkCS {
 		}
 
 		/// <summary>
-		/// Reads the first two chars through code page 1252 as a native-order Int16. Fewer than two
+		/// Reads the first two chars through code page 28591 as a native-order Int16. Fewer than two
 		/// bytes throws and returns "".
 		/// </summary>
 		public static string ByteToInt16String(string strValue)
@@ -774,9 +776,9 @@ namespace SystemFrameworkCS {
 			try {
 				_log.Debug("START: ByteToInt16String");
 				bytArray = new FloatByteArray();
-				// Code page 1252 differs from the 28591 used on the port for chars 0x80-0x9F. The
-				// ToByteString methods produce plain char codes, so such bytes may not round-trip.
-				bytBuffer = Encoding.GetEncoding(1252).GetBytes(strValue);
+				// Code page 28591 matches the port and maps each char 0-255 to the byte of the same
+				// value, so the plain char codes from the ToByteString methods round-trip.
+				bytBuffer = Encoding.GetEncoding(28591).GetBytes(strValue);
 				bytArray.Byte1 = bytBuffer[0];
 				bytArray.Byte2 = bytBuffer[1];
 				return (bytArray.int16Value).ToString();
@@ -795,7 +797,7 @@ namespace SystemFrameworkCS {
 			try {
 				_log.Debug("START: ByteToInt32String");
 				bytArray = new FloatByteArray();
-				bytBuffer = Encoding.GetEncoding(1252).GetBytes(strValue);
+				bytBuffer = Encoding.GetEncoding(28591).GetBytes(strValue);
 				bytArray.Byte1 = bytBuffer[0];
 				bytArray.Byte2 = bytBuffer[1];
 				bytArray.Byte3 = bytBuffer[2];
@@ -822,7 +824,7 @@ namespace SystemFrameworkCS {
 			try {
 				_log.Debug("START: ByteToFloatString");
 				bytArray = new FloatByteArray();
-				bytBuffer = Encoding.GetEncoding(1252).GetBytes(strValue);
+				bytBuffer = Encoding.GetEncoding(28591).GetBytes(strValue);
 				bytArray.Byte1 = bytBuffer[0];
 				bytArray.Byte2 = bytBuffer[1];
 				bytArray.Byte3 = bytBuffer[2];
