@@ -775,7 +775,7 @@ namespace EZCommand
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
 							}
 						}
@@ -864,7 +864,7 @@ namespace EZCommand
 
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + strSetting + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0])).ToString() + " to '" + strSetting + "'";
 								}
 							}
 						}
