@@ -219,6 +219,7 @@ namespace EZCommand
                     if (_blnRetrievingData == false)
                     {
                         _blnDoNotReload = true;
+                        this.cboPOSVolVolumeDiscountNumber.Text = strCurrentRow;
                         this.RetrieveDataFromLCR(this.Controls);
                         _blnDoNotReload = false;
                     }
