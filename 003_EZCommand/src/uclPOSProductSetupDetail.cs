@@ -848,6 +848,7 @@ namespace EZCommand
                     if (_blnRetrievingData == false)
                     {
                         _blnDoNotReload = true;
+                        cboPOSProductNumber.Text = strID;
                         RetrieveDataFromLCR(this.Controls);
                         LoadProductSetupData();
                         _blnDoNotReload = false;
