@@ -327,6 +327,9 @@ namespace EZCommand
 							return;
 						}
 						// Retrieve data from LCR for all controls in this subtab
+						_blnDoNotReload = true;
+						cboRegPDProduct.Text = strProd;
+						_blnDoNotReload = false;
 						RetrieveDataFromLCR(this.Controls);
 					}
 				}
