@@ -91,7 +91,7 @@ namespace LCRComm
         /// </summary>
         Crc32Calculator.DWORD _dwdCRCReceive = new Crc32Calculator.DWORD();
         private ushort _intCRC;
-        private bool _blnValidMessage;
+        private int _intAnswered;
         private Timer _tmrSend;             //timeout timer
         /// <summary>
         /// Starts at BPS_HEADER, the zero value.
@@ -184,11 +184,12 @@ namespace LCRComm
                     _tmrSend.Change(Timeout.Infinite, Timeout.Infinite);
                     _tmrSend.Dispose();
                     _tmrSend = null;
-                    _intSendStatus = SERIAL_SEND_STATUS.SS_FAIL_RETRIES;
-                    // If a reply has already been accepted, the caller was already released, and a
-                    // second Release would exceed the semaphore's count of one.
-                    if (!_blnValidMessage)
+                    // Only the first of a reply and this tick to claim _intAnswered releases the
+                    // caller, so a reply that comes after the give-up releases nobody a second
+                    // time.
+                    if (Interlocked.CompareExchange(ref _intAnswered, 1, 0) == 0)
                     {
+                        _intSendStatus = SERIAL_SEND_STATUS.SS_FAIL_RETRIES;
                         _smpLCRCommunicationSend.Release();
                     }
 
@@ -299,7 +300,7 @@ namespace LCRComm
                 _blnClosePort = blnClosePort;
                 // Cleared before sending, so the timer can tell whether a reply arrived before it
                 // gave up.
-                _blnValidMessage = false;
+                _intAnswered = 0;
 
                 if (!_spt.IsOpen)
                 {
@@ -532,17 +533,20 @@ namespace LCRComm
                             if (chrTemp == _dwdCRCReceive.byte3)
                             {
                                 ValidMessageReceived();
-                                // The status must be set before the release so that the woken
-                                // caller sees success.
-                                _intSendStatus = SERIAL_SEND_STATUS.SS_SUCCESS;
-                                // Two-semaphore handoff: releasing the send semaphore wakes the
-                                // caller, then this receive thread blocks until the caller
-                                // releases the receive semaphore. The caller must read Message and
-                                // SendStatus before that release, because the next lines clear
-                                // them. Both semaphores have a maximum count of one, so a second
-                                // Release without a matching wait throws.
-                                _smpLCRCommunicationSend.Release();
-                                _smpLCRCommunicationReceive.WaitOne();
+                                if (Interlocked.CompareExchange(ref _intAnswered, 1, 0) == 0)
+                                {
+                                    // The status must be set before the release so that the woken
+                                    // caller sees success.
+                                    _intSendStatus = SERIAL_SEND_STATUS.SS_SUCCESS;
+                                    // Two-semaphore handoff: releasing the send semaphore wakes the
+                                    // caller, then this receive thread blocks until the caller
+                                    // releases the receive semaphore. The caller must read Message and
+                                    // SendStatus before that release, because the next lines clear
+                                    // them. Both semaphores have a maximum count of one, so a second
+                                    // Release without a matching wait throws.
+                                    _smpLCRCommunicationSend.Release();
+                                    _smpLCRCommunicationReceive.WaitOne();
+                                }
                                 _strMessage = "";
                                 _intSendStatus = SERIAL_SEND_STATUS.SS_FAIL;
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_HEADER;
@@ -644,10 +648,13 @@ namespace LCRComm
                                 // 0x11, not as all eight bytes.
                                 _strMessage = _strMessage + Convert.ToChar(PING_RESPONSE_1);
                                 // As with an acknowledgement, success is set before the caller is
-                                // woken.
-                                _intSendStatus = SERIAL_SEND_STATUS.SS_SUCCESS;
-                                _smpLCRCommunicationSend.Release();
-                                _smpLCRCommunicationReceive.WaitOne();
+                                // woken, unless the timer gave up first.
+                                if (Interlocked.CompareExchange(ref _intAnswered, 1, 0) == 0)
+                                {
+                                    _intSendStatus = SERIAL_SEND_STATUS.SS_SUCCESS;
+                                    _smpLCRCommunicationSend.Release();
+                                    _smpLCRCommunicationReceive.WaitOne();
+                                }
                                 _strMessage = "";
                                 _intSendStatus = SERIAL_SEND_STATUS.SS_FAIL;
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_HEADER;
@@ -736,10 +743,6 @@ namespace LCRComm
                 {
                     SerialPortClose();
                 }
-
-                // This flag keeps a tick that is already running from releasing the caller a
-                // second time.
-                _blnValidMessage = true;
             }
             catch (Exception ex)
             {
