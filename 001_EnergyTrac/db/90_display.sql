@@ -1,5 +1,5 @@
 -- ET2000TS: the procedures of Display Files (customer info, the data viewer, tank wagon
--- inventory), F9 Customer (search, history) and F10 Routes (issue 27).
+-- inventory), F9 Customer (search, history) and F10 Routes.
 USE ET2000TS;
 
 -- The bookings view keeps the customer of each booking line.
@@ -128,7 +128,7 @@ BEGIN
   WHERE c.cust_id = chrCustomerID;
 END //
 
--- As the customer detail (issue 19) shows them: label/value lines.
+-- As the customer detail shows them: label/value lines.
 CREATE OR REPLACE PROCEDURE GetCustomerInquireMain(IN chrCustID CHAR(10))
 BEGIN
   SELECT l.chrLabel, l.chrValue FROM (

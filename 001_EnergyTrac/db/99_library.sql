@@ -1,5 +1,5 @@
 -- ET2000TS: the procedures RenroRia, the report TableAdapters and QueriesTableAdapter call that no
--- menu's job wrote (issue 23), named and shaped as their callers send and read them:
+-- menu's job wrote, named and shaped as their callers send and read them:
 -- clsInvoice (tanks, splits, bookings, item flags, re-used tickets, print details, metered lines),
 -- clsConfiguration, clsCustomer, clsDisplayFile, clsBeginDayProcedure, clsFileTransfer, the daily
 -- report TableAdapters and QueriesTableAdapter's transfer amounts and voided invoices.

@@ -303,8 +303,6 @@ Public Class CustomerRoute
     Dim strCustomerID As String
     Dim strRouteCustomerID As String
     Dim dt As New DataTable
-    'Modified Redmine 1729
-    'Start
     Public Sub OpenFile()
         Dim logFileName As String
         Try
@@ -360,5 +358,4 @@ Public Class CustomerRoute
         End Try
 
     End Function
-    'End
 End Class

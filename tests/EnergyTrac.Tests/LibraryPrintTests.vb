@@ -1,5 +1,5 @@
 ''' <summary>
-''' RenroRia's clsInvoice and clsConfiguration calls that no screen makes (issue 23): a metered
+''' RenroRia's clsInvoice and clsConfiguration calls that no screen makes: a metered
 ''' invoice line, the re-used ticket's data, the print details, sales tax lookups, the invoice
 ''' count, the version number, a meter record and the day's meter reconciliation, each on rows the test makes.
 ''' </summary>
