@@ -41,7 +41,7 @@ Partial Public Class TransmitToOffice
             Else : blnOpen = True
             End If
             If blnOpen Then
-                strBuffer = "Connect -P '" & objConfiguration.PyroTransConnection & "', '" & objConfiguration.DriverID & "', '" & objConfiguration.PyroPyroTransPassword & "'"
+                strBuffer = "Connect -P '" & objConfiguration.PyroTransConnection & "', '" & objConfiguration.DriverID & "', '" & objConfiguration.PyroTransPassword & "'"
                 lngReturn = PyroBatch(strApplication, strBuffer, strResult, lngLength)
                 If CInt(Mid(strResult, 2, 3)) < 200 Or CInt(Mid(strResult, 2, 3)) > 299 Then
                     strResults = strResult : If blnOpen Then strBuffer = "TERM" : Application.DoEvents() : lngReturn = PyroBatch(strApplication, strBuffer, strResult, lngLength)

@@ -43,7 +43,7 @@ Partial Public Class TransmitToOffice
             End If
             blnTerm = True
             If blnTerm Then
-                strClientCommand = "Connect -P '" & objConfiguration.PyroTransConnection & "', '" & objConfiguration.DriverID & "', '" & objConfiguration.PyroPyroTransPassword & "'"
+                strClientCommand = "Connect -P '" & objConfiguration.PyroTransConnection & "', '" & objConfiguration.DriverID & "', '" & objConfiguration.PyroTransPassword & "'"
                 RetVal = PyroBatch(lpApp, strClientCommand, lpResult, lngbuffersize)
                 If CInt(Mid(lpResult, 2, 3)) < 200 Or CInt(Mid(lpResult, 2, 3)) > 299 Then
                     strError = lpResult

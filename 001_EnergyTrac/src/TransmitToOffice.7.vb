@@ -55,7 +55,7 @@ Partial Public Class TransmitToOffice
                 'Login to RTrans
                 If blnPyrotrans = True Then
 
-                    lpBuffer = "Connect -P '" & objConfiguration.PyroTransConnection & "', '" & objConfiguration.DriverID & "', '" & objConfiguration.PyroPyroTransPassword & "'"
+                    lpBuffer = "Connect -P '" & objConfiguration.PyroTransConnection & "', '" & objConfiguration.DriverID & "', '" & objConfiguration.PyroTransPassword & "'"
                     intPtrC = PyroBatch(lpApp, lpBuffer, lpResult, nSize)
 
                     ' The reply code is read from characters 2 to 4 of lpResult, and only 200 to

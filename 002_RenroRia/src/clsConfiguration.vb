@@ -1554,10 +1554,9 @@ Partial Public Class clsConfiguration
     End Sub
 
     ''' <summary>
-    ''' Wraps strPyroTransPassword as plain text; callers reach it through this doubled name, not a
-    ''' PyroTransPassword property.
+    ''' Wraps strPyroTransPassword as plain text.
     ''' </summary>
-    Public Property PyroPyroTransPassword As String
+    Public Property PyroTransPassword As String
         Get
             Return strPyroTransPassword
         End Get
