@@ -139,7 +139,7 @@ Public Class BackupDatabase
             ' files
 
             If System.IO.Directory.Exists(Startup.objConfiguration.alnovik_resend) = True Then
-                ' A resend folder left by an earlier run is emptied back into cmkcoop_resend
+                ' A resend folder left by an earlier run is emptied back into alnovik_resend
                 ' first, so the copy below, which does not overwrite, finds no clashing names.
                 If System.IO.Directory.Exists(Application.StartupPath & "\resend") = False Then
                     System.IO.Directory.CreateDirectory(Application.StartupPath & "\resend")
@@ -147,7 +147,7 @@ Public Class BackupDatabase
                     Dim dirResend As New DirectoryInfo(Application.StartupPath & "\resend")
                     Dim filesResend As FileInfo() = dirResend.GetFiles("*.*")
                     For i = 0 To filesResend.Length - 1
-                        ' cmkcoop_resend is joined to the file name directly, so it must end in a
+                        ' alnovik_resend is joined to the file name directly, so it must end in a
                         ' path separator.
                         System.IO.File.Copy(filesResend(i).FullName, Startup.objConfiguration.alnovik_resend & Trim(filesResend(i).Name), True)
                         System.IO.File.Delete(filesResend(i).FullName)

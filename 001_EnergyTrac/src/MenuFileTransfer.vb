@@ -210,7 +210,7 @@ Public Class MenuFileTransfer
                 System.IO.Directory.CreateDirectory(objConfiguration.alnovik_psr)
             End If
 
-            ' The file name is appended with no separator, so cmkcoop_psr has to end with a
+            ' The file name is appended with no separator, so alnovik_psr has to end with a
             ' backslash.
             strXMLFileName = objConfiguration.alnovik_psr & "etitm1.xml"
 
