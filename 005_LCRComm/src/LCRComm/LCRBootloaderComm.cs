@@ -97,7 +97,7 @@ namespace LCRComm
         /// Starts at BPS_HEADER, the zero value.
         /// </summary>
         private BOOTLOADER_PARSE_STATE _intParseState;
-        private Crc32Calculator _clsCRS32;
+        private Crc32Calculator _clsCRC32;
 
 		#endregion
 
@@ -444,9 +444,9 @@ namespace LCRComm
             {
                 _log.Debug("START: BootloaderProcessMessage");
                 
-                if (_clsCRS32 == null)
+                if (_clsCRC32 == null)
                 {
-                    _clsCRS32 = new Crc32Calculator();
+                    _clsCRC32 = new Crc32Calculator();
                 }
 
                 for (intI = 0; intI < bytMessage.Length; intI++)
@@ -464,8 +464,8 @@ namespace LCRComm
                             {
                                 // The header is part of the checksum, so the CRC is reset and then
                                 // fed this byte.
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_1)
@@ -474,14 +474,14 @@ namespace LCRComm
                             }
                             break;
                         case BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND:
-                            _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                            _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                             // An acknowledgement is delivered as the command character, a '|' and
                             // the code character.
                             _strMessage = _strMessage+chrTemp+"|";
                             _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_CODE;
                             break;
                         case BOOTLOADER_PARSE_STATE.BPS_ACK_CODE:
-                            _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                            _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                             _strMessage = _strMessage + chrTemp;
                             _intParseState = BOOTLOADER_PARSE_STATE.BPS_CHECK_CRC_0;
                             break;
@@ -497,8 +497,8 @@ namespace LCRComm
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
                                 _strMessage = "";
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             break;
@@ -510,8 +510,8 @@ namespace LCRComm
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
                                 _strMessage = "";
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             break;
@@ -524,8 +524,8 @@ namespace LCRComm
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
                                 _strMessage = "";
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             break;
@@ -554,8 +554,8 @@ namespace LCRComm
                             else if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
                                 _strMessage = "";
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             break;
@@ -565,8 +565,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_1:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if(chrTemp == PING_RESPONSE_2)
@@ -577,8 +577,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_2:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_3)
@@ -589,8 +589,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_3:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_4)
@@ -601,8 +601,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_4:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_5)
@@ -613,8 +613,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_5:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_6)
@@ -625,8 +625,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_6:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_7)
@@ -637,8 +637,8 @@ namespace LCRComm
                         case BOOTLOADER_PARSE_STATE.BPS_PING_RESPONSE_7:
                             if (chrTemp == BOOTLOADER_HEADER_BYTE)
                             {
-                                _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                 _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                             }
                             else if (chrTemp == PING_RESPONSE_8)
@@ -664,8 +664,8 @@ namespace LCRComm
                         default:
                                 if (chrTemp == BOOTLOADER_HEADER_BYTE)
                                 {
-                                    _dwdCRCReceive = _clsCRS32.Init_CRC32(_dwdCRCReceive);
-                                    _dwdCRCReceive = _clsCRS32.UpdateCrc(chrTemp, _dwdCRCReceive);
+                                    _dwdCRCReceive = _clsCRC32.Init_CRC32(_dwdCRCReceive);
+                                    _dwdCRCReceive = _clsCRC32.UpdateCrc(chrTemp, _dwdCRCReceive);
                                     _intParseState = BOOTLOADER_PARSE_STATE.BPS_ACK_COMMAND;
                                     _strMessage = "";
                                 }
