@@ -78,7 +78,7 @@ namespace LCRComm
 
                         // Header line: the line part of the tag selects the line (field 29)
                         // first, as WriteDataToLCR does.
-                        if ( intTAG == 30 )
+                        if ( intTAG == (int)clsLCPAPI.LCR_FIELDS.HEADER )
                         {
                             if ( LCPSetField((clsLCPAPI.LCR_FIELDS)29, strTAG.Split(',')[1]) == false )
                             {

@@ -1025,7 +1025,7 @@ namespace LCRComm
                                 // then field 30 itself is written below. If the write to field 29
                                 // fails, the whole write returns LW_FAIL. A tag with no ",product"
                                 // part throws here, which also returns LW_FAIL.
-                                if ( intTAG == 30 )  // Header line: 29 selects the line
+                                if ( intTAG == (int)clsLCPAPI.LCR_FIELDS.HEADER )  // Header line: 29 selects the line
                                 {
                                     strTAG = "29";
                                     string strProduct = ctlWalk.Tag.ToString().Split('|')[0];
