@@ -773,19 +773,14 @@ namespace EZCommand
                             //Pull the data for the control fields.
                             clsVariables._clsConfiguration.PopulateCalibConfigFields(this.Controls, (byte)(bytProductID + 1), sender);
                             clsVariables._clsConfiguration.PopulateNotShownCalibFields((byte)(bytProductID + 1), sender);
-
-                            //Test to see if we reached the active product ID.
-                            if (bytProductID == bytInitialProductID)
-                            {
-                                // The loop ends here, after the initial product ID has been set
-                                // and read, on cancellation above, or when the initial ID's set
-                                // fails below. Any other ID whose set fails is stepped past
-                                // without being read.
-                                break;
-                            }
                         }
-                        else if (bytProductID == bytInitialProductID)
+
+                        //Test to see if we reached the active product ID.
+                        if (bytProductID == bytInitialProductID)
                         {
+                            // The loop ends here, once the initial product ID has been set and
+                            // read or its set has failed, or on cancellation above. Any other ID
+                            // whose set fails is stepped past without being read.
                             break;
                         }
                     }
