@@ -733,7 +733,7 @@ namespace EZCommand
 								if (strValue.StartsWith("ERROR") == false)
 								{
 									// Read-only or disabled date inputs are not overwritten.
-									if ((ctlGroup[0] is C1.Win.C1Input.C1DateEdit) ? (((C1.Win.C1Input.C1DateEdit)ctlGroup[0]).ReadOnly == false && ((C1.Win.C1Input.C1TextBox)((C1.Win.C1Input.C1DateEdit)ctlGroup[0])).Enabled) : ctlGroup[0].Enabled)
+									if (ctlGroup[0].Enabled && !(ctlGroup[0] is C1.Win.C1Input.C1DateEdit && ((C1.Win.C1Input.C1DateEdit)ctlGroup[0]).ReadOnly))
 									{
 										
 										ctlGroup[0].Text = strValue.Trim('\0');
