@@ -164,6 +164,17 @@ namespace EZCommand.Tests
             return loader;
         }
 
+        private uclOldLoader OldLoaderOnForm(Form form)
+        {
+            SystemFrameworkCS.clsVariablesCS._clsLCRComm = new LCRComm.LCRComm();
+            var wizard = new uclOldLoader();
+            wizard.UpdateStatus += (text, wait, bar, error) => _status.Add(text);
+            form.Controls.Add(wizard);
+            form.Show();
+            wizard.Activate();
+            return wizard;
+        }
+
         [Fact]
         public void WizardConnectsAndLoadsWithAndWithoutErase()
         {
@@ -178,12 +189,7 @@ namespace EZCommand.Tests
             using (var board = new Board("-b 57600"))
             using (var form = new Form())
             {
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm = new LCRComm.LCRComm();
-                var wizard = new uclOldLoader();
-                wizard.UpdateStatus += (text, wait, bar, error) => _status.Add(text);
-                form.Controls.Add(wizard);
-                form.Show();
-                wizard.Activate();
+                var wizard = OldLoaderOnForm(form);
                 var next = Find<Button>(wizard, "btnNext");
                 var page = Find<WebBrowser>(wizard, "wbrOldLoader");
 
@@ -213,12 +219,7 @@ namespace EZCommand.Tests
 
             using (var form = new Form())
             {
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm = new LCRComm.LCRComm();
-                var wizard = new uclOldLoader();
-                wizard.UpdateStatus += (text, wait, bar, error) => _status.Add(text);
-                form.Controls.Add(wizard);
-                form.Show();
-                wizard.Activate();
+                var wizard = OldLoaderOnForm(form);
                 var next = Find<Button>(wizard, "btnNext");
 
                 // an LCR (81547-1) board at 115200, then an LCR II at 57600 in the same session
@@ -246,12 +247,7 @@ namespace EZCommand.Tests
             using (new Board())
             using (var form = new Form())
             {
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm = new LCRComm.LCRComm();
-                var wizard = new uclOldLoader();
-                wizard.UpdateStatus += (text, wait, bar, error) => _status.Add(text);
-                form.Controls.Add(wizard);
-                form.Show();
-                wizard.Activate();
+                var wizard = OldLoaderOnForm(form);
                 var next = Find<Button>(wizard, "btnNext");
                 next.PerformClick();
                 Find<TextBox>(wizard, "txtFileToFlash").Text = file;
