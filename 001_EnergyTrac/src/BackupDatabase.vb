@@ -106,6 +106,7 @@ Public Class BackupDatabase
         Dim retry As Integer = 1
         Dim i As Integer
         Dim x As Integer
+        Dim boolZipClosed As Boolean = False
         ' the retry factor is 18 so there would be no infinite
         ' timeout issues
         Startup.objConfiguration.boolCancelBackup = False
@@ -121,6 +122,7 @@ Public Class BackupDatabase
                 Exit Sub
             End If
             retry += 1
+            System.Threading.Thread.Sleep(1000)
         Loop
 
         Try
@@ -196,6 +198,7 @@ Public Class BackupDatabase
             ' The resend copies are deleted only after the zip is closed, so they are already in
             ' the archive.
             Startup.objConfiguration.CloseZip()
+            boolZipClosed = True
 
             ' delete all of the files process above in the cmk\coop resend folder
             ' for further migration
@@ -213,6 +216,13 @@ Public Class BackupDatabase
         Catch ex As Exception
             My.Forms.MessageBox.Show("An error occurred updating the file backup zip. " & ex.Message & " Please contact Energy Trac support.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.WriteLog("Backup DataBase: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            If boolZipClosed = False Then
+                Try
+                    Startup.objConfiguration.CloseZip()
+                Catch exZip As Exception
+
+                End Try
+            End If
         End Try
     End Sub
 
