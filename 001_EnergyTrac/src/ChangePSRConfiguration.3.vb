@@ -11,10 +11,12 @@ Partial Class ChangePSRConfiguration
 
             Me.Close()
 
-            Me.Cursor = Cursors.WaitCursor
+            Me.Cursor = Cursors.Default
         Catch ex As Exception
             WriteLog("Change System Settings: Error Message:" & ex.Message & _
                      "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
