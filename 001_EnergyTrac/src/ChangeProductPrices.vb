@@ -207,7 +207,8 @@ Public Class ChangeProductPrices
 
     Private Sub grvProductPrice_ValidatingEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles grvProductPrice.ValidatingEditor
         Try
-            If e.Value = "" Then
+            If Convert.ToString(e.Value) = "" Then
+                e.Valid = False
                 e.ErrorText = "Please enter price."
             End If
         Catch ex As Exception
