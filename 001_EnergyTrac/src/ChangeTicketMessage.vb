@@ -27,7 +27,7 @@ Public Class ChangeTicketMessage
                     If e.KeyCode = Keys.Z Then
                         btnUndo.PerformClick()
                     End If
-                    If e.KeyCode = Keys.S Then
+                    If e.KeyCode = Keys.S AndAlso btnSave.Visibility = BarItemVisibility.Always Then
                         btnSave.PerformClick()
                     End If
                 End If
