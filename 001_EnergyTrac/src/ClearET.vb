@@ -87,7 +87,7 @@ Public Class ClearET
                 ' signed-in user needs rights on ET2000TS.
                 Dim strConn As String = "Data Source=(local)\EnergyTrac;Database=ET2000TS;Integrated Security=SSPI;"
 
-                Dim sqlConn As New SqlClient.SqlConnection(strConn)
+                Using sqlConn As New SqlClient.SqlConnection(strConn)
                 ' The connection opens before any file work, even when only the file box is
                 ' ticked. If the local instance is unreachable, nothing is deleted.
                 sqlConn.Open()
@@ -218,11 +218,12 @@ Public Class ClearET
                     sqlCmd1.CommandType = CommandType.Text
                     ' The script is read only after the file deletions are done. A missing
                     ' ClearHistTables.sql therefore fails after the files are already gone.
-                    Dim sr As StreamReader = New StreamReader(filePath)
+                    Using sr As StreamReader = New StreamReader(filePath)
                     ' Every upper-case "GO" in the script becomes a statement break, not only
                     ' separator lines. The script must avoid "GO" inside names or text, and must
                     ' avoid semicolons inside string literals.
                     sqlCmd1.CommandText = CStr(sr.ReadToEnd()).Replace("GO", ";")
+                    End Using
                     Dim cmdstring = sqlCmd1.CommandText
                     Dim result() As String = cmdstring.Split(";"c)
 
@@ -230,10 +231,11 @@ Public Class ClearET
                         ' Pieces run one by one in file order with no transaction. If a piece
                         ' throws, the rest are skipped and the earlier ones stay applied.
                         sqlCmd1.CommandText = result.GetValue(Statement)
-                        sqlCmd1.ExecuteNonQuery()
+                        If result(Statement).Trim().Length > 0 Then sqlCmd1.ExecuteNonQuery()
                     Next
 
                 End If
+                End Using
 
                 ' This message also appears when folder deletions failed, because the helpers log
                 ' their own errors and do not rethrow.
