@@ -158,7 +158,7 @@ Public Class CloseCurrentMonthBusiness
                     For Each objFile In dir.GetFiles("*.*")
                         If objFile.CreationTime < dtBackupDate Then
                             Try
-                                objFile.MoveTo("c:\alnovik\resend\save\" & Trim(objFile.Name))
+                                objFile.MoveTo(Path.Combine(objConfiguration.alnovik_resend_save, Trim(objFile.Name)))
                             Catch exfile As Exception
 
                             End Try
@@ -221,11 +221,11 @@ Public Class CloseCurrentMonthBusiness
                     dir = Nothing
                     dirs = Nothing
 
-                    ' BackupDB must run before BackupFiles; it moves LastBackupDate forward, which
-                    ' changes the interval test BackupFiles makes.
-                    BackupDB()
-
+                    ' BackupFiles must run before BackupDB; BackupDB moves LastBackupDate forward,
+                    ' which changes the interval test BackupFiles makes.
                     BackupFiles()
+
+                    BackupDB()
 
 
                     Dim strDrive As String = ""
@@ -422,7 +422,7 @@ Public Class CloseCurrentMonthBusiness
             Dim strStartupPath As String = ""
             Dim intPathCounter As Integer = 1
             ' Cleared before zipping; if it becomes set while files are written, the loop stops
-            ' and the sub exits without CloseZip or the resend cleanup.
+            ' and the zip is closed with the files written so far.
             objConfiguration.boolCancelBackup = False
 
             If File.Exists(Application.StartupPath & "\BackFiles.zip") Then
@@ -490,7 +490,7 @@ Public Class CloseCurrentMonthBusiness
                             objConfiguration.WriteFileToZip(Trim(dirs(intLoop).Name) & "\" & Trim(files(intFile).Name), Application.StartupPath)
                             If objConfiguration.boolCancelBackup Then Exit For
                         Next
-                        If objConfiguration.boolCancelBackup Then Exit Sub
+                        If objConfiguration.boolCancelBackup Then Exit For
                     End If
                 Next
                 objConfiguration.CloseZip()
@@ -506,6 +506,11 @@ Public Class CloseCurrentMonthBusiness
                 End If
 
             Catch ex As Exception
+                Try
+                    objConfiguration.CloseZip()
+                Catch exZip As Exception
+
+                End Try
                 MessageBox.Show("An error occurred updating the file backup zip. " & ex.Message & vbCrLf & _
                                 " Please contact Energy Trac support.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 WriteLog("Close the Day/Month Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
