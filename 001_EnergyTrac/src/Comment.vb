@@ -11,6 +11,7 @@ Public Class Comment
     Private objclsInvoice As New clsInvoice
     Private strComment As String = String.Empty
     Private strErrmsg As String = String.Empty
+    Private blnSaved As Boolean = False
 
 #Region " Control Events "
     Private Sub btnSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSave.ItemClick
@@ -22,7 +23,11 @@ Public Class Comment
                 UpdateData()
                 ' UpdateData catches and logs its own errors, so a failed insert does not reach
                 ' the catch below.
-                Me.Close()
+                If blnSaved Then
+                    Me.Close()
+                Else
+                    txtComment.Focus()
+                End If
             Else
                 txtComment.Focus()
             End If
@@ -43,12 +48,14 @@ Public Class Comment
         Dim ticketCommentHeader As String = Startup.objConfiguration.TicketCommentNumber
         ' Leading and trailing spaces are removed, so a blank comment is saved as an empty string.
         Dim ticketComment As String = Trim(txtComment.Text)
+        blnSaved = False
         Try
             ' InsertInvoiceComment reports failure by returning False with the reason in
             ' eventDescription. Throwing turns that into the shown and logged message.
             If Not objclsInvoice.InsertInvoiceComment(ticketCommentHeader, Startup.objConfiguration.TicketCommentType, ticketComment, eventDescription) Then
                 Throw New Exception(eventDescription)
             End If
+            blnSaved = True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -59,8 +66,9 @@ Public Class Comment
     Private Sub btnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick
         Try
             Cursor = Cursors.WaitCursor
-            MessageBox.Show("You have chosen to cancel the ticket comment. It will not appear on the printed invoice.", "Information", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-            Me.Close()
+            If MessageBox.Show("You have chosen to cancel the ticket comment. It will not appear on the printed invoice.", "Information", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
+                Me.Close()
+            End If
             Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
