@@ -223,6 +223,7 @@ Public Class CustomerRoute
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Customer Route: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         Finally
+            If objstreamwriter IsNot Nothing Then objstreamwriter.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub
@@ -259,6 +260,7 @@ Public Class CustomerRoute
                 Dim objInvoice As New Invoice
                 objInvoice.ShowInTaskbar = False
                 objInvoice.ShowDialog()
+                objInvoice.Dispose()
                 Me.Close()
             End If
         Catch ex As Exception
