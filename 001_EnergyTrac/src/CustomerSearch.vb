@@ -527,10 +527,12 @@ Public Class CustomerSearch
                     ' The Close item may grow 10 px wider than the best fit but not shrink below
                     ' it. For example, a best fit of 180x41 gives a maximum of 190x41 and a
                     ' minimum of 180x41.
-                    lcibtnClose.MaxSize = btnClose.CalcBestFit(btnClose.CreateGraphics)
-                    lcibtnClose.MaxSize = New Size(lcibtnClose.MaxSize.Width + 10, lcibtnClose.MaxSize.Height)
-                    lcibtnClose.MinSize = btnClose.CalcBestFit(btnClose.CreateGraphics)
-                    btnClose.Size = btnClose.CalcBestFit(btnClose.CreateGraphics)
+                    Using gClose As Graphics = btnClose.CreateGraphics
+                        lcibtnClose.MaxSize = btnClose.CalcBestFit(gClose)
+                        lcibtnClose.MaxSize = New Size(lcibtnClose.MaxSize.Width + 10, lcibtnClose.MaxSize.Height)
+                        lcibtnClose.MinSize = btnClose.CalcBestFit(gClose)
+                        btnClose.Size = btnClose.CalcBestFit(gClose)
+                    End Using
                     ' Each prefix names the key KeyDown maps to that button, so "Search" becomes
                     ' "F3 - Search". Load runs once per instance, so each prefix is added once.
                     btnSearch.Text = "F3 - " & btnSearch.Text
