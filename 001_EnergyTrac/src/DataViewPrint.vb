@@ -168,6 +168,7 @@ Public Class DataViewPrint
     End Sub
 
     Private Sub PrintReport()
+        Dim fileObj As System.IO.StreamWriter = Nothing
         Try
             ' Printing does nothing, with no message, while a route is selected.
             If objConfiguration.RouteSelected Then
@@ -206,7 +207,6 @@ Public Class DataViewPrint
                     Else
                         strMinute = Trim(Now.Minute)
                     End If
-                    Dim fileObj As System.IO.StreamWriter
                     ' The report always starts from an empty invoice.prn. If the file is locked,
                     ' Delete throws, and the catch at the end reports it with nothing printed.
                     If Not System.IO.File.Exists(Application.StartupPath & "\invoice.prn") Then
@@ -271,7 +271,7 @@ Public Class DataViewPrint
                         strLine = ""
                         For ctr2 = 0 To UBound(arrColumns)
                             If Not IsDBNull(dsDataSet.Tables("tblSchema").Rows(ctr).Item(ctr2)) Then
-                                strLine = strLine & RTrim(CType(dsDataSet.Tables("tblSchema").Rows(ctr).Item(ctr2), String)) & Space(arrColumns(ctr2, 2) + 1 - Len(RTrim(CType(dsDataSet.Tables("tblSchema").Rows(ctr).Item(ctr2), String))))
+                                strLine = strLine & Trim(CType(dsDataSet.Tables("tblSchema").Rows(ctr).Item(ctr2), String)) & Space(arrColumns(ctr2, 2) + 1 - Len(Trim(CType(dsDataSet.Tables("tblSchema").Rows(ctr).Item(ctr2), String))))
                             Else
                                 ' A null cell prints as blank padding of the column's full width.
                                 strLine = strLine & " " & Space(arrColumns(ctr2, 2) + 1 - Len(" "))
@@ -284,7 +284,7 @@ Public Class DataViewPrint
                         ' each later page takes 42, since the counter is reset to 14 and then
                         ' incremented for the row that triggered the break.
                         If intLines > 55 Then
-                            If ctr <= dsDataSet.Tables("tblSchema").Rows.Count - 1 Then
+                            If ctr < dsDataSet.Tables("tblSchema").Rows.Count - 1 Then
                                 intPageCounter = intPageCounter + 1
                                 ' ASCII form feed ends the page. The header block below repeats
                                 ' the first page's layout, so the 14-line reset stays correct only
@@ -335,6 +335,8 @@ Public Class DataViewPrint
         Catch exp As Exception
             MessageBox.Show(exp.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Data View Print: Error Message:" & exp.Message & "Error Description :" & exp.StackTrace & " Line No: " & FindLineNumber(exp))
+        Finally
+            If fileObj IsNot Nothing Then fileObj.Close()
         End Try
     End Sub
 
