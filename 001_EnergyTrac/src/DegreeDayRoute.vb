@@ -35,6 +35,7 @@ Public Class DegreeDayRoute
     ''' </summary>
     Private blnCancel As Boolean
     Private boolItemSelected As Boolean = False
+    Private blnInsertDone As Boolean = False
 
     ''' <summary>
     ''' objDegreeDayViewPrint is reused across View Route clicks and released only here.
@@ -222,6 +223,10 @@ Public Class DegreeDayRoute
                     radSelectTanksToInclude.Enabled = False
                     radSelectRouteSortingOrder.Text = Startup.objConfiguration.LastRouteOrder
                     radSelectTanksToInclude.Text = Startup.objConfiguration.LastTanksToInclude
+                    intWillCall = If(radSelectTanksToInclude.SelectedIndex = 0, 1, If(radSelectTanksToInclude.SelectedIndex = 1, 2, 3))
+                    ChrRouteOrder = If(radSelectRouteSortingOrder.SelectedIndex = 0, 1, 2)
+                    objDegreeDayViewPrint.willcall = intWillCall
+                    objDegreeDayViewPrint.RouteOrder = ChrRouteOrder
                     Dim dsData As DataSet = New DataSet
                     Dim dsDat As DataSet = New DataSet
                     Try
@@ -239,15 +244,15 @@ Public Class DegreeDayRoute
                         dsRouteViewMasterDetail = dsDat
                     Catch ex As Exception
                         ' A failure in this block closes the form without a message or log entry.
-                        ' The same applies at the matching block in Insert.
+                        ' The matching block in Insert shows and logs the error before closing.
                         Me.Close()
                     Finally
                         If Not dsData Is Nothing Then
                             dsData.Dispose()
                         End If
                     End Try
-                    btnEndRouteSelection.Visibility = BarItemVisibility.Always
-                    btnViewRoute.Visibility = BarItemVisibility.Never
+                    btnEndRouteSelection.Visibility = BarItemVisibility.Never
+                    btnViewRoute.Visibility = BarItemVisibility.Always
                 Else
                     blnCancel = False
                 End If
@@ -312,9 +317,10 @@ Public Class DegreeDayRoute
                 MessageBox.Show("You have not selected any routes and can't save at this time. Please try again.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' These resets run whether Insert saved or returned early on a validation message or
-            ' Cancel, because Insert reports those through message boxes and not by throwing.
+            ' These resets run only after Insert has reached the route view load; a validation
+            ' message or Cancel leaves the entries as they are.
             Insert()
+            If Not blnInsertDone Then Exit Sub
             txtMinimumDegreeDay.Text = "0"
             txtMaximumDegreeDay.Text = "99999"
             txtMinimumDegreeDay.Enabled = False
@@ -332,6 +338,7 @@ Public Class DegreeDayRoute
     Private Sub Insert()
         Dim intMaxDegreeDay As Integer
         Dim intMinDegreeDay As Integer
+        blnInsertDone = False
        
         Try
             If radSelectTanksToInclude.SelectedIndex = 0 Then
@@ -464,6 +471,8 @@ Public Class DegreeDayRoute
                 dtRouteView = dsData.Tables("dsGetRouteView")
                 dsRouteViewMasterDetail = dsDat
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                WriteLog("Degree Day Route: Error Message:" & "" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
                 Me.Close()
             Finally
                 If Not dsData Is Nothing Then
@@ -471,6 +480,7 @@ Public Class DegreeDayRoute
                 End If
             End Try
             ' View Route appears only once Save has reached this point.
+            blnInsertDone = True
             btnViewRoute.Visibility = BarItemVisibility.Always
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -750,7 +760,7 @@ Public Class DegreeDayRoute
         If rowIndex = 0 Then
             Me.GridView1.GetDataRow(rowIndex).Item("Select") = True
         End If
-        btnEndRouteSelection.PerformClick()
+        If Control.MouseButtons = Windows.Forms.MouseButtons.None Then btnEndRouteSelection.PerformClick()
     End Sub
 
     Sub OpenFile()
