@@ -291,8 +291,7 @@ Public Class DegreeDayRouteViewPrint
                     dsRoute.Tables.Add(dt)
 
                 End If
-                ' The send below runs even when there are no rows, and it uses whatever
-                ' invoice.prn is already on disk.
+                ' The file is built and sent only when there are rows.
                 If dsRoute.Tables("tblRoutePrint").Rows.Count > 0 Then
 
                     '''''create file for printing in ROUTE LIST
@@ -397,7 +396,7 @@ Public Class DegreeDayRouteViewPrint
                         oWrite.WriteLine(strInvoice)
 
                         If intPageCounter > 55 Then
-                            If row <= dsRoute.Tables("tblRoutePrint").Rows.Count - 1 Then ''''new page
+                            If row < dsRoute.Tables("tblRoutePrint").Rows.Count - 1 Then ''''new page
                                 ''''create another page
                                 intPage = intPage + 1
                                 ' A form feed ends the page before the next header.
@@ -437,14 +436,14 @@ Public Class DegreeDayRouteViewPrint
                     oWrite.WriteLine(Chr(26))
                     ' The file is closed before it is sent, so it is flushed and not locked.
                     oWrite.Close()
-                End If
 
-                ' MeterType 2 goes through the meter interface, and any other value goes to the
-                ' raw printer.
-                If Not objConfiguration.MeterType = 2 Then
-                    clsRawPrint.SendFileToPrinter(objConfiguration.PrinterName, Application.StartupPath & "\invoice.prn")
-                Else
-                    clsMeterInterface.ProcessMeterPrint(Application.StartupPath & "\invoice.prn", objConfiguration.PrintExtraLCCharacter.Trim)
+                    ' MeterType 2 goes through the meter interface, and any other value goes to the
+                    ' raw printer.
+                    If Not objConfiguration.MeterType = 2 Then
+                        clsRawPrint.SendFileToPrinter(objConfiguration.PrinterName, Application.StartupPath & "\invoice.prn")
+                    Else
+                        clsMeterInterface.ProcessMeterPrint(Application.StartupPath & "\invoice.prn", objConfiguration.PrintExtraLCCharacter.Trim)
+                    End If
                 End If
             End If
         Catch Ex As Exception
