@@ -30,6 +30,10 @@ Public Class Download
                     ' Allocate a 1k buffer.
                     Dim buffer As Byte() = New Byte(1023) {}
 
+                    ' Total size reported by the server.
+                    Dim totalBytes As Long = response.ContentLength
+                    If totalBytes <= 0 Then totalBytes = 42160128
+
                     ' Simple do/while loop to read from stream until no bytes are returned.
                     Do
                         ' Read data (up to 1k) from the stream.
@@ -42,7 +46,7 @@ Public Class Download
                         bytesProcessed = bytesProcessed + count
 
                         ' Calculate the total percentage complete.
-                        Dim ipercentage As Integer = CInt(bytesProcessed / 42160128 * 100) 'Convert to integer
+                        Dim ipercentage As Integer = CInt(bytesProcessed / totalBytes * 100) 'Convert to integer
 
                         Application.DoEvents()
 
@@ -70,6 +74,7 @@ Public Class Download
             End If
 
         Catch ex As Exception
+            bytesProcessed = 0
             WriteLog("Download: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         Finally
             If response IsNot Nothing Then response.Close()
@@ -80,7 +85,7 @@ Public Class Download
     End Function
     Dim precomp As Decimal
     Dim bol As Boolean = False
-    Private Sub Download_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Download_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ProgressBarControl1.Properties.Minimum = 1
         ProgressBarControl1.Properties.Maximum = ProgressBarControl1.Properties.Minimum = 1
         ProgressBarControl1.Properties.Maximum = 100
