@@ -79,13 +79,12 @@ Partial Public Class ET2000TSDataSet3
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
-        If (Me.IsBinarySerialized(Nothing, Nothing) = true) Then
-            Me.InitVars(false)
-            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
-            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.ExcludeSchema) Then
+            Me.ReadXml(reader)
+            Me.InitVars
             Return
         End If
+        Me.Reset
         Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
         ds.ReadXml(reader)
         If (Not (ds.Tables("tblViewTempTs1")) Is Nothing) Then
