@@ -38,6 +38,9 @@ Partial Public Class ET2000TSDataSetDaily
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("GetDelDocPrintDetailxr")) Is Nothing) Then
+                MyBase.Tables.Add(New GetDelDocPrintDetailxrDataTable(ds.Tables("GetDelDocPrintDetailxr")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -123,6 +126,9 @@ Partial Public Class ET2000TSDataSetDaily
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
+            If (Not (ds.Tables("GetDelDocPrintDetailxr")) Is Nothing) Then
+                MyBase.Tables.Add(New GetDelDocPrintDetailxrDataTable(ds.Tables("GetDelDocPrintDetailxr")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
