@@ -414,9 +414,10 @@ Public Class EditFavoriteItem
 
             ' The lookup result is read from objConfiguration rather than from objLookup.
             If objConfiguration.ListItemSelected = True Then
+                boolRecordFound = False
                 For i As Integer = 0 To dsEditFavoriteItems.Tables("tblFavoriteItems").Rows.Count - 1
-                    ' boolRecordFound is a form field. This loop sets it only when the list has at
-                    ' least one row; otherwise it keeps its value from the previous add.
+                    ' boolRecordFound is a form field. It is cleared before this loop, so an empty
+                    ' list leaves it False.
                     If dsEditFavoriteItems.Tables("tblFavoriteItems").Rows(i).Item("chrItemID") = objConfiguration.ListReturnValue Then
                         boolRecordFound = True
                         Exit For
@@ -474,6 +475,8 @@ Public Class EditFavoriteItem
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Edit Favorite Items: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
