@@ -28,6 +28,8 @@ Public Class EditProductCodes
     Dim strMeterNo As String
     Dim dtMeterNo As New DataTable
     Dim strDescription As String = ""
+    Dim boolItemsLoaded As Boolean = False
+    Dim boolUpdateFailed As Boolean = False
     Private Sub GetMeterNo()
         Try
             ' Zero meters gives an empty meter number. Any count other than 0, 1 or 2 leaves
@@ -170,6 +172,7 @@ Public Class EditProductCodes
             ' row there, is swallowed by the empty Catch.
             If e.KeyCode = Keys.Up Then
                 Dim intCurrentRow As Integer = grvSubstitute.FocusedRowHandle - 1
+                ResetData()
                 If grvSubstitute.FocusedRowHandle = 0 Then
                 Else
                     txtProductCode.Text = grvSubstitute.GetRowCellValue(intCurrentRow, "Meter_Product_Code")
@@ -239,6 +242,7 @@ Public Class EditProductCodes
                 CreateProducttable()
                 MessageBox.Show("There is no items found in the list. Please add an item.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 LoadItems()
+                If Not boolItemsLoaded Then Exit Sub
                 objLookUp.LookupDataTable = dsMeterCode.Tables("tblGetItems")
                 objLookUp.DisplayMember = "Display-Item Description"
                 objLookUp.ValueMember = "initm"
@@ -281,6 +285,7 @@ Public Class EditProductCodes
 
     Private Sub LoadItems()
         Try
+            boolItemsLoaded = False
 
             strDriverId = Startup.objConfiguration.DriverID
             strLowestFuelID = Startup.objConfiguration.LowestFuelID
@@ -313,11 +318,12 @@ Public Class EditProductCodes
             End If
             If dsMeterCode.Tables("tblGetItems").Rows.Count = 0 Then
                 MessageBox.Show("There are no records in the item inventory table. Invoice processing cannot continue. Please contact your central office to be sure the inventory table was included in the last update.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Exit Sub leaves only this method. Both callers still go on to set up and show
-                ' the item lookup with the empty table.
+                ' Exit Sub leaves only this method. Both callers check boolItemsLoaded and stop
+                ' before showing the item lookup.
                 Me.Close()
                 Exit Sub
             End If
+            boolItemsLoaded = True
         Catch ex As Exception
             MessageBox.Show("There was an error loading items.. ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Edit Product Prices: Error Message:" & ex.Message + "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
@@ -329,6 +335,7 @@ Public Class EditProductCodes
         Try
             lblItemNumber.Focus()
             LoadItems()
+            If Not boolItemsLoaded Then Exit Sub
             objLookUp.LookupDataTable = dsMeterCode.Tables("tblGetItems")
             objLookUp.DisplayMember = "Display-Item Description"
             objLookUp.ValueMember = "initm"
@@ -399,9 +406,10 @@ Public Class EditProductCodes
 
             ' ResetData first copies the code box into its matching row, since focus can still be
             ' in the box when Save is pressed. UpdateData then sends every row. Both catch their
-            ' own errors, so the form closes even when a write failed.
+            ' own errors. If a write failed the form stays open.
             ResetData()
             UpdateData()
+            If boolUpdateFailed Then Exit Sub
             Me.Close()
 
 
@@ -513,6 +521,7 @@ Public Class EditProductCodes
 
     Private Sub UpdateData()
         Try
+            boolUpdateFailed = False
             For intCounter = 0 To dsMeterCode.Tables("tblmeterProducts").Rows.Count - 1
                 ' There is one call per row, for every row, whether changed or not. The loop stops
                 ' at the first failure, and later rows are not sent. The log gets the fixed
@@ -522,6 +531,7 @@ Public Class EditProductCodes
                 End If
             Next
         Catch ex As Exception
+            boolUpdateFailed = True
             MessageBox.Show("There was an error updating data. ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Edit Product Prices: Error Message:" & ex.Message + "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         End Try
@@ -681,7 +691,7 @@ Public Class EditProductCodes
                 Do Until intDeleteRow = dsMeterCode.Tables("tblmeterProducts").Rows.Count
                     intDeleteDetailRow = 0
                     Do Until intDeleteDetailRow = dsMeterCode.Tables("tblmeterProducts").Rows.Count
-                        If Trim(dsMeterCode.Tables("tblmeterProducts").Rows(intDeleteDetailRow).Item("Inv_Item")) = strProductItem Then
+                        If Trim(dsMeterCode.Tables("tblmeterProducts").Rows(intDeleteDetailRow).Item("Inv_Item")) = Trim(strProductItem) Then
                             If dsMeterCode.Tables("tblmeterProducts").Rows(intDeleteDetailRow).Item("Meter#") = intMeterNumber Then
                                 dsMeterCode.Tables("tblmeterProducts").Rows(intDeleteDetailRow).Delete()
                                 ' AcceptChanges physically removes the deleted row, so the same
