@@ -19,21 +19,25 @@ Public Class ImageOverlay
 
         'Add any initialization after the InitializeComponent() call.
         If System.IO.File.Exists(Application.StartupPath & "\Image\CompanyNameAddress.jpg") Then
-            Dim b As Bitmap = New Bitmap(Image.FromFile(Application.StartupPath & "\Image\CompanyNameAddress.jpg"))
-            ' The stream stays open because an image read with Image.FromStream needs its stream
-            ' for its lifetime.
-            Dim ms As New MemoryStream
-            b.Save(ms, Imaging.ImageFormat.Jpeg)
-            XrPictureBox1.Image = Image.FromStream(ms)
+            Using src As Image = Image.FromFile(Application.StartupPath & "\Image\CompanyNameAddress.jpg"), b As Bitmap = New Bitmap(src)
+                ' The stream stays open because an image read with Image.FromStream needs its stream
+                ' for its lifetime.
+                Dim ms As New MemoryStream
+                b.Save(ms, Imaging.ImageFormat.Jpeg)
+                XrPictureBox1.Image = Image.FromStream(ms)
+            End Using
         ElseIf System.IO.File.Exists(Application.StartupPath & "\Image\CompanyNameAddress.png") Then
             Dim stream As FileStream = New FileStream(Application.StartupPath & "\Image\CompanyNameAddress.png", FileMode.Open, FileAccess.Read)
-            XrPictureBox1.Image = System.Drawing.Image.FromStream(stream)
+            Using src As Image = System.Drawing.Image.FromStream(stream)
+                XrPictureBox1.Image = New Bitmap(src)
+            End Using
             stream.Dispose()
         ElseIf System.IO.File.Exists(Application.StartupPath & "\Image\CompanyNameAddress.jpeg") Then
-            Dim b As Bitmap = New Bitmap(Image.FromFile(Application.StartupPath & "\Image\CompanyNameAddress.jpeg"))
-            Dim ms As New MemoryStream
-            b.Save(ms, Imaging.ImageFormat.Jpeg)
-            XrPictureBox1.Image = Image.FromStream(ms)
+            Using src As Image = Image.FromFile(Application.StartupPath & "\Image\CompanyNameAddress.jpeg"), b As Bitmap = New Bitmap(src)
+                Dim ms As New MemoryStream
+                b.Save(ms, Imaging.ImageFormat.Jpeg)
+                XrPictureBox1.Image = Image.FromStream(ms)
+            End Using
 
         End If
 
