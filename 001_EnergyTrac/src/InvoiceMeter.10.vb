@@ -308,7 +308,7 @@ Partial Public Class InvoiceMeter
                     ' ends the routine through the outer Catch.
                     If strECountMeter1Preset.Trim() <> "" AndAlso CInt(strECountMeter1Preset.Trim()) <> 0 Then
 
-                        strECountMeter1Preset.Replace(".", "")
+                        strECountMeter1Preset = strECountMeter1Preset.Replace(".", "")
 
                         strECountMeter1Preset.PadLeft(5, "0"c)
 
@@ -390,9 +390,8 @@ Partial Public Class InvoiceMeter
                             WriteLog(Now & ": Meter1: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
                             ' E is accepted on the first character of the trimmed reply alone. An
-                            ' empty reply makes Substring throw, which leaves both the retry loop
-                            ' and the routine through the outer Catch.
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            ' empty reply counts as not accepted, so the command is sent again.
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter1: E command did not accept. trying again to send the command")
 
@@ -554,7 +553,7 @@ Partial Public Class InvoiceMeter
 
                     If strECountMeter2Preset.Trim() <> "" AndAlso CInt(strECountMeter2Preset.Trim()) <> 0 Then
 
-                        strECountMeter2Preset.Replace(".", "")
+                        strECountMeter2Preset = strECountMeter2Preset.Replace(".", "")
 
                         strECountMeter2Preset.PadLeft(5, "0"c)
 
@@ -610,8 +609,8 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            ' Same first-character acceptance test as for meter 1, with the same
-                            ' exception on an empty reply.
+                            ' Same first-character acceptance test as for meter 1; here an empty
+                            ' reply makes Substring throw.
                             If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
 
                                 WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
@@ -1788,9 +1787,9 @@ Partial Public Class InvoiceMeter
                                 CloseFile()
 
                                 ' T is accepted on the first character only, like E. The reply is
-                                ' parsed below even when the retries ran out, so the fields then
-                                ' come from the last reply received.
-                                If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "T" Then
+                                ' parsed below only when it was accepted; otherwise the fields
+                                ' stay empty.
+                                If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
 
                                     WriteLog(Now & ": Meter1: T command did not accept. trying again to send the command")
 
@@ -1814,6 +1813,7 @@ Partial Public Class InvoiceMeter
                             ' net totalizer 71-80. The reply needs at least 80 characters for
                             ' every field to be filled. Mid does not throw on a short reply;
                             ' fields past its end come back shorter or empty.
+                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
                             clsMeterInterface.strStartTime1 = Mid(clsMeterInterface.strReturnValue, 2, 12)
 
                             clsMeterInterface.strEndTime1 = Mid(clsMeterInterface.strReturnValue, 13, 12)
@@ -1832,6 +1832,7 @@ Partial Public Class InvoiceMeter
 
                             clsMeterInterface.strNetTotalizer1 = Mid(clsMeterInterface.strReturnValue, 71, 10)
 
+                            End If
 
                             WriteLog(Now & "Meter1 Data" & Space(5) & "Start Time: " & clsMeterInterface.strStartTime1 & Space(5) & "End Time:" & clsMeterInterface.strEndTime1 _
                             & Space(5) & "Truck No: " & clsMeterInterface.strTruckNumber1 & Space(5) & "Driver No:" & clsMeterInterface.strDriverNumber1)
@@ -1987,9 +1988,9 @@ Partial Public Class InvoiceMeter
 
                             clsMeterInterface.strProductCode2 = Mid(clsMeterInterface.strReturnValue, 25, 4)
 
-                            clsMeterInterface.strTruckNumber1 = Mid(clsMeterInterface.strReturnValue, 29, 6)
+                            clsMeterInterface.strTruckNumber2 = Mid(clsMeterInterface.strReturnValue, 29, 6)
 
-                            clsMeterInterface.strDriverNumber1 = Mid(clsMeterInterface.strReturnValue, 35, 6)
+                            clsMeterInterface.strDriverNumber2 = Mid(clsMeterInterface.strReturnValue, 35, 6)
 
                             clsMeterInterface.strSaleNumber2 = Mid(clsMeterInterface.strReturnValue, 41, 10)
 
@@ -2258,9 +2259,9 @@ Partial Public Class InvoiceMeter
 
                             clsMeterInterface.strProductCode2 = Mid(clsMeterInterface.strReturnValue, 25, 4)
 
-                            clsMeterInterface.strTruckNumber1 = Mid(clsMeterInterface.strReturnValue, 29, 6)
+                            clsMeterInterface.strTruckNumber2 = Mid(clsMeterInterface.strReturnValue, 29, 6)
 
-                            clsMeterInterface.strDriverNumber1 = Mid(clsMeterInterface.strReturnValue, 35, 6)
+                            clsMeterInterface.strDriverNumber2 = Mid(clsMeterInterface.strReturnValue, 35, 6)
 
                             clsMeterInterface.strSaleNumber2 = Mid(clsMeterInterface.strReturnValue, 41, 10)
 
