@@ -55,7 +55,7 @@ Partial Public Class InvoiceMeter
                     Else
                         ' Later rows store the change from the previous row's reading, not the
                         ' reading itself. For example, readings 100 and 250 give "~100.0~150.0".
-                        dblChangeInReading = arrECountMeterReading1(intMeterIndex, 1) - CDbl(arrECountMeterReading1(intMeterIndex - 1, 1))
+                        dblChangeInReading = arrECountMeterReading1(intMeterIndex, 1) - If(arrECountMeterReading1(intMeterIndex - 1, 1) = "", 0.0, CDbl(arrECountMeterReading1(intMeterIndex - 1, 1)))
                         strRound = FormatNumber(dblChangeInReading, 1, TriState.False, TriState.False, TriState.False)
                         intGallons = intGallons + CInt(arrECountMeterReading1(intMeterIndex, 1))
                     End If
@@ -138,7 +138,7 @@ Partial Public Class InvoiceMeter
             If clsMeterInterface.strDriverNumber1.Trim <> "" Then
                 strMeterBlock(1) = strMeterBlock(1).Trim & " " & "DRIVER# " & clsMeterInterface.strDriverNumber1.Trim
             Else
-                strMeterBlock(1) = "DRIVER# " & Startup.objConfiguration.DriverID
+                strMeterBlock(1) = (strMeterBlock(1).Trim & " DRIVER# ").TrimStart & Startup.objConfiguration.DriverID
             End If
 
             ' Hour and minute are not zero-padded here, so 9:05 prints as "9:5". The stored record
@@ -147,7 +147,7 @@ Partial Public Class InvoiceMeter
 
             strMeterBlock(4) = ""
 
-            If Not clsMeterInterface.strMeterReading1 Is Nothing And clsMeterInterface.strMeterReading1.Trim <> "" Then
+            If Not clsMeterInterface.strMeterReading1 Is Nothing AndAlso clsMeterInterface.strMeterReading1.Trim <> "" Then
                 ' A reading of zero leaves the gallon and product lines for this meter empty.
                 If CInt(clsMeterInterface.strMeterReading1) > 0 Then
                     strMeterBlock(5) = "GALLONS START 1       0.0"
@@ -209,7 +209,7 @@ Partial Public Class InvoiceMeter
                 strReading1 = 0
             End If
 
-            If Not clsMeterInterface.strMeterReading2 Is Nothing And clsMeterInterface.strMeterReading2.Trim <> "" Then
+            If Not clsMeterInterface.strMeterReading2 Is Nothing AndAlso clsMeterInterface.strMeterReading2.Trim <> "" Then
                 If CInt(clsMeterInterface.strMeterReading2) > 0 Then
                     strMeterBlock(11) = "GALLONS START 2       0.0"
                     strMeterBlock(12) = "GALLONS FINISH. " & clsMeterInterface.strMeterReading2.Trim
