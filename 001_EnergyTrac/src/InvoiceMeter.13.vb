@@ -330,7 +330,7 @@ Partial Public Class InvoiceMeter
                 PollCommDevice(MSComm1)
                 WriteLog(DateTime.Now & ": Meter: P command Results " & Convert.ToString(strReturnValue))
                 If strReturnValue.Trim() <> "" Then
-                    If strReturnValue.Trim().Length = 200 And Convert.ToString(strReturnValue).Trim().Substring(0, 1) <> "P" And Convert.ToString(strReturnValue).Trim().Substring(199, 1) <> "|" Then
+                    If strReturnValue.Trim().Length <> 200 OrElse Convert.ToString(strReturnValue).Trim().Substring(0, 1) <> "P" OrElse Convert.ToString(strReturnValue).Trim().Substring(199, 1) <> "|" Then
                         WriteLog(DateTime.Now & ": Meter: P command did not accept. trying again to send the command")
                     Else
                         Exit While
@@ -338,9 +338,9 @@ Partial Public Class InvoiceMeter
                 Else
                     WriteLog(DateTime.Now & ": Meter: P command did not accept. trying again to send the command")
                 End If
-                ' Every path reaches Exit While during the first pass, so the P command is sent
-                ' only once and the counter is never incremented.
-                Exit While
+                ' A rejected or empty reply leads to another pass, and the counter limits the
+                ' number of tries.
+                intSendingCommand = intSendingCommand + 1
             End While
             intSendingCommand = 0
             intMeterTypeEcount = 0
