@@ -76,6 +76,11 @@ Partial Public Class InvoiceMeter
             intSendingCommand = 0
             intMeterTypeEcount = 0
         Catch ex As Exception
+            intSendingCommand = 0
+            intMeterTypeEcount = 0
+            MessageBox.Show("X Command: " & ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog(Date.Now & ":" & ex.Message)
+            CloseFile()
         End Try
     End Sub
     ''' <summary>
@@ -132,6 +137,11 @@ Partial Public Class InvoiceMeter
             intSendingCommand = 0
             intMeterTypeEcount = 0
         Catch ex As Exception
+            intSendingCommand = 0
+            intMeterTypeEcount = 0
+            MessageBox.Show("T Command: " & ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog(Date.Now & ":" & ex.Message)
+            CloseFile()
         End Try
     End Sub
     ''' <summary>
@@ -275,6 +285,11 @@ Partial Public Class InvoiceMeter
             clsMeterInterface.boolStatusRequest = False
             intMeterTypeEcount = 0
         Catch ex As Exception
+            clsMeterInterface.boolStatusRequest = False
+            intMeterTypeEcount = 0
+            MessageBox.Show("Status: " & ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            WriteLog(Date.Now & ":" & ex.Message)
+            CloseFile()
         End Try
     End Sub
 End Class
