@@ -22,10 +22,15 @@ Partial Public Class InvoiceMeter
                 ' CInt throws on a non-numeric preset. That jumps to the outer Catch, so nothing
                 ' is sent to this meter and only the log records it.
                 If strPresetValue.Trim <> "" AndAlso CInt(strPresetValue.Trim) <> 0 Then
-                    strPresetValue.Replace(".", "")
+                    strPresetValue = strPresetValue.Replace(".", "")
                     strPresetValue.PadLeft(5, "0")
-                    boolMeter1PresetReached = False
-                    boolMeter1Preset = True
+                    If intMeterTypeEcount = 1 Then
+                        boolMeter1PresetReached = False
+                        boolMeter1Preset = True
+                    Else
+                        boolMeter2PresetReached = False
+                        boolMeter2Preset = True
+                    End If
                     If intMeterTypeEcount = 1 Then
                         ' A failed product-code lookup throws to the outer Catch, and the meter
                         ' gets no preset. In the zero-preset loops below, the same failure is
@@ -39,8 +44,8 @@ Partial Public Class InvoiceMeter
                         If ValidateProductCode() Then
                             ' The layout is E, a 2-digit product code, a 5-digit preset, then
                             ' "101". For example, product "7" with preset "250" gives
-                            ' "E0700250101". Padding happens here because the Replace and PadLeft
-                            ' results above are never assigned.
+                            ' "E0700250101". Padding happens here because the PadLeft result
+                            ' above is never assigned.
                             strEcountEcmd = "E" & strProductcode.Trim.PadLeft(2, "0") & strPresetValue.Trim.PadLeft(5, "0") & "101"
                         Else
                             ' When ValidateProductCode rejects the code, product 01 is sent in its
@@ -118,9 +123,8 @@ Partial Public Class InvoiceMeter
                         End If
                         intSendingCommand = intSendingCommand + 1
                         ' The prompt appears after the fifth failed attempt. Yes resets the
-                        ' counter for five more attempts. No clears the meter's use flag, but the
-                        ' loop still makes one more attempt, and the counter then reaches 6 and
-                        ' ends the loop.
+                        ' counter for five more attempts. No clears the meter's use flag and ends
+                        ' the loop.
                         If intSendingCommand = 5 Then
                             If intInput = 2 Then
                                 If MessageBox.Show("Preset did not accept for meter 1. Do you want to try again?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
@@ -129,6 +133,7 @@ Partial Public Class InvoiceMeter
                                 Else
                                     Application.DoEvents()
                                     boolUseMeter1 = False
+                                    Exit While
                                 End If
                             Else
                                 If MessageBox.Show("Preset did not accept for meter 2. Do you want to try again?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
@@ -137,6 +142,7 @@ Partial Public Class InvoiceMeter
                                 Else
                                     Application.DoEvents()
                                     boolUseMeter2 = False
+                                    Exit While
                                 End If
                             End If
                         End If
