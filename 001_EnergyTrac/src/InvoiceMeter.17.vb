@@ -152,26 +152,29 @@ Partial Public Class InvoiceMeter
     End Sub
 
     ''' <summary>
-    ''' Both meters write into txtGasolineSummary whatever intmeterNo is. CByte throws for numbers
+    ''' Meter 2 writes into txtDistillateSummary, any other meter into txtGasolineSummary. CByte throws for numbers
     ''' outside 0-255, and the catch then leaves the text unchanged.
     ''' </summary>
     Private Sub MeterScreenTextBoxDisplay(ByVal intmeterNo As Integer)
+        Dim txtTarget As Control = txtGasolineSummary
+        If intmeterNo = 2 Then txtTarget = txtDistillateSummary
         Try
             ' Val reads the leading digits and gives 0 for text that is not numeric, so a zero or
             ' non-numeric net amount falls back to gross. Amounts are divided by 10, e.g. "1234"
             ' shows as 123.4.
             If Val(clsMeterInterface.GetMeterNetAmount(CByte(intmeterNo))) / 10 <> 0 Then
                 ' Str puts a leading space before positive numbers, e.g. " 123.4".
-                txtGasolineSummary.Text = Str(Val(clsMeterInterface.GetMeterNetAmount(CByte(intmeterNo))) / 10)
+                txtTarget.Text = Str(Val(clsMeterInterface.GetMeterNetAmount(CByte(intmeterNo))) / 10)
             Else
-                txtGasolineSummary.Text = Str(Val(clsMeterInterface.GetMeterGrossAmount(CByte(intmeterNo))) / 10)
+                txtTarget.Text = Str(Val(clsMeterInterface.GetMeterGrossAmount(CByte(intmeterNo))) / 10)
             End If
 
             ' Repaints at once rather than waiting for the next message loop pass.
-            txtGasolineSummary.Refresh()
+            txtTarget.Refresh()
 
 
         Catch ex As Exception
+            WriteLog(ex.Message)
         End Try
     End Sub
 
