@@ -61,7 +61,7 @@ Partial Public Class InvoiceMeter
                             intTotal += 0
                         Else
                             ' The rise is taken against the previous row of the same column.
-                            intCnt = CDbl(arrMeterReading1(intCount, 1)) - CInt(arrMeterReading1(intCount - 1, 1))
+                            intCnt = CDbl(arrMeterReading1(intCount, 1)) - If(arrMeterReading1(intCount - 1, 1) = "", 0, CInt(arrMeterReading1(intCount - 1, 1)))
                             strVal = FormatNumber((intCnt) / 10, 1, TriState.False, TriState.False, TriState.False)
                             intTotal += CInt(arrMeterReading1(intCount, 1))
                         End If
