@@ -83,7 +83,7 @@ Partial Public Class InvoiceMeter
                 End If
 
                 ' DateAndTime.Timer counts seconds since midnight.
-                If (DateAndTime.Timer > dblStartTime + 300) Then
+                If ((DateAndTime.Timer - dblStartTime + 86400) Mod 86400 > 300) Then
                     intStatus = 1
                     Exit Do
                 End If
@@ -126,6 +126,8 @@ Partial Public Class InvoiceMeter
 
             ProcessSmartLinkMeterBlock(comport)
         Catch ex As Exception
+            WriteLog(ex.Message)
+            MessageBox.Show("There was a problem with meter communications: " & ex.Message, "Error!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -337,8 +339,8 @@ Partial Public Class InvoiceMeter
                                                                CheckLastTransferNumber(), 0, CDbl(strSmartLinkReading2), CDbl(strSmartLinkTotalizer2),
                                                                Mid(Trim(strMeter2Item), 1, 10),
                                                                Hour(Now).ToString.Trim.PadLeft(2, "0"c) & ":" & Minute(Now).ToString.Trim.PadLeft(2, "0"c), "", strErrMsg) Then
-                        ' A failed insert throws into the catch below, which only logs it.
-                        ' Me.Close is then skipped and the form stays open.
+                        ' A failed insert throws into the catch below, which logs it, tells the
+                        ' user and closes the form.
                         Throw New Exception(strErrMsg)
                     End If
                 ElseIf Startup.objConfiguration.MeterTypeInvoiceOrTransfer = "LFT" Then
@@ -375,6 +377,8 @@ Partial Public Class InvoiceMeter
             Me.Close()
         Catch ex As Exception
             WriteLog(ex.Message)
+            MessageBox.Show("The meter record was not saved: " & ex.Message, "Error!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+            Me.Close()
         End Try
     End Sub
 #End Region
