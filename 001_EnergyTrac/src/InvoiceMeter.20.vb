@@ -17,9 +17,10 @@ Partial Public Class InvoiceMeter
         Dim DeliveryStatus As Integer
         Dim GotMeterData As Boolean
         Dim FoundIt As Boolean
+        Dim FoundIt2 As Boolean
         ' Rows 0 to 100 hold one snapshot each, with column 1 as gross and column 2 as net, both
         ' as the raw strings the meter returns. Column 0 is never written. A 102nd row would index
-        ' past 100, throw, and end in the outer Catch, which only logs the error.
+        ' past 100, throw, and end in the outer Catch, which closes the meter and the form.
         Dim MeterBlockGasoline(100, 2) As String
         Dim MeterBlockDistillate(100, 2) As String
 
@@ -237,8 +238,7 @@ Partial Public Class InvoiceMeter
                         End If
 
                         ' GetSwitchStatus(2) has no local Try here, so an exception goes to the
-                        ' outer Catch, which logs it and leaves the method without closing the
-                        ' form.
+                        ' outer Catch, which logs it, closes the meter and closes the form.
                         CheckSwitch2 = GetSwitchStatus(2)
                         If CheckSwitch2 = 999 Then
                             MessageBox.Show("A fatal error has occurred during the switch position check and processing cannot continue. (Meter #2) You will have to enter the meter reading in the invoice.", "Fatal Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -309,7 +309,7 @@ Partial Public Class InvoiceMeter
                 boolPrintCheck2 = False 'reset print flag
 
                 ' In the two-meter loop, boolPrintCheck arms meter 1 and boolPrintCheck2 arms
-                ' meter 2, but FoundIt is shared. Position 1 on either meter clears it for both.
+                ' meter 2, and FoundIt and FoundIt2 limit each meter's position-2 snapshots.
                 If boolUseMeter1 = True And boolUseMeter2 = True Then
 
                     SetScreenDisplayLcr()
@@ -408,11 +408,11 @@ Partial Public Class InvoiceMeter
                         ElseIf CheckSwitch2 = 1 Then
                             boolPrintCheck2 = True 'set print flag for switch handling
                             boolInterrupt = False
-                            FoundIt = False
+                            FoundIt2 = False
                             lblMessage.Text = "Delivery in Progress....."
                             System.Windows.Forms.Application.DoEvents()
                         ElseIf CheckSwitch2 = 2 And boolPrintCheck2 = True Then
-                            If FoundIt = False Then
+                            If FoundIt2 = False Then
                                 If CheckCounterDistillate = 0 And (MeterBlockDistillate(0, 1) = "" And MeterBlockDistillate(0, 2) = "") Then
                                     MeterBlockDistillate(0, 1) = clsMeterInterface.GetMeterGrossAmount(2)
                                     MeterBlockDistillate(0, 2) = clsMeterInterface.GetMeterNetAmount(2)
@@ -423,7 +423,7 @@ Partial Public Class InvoiceMeter
                                     MeterBlockDistillate(CheckCounterDistillate, 2) = clsMeterInterface.GetMeterNetAmount(2)
                                     CheckCounterDistillate = CheckCounterDistillate + 1
                                 End If
-                                FoundIt = True
+                                FoundIt2 = True
                             End If
                         ElseIf CheckSwitch2 = 3 And boolPrintCheck2 = True Then
                             If CheckCounterDistillate > 0 Then
@@ -503,9 +503,19 @@ Partial Public Class InvoiceMeter
             Exit Sub
 
         Catch ex As Exception
-            ' Errors that reach here are only logged. The meter connection is not closed and the
-            ' form stays open.
+            ' Errors that reach here are logged, the meter connection is closed and the form
+            ' closes without processing any readings.
             WriteLog("Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
+            MessageBox.Show("An error has occurred during the meter operation and processing cannot continue. You will have to enter the meter reading in the invoice.", "Fatal Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            clsMeterInterface.MeterBlock = Nothing
+            clsMeterInterface.MeterValues = Nothing
+            WriteLastUsed()
+            Try
+                bytReturnStatus = clsMeterInterface.LCP02Close()
+            Catch ex2 As Exception
+                WriteLog("Error Message:" + ex2.Message + "Error Description :" + ex2.StackTrace + " Line No: " + FindLineNumber(ex2))
+            End Try
+            Me.Close()
         End Try
 
     End Sub
