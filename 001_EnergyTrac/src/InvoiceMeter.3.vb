@@ -184,8 +184,8 @@ LookForItem:
                             objLookUp.FormText = "Item Selection"
                             objLookUp.MultiSelectionMode = False
                             For intCount1 = 0 To dsInterface.Tables("tblGetItems").Rows.Count - 1
-                                If Trim(dsInterface.Tables("tblGetItems").Rows(0).ToString) = Startup.objConfiguration.Meter1LastUsed Then
-                                    intCount1 = objLookUp.GridSelectedIndex
+                                If Trim(dsInterface.Tables("tblGetItems").Rows(intCount1)("initm").ToString) = Startup.objConfiguration.Meter1LastUsed Then
+                                    objLookUp.GridSelectedIndex = intCount1
                                     Exit For
                                 End If
                             Next
@@ -264,8 +264,8 @@ LookForItem2:
                         objLookUp.FormText = "Item Selection"
                         objLookUp.MultiSelectionMode = False
                         For intCount1 = 0 To dsInterface.Tables("tblGetItems").Rows.Count - 1
-                            If Trim(dsInterface.Tables("tblGetItems").Rows(0).ToString) = Startup.objConfiguration.Meter1LastUsed Then
-                                intCount1 = objLookUp.GridSelectedIndex
+                            If Trim(dsInterface.Tables("tblGetItems").Rows(intCount1)("initm").ToString) = Startup.objConfiguration.Meter1LastUsed Then
+                                objLookUp.GridSelectedIndex = intCount1
                                 Exit For
                             End If
                         Next
@@ -336,8 +336,8 @@ LookForItem1:
                     objLookUp.MultiSelectionMode = False
                     objLookUp.LookupDataTable = dsInterface.Tables("tblGetItems")
                     For intCount1 = 0 To dsInterface.Tables("tblGetItems").Rows.Count - 1
-                        If Trim(dsInterface.Tables("tblGetItems").Rows(0).ToString) = Startup.objConfiguration.Meter1LastUsed Then
-                            intCount1 = objLookUp.GridSelectedIndex
+                        If Trim(dsInterface.Tables("tblGetItems").Rows(intCount1)("initm").ToString) = Startup.objConfiguration.Meter1LastUsed Then
+                            objLookUp.GridSelectedIndex = intCount1
                             Exit For
                         End If
                     Next
