@@ -61,9 +61,10 @@ Partial Public Class InvoiceMeter
                             objLookUp.FormText = "Item Selection"
                             objLookUp.MultiSelectionMode = False
                             objLookUp.LookupDataTable = dsInterface.Tables("tblGetItems")
+                            objLookUp.GridSelectedIndex = 0
                             For intIndex = 0 To dsInterface.Tables("tblGetItems").Rows.Count - 1
-                                If Trim(dsInterface.Tables("tblGetItems").Rows(0).ToString) = objConfiguration.Meter1LastUsed Then
-                                    intIndex = objLookUp.GridSelectedIndex
+                                If Trim(dsInterface.Tables("tblGetItems").Rows(intIndex).Item("initm").ToString) = objConfiguration.Meter2LastUsed Then
+                                    objLookUp.GridSelectedIndex = intIndex
                                     Exit For
                                 End If
                             Next
@@ -157,9 +158,10 @@ Partial Public Class InvoiceMeter
                         objLookUp.FormText = "Item Selection"
                         objLookUp.MultiSelectionMode = False
                         objLookUp.LookupDataTable = dsInterface.Tables("tblGetItems")
+                        objLookUp.GridSelectedIndex = 0
                         For intIndex4 = 0 To dsInterface.Tables("tblGetItems").Rows.Count - 1
-                            If Trim(dsInterface.Tables("tblGetItems").Rows(0).ToString) = objConfiguration.Meter1LastUsed Then
-                                intIndex4 = objLookUp.GridSelectedIndex
+                            If Trim(dsInterface.Tables("tblGetItems").Rows(intIndex4).Item("initm").ToString) = objConfiguration.Meter2LastUsed Then
+                                objLookUp.GridSelectedIndex = intIndex4
                                 Exit For
                             End If
                         Next
