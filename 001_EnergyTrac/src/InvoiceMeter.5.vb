@@ -54,6 +54,7 @@ Partial Public Class InvoiceMeter
                     End If
                     WriteLastUsed()
                     Me.Close()
+                    Exit Sub
                 End If
                 WriteLog(Date.Now & " :no of decimals =" & objNumDecimals)
                 bytLCRNode = intMeterSelect
@@ -98,6 +99,7 @@ Partial Public Class InvoiceMeter
                     Me.Close()
 
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "Meter 1 preset sent: Preset Amt = " & strAF, "Error")
+                    Exit Sub
                 Else
 
                     'Removes Decimal
@@ -105,8 +107,8 @@ Partial Public Class InvoiceMeter
                     intX = InStr(strRtrnB, ".")
                     ' Builds the six-digit preset in hundredths for the type 1 register. A whole
                     ' number gets two zeros appended, so "25" becomes "002500". With a point, the
-                    ' point is removed and one zero is appended, so "12.5" becomes "125" and then
-                    ' "001250".
+                    ' point is removed and the digits are padded to hundredths, so "12.5" becomes
+                    ' "125" and then "001250".
                     If intX = 0 Then
                         If Len(strRtrnB) = 4 Then
                             strBF = strRtrnB & "00"
@@ -134,6 +136,9 @@ Partial Public Class InvoiceMeter
                         End If
                         If Len(strRtrnB) = 1 Then
                             strBF = "0000" & strRtrnB & "0"
+                        End If
+                        If Len(strRtrnB) - intX = 1 Then
+                            strBF = "0" & Mid(strBF, 1, 5)
                         End If
                     End If
 
@@ -167,6 +172,7 @@ Partial Public Class InvoiceMeter
                     Me.Close()
 
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "Meter 1 preset sent: Preset Amt = " & strAF, "Error")
+                    Exit Sub
                 Else
                     ' Types 3 and 4 keep the preset in tenths with no padding, so "25" becomes
                     ' "250" and "12.5" becomes "125".
@@ -209,6 +215,7 @@ Partial Public Class InvoiceMeter
                     Me.Close()
 
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "Meter 1 preset sent: Preset Amt = " & strAF, "Error")
+                    Exit Sub
                 Else
                     intX = InStr(strRtrnB, ".") 'Removes Decimal
 
@@ -296,6 +303,7 @@ Partial Public Class InvoiceMeter
                             End If
                             WriteLastUsed()
                             Me.Close()
+                            Exit Sub
                         End If
                     End If
 
@@ -319,6 +327,7 @@ Partial Public Class InvoiceMeter
                             End If
                             WriteLastUsed()
                             Me.Close()
+                            Exit Sub
                         End If
                     Else
                         aMeterValue1 = CDec(txtDistillate.Text)
@@ -455,6 +464,7 @@ Partial Public Class InvoiceMeter
                             Else
                                 WriteLastUsed()
                                 Me.Close()
+                                Exit Sub
                             End If
                         Else
                             boolStartProcessing = True
@@ -489,6 +499,7 @@ Partial Public Class InvoiceMeter
                             Else
                                 WriteLastUsed()
                                 Me.Close()
+                                Exit Sub
                             End If
                         Else
                             boolStartProcessing = True
