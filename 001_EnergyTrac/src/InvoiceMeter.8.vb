@@ -444,7 +444,7 @@ Partial Public Class InvoiceMeter
                             If ttssh2 IsNot Nothing And ttssh2.Trim <> "" Then
                                 If CInt(ttssh2) = 0 Then
                                     ' A zero in byte 1 or byte 2 becomes empty so it adds no
-                                    ' leading digits to the reading.
+                                    ' leading digits, unless a non-empty byte 1 precedes byte 2.
                                     ttssh2 = ""
                                 Else
                                     ttssh2 = ttssh2.PadLeft(2, "0")
@@ -462,7 +462,9 @@ Partial Public Class InvoiceMeter
                             ' "34.5", byte 2 is prepended to give "1234.5", and the empty byte 1
                             ' adds nothing.
                             ssctt = ttshh1.Trim & "." & ttssh4.Trim
-                            If ttssh3.Trim <> "" Then
+                            If ttssh2.Trim <> "" Then
+                                ssctt = ttssh3.Trim.PadLeft(2, "0") & ssctt
+                            ElseIf ttssh3.Trim <> "" Then
                                 ssctt = CStr(CInt(ttssh3)).Trim & ssctt
                             End If
                             If ttssh2.Trim <> "" Then
