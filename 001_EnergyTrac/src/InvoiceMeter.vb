@@ -112,12 +112,12 @@ Partial Public Class InvoiceMeter
 ''' LoadLibraryA is aliased.
 ''' </summary>
 Public Declare Function GetProcAddress Lib "kernel32" ( _
-    ByVal hModule As Long, _
-    ByVal lpProcName As String) As Long
+    ByVal hModule As IntPtr, _
+    ByVal lpProcName As String) As IntPtr
 Public Declare Function LoadLibrary Lib "kernel32" Alias "LoadLibraryA" ( _
-    ByVal lpLibFileName As String) As Long
+    ByVal lpLibFileName As String) As IntPtr
 Public Declare Function FreeLibrary Lib "kernel32" ( _
-    ByVal hLibModule As Long) As Long
+    ByVal hLibModule As IntPtr) As Integer
 ''' <summary>
 ''' RtlMoveMemory copies correctly even when the source and destination overlap.
 ''' </summary>
