@@ -257,7 +257,9 @@ Partial Public Class InvoiceVoid
                     strFileName = Trim(Mid(strFileName, InStr(strFileName, "_", CompareMethod.Text) + 1))
 
                 Else
-
+                    If InStr(strFileName, " ", CompareMethod.Text) = 0 Then
+                        Continue For
+                    End If
                     strTicketNo = Trim(Mid(strFileName, 1, InStr(strFileName, " ", CompareMethod.Text) - 1))
                     strFileName = Trim(Mid(strFileName, InStr(strFileName, " ", CompareMethod.Text) + 1))
                 End If
