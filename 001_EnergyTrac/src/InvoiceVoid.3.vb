@@ -61,14 +61,16 @@ Partial Public Class InvoiceVoid
                     tempString = Replace(tempString, ".prn", "")
                 End If
                 ' The ticket number is the text before the first "_", or before the first space
-                ' when the name has no "_". A name with neither gives Mid a length of -1, which
-                ' throws and ends the whole listing in the Catch below.
+                ' when the name has no "_". A name with neither uses the whole name as the
+                ' ticket number.
                 If InStr(tempString, "_") > 0 Then
                     tempString01 = Trim(Mid(tempString, 1, InStr(tempString, "_") - 1))
                     tempString = Trim(Mid(tempString, InStr(tempString, "_") + 1))
-                Else
+                ElseIf InStr(tempString, " ") > 0 Then
                     tempString01 = Trim(Mid(tempString, 1, InStr(tempString, " ") - 1))
                     tempString = Trim(Mid(tempString, InStr(tempString, " ") + 1))
+                Else
+                    tempString01 = Trim(tempString)
                 End If
 
                 ' File names cannot hold "/", so dates are saved with "~" and turned back here.
@@ -215,9 +217,11 @@ Partial Public Class InvoiceVoid
                 If InStr(tempString, "_") > 0 Then
                     tempString01 = Trim(Mid(tempString, 1, InStr(tempString, "_") - 1))
                     tempString = Trim(Mid(tempString, InStr(tempString, "_") + 1))
-                Else
+                ElseIf InStr(tempString, " ") > 0 Then
                     tempString01 = Trim(Mid(tempString, 1, InStr(tempString, " ") - 1))
                     tempString = Trim(Mid(tempString, InStr(tempString, " ") + 1))
+                Else
+                    tempString01 = Trim(tempString)
                 End If
 
                 tempString = Replace(tempString, "~", "/")
