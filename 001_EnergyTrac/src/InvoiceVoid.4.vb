@@ -73,14 +73,15 @@ Partial Public Class InvoiceVoid
                     End If
                     Dim tickNo As String
                     ' The ticket number is the text before the first underscore, or before the
-                    ' first space when there is no underscore. A name with neither gives Mid a
-                    ' negative length, and that error ends the whole run.
+                    ' first space when there is no underscore. A name with neither is skipped.
                     If InStr(strFileName, "_") > 0 Then
                         tickNo = Trim(Mid(strFileName, 1, InStr(strFileName, "_") - 1))
                         strFileName = Trim(Mid(strFileName, InStr(strFileName, "_") + 1))
-                    Else
+                    ElseIf InStr(strFileName, " ") > 0 Then
                         tickNo = Trim(Mid(strFileName, 1, InStr(strFileName, " ") - 1))
                         strFileName = Trim(Mid(strFileName, InStr(strFileName, " ") + 1))
+                    Else
+                        Continue For
                     End If
                     Dim sDate As String
                     ' File names cannot hold "/", so dates are saved with "~" in its place. The
@@ -106,9 +107,9 @@ Partial Public Class InvoiceVoid
                         End If
                     End If
                 Next
-                ' The count is taken before the filter, so the list can come up empty when only
-                ' files of the other kind are in the folder.
-                If dsVoids.Tables("tblReprintBOL").Rows.Count > 0 Then
+                ' The count uses the same filter as the list, so files of the other kind alone
+                ' give the no-documents message.
+                If dsVoids.Tables("tblReprintBOL").Select("TicketDesc like '%Transfer%'").Length > 0 Then
                     dvVoids = dsVoids.Tables("tblReprintBOL").DefaultView
                     ' Only names containing "Transfer" are offered. The DataView LIKE match
                     ' ignores case by default.
@@ -152,11 +153,10 @@ Partial Public Class InvoiceVoid
                         For reprint As Integer = 0 To UBound(strReprints)
                             ' Text is appended here, so lines from earlier runs stay in the label.
                             lblVoidList.Text &= Microsoft.VisualBasic.Trim("Re-printing transfers - " & Microsoft.VisualBasic.Trim(strReprints(reprint))) & vbCrLf
-                            ' Every row in the whole table with the chosen number is printed, not
-                            ' only the filtered rows. Two files that share a ticket number both
-                            ' print.
+                            ' Only rows with the chosen number that also pass the listing filter
+                            ' are printed.
                             For ndx2 As Integer = 0 To dsVoids.Tables("tblReprintBOL").Rows.Count - 1
-                                If dsVoids.Tables("tblReprintBOL").Rows(ndx2)("ticket_no") = strReprints(reprint) Then
+                                If dsVoids.Tables("tblReprintBOL").Rows(ndx2)("ticket_no") = strReprints(reprint) AndAlso dsVoids.Tables("tblReprintBOL").Rows(ndx2)("TicketDesc") Like "*Transfer*" Then
                                     If dsVoids.Tables("tblReprintBOL").Rows(ndx2)("FileExtn") = "prn" Then
                                         ' MeterType 2 sends .prn files to the meter's printer
                                         ' along with the PrintExtraLCCharacter setting. Any other
@@ -235,13 +235,15 @@ Partial Public Class InvoiceVoid
                     End If
                     Dim tickNo As String
                     ' The ticket number is the text before the first underscore, or before the
-                    ' first space. A name with neither raises an error that ends the run.
+                    ' first space. A name with neither is skipped.
                     If InStr(strFileName, "_") > 0 Then
                         tickNo = Trim(Mid(strFileName, 1, InStr(strFileName, "_") - 1))
                         strFileName = Trim(Mid(strFileName, InStr(strFileName, "_") + 1))
-                    Else
+                    ElseIf InStr(strFileName, " ") > 0 Then
                         tickNo = Trim(Mid(strFileName, 1, InStr(strFileName, " ") - 1))
                         strFileName = Trim(Mid(strFileName, InStr(strFileName, " ") + 1))
+                    Else
+                        Continue For
                     End If
                     Dim sDate As String
                     ' Dates are saved with "~" in place of "/", and the date is the last
