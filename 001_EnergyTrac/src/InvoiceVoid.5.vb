@@ -73,7 +73,7 @@ Partial Public Class InvoiceVoid
 
 
             'create the begin date
-            dtmRptDate = CType(Trim(strBegMonth) & "/1/" & Trim(strBegYear), Date)
+            dtmRptDate = New Date(CInt(Trim(strBegYear)), CInt(Trim(strBegMonth)), 1)
 
 
             strAppPath = Application.StartupPath & "\"
@@ -107,9 +107,9 @@ Partial Public Class InvoiceVoid
                     Throw New Exception(strErrMsg)
                 End If
             Else
-                If Not objEndofDay.GetMTDGallonSummary(objConfiguration.prptCoopName, _
-                                            objConfiguration.prptCoopAdr1, _
-                                            objConfiguration.prptCoopAdr2, _
+                If Not objEndofDay.GetMTDGallonSummary("", _
+                                            "", _
+                                            "", _
                                                 dtmRptDate, _
                                                 Trim(strBillingHour) & ":" & Trim(strBillingMinute), _
                                                 Trim(objConfiguration.DriverID) & " " & Trim(objConfiguration.DriverName), _
