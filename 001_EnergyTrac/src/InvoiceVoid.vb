@@ -266,14 +266,15 @@ Partial Public Class InvoiceVoid
                             Dim arrfiTicket As FileInfo() = diVoidDir.GetFiles()
                             Dim i As Integer
                             For i = 0 To UBound(arrfiTicket) 'Loop through files in Path directory
-                                ' An empty ticket id would match every file name through InStr, so
+                                ' An empty ticket id is not a ticket, so
                                 ' the file loop is left instead.
                                 If Trim(arrTickets(intArrLoop)) <> "" Then
 
-                                    ' InStr matches on a substring and ignores case, so ticket
-                                    ' "12" also matches a file named "1234.txt". Every matching
-                                    ' file is voided and reprinted.
-                                    If InStr(arrfiTicket(i).Name, Trim(arrTickets(intArrLoop)), CompareMethod.Text) Then
+                                    ' Files are named "<ticket>_<customer> <date>", so the name must
+                                    ' start with the ticket and "_", ignoring case: ticket "12" matches
+                                    ' "12_Pat 1~2~2026.pdf" but not "1234_...". Every matching file is
+                                    ' voided and reprinted.
+                                    If arrfiTicket(i).Name.StartsWith(Trim(arrTickets(intArrLoop)) & "_", StringComparison.OrdinalIgnoreCase) Then
                                         'perform voids
                                         'Move file into void sub directory for invoices for archived in structured data folder archive
                                         If arrfiTicket(i).Extension = ".pdf" Then
