@@ -32,8 +32,9 @@ Public Class LP_Transfer_Daily
 
     XrLabel1.Text = "COMMON BOBTAILS: PER TRANSFER / DAILY / MONTHLY CHECKLIST"
     XrLabel2.Text = "(FOR CARGO TANKS IN METERED DELIVERY SERVICE)"
-    ' Every field below is read from the first returned row only, so a date and driver with no
-    ' inspection row throws here.
+    ' Every field below is read from the first returned row only; with no inspection row an empty
+    ' row is used, so the date prints blank and no box is ticked.
+    If dtTran.Rows.Count = 0 Then dtTran.Rows.Add(Nothing, Nothing, Nothing, False, False, False, False, False, False, False, False, False, False)
     XrLabel3.Text = "Date of Inspection: " & dtTran.Rows(0).Item("currentdate")
         ' Pads the hour and minute to two digits, so 9 and 5 print as "09:05". This is the time of
         ' printing, not of the inspection.
@@ -160,7 +161,9 @@ Public Class LP_Transfer_Daily
     ' printed line remains.
     If (System.IO.File.Exists(Application.StartupPath & "\Completedsign.jpeg")) Then
       Dim newstream As New FileStream(Application.StartupPath & "\Completedsign.jpeg", FileMode.Open, FileAccess.Read)
-      XrPictureBox1.Image = Image.FromStream(newstream)
+      Using img As Image = Image.FromStream(newstream)
+        XrPictureBox1.Image = New Bitmap(img)
+      End Using
       newstream.Dispose()
     Else
       XrPictureBox1.Image = Nothing
