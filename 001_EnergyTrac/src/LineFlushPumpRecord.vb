@@ -127,6 +127,7 @@ Public Class LineFlushPumpRecord
             If MessageBox.Show("Is this information correct?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
                 ResetData()
                 UpdateData()
+                If Not boolDataSaved Then Exit Sub
                 PrintReport()
                 Me.Close()
             End If
@@ -181,6 +182,7 @@ Public Class LineFlushPumpRecord
 #Region "Update data"
 
     Private Sub UpdateData()
+        boolDataSaved = True
 
         For lngItem As Integer = 0 To dsIntDeptTransfer.Tables("tblTransfers").Rows.Count - 1
             strTicketId = strTransferNumber
@@ -208,6 +210,7 @@ Public Class LineFlushPumpRecord
             Catch excArgument As Exception
                 MessageBox.Show(excArgument.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 boolDataSaved = False
+                Exit Sub
             End Try
             'Update drivers tank inventory
             If Trim(strToLoc) <> Trim(Startup.objConfiguration.DriverID) And Trim(strFromLoc) <> Trim(Startup.objConfiguration.DriverID) Then
@@ -567,6 +570,7 @@ Public Class LineFlushPumpRecord
                                                "or select another item to use for that amount." & vbCr & _
                                                "Do you want to select another item for the blend amount?", "Warning!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
                                 BlendItemSelection(strItemID, strItemDesc, dblNetAmount, arrResults(ilngCount))
+                                CreateNetLineItem(strSelectedItem, strSelectedDesc, CDbl(arrResults(ilngCount)), 0)
                             Else
                                 dblMeterAmount = dblMeterAmount + CDbl(arrResults(ilngCount))
 
@@ -705,6 +709,7 @@ Public Class LineFlushPumpRecord
             drNewRow.Item("ToLoc") = Trim(strFromLocation)
             drNewRow.Item("Comment") = ""
             drNewRow.Item("ToSubLoc") = "LFH"
+            drNewRow.Item("Key") = GetNextKey().ToString
             dsIntDeptTransfer.Tables("tblTransfers").Rows.Add(drNewRow)
 
             drNewRow = dsIntDeptTransfer.Tables("tblTransfers").NewRow
@@ -718,6 +723,7 @@ Public Class LineFlushPumpRecord
             drNewRow.Item("ToLoc") = Trim(strFromLocation)
             drNewRow.Item("Comment") = ""
             drNewRow.Item("ToSubLoc") = "LFH"
+            drNewRow.Item("Key") = GetNextKey().ToString
             dsIntDeptTransfer.Tables("tblTransfers").Rows.Add(drNewRow)
             drNewRow = Nothing
             LoadList()
@@ -732,7 +738,7 @@ Public Class LineFlushPumpRecord
         Dim strKey As Integer
         If viwTransfers.Count > 0 Then
             viwTransfers.Sort = "Key"
-            strKey = viwTransfers.Item(viwTransfers.Count - 1).Item("Key") + 1
+            strKey = GetNextKey()
         Else
             strKey = 1
         End If
@@ -762,6 +768,16 @@ Public Class LineFlushPumpRecord
 
 #Region "Get Item"
 
+    Private Function GetNextKey() As Integer
+        Dim intKey As Integer = 0
+        For Each drKeyRow As DataRow In dsIntDeptTransfer.Tables("tblTransfers").Rows
+            If Not IsDBNull(drKeyRow.Item("Key")) AndAlso CInt(drKeyRow.Item("Key")) > intKey Then
+                intKey = CInt(drKeyRow.Item("Key"))
+            End If
+        Next
+        Return intKey + 1
+    End Function
+
     Private Sub GetItem()
         Dim dsItems As DataSet
         Dim strDriverNumber As String
@@ -787,7 +803,7 @@ Public Class LineFlushPumpRecord
             objLookUp.ShowDialog()
             If Startup.objConfiguration.ListItemSelected = True Then
                 txtItem.Text = Startup.objConfiguration.ListReturnValue
-                txtDescription.Text = Microsoft.VisualBasic.Right(Startup.objConfiguration.ListReturnText, Len(Startup.objConfiguration.ListReturnText) - (InStr(Startup.objConfiguration.ListReturnText, " ", vbTextCompare) + 1)).Trim
+                txtDescription.Text = Microsoft.VisualBasic.Right(Startup.objConfiguration.ListReturnText, Len(Startup.objConfiguration.ListReturnText) - InStr(Startup.objConfiguration.ListReturnText, " ", vbTextCompare)).Trim
                 txtQuantity.Text = ""
                 txtComment.Text = ""
 
@@ -797,7 +813,7 @@ Public Class LineFlushPumpRecord
                 Dim strKey As Integer
                 If viwFavoriteItems.Count > 0 Then
                     viwFavoriteItems.Sort = "Key"
-                    strKey = viwFavoriteItems.Item(viwFavoriteItems.Count - 1).Item("Key") + 1
+                    strKey = GetNextKey()
                 Else
                     strKey = 1
                 End If
@@ -819,6 +835,7 @@ Public Class LineFlushPumpRecord
                 LoadList()
             End If
         Catch excArgument As Exception
+            MessageBox.Show("An error has occurred selecting the items data." & vbCr & excArgument.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         txtQuantity.Focus()
     End Sub
@@ -903,7 +920,9 @@ Public Class LineFlushPumpRecord
             End If
             txtQuantity.Focus()
         Catch excArgument As Exception
-
+            MessageBox.Show(excArgument.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            boolCancelled = True
+            SendKeys.Send("{ESC}")
         End Try
     End Sub
 #End Region
