@@ -106,6 +106,7 @@ Public Class LoadTankWagonViaBulk
                     XrLabel14.Text = XrLabel14.Text & Trim(FormatNumber(tblGetBillOfLading.Rows(i).Item("total_inv"), 2)) & Space(40) & vbCrLf
                 Else
                     XrLabel13.Text = XrLabel13.Text & Trim(tblGetBillOfLading.Rows(i).Item("msg1")) & "" & Trim(tblGetBillOfLading.Rows(i).Item("msg2")) & Space(40) & vbCrLf
+                    XrLabel14.Text = XrLabel14.Text & Space(40) & vbCrLf
 
                 End If
             End If
@@ -138,9 +139,11 @@ Public Class LoadTankWagonViaBulk
 
         ' The signature image is optional. When the file is absent, the picture box is cleared.
         If File.Exists(Application.StartupPath & "\Driversign.jpeg") Then
-            Dim fs As New FileStream(Application.StartupPath & "\Driversign.jpeg", FileMode.Open, FileAccess.Read)
-            XrPictureBox1.Image = Image.FromStream(fs)
-            fs.Dispose()
+            Using fs As New FileStream(Application.StartupPath & "\Driversign.jpeg", FileMode.Open, FileAccess.Read)
+                Using img As Image = Image.FromStream(fs)
+                    XrPictureBox1.Image = New System.Drawing.Bitmap(img)
+                End Using
+            End Using
         Else
             XrPictureBox1.Image = Nothing
 
