@@ -328,10 +328,15 @@ Public Class Lookup
                     Exit Sub
                 End If
 
-                ' With exactly one tick the value is read from the focused row, not from the row
-                ' that carries the tick.
+                ' With exactly one tick the value and text are read from the row that carries the tick.
+                Dim intTextRow As Integer = grvLookup.FocusedRowHandle
                 If intSelect = 1 Then
-                    strText = grvLookup.GetRowCellValue(grvLookup.FocusedRowHandle, strCol2FilledN)
+                    For intRow = 0 To grvLookup.RowCount - 1
+                        If grvLookup.GetDataRow(intRow).Item("Select") = True Then
+                            strText = grvLookup.GetRowCellValue(intRow, strCol2FilledN)
+                            intTextRow = intRow
+                        End If
+                    Next
                 Else
                     ' Several ticks are joined with "!" in grid order, so ticked rows holding 12,
                     ' 15 and 20 give "12!15!20"; only a null in the first ticked row is turned
@@ -350,9 +355,9 @@ Public Class Lookup
                 End If
 
                 Startup.objConfiguration.ListReturnValue = strText
-                ' The returned text always comes from the focused row's DisplayMember column, even
-                ' when several rows are ticked.
-                Startup.objConfiguration.ListReturnText = IIf(IsDBNull(grvLookup.GetRowCellValue(grvLookup.FocusedRowHandle, strCol1FilledN)) = True, "", grvLookup.GetRowCellValue(grvLookup.FocusedRowHandle, strCol1FilledN))
+                ' The returned text comes from the DisplayMember column of the ticked row, or of the
+                ' focused row when several rows or none are ticked.
+                Startup.objConfiguration.ListReturnText = IIf(IsDBNull(grvLookup.GetRowCellValue(intTextRow, strCol1FilledN)) = True, "", grvLookup.GetRowCellValue(intTextRow, strCol1FilledN))
                 Startup.objConfiguration.ListItemSelected = True
             End If
             ' This also closes after the empty-table message; the earlier Exit Sub paths keep the
@@ -465,8 +470,6 @@ Public Class Lookup
             If grvLookup.GetDataRow(currentFocusRow).Item("Select") = False Then
                 grvLookup.GetDataRow(currentFocusRow).Item("Select") = True
             End If
-
-            btnSelect.PerformClick()
 
         Catch ex As Exception
             WriteLog("Look Up: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
