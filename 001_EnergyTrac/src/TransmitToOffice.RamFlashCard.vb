@@ -63,9 +63,10 @@ Partial Public Class TransmitToOffice
                         strCopyDrive = Trim(objConfiguration.DmDriveLetter)
                     End If
                     If Not (strCopyDrive Is Nothing) And Trim(strCopyDrive) <> "" Then
-                        CopyFiles(strCopyDrive, strProcessType)
-                        DeleteSourceFiles("Send")
-                        btnClose.PerformClick()
+                        If CopyFiles(strCopyDrive, strProcessType) Then
+                            DeleteSourceFiles("Send")
+                            btnClose.PerformClick()
+                        End If
                     Else
                         MessageBox.Show("No destination device was found or selected. The send process did not complete. Please check that the device is connected and run the re-transmit option.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If
@@ -132,8 +133,26 @@ Partial Public Class TransmitToOffice
                                     btnClose.Enabled = False
                                     GetReceiveFiles()
                                     blnRunBackGroungWorked = True
+                                ElseIf blncopyzip And Not blnUpdateApp Then
+                                    lblTransmitMessage.Text += Trim("The update files could not be extracted...... Aborting. Click close button to exit.") & vbCrLf
+                                    WriteLog(DateTime.Now() & ": The update files could not be extracted...... Aborting. Click close button to exit.")
+                                    btnNetwork.Enabled = True
+                                    btnRamFlashCard.Enabled = True
+                                    btnNoSend.Enabled = True
+                                    btnClose.Enabled = True
+                                    btnHelp.Enabled = True
+                                    Exit Sub
                                 End If
                             End If
+                        ElseIf System.IO.File.Exists(System.IO.Path.Combine(Trim(strCopyDrive), "psrupdat.zip")) Then
+                            lblTransmitMessage.Text += Trim("The files could not be copied from the device...... Aborting. Click close button to exit.") & vbCrLf
+                            WriteLog(DateTime.Now() & ": The files could not be copied from the device...... Aborting. Click close button to exit.")
+                            btnNetwork.Enabled = True
+                            btnRamFlashCard.Enabled = True
+                            btnNoSend.Enabled = True
+                            btnClose.Enabled = True
+                            btnHelp.Enabled = True
+                            Exit Sub
                         End If
                     Else
                         MessageBox.Show("Could not find a valid drive or could not find update files on the drive. The update will not continue.  Please check with your central office to confirm update files were copied to the device.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -234,10 +253,11 @@ Partial Public Class TransmitToOffice
                             strCopyDrive = Trim(objConfiguration.DmDriveLetter)
                         End If
                         If Not (strCopyDrive Is Nothing) And Trim(strCopyDrive) <> "" Then
-                            CopyFiles(strCopyDrive, strProcessType)
-                            DeleteSourceFiles("Send")
-                            Application.DoEvents()
-                            btnClose.PerformClick()
+                            If CopyFiles(strCopyDrive, strProcessType) Then
+                                DeleteSourceFiles("Send")
+                                Application.DoEvents()
+                                btnClose.PerformClick()
+                            End If
                         Else
                             MessageBox.Show("No destination device was found or selected. The re-transmit process did not complete.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
@@ -257,6 +277,12 @@ Partial Public Class TransmitToOffice
         Catch ex As Exception
             WriteLog("Transmit/Receive files: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.ControlBox = True
+            btnNetwork.Enabled = True
+            btnRamFlashCard.Enabled = True
+            btnNoSend.Enabled = True
+            btnClose.Enabled = True
+            btnHelp.Enabled = True
         End Try
 
     End Sub
