@@ -225,7 +225,7 @@ Public Class MenuFileTransfer
             End If
 
             ' If the XML file was absent, dsTable1 has no tables, so Tables(0) throws and the
-            ' failure is only logged.
+            ' failure is shown and logged.
             For intXMLRows As Integer = 0 To dsTable1.Tables(0).Rows.Count - 1
                 strValues = String.Empty
                 strInsertSQL = String.Empty
@@ -263,11 +263,12 @@ Public Class MenuFileTransfer
             End If
 
             ' The success message appears only when the affected count equals the XML row count.
-            ' Otherwise nothing is shown, and errors from this method go to the log only.
+            ' Otherwise nothing is shown, and errors from this method are shown and logged.
             If lngRecordsAffected = dsTable1.Tables(0).Rows.Count Then
                 MessageBox.Show("Data imported successfully")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Menu InterDepatment Transfer: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         End Try
 
