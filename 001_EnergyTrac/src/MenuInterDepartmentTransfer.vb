@@ -72,13 +72,13 @@ Partial Public Class MenuInterDepartmentTransfer
                 btnRecordLineFlushPumpAround.Text = " 4 - " & btnRecordLineFlushPumpAround.Text
                 btnReprintLineFlushTicket.Text = " 5 - " & btnReprintLineFlushTicket.Text
                 btnVoidLineFlushTicket.Text = " 6 - " & btnVoidLineFlushTicket.Text
-
-                ' The 12-hour clock with AM/PM matches the format used by the timer and
-                ' lblTime_TextChanged.
-                lblTime.Text = DateTime.Now.ToString("hh:mm tt")
-                Timer1.Enabled = True
                 btnReturn.Caption = "Esc - " & btnReturn.Caption
             End If
+
+            ' The 12-hour clock with AM/PM matches the format used by the timer and
+            ' lblTime_TextChanged.
+            lblTime.Text = DateTime.Now.ToString("hh:mm tt")
+            Timer1.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Menu InterDepatment Transfer: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
