@@ -136,6 +136,9 @@ Partial Public Class MenuLoadFuel
             End If
             streamWriter = New System.IO.StreamWriter(fileStream)
         Catch ex As Exception
+            If fileStream IsNot Nothing Then fileStream.Close()
+            fileStream = Nothing
+            streamWriter = Nothing
             MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
@@ -146,6 +149,7 @@ Partial Public Class MenuLoadFuel
             ' The file is opened and closed around every entry, so no handle stays open between
             ' errors and each entry is flushed at once.
             OpenFile()
+            If streamWriter Is Nothing Then Exit Sub
             streamWriter.WriteLine(DateTime.Now & "  " & strComments)
             streamWriter.WriteLine("-------------------------------------------------------------------------------------------------------------------------")
             CloseFile()
