@@ -17,6 +17,7 @@ Public Class MenuReprintRebuild
             If Not dlgRebuildSalesJournal Is Nothing Then
                 dlgRebuildSalesJournal.Dispose()
             End If
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -70,6 +71,7 @@ Public Class MenuReprintRebuild
             If Not dlgRebuildDriverFile Is Nothing Then
                 dlgRebuildDriverFile.Dispose()
             End If
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
