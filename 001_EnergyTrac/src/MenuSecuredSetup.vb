@@ -8,6 +8,7 @@ Public Class MenuSecuredSetup
     Public Shared streamWriter As StreamWriter
     Private p As Process
     Private eventHandled As Boolean = False
+    Private shortcutLabelsApplied As Boolean = False
 
 #Region "Private Function"
 
@@ -152,7 +153,7 @@ Public Class MenuSecuredSetup
             lblCompany.Text = objConfiguration.prptCoopName
 
             lblVersion.Caption = "Energy Trac Version: " & objConfiguration.VersionNumber
-            If objConfiguration.ShowShortCutKey = True Then
+            If objConfiguration.ShowShortCutKey = True And Not shortcutLabelsApplied Then
 
                 Me.btnExportImport.Text = "  3 - " & Me.btnExportImport.Text
 
@@ -167,7 +168,8 @@ Public Class MenuSecuredSetup
                 Me.btnReturn.Caption = "Esc - " & Me.btnReturn.Caption
                 Me.btnImportExport.Caption = "F2 - " & Me.btnImportExport.Caption
                 Me.btnScreenConnect.Caption = "F3 - " & Me.btnScreenConnect.Caption
-            Else
+                shortcutLabelsApplied = True
+            ElseIf Not objConfiguration.ShowShortCutKey Then
                 Me.btnExportImport.Text = " Import/Export Configuration"
                 Me.btnChangeTicketControls.Text = " Change Ticket Controls"
                 Me.btnChangePSRConfiguration.Text = " Change System Controls"
@@ -179,6 +181,7 @@ Public Class MenuSecuredSetup
 
                 Me.btnReturn.Caption = "Return"
                 Me.btnImportExport.Caption = "Import/Export"
+                shortcutLabelsApplied = False
 
             End If
             lblTime.Text = DateTime.Now.ToString("hh:mm tt")
@@ -216,8 +219,8 @@ Public Class MenuSecuredSetup
                     Buttonenable(False)
                     regProcess.Start()
 
-                    While eventHandled = False
-
+                    While Not regProcess.WaitForExit(100)
+                        Application.DoEvents()
                     End While
                     Buttonenable(True)
                 ElseIf File.Exists("C:\Program Files (x86)\Liquid Controls\EZCommand Lite\EZCommand.exe") Then
@@ -231,8 +234,8 @@ Public Class MenuSecuredSetup
                     Buttonenable(False)
                     regProcess.Start()
 
-                    While eventHandled = False
-
+                    While Not regProcess.WaitForExit(100)
+                        Application.DoEvents()
                     End While
                     Buttonenable(True)
                 ElseIf File.Exists(Application.StartupPath & "\LCR\setup.exe") Then
@@ -706,7 +709,7 @@ Public Class MenuSecuredSetup
                         objStreamWriter.Write(arrBuffer, 0, intSize)
                         intBytesCount += intSize
                         strMessage = intBytesCount / 41787392 * 100 & "Completed"
-                        MessageBox.Show(strMessage)
+                        Console.WriteLine(strMessage)
                         Application.DoEvents()
 
                     Loop While (intSize > 0)
