@@ -360,6 +360,7 @@ Public Class MenuSetup
             MessageBox.Show(ex.Message)
             WriteLog("Menu Setup: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         Finally
+            objConfiguration.EnteredPassword = ""
             If Not objTest Is Nothing Then objTest.Dispose()
             If Not obj Is Nothing Then obj.Dispose()
         End Try
