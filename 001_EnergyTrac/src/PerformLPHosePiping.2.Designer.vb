@@ -36,14 +36,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose1d") = True Then
                     Me.XrLabel15.Text = "Damage to the hose cover that exposes the"
                     Me.XrCheckBox2.Checked = True
-                    Me.XrLabel16.Text = dt.Rows(0)("delhose1ex")
+                    Me.XrLabel16.Text = dt.Rows(0)("delhose1ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose1d")) Then
             If dt.Rows(0)("delhose1d") = True Then
                 Me.XrLabel15.Text = "Damage to the hose cover that exposes the"
                 Me.XrCheckBox2.Checked = True
-                Me.XrLabel16.Text = dt.Rows(0)("delhose1ex")
+                Me.XrLabel16.Text = dt.Rows(0)("delhose1ex").ToString()
             End If
         End If
         XrLabel15.Text += " reinforcement"
@@ -56,14 +56,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose2d") = True Then
                     Me.XrLabel17.Text = "Wire braid reinforcement that has been kinked or"
                     Me.XrCheckBox4.Checked = True
-                    Me.XrLabel18.Text = dt.Rows(0)("delhose2ex")
+                    Me.XrLabel18.Text = dt.Rows(0)("delhose2ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose2d")) Then
             If dt.Rows(0)("delhose2d") = True Then
                 Me.XrLabel17.Text = "Wire braid reinforcement that has been kinked or"
                 Me.XrCheckBox4.Checked = True
-                Me.XrLabel18.Text = dt.Rows(0)("delhose2ex")
+                Me.XrLabel18.Text = dt.Rows(0)("delhose2ex").ToString()
             End If
         End If
         XrLabel17.Text += " flattened"
@@ -76,14 +76,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose3d") = True Then
                     Me.XrLabel19.Text = "Soft spots when not under pressure"
                     Me.XrCheckBox6.Checked = True
-                    Me.XrLabel20.Text = dt.Rows(0)("delhose3ex")
+                    Me.XrLabel20.Text = dt.Rows(0)("delhose3ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose3d")) Then
             If dt.Rows(0)("delhose3d") = True Then
                 Me.XrLabel19.Text = "Soft spots when not under pressure"
                 Me.XrCheckBox6.Checked = True
-                Me.XrLabel20.Text = dt.Rows(0)("delhose3ex")
+                Me.XrLabel20.Text = dt.Rows(0)("delhose3ex").ToString()
             End If
         End If
         Me.XrLabel21.Text = "Bulging spots when under pressure"
@@ -95,14 +95,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose4d") = True Then
                     Me.XrLabel21.Text = "Bulging spots when under pressure"
                     Me.XrCheckBox8.Checked = True
-                    Me.XrLabel27.Text = dt.Rows(0)("delhose4ex")
+                    Me.XrLabel27.Text = dt.Rows(0)("delhose4ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose4d")) Then
             If dt.Rows(0)("delhose4d") = True Then
                 Me.XrLabel21.Text = "Bulging spots when under pressure"
                 Me.XrCheckBox8.Checked = True
-                Me.XrLabel27.Text = dt.Rows(0)("delhose4ex")
+                Me.XrLabel27.Text = dt.Rows(0)("delhose4ex").ToString()
             End If
         End If
         Me.XrLabel22.Text = "Loose outer covering"
@@ -114,14 +114,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose5d") = True Then
                     Me.XrLabel22.Text = "Loose outer covering"
                     Me.XrCheckBox10.Checked = True
-                    Me.XrLabel28.Text = dt.Rows(0)("delhose5ex")
+                    Me.XrLabel28.Text = dt.Rows(0)("delhose5ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose5d")) Then
             If dt.Rows(0)("delhose5d") = True Then
                 Me.XrLabel22.Text = "Loose outer covering"
                 Me.XrCheckBox10.Checked = True
-                Me.XrLabel28.Text = dt.Rows(0)("delhose5ex")
+                Me.XrLabel28.Text = dt.Rows(0)("delhose5ex").ToString()
             End If
         End If
         Me.XrLabel23.Text = "Damaged, slipping or excessively worn hose coupling"
@@ -133,14 +133,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose6d") = True Then
                     Me.XrLabel23.Text = "Damaged, slipping or excessively worn hose coupling"
                     Me.XrCheckBox12.Checked = True
-                    Me.XrLabel29.Text = dt.Rows(0)("delhose6ex")
+                    Me.XrLabel29.Text = dt.Rows(0)("delhose6ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose6d")) Then
             If dt.Rows(0)("delhose6d") = True Then
                 Me.XrLabel23.Text = "Damaged, slipping or excessively worn hose coupling"
                 Me.XrCheckBox12.Checked = True
-                Me.XrLabel29.Text = dt.Rows(0)("delhose6ex")
+                Me.XrLabel29.Text = dt.Rows(0)("delhose6ex").ToString()
             End If
         End If
         Me.XrLabel24.Text = "Loose, severely corroded or missing bolts or"
@@ -152,14 +152,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose7d") = True Then
                     Me.XrLabel24.Text = "Loose, severely corroded or missing bolts or"
                     Me.XrCheckBox14.Checked = True
-                    Me.XrLabel30.Text = dt.Rows(0)("delhose7ex")
+                    Me.XrLabel30.Text = dt.Rows(0)("delhose7ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose7d")) Then
             If dt.Rows(0)("delhose7d") = True Then
                 Me.XrLabel24.Text = "Loose, severely corroded or missing bolts or"
                 Me.XrCheckBox14.Checked = True
-                Me.XrLabel30.Text = dt.Rows(0)("delhose7ex")
+                Me.XrLabel30.Text = dt.Rows(0)("delhose7ex").ToString()
             End If
         End If
         XrLabel24.Text += " fastenings on bolted hose coupling assemblies"
@@ -172,14 +172,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose8d") = True Then
                     Me.XrLabel25.Text = "Weather cracks on hose"
                     Me.XrCheckBox16.Checked = True
-                    Me.XrLabel31.Text = dt.Rows(0)("delhose8ex")
+                    Me.XrLabel31.Text = dt.Rows(0)("delhose8ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose8d")) Then
             If dt.Rows(0)("delhose8d") = True Then
                 Me.XrLabel25.Text = "Weather cracks on hose"
                 Me.XrCheckBox16.Checked = True
-                Me.XrLabel31.Text = dt.Rows(0)("delhose8ex")
+                Me.XrLabel31.Text = dt.Rows(0)("delhose8ex").ToString()
             End If
         End If
         Me.XrLabel26.Text = "Cracks or severe damage on liquid hose end delivery"
@@ -191,14 +191,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("delhose9d") = True Then
                     Me.XrLabel26.Text = "Cracks or severe damage on liquid hose end delivery"
                     Me.XrCheckBox18.Checked = True
-                    Me.XrLabel32.Text = dt.Rows(0)("delhose9ex")
+                    Me.XrLabel32.Text = dt.Rows(0)("delhose9ex").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("delhose9d")) Then
             If dt.Rows(0)("delhose9d") = True Then
                 Me.XrLabel26.Text = "Cracks or severe damage on liquid hose end delivery"
                 Me.XrCheckBox18.Checked = True
-                Me.XrLabel32.Text = dt.Rows(0)("delhose9ex")
+                Me.XrLabel32.Text = dt.Rows(0)("delhose9ex").ToString()
             End If
         End If
         XrLabel26.Text += " nozzle coupler"
@@ -213,14 +213,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping1d") = True Then
                     Me.XrLabel34.Text = "Piping or joints that are severely corroded"
                     Me.XrCheckBox20.Checked = True
-                    Me.XrLabel43.Text = dt.Rows(0)("piping1exp")
+                    Me.XrLabel43.Text = dt.Rows(0)("piping1exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping1d")) Then
             If dt.Rows(0)("piping1d") = True Then
                 Me.XrLabel34.Text = "Piping or joints that are severely corroded"
                 Me.XrCheckBox20.Checked = True
-                Me.XrLabel43.Text = dt.Rows(0)("piping1exp")
+                Me.XrLabel43.Text = dt.Rows(0)("piping1exp").ToString()
             End If
         End If
         Me.XrLabel35.Text = "Any external leak identifiable without the use of"
@@ -232,14 +232,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping2d") = True Then
                     Me.XrLabel35.Text = "Any external leak identifiable without the use of"
                     Me.XrCheckBox22.Checked = True
-                    Me.XrLabel44.Text = dt.Rows(0)("piping2exp")
+                    Me.XrLabel44.Text = dt.Rows(0)("piping2exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping2d")) Then
             If dt.Rows(0)("piping2d") = True Then
                 Me.XrLabel35.Text = "Any external leak identifiable without the use of"
                 Me.XrCheckBox22.Checked = True
-                Me.XrLabel44.Text = dt.Rows(0)("piping2exp")
+                Me.XrLabel44.Text = dt.Rows(0)("piping2exp").ToString()
             End If
         End If
         XrLabel35.Text += " instruments (Valve, seal, connection failure)"
@@ -253,14 +253,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping3d") = True Then
                     Me.XrLabel36.Text = "Bolts loose, missing or severely corroded"
                     Me.XrCheckBox24.Checked = True
-                    Me.XrLabel45.Text = dt.Rows(0)("piping3exp")
+                    Me.XrLabel45.Text = dt.Rows(0)("piping3exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping3d")) Then
             If dt.Rows(0)("piping3d") = True Then
                 Me.XrLabel36.Text = "Bolts loose, missing or severely corroded"
                 Me.XrCheckBox24.Checked = True
-                Me.XrLabel45.Text = dt.Rows(0)("piping3exp")
+                Me.XrLabel45.Text = dt.Rows(0)("piping3exp").ToString()
             End If
         End If
         Me.XrLabel37.Text = "Rubber hose flexible connectors with any condition"
@@ -272,14 +272,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping4d") = True Then
                     Me.XrLabel37.Text = "Rubber hose flexible connectors with any condition"
                     Me.XrCheckBox26.Checked = True
-                    Me.XrLabel46.Text = dt.Rows(0)("piping4exp")
+                    Me.XrLabel46.Text = dt.Rows(0)("piping4exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping4d")) Then
             If dt.Rows(0)("piping4d") = True Then
                 Me.XrLabel37.Text = "Rubber hose flexible connectors with any condition"
                 Me.XrCheckBox26.Checked = True
-                Me.XrLabel46.Text = dt.Rows(0)("piping4exp")
+                Me.XrLabel46.Text = dt.Rows(0)("piping4exp").ToString()
             End If
         End If
         XrLabel37.Text += " outlined above for hose assemblies"
@@ -293,14 +293,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping5d") = True Then
                     Me.XrLabel38.Text = "Stainless steel flexible connectors with damaged"
                     Me.XrCheckBox28.Checked = True
-                    Me.XrLabel47.Text = dt.Rows(0)("piping5exp")
+                    Me.XrLabel47.Text = dt.Rows(0)("piping5exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping5d")) Then
             If dt.Rows(0)("piping5d") = True Then
                 Me.XrLabel38.Text = "Stainless steel flexible connectors with damaged"
                 Me.XrCheckBox28.Checked = True
-                Me.XrLabel47.Text = dt.Rows(0)("piping5exp")
+                Me.XrLabel47.Text = dt.Rows(0)("piping5exp").ToString()
             End If
         End If
         XrLabel38.Text += " reinforced braid"
@@ -314,14 +314,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping6d") = True Then
                     Me.XrLabel39.Text = "Manual stop valves (ESV-Emergency Shutoff Valves)"
                     Me.XrCheckBox30.Checked = True
-                    Me.XrLabel48.Text = dt.Rows(0)("piping6exp")
+                    Me.XrLabel48.Text = dt.Rows(0)("piping6exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping6d")) Then
             If dt.Rows(0)("piping6d") = True Then
                 Me.XrLabel39.Text = "Manual stop valves (ESV-Emergency Shutoff Valves)"
                 Me.XrCheckBox30.Checked = True
-                Me.XrLabel48.Text = dt.Rows(0)("piping6exp")
+                Me.XrLabel48.Text = dt.Rows(0)("piping6exp").ToString()
             End If
         End If
         XrLabel39.Text += " that will not actuate"
@@ -335,14 +335,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping7d") = True Then
                     Me.XrLabel40.Text = "Failure to close, or leakage through the internal"
                     Me.XrCheckBox32.Checked = True
-                    Me.XrLabel49.Text = dt.Rows(0)("piping7exp")
+                    Me.XrLabel49.Text = dt.Rows(0)("piping7exp").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("piping7d")) Then
             If dt.Rows(0)("piping7d") = True Then
                 Me.XrLabel40.Text = "Failure to close, or leakage through the internal"
                 Me.XrCheckBox32.Checked = True
-                Me.XrLabel49.Text = dt.Rows(0)("piping7exp")
+                Me.XrLabel49.Text = dt.Rows(0)("piping7exp").ToString()
             End If
         End If
 
@@ -358,7 +358,7 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("piping8d") = True Then
                     Me.XrLabel41.Text = "Fusible elements missing or damaged"
                     Me.XrCheckBox34.Checked = True
-                    Me.XrLabel50.Text = dt.Rows(0)("piping8exp")
+                    Me.XrLabel50.Text = dt.Rows(0)("piping8exp").ToString()
 
                 End If
             End If
@@ -366,7 +366,7 @@ Partial Public Class PerformLPHosePiping
             If dt.Rows(0)("piping8d") = True Then
                 Me.XrLabel41.Text = "Fusible elements missing or damaged"
                 Me.XrCheckBox34.Checked = True
-                Me.XrLabel50.Text = dt.Rows(0)("piping8exp")
+                Me.XrLabel50.Text = dt.Rows(0)("piping8exp").ToString()
             End If
         End If
 
@@ -379,14 +379,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("evalved") = True Then
                     Me.XrLabel42.Text = "Test all emergency discharge control devices"
                     Me.XrCheckBox36.Checked = True
-                    Me.XrLabel51.Text = dt.Rows(0)("evalveexpl")
+                    Me.XrLabel51.Text = dt.Rows(0)("evalveexpl").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("evalved")) Then
             If dt.Rows(0)("evalved") = True Then
                 Me.XrLabel42.Text = "Test all emergency discharge control devices"
                 Me.XrCheckBox36.Checked = True
-                Me.XrLabel51.Text = dt.Rows(0)("evalveexpl")
+                Me.XrLabel51.Text = dt.Rows(0)("evalveexpl").ToString()
             End If
         End If
         XrLabel42.Text += " designed to close the internal self-closing stop"
@@ -403,14 +403,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("tank1d") = True Then
                     Me.XrLabel53.Text = "Tank tie down bolts to chassis secured and not"
                     Me.XrCheckBox38.Checked = True
-                    Me.XrLabel57.Text = dt.Rows(0)("tank1expl")
+                    Me.XrLabel57.Text = dt.Rows(0)("tank1expl").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("tank1d")) Then
             If dt.Rows(0)("tank1d") = True Then
                 Me.XrLabel53.Text = "Tank tie down bolts to chassis secured and not"
                 Me.XrCheckBox38.Checked = True
-                Me.XrLabel57.Text = dt.Rows(0)("tank1expl")
+                Me.XrLabel57.Text = dt.Rows(0)("tank1expl").ToString()
             End If
         End If
         XrLabel53.Text += " rusted"
@@ -423,14 +423,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("tank2d") = True Then
                     Me.XrLabel54.Text = "While truck is shut off, lubricate the PTO drive"
                     Me.XrCheckBox40.Checked = True
-                    Me.XrLabel58.Text = dt.Rows(0)("tank2expl")
+                    Me.XrLabel58.Text = dt.Rows(0)("tank2expl").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("tank2d")) Then
             If dt.Rows(0)("tank2d") = True Then
                 Me.XrLabel54.Text = "While truck is shut off, lubricate the PTO drive"
                 Me.XrCheckBox40.Checked = True
-                Me.XrLabel58.Text = dt.Rows(0)("tank2expl")
+                Me.XrLabel58.Text = dt.Rows(0)("tank2expl").ToString()
             End If
         End If
         XrLabel54.Text += " line"
@@ -443,14 +443,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("tank3d") = True Then
                     Me.XrLabel55.Text = "Product decals and placards clean and visible on all"
                     Me.XrCheckBox42.Checked = True
-                    Me.XrLabel59.Text = dt.Rows(0)("tank3expl")
+                    Me.XrLabel59.Text = dt.Rows(0)("tank3expl").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("tank3d")) Then
             If dt.Rows(0)("tank3d") = True Then
                 Me.XrLabel55.Text = "Product decals and placards clean and visible on all"
                 Me.XrCheckBox42.Checked = True
-                Me.XrLabel59.Text = dt.Rows(0)("tank3expl")
+                Me.XrLabel59.Text = dt.Rows(0)("tank3expl").ToString()
             End If
         End If
         XrLabel55.Text += " 4 sides"
@@ -463,14 +463,14 @@ Partial Public Class PerformLPHosePiping
                 If dt.Rows(0)("tank4d") = True Then
                     Me.XrLabel56.Text = "Liquid and vapor lines and valves clearly marked"
                     Me.XrCheckBox44.Checked = True
-                    Me.XrLabel60.Text = dt.Rows(0)("tank4expl")
+                    Me.XrLabel60.Text = dt.Rows(0)("tank4expl").ToString()
                 End If
             End If
         ElseIf Not IsDBNull(dt.Rows(0)("tank4d")) Then
             If dt.Rows(0)("tank4d") = True Then
                 Me.XrLabel56.Text = "Liquid and vapor lines and valves clearly marked"
                 Me.XrCheckBox44.Checked = True
-                Me.XrLabel60.Text = dt.Rows(0)("tank4expl")
+                Me.XrLabel60.Text = dt.Rows(0)("tank4expl").ToString()
             End If
         End If
         Me.XrLabel61.Text = "Hose Assembly Identification Number: " & dt.Rows(0)("hoseidnum")
@@ -483,7 +483,9 @@ Partial Public Class PerformLPHosePiping
         If System.IO.File.Exists(Application.StartupPath & "\Person Performing Inspectionsign.jpeg") = True Then
             Dim imagestream1 As FileStream
             imagestream1 = New FileStream(Application.StartupPath & "\Person Performing Inspectionsign.jpeg", FileMode.Open, FileAccess.Read)
-            XrPictureBox1.Image = Image.FromStream(imagestream1)
+            Using img As Image = Image.FromStream(imagestream1)
+                XrPictureBox1.Image = New Bitmap(img)
+            End Using
             imagestream1.Dispose()
         Else
             XrPictureBox1.Image = Nothing
