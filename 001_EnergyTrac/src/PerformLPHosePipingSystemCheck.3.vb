@@ -113,7 +113,7 @@ Partial Public Class PerformLPHosePipingSystemCheck
             ' The record uses the configured billing date, not the entered test date. A False
             ' result becomes an exception so it goes through the same message and log path.
             If Not objBeginDayProcedure.InsertHosePipingInspectionRecord(Startup.objConfiguration.BillingDate, strErrMsg) Then
-                Throw New Exception("Error inserting inspection record.")
+                Throw New Exception("Error inserting inspection record. " & strErrMsg)
             End If
 
         Catch ex As Exception
