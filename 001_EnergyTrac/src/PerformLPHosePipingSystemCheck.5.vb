@@ -6,8 +6,8 @@ Partial Public Class PerformLPHosePipingSystemCheck
 #Region "Update Code"
     ''' <summary>
     ''' Only the controls on the currently selected tab page are saved. A failed write stops the
-    ''' loop, but rows already written stay written. Errors are shown and logged here and not
-    ''' rethrown, so the caller carries on with the signature, printing and closing.
+    ''' loop, but rows already written stay written. Errors are passed to the caller, which shows
+    ''' and logs them and stops before the signature, printing and closing.
     ''' </summary>
     Private Sub UpdateData()
         Try
@@ -70,9 +70,6 @@ Partial Public Class PerformLPHosePipingSystemCheck
 
                 End If
             Next
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            WriteLog("LPHosePiping SystemCheck: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -241,10 +238,11 @@ Partial Public Class PerformLPHosePipingSystemCheck
             Me.Cursor = Cursors.WaitCursor
             ' Reloads the form from stored data, discarding unsaved edits.
             BindData()
-            Me.Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("LPHosePiping SystemCheck: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 End Class
