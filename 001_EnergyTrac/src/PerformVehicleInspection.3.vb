@@ -152,8 +152,8 @@ Partial Public Class PerformVehicleInspection
 
 #Region " Insert Data "
     ''' <summary>
-    ''' Creates the day's inspection record. A failure is shown and logged but not rethrown, so
-    ''' btnSave carries on to UpdateData.
+    ''' Creates the day's inspection record. A failure is shown, logged and rethrown, so
+    ''' btnSave stops before UpdateData.
     ''' </summary>
     Private Sub InsertData()
         objConfiguration.LaptopConfiguration()
@@ -168,6 +168,7 @@ Partial Public Class PerformVehicleInspection
         Catch ex As Exception
             MessageBox.Show("There was an error inserting vehicle inspection record. ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Vehicle Inspection: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            Throw
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -242,6 +243,7 @@ Partial Public Class PerformVehicleInspection
         Catch ex As Exception
             MessageBox.Show("There was an error updating data. ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Vehicle Inspection: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            Throw
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -317,8 +319,8 @@ Partial Public Class PerformVehicleInspection
                         InsertData()
                     End If
                     UpdateData()
-                    ' This is set even if InsertData or UpdateData reported an error, because both
-                    ' handle their own exceptions.
+                    ' This is skipped when InsertData or UpdateData fails, because both rethrow
+                    ' after reporting their error.
                     blnSave = True
                     ' Removes signature images from earlier runs before any new capture.
                     ClearSign()
