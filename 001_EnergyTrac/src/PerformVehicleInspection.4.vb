@@ -10,6 +10,7 @@ Partial Public Class PerformVehicleInspection : Inherits _Base
     ''' open.
     ''' </summary>
     Private Sub PrintReport()
+        Dim objStreamWriter As StreamWriter = Nothing
         Try
             Me.Cursor = Cursors.WaitCursor
 
@@ -25,7 +26,6 @@ Partial Public Class PerformVehicleInspection : Inherits _Base
             ' the form stays open with no message.
             If dsVehicleInspection.Tables("tblVehicleInspection").Rows.Count > 0 Then
 
-                Dim objStreamWriter As StreamWriter
                 ' The report reuses invoice.prn in the startup folder. Each run rebuilds the file
                 ' from empty, so nothing from an earlier print remains.
                 If File.Exists(Application.StartupPath & "\invoice.prn") = False Then
@@ -509,6 +509,7 @@ Partial Public Class PerformVehicleInspection : Inherits _Base
             WriteLog("Vehicle Inspection: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         Finally
             ' Runs on every path, so the wait cursor never stays on after an error.
+            If objStreamWriter IsNot Nothing Then objStreamWriter.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub
