@@ -23,6 +23,7 @@ Partial Public Class PerformVehicleInspection
             End If
             If Startup.objConfiguration.DevExpressReports = "Y" Then
                 Dim ord As New PerformVehicleInspectionReport
+                Try
                 Dim ps1 As String = Application.StartupPath & "\invoice.pdf"
                 ' Each "/" in the billing date becomes "~" because a slash is not valid in a file
                 ' name. One file name per billing date.
@@ -51,9 +52,11 @@ Partial Public Class PerformVehicleInspection
                 End If
                 ord.Print(Startup.objConfiguration.PrinterName)
 
+                Finally
                 If Not ord Is Nothing Then
                     ord.Dispose()
                 End If
+                End Try
             End If
         Catch ex As Exception
             MessageBox.Show("There was an error printing report. ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
