@@ -18,7 +18,7 @@ Public Class PerformVehicleInspectionReport
             ' The three values are joined with 100 spaces between each.
             XrLabel7.Text = inspectionData.Rows(0).Item("CoopName") & Space(100) & inspectionData.Rows(0).Item("CoopAddr1") & Space(100) & inspectionData.Rows(0).Item("CoopAddr2")
         Else
-            XrLabel17.Text = ""
+            XrLabel7.Text = ""
         End If
 
         ' A null column skips the assignment, so the box keeps its designer state, which is
@@ -391,7 +391,9 @@ Public Class PerformVehicleInspectionReport
         ' file is absent the picture is cleared and only the printed name appears under the line.
         If System.IO.File.Exists(Application.StartupPath & "\Driversign.jpeg") Then
             Dim fs As New System.IO.FileStream(Application.StartupPath & "\Driversign.jpeg", FileMode.Open, FileAccess.Read)
-            XrPictureBox3.Image = Image.FromStream(fs)
+            Using img As Image = Image.FromStream(fs)
+                XrPictureBox3.Image = New System.Drawing.Bitmap(img)
+            End Using
             fs.Dispose()
         Else
             XrPictureBox3.Image = Nothing
