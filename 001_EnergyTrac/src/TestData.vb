@@ -308,6 +308,7 @@ Public Class TestData
                 End If
             End If
         Catch ex As Exception
+            Energy_Trac.MessageBox.Show(ex.Message, "Energy Trac", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Test Data: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         Finally
             If Not openXML Is Nothing Then openXML.Dispose()
@@ -407,9 +408,10 @@ Public Class TestData
     ''' </summary>
     Private Sub btnSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSave.ItemClick
         Try
-            ' Moving focus off the current row posts a pending checkbox edit before the loop reads
-            ' Select.
-            gvSystemControl.FocusedRowHandle = gvSystemControl.FocusedRowHandle + 1
+            ' Closing the editor and committing the current row posts a pending checkbox edit
+            ' before the loop reads Select.
+            gvSystemControl.CloseEditor()
+            gvSystemControl.UpdateCurrentRow()
             If MessageBox.Show("Are you sure you want to update the changes?", "Energy Trac", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = System.Windows.Forms.DialogResult.No Then Exit Sub
             ' Loops over view row handles in display order. The first failed update throws and
             ' stops the loop: rows already written stay written and later rows are skipped.
@@ -436,7 +438,7 @@ Public Class TestData
 
     Private Sub btnPrint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
         Try
-            If File.Exists(Application.StartupPath & "\Driver Config\driver.pdf") = False Then File.Delete(Application.StartupPath & "\Driver Config\driver.pdf")
+            If File.Exists(Application.StartupPath & "\Driver Config\driver.pdf") = True Then File.Delete(Application.StartupPath & "\Driver Config\driver.pdf")
             ' Exports the grid as currently shown to a fixed file name, then opens it with the PDF
             ' handler registered in Windows.
             grdSystemControl.ExportToPdf(Application.StartupPath & "\Driver Config\driver.pdf")

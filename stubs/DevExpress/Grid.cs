@@ -671,6 +671,8 @@ namespace DevExpress.XtraGrid.Views.Grid
             Dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells);
             foreach (DataGridViewColumn d in Dgv.Columns) if (d.Tag is GridColumn c) c.Width = d.Width;
         }
+        /// <summary>Ends the cell edit, so that its value stands in the cell.</summary>
+        public void CloseEditor() => Dgv.EndEdit();
         /// <summary>Ends the cell edit and posts it to the bound row.</summary>
         public void UpdateCurrentRow()
         {
