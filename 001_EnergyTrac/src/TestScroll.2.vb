@@ -26,6 +26,8 @@ Partial Public Class TestScroll
 
         Try
 
+            strCustomer = objConfiguration.ListReturnValue
+            strRoute = objConfiguration.ListReturnValue
             ' Errors in LoadLocations are shown and logged there, not rethrown, so loading goes on
             ' with whatever location rows exist.
             LoadLocations()
@@ -82,15 +84,12 @@ Partial Public Class TestScroll
                 End Select
             End If
             strHostType = objConfiguration.HostType
-            strCustomer = objConfiguration.ListReturnValue
-            strRoute = objConfiguration.ListReturnValue
             ' A failure here is reported and logged but does not stop the load; the grid below is
             ' still bound to whatever dsCustomerTankInfo holds.
             Try
                 If Not objclsCustomer.GetCustomerRouteView(strHostType, strCustomer, strRoute, dsCustomerTankInfo, strErrmsg) Then
-                    ' No text is passed, so the message box shows the generic exception message,
-                    ' not strErrmsg.
-                    Throw New System.Exception
+                    ' The returned text is passed on, so the message box shows strErrmsg.
+                    Throw New System.Exception(strErrmsg)
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
