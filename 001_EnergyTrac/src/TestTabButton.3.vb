@@ -23,8 +23,8 @@ Partial Public Class TestTabButton
             ' as the dialog is open.
             uframe.ShowDialog()
         Catch ex As Exception
-            ' FindLineNumber reports a line in this handler, because this is the outermost frame
-            ' of the caught exception.
+            ' FindLineNumber reports the line in this program's code where the caught exception
+            ' was thrown, the innermost frame of its stack trace that has a line number.
             WriteLog("Test Tab Button: " & "Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
         Finally
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
@@ -158,6 +158,9 @@ Partial Public Class TestTabButton
 
         Catch ex As Exception
 
+            ' Release the daily log so later entries can open it again.
+            CloseFile()
+
             'if fail to write into the log file then show the user there is a problem with the logging, since we might lose the error info.
             MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -208,12 +211,15 @@ Partial Public Class TestTabButton
         Try
 
             st = New StackTrace(ex1, True)
-            ' The last frame is the outermost one the exception passed through, which is the
-            ' method that caught it, so the line reported is in that method and not where the
-            ' exception was thrown. GetFileLineNumber gives 0 when no debug symbols are present.
-            ' With no frames, GetFrame(-1) returns Nothing, and the next line throws into the
+            ' The first frame with a line number is the innermost one in this program's code, so
+            ' the line reported is where the error happened. GetFileLineNumber gives 0 for frames
+            ' without debug symbols (the framework's); when no frame has one, 0 is returned. With
+            ' no frames, GetFrame(0) returns Nothing, and the line after the loop throws into the
             ' Catch, which returns "Line Number not found.".
-            sf = st.GetFrame(st.FrameCount - 1)
+            sf = st.GetFrame(0)
+            For intFrame As Integer = 1 To st.FrameCount - 1
+                If sf.GetFileLineNumber() = 0 Then sf = st.GetFrame(intFrame)
+            Next
             intLine = sf.GetFileLineNumber()
             strLineNumber = Convert.ToString(intLine)
 
