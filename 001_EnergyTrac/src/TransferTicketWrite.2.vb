@@ -15,13 +15,14 @@ Partial Public Class TransferTicketWrite
         Try
             ' A ticket whose number differs from the configured TransferID counts as unsaved, so
             ' its meter record is deleted on close.
+            Try
             If objConfiguration.TransferID <> strTransferNumber Then
                 ' strTransferOrLFPA is set at load. Only the exact value "Transfer" deletes under
                 ' "TRN". Any other value deletes under "LFT".
                 If strTransferOrLFPA = "Transfer" Then
 
-                    ' A False return is turned into an exception. It jumps to the Catch, which
-                    ' skips the reset and every Dispose below.
+                    ' A False return is turned into an exception. It is logged below, and the
+                    ' reset and every Dispose still run.
                     If Not objclsInvoice.DeleteMeterRecord(strTransferNumber, objConfiguration.BillingDate, "TRN", strErrmsg) Then
                         Throw New Exception(strErrmsg)
                     End If
@@ -34,6 +35,9 @@ Partial Public Class TransferTicketWrite
 
                 End If
             End If
+            Catch exDelete As Exception
+                WriteLog("Line Flush/Transfer Ticket : Error Message:" + exDelete.Message + "Error Description :" + exDelete.StackTrace + " Line No: " + FindLineNumber(exDelete))
+            End Try
             ' Cleared before the objects are disposed, so the next screen does not inherit this
             ' form's meter type.
             objConfiguration.MeterTypeInvoiceOrTransfer = ""
@@ -93,6 +97,7 @@ Partial Public Class TransferTicketWrite
                 End Select
                 ' Loads the row one above the currently focused handle into the editors. At handle
                 ' 0 there is no row above, so the editors are left as they are.
+                If grvItemList.RowCount = 0 Then Exit Sub
                 If e.KeyCode = Keys.Up Then
                     Dim intRow As Integer = grvItemList.FocusedRowHandle - 1
                     If (grvItemList.FocusedRowHandle = 0) Then
