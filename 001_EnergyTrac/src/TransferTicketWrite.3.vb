@@ -283,6 +283,7 @@ Partial Public Class TransferTicketWrite
                     MessageBox.Show(Exception.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     WriteLog("Line Flush/Transfer Ticket : Error Message:" & Exception.Message & "Error Description :" & Exception.StackTrace & " Line No: " & FindLineNumber(Exception))
                     boolDataSaved = False
+                    Throw
                 End Try
 
                 ' Truck inventory only changes for the Transfer mode, and only when the driver is
@@ -307,6 +308,7 @@ Partial Public Class TransferTicketWrite
         Catch Exception As Exception
             MessageBox.Show("There was an error updating data. ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Line Flush/Transfer Ticket : Error Message:" & Exception.Message & "Error Description :" & Exception.StackTrace & " Line No: " & FindLineNumber(Exception))
+            Throw
         End Try
     End Sub
 
