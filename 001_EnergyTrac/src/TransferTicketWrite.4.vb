@@ -248,9 +248,9 @@ Partial Public Class TransferTicketWrite
                 WriteLog("Line Flush/Transfer Ticket : Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
             End Try
 
-            ' If the favourites call failed and left dsIntDeptTransfer empty, this line throws
-            ' into the outer Catch.
-            If dsIntDeptTransfer.Tables("tblFavoriteItems").Rows.Count > 0 Then
+            ' If the favourites call failed and left dsIntDeptTransfer without the table, the
+            ' copy is skipped.
+            If dsIntDeptTransfer.Tables.Contains("tblFavoriteItems") AndAlso dsIntDeptTransfer.Tables("tblFavoriteItems").Rows.Count > 0 Then
                 ' intCounter2 stays 0, so each favourite is inserted at the top. The last
                 ' favourite ends up first.
                 intCounter2 = 0
@@ -282,19 +282,17 @@ Partial Public Class TransferTicketWrite
             If dsIntDeptTransfer.Tables.Contains("tblExcludedSaleItems") Then
                 If dsIntDeptTransfer.Tables("tblExcludedSaleItems").Rows.Count > 0 Then
                     For intCounter = 0 To dsIntDeptTransfer.Tables("tblExcludedSaleItems").Rows.Count - 1
-                        For intCounter2 = 0 To dsitems.Tables("tblGetItems").Rows.Count - 1
-                            ' Only the first row matching each excluded item is removed. When a
-                            ' favourite duplicates a listed item, the copy at the top is the one
-                            ' that goes.
+                        For intCounter2 = dsitems.Tables("tblGetItems").Rows.Count - 1 To 0 Step -1
+                            ' Every row matching each excluded item is removed, including a
+                            ' favourite that duplicates a listed item.
                             If dsitems.Tables("tblGetItems").Rows(intCounter2)("initm") = dsIntDeptTransfer.Tables("tblExcludedSaleItems").Rows(intCounter)("chrSaleItem") Then
                                 dsitems.Tables("tblGetItems").Rows(intCounter2).Delete()
                                 ' AcceptChanges takes the deleted row out of the collection.
                                 ' Without it, the row would stay as Deleted and reading its field
                                 ' on a later pass would throw.
                                 dsitems.Tables("tblGetItems").AcceptChanges()
-                                ' The loop bound was fixed before the delete, so continuing after
-                                ' it would index past the end of the shrunk table.
-                                Exit For
+                                ' The rows are walked from the end, so a delete does not shift
+                                ' the rows still to be read.
                             End If
                         Next
                     Next
