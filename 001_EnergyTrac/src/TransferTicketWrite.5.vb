@@ -81,7 +81,7 @@ Partial Public Class TransferTicketWrite
                         End If
                     End If
                 Else
-                    MessageBox.Show("You must choose an item for this blend.", "Error!", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
+                    MessageBox.Show("You must choose an item for this blend.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             Loop
             ' Rows are added only for meter types 1, 2 and 3. Any other type leaves the table, the
