@@ -43,6 +43,7 @@ Partial Public Class TransmitToOffice
                         objZipCopy = New FastZip()
                         dirInfo = New DirectoryInfo(Trim(Startup.objConfiguration.LocalReceiveDirectory))
                         intfilesize = FileIO.Size
+                        FileIO.Close()
 
                         lblTransmitMessage.Text += "Extracting Data Zip file..... Please wait" & vbNewLine
                         WriteLog(System.DateTime.Now & ": Extracting Data Zip file..... Please wait")
@@ -80,6 +81,7 @@ Partial Public Class TransmitToOffice
                 objZipCopy = New FastZip()
                 dirInfo = New DirectoryInfo(Startup.objConfiguration.alnovik_prgupdat)
                 intfilesize = FileIO.Size
+                FileIO.Close()
 
                 lblTransmitMessage.Text = "Extracting Program Update Zip file..... Please wait"
                 WriteLog(System.DateTime.Now & ": Extracting Program Update Zip file..... Please wait")
@@ -556,12 +558,10 @@ Partial Public Class TransmitToOffice
                             strnextline = Replace(strnextline, ".", "", , , CompareMethod.Text)
                             strnextline = Replace(strnextline, "'", "", , , CompareMethod.Text)
 
-                            ' Both versions have their dots removed and are compared as whole
-                            ' integers. A local "2.1.5" becomes 215, and "Set chrParamValue =
-                            ' '2.1.6'" becomes 216, which is newer. The comparison holds only when
-                            ' both versions use the same number of digits per segment: "2.10"
-                            ' gives 210 and counts as lower than "2.9.1" at 291.
-                            If CInt(strnextline) > CInt(strlocalversion) Then
+                            ' Both versions are compared segment by segment as whole numbers. A
+                            ' local "2.1.5" is older than "Set chrParamValue = '2.1.6'", and
+                            ' "2.10" counts as higher than "2.9.1".
+                            If CompareVersionText(Mid(strstartline, InStr(strstartline, "=", CompareMethod.Text) + 1), CStr(dsVersion.Tables("tblVersion").Rows(0)("chrParamValue"))) > 0 Then
                                 boolUpdateApp = True
                             Else
                                 boolUpdateApp = False
@@ -612,6 +612,21 @@ Partial Public Class TransmitToOffice
             ' Errors past the version lookup are only logged. boolUpdateApp keeps whatever value
             ' it held when the error occurred.
             WriteLog("Transmit/Receive files: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        Finally
+            If Not oStread Is Nothing Then oStread.Close()
         End Try
     End Sub
+    Private Function CompareVersionText(ByVal strFirst As String, ByVal strSecond As String) As Integer
+        Dim arrFirst() As String = Split(Replace(Trim(strFirst), "'", ""), ".")
+        Dim arrSecond() As String = Split(Replace(Trim(strSecond), "'", ""), ".")
+        Dim intIndex, intFirst, intSecond As Integer
+        For intIndex = 0 To Math.Max(arrFirst.Length, arrSecond.Length) - 1
+            intFirst = 0
+            intSecond = 0
+            If intIndex < arrFirst.Length Then intFirst = CInt(arrFirst(intIndex))
+            If intIndex < arrSecond.Length Then intSecond = CInt(arrSecond(intIndex))
+            If intFirst <> intSecond Then Return Math.Sign(intFirst - intSecond)
+        Next
+        Return 0
+    End Function
 End Class
