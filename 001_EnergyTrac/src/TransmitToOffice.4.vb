@@ -114,6 +114,7 @@ Partial Public Class TransmitToOffice
             End Select
             Cursor = Cursors.Default
         Catch exp As Exception
+            Cursor = Cursors.Default
             WriteLog("Transmit/Receive files: Error Message:" & exp.Message & "Error Description :" & exp.StackTrace & " Line No: " & FindLineNumber(exp))
             MessageBox.Show(exp.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
