@@ -107,6 +107,7 @@ Partial Public Class TransmitToOffice
                 End If
                 fiLocal = New FileInfo(Trim(objConfiguration.LocalReceiveDirectory) & "\psrupdat.zip")
                 If OldTime < fiLocal.LastWriteTime Then
+                    blncopyzip = True
                     If ExtractZipFile("psrupdat.zip") Then
                         Application.DoEvents()
                         lblTransmitMessage.Text = Trim("Processing receive files...... Please wait.")
@@ -131,6 +132,7 @@ Partial Public Class TransmitToOffice
                             If blnBackgroundThread Then
                                 Exit While
                             End If
+                            Application.DoEvents()
                         End While
                         blnBackgroundThread = False
                         DeleteSourceFiles("Receive")
@@ -146,7 +148,7 @@ Partial Public Class TransmitToOffice
                         btnRamFlashCard.Enabled = True
                         btnClose.Enabled = True
                         btnHelp.Enabled = True
-
+                        Exit Sub
                     End If
                 End If
                 Application.DoEvents()
