@@ -24,7 +24,7 @@ Partial Public Class TransmitToOffice
         lpApp = "PyroBatch"
         strClientCommand = "START"
         lpResult = Space(128)
-        lngbuffersize = 256
+        lngbuffersize = 128
         RetVal = 0
         blnTerm = False
         strError = ""
@@ -213,6 +213,7 @@ Partial Public Class TransmitToOffice
             btnClose.PerformClick()
         Catch ex As Exception
             WriteLog("Transmit/Receive files: Error Message:" & ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
+            MessageBox.Show("An error occurred receiving office files. " & ex.Message & ". Processing cannot continue.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
