@@ -76,7 +76,7 @@ Partial Public Class TransmitToOffice
                         End If
                     End If
 
-                    lpBuffer = "LocalChDir('c:\alnovik\send\')"
+                    lpBuffer = "LocalChDir('" & Trim(objConfiguration.alnovik_send) & "')"
                     intPtrC = PyroBatch(lpApp, lpBuffer, lpResult, nSize)
                     If CInt(Mid(lpResult, 2, 3)) < 200 Or CInt(Mid(lpResult, 2, 3)) > 299 Then
                         strPyroMsg = lpResult
@@ -241,6 +241,8 @@ Partial Public Class TransmitToOffice
                                 If blnBackgroundThread Then
                                     Exit While
                                 End If
+                                Application.DoEvents()
+                                System.Threading.Thread.Sleep(50)
                             End While
 
                             blnBackgroundThread = False
