@@ -176,8 +176,20 @@ Partial Public Class TransmitToOffice
 										GetReceiveFiles()
 										Application.DoEvents()
 										blnRunBackGroungWorked = True
+									ElseIf blncopyzip And Not blnUpdateApp Then
+										lblTransmitMessage.Text += "Unable to extract the receive files...... Aborting." & ControlChars.CrLf
+										WriteLog(System.DateTime.Now & ":  Unable to extract the receive files...... Aborting.")
+										MessageBox.Show("The receive files could not be extracted. The receive process did not complete.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+										EnableTransferButtons()
+										Exit Sub
 									End If
 								End If
+							ElseIf File.Exists(Path.Combine(Trim(strCopyDrive), "psrupdat.zip")) Then
+								lblTransmitMessage.Text += "Unable to copy the receive files...... Aborting." & ControlChars.CrLf
+								WriteLog(System.DateTime.Now & ":  Unable to copy the receive files...... Aborting.")
+								MessageBox.Show("The receive files could not be copied. The receive process did not complete.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+								EnableTransferButtons()
+								Exit Sub
 							End If
 						Else
 							MessageBox.Show("Could not find a valid drive or could not" & ControlChars.CrLf & "find update files on the drive. The update will not" & ControlChars.CrLf & "continue." & ControlChars.Cr & ControlChars.CrLf & "Please check with your central office to" & ControlChars.CrLf & "confirm update files were copied to the device.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -285,7 +297,17 @@ Partial Public Class TransmitToOffice
 			End If
 		Catch ex As Exception
 			WriteLog("Transmit/Receive files: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+			EnableTransferButtons()
+			MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try
+	End Sub
+
+	Private Sub EnableTransferButtons()
+		btnRamFlashCard.Enabled = True
+		btnNetwork.Enabled = True
+		btnNoSend.Enabled = True
+		btnHelp.Enabled = True
+		btnClose.Enabled = True
 	End Sub
 
 	Private Sub btnNoSend_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNoSend.ItemClick
