@@ -364,7 +364,7 @@ Partial Public Class TransmitToOffice
                 boolUpdateApp = False
                 Exit Sub
             End If
-            localVersion = Replace(chr_ValueChar, ".", "", 1, -1, CompareMethod.Text)
+            localVersion = Trim(chr_ValueChar)
 
 
             'Get the version number from the msi file to be imported. 
@@ -383,9 +383,14 @@ Partial Public Class TransmitToOffice
                 objRecord = objView.OpenView("SELECT `Value` FROM `Property` WHERE `Property` = '" + "ProductVersion" + "'")
                 objRecord.Execute()
                 remoteVersion = objRecord.Fetch().StringData(1)
-                remoteVersion = Replace(remoteVersion, ".", "", 1, -1, CompareMethod.Text)
+                If Marshal.IsComObject(objRecord) Then
+                    objRecord.Close()
+                    Marshal.ReleaseComObject(objRecord)
+                    Marshal.ReleaseComObject(objView)
+                    Marshal.ReleaseComObject(objCatalogInstaller)
+                End If
 
-                If CInt(remoteVersion) > CInt(localVersion) Then
+                If CompareVersionText(remoteVersion, localVersion) > 0 Then
                     boolUpdateApp = True
                 Else
                     boolUpdateApp = False
