@@ -102,6 +102,7 @@ Partial Public Class TransmitToOffice
                 WriteLog(Date.Now & ": An error has occurred selecting the send/receive data." & Exp.Message)
                 Application.DoEvents()
                 Me.Refresh()
+                Exit Sub
             Finally
 
             End Try
@@ -136,6 +137,7 @@ Partial Public Class TransmitToOffice
                         MessageBox.Show("An error has occurred selecting the table count for " & dsSendReceive.Tables("tblSendReceive").Rows(intLoop).Item("TableName") & _
                                         ". " & Exp.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         dsSendReceive.Tables("tblSendReceive").Rows(intLoop).Item("RecordCount") = 0
+                        intTotalRecords = 0
 
 
                         WriteLog(Date.Now & ": An error has occurred selecting the table count for " & dsSendReceive.Tables("tblSendReceive").Rows(intLoop).Item("TableName") & _
@@ -163,6 +165,7 @@ Partial Public Class TransmitToOffice
                 intTotalRecords += dsSendReceive.Tables("tblSendReceive").Rows(intloop1).Item("RecordCount")
             Next intloop1
 
+            intInvoiceCount = 0
             Dim strfiles() As IO.FileInfo
             Dim objDir As New System.IO.DirectoryInfo(Application.StartupPath & "\Invoice\")
             strfiles = objDir.GetFiles("*.pdf")
@@ -171,9 +174,9 @@ Partial Public Class TransmitToOffice
             Me.Refresh()
             For Each fileInfo1 In strfiles
                 strFileName = fileInfo1.Name
-                ' GetFiles("*.pdf") ignores case, but this check is case-sensitive. The Replace
+                ' GetFiles("*.pdf") ignores case, and so does this check. The Replace
                 ' below is case-insensitive and strips every ".pdf" in the name.
-                If fileInfo1.Extension = ".pdf" Then
+                If String.Equals(fileInfo1.Extension, ".pdf", StringComparison.OrdinalIgnoreCase) Then
                     strFileName = Replace(strFileName, ".pdf", "", 1, -1, CompareMethod.Text)
                 End If
                 Dim FileParts() As String
@@ -197,7 +200,7 @@ Partial Public Class TransmitToOffice
             Dim fileInfo2 As System.IO.FileInfo
             For Each fileInfo2 In strFiles1
                 strFileName = fileInfo2.Name
-                If fileInfo2.Extension = ".pdf" Then
+                If String.Equals(fileInfo2.Extension, ".pdf", StringComparison.OrdinalIgnoreCase) Then
                     strFileName = Replace(strFileName, ".pdf", "", 1, -1, CompareMethod.Text)
                 End If
                 Dim FileParts1() As String
@@ -226,6 +229,7 @@ Partial Public Class TransmitToOffice
             If intTotalRecords = 0 Then
                 MessageBox.Show("There are no records to process.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Me.Close()
+                Exit Sub
             End If
 
             ' The configured send and receive paths are trimmed before use; the alnovik paths are
@@ -444,6 +448,9 @@ Partial Public Class TransmitToOffice
             While (True)
                 ' DateAndTime.Timer counts seconds since midnight. DoEvents runs only once before
                 ' this loop, so the form does not repaint while it waits.
+                If DateAndTime.Timer < dblTimeStart Then
+                    dblTimeStart -= 86400
+                End If
                 If DateAndTime.Timer - dblTimeStart > intSleepSecs Then
                     Exit Sub
                 End If
