@@ -12,22 +12,23 @@ Public Class ViewCustomerBookingsReport
         ' Add any initialization after the InitializeComponent() call.
 
         Dim strSysDate As String, strHour As String, strMinute As String
+        Dim dtNow As Date = Date.Now
 
 
         ' Month, day and year are joined without leading zeros.
-        strSysDate = Trim(Date.Now.Month) & "/" & Trim(Date.Now.Day) & "/" & Trim(Date.Now.Year)
+        strSysDate = Trim(dtNow.Month) & "/" & Trim(dtNow.Day) & "/" & Trim(dtNow.Year)
 
         ' Pad hour and minute to two digits, so 9:05 prints as "09:05".
-        If Len(Trim(Date.Now.Hour)) = 1 Then
-            strHour = "0" & Trim(Date.Now.Hour)
+        If Len(Trim(dtNow.Hour)) = 1 Then
+            strHour = "0" & Trim(dtNow.Hour)
         Else
-            strHour = Trim(Date.Now.Hour)
+            strHour = Trim(dtNow.Hour)
         End If
 
-        If Len(Trim(Date.Now.Minute)) = 1 Then
-            strMinute = "0" & Trim(Date.Now.Minute)
+        If Len(Trim(dtNow.Minute)) = 1 Then
+            strMinute = "0" & Trim(dtNow.Minute)
         Else
-            strMinute = Trim(Date.Now.Minute)
+            strMinute = Trim(dtNow.Minute)
         End If
 
         Me.XrLabel3.Text = "Driver: " & Trim(objConfiguration.DriverID) & Space(1) & Trim(objConfiguration.DriverName)
