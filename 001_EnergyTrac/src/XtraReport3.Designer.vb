@@ -688,7 +688,7 @@ Public Class XtraReport3
                     XrLabel28.Text = "0.00"
                 ElseIf objds.Rows(0)("SalesTaxOn") = 0 And objds.Rows(0)("SalesTax") <> 0 Then
                     XrLabel5.Text = Startup.objConfiguration.StateName & " Sales Tax On: " & Trim("0.00") & " ..... "
-                    XrLabel28.Text = "0.00" & Trim(objds.Rows(0)("SalesTax"))
+                    XrLabel28.Text = Trim(objds.Rows(0)("SalesTax"))
                 ElseIf objds.Rows(0)("SalesTaxOn") <> 0 And objds.Rows(0)("SalesTax") = 0 Then
                     XrLabel5.Text = Startup.objConfiguration.StateName & " Sales Tax On: " & Trim(objds.Rows(0)("SalesTaxOn")) & " ..... "
                     XrLabel28.Text = "0.00"
@@ -761,7 +761,9 @@ Public Class XtraReport3
         blnfileexist = File.Exists(Application.StartupPath + "\Customersign.jpeg")
         If blnfileexist = True Then
             fs = New FileStream(Application.StartupPath + "\Customersign.jpeg", FileMode.Open, FileAccess.Read)
-            XrPictureBox1.Image = Image.FromStream(fs)
+            Using img As Image = Image.FromStream(fs)
+                XrPictureBox1.Image = New Bitmap(img)
+            End Using
             fs.Dispose()
         Else
             XrPictureBox1.Image = Nothing
