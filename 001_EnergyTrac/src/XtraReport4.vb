@@ -88,12 +88,12 @@ Public Class XtraReport4
         If XrLabel35.Text = "" Then
             Me.XrLabel22.Visible = False
         End If
-        ' Both branches pad with 11 spaces (Len("Customer : ") is 11), so the text comes out the
-        ' same whichever way this test goes.
+        ' Both branches pad with 11 spaces (Len("Customer : ") is 11); the second address line is
+        ' printed only when it is not empty.
         If strTickets(0)("Customeraddr2") = "" Then
             Me.XrLabel8.Text = strTickets(0)("CustomerID") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("CustomerName") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("Customeraddr1") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("CustomerCityStZip")
         Else
-            Me.XrLabel8.Text = strTickets(0)("CustomerID") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("CustomerName") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("Customeraddr1") & Space(100) & "           " & strTickets(0)("CustomerCityStZip")
+            Me.XrLabel8.Text = strTickets(0)("CustomerID") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("CustomerName") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("Customeraddr1") & Space(100) & Space(Len("Customer : ")) & strTickets(0)("Customeraddr2") & Space(100) & "           " & strTickets(0)("CustomerCityStZip")
         End If
         Me.XrLabel2.Text = "Invoice #: " & strTickets(0)("TicketNo") & Space(100)
         ' Substring(0, Length - 0) keeps the whole billing date string.
@@ -163,7 +163,9 @@ Public Class XtraReport4
         Startup.objConfiguration.DisplayTermsMessage = ""
         If System.IO.File.Exists(Application.StartupPath & "\" & "Customersign.jpeg") = True Then
             Dim fs As New FileStream(Application.StartupPath & "\" & "Customersign.jpeg", FileMode.Open, FileAccess.Read)
-            Me.XrPictureBox1.Image = System.Drawing.Image.FromStream(fs)
+            Dim imgSign As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+            Me.XrPictureBox1.Image = New System.Drawing.Bitmap(imgSign)
+            imgSign.Dispose()
             fs.Dispose()
         Else
             Me.XrPictureBox1.Image = Nothing
