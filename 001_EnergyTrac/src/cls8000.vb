@@ -246,8 +246,8 @@ Public Class cls8000
             ' zero, sends "P000000" instead. Text that is not numeric throws InvalidCastException
             ' out of this method.
             If Not (strECountMeter1Preset Is Nothing) Then
-                If strECountMeter1Preset.Trim() <> "" And CType(strECountMeter1Preset.Trim(), Integer) <> 0 Then
-                    strECountMeter1Preset.Replace(".", "")
+                If strECountMeter1Preset.Trim() <> "" AndAlso CType(strECountMeter1Preset.Trim(), Integer) <> 0 Then
+                    strECountMeter1Preset = strECountMeter1Preset.Replace(".", "")
                     strECountMeter1Preset.PadLeft(5, "0")
                     boolMeter1PresetReached = False
                     boolMeter1Preset = True
@@ -586,8 +586,8 @@ Public Class cls8000
 
                         ' Drops everything before the first Q, matched in either case under
                         ' CompareMethod.Text. The positions used below count from that Q as 1. A
-                        ' reply with no Q makes InStr return 0, and Mid rejects a start of 0 with
-                        ' an ArgumentException.
+                        ' reply with no Q ends the loop without writing a record.
+                        If InStr(strReturnValue, "Q", CompareMethod.Text) = 0 Then Exit While
                         strReturnValue = Mid(strReturnValue, InStr(strReturnValue, "Q", CompareMethod.Text))
                         WriteLog(CStr(Now) & ": Meter1 QueryData - " & strReturnValue)
 
@@ -689,6 +689,7 @@ Public Class cls8000
                             CloseFile()
                         End Try
 
+                        If InStr(strReturnValue, "Q", CompareMethod.Text) = 0 Then Exit While
                         strReturnValue = Mid(strReturnValue, InStr(strReturnValue, "Q", CompareMethod.Text))
                         WriteLog(CStr(Now) & ": Meter2 QueryData - " & strReturnValue)
 
@@ -740,7 +741,7 @@ Public Class cls8000
                             ' not at 4 to 13 as for register 1.
                             strNetTotalizer2 = Mid(strReturnValue, 16, 10).Trim()
                             strNetTotalizer2 = Mid(strNetTotalizer2, 1, strNetTotalizer2.Length - 1) & "." & Mid(strNetTotalizer2, strNetTotalizer2.Length, 1)
-                            WriteLog(CStr(Now) & ":Totalizer2 = " & strNetTotalizer1)
+                            WriteLog(CStr(Now) & ":Totalizer2 = " & strNetTotalizer2)
                         End If
 
                         System.Threading.Thread.Sleep(1000)
@@ -1439,8 +1440,8 @@ Public Class cls8000
                 strPreset = strECountMeter2Preset
             End If
 
-            If Not (strPreset.Trim() Is Nothing) Then
-                If strPreset.Trim() <> "" And CType(strPreset.Trim(), Integer) <> 0 Then
+            If Not (strPreset Is Nothing) Then
+                If strPreset.Trim() <> "" AndAlso CType(strPreset.Trim(), Integer) <> 0 Then
                     strPreset.Replace(".", "")
                     strPreset.PadLeft(5, "0")
                     boolMeter1PresetReached = False
@@ -1476,7 +1477,7 @@ Public Class cls8000
                             WriteLog(CStr(Now) & ": Setting preset, volume, product. Forcing host mode. " & strPreset1)
                             comPort.Output = strPreset1 & vbCrLf
                         Else
-                            WriteLog(CStr(Now) & ": Setting preset, volume, product. Forcing host mode. " & strPreset1)
+                            WriteLog(CStr(Now) & ": Setting preset, volume, product. Forcing host mode. " & strPreset2)
                             comPort.Output = strPreset2 & vbCrLf
                         End If
                     Catch ex As Exception
@@ -1586,7 +1587,7 @@ Public Class cls8000
 
     ''' <summary>
     ''' The same delivery loop as ProcessMeter, built from the helper subs. Any exception, including
-    ''' a failed record insert, ends it silently without closing the port or the form.
+    ''' a failed record insert, is logged and shown, and ends it with the port and the form closed.
     ''' </summary>
     Public Shared Sub GetDeliveryData(ByVal comPort As Object, ByRef InvoiceMeter As InvoiceMeter)
         Try
@@ -1623,8 +1624,7 @@ Public Class cls8000
                     If boolMeter1Finished = True And boolMeter2Finished = True Then
                         If boolUseMeter1 = True And boolUseMeter2 = False Then
                             sendQCommand(comPort, InvoiceMeter, 1)
-                            ' As in ProcessMeter, the reply is cut to the first Q, and a reply
-                            ' with no Q throws.
+                            ' The reply is cut to the first Q, and a reply with no Q throws.
                             strReturnValue = Mid(strReturnValue, InStr(strReturnValue, "Q", CompareMethod.Text))
                             WriteLog(CStr(Now) & ": Meter1 QueryData - " & strReturnValue)
                             setMeterValue(1)
@@ -1655,7 +1655,7 @@ Public Class cls8000
 
                                 strNetTotalizer2 = Mid(strReturnValue, 16, 10).Trim()
                                 strNetTotalizer2 = Mid(strNetTotalizer2, 1, strNetTotalizer2.Length - 1) & "." & Mid(strNetTotalizer2, strNetTotalizer2.Length, 1)
-                                WriteLog(CStr(Now) & ":Totalizer2 = " & strNetTotalizer1)
+                                WriteLog(CStr(Now) & ":Totalizer2 = " & strNetTotalizer2)
                             End If
 
                             System.Threading.Thread.Sleep(1000)
@@ -1717,6 +1717,10 @@ Public Class cls8000
             InvoiceMeter.Close()
 
         Catch ex As Exception
+            WriteLog(ex.Message)
+            MsgBox("Delivery Data: " & ex.Message)
+            If comPort.PortOpen = True Then comPort.PortOpen = False
+            InvoiceMeter.Close()
         End Try
     End Sub
 
