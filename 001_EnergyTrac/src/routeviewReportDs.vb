@@ -7,17 +7,18 @@ Public Class routeviewReportDs
         InitializeComponent()
         GetRouteViewDSXrTableAdapter.GetData(intwillcall, Startup.objConfiguration.HostType, chrRouteOrder)
         XrLabel33.Text = Trim(Startup.objConfiguration.DriverID) & Space(1) & Trim(Startup.objConfiguration.DriverName)
-        XrLabel34.Text = Trim(CStr(DateTime.Now.Month)) & "/" & Trim(CStr(DateTime.Now.Day)) & "/" & Trim(CStr(DateTime.Now.Year))
+        Dim dtNow As DateTime = DateTime.Now
+        XrLabel34.Text = Trim(CStr(dtNow.Month)) & "/" & Trim(CStr(dtNow.Day)) & "/" & Trim(CStr(dtNow.Year))
         ' Hour runs 0 to 23; a single digit gets a leading zero, so 9:05 prints as 09:05.
-        If Len(Trim(CStr(DateTime.Now.Hour))) = 1 Then
-            strhour = "0" & Trim(CStr(DateTime.Now.Hour))
+        If Len(Trim(CStr(dtNow.Hour))) = 1 Then
+            strhour = "0" & Trim(CStr(dtNow.Hour))
         Else
-            strhour = Trim(CStr(DateTime.Now.Hour))
+            strhour = Trim(CStr(dtNow.Hour))
         End If
-        If Len(Trim(CStr(DateTime.Now.Minute))) = 1 Then
-            strMin = "0" & Trim(CStr(DateTime.Now.Minute))
+        If Len(Trim(CStr(dtNow.Minute))) = 1 Then
+            strMin = "0" & Trim(CStr(dtNow.Minute))
         Else
-            strMin = Trim(CStr(DateTime.Now.Minute))
+            strMin = Trim(CStr(dtNow.Minute))
         End If
         Me.XrLabel35.Text = strhour & ":" & strMin
 
