@@ -724,7 +724,7 @@ Public Class clsBeginDayProcedure
     End Function
 
     ''' <summary>
-    ''' This checks whether an inventory item exists for a driver, but the count is not returned
+    ''' This checks whether an inventory item exists for a driver, and the count is returned
     ''' through intRecordCount.
     ''' </summary>
     Function CheckTankInventoryItem(ByVal strDriverID As String, ByVal strItemID As String, ByRef intRecordCount As Integer, ByRef strErrMsg As String) As Boolean
@@ -737,14 +737,15 @@ Public Class clsBeginDayProcedure
             arSqlParams(1) = New SqlParameter("@chrItemID", SqlDbType.Char, 15)
             arSqlParams(1).Value = strItemID
             arSqlParams(2) = New SqlParameter("@intRecordCount", SqlDbType.Int)
-            ' intRecordCount is sent as an input value. This method never writes a result back
-            ' into it, so after a successful call the caller's variable holds whatever it held
-            ' before.
+            ' intRecordCount is sent in and the count the procedure selects is written back into it
+            ' after a successful call.
             arSqlParams(2).Value = intRecordCount
+            Dim strCount As String = ""
 
-            If ExecuteNonQuery(strSql, CommandType.StoredProcedure, arSqlParams, strErrMsg, 0) = False Then
+            If ExecuteScalar(strSql, CommandType.StoredProcedure, arSqlParams, strCount, strErrMsg) = False Then
                 Throw New Exception(strErrMsg)
             End If
+            intRecordCount = Val(strCount)
             Return True
         Catch ex As Exception
             strErrMsg = ex.Message
