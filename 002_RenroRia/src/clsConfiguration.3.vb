@@ -15,6 +15,7 @@ Partial Public Class clsConfiguration
             If (Not GetLapTopDataSet("GetLaptopConfiguration", CommandType.StoredProcedure, Nothing, dsLaptopConfig, strErrMsg, "tblLaptopConfig")) Then Throw New Exception(strErrMsg)
             If dsLaptopConfig.Tables("tblLaptopConfig").Rows.Count > 0 Then
                 For i = 0 To dsLaptopConfig.Tables("tblLaptopConfig").Rows.Count - 1
+                  Try
                     If (Trim(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrID")) = "alnovik_prgupdat") Then
                         If Not IsDBNull(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue")) Then
                             stralnovik_prgupdat = Trim(CType(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue"), String))
@@ -1181,6 +1182,9 @@ Partial Public Class clsConfiguration
                             strMasterPassword = Trim(CType(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue"), String))
                         End If
                     End If
+                  Catch exRow As Exception
+                    Call WriteLog("ClsConfiguration: Error Message:" & exRow.Message & "Error Description :" & exRow.StackTrace & " Line No: " & FindLineNumber(exRow))
+                  End Try
                 Next
             End If
 
