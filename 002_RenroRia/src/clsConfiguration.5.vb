@@ -659,7 +659,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             Dim parms(0) As SqlClient.SqlParameter
 
             'Populate the parm list
-            parms(0) = New SqlClient.SqlParameter("@chrParamValue", SqlDbType.Char)
+            parms(0) = New SqlClient.SqlParameter("@chrParamValue", SqlDbType.Char, 1)
             parms(0).Direction = ParameterDirection.Output
             parms(0).Value = strParamValue
 
@@ -672,6 +672,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
                 ' page reads.
                 Throw New Exception("An error has occurred extracting the terms code data.")
             End If
+            strParamValue = parms(0).Value.ToString()
 
             Return True
         Catch Ex As Exception
@@ -742,7 +743,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             Dim parms(0) As SqlClient.SqlParameter
 
             'Populate the parms list with the appropriate data
-            parms(0) = New SqlClient.SqlParameter("@chrParamValue ", SqlDbType.Char, 2)
+            parms(0) = New SqlClient.SqlParameter("@chrParamValue", SqlDbType.Char, 2)
             parms(0).Value = strParamValue
 
             If ExecuteNonQuery(strProcName, CommandType.StoredProcedure, parms, strErrMsg) = False Then
@@ -816,7 +817,7 @@ Partial Public Class clsConfiguration : Inherits clsDAL
             Dim parms(0) As SqlClient.SqlParameter
 
             'Populate the parms list with the appropriate data
-            parms(0) = New SqlClient.SqlParameter("@chrParamValue ", SqlDbType.Char, 2)
+            parms(0) = New SqlClient.SqlParameter("@chrParamValue", SqlDbType.Char, 2)
             ' Either code named above, FU or PR, fills the size of 2 exactly. A longer value does
             ' not fit the declared width.
             parms(0).Value = strParamValue
