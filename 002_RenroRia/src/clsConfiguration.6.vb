@@ -356,6 +356,11 @@ Partial Public Class clsConfiguration
             ' cannot tell whether the archive was written.
             WriteLog("ClsConfiguration: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
 
+        Finally
+
+            If sw IsNot Nothing Then sw.Close()
+            srStreamReader.Close()
+
         End Try
 
     End Sub
