@@ -288,7 +288,7 @@ Partial Public Class clsConfiguration
     End Function
 
     Public Sub CreateZip(ByVal fname As String)
-        ' On failure the error is only logged. The caller gets no result, and ZipToWrite keeps
+        ' On failure the error is logged and then raised again to the caller. ZipToWrite keeps
         ' its earlier value, which may be Nothing or a stream from a prior call.
         Try
             ' File.Create overwrites any existing file of this name. The file stream is handed
@@ -300,6 +300,7 @@ Partial Public Class clsConfiguration
             ZipToWrite.SetLevel(9)
         Catch ex As Exception
             WriteLog("ClsConfiguration: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            Throw
         End Try
     End Sub
 
