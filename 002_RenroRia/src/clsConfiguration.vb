@@ -1047,9 +1047,9 @@ Partial Public Class clsConfiguration
     ''' <summary>
     ''' Ends the archive held in ZipToWrite. Finish writes the closing directory of the zip and must
     ''' run before Close, which closes the underlying stream. Setting ZipToWrite to Nothing means
-    ''' later WriteFileToZip calls fail and are logged until a new stream is assigned. If Finish or
-    ''' Close throws, the error is logged, the remaining steps are skipped and ZipToWrite keeps its
-    ''' old reference.
+    ''' later WriteFileToZip calls fail and are logged and rethrown until a new stream is assigned. If
+    ''' Finish or Close throws, the error is logged and rethrown, the remaining steps are skipped and
+    ''' ZipToWrite keeps its old reference.
     ''' </summary>
     Public Sub CloseZip()
         Try
@@ -1057,10 +1057,11 @@ Partial Public Class clsConfiguration
             ZipToWrite.Close()
             ZipToWrite = Nothing
         Catch ex As Exception
-            ' The exception is logged and not rethrown, so the caller continues as if the archive
-            ' had closed normally. The log line joins the message, the stack trace and
+            ' The exception is logged and rethrown, so the caller learns that the archive did not
+            ' close normally. The log line joins the message, the stack trace and
             ' FindLineNumber(ex) into one string.
             WriteLog("ClsConfiguration: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            Throw
         End Try
     End Sub
 
@@ -1513,21 +1514,22 @@ Partial Public Class clsConfiguration
     ''' <summary>
     ''' Adds one file to the open ZipToWrite stream as a new entry. ZipToWrite must already hold an
     ''' open ZipOutputStream. If it is Nothing, or the file cannot be opened or read, the exception
-    ''' is written to the log and swallowed. The caller gets no signal that the entry is missing.
+    ''' is written to the log and rethrown, so the caller learns that the entry is missing.
     ''' Call CloseZip once all files are added.
     ''' </summary>
     Public Sub WriteFileToZip(ByVal fname As String, ByVal basepath As String)
+        Dim fs As FileStream = Nothing
         Try
             Dim buffer As Byte()
             Dim entry As ICSharpCode.SharpZipLib.Zip.ZipEntry
             ' The whole file is read into memory before anything goes to the archive, so memory
             ' use grows with the largest file passed in.
-            Dim fs As FileStream = File.OpenRead(fname)
+            fs = File.OpenRead(Path.Combine(basepath, fname))
             ' VB array bounds are upper indexes, so Length - 1 gives exactly Length bytes: a
             ' 10-byte file yields New Byte(9), indexes 0 to 9. An empty file yields New Byte(-1),
             ' a zero-length array, and still becomes an empty entry. A file longer than
-            ' Integer.MaxValue + 1 bytes makes CInt overflow; that is logged and no entry is
-            ' added.
+            ' Integer.MaxValue + 1 bytes makes CInt overflow; that is logged and rethrown and no
+            ' entry is added.
             buffer = New Byte(CInt(fs.Length - 1)) {}
             fs.Read(buffer, 0, buffer.Length)
             ' The entry name is the fname argument lowercased as given, including any drive or
@@ -1547,9 +1549,11 @@ Partial Public Class clsConfiguration
             ZipToWrite.PutNextEntry(entry)
             ZipToWrite.Write(buffer, 0, buffer.Length)
         Catch ex As Exception
-            ' As in CloseZip, a failure here is only logged; the archive may be left without this
-            ' entry while later calls keep adding others.
+            ' As in CloseZip, a failure here is logged and rethrown; the source file is closed
+            ' first.
+            If fs IsNot Nothing Then fs.Close()
             WriteLog("ClsConfiguration: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            Throw
         End Try
     End Sub
 
