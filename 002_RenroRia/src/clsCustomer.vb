@@ -280,6 +280,7 @@ Public Class clsCustomer : Inherits clsDAL : Implements IDisposable
             sqlParams(0).Value = strCustomerID
 
             sqlParams(1) = New SqlParameter("@chrCustomerName", SqlDbType.Char, 50)
+            sqlParams(1).Direction = ParameterDirection.Output
             sqlParams(1).Value = strCustomerName
 
             If Not ExecuteNonQuery(strProcName, CommandType.StoredProcedure, sqlParams, strErrMsg, 0) Then Throw New Exception(strErrMsg)
