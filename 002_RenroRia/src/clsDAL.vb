@@ -303,10 +303,11 @@ Public Class clsDAL
                 If IsNothing(objDS) Then objDS = New DataSet
                 If objDS.Tables.Contains(strTableName) = False Then
                     objDS.Tables.Add(strTableName)
+                Else
+                    objDS.Tables(strTableName).Clear()
                 End If
-                ' When the table already exists, Fill adds the fetched rows to the rows it already
-                ' holds. Existing rows are replaced only where the table has a primary key that
-                ' matches.
+                ' When the table already exists, its rows are cleared first, so after Fill it holds
+                ' only the fetched rows.
                 adapter.Fill(objDS, strTableName)
 
 
