@@ -160,7 +160,7 @@ Public Class clsFileTransfer
 
             ' Four parameters, indexes 0 to 3.
             Dim sqlParam(3) As SqlParameter
-            sqlParam(0) = New SqlParameter("@chrStateInEx", SqlDbType.Char, 2)
+            sqlParam(0) = New SqlParameter("@chrStateInEx", SqlDbType.Char)
             sqlParam(0).Value = strStateInEx
             sqlParam(1) = New SqlParameter("@chrStateInExOnly", SqlDbType.Char, 2)
             sqlParam(1).Value = strStateInExOnly
