@@ -348,6 +348,7 @@ Partial Public Class clsInvoice
 
             Return True
         Catch ex As Exception
+            strErrMsg = ex.Message
             WriteLog("ClsInvoice: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
             Return False
         End Try
@@ -552,10 +553,14 @@ Partial Public Class clsInvoice
             args(1) = New SqlParameter("@decBalance", SqlDbType.Decimal)
             args(1).Direction = ParameterDirection.Output
             args(1).Value = Nothing
+            args(1).Precision = 14
+            args(1).Scale = 2
 
             args(2) = New SqlParameter("@decOver90", SqlDbType.Decimal)
             args(2).Direction = ParameterDirection.Output
             args(2).Value = Nothing
+            args(2).Precision = 14
+            args(2).Scale = 2
 
             ' Both output amounts arrive after the result set has been read, so they are taken
             ' only once GetDataSet has returned.
