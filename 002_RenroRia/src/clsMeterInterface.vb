@@ -8,20 +8,30 @@ Public Class clsMeterInterface
 #Region "Event Hook Up"
     Private Shared arrMeterValues As System.Array
     Public Declare Function GetProcAddress Lib "kernel32" ( _
-        ByVal hModule As Long, _
-        ByVal lpProcName As String) As Long
+        ByVal hModule As IntPtr, _
+        ByVal lpProcName As String) As IntPtr
 
     Public Declare Function LoadLibrary Lib "kernel32" _
         Alias "LoadLibraryA" ( _
-        ByVal lpLibFileName As String) As Long
+        ByVal lpLibFileName As String) As IntPtr
 
     Public Declare Function FreeLibrary Lib "kernel32" ( _
-        ByVal hLibModule As Long) As Long
+        ByVal hLibModule As IntPtr) As Long
 
     Public Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" ( _
-        ByVal hpvDest As String, _
-        ByVal hpvSource As String, _
-        ByVal cbCopy As Long)
+        ByRef hpvDest As Byte, _
+        ByVal hpvSource As IntPtr, _
+        ByVal cbCopy As Integer)
+
+    Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" ( _
+        ByRef hpvDest As IntPtr, _
+        ByVal hpvSource As IntPtr, _
+        ByVal cbCopy As Integer)
+
+    Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" ( _
+        ByRef hpvDest As Integer, _
+        ByVal hpvSource As IntPtr, _
+        ByVal cbCopy As Integer)
 
 #End Region
 
@@ -815,7 +825,7 @@ Public Class clsMeterInterface
     ''' <summary>
     ''' Turns each backspace (&amp;H8) into &amp;H1D and removes every LF, CR and "|". Each loop
     ''' repeats until no occurrence is left. The parameter hides the Shared field of the same name,
-    ''' so that field is neither read nor changed here.
+    ''' and the filtered result is stored in that field at the end.
     ''' </summary>
     Public Shared Sub Filter(ByVal strSmartlinkInput As String)
 
@@ -862,6 +872,7 @@ Public Class clsMeterInterface
                     End If
                 End If
             Loop While intpos4 <> 0
+            clsMeterInterface.strSmartlinkInput = strSmartlinkInput
 
 
         Catch ex As Exception
@@ -965,12 +976,13 @@ Public Class clsMeterInterface
     Public Declare Function LCP02GetTransaction Lib "LCLP0232.dll" (ByVal device As Byte, ByRef trans As LCRTransaction, ByVal mode As Byte) As Byte 'LCP02 additional parameter, ver 2.0
     Public Declare Function LCP02GetVersion Lib "LCLP0232.dll" (ByVal device As Byte, ByRef version As Integer, ByVal mode As Byte) As Byte
     Public Declare Function LCP02IssueCommand Lib "LCLP0232.dll" (ByVal device As Byte, ByVal command As Byte, ByVal mode As Byte) As Byte
-    Public Declare Function LCP02MustGetDeliveryStatus Lib "LCLP0232.dll" (ByVal device As Byte, ByRef status As LCRStatus, ByRef devStatus As Byte, ByVal EntryDelay As Long, ByVal ExitDelay As Long) As Byte 'LCP02 additional parameter, ver 2.0
-    Public Declare Function LCP02MustGetField Lib "LCLP0232.dll" (ByVal device As Byte, ByVal fieldNum As Byte, ByRef fieldData As Integer, ByRef devStatus As Byte, ByVal EntryDelay As Long, ByVal ExitDelay As Long) As Byte 'LCP02 additional parameter, ver 2.0
-    Public Declare Function LCP02MustGetSecurityLevel Lib "LCLP0232.dll" (ByVal device As Byte, ByRef security As Byte, ByVal EntryDelay As Long, ByVal ExitDelay As Long) As Byte 'LCP02 additional parameter, ver 2.0
-    Public Declare Function LCP02MustGetStatus Lib "LCLP0232.dll" (ByVal device As Byte, ByRef status As LCRStatus, ByRef devStatus As Byte, ByVal EntryDelay As Long, ByVal ExitDelay As Long) As Byte 'LCP02 additional parameter, ver 2.0
-    Public Declare Function LCP02MustPrint Lib "LCLP0232.dll" (ByVal device As Byte, ByRef text As Byte, ByVal textLen As Long, ByVal EntryDelay As Long, ByVal ExitDelay As Long) As Byte
-    Public Declare Function LCP02MustSetField Lib "LCLP0232.dll" (ByVal device As Byte, ByVal fieldNum As Byte, ByRef fieldData As Long, ByRef devStatus As Byte, ByVal EntryDelay As Long, ByVal ExitDelay As Long) As Byte 'LCP02 additional parameter, ver 2.0
+    Public Declare Function LCP02MustGetDeliveryStatus Lib "LCLP0232.dll" (ByVal device As Byte, ByRef status As LCRStatus, ByRef devStatus As Byte, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte 'LCP02 additional parameter, ver 2.0
+    Public Declare Function LCP02MustGetField Lib "LCLP0232.dll" (ByVal device As Byte, ByVal fieldNum As Byte, ByRef fieldData As Integer, ByRef devStatus As Byte, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte 'LCP02 additional parameter, ver 2.0
+    Private Declare Function LCP02MustGetTextField Lib "LCLP0232.dll" Alias "LCP02MustGetField" (ByVal device As Byte, ByVal fieldNum As Byte, ByRef fieldData As Byte, ByRef devStatus As Byte, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte
+    Public Declare Function LCP02MustGetSecurityLevel Lib "LCLP0232.dll" (ByVal device As Byte, ByRef security As Byte, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte 'LCP02 additional parameter, ver 2.0
+    Public Declare Function LCP02MustGetStatus Lib "LCLP0232.dll" (ByVal device As Byte, ByRef status As LCRStatus, ByRef devStatus As Byte, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte 'LCP02 additional parameter, ver 2.0
+    Public Declare Function LCP02MustPrint Lib "LCLP0232.dll" (ByVal device As Byte, ByRef text As Byte, ByVal textLen As Integer, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte
+    Public Declare Function LCP02MustSetField Lib "LCLP0232.dll" (ByVal device As Byte, ByVal fieldNum As Byte, ByRef fieldData As Long, ByRef devStatus As Byte, ByVal EntryDelay As Integer, ByVal ExitDelay As Integer) As Byte 'LCP02 additional parameter, ver 2.0
     Public Declare Function LCP02Open Lib "LCLP0232.dll" (ByVal minDevice As Byte, ByVal maxDevice As Byte, ByRef numDevices As Byte, ByRef devices As Byte) As Byte
     Public Declare Function LCP02Print Lib "LCLP0232.dll" (ByVal device As Byte, ByRef text As Byte, ByVal textLen As Long, ByVal mode As Byte) As Byte
     Public Declare Function LCP02SetDeviceAddr Lib "LCLP0232.dll" (ByVal device As Byte, ByVal newDevice As Byte, ByVal mode As Byte) As Byte
@@ -1031,17 +1043,17 @@ Public Class clsMeterInterface
     '*******************************************************************
     Public Shared Sub LCPGetExportedVariables()
 
-        Dim hModule As Long
+        Dim hModule As IntPtr
         Dim i As Integer
         Dim a(16) As Byte
-        Dim VOID As Long
+        Dim VOID As IntPtr
 
         Dim temp As String = ""
 
         Try
             hModule = LoadLibrary("LCLCP32.dll")
 
-            CopyMemory(VOID, GetProcAddress(hModule, "verLCLCPNT"), 4)
+            CopyMemory(VOID, GetProcAddress(hModule, "verLCLCPNT"), IntPtr.Size)
             CopyMemory(a(0), VOID, 16)
             ASCIIZToString(a, temp)
             CopyMemory(i, GetProcAddress(hModule, "LCPInstalled"), 4)
@@ -1059,14 +1071,14 @@ Public Class clsMeterInterface
     '*******************************************************************
     Public Shared Sub LCP02GetExportedVariables()
 
-        Dim hModule As Long
+        Dim hModule As IntPtr
         Dim a(16) As Byte
-        Dim VOID As Long
+        Dim VOID As IntPtr
 
         hModule = LoadLibrary("LCLP0232.dll")
 
         Try
-            CopyMemory(VOID, GetProcAddress(hModule, "verLCLP02NT"), 4)
+            CopyMemory(VOID, GetProcAddress(hModule, "verLCLP02NT"), IntPtr.Size)
         Catch ex As Exception
             MsgBox(ex.Message + Chr(13) + ex.Source + Chr(13) + ex.StackTrace, , "Test")
             WriteLog1("ClsMeterInterface: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber1(ex))
@@ -1304,6 +1316,9 @@ Public Class clsMeterInterface
                         ' padded with the zeros left by the clearing loop below. Element 0 is
                         ' never used.
                         rc = LCP02MustPrint(bytNode, Header(1), 36, 0, 0)
+                        If rc <> LCPR_OK Then
+                            Throw New Exception("Error processing LCP02MustPrint rc=" & CStr(rc))
+                        End If
 
                         ' Clears the buffer so a shorter next chunk does not carry characters left
                         ' over from this one.
@@ -1324,6 +1339,11 @@ Public Class clsMeterInterface
 
         Catch ex As Exception
             WriteLog1("ClsMeterInterface: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber1(ex))
+            If readerbk IsNot Nothing Then readerbk.Close()
+            Try
+                bytReturnStatus = LCP02Close()
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -1346,13 +1366,13 @@ Public Class clsMeterInterface
 
         Try
             Try
-                ' Both delays are never assigned, so 0 is passed for each. If this call throws, rc
-                ' keeps its initial 0, which equals LCPR_OK, so the result is read from an empty
-                ' status and comes out 0.
+                ' Both delays are never assigned, so 0 is passed for each. If this call throws, the
+                ' function returns 999.
                 rc = LCP02MustGetDeliveryStatus(device, statusbk, bytDevStatus, lngEntryDelay, lngExitDelay)
                 WriteLog1(CStr(Now) & " :" & CStr(device) & " Delivery Status Result: " & CStr(rc))
             Catch ex As Exception
                 WriteLog1("ClsMeterInterface: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber1(ex))
+                Return 999
             End Try
 
             If rc <> LCPR_OK Then
@@ -1424,6 +1444,7 @@ Public Class clsMeterInterface
                 rc = LCP02MustGetField(bytNode, LCRF_GrossQty_NE, intFieldData, bytDevStatus, lngEntryDelay, lngExitDelay)
             Catch ex As Exception
                 WriteLog1("ClsMeterInterface: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber1(ex))
+                Return Nothing
             End Try
 
             If rc <> LCPR_OK Then
@@ -1491,7 +1512,8 @@ Public Class clsMeterInterface
     ''' </summary>
     Public Shared Function GetTicketVersion(ByVal bytNode As Byte) As String
         Dim bytDevStatus As Byte
-        Dim dblTicketVersion As Double
+        Dim dblTicketVersion As String = ""
+        Dim bytTicket(LCRTl_Ticket - 1) As Byte
         Dim strResult As String
         Dim lngExitDelay As Long
         Dim lngEntryDelay As Long
@@ -1501,7 +1523,8 @@ Public Class clsMeterInterface
         objConfig = New clsConfiguration
 
         Try
-            rc = LCP02MustGetField(bytNode, LCRF_Ticket_NE, dblTicketVersion, bytDevStatus, lngEntryDelay, lngExitDelay)
+            rc = LCP02MustGetTextField(bytNode, LCRF_Ticket_NE, bytTicket(0), bytDevStatus, lngEntryDelay, lngExitDelay)
+            ASCIIZToString(bytTicket, dblTicketVersion)
             WriteLog1(CStr(Now) & ": " & CStr(bytNode) & " Meter Ticket Version: " & CStr(dblTicketVersion))
 
             If rc <> LCPR_OK Then
@@ -1529,6 +1552,7 @@ Public Class clsMeterInterface
     Public Shared Function GetMeterTruckNo(ByVal bytNode As Byte) As String
         Dim bytDevStatus As Byte
         Dim strTruckNo As String
+        Dim bytSerial(LCRTl_SerialID - 1) As Byte
         Dim strResult As String
         Dim lngExitDelay As Long
         Dim lngEntryDelay As Long
@@ -1539,7 +1563,8 @@ Public Class clsMeterInterface
         objConfig = New clsConfiguration
 
         Try
-            rc = LCP02MustGetField(bytNode, LCRF_SerialID_FL, strTruckNo, bytDevStatus, lngEntryDelay, lngExitDelay)
+            rc = LCP02MustGetTextField(bytNode, LCRF_SerialID_FL, bytSerial(0), bytDevStatus, lngEntryDelay, lngExitDelay)
+            If rc = LCPR_OK Then ASCIIZToString(bytSerial, strTruckNo)
             WriteLog1(CStr(Now) & ": " & CStr(bytNode) & " Meter truck No: " & strTruckNo)
 
             If rc <> LCPR_OK Then
@@ -1756,7 +1781,7 @@ Public Class clsMeterInterface
             arrParams(2) = New SqlParameter("@chrHighestFuelID", SqlDbType.Char, 35)
             arrParams(2).Value = strHighestFuelID
             arrParams(3) = New SqlParameter("@chrSelectType", SqlDbType.Char, 10)
-            arrParams(3).Value = "Nada"
+            arrParams(3).Value = strSelectType
 
             ' A failed GetDataSet is rethrown so it passes through the one Catch that logs and
             ' returns False.
