@@ -122,7 +122,7 @@ END //
 -- Which received customers the driver sees (chrInclude): with states given ('IA' or 'IAORNE'),
 -- 'ONLY' keeps just those states' customers and 'NO' leaves them out; with a customer number
 -- limit, 'G' keeps the numbers above it and 'L' those below.
-CREATE OR REPLACE PROCEDURE UpdateCustomerIncludeExclude(IN chrStateInEx CHAR(2), IN chrStateInExOnly CHAR(2),
+CREATE OR REPLACE PROCEDURE UpdateCustomerIncludeExclude(IN chrStateInEx CHAR(200), IN chrStateInExOnly CHAR(2),
     IN chrCustNumLimit CHAR(15), IN chrGreaterLessLimit CHAR(1))
 BEGIN
   UPDATE tblMstCustomer SET chrInclude = 'Y';
