@@ -836,12 +836,12 @@ EXPORT u8 LCP02IPActivatePumpAndPrint(u8 node, const void *ip, u8 mode)
 
 /* LCLP0232.dll, the serial forms: the node alone names the register */
 
-EXPORT u8 LCP02MustGetDeliveryStatus(u8 node, LCRStatus *status, u8 *devStatus, long long entryDelay, long long exitDelay)
+EXPORT u8 LCP02MustGetDeliveryStatus(u8 node, LCRStatus *status, u8 *devStatus, int entryDelay, int exitDelay)
 {
     return LCP02IPMustGetDeliveryStatus(node, NULL, status, devStatus, (int)entryDelay, (int)exitDelay);
 }
 
-EXPORT u8 LCP02MustGetStatus(u8 node, LCRStatus *status, u8 *devStatus, long long entryDelay, long long exitDelay)
+EXPORT u8 LCP02MustGetStatus(u8 node, LCRStatus *status, u8 *devStatus, int entryDelay, int exitDelay)
 {
     return LCP02IPMustGetDeliveryStatus(node, NULL, status, devStatus, (int)entryDelay, (int)exitDelay);
 }
@@ -857,7 +857,7 @@ EXPORT u8 LCP02GetField(u8 node, u8 field, u8 *data, u8 *devStatus, u8 mode)
     return OK;
 }
 
-EXPORT u8 LCP02MustGetField(u8 node, u8 field, u8 *data, u8 *devStatus, long long entryDelay, long long exitDelay)
+EXPORT u8 LCP02MustGetField(u8 node, u8 field, u8 *data, u8 *devStatus, int entryDelay, int exitDelay)
 {
     (void)entryDelay; (void)exitDelay;
     return LCP02GetField(node, field, data, devStatus, 0);
@@ -872,7 +872,7 @@ EXPORT u8 LCP02SetField(u8 node, u8 field, const u8 *data, u8 *devStatus, u8 mod
     return LCP02IPSetField(node, NULL, field, data ? value : NULL, devStatus, mode);
 }
 
-EXPORT u8 LCP02MustSetField(u8 node, u8 field, const u8 *data, u8 *devStatus, long long entryDelay, long long exitDelay)
+EXPORT u8 LCP02MustSetField(u8 node, u8 field, const u8 *data, u8 *devStatus, int entryDelay, int exitDelay)
 {
     (void)entryDelay; (void)exitDelay;
     return LCP02SetField(node, field, data, devStatus, 0);
@@ -890,7 +890,7 @@ EXPORT long long LCP02FieldSize(u8 field)
 }
 
 /* the register's printer: the text, up to its length or first zero, added to the printer file */
-EXPORT u8 LCP02MustPrint(u8 node, const u8 *text, long long textLen, long long entryDelay, long long exitDelay)
+EXPORT u8 LCP02MustPrint(u8 node, const u8 *text, int textLen, int entryDelay, int exitDelay)
 {
     char path[600];
     FILE *fp;
