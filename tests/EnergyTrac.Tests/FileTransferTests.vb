@@ -291,4 +291,17 @@ Public Class FileTransferTests
         Assert.Equal("The local data file has been deleted.", texts.Last())
         Assert.False(File.Exists(dir & "/receive/psrupdat.zip"))
     End Sub
+    <Fact>
+    Public Sub TheReceivedCustomersOfEachStateListedAreKeptForTheDriver()
+        StandIn.Execute("INSERT INTO tblMstCustomer (cust_id, state) VALUES ('F26C1', 'IA'), ('F26C2', 'NE'), ('F26C3', 'KS')")
+        Dim transfer As New RenroRia.clsFileTransfer, msg As String = ""
+        Try
+            Assert.True(transfer.UpdateCustomerIncludeExclude("IAORNE", "ONLY", "", "", msg), msg)
+            Assert.Equal({"Y", "Y", "N"}, {"F26C1", "F26C2", "F26C3"}.Select(Function(c) CStr(StandIn.Scalar("SELECT chrInclude FROM tblMstCustomer WHERE cust_id = @p0", c))).ToArray())
+        Finally
+            transfer.UpdateCustomerIncludeExclude("", "", "", "", msg)
+            StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id IN ('F26C1', 'F26C2', 'F26C3')")
+        End Try
+    End Sub
+
 End Class

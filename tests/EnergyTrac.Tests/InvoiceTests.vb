@@ -501,4 +501,16 @@ Public Class InvoiceTests
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'last_tick'", If(lastTick, DBNull.Value))
         End Try
     End Sub
+    <Fact>
+    Public Sub TheCustomersReceivableBalanceAndOver90AmountKeepTheirCents()
+        StandIn.Execute("REPLACE INTO tblMstCustomerAR (cust_id, currentbal, d91) VALUES ('O18C9', 812.55, 20.25)")
+        Try
+            Dim balance, over90 As Decimal, msg As String = ""
+            Assert.True(New RenroRia.clsInvoice().GetCustomerARBalance("O18C9", balance, over90, New DataSet, msg), msg)
+            Assert.Equal((812.55D, 20.25D), (balance, over90))
+        Finally
+            StandIn.Execute("DELETE FROM tblMstCustomerAR WHERE cust_id = 'O18C9'")
+        End Try
+    End Sub
+
 End Class
