@@ -107,7 +107,7 @@ Partial Public Class ChangePSRConfiguration
                 ' Ctrl+S and Ctrl+Z require Control. The function keys above are tested without
                 ' checking modifiers, so Ctrl+F2 also switches pages.
                 If e.Control = True Then
-                    If e.KeyCode = Keys.S Then
+                    If e.KeyCode = Keys.S AndAlso btnSave.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
                         btnSave.PerformClick()
                     End If
                     If e.KeyCode = Keys.Z Then
