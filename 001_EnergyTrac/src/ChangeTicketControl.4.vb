@@ -46,7 +46,7 @@ Partial Public Class ChangeTicketControl
                 ' Ctrl+S and Ctrl+Z are checked only while Control is held. A plain S or Z
                 ' keystroke is left to the editor.
                 If e.Control = True Then
-                    If e.KeyCode = Keys.S Then
+                    If e.KeyCode = Keys.S AndAlso btnSave.Visibility = BarItemVisibility.Always Then
                         btnSave.PerformClick()
                     End If
                     If e.KeyCode = Keys.Z Then
