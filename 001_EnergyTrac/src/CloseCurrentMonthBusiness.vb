@@ -428,8 +428,8 @@ Public Class CloseCurrentMonthBusiness
             If File.Exists(Application.StartupPath & "\BackFiles.zip") Then
                 File.Delete(Application.StartupPath & "\BackFiles.zip")
             End If
-            ' Rechecks the old zip up to 18 times with no pause between checks; if it still
-            ' exists, the backup is abandoned and no new zip is made.
+            ' Rechecks the old zip up to 18 times, a second apart; if it still exists, the
+            ' backup is abandoned and no new zip is made.
             While File.Exists(Application.StartupPath & "\BackFiles.zip")
                 If intPathCounter > 18 Then
                     MessageBox.Show("The zip file delete has timed out. " & vbCrLf & _
@@ -437,6 +437,7 @@ Public Class CloseCurrentMonthBusiness
                     Exit Sub
                 End If
                 intPathCounter += 1
+                System.Threading.Thread.Sleep(1000)
             End While
             Try
                 objConfiguration.CreateZip(Application.StartupPath & "\BackFiles.zip")
