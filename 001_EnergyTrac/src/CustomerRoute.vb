@@ -173,14 +173,14 @@ Public Class CustomerRoute
                             strDisplayString = ""
                             For intLoop = 0 To UBound(arrCustomerRouteInfo)
                                 If Not IsDBNull(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop)) Then
-                                    strDisplayString = strDisplayString & RTrim(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop)) & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(RTrim(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop))))
+                                    strDisplayString = strDisplayString & Trim(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop)) & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(Trim(dsCustomerTankInfo.Tables("CustomerTankInfo").Rows(intRowLoop).Item(intLoop))))
                                 Else
                                     strDisplayString = strDisplayString & " " & Space(CDbl(arrCustomerRouteInfo(intLoop, 2)) + 1 - Len(" "))
                                 End If
                             Next
                             objstreamwriter.WriteLine(strDisplayString)
                             If intDisplayLineCount > 55 Then
-                                If intRowLoop <= dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count - 1 Then
+                                If intRowLoop < dsCustomerTankInfo.Tables("CustomerTankInfo").Rows.Count - 1 Then
                                     intloop12 = intloop12 + 1
                                     objstreamwriter.Write(Chr(12))
                                     objstreamwriter.WriteLine("")
