@@ -543,13 +543,17 @@ Public Class CustomerSearch
                     btnHelp.Text = "F1 - " & btnHelp.Text
                 Else
                     btnClose.Text = "Cancel Payment"
-                    btnClose.Size = btnClose.CalcBestFit(btnClose.CreateGraphics)
+                    Using gClose As Graphics = btnClose.CreateGraphics
+                        btnClose.Size = btnClose.CalcBestFit(gClose)
+                    End Using
                 End If
                 objConfiguration.EditFormName = ""
             Else
                 If objConfiguration.ShowShortCutKey Then
                     btnClose.Text = "Esc - Close"
-                    btnClose.Size = btnClose.CalcBestFit(btnClose.CreateGraphics)
+                    Using gClose As Graphics = btnClose.CreateGraphics
+                        btnClose.Size = btnClose.CalcBestFit(gClose)
+                    End Using
                     btnSearch.Text = "F3 - " & btnSearch.Text
                     btnSelectCustomer.Text = "F2 - " & btnSelectCustomer.Text
                     btnRoute.Text = "F6 - " & btnRoute.Text
@@ -558,7 +562,9 @@ Public Class CustomerSearch
                     btnHelp.Text = "F1 - " & btnHelp.Text
                 Else
                     btnClose.Text = "Close"
-                    btnClose.Size = btnClose.CalcBestFit(btnClose.CreateGraphics)
+                    Using gClose As Graphics = btnClose.CreateGraphics
+                        btnClose.Size = btnClose.CalcBestFit(gClose)
+                    End Using
                 End If
             End If
             txtFindCustomer.Focus()
