@@ -257,6 +257,37 @@ Public Class EndOfDayTests
     End Sub
 
     <Fact>
+    Public Sub CloseCurrentMonthZipsTheFilesWhenTheBackupIntervalHasPassed()
+        Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim resend As String = Directory.CreateDirectory(Path.Combine(spool, "resend")).FullName & "/"
+        MakeDay(spool)
+        With Config()
+            .DatabaseName = "R21-ET2000TS.bak"
+            .BackupInterval = 7
+            .LastBackupDate = Day.AddDays(-10)
+            .alnovik_resend = resend
+            .alnovik_resend_save = resend & "save/"
+        End With
+        Dim backup As String = Path.Combine(Application.StartupPath, "R21-ET2000TS.bak")
+        Dim zip As String = Path.Combine(Application.StartupPath, "BackFiles.zip")
+        Dim saved = SaveFlags()
+        Try
+            If File.Exists(backup) Then File.Delete(backup)
+            If File.Exists(zip) Then File.Delete(zip)
+            RunMenu(New Energy_Trac.MenuEndOfDay, "btnCloseMonth")
+            ' 10 days since the last backup, over the interval of 7: the database and the files both.
+            Assert.True(File.Exists(backup))
+            Assert.True(File.Exists(zip))
+        Finally
+            RestoreFlags(saved)
+            Cleanup()
+            If File.Exists(backup) Then File.Delete(backup)
+            If File.Exists(zip) Then File.Delete(zip)
+            Directory.Delete(spool, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReprintSalesJournalPrintsTheMonthsGallonSummary()
         Dim spool As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         MakeDay(spool)
