@@ -121,10 +121,10 @@ Partial Public Class InvoiceVoid
                                 ' A blank ticket entry ends the file scan for that entry, so it
                                 ' matches no file.
                                 If Trim(arrTickets(intArrLoop)) <> "" Then
-                                    ' Any file whose name contains the ticket text, compared
+                                    ' Any file whose name starts with the ticket and "_", compared
                                     ' case-insensitively, is treated as belonging to that ticket
                                     ' and is voided.
-                                    If InStr(fileInArr(intInvoiceLoop).Name, Trim(arrTickets(intArrLoop)), CompareMethod.Text) <> 0 Then
+                                    If fileInArr(intInvoiceLoop).Name.StartsWith(Trim(arrTickets(intArrLoop)) & "_", StringComparison.OrdinalIgnoreCase) Then
                                         ' The Extension comparison is case-sensitive, so a file
                                         ' ending in ".PDF" takes the archive-and-raw-print branch
                                         ' instead.
