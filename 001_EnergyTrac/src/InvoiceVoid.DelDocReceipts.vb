@@ -72,7 +72,7 @@ Partial Public Class InvoiceVoid
 
                     If Not Directory.Exists(strPath) Then Continue For
                     For Each fiTicket As FileInfo In New DirectoryInfo(strPath).GetFiles()
-                        If InStr(fiTicket.Name, strTicketId, CompareMethod.Text) = 0 Then Continue For
+                        If Not fiTicket.Name.StartsWith(strTicketId & "_", StringComparison.OrdinalIgnoreCase) Then Continue For
                         If fiTicket.Extension = ".pdf" Then
                             Call clsRawPrint.VoidCaption(strPath & fiTicket.Name, strPath & "Void\" & fiTicket.Name, Application.StartupPath() & "\" & "Void.JPG")
                         Else
