@@ -264,7 +264,7 @@ Partial Public Class InvoiceVoid
                         End If
                     End If
                 Next
-                If dsVoids.Tables("tblReprintBOL").Rows.Count > 0 Then
+                If dsVoids.Tables("tblReprintBOL").Select("TicketDesc like '%Line Flush%'").Length > 0 Then
                     dvVoids = dsVoids.Tables("tblReprintBOL").DefaultView
                     ' Only names containing "Line Flush" are offered, ignoring case. Names with
                     ' other wording are left out, even when they sit in this folder.
@@ -303,9 +303,9 @@ Partial Public Class InvoiceVoid
                             ' This branch also logs its lines with the word "transfers".
                             lblVoidList.Text &= Microsoft.VisualBasic.Trim("Re-printing transfers - " & Microsoft.VisualBasic.Trim(strReprints(reprint))) & vbCrLf
                             For ndx2 As Integer = 0 To dsVoids.Tables("tblReprintBOL").Rows.Count - 1
-                                ' Every row in the table with the chosen number prints, whatever
-                                ' its description.
-                                If dsVoids.Tables("tblReprintBOL").Rows(ndx2)("ticket_no") = strReprints(reprint) Then
+                                ' Only rows with the chosen number that also pass the listing
+                                ' filter print.
+                                If dsVoids.Tables("tblReprintBOL").Rows(ndx2)("ticket_no") = strReprints(reprint) AndAlso dsVoids.Tables("tblReprintBOL").Rows(ndx2)("TicketDesc") Like "*Line Flush*" Then
                                     If dsVoids.Tables("tblReprintBOL").Rows(ndx2)("FileExtn") = "prn" Then
                                         ' MeterType 2 routes .prn files to the meter's printer.
                                         ' Other types print them raw.
