@@ -723,15 +723,16 @@ Public Class XtraReport3
         End If
         XrLabel24.Text = objds.Rows(0)("TicketMessage")
         Dim strDateBilling As String = Startup.objConfiguration.BillingDate
-        If Len(Trim(Date.Now.Hour)) = 1 Then
-            strhour = "0" & Trim(Date.Now.Hour)
+        Dim dtNow As Date = Date.Now
+        If Len(Trim(dtNow.Hour)) = 1 Then
+            strhour = "0" & Trim(dtNow.Hour)
         Else
-            strhour = Trim(Date.Now.Hour)
+            strhour = Trim(dtNow.Hour)
         End If
-        If Len(Trim(Date.Now.Minute)) = 1 Then
-            strMin = "0" & Trim(Date.Now.Minute)
+        If Len(Trim(dtNow.Minute)) = 1 Then
+            strMin = "0" & Trim(dtNow.Minute)
         Else
-            strMin = Trim(Date.Now.Minute)
+            strMin = Trim(dtNow.Minute)
         End If
 
         XrLabel11.Text = "Del Doc #: " & objds.Rows(0)("TicketNo") & Space(100)
