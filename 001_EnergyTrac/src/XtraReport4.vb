@@ -57,15 +57,16 @@ Public Class XtraReport4
 
         ' Pads to two digits, so 9:05 prints as "09:05". The time comes from the clock, not from
         ' the billing date.
-        If Len(Trim(Date.Now.Hour())) = 1 Then
-            strhour = "0" & Trim(Date.Now.Hour())
+        Dim dtNow As Date = Date.Now
+        If Len(Trim(dtNow.Hour())) = 1 Then
+            strhour = "0" & Trim(dtNow.Hour())
         Else
-            strhour = Trim(Date.Now.Hour())
+            strhour = Trim(dtNow.Hour())
         End If
-        If Len(Trim(Date.Now.Minute())) = 1 Then
-            strMin = "0" & Trim(Date.Now.Minute())
+        If Len(Trim(dtNow.Minute())) = 1 Then
+            strMin = "0" & Trim(dtNow.Minute())
         Else
-            strMin = Trim(Date.Now.Minute())
+            strMin = Trim(dtNow.Minute())
         End If
         Me.XrLabel26.Text = Startup.objConfiguration.SignatureType
         Me.XrLabel16.Text = Startup.objConfiguration.InvoiceName
