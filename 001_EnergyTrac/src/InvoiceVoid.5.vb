@@ -81,15 +81,16 @@ Partial Public Class InvoiceVoid
             Dim strBillingMinute As String
             ' Pads the hour and minute to two digits, so 9:05 becomes "09:05" for the billing
             ' time.
-            If Len(Trim(Date.Now.Hour)) = 1 Then
-                strBillingHour = "0" & Trim(Date.Now.Hour)
+            Dim dtNow As Date = Date.Now
+            If Len(Trim(dtNow.Hour)) = 1 Then
+                strBillingHour = "0" & Trim(dtNow.Hour)
             Else
-                strBillingHour = Trim(Date.Now.Hour)
+                strBillingHour = Trim(dtNow.Hour)
             End If
-            If Len(Trim(Date.Now.Minute)) = 1 Then
-                strBillingMinute = "0" & Trim(Date.Now.Minute)
+            If Len(Trim(dtNow.Minute)) = 1 Then
+                strBillingMinute = "0" & Trim(dtNow.Minute)
             Else
-                strBillingMinute = Trim(Date.Now.Minute)
+                strBillingMinute = Trim(dtNow.Minute)
             End If
 
             'create the data set
