@@ -358,15 +358,16 @@ Public Class LPPerTransferDailyMonthlyCheckList
 
                     ' Pads single-digit hours and minutes with a zero, so 7 becomes "07" and the
                     ' time is always hh:mm.
-                    If Len(Trim(Date.Now.Hour)) = 1 Then
-                        hr = "0" & Trim(Date.Now.Hour())
+                    Dim dtNow As Date = Date.Now
+                    If Len(Trim(dtNow.Hour)) = 1 Then
+                        hr = "0" & Trim(dtNow.Hour())
                     Else
-                        hr = Trim(Date.Now.Hour())
+                        hr = Trim(dtNow.Hour())
                     End If
-                    If Len(Trim(Date.Now.Minute)) = 1 Then
-                        min = "0" & Trim(Date.Now.Minute())
+                    If Len(Trim(dtNow.Minute)) = 1 Then
+                        min = "0" & Trim(dtNow.Minute())
                     Else
-                        min = Trim(Date.Now.Minute())
+                        min = Trim(dtNow.Minute())
                     End If
                     invPrinStream.WriteLine("Date of Inspection: " & dsTDMChecklist.Tables("tblTDMInspection").Rows(0)("currentdate") & Space(Offset) & "Time: " & Trim(hr) & ":" & Trim(min))
                     invPrinStream.WriteLine("")
