@@ -333,6 +333,27 @@ Public Class PaymentVoidTests
     End Sub
 
     <Fact>
+    Public Sub VoidingAnInvoiceLeavesTheFileOfALongerTicketNumber()
+        Dim tk As String = Ticket(), other As String = tk & "1"
+        StandIn.Execute("INSERT INTO tblDrvBillingDetail (ticket_no, patr_no, sdate) VALUES (@p0, 'P19VOID', NOW())", tk)
+        Directory.CreateDirectory(Path.Combine(Folder("Invoice"), "Void"))
+        MakePdf(Path.Combine(Folder("Invoice"), FileName(tk, ".pdf")))
+        MakePdf(Path.Combine(Folder("Invoice"), FileName(other, ".pdf")))
+        Try
+            RunMenu("btnVoidInvoice", Sub(f) PickInLookup(f, tk))
+
+            Assert.True(File.Exists(Path.Combine(Folder("Invoice"), "Void", FileName(tk, ".pdf"))))
+            Assert.True(File.Exists(Path.Combine(Folder("Invoice"), FileName(other, ".pdf"))))
+            Assert.False(File.Exists(Path.Combine(Folder("Invoice"), "Void", FileName(other, ".pdf"))))
+        Finally
+            StandIn.Execute("DELETE FROM tblDrvBillingDetail WHERE ticket_no = @p0", tk)
+            File.Delete(Path.Combine(Folder("Invoice"), "Void", FileName(tk, ".pdf")))
+            File.Delete(Path.Combine(Folder("Invoice"), FileName(other, ".pdf")))
+            File.Delete(Path.Combine(Folder("Invoice"), "Void", FileName(other, ".pdf")))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AVoidedReceiptIsNoLongerListedToVoid()
         Dim tk As String = Ticket()
         StandIn.Execute("INSERT INTO tblDrvReceipts (ticket_no, patr_no, sdate, amount, description, rec_type, void) VALUES (@p0, 'P19VOID', NOW(), 40, 'Cash', 'P', 1)", tk)
