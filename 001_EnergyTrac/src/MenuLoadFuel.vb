@@ -27,15 +27,15 @@ Partial Public Class MenuLoadFuel
          lblCompany.Text = Startup.objConfiguration.prptCoopName
          lblVersion.Caption = "Energy Trac Version: " & Startup.objConfiguration.VersionNumber
 
-         ' The number prefixes, the live clock and the "Esc" caption all appear together, only
-         ' when shortcut keys are enabled.
+         ' The number prefixes and the "Esc" caption appear together, only when shortcut keys
+         ' are enabled; the live clock runs either way.
          If Startup.objConfiguration.ShowShortCutKey = True Then
             btnLoadTankwagon.Text = " 1 - " & btnLoadTankwagon.Text
             btnReprintBillOfLading.Text = " 2 - " & btnReprintBillOfLading.Text
-            lblTime.Text = DateTime.Now.ToString("hh:mm tt")
-            Timer1.Enabled = True
             btnReturn.Caption = "Esc - " & btnReturn.Caption
          End If
+         lblTime.Text = DateTime.Now.ToString("hh:mm tt")
+         Timer1.Enabled = True
 
       Catch ex As Exception
          MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
