@@ -52,10 +52,10 @@ Public Class MenuBeginDay
                 btnLPCheckList.Text = " 4 - " & btnLPCheckList.Text
                 btnRouteSelection.Text = " 5 - " & btnRouteSelection.Text
                 btnRouteViewPrint.Text = " 6 - " & btnRouteViewPrint.Text
-                lblTime.Text = DateTime.Now.ToString("hh:mm tt")
-                Timer1.Enabled = True
                 btnReturn.Caption = "Esc - " & btnReturn.Caption
             End If
+            lblTime.Text = DateTime.Now.ToString("hh:mm tt")
+            Timer1.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Call WriteLog("Menu BeginDay: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
