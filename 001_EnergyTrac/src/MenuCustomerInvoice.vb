@@ -77,8 +77,7 @@ Public Class MenuCustomerInvoice
             lblCopyright.Caption = "© " & Startup.objConfiguration.Copyright
             lblCompany.Text = Startup.objConfiguration.prptCoopName
             lblVersion.Caption = "Energy Trac Version: " & Startup.objConfiguration.VersionNumber
-            ' Shortcut prefixes and the running clock both depend on this setting. Without it, the
-            ' clock keeps the time from when the form was built.
+            ' Shortcut prefixes depend on this setting; the clock runs either way.
             If Startup.objConfiguration.ShowShortCutKey Then
 
                 ' The designer texts already start with spaces, so the prefix keeps the gap before
@@ -92,9 +91,9 @@ Public Class MenuCustomerInvoice
                 btnReprintReceivePayment.Text = " 7 - " & btnReprintReceivePayment.Text
                 btnVoidReceivePayment.Text = " 8 - " & btnVoidReceivePayment.Text
                 btnReturn.Caption = "Esc - " & btnReturn.Caption
-                lblTime.Text = Date.Now.ToString("hh:mm tt")
-                Timer1.Enabled = True
             End If
+            lblTime.Text = Date.Now.ToString("hh:mm tt")
+            Timer1.Enabled = True
             btnInvoiceCustomer.Focus()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -113,7 +112,7 @@ Public Class MenuCustomerInvoice
 
     ''' <summary>
     ''' The designer's placeholder time raises this during InitializeComponent, so the label shows
-    ''' the build time even when Timer1 never starts.
+    ''' the build time until Timer1 first ticks.
     ''' </summary>
     Private Sub lblTime_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lblTime.TextChanged
         lblTime.Text = Date.Now.ToString("hh:mm tt")
