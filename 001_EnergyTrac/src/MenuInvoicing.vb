@@ -69,13 +69,13 @@ Public Class MenuInvoicing
                 btnCustomerInvoicing.Text = " 1 - " + btnCustomerInvoicing.Text
                 btnInterDepartmentTransfer.Text = " 2 - " + btnInterDepartmentTransfer.Text
 
-                lblTime.Text = Date.Now.ToString("hh:mm tt")
-                ' The timer keeps the clock current only when shortcut keys are on. Otherwise the
-                ' time stays at the value set when the form was built. The designer sets no
-                ' Interval, so the default of 100 ms applies.
-                Timer1.Enabled = True
                 btnReturn.Caption = "Esc - " + btnReturn.Caption
             End If
+
+            lblTime.Text = Date.Now.ToString("hh:mm tt")
+            ' The timer keeps the clock current. The designer sets no Interval, so the default of
+            ' 100 ms applies.
+            Timer1.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("Menu Invoicing: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
