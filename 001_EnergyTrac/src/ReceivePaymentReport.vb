@@ -54,7 +54,9 @@ Public Class ReceivePaymentReport
         ' the box stays empty.
         If System.IO.File.Exists(Application.StartupPath + "\Customersign.jpeg") Then
             Dim objFileStream As New System.IO.FileStream(Application.StartupPath + "\Customersign.jpeg", System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Me.XrPictureBox1.Image = Image.FromStream(objFileStream)
+            Using img As Image = Image.FromStream(objFileStream)
+                Me.XrPictureBox1.Image = New Bitmap(img)
+            End Using
             objFileStream.Dispose()
         Else
             Me.XrPictureBox1.Image = Nothing
