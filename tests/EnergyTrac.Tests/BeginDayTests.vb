@@ -408,4 +408,13 @@ Public Class BeginDayTests
                 End Try
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheLPCheckListReportOfADayWithoutAnInspectionIsBuiltBlank()
+        StandIn.Execute("DELETE FROM tblTranDayMonthInspection WHERE location = 'N17'")
+        Using report As New Energy_Trac.LP_Transfer_Daily(Day17, "N17")
+            Assert.Equal("Date of Inspection: ", DirectCast(MeterTests.Member(report, "XrLabel3"), DevExpress.XtraReports.UI.XRLabel).Text)
+            Assert.False(DirectCast(MeterTests.Member(report, "XrCheckBox1"), DevExpress.XtraReports.UI.XRCheckBox).Checked)
+        End Using
+    End Sub
 End Class
