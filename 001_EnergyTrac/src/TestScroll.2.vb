@@ -96,7 +96,7 @@ Partial Public Class TestScroll
                 Me.WriteLog("Test Scroll: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
             End Try
             grdItemlist.DataSource = dsCustomerTankInfo.Tables("CustomerTankInfo")
-            objConfiguration.RouteDirectCustomer = objConfiguration.ListReturnValue
+            objConfiguration.RouteDirectCustomer = strCustomer
 
         Catch ex As Exception
             Me.WriteLog("Test Scroll: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
