@@ -195,16 +195,16 @@ Public Class LPPerTransferDailyMonthlyCheckList
                 End If
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            WriteLog("LP Transfer Daily monthly Check List:  Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            ' The caller shows and logs the error and stops (no page switch, no print or close).
+            Throw
         End Try
     End Sub
 
     Private Sub btnSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSave.ItemClick
         Try
             If MessageBox.Show("Are you sure this information is correct?", "Warning!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
-                ' updatedata and PrintReport each catch their own errors and only report them. A
-                ' failed save still goes on to print, and a failed print still closes the form.
+                ' A failed save throws to the Catch below, so nothing is signed, printed or closed.
+                ' PrintReport catches its own errors, so a failed print still closes the form.
                 updatedata()
                 If Startup.objConfiguration.DevExpressReports = "Y" Then
                     If Startup.objConfiguration.EsignatureLPTrnaferDailyMomthlyCheck.Trim = "Y" Then
