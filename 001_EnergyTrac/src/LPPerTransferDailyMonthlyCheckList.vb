@@ -275,7 +275,7 @@ Public Class LPPerTransferDailyMonthlyCheckList
         Dim hr As String = ""
         Dim Tag As String
         Dim min As String = ""
-        Dim invPrinStream As StreamWriter
+        Dim invPrinStream As StreamWriter = Nothing
         Try
             ' The folder is created for both branches: the PDF branch writes into it directly, and
             ' the text branch archives into it.
@@ -527,6 +527,9 @@ Public Class LPPerTransferDailyMonthlyCheckList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             WriteLog("LP Transfer Daily monthly Check List:  Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+        Finally
+            ' Closed on every path, so a failure while writing leaves invoice.prn unlocked.
+            If invPrinStream IsNot Nothing Then invPrinStream.Close()
         End Try
     End Sub
 
