@@ -10,6 +10,7 @@ Partial Public Class PerformLPHosePipingSystemCheck
         Dim i As Integer = 1
         Dim dsData As New DataSet
         Dim sLine As String
+        Dim sWriter As StreamWriter = Nothing
 
         Try
 
@@ -75,7 +76,6 @@ Partial Public Class PerformLPHosePipingSystemCheck
                     End If
 
                 Else
-                    Dim sWriter As StreamWriter
                     If Not File.Exists(Application.StartupPath & "\invoice.prn") Then
                         'file doesn't exist, so create it and get a StreamWriter
                         sWriter = File.CreateText(Application.StartupPath & "\invoice.prn")
@@ -626,7 +626,9 @@ Partial Public Class PerformLPHosePipingSystemCheck
             ' failed.
             My.Forms.MessageBox.Show(ex.Message, "Error", Global.System.Windows.Forms.MessageBoxButtons.OK, Global.System.Windows.Forms.MessageBoxIcon.Hand)
             WriteLog("LPHosePiping SystemCheck: " & "Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
-
+        Finally
+            ' Closed on every path, so a failure while writing leaves invoice.prn unlocked.
+            If sWriter IsNot Nothing Then sWriter.Close()
         End Try
 
     End Sub
