@@ -284,6 +284,7 @@ Public Class LPPerTransferDailyMonthlyCheckList
             End If
             If Startup.objConfiguration.DevExpressReports = "Y" Then
                 Dim report As New LP_Transfer_Daily(dtbillingdate, strdriverid)
+                Try
                 'Export to PDF
                 Dim invoicePath As String = Application.StartupPath & "\invoice.pdf"
                 ' The archived PDF is named by billing date with every "/" replaced by "~",
@@ -317,9 +318,11 @@ Public Class LPPerTransferDailyMonthlyCheckList
                 End If
                 report.Print(Startup.objConfiguration.PrinterName)
 
+                Finally
                 If report IsNot Nothing Then
                     report.Dispose()
                 End If
+                End Try
 
             Else
 
