@@ -35,6 +35,7 @@ Partial Public Class PerformLPHosePipingSystemCheck
                 If Startup.objConfiguration.DevExpressReports = "Y" Then
 
                     Dim objPrintPreview As New PerformLPHosePiping(Startup.objConfiguration.BillingDate)
+                    Try
 
                     ' invoice.pdf is overwritten on every run. The dated copy in HosePipeCheck is
                     ' the one that persists for each billing date.
@@ -71,9 +72,11 @@ Partial Public Class PerformLPHosePipingSystemCheck
                         End If
                     End If
                     objPrintPreview.Print(Startup.objConfiguration.PrinterName)
+                    Finally
                     If objPrintPreview IsNot Nothing Then
                         objPrintPreview.Dispose()
                     End If
+                    End Try
 
                 Else
                     If Not File.Exists(Application.StartupPath & "\invoice.prn") Then
