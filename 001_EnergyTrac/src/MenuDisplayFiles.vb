@@ -306,6 +306,8 @@ Public Class MenuDisplayFiles
             ' Closing after every entry means no handle on the log file stays open between errors.
             CloseFile()
         Catch ex As Exception
+            ' Release the daily log so later entries can open it again.
+            CloseFile()
             MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
