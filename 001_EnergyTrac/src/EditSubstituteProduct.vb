@@ -179,6 +179,8 @@ Public Class EditSubstituteProduct
             streamWriter.WriteLine("-------------------------------------------------------------------------------------------------------------------------")
             Call CloseFile()
         Catch ex As Exception
+            ' Release the daily log so later entries can open it again.
+            CloseFile()
             MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
     End Sub
