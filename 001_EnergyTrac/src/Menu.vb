@@ -741,6 +741,8 @@ Public Class Menu
             streamWriter.WriteLine("-------------------------------------------------------------------------------------------------------------------------")
             CloseFile()
         Catch ex As Exception
+            ' Release the daily log so later entries can open it again.
+            CloseFile()
             MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
