@@ -807,6 +807,8 @@ Public Class RebuildSalesJournal
             streamWriter.WriteLine("-------------------------------------------------------------------------------------------------------------------------")
             CloseFile()
         Catch ex As Exception
+            ' Release the daily log so later entries can open it again.
+            CloseFile()
             MessageBox.Show("Energy Trac has encountered an issue while creating the error log.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
 
