@@ -28,7 +28,7 @@ Partial Public Class TransmitToOffice
                 blnCancelSend = False : Exit Sub
             End If
             PrepareSendFiles("Send")
-            strApplication = "PyroBatch" : strBuffer = "START" : strResult = Space(128) : lngLength = 256 : lngReturn = 0 : blnOpen = False : strResults = ""
+            strApplication = "PyroBatch" : strBuffer = "START" : strResult = Space(128) : lngLength = 128 : lngReturn = 0 : blnOpen = False : strResults = ""
             Application.DoEvents()
             Try
                 lngReturn = PyroBatch(strApplication, strBuffer, strResult, lngLength)
