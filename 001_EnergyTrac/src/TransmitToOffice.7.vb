@@ -32,7 +32,7 @@ Partial Public Class TransmitToOffice
                 ' The reply is read by character position, so the buffer is pre-filled with 128
                 ' spaces before each call can overwrite it.
                 lpResult = Space(128)
-                nSize = 256
+                nSize = 128
                 intPtrC = 0
                 blnPyrotrans = False
                 strPyroMsg = ""
