@@ -124,9 +124,10 @@ Partial Public Class TransmitToOffice
 							WriteLog(System.DateTime.Now & ":  Ready to copy files...... Please wait.")
 							CopySleep(5)
 							Application.DoEvents()
-							CopyFiles(strCopyDrive, strProcessType)
-							DeleteSourceFiles("Send")
-							btnClose.PerformClick()
+							If CopyFiles(strCopyDrive, strProcessType) Then
+								DeleteSourceFiles("Send")
+								btnClose.PerformClick()
+							End If
 						Else
 							MessageBox.Show("No destination device was found or selected." & ControlChars.CrLf & "The send process did not complete." & ControlChars.CrLf & "Please check that the device is connected and" & ControlChars.CrLf & "run the re-transmit option.", "Warning!", MessageBoxButtons.OK, MessageBoxIcon.Information)
 						End If
@@ -268,9 +269,10 @@ Partial Public Class TransmitToOffice
 								lblTransmitMessage.Text += Trim("Ready to copy files...... Please wait.") & ControlChars.CrLf
 								WriteLog(System.DateTime.Now & ":  Ready to copy files...... Please wait.")
 								CopySleep(5)
-								CopyFiles(strCopyDrive, strProcessType)
-								DeleteSourceFiles("Send")
-								btnClose.PerformClick()
+								If CopyFiles(strCopyDrive, strProcessType) Then
+									DeleteSourceFiles("Send")
+									btnClose.PerformClick()
+								End If
 								btnNetwork.Enabled = True
 								btnNoSend.Enabled = True
 								btnRamFlashCard.Enabled = True
