@@ -123,6 +123,7 @@ Partial Public Class TransmitToOffice
             End If
             fiLocal = New FileInfo(Microsoft.VisualBasic.Trim(objConfiguration.LocalReceiveDirectory) & "\psrupdat.zip")
             If dtFileDate < fiLocal.LastWriteTime Then
+                blncopyzip = True
                 If ExtractZipFile("psrupdat.zip") Then
                     System.Windows.Forms.Application.DoEvents()
                     lblTransmitMessage.Text = Microsoft.VisualBasic.Trim("Processing receive files...... Please wait.") & vbNewLine
@@ -144,6 +145,7 @@ Partial Public Class TransmitToOffice
                     lblTransmitMessage.Refresh()
                     CopySleep(5)
                     Do Until blnBackgroundThread Or True = False
+                        System.Windows.Forms.Application.DoEvents()
                     Loop
                     blnBackgroundThread = False
                     DeleteSourceFiles("Receive")
@@ -156,6 +158,7 @@ Partial Public Class TransmitToOffice
                     End If
                 Else
                     MessageBox.Show("Could not extract the data files from the zip file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End If
             End If
             If System.IO.File.Exists(Microsoft.VisualBasic.Trim(objConfiguration.LocalReceiveDirectory) & "\prgupdat.zip") Then
