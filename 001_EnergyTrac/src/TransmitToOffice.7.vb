@@ -205,7 +205,7 @@ Partial Public Class TransmitToOffice
                     ' An unchanged psrupdat.zip skips unpacking, import, count checks and
                     ' consolidation, but the program update check still runs.
                     If dtFileDate < fiLocal.LastWriteTime Then
-
+                        blncopyzip = True
                         If ExtractZipFile("psrupdat.zip") = True Then
                             Application.DoEvents()
                             lblTransmitMessage.Text = Trim("Processing receive files...... Please wait.")
@@ -261,6 +261,7 @@ Partial Public Class TransmitToOffice
                             End If
                         Else
                             MessageBox.Show("Could not extract the data files from the zip file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Sub
                         End If
                     End If
 
