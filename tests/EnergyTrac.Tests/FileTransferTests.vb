@@ -201,6 +201,26 @@ Public Class FileTransferTests
     End Sub
 
     <Fact>
+    Public Sub ReceiveComparesVersionsPartByPart()
+        Dim dir As String = Configure()
+        Dim installed As String = Path.Combine(Application.StartupPath, "ETUpdate.msi")
+        Dim version As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
+        MakePsrupdat(dir, New Dictionary(Of String, String) From {{"etstax.txt", "chrSalesTaxID,chrDescription" & vbCrLf & """T26S"",""Iowa""" & vbCrLf}})
+        File.WriteAllText(Path.Combine(dir, "office/officehost/driver01/ETUpdate.msi"), "Property" & vbTab & "Value" & vbLf & "ProductVersion" & vbTab & "2.2.0" & vbLf)
+        Try
+            ' 2.1.10 installed: the package's 2.2.0 is newer, so it is copied beside the program and run
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '2.1.10' WHERE chrID = 'versionnumber'")
+            Dim texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:", seconds:=60)
+            Assert.DoesNotContain(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
+            Assert.True(File.Exists(installed))
+        Finally
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'versionnumber'", version)
+            StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
+            File.Delete(installed)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TransmitSendsTheRowsNotYetSentMarksThemAndKeepsTheFilesForResend()
         Dim dir As String = Configure()
         StandIn.Execute("INSERT INTO tblDrvTransfers (ticket_no, tran_type, item_no, quantity, from_loc, to_loc, tdate, driver_no) VALUES ('T26000001', 'TRANSFER', 'T26ITEM', 125.5, 'T26', 'T27', @p0, 'T26')", Date.Today)
