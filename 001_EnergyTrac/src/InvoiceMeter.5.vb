@@ -71,6 +71,7 @@ Partial Public Class InvoiceMeter
                     End If
                     WriteLastUsed()
                     Me.Close()
+                    Exit Sub
                 End If
 
             End If
