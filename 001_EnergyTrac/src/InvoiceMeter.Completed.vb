@@ -78,6 +78,9 @@ Partial Public Class InvoiceMeter
                     Else
                         strRtrnA = Mid(strRtrnA, 1, intX - 1) & Mid(strRtrnA, intX + 1, Len(strRtrnA) - intX)
                         strAF = Strings.Right("00000" & strRtrnA, 5) & "0"
+                        If Len(strRtrnA) - intX = 1 Then
+                            strAF = Strings.Right("000000" & strRtrnA, 6)
+                        End If
                     End If
                     If InStr(txtGasoline.Text, ".", CompareMethod.Text) > 0 Then
                         txtGasoline.Text = Trim$(Str$(Val(strAF) / 100))
