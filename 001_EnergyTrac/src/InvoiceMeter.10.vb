@@ -458,7 +458,7 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter1: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter1: E command did not accept. trying again to send the command")
 
@@ -520,7 +520,7 @@ Partial Public Class InvoiceMeter
 
                         WriteLog(Now & ": Meter1: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                        If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                        If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                             WriteLog(Now & ": Meter1: E command did not accept. trying again to send the command")
 
@@ -609,9 +609,9 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            ' Same first-character acceptance test as for meter 1; here an empty
-                            ' reply makes Substring throw.
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            ' Same first-character acceptance test as for meter 1, with an empty
+                            ' reply counted as not accepted.
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
 
@@ -677,7 +677,7 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
 
@@ -742,7 +742,7 @@ Partial Public Class InvoiceMeter
 
                         WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                        If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                        If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                             WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
 
@@ -827,7 +827,7 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter1: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter1: E command did not accept. trying again to send the command")
 
@@ -894,7 +894,7 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter1: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter1: E command did not accept. trying again to send the command")
 
@@ -960,7 +960,7 @@ Partial Public Class InvoiceMeter
 
                         WriteLog(Now & ": Meter1: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                        If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                        If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                             WriteLog(Now & ": Meter1: E command did not accept. trying again to send the command")
 
@@ -1036,7 +1036,7 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
 
@@ -1099,7 +1099,7 @@ Partial Public Class InvoiceMeter
 
                             WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                            If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                                 WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
 
@@ -1164,7 +1164,7 @@ Partial Public Class InvoiceMeter
 
                         WriteLog(Now & ": Meter2: E command Results " & Convert.ToString(clsMeterInterface.strReturnValue))
 
-                        If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "E" Then
+                        If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("E", StringComparison.Ordinal) Then
 
                             WriteLog(Now & ": Meter2: E command did not accept. trying again to send the command")
 
@@ -1965,7 +1965,7 @@ Partial Public Class InvoiceMeter
                                 CloseFile()
 
 
-                                If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "T" Then
+                                If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
 
                                     WriteLog(Now & ": Meter2: T command did not accept. trying again to send the command")
 
@@ -1982,6 +1982,7 @@ Partial Public Class InvoiceMeter
                             intSendingCommand = 0
 
                             ' Same fixed positions as the meter 1 record.
+                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
                             clsMeterInterface.strStartTime2 = Mid(clsMeterInterface.strReturnValue, 2, 12)
 
                             clsMeterInterface.strEndTime2 = Mid(clsMeterInterface.strReturnValue, 13, 12)
@@ -1999,6 +2000,8 @@ Partial Public Class InvoiceMeter
                             clsMeterInterface.strGrossVolume2 = Mid(clsMeterInterface.strReturnValue, 61, 10)
 
                             clsMeterInterface.strNetTotalizer2 = Mid(clsMeterInterface.strReturnValue, 71, 10)
+
+                            End If
 
                             WriteLog(Now & "Meter2 Data" & Space(5) & "Start Time: " & clsMeterInterface.strStartTime2 & Space(5) & "End Time:" & clsMeterInterface.strEndTime2 _
                             & Space(5) & "Truck No: " & clsMeterInterface.strTruckNumber2 & Space(5) & "Driver No:" & clsMeterInterface.strDriverNumber2)
@@ -2132,7 +2135,7 @@ Partial Public Class InvoiceMeter
 
                                 CloseFile()
 
-                                If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "T" Then
+                                If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
 
                                     WriteLog(Now & ": Meter1: T command did not accept. trying again to send the command")
 
@@ -2151,6 +2154,7 @@ Partial Public Class InvoiceMeter
 
                             ' Parsed straight after meter 1's T loop, before meter 2 is polled.
                             ' The same strReturnValue is checked after every PollCommDevice call.
+                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
                             clsMeterInterface.strStartTime1 = Mid(clsMeterInterface.strReturnValue, 2, 12)
 
                             clsMeterInterface.strEndTime1 = Mid(clsMeterInterface.strReturnValue, 13, 12)
@@ -2168,6 +2172,8 @@ Partial Public Class InvoiceMeter
                             clsMeterInterface.strGrossVolume1 = Mid(clsMeterInterface.strReturnValue, 61, 10)
 
                             clsMeterInterface.strNetTotalizer1 = Mid(clsMeterInterface.strReturnValue, 71, 10)
+
+                            End If
 
 
                             WriteLog(Now & ": Meter1 Data" & Space(5) & "Start Time: " & clsMeterInterface.strStartTime1 & Space(5) & "End Time:" & clsMeterInterface.strEndTime1 _
@@ -2233,9 +2239,9 @@ Partial Public Class InvoiceMeter
                                 CloseFile()
 
 
-                                ' Same first-character test as meter 1's T, including the
-                                ' exception on an empty reply.
-                                If Convert.ToString(clsMeterInterface.strReturnValue).Trim.Substring(0, 1) <> "T" Then
+                                ' Same first-character test as meter 1's T; an empty reply counts
+                                ' as not accepted.
+                                If Not Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
 
                                     WriteLog(Now & ": Meter2: T command did not accept. trying again to send the command")
 
@@ -2253,6 +2259,7 @@ Partial Public Class InvoiceMeter
 
                             ' Parsed before the X0 steps, which also check strReturnValue after
                             ' each poll.
+                            If Convert.ToString(clsMeterInterface.strReturnValue).Trim.StartsWith("T", StringComparison.Ordinal) Then
                             clsMeterInterface.strStartTime2 = Mid(clsMeterInterface.strReturnValue, 2, 12)
 
                             clsMeterInterface.strEndTime2 = Mid(clsMeterInterface.strReturnValue, 13, 12)
@@ -2270,6 +2277,8 @@ Partial Public Class InvoiceMeter
                             clsMeterInterface.strGrossVolume2 = Mid(clsMeterInterface.strReturnValue, 61, 10)
 
                             clsMeterInterface.strNetTotalizer2 = Mid(clsMeterInterface.strReturnValue, 71, 10)
+
+                            End If
 
 
                             WriteLog(Now & ": Meter2 Data" & Space(5) & "Start Time: " & clsMeterInterface.strStartTime2 & Space(5) & "End Time:" & clsMeterInterface.strEndTime2 _
@@ -3262,8 +3271,8 @@ Partial Public Class InvoiceMeter
 
         Catch Excep As Exception
 
-            ' Any exception not handled by an inner Try ends the routine here. That includes an
-            ' empty reply reaching Substring(0, 1) and a preset that CInt cannot convert. This
+            ' Any exception not handled by an inner Try ends the routine here. That includes a
+            ' preset that CInt cannot convert. This
             ' path shows and logs the error only. It does not close the port, clear the status
             ' flags or close the form, as the normal exit below the loop does.
             MessageBox.Show(Excep.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
