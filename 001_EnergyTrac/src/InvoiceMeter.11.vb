@@ -91,7 +91,7 @@ Partial Public Class InvoiceMeter
                         strRound = "0.0"
                         intGallons = intGallons + 0
                     Else
-                        dblChangeInReading = arrECountMeterReading2(intMeterIndex, 1) - CDbl(arrECountMeterReading2(intMeterIndex - 1, 1))
+                        dblChangeInReading = arrECountMeterReading2(intMeterIndex, 1) - If(arrECountMeterReading2(intMeterIndex - 1, 1) = "", 0.0, CDbl(arrECountMeterReading2(intMeterIndex - 1, 1)))
                         strRound = FormatNumber(dblChangeInReading, 1, TriState.False, TriState.False, TriState.False)
                         intGallons = intGallons + CInt(arrECountMeterReading2(intMeterIndex, 1))
                     End If
