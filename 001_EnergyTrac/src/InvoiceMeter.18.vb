@@ -86,7 +86,7 @@ Partial Public Class InvoiceMeter
                             strVal = "0.0"
                             intTotal += 0
                         Else
-                            intCnt = CDbl(arrMeterReading1(intCount, 2)) - CInt(arrMeterReading1(intCount - 1, 2))
+                            intCnt = CDbl(arrMeterReading1(intCount, 2)) - If(arrMeterReading1(intCount - 1, 2) = "", 0, CInt(arrMeterReading1(intCount - 1, 2)))
                             strVal = FormatNumber((intCnt) / 10, 1, TriState.False, TriState.False, TriState.False)
                             intTotal += CInt(arrMeterReading1(intCount, 2))
                         End If
@@ -125,7 +125,7 @@ Partial Public Class InvoiceMeter
                             strVal = "0.0"
                             intTotal += 0
                         Else
-                            intCnt = CDbl(arrMeterreading2(intCount, 1)) - CInt(arrMeterreading2(intCount - 1, 1))
+                            intCnt = CDbl(arrMeterreading2(intCount, 1)) - If(arrMeterreading2(intCount - 1, 1) = "", 0, CInt(arrMeterreading2(intCount - 1, 1)))
                             strVal = FormatNumber((intCnt) / 10, 1, TriState.False, TriState.False, TriState.False)
                             intTotal += CInt(arrMeterreading2(intCount, 1))
                         End If
@@ -150,7 +150,7 @@ Partial Public Class InvoiceMeter
                             strVal = "0.0"
                             intTotal += 0
                         Else
-                            intCnt = CDbl(arrMeterreading2(intCount, 2)) - CInt(arrMeterreading2(intCount - 1, 2))
+                            intCnt = CDbl(arrMeterreading2(intCount, 2)) - If(arrMeterreading2(intCount - 1, 2) = "", 0, CInt(arrMeterreading2(intCount - 1, 2)))
                             strVal = FormatNumber((intCnt) / 10, 1, TriState.False, TriState.False, TriState.False)
                             intTotal += CInt(arrMeterreading2(intCount, 2))
                         End If
