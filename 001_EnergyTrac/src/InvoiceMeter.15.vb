@@ -224,6 +224,7 @@ Partial Public Class InvoiceMeter
                                 Else
                                     Application.DoEvents()
                                     boolUseMeter1 = False
+                                    Exit While
                                 End If
                             Else
                                 If MessageBox.Show("Preset did not accept for meter 2. Do you want to try again?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
@@ -232,6 +233,7 @@ Partial Public Class InvoiceMeter
                                 Else
                                     Application.DoEvents()
                                     boolUseMeter2 = False
+                                    Exit While
                                 End If
                             End If
                         End If
@@ -304,6 +306,7 @@ Partial Public Class InvoiceMeter
                             Else
                                 Application.DoEvents()
                                 boolUseMeter1 = False
+                                Exit While
                             End If
                         Else
                             If MessageBox.Show("Preset did not accept for meter 2. Do you want to try again?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
@@ -312,6 +315,7 @@ Partial Public Class InvoiceMeter
                             Else
                                 Application.DoEvents()
                                 boolUseMeter2 = False
+                                Exit While
                             End If
                         End If
                     End If
