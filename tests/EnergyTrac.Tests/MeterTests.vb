@@ -223,6 +223,27 @@ Public Class MeterTests
         End Try
     End Sub
 
+    ''' <summary>Presets typed with two decimals are sent in hundredths as typed, not ten times over.</summary>
+    <Fact>
+    Public Sub SmartLinkPresetsWithTwoDecimalsDeliverTheTypedAmount()
+        Prepare(1, 2)
+        Dim meter As Process = StartMeter(1)
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim steps As New List(Of Func(Of Boolean)) From {ClickMenu(menu, "btnWriteTransferTicket"), Preset("txtGasoline", 2, "12.50"), Preset("txtDistillate", 3, "12.50")}
+                steps.AddRange(Save(menu))
+                Drive(menu, {DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes}, {"V01", "V02", "V22A", "V22B"}, steps.ToArray())
+            End Using
+            Assert.Equal(12.5D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22A'")))
+            Assert.Equal(12.5D, CDec(StandIn.Scalar("SELECT quantity FROM tblDrvTransfers WHERE ticket_no = 'V22T00011' AND item_no = 'V22B'")))
+        Finally
+            meter.Kill()
+            meter.WaitForExit()
+            Environment.SetEnvironmentVariable("MSCOMM_COM1", Nothing)
+            Cleanup()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ECountTransferOfTwoProductsIsPresetDeliveredAndRecorded()
         Prepare(3, 2)
