@@ -34,18 +34,19 @@ Public Class CustomerReport
         XrLabel38.Text = newtable.Rows(0).Item("chrLastPaymentAmt").ToString.Trim
 
         XrLabel53.Text = Trim(objConfiguration.DriverID) & Space(1) & Trim(objConfiguration.DriverName)
-        XrLabel54.Text = Trim(Date.Now.Month) & "/" & Trim(Date.Now.Day) & "/" & Trim(Date.Now.Year)
+        Dim dtNow As Date = Date.Now
+        XrLabel54.Text = Trim(dtNow.Month) & "/" & Trim(dtNow.Day) & "/" & Trim(dtNow.Year)
         ' Hour and minute are zero-padded to two digits on the 24-hour clock, e.g. 9:05 prints as
         ' 09:05; month and day above are not padded.
-        If Len(Trim(Date.Now.Hour)) = 1 Then
-            strhour = "0" & Trim(Date.Now.Hour)
+        If Len(Trim(dtNow.Hour)) = 1 Then
+            strhour = "0" & Trim(dtNow.Hour)
         Else
-            strhour = Trim(Date.Now.Hour)
+            strhour = Trim(dtNow.Hour)
         End If
-        If Len(Trim(Date.Now.Minute)) = 1 Then
-            strMin = "0" & Trim(Date.Now.Minute)
+        If Len(Trim(dtNow.Minute)) = 1 Then
+            strMin = "0" & Trim(dtNow.Minute)
         Else
-            strMin = Trim(Date.Now.Minute)
+            strMin = Trim(dtNow.Minute)
         End If
         XrLabel55.Text = strhour & ":" & strMin
     End Sub
