@@ -116,16 +116,17 @@ Public Class CustomerRoute
                         objCustomerRouteReport.PrintingSystem.ShowMarginsWarning = False
                         objCustomerRouteReport.Print(Startup.objConfiguration.PrinterName)
                     Else
-                        currentDateTime = Trim(Date.Now.Month) + "/" + Trim(Date.Now.Day) + "/" + Trim(Date.Now.Year)
-                        If Len(Trim(Date.Now.Hour)) = 1 Then
-                            strHour = "0" & Trim(Date.Now.Hour)
+                        Dim dtNow As Date = Date.Now
+                        currentDateTime = Trim(dtNow.Month) + "/" + Trim(dtNow.Day) + "/" + Trim(dtNow.Year)
+                        If Len(Trim(dtNow.Hour)) = 1 Then
+                            strHour = "0" & Trim(dtNow.Hour)
                         Else
-                            strHour = Trim(Date.Now.Hour)
+                            strHour = Trim(dtNow.Hour)
                         End If
-                        If Len(Trim(Date.Now.Minute)) = 1 Then
-                            strMinute = "0" & Trim(Date.Now.Minute)
+                        If Len(Trim(dtNow.Minute)) = 1 Then
+                            strMinute = "0" & Trim(dtNow.Minute)
                         Else
-                            strMinute = Trim(Date.Now.Minute)
+                            strMinute = Trim(dtNow.Minute)
                         End If
                         If Not File.Exists(Application.StartupPath & "\invoice.prn") Then
                             objstreamwriter = File.CreateText(Application.StartupPath & "\invoice.prn")
