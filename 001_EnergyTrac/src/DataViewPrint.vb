@@ -195,17 +195,18 @@ Public Class DataViewPrint
                     Dim intPageNo As Integer = 1
                     ' Month and day have no leading zero. Hour (0 to 23) and minute are padded to
                     ' two digits, so 9:05 prints as "09:05".
-                    Dim strCurrentDate As String = Trim(Now.Month) & "/" & Trim(Now.Day) & "/" & Trim(Now.Year)
+                    Dim dtNow As Date = Date.Now
+                    Dim strCurrentDate As String = Trim(dtNow.Month) & "/" & Trim(dtNow.Day) & "/" & Trim(dtNow.Year)
                     Dim strHour, strMinute As String
-                    If Len(Trim(Now.Hour)) = 1 Then
-                        strHour = "0" & Trim(Now.Hour)
+                    If Len(Trim(dtNow.Hour)) = 1 Then
+                        strHour = "0" & Trim(dtNow.Hour)
                     Else
-                        strHour = Trim(Now.Hour)
+                        strHour = Trim(dtNow.Hour)
                     End If
-                    If Len(Trim(Now.Minute)) = 1 Then
-                        strMinute = "0" & Trim(Now.Minute)
+                    If Len(Trim(dtNow.Minute)) = 1 Then
+                        strMinute = "0" & Trim(dtNow.Minute)
                     Else
-                        strMinute = Trim(Now.Minute)
+                        strMinute = Trim(dtNow.Minute)
                     End If
                     ' The report always starts from an empty invoice.prn. If the file is locked,
                     ' Delete throws, and the catch at the end reports it with nothing printed.
