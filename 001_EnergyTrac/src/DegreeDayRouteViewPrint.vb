@@ -301,18 +301,19 @@ Public Class DegreeDayRouteViewPrint
 
                     ' Month and day are not padded, but hour and minute are padded to two digits,
                     ' so 9:05 prints as 09:05.
-                    Dim strPrintDate As String = Trim(Now().Month) & "/" & Trim(Now().Day) & "/" & Trim(Now().Year)
+                    Dim dtNow As Date = Date.Now
+                    Dim strPrintDate As String = Trim(dtNow.Month) & "/" & Trim(dtNow.Day) & "/" & Trim(dtNow.Year)
                     Dim strprintHour As String
-                    If Len(Trim(Now.Hour)) = 1 Then
-                        strprintHour = "0" & Trim(Now().Hour)
+                    If Len(Trim(dtNow.Hour)) = 1 Then
+                        strprintHour = "0" & Trim(dtNow.Hour)
                     Else
-                        strprintHour = Trim(Now().Hour)
+                        strprintHour = Trim(dtNow.Hour)
                     End If
                     Dim strprintminutes As String
-                    If Len(Trim(Now.Minute)) = 1 Then
-                        strprintminutes = "0" & Trim(Now().Minute)
+                    If Len(Trim(dtNow.Minute)) = 1 Then
+                        strprintminutes = "0" & Trim(dtNow.Minute)
                     Else
-                        strprintminutes = Trim(Now().Minute)
+                        strprintminutes = Trim(dtNow.Minute)
                     End If
 
                     Dim oWrite As StreamWriter
