@@ -70,8 +70,9 @@ Partial Public Class PerformVehicleInspection : Inherits _Base
                 Pos = Pos - (Len("Time: ") + 9)
                 ' The hour (0 to 23) and the minute are zero-padded to two digits, so five past
                 ' nine prints as "09:05" rather than "9:5".
-                If Len(Trim(Date.Now.Hour)) = 1 Then H = "0" & Trim(Date.Now.Hour) Else H = Trim(Date.Now.Hour)
-                If Len(Trim(Date.Now.Minute)) = 1 Then M = "0" & Trim(Date.Now.Minute) Else M = Trim(Date.Now.Minute)
+                Dim dtNow As Date = Date.Now
+                If Len(Trim(dtNow.Hour)) = 1 Then H = "0" & Trim(dtNow.Hour) Else H = Trim(dtNow.Hour)
+                If Len(Trim(dtNow.Minute)) = 1 Then M = "0" & Trim(dtNow.Minute) Else M = Trim(dtNow.Minute)
                 objStreamWriter.WriteLine(Space(Pos) & "Time: " & Trim(H) & ":" & Trim(M))
 
                 objStreamWriter.WriteLine("")
