@@ -609,7 +609,7 @@ Public Class LineFlushPumpRecord
             MessageBox.Show("An error has occurred selecting the items data." & vbCr & excArgument.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        If dsIntDeptTransfer.Tables("tblFavoriteItems").Rows.Count > 0 Then
+        If dsIntDeptTransfer.Tables.Contains("tblFavoriteItems") AndAlso dsIntDeptTransfer.Tables("tblFavoriteItems").Rows.Count > 0 Then
             Dim drRow As DataRow
             Dim intRowID As Integer
             intRowID = 0
@@ -632,12 +632,11 @@ Public Class LineFlushPumpRecord
         If dsIntDeptTransfer.Tables.Contains("tblExcludedSaleItems") Then
             If dsIntDeptTransfer.Tables("tblExcludedSaleItems").Rows.Count > 0 Then
                 For intCount As Integer = 0 To dsIntDeptTransfer.Tables("tblExcludedSaleItems").Rows.Count - 1
-                    For intTemp = 0 To dsIntDeptTransfer.Tables("tblGetItems").Rows.Count - 1
+                    For intTemp = dsIntDeptTransfer.Tables("tblGetItems").Rows.Count - 1 To 0 Step -1
                         If dsIntDeptTransfer.Tables("tblGetItems").Rows(intTemp).Item("initm") = _
                             dsIntDeptTransfer.Tables("tblExcludedSaleItems").Rows(intCount).Item("chrSaleItem") Then
                             dsIntDeptTransfer.Tables("tblGetItems").Rows(intTemp).Delete()
                             dsIntDeptTransfer.Tables("tblGetItems").AcceptChanges()
-                            Exit For
                         End If
                     Next
                 Next
