@@ -62,7 +62,7 @@ Public Class CustomerRoute
             strRouteCustomerID = Startup.objConfiguration.ListReturnValue
 
             If Not objclsCustomer.GetCustomerRouteView(strHostName, strCustomerID, strRouteCustomerID, dsCustomerTankInfo, strErrmsg) Then
-                Throw New Exception
+                Throw New Exception(strErrmsg)
             Else
                 grdCustomerRoute.DataSource = dsCustomerTankInfo.Tables("CustomerTankInfo")
                 grvCustomerRoute.OptionsBehavior.Editable = False

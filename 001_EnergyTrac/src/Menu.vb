@@ -623,7 +623,7 @@ Public Class Menu
             ' A failed route query is reported here and does not stop the handler. Without a
             ' tblRouteList table, no list and no message appear.
             Try
-                If Not objConfiguration.GetDriverRouteList(ds, strErrmsg) Then Throw New Exception
+                If Not objConfiguration.GetDriverRouteList(ds, strErrmsg) Then Throw New Exception(strErrmsg)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 WriteLog("Menu: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
