@@ -136,22 +136,14 @@ Partial Public Class TransmitToOffice
                                 ElseIf blncopyzip And Not blnUpdateApp Then
                                     lblTransmitMessage.Text += Trim("The update files could not be extracted...... Aborting. Click close button to exit.") & vbCrLf
                                     WriteLog(DateTime.Now() & ": The update files could not be extracted...... Aborting. Click close button to exit.")
-                                    btnNetwork.Enabled = True
-                                    btnRamFlashCard.Enabled = True
-                                    btnNoSend.Enabled = True
-                                    btnClose.Enabled = True
-                                    btnHelp.Enabled = True
+                                    EnableTransferButtons()
                                     Exit Sub
                                 End If
                             End If
                         ElseIf System.IO.File.Exists(System.IO.Path.Combine(Trim(strCopyDrive), "psrupdat.zip")) Then
                             lblTransmitMessage.Text += Trim("The files could not be copied from the device...... Aborting. Click close button to exit.") & vbCrLf
                             WriteLog(DateTime.Now() & ": The files could not be copied from the device...... Aborting. Click close button to exit.")
-                            btnNetwork.Enabled = True
-                            btnRamFlashCard.Enabled = True
-                            btnNoSend.Enabled = True
-                            btnClose.Enabled = True
-                            btnHelp.Enabled = True
+                            EnableTransferButtons()
                             Exit Sub
                         End If
                     Else
@@ -278,11 +270,7 @@ Partial Public Class TransmitToOffice
             WriteLog("Transmit/Receive files: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.ControlBox = True
-            btnNetwork.Enabled = True
-            btnRamFlashCard.Enabled = True
-            btnNoSend.Enabled = True
-            btnClose.Enabled = True
-            btnHelp.Enabled = True
+            EnableTransferButtons()
         End Try
 
     End Sub
