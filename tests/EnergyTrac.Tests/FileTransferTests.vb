@@ -193,24 +193,11 @@ Public Class FileTransferTests
             texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:")
             Assert.Contains(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
             Assert.False(File.Exists(installed))
-        Finally
-            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'versionnumber'", version)
-            StandIn.Execute("DELETE FROM tblMstSalesTax WHERE chrSalesTaxID = 'T26S'")
-            File.Delete(installed)
-        End Try
-    End Sub
 
-    <Fact>
-    Public Sub ReceiveComparesVersionsPartByPart()
-        Dim dir As String = Configure()
-        Dim installed As String = Path.Combine(Application.StartupPath, "ETUpdate.msi")
-        Dim version As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'versionnumber'")
-        MakePsrupdat(dir, New Dictionary(Of String, String) From {{"etstax.txt", "chrSalesTaxID,chrDescription" & vbCrLf & """T26S"",""Iowa""" & vbCrLf}})
-        File.WriteAllText(Path.Combine(dir, "office/officehost/driver01/ETUpdate.msi"), "Property" & vbTab & "Value" & vbLf & "ProductVersion" & vbTab & "2.2.0" & vbLf)
-        Try
-            ' 2.1.10 installed: the package's 2.2.0 is newer, so it is copied beside the program and run
+            ' 2.1.10 installed: versions are compared part by part, so the package's 2.2.0 is newer
+            File.WriteAllText(Path.Combine(dir, "office/officehost/driver01/ETUpdate.msi"), "Property" & vbTab & "Value" & vbLf & "ProductVersion" & vbTab & "2.2.0" & vbLf)
             StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = '2.1.10' WHERE chrID = 'versionnumber'")
-            Dim texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:", seconds:=60)
+            texts = Run(dir, "btnReceiveFromOffice", "btnNetwork", drive:="T:", seconds:=60)
             Assert.DoesNotContain(texts, Function(t) t.StartsWith("The receive from office operation has completed."))
             Assert.True(File.Exists(installed))
         Finally
