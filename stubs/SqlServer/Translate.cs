@@ -20,6 +20,8 @@ namespace SqlServerStandIn
         void RunText(TdsWriter w, string sql, List<Param> ps, bool inProc)
         {
             Match m;
+            // A batch of white space only (a script's text after its last GO) does nothing.
+            if (sql.Trim().Length == 0) return;
             if ((m = Backup.Match(sql)).Success) { Dump(w, m, ps); return; }
             if ((m = Restore.Match(sql)).Success) { Load(w, m, ps); return; }
             if ((m = ExecProc.Match(sql)).Success)
