@@ -4,6 +4,7 @@ Imports System.Data
 Imports DevExpress.Utils
 Imports System.Data.SqlClient
 Imports Microsoft.Win32
+Imports System.Text.RegularExpressions
 
 Public Class DBMigration
     ''' <summary>
@@ -27,8 +28,8 @@ Public Class DBMigration
         dt.Columns.Add(dc)
         Dim rkServer As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server")
         ' InstalledInstances is a multi-string value listing instance names on this machine.
-        strs = DirectCast(rkServer.GetValue("InstalledInstances"), String())
-        If strs.Length > 0 Then
+        If rkServer IsNot Nothing Then strs = TryCast(rkServer.GetValue("InstalledInstances"), String())
+        If strs IsNot Nothing AndAlso strs.Length > 0 Then
             For Each strSvrName In strs
                 ' The default instance is reached by machine name alone; a named instance is
                 ' reached as machine\instance, e.g. "PC1\SQLEXPRESS".
@@ -45,7 +46,7 @@ Public Class DBMigration
         lkpDataSource.Properties.ValueMember = "ServerName"
         ' Setting EditValue raises EditValueChanged, which fills the database list for this
         ' server.
-        lkpDataSource.EditValue = Environment.MachineName
+        If strs IsNot Nothing AndAlso Array.IndexOf(strs, "MSSQLSERVER") >= 0 Then lkpDataSource.EditValue = Environment.MachineName
         lblToData.Text = "Data Source = (local)\EnergyTrac" & vbCrLf & _
                         "Database = ET2000TS"
         lblFromData.Text = "Data Source = (local)" & vbCrLf & _
@@ -74,15 +75,14 @@ Public Class DBMigration
             CopyDataToDestination("select [name] from sysobjects where type = 'u' and category <> 2 order by name", dsTableList)
 
             Dim strScript As String = GetSql("MigrationScript.txt")
-            ' CompareMethod.Text makes the separator match "GO", "go" or "Go" followed by a line
-            ' break. Consecutive separators leave empty chunks.
-            Dim strArrayQuery() As String = Split(strScript, "GO" & vbCrLf, , CompareMethod.Text)
+            ' The separator is a line holding only "GO", "go" or "Go". Consecutive separators
+            ' leave empty chunks.
+            Dim strArrayQuery() As String = Regex.Split(strScript, "^[ \t]*GO[ \t]*\r?$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
 
             For Each strQuery As String In strArrayQuery
                 If strQuery = String.Empty Or strQuery = " " Then Continue For
-                ' Removes a trailing GO that had no line break after it, which the split leaves in
-                ' the text.
-                strQuery = strQuery.Replace("GO", "")
+                ' Removes any line that holds only GO.
+                strQuery = Regex.Replace(strQuery, "^[ \t]*GO[ \t]*\r?$", "", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                 GetDataFromSource(strQuery, dsTableList)
             Next
 
@@ -152,6 +152,7 @@ Public Class DBMigration
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Migration Tool")
+            Throw
         End Try
     End Sub
 
@@ -176,6 +177,7 @@ Public Class DBMigration
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Migration Tool")
+            Throw
         Finally
             cn.Close()
         End Try
@@ -209,6 +211,7 @@ Public Class DBMigration
             WriteLogToFile("Copied files from " & strSrc & " to " & strDest)
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Migration Tool")
+            Throw
         End Try
     End Sub
 
@@ -218,9 +221,11 @@ Public Class DBMigration
             Dim _assembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly
             ' The resource is looked up as the assembly name, a dot, then the file name, e.g.
             ' "Tool.MigrationScript.txt" for an assembly named Tool.
-            Dim stream As System.IO.Stream = _assembly.GetManifestResourceStream(_assembly.GetName().Name + "." + Name)
-            Dim reader As New System.IO.StreamReader(stream)
-            Return reader.ReadToEnd
+            Using stream As System.IO.Stream = _assembly.GetManifestResourceStream(_assembly.GetName().Name + "." + Name)
+                Using reader As New System.IO.StreamReader(stream)
+                    Return reader.ReadToEnd
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox("In GetSQL: " & ex.Message)
             ' Rethrown so the caller's Catch reports the migration as failed.
@@ -262,7 +267,7 @@ Public Class DBMigration
         Try
             ' This local connection goes to master on the selected server. It is separate from the
             ' migration connection.
-            Dim cn As New SqlClient.SqlConnection("Data Source=" + strServerName + ";Database=master;Integrated Security=SSPI;")
+            Using cn As New SqlClient.SqlConnection("Data Source=" + strServerName + ";Database=master;Integrated Security=SSPI;")
             Dim ds As New DataSet
             If cn.State = ConnectionState.Closed Then cn.Open()
             Dim cmd As New SqlClient.SqlCommand
@@ -280,6 +285,7 @@ Public Class DBMigration
             End If
             ' Preselects the ET2000 database when the server lists it.
             lkpDatabase.ItemIndex = lkpDatabase.Properties.GetDataSourceRowIndex("Name", "ET2000")
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Migration Tool")
         End Try
