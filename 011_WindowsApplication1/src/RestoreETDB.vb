@@ -28,6 +28,7 @@ Public Class RestoreETDB
             Dim instances As [String]()
             regKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server")
             instances = DirectCast(regKey.GetValue("InstalledInstances"), [String]())
+            regKey.Close()
 
             If instances.Length > 0 Then
                 For Each element As [String] In instances
@@ -76,6 +77,7 @@ Public Class RestoreETDB
             End If
 
         Catch x As Exception
+            MessageBox.Show(x.ToString)
         End Try
     End Sub
 
