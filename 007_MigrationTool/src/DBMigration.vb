@@ -28,7 +28,10 @@ Public Class DBMigration
         dt.Columns.Add(dc)
         Dim rkServer As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server")
         ' InstalledInstances is a multi-string value listing instance names on this machine.
-        If rkServer IsNot Nothing Then strs = TryCast(rkServer.GetValue("InstalledInstances"), String())
+        If rkServer IsNot Nothing Then
+            strs = TryCast(rkServer.GetValue("InstalledInstances"), String())
+            rkServer.Close()
+        End If
         If strs IsNot Nothing AndAlso strs.Length > 0 Then
             For Each strSvrName In strs
                 ' The default instance is reached by machine name alone; a named instance is
