@@ -1,6 +1,7 @@
 Imports System.Management
 Imports System.Net.Mail
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Public Class ClearET
 
@@ -219,10 +220,9 @@ Public Class ClearET
                     ' The script is read only after the file deletions are done. A missing
                     ' ClearHistTables.sql therefore fails after the files are already gone.
                     Using sr As StreamReader = New StreamReader(filePath)
-                    ' Every upper-case "GO" in the script becomes a statement break, not only
-                    ' separator lines. The script must avoid "GO" inside names or text, and must
-                    ' avoid semicolons inside string literals.
-                    sqlCmd1.CommandText = CStr(sr.ReadToEnd()).Replace("GO", ";")
+                    ' A line holding only GO becomes a statement break. The script must avoid
+                    ' semicolons inside string literals.
+                    sqlCmd1.CommandText = Regex.Replace(CStr(sr.ReadToEnd()), "^[ \t]*GO[ \t]*\r?$", ";", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                     End Using
                     Dim cmdstring = sqlCmd1.CommandText
                     Dim result() As String = cmdstring.Split(";"c)
