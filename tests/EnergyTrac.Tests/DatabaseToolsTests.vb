@@ -32,6 +32,11 @@ Public Class DatabaseToolsTests
                 form.Show()
                 Dim shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "btnMigrate"), DialogResult.OK)
                 Assert.Equal({"Migration completed successfully."}, shown)
+                ' A file where a folder of the program should go: the copy fails, and so does the migration.
+                File.WriteAllText(Path.Combine(installed, "Payment"), "")
+                Directory.CreateDirectory(Path.Combine(drive, "ETXXI/Payment"))
+                shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "btnMigrate"), DialogResult.OK, DialogResult.OK)
+                Assert.StartsWith("Failed in migrating the data.", shown.Last())
             End Using
             Assert.Equal("Net 10", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~1"))
             Assert.Equal("Net 20", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~2"))
