@@ -84,8 +84,6 @@ Public Class DBMigration
 
             For Each strQuery As String In strArrayQuery
                 If strQuery = String.Empty Or strQuery = " " Then Continue For
-                ' Removes any line that holds only GO.
-                strQuery = Regex.Replace(strQuery, "^[ \t]*GO[ \t]*\r?$", "", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                 GetDataFromSource(strQuery, dsTableList)
             Next
 
