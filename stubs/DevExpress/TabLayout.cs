@@ -41,12 +41,12 @@ namespace DevExpress.XtraTab
         void Fit()
         {
             var f = AppearancePage.Header.Font ?? Font;
-            if (showHeader == DefaultBoolean.False) { Appearance0 = TabAppearance.FlatButtons; SizeMode = TabSizeMode.Fixed; ItemSize = new Size(0, 1); return; }
-            Appearance0 = TabAppearance.Normal;
+            if (showHeader == DefaultBoolean.False) { TabStyle = TabAppearance.FlatButtons; SizeMode = TabSizeMode.Fixed; ItemSize = new Size(0, 1); return; }
+            TabStyle = TabAppearance.Normal;
             SizeMode = pageWidth > 0 ? TabSizeMode.Fixed : TabSizeMode.Normal;
             ItemSize = new Size(pageWidth > 0 ? pageWidth : Math.Max(ItemSize.Width, 60), f.Height + 8);
         }
-        TabAppearance Appearance0 { get => base.Appearance; set => base.Appearance = value; }
+        TabAppearance TabStyle { get => base.Appearance; set => base.Appearance = value; }
 
         protected override void OnDrawItem(DrawItemEventArgs e)
         {
