@@ -94,7 +94,7 @@ static const char *word_after(const char *cmd, const char *skipflag)
 
 int64_t PyroBatch(const char *lpApp, const char *lpBuffer, char **lpResult, int64_t *lngLength)
 {
-    char cmd[4096], arg[4096], path[8192], path2[8192], msg[600];
+    char cmd[4096], arg[4096], path[8192], dest[8192], msg[600];
     (void)lpApp;
     snprintf(cmd, sizeof cmd, "%s", lpBuffer ? lpBuffer : "");
     for (char *e = cmd + strlen(cmd); e > cmd && (e[-1] == ' ' || e[-1] == '\r' || e[-1] == '\n'); ) *--e = 0;
@@ -132,14 +132,14 @@ int64_t PyroBatch(const char *lpApp, const char *lpBuffer, char **lpResult, int6
     }
     if (!connected) return reply(lpResult, lngLength, 530, "Not connected");
     if (strncasecmp(cmd, "RemoteChDir", 11) == 0) {
-        char nd[4096];
+        char new_dir[4096];
         if (!quoted(cmd, 0, arg, sizeof arg)) return reply(lpResult, lngLength, 501, "RemoteChDir('directory')");
         for (char *c = arg; *c; c++) if (*c == '\\') *c = '/';
-        if (arg[0] == '/') snprintf(nd, sizeof nd, "%s", arg + 1);
-        else join(nd, sizeof nd, remote_dir, arg);
-        join(path, sizeof path, office, nd);
+        if (arg[0] == '/') snprintf(new_dir, sizeof new_dir, "%s", arg + 1);
+        else join(new_dir, sizeof new_dir, remote_dir, arg);
+        join(path, sizeof path, office, new_dir);
         if (!isdir(path)) return reply(lpResult, lngLength, 550, "No such remote directory");
-        snprintf(remote_dir, sizeof remote_dir, "%s", nd);
+        snprintf(remote_dir, sizeof remote_dir, "%s", new_dir);
         return reply(lpResult, lngLength, 250, "Remote directory changed");
     }
     char rdir[8192];
@@ -154,8 +154,8 @@ int64_t PyroBatch(const char *lpApp, const char *lpBuffer, char **lpResult, int6
             struct stat st;
             join(path, sizeof path, local_dir, e->d_name);
             if (stat(path, &st) || !S_ISREG(st.st_mode) || fnmatch(pat, e->d_name, FNM_CASEFOLD)) continue;
-            join(path2, sizeof path2, rdir, e->d_name);
-            if (!copy_file(path, path2)) { closedir(d); return reply(lpResult, lngLength, 451, "Write failed at the office"); }
+            join(dest, sizeof dest, rdir, e->d_name);
+            if (!copy_file(path, dest)) { closedir(d); return reply(lpResult, lngLength, 451, "Write failed at the office"); }
             n++;
         }
         closedir(d);
@@ -169,11 +169,11 @@ int64_t PyroBatch(const char *lpApp, const char *lpBuffer, char **lpResult, int6
         struct stat rs, ls;
         if (!name) return reply(lpResult, lngLength, 501, "Get file");
         join(path, sizeof path, rdir, name);
-        join(path2, sizeof path2, local_dir, name);
+        join(dest, sizeof dest, local_dir, name);
         if (stat(path, &rs) || !S_ISREG(rs.st_mode)) return reply(lpResult, lngLength, 550, "No such file at the office");
-        if (sync && stat(path2, &ls) == 0 && ls.st_mtime >= rs.st_mtime)
+        if (sync && stat(dest, &ls) == 0 && ls.st_mtime >= rs.st_mtime)
             return reply(lpResult, lngLength, 226, "Local file is up to date");
-        if (!copy_file(path, path2)) return reply(lpResult, lngLength, 451, "Local write failed");
+        if (!copy_file(path, dest)) return reply(lpResult, lngLength, 451, "Local write failed");
         return reply(lpResult, lngLength, 226, "File received");
     }
     return reply(lpResult, lngLength, 500, "Unknown command");
