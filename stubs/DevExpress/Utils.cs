@@ -63,8 +63,8 @@ namespace DevExpress.Utils
                 : TextOptions.VAlignment == VertAlignment.Top ? 0 : Row(dflt);
             return (ContentAlignment)(1 << (row * 4 + col));
         }
-        static int Col(ContentAlignment a) { int i = (int)Math.Log((int)a, 2); return i % 4; }
-        static int Row(ContentAlignment a) { int i = (int)Math.Log((int)a, 2); return i / 4; }
+        static int Col(ContentAlignment a) => (int)Math.Log((int)a, 2) % 4;
+        static int Row(ContentAlignment a) => (int)Math.Log((int)a, 2) / 4;
 
         internal HorizontalAlignment HAlign(HorizontalAlignment dflt) =>
             TextOptions.HAlignment == HorzAlignment.Center ? HorizontalAlignment.Center

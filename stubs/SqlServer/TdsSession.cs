@@ -120,7 +120,6 @@ namespace SqlServerStandIn
 
         void Login(byte[] m)
         {
-            var r = new TdsReader(m);
             packetSize = Math.Max(512, Math.Min(32767, BitConverter.ToInt32(m, 8)));
             bool integrated = (m[25] & 0x80) != 0;
             string Field(int at) => Encoding.Unicode.GetString(m, BitConverter.ToUInt16(m, at), BitConverter.ToUInt16(m, at + 2) * 2);
