@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.IO.Ports
-Imports LorveBex
 
 
 Partial Public Class InvoiceMeter
