@@ -34,7 +34,7 @@ Partial Public Class InvoiceVoid
             Dim _row As DataRow
 
             Dim fileToReprint As FileInfo
-            Dim tempString, tempString01, tempString02 As String
+            Dim strFileName, strTicketNo, strTickDate As String
             dsVoids.Tables.Add("tblReprintReceipts")
             dsVoids.Tables("tblReprintReceipts").Columns.Add("ticket_no", GetType(System.String))
             dsVoids.Tables("tblReprintReceipts").Columns.Add("TicketDesc", GetType(System.String))
@@ -46,52 +46,52 @@ Partial Public Class InvoiceVoid
             ' The sort compares text, so ticket "9" lists above "10".
             dsVoids.Tables("tblReprintReceipts").DefaultView.Sort = "ticket_no DESC"
             For Each fileToReprint In fileInfo
-                tempString = fileToReprint.Name
+                strFileName = fileToReprint.Name
                 _row = dsVoids.Tables("tblReprintReceipts").NewRow
-                _row("FileName") = tempString
+                _row("FileName") = strFileName
                 ' The type is the text after the last ".". A name with no "." gives the whole
                 ' name.
-                Dim arrFields() As String = tempString.Split(CChar("."))
+                Dim arrFields() As String = strFileName.Split(CChar("."))
                 Dim strFiletype As String = arrFields(arrFields.Length - 1)
                 ' Under Option Compare Text this also matches ".PDF". Every other file has ".prn"
                 ' removed from its name.
                 If fileToReprint.Extension = ".pdf" Then
-                    tempString = Replace(tempString, ".pdf", "")
+                    strFileName = Replace(strFileName, ".pdf", "")
                 Else
-                    tempString = Replace(tempString, ".prn", "")
+                    strFileName = Replace(strFileName, ".prn", "")
                 End If
                 ' The ticket number is the text before the first "_", or before the first space
                 ' when the name has no "_". A name with neither uses the whole name as the
                 ' ticket number.
-                If InStr(tempString, "_") > 0 Then
-                    tempString01 = Trim(Mid(tempString, 1, InStr(tempString, "_") - 1))
-                    tempString = Trim(Mid(tempString, InStr(tempString, "_") + 1))
-                ElseIf InStr(tempString, " ") > 0 Then
-                    tempString01 = Trim(Mid(tempString, 1, InStr(tempString, " ") - 1))
-                    tempString = Trim(Mid(tempString, InStr(tempString, " ") + 1))
+                If InStr(strFileName, "_") > 0 Then
+                    strTicketNo = Trim(Mid(strFileName, 1, InStr(strFileName, "_") - 1))
+                    strFileName = Trim(Mid(strFileName, InStr(strFileName, "_") + 1))
+                ElseIf InStr(strFileName, " ") > 0 Then
+                    strTicketNo = Trim(Mid(strFileName, 1, InStr(strFileName, " ") - 1))
+                    strFileName = Trim(Mid(strFileName, InStr(strFileName, " ") + 1))
                 Else
-                    tempString01 = Trim(tempString)
+                    strTicketNo = Trim(strFileName)
                 End If
 
                 ' File names cannot hold "/", so dates are saved with "~" and turned back here.
                 ' For "1234_Main Tank d~m~y.prn" the ticket is "1234", the description is "Main
                 ' Tank d/m/y" and the date text is "d/m/y".
-                tempString = Replace(tempString, "~", "/")
+                strFileName = Replace(strFileName, "~", "/")
 
                 ' The date is the text after the last space. With no space, InStrRev gives 0 and
                 ' the whole remainder is used.
-                tempString02 = Microsoft.VisualBasic.Right(tempString, Microsoft.VisualBasic.Len(tempString) - InStrRev(tempString, " "))
-                tempString02 = Replace(tempString02, "~", "/")
-                If IsDate(tempString02) Then
+                strTickDate = Microsoft.VisualBasic.Right(strFileName, Microsoft.VisualBasic.Len(strFileName) - InStrRev(strFileName, " "))
+                strTickDate = Replace(strTickDate, "~", "/")
+                If IsDate(strTickDate) Then
                     ' This counts days from the file date to today. A file 89 days old is listed
                     ' and one 90 days old is dropped. A date after today gives a negative count
                     ' and is listed. Files whose date text does not parse are never listed.
-                    If DateDiff(DateInterval.Day, CDate(tempString02), Date.Today) < 90 Then
-                        _row("ticket_no") = tempString01
-                        _row("TicketDesc") = Trim(tempString01) & Space(1) & Microsoft.VisualBasic.Trim(tempString)
-                        _row("TicketDate") = CDate(tempString02)
-                        _row("Display-Ticket #") = tempString01
-                        _row("Display-TicketDesc") = tempString
+                    If DateDiff(DateInterval.Day, CDate(strTickDate), Date.Today) < 90 Then
+                        _row("ticket_no") = strTicketNo
+                        _row("TicketDesc") = Trim(strTicketNo) & Space(1) & Microsoft.VisualBasic.Trim(strFileName)
+                        _row("TicketDate") = CDate(strTickDate)
+                        _row("Display-Ticket #") = strTicketNo
+                        _row("Display-TicketDesc") = strFileName
                         _row("FileExtn") = strFiletype
                         dsVoids.Tables("tblReprintReceipts").Rows.Add(_row)
                     End If
@@ -191,7 +191,7 @@ Partial Public Class InvoiceVoid
             Dim _row As DataRow
 
             Dim fileToReprint As FileInfo
-            Dim tempString, tempString01, tempString02 As String
+            Dim strFileName, strTicketNo, strTickDate As String
             dsVoids.Tables.Add("tblReprintDeliveryDocuments")
             dsVoids.Tables("tblReprintDeliveryDocuments").Columns.Add("ticket_no", GetType(System.String))
             dsVoids.Tables("tblReprintDeliveryDocuments").Columns.Add("TicketDesc", GetType(System.String))
@@ -202,39 +202,39 @@ Partial Public Class InvoiceVoid
             dsVoids.Tables("tblReprintDeliveryDocuments").Columns.Add("TicketDate", GetType(System.DateTime))
             dsVoids.Tables("tblReprintDeliveryDocuments").DefaultView.Sort = "ticket_no DESC"
             For Each fileToReprint In fileInfo
-                tempString = fileToReprint.Name
+                strFileName = fileToReprint.Name
                 _row = dsVoids.Tables("tblReprintDeliveryDocuments").NewRow
-                _row("FileName") = tempString
-                _row("FileName") = tempString
-                Dim arrFields() As String = tempString.Split(CChar("."))
+                _row("FileName") = strFileName
+                _row("FileName") = strFileName
+                Dim arrFields() As String = strFileName.Split(CChar("."))
                 Dim strFiletype As String = arrFields(arrFields.Length - 1)
 
                 If fileToReprint.Extension = ".pdf" Then
-                    tempString = Replace(tempString, ".pdf", "")
+                    strFileName = Replace(strFileName, ".pdf", "")
                 Else
-                    tempString = Replace(tempString, ".prn", "")
+                    strFileName = Replace(strFileName, ".prn", "")
                 End If
-                If InStr(tempString, "_") > 0 Then
-                    tempString01 = Trim(Mid(tempString, 1, InStr(tempString, "_") - 1))
-                    tempString = Trim(Mid(tempString, InStr(tempString, "_") + 1))
-                ElseIf InStr(tempString, " ") > 0 Then
-                    tempString01 = Trim(Mid(tempString, 1, InStr(tempString, " ") - 1))
-                    tempString = Trim(Mid(tempString, InStr(tempString, " ") + 1))
+                If InStr(strFileName, "_") > 0 Then
+                    strTicketNo = Trim(Mid(strFileName, 1, InStr(strFileName, "_") - 1))
+                    strFileName = Trim(Mid(strFileName, InStr(strFileName, "_") + 1))
+                ElseIf InStr(strFileName, " ") > 0 Then
+                    strTicketNo = Trim(Mid(strFileName, 1, InStr(strFileName, " ") - 1))
+                    strFileName = Trim(Mid(strFileName, InStr(strFileName, " ") + 1))
                 Else
-                    tempString01 = Trim(tempString)
+                    strTicketNo = Trim(strFileName)
                 End If
 
-                tempString = Replace(tempString, "~", "/")
+                strFileName = Replace(strFileName, "~", "/")
 
-                tempString02 = Microsoft.VisualBasic.Right(tempString, Microsoft.VisualBasic.Len(tempString) - InStrRev(tempString, " "))
-                tempString02 = Replace(tempString02, "~", "/")
-                If IsDate(tempString02) Then
-                    If DateDiff(DateInterval.Day, CDate(tempString02), Date.Today) < 90 Then
-                        _row("ticket_no") = tempString01
-                        _row("TicketDesc") = Trim(tempString01) & Space(1) & Microsoft.VisualBasic.Trim(tempString)
-                        _row("TicketDate") = CDate(tempString02)
-                        _row("Display-Ticket #") = tempString01
-                        _row("Display-TicketDesc") = tempString
+                strTickDate = Microsoft.VisualBasic.Right(strFileName, Microsoft.VisualBasic.Len(strFileName) - InStrRev(strFileName, " "))
+                strTickDate = Replace(strTickDate, "~", "/")
+                If IsDate(strTickDate) Then
+                    If DateDiff(DateInterval.Day, CDate(strTickDate), Date.Today) < 90 Then
+                        _row("ticket_no") = strTicketNo
+                        _row("TicketDesc") = Trim(strTicketNo) & Space(1) & Microsoft.VisualBasic.Trim(strFileName)
+                        _row("TicketDate") = CDate(strTickDate)
+                        _row("Display-Ticket #") = strTicketNo
+                        _row("Display-TicketDesc") = strFileName
                         _row("FileExtn") = strFiletype
                         dsVoids.Tables("tblReprintDeliveryDocuments").Rows.Add(_row)
                     End If
