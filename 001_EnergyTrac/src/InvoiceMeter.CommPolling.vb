@@ -25,11 +25,11 @@ Partial Public Class InvoiceMeter
 
         ' The start values of "0" matter, because the digit-building code runs from the first pass
         ' of the byte loop.
-        Dim ttshh1 As String = "0"
-        Dim ttssh2 As String = "0"
-        Dim ttssh3 As String = "0"
-        Dim ttssh4 As String = "0"
-        Dim ssctt As String = ""
+        Dim strByte3Digits As String = "0"
+        Dim strByte1Digits As String = "0"
+        Dim strByte2Digits As String = "0"
+        Dim strByte4Digit As String = "0"
+        Dim strReading As String = ""
 
 
 
@@ -403,97 +403,97 @@ Partial Public Class InvoiceMeter
                                 ' joined as text. For 0x12, "0001" and "0010" give 1 and 2, which
                                 ' make "12". CInt then drops a leading zero, so "05" becomes 5.
                                 ite = Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 1, 4).PadLeft(8, "0"), 2)
-                                ttssh2 = ite.ToString() & Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 5).PadLeft(8, "0"), 2).ToString()
-                                If ttssh2.Trim <> "" Then
-                                    k = CInt(ttssh2)
-                                    ttssh2 = k.ToString()
+                                strByte1Digits = ite.ToString() & Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 5).PadLeft(8, "0"), 2).ToString()
+                                If strByte1Digits.Trim <> "" Then
+                                    k = CInt(strByte1Digits)
+                                    strByte1Digits = k.ToString()
                                 End If
                             End If
                             If MeterStatusByteCount = 2 Then
                                 k = Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 1, 4).PadLeft(8, "0"), 2)
-                                ttssh3 = k.ToString() & Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 5).PadLeft(8, "0"), 2).ToString()
-                                If ttssh3.Trim <> "" Then
-                                    k = CInt(ttssh3)
-                                    ttssh3 = k.ToString()
+                                strByte2Digits = k.ToString() & Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 5).PadLeft(8, "0"), 2).ToString()
+                                If strByte2Digits.Trim <> "" Then
+                                    k = CInt(strByte2Digits)
+                                    strByte2Digits = k.ToString()
                                 End If
                             End If
                             If MeterStatusByteCount = 3 Then
                                 k = Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 1, 4).PadLeft(8, "0"), 2)
-                                ttshh1 = k.ToString() & Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 5).PadLeft(8, "0"), 2).ToString()
+                                strByte3Digits = k.ToString() & Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 5).PadLeft(8, "0"), 2).ToString()
                             End If
                             If MeterStatusByteCount = 4 Then
                                 k = Convert.ToInt32(Mid(MeterStatusArr(MeterStatusByteCount), 1, 4).PadLeft(8, "0"), 2)
                                 ' Only the high nibble of byte 4 is used. It becomes the single
                                 ' digit after the decimal point, and the low nibble is ignored.
-                                ttssh4 = k.ToString()
+                                strByte4Digit = k.ToString()
                             End If
 
                             ' This block runs on every pass of the byte loop, including byte 0
                             ' while the digit strings still hold their "0" start values. Those
                             ' values yield "0.0", so the text boxes are rewritten on each pass and
                             ' end with the value built after byte 4.
-                            If ttshh1 IsNot Nothing And ttshh1.Trim <> "" Then
-                                If CInt(ttshh1) = 0 Then
+                            If strByte3Digits IsNot Nothing And strByte3Digits.Trim <> "" Then
+                                If CInt(strByte3Digits) = 0 Then
                                     ' Byte 3 gives the two digits before the decimal point, so it
                                     ' always keeps two characters, "00" when zero.
-                                    ttshh1 = "00"
+                                    strByte3Digits = "00"
                                 Else
-                                    ttshh1 = ttshh1.PadLeft(2, "0")
+                                    strByte3Digits = strByte3Digits.PadLeft(2, "0")
                                 End If
                             End If
-                            If ttssh2 IsNot Nothing And ttssh2.Trim <> "" Then
-                                If CInt(ttssh2) = 0 Then
+                            If strByte1Digits IsNot Nothing And strByte1Digits.Trim <> "" Then
+                                If CInt(strByte1Digits) = 0 Then
                                     ' A zero in byte 1 or byte 2 becomes empty so it adds no
                                     ' leading digits, unless a non-empty byte 1 precedes byte 2.
-                                    ttssh2 = ""
+                                    strByte1Digits = ""
                                 Else
-                                    ttssh2 = ttssh2.PadLeft(2, "0")
+                                    strByte1Digits = strByte1Digits.PadLeft(2, "0")
                                 End If
                             End If
-                            If ttssh3 IsNot Nothing And ttssh3.Trim <> "" Then
-                                If CInt(ttssh3) = 0 Then
-                                    ttssh3 = ""
+                            If strByte2Digits IsNot Nothing And strByte2Digits.Trim <> "" Then
+                                If CInt(strByte2Digits) = 0 Then
+                                    strByte2Digits = ""
                                 Else
-                                    ttssh3 = ttssh3.PadLeft(2, "0")
+                                    strByte2Digits = strByte2Digits.PadLeft(2, "0")
                                 End If
                             End If
-                            ' Worked example: bytes 1 to 4 of 0x00, 0x12, 0x34, 0x50 give ttssh2
-                            ' "", ttssh3 "12", ttshh1 "34" and ttssh4 "5". This line builds
+                            ' Worked example: bytes 1 to 4 of 0x00, 0x12, 0x34, 0x50 give strByte1Digits
+                            ' "", strByte2Digits "12", strByte3Digits "34" and strByte4Digit "5". This line builds
                             ' "34.5", byte 2 is prepended to give "1234.5", and the empty byte 1
                             ' adds nothing.
-                            ssctt = ttshh1.Trim & "." & ttssh4.Trim
-                            If ttssh2.Trim <> "" Then
-                                ssctt = ttssh3.Trim.PadLeft(2, "0") & ssctt
-                            ElseIf ttssh3.Trim <> "" Then
-                                ssctt = CStr(CInt(ttssh3)).Trim & ssctt
+                            strReading = strByte3Digits.Trim & "." & strByte4Digit.Trim
+                            If strByte1Digits.Trim <> "" Then
+                                strReading = strByte2Digits.Trim.PadLeft(2, "0") & strReading
+                            ElseIf strByte2Digits.Trim <> "" Then
+                                strReading = CStr(CInt(strByte2Digits)).Trim & strReading
                             End If
-                            If ttssh2.Trim <> "" Then
-                                ssctt = CStr(CInt(ttssh2)).Trim & ssctt
+                            If strByte1Digits.Trim <> "" Then
+                                strReading = CStr(CInt(strByte1Digits)).Trim & strReading
                             End If
 
-                            If ssctt IsNot Nothing And ssctt.Trim <> "" Then
-                                If IsNumeric(ssctt) Then
+                            If strReading IsNot Nothing And strReading.Trim <> "" Then
+                                If IsNumeric(strReading) Then
                                     ' CInt rounds the text to a whole number. Any reading whose
                                     ' rounded value is 303000 or more is replaced with "0.0".
-                                    If CInt(ssctt) >= 303000 Then
-                                        ssctt = "0.0"
+                                    If CInt(strReading) >= 303000 Then
+                                        strReading = "0.0"
                                     End If
                                 End If
                             End If
 
                             ' Drops one leading zero, so "00.0" becomes "0.0" and "07.5" becomes
                             ' "7.5".
-                            If Mid(ssctt, 1, 1) = "0" Then
-                                ssctt = Mid(ssctt, 2)
+                            If Mid(strReading, 1, 1) = "0" Then
+                                strReading = Mid(strReading, 2)
                             End If
 
                             ' With both meters active, both readings receive the same value from
                             ' this reply.
                             If clsMeterInterface.boolMeter1Active Then
-                                clsMeterInterface.strCurrentReading1 = ssctt
+                                clsMeterInterface.strCurrentReading1 = strReading
                             End If
                             If clsMeterInterface.boolMeter2Active Then
-                                clsMeterInterface.strCurrentReading2 = ssctt
+                                clsMeterInterface.strCurrentReading2 = strReading
                             End If
 
                             ' Strips one more leading zero from both current readings, whichever
@@ -506,7 +506,7 @@ Partial Public Class InvoiceMeter
                             End If
 
                             If clsMeterInterface.boolMeter1Active Then
-                                clsMeterInterface.strMeterReading1 = ssctt
+                                clsMeterInterface.strMeterReading1 = strReading
                                 If Mid(clsMeterInterface.strMeterReading1.Trim, 1, 1) = "0" Then
                                     clsMeterInterface.strMeterReading1 = Mid(clsMeterInterface.strMeterReading1.Trim, 2)
                                 End If
@@ -518,7 +518,7 @@ Partial Public Class InvoiceMeter
                                 Me.txtGasolineSummary.Text = clsMeterInterface.strMeterReading1
                             End If
                             If clsMeterInterface.boolMeter2Active Then
-                                clsMeterInterface.strMeterReading2 = ssctt
+                                clsMeterInterface.strMeterReading2 = strReading
                                 If Mid(clsMeterInterface.strMeterReading2.Trim, 1, 1) = "0" Then
                                     clsMeterInterface.strMeterReading2 = Mid(clsMeterInterface.strMeterReading2.Trim, 2)
                                 End If
