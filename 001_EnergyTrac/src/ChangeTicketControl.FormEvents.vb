@@ -296,18 +296,18 @@ Partial Public Class ChangeTicketControl
     End Sub
 
     Public Function FindLineNumber(ByVal ex1 As Exception) As String
-        Dim st As Integer
-        Dim da As System.Diagnostics.StackTrace
+        Dim intLineNumber As Integer
+        Dim st As System.Diagnostics.StackTrace
         Dim sf As StackFrame
         Try
-            da = New StackTrace(ex1, True)
+            st = New StackTrace(ex1, True)
             ' Frame 0 is where the exception was thrown and the last frame is the outermost method
             ' in its trace, which is the method that caught it. The reported line is therefore the
             ' handler's own line, not the throw point.
-            sf = da.GetFrame(da.FrameCount - 1)
+            sf = st.GetFrame(st.FrameCount - 1)
             ' This returns 0 when no debug symbols are available, so "0" is a possible result.
-            st = sf.GetFileLineNumber()
-            Return Convert.ToString(st)
+            intLineNumber = sf.GetFileLineNumber()
+            Return Convert.ToString(intLineNumber)
         Catch ex As Exception
             ' This also covers an empty trace, where GetFrame(-1) returns Nothing and the next
             ' call fails.

@@ -246,7 +246,7 @@ Partial Public Class MenuInterDepartmentTransfer
     End Sub
 
     Public Sub OpenFile()
-        Dim loacatongKontables As String
+        Dim strLogFileName As String
         Try
             ' The log folder sits under the startup folder and is created on first use.
             If System.IO.Directory.Exists(Application.StartupPath & "\ETLogs") = False Then
@@ -255,13 +255,13 @@ Partial Public Class MenuInterDepartmentTransfer
 
             ' One log file per day. Slashes in the culture's short date become underscores so the
             ' date can form part of a file name.
-            loacatongKontables = Application.StartupPath + "\ETLogs\ETLogs-" & Replace(Now.ToShortDateString.Trim, "/", "_") + ".log"
+            strLogFileName = Application.StartupPath + "\ETLogs\ETLogs-" & Replace(Now.ToShortDateString.Trim, "/", "_") + ".log"
 
             ' An existing log for the day is appended to; otherwise a new one is created.
-            If File.Exists(loacatongKontables) Then
-                fileStream = New FileStream(loacatongKontables, FileMode.Append, FileAccess.Write)
+            If File.Exists(strLogFileName) Then
+                fileStream = New FileStream(strLogFileName, FileMode.Append, FileAccess.Write)
             Else
-                fileStream = New FileStream(loacatongKontables, FileMode.Create, FileAccess.Write)
+                fileStream = New FileStream(strLogFileName, FileMode.Create, FileAccess.Write)
             End If
 
             streamWriter = New StreamWriter(fileStream)

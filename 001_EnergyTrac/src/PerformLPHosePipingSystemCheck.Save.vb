@@ -152,7 +152,7 @@ Partial Public Class PerformLPHosePipingSystemCheck
         Try
             frmSignature.Title = StrSignerType
             frmSignature.ShowDialog()
-            Dim some As String = frmSignature.InkSecureSignature1.Value
+            Dim strSignature As String = frmSignature.InkSecureSignature1.Value
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             WriteLog("LPHosePiping SystemCheck: Error Message:" + ex.Message + "Error Description :" + ex.StackTrace + " Line No: " + FindLineNumber(ex))
