@@ -29,12 +29,12 @@ Partial Public Class clsInvoice
             ' Char parameters carry a fixed size. A longer string is cut to that size before it is
             ' sent, so a ticket ID over 9 characters loses its tail.
             objParameter(0) = New SqlParameter("@chrTicketID", SqlDbType.Char, 9)
-            objParameter(0).Value = CType(strTicketID, String)
+            objParameter(0).Value = strTicketID
 
             ' The tank number arrives as a String despite its prefix and goes out as Char 4, so
             ' nonnumeric tank codes pass through unchanged.
             objParameter(1) = New SqlParameter("@decTankNo", SqlDbType.Char, 4)
-            objParameter(1).Value = CType(dblTankNo, String)
+            objParameter(1).Value = dblTankNo
 
             ' The billing date goes as SQL DateTime, which cannot hold dates before 1753. An
             ' uninitialised Date (year 1) fails the call.
@@ -44,138 +44,138 @@ Partial Public Class clsInvoice
             ' Decimal parameters set no precision or scale here, so they are shaped from each
             ' Double value as it is passed.
             objParameter(3) = New SqlParameter("@decAmount", SqlDbType.Decimal)
-            objParameter(3).Value = CType(dblAmount, Double)
+            objParameter(3).Value = dblAmount
 
             objParameter(4) = New SqlParameter("@decQuantity", SqlDbType.Decimal)
-            objParameter(4).Value = CType(dblQuantity, Double)
+            objParameter(4).Value = dblQuantity
 
             objParameter(5) = New SqlParameter("@decUnitPrice", SqlDbType.Decimal)
-            objParameter(5).Value = CType(dblUnitPrice, Double)
+            objParameter(5).Value = dblUnitPrice
 
             objParameter(6) = New SqlParameter("@chrUOM", SqlDbType.Char, 10)
-            objParameter(6).Value = CType(strUOM, String)
+            objParameter(6).Value = strUOM
 
             objParameter(7) = New SqlParameter("@chrDescription", SqlDbType.Char, 30)
-            objParameter(7).Value = CType(strDescription, String)
+            objParameter(7).Value = strDescription
 
             objParameter(8) = New SqlParameter("@decTankFull", SqlDbType.Decimal)
-            objParameter(8).Value = CType(dblTankFull, Double)
+            objParameter(8).Value = dblTankFull
 
             objParameter(9) = New SqlParameter("@chrRecType", SqlDbType.Char, 1)
-            objParameter(9).Value = CType(strRecType, String)
+            objParameter(9).Value = strRecType
 
             objParameter(10) = New SqlParameter("@chrDriverID", SqlDbType.Char, 3)
-            objParameter(10).Value = CType(strDriverID, String)
+            objParameter(10).Value = strDriverID
 
             objParameter(11) = New SqlParameter("@chrPayType", SqlDbType.Char, 1)
-            objParameter(11).Value = CType(strPayType, String)
+            objParameter(11).Value = strPayType
 
             objParameter(12) = New SqlParameter("@decDiscountPU", SqlDbType.Decimal)
-            objParameter(12).Value = CType(dblDiscountPU, Double)
+            objParameter(12).Value = dblDiscountPU
 
             objParameter(13) = New SqlParameter("@chrTermCode", SqlDbType.Char, 2)
-            objParameter(13).Value = CType(strTermCode, String)
+            objParameter(13).Value = strTermCode
 
             objParameter(14) = New SqlParameter("@chrSalesAcct", SqlDbType.Char, 13)
-            objParameter(14).Value = CType(strSalesAcct, String)
+            objParameter(14).Value = strSalesAcct
 
             objParameter(15) = New SqlParameter("@chrItemID", SqlDbType.Char, 15)
-            objParameter(15).Value = CType(strItemID, String)
+            objParameter(15).Value = strItemID
 
             objParameter(16) = New SqlParameter("@chrCardNo", SqlDbType.Char, 19)
-            objParameter(16).Value = CType(strCardNo, String)
+            objParameter(16).Value = strCardNo
 
 
             ' Three discount tiers follow, each as a description (Char 35), a per-unit figure and
             ' an amount: slots 17 to 19, 20 to 22 and 23 to 25.
             objParameter(17) = New SqlParameter("@chrDiscountDesc1", SqlDbType.Char, 35)
-            objParameter(17).Value = CType(strDiscountDesc1, String)
+            objParameter(17).Value = strDiscountDesc1
 
             objParameter(18) = New SqlParameter("@decDiscountPU1", SqlDbType.Decimal)
-            objParameter(18).Value = CType(dblDiscountPU1, Double)
+            objParameter(18).Value = dblDiscountPU1
 
             objParameter(19) = New SqlParameter("@decDiscountAmount1", SqlDbType.Decimal)
-            objParameter(19).Value = CType(dblDiscountAmount1, Double)
+            objParameter(19).Value = dblDiscountAmount1
 
             objParameter(20) = New SqlParameter("@chrDiscountDesc2", SqlDbType.Char, 35)
-            objParameter(20).Value = CType(strDiscountDesc2, String)
+            objParameter(20).Value = strDiscountDesc2
 
             objParameter(21) = New SqlParameter("@decDiscountPU2", SqlDbType.Decimal)
-            objParameter(21).Value = CType(dblDiscountPU2, Double)
+            objParameter(21).Value = dblDiscountPU2
 
             objParameter(22) = New SqlParameter("@decDiscountAmount2", SqlDbType.Decimal)
-            objParameter(22).Value = CType(dblDiscountAmount2, Double)
+            objParameter(22).Value = dblDiscountAmount2
 
             objParameter(23) = New SqlParameter("@chrDiscountDesc3", SqlDbType.Char, 35)
-            objParameter(23).Value = CType(strDiscountDesc3, String)
+            objParameter(23).Value = strDiscountDesc3
 
             objParameter(24) = New SqlParameter("@decDiscountPU3", SqlDbType.Decimal)
-            objParameter(24).Value = CType(dblDiscountPU3, Double)
+            objParameter(24).Value = dblDiscountPU3
 
             objParameter(25) = New SqlParameter("@decDiscountAmount3", SqlDbType.Decimal)
-            objParameter(25).Value = CType(dblDiscountAmount3, Double)
+            objParameter(25).Value = dblDiscountAmount3
 
             objParameter(26) = New SqlParameter("@decDiscAvail", SqlDbType.Decimal)
-            objParameter(26).Value = CType(dblDiscAvail, Double)
+            objParameter(26).Value = dblDiscAvail
 
             objParameter(27) = New SqlParameter("@chrSplitLocation", SqlDbType.Char, 3)
-            objParameter(27).Value = CType(strSplitLocation, String)
+            objParameter(27).Value = strSplitLocation
 
             objParameter(28) = New SqlParameter("@chrSplitLot", SqlDbType.Char, 5)
-            objParameter(28).Value = CType(strSplitLot, String)
+            objParameter(28).Value = strSplitLot
 
             objParameter(29) = New SqlParameter("@chrDetOrTax", SqlDbType.Char, 1)
-            objParameter(29).Value = CType(strDetOrTax, String)
+            objParameter(29).Value = strDetOrTax
 
             objParameter(30) = New SqlParameter("@chrLegend ", SqlDbType.Char, 2)
-            objParameter(30).Value = CType(strLegend, String)
+            objParameter(30).Value = strLegend
 
             objParameter(31) = New SqlParameter("@chrTermsDesc", SqlDbType.Char, 25)
-            objParameter(31).Value = CType(strTermsDesc, String)
+            objParameter(31).Value = strTermsDesc
 
             objParameter(32) = New SqlParameter("@decPpdApplied", SqlDbType.Decimal)
-            objParameter(32).Value = CType(dblPpdApplied, Double)
+            objParameter(32).Value = dblPpdApplied
 
             objParameter(33) = New SqlParameter("@bitVoid", SqlDbType.Bit)
-            objParameter(33).Value = CType(blnVoid, Boolean)
+            objParameter(33).Value = blnVoid
 
             objParameter(34) = New SqlParameter("@bitTransmited", SqlDbType.Bit)
-            objParameter(34).Value = CType(blnTransmited, Boolean)
+            objParameter(34).Value = blnTransmited
 
             objParameter(35) = New SqlParameter("@chrDiscountAcct", SqlDbType.Char, 5)
-            objParameter(35).Value = CType(strDiscountAcct, String)
+            objParameter(35).Value = strDiscountAcct
 
             objParameter(36) = New SqlParameter("@chrSalesTaxAcct", SqlDbType.Char, 5)
-            objParameter(36).Value = CType(strSalesTaxAcct, String)
+            objParameter(36).Value = strSalesTaxAcct
 
             objParameter(37) = New SqlParameter("@decAmountTaxed", SqlDbType.Decimal)
-            objParameter(37).Value = CType(dblAmountTaxed, Double)
+            objParameter(37).Value = dblAmountTaxed
 
             objParameter(38) = New SqlParameter("@chrSalesTaxID", SqlDbType.Char, 5)
-            objParameter(38).Value = CType(strSalesTaxID, String)
+            objParameter(38).Value = strSalesTaxID
 
             objParameter(39) = New SqlParameter("@chrFuelTaxID", SqlDbType.Char, 2)
-            objParameter(39).Value = CType(strFuelTaxID, String)
+            objParameter(39).Value = strFuelTaxID
 
             objParameter(40) = New SqlParameter("@intPBKey", SqlDbType.Int)
-            objParameter(40).Value = CType(intPBKey, Integer)
+            objParameter(40).Value = intPBKey
 
             objParameter(41) = New SqlParameter("@chrStatusCode", SqlDbType.Char, 1)
-            objParameter(41).Value = CType(strStatusCode, String)
+            objParameter(41).Value = strStatusCode
 
             ' The signature takes strFullType before strComment, but the slots put comment at 42
             ' and full type at 43. InsertSalesTax orders these arguments differently again, so
             ' positional callers must check each signature.
             objParameter(42) = New SqlParameter("@chrComment", SqlDbType.Char, 30)
-            objParameter(42).Value = CType(strComment, String)
+            objParameter(42).Value = strComment
 
             objParameter(43) = New SqlParameter("@chrFullType", SqlDbType.Char, 1)
-            objParameter(43).Value = CType(strFullType, String)
+            objParameter(43).Value = strFullType
 
             ' The customer ID is the second argument but the last slot. Array order and argument
             ' order do not match.
             objParameter(44) = New SqlParameter("@chrCustomerID", SqlDbType.Char, 10)
-            objParameter(44).Value = CType(strCustomerID, String)
+            objParameter(44).Value = strCustomerID
 
             ' When ExecuteNonQuery returns False, this exception lands in the Catch below. There
             ' strErrMsg is overwritten with this generic text, so any message ExecuteNonQuery
@@ -211,149 +211,149 @@ Partial Public Class clsInvoice
             strProcedureName = "InsertSalesTax"
 
             objParameter(0) = New SqlParameter("@chrTicketID", SqlDbType.Char, 9)
-            objParameter(0).Value = CType(strTicketID, String)
+            objParameter(0).Value = strTicketID
 
             objParameter(1) = New SqlParameter("@decTankNo", SqlDbType.Char, 4)
-            objParameter(1).Value = CType(dblTankNo, String)
+            objParameter(1).Value = dblTankNo
 
             objParameter(2) = New SqlParameter("@dtBillingDate", SqlDbType.DateTime)
             objParameter(2).Value = CType(dtBillingDate, DateTime)
 
             objParameter(3) = New SqlParameter("@decAmount", SqlDbType.Decimal)
-            objParameter(3).Value = CType(dblAmount, Double)
+            objParameter(3).Value = dblAmount
 
             objParameter(4) = New SqlParameter("@decQuantity", SqlDbType.Decimal)
-            objParameter(4).Value = CType(dblQuantity, Double)
+            objParameter(4).Value = dblQuantity
 
             objParameter(5) = New SqlParameter("@decUnitPrice", SqlDbType.Decimal)
-            objParameter(5).Value = CType(dblUnitPrice, Double)
+            objParameter(5).Value = dblUnitPrice
 
             objParameter(6) = New SqlParameter("@chrUOM", SqlDbType.Char, 10)
-            objParameter(6).Value = CType(strUOM, String)
+            objParameter(6).Value = strUOM
 
             objParameter(7) = New SqlParameter("@chrDescription", SqlDbType.Char, 30)
-            objParameter(7).Value = CType(strDescription, String)
+            objParameter(7).Value = strDescription
 
             objParameter(8) = New SqlParameter("@decTankFull", SqlDbType.Decimal)
-            objParameter(8).Value = CType(dblTankFull, Double)
+            objParameter(8).Value = dblTankFull
 
             objParameter(9) = New SqlParameter("@chrRecType", SqlDbType.Char, 1)
-            objParameter(9).Value = CType(strRecType, String)
+            objParameter(9).Value = strRecType
 
             objParameter(10) = New SqlParameter("@chrDriverID", SqlDbType.Char, 3)
-            objParameter(10).Value = CType(strDriverID, String)
+            objParameter(10).Value = strDriverID
 
             objParameter(11) = New SqlParameter("@chrPayType", SqlDbType.Char, 1)
-            objParameter(11).Value = CType(strPayType, String)
+            objParameter(11).Value = strPayType
 
             objParameter(12) = New SqlParameter("@decDiscountPU", SqlDbType.Decimal)
-            objParameter(12).Value = CType(dblDiscountPU, Double)
+            objParameter(12).Value = dblDiscountPU
 
             objParameter(13) = New SqlParameter("@chrTermCode", SqlDbType.Char, 2)
-            objParameter(13).Value = CType(strTermCode, String)
+            objParameter(13).Value = strTermCode
 
             objParameter(14) = New SqlParameter("@chrSalesAcct", SqlDbType.Char, 13)
-            objParameter(14).Value = CType(strSalesAcct, String)
+            objParameter(14).Value = strSalesAcct
 
             objParameter(15) = New SqlParameter("@chrItemID", SqlDbType.Char, 15)
-            objParameter(15).Value = CType(strItemID, String)
+            objParameter(15).Value = strItemID
 
             ' The card number is Char 19, so longer values are cut to 19 characters.
             objParameter(16) = New SqlParameter("@chrCardNo", SqlDbType.Char, 19)
-            objParameter(16).Value = CType(strCardNo, String)
+            objParameter(16).Value = strCardNo
 
 
             objParameter(17) = New SqlParameter("@chrDiscountDesc1", SqlDbType.Char, 35)
-            objParameter(17).Value = CType(strDiscountDesc1, String)
+            objParameter(17).Value = strDiscountDesc1
 
             objParameter(18) = New SqlParameter("@decDiscountPU1", SqlDbType.Decimal)
-            objParameter(18).Value = CType(dblDiscountPU1, Double)
+            objParameter(18).Value = dblDiscountPU1
 
             objParameter(19) = New SqlParameter("@decDiscountAmount1", SqlDbType.Decimal)
-            objParameter(19).Value = CType(dblDiscountAmount1, Double)
+            objParameter(19).Value = dblDiscountAmount1
 
             objParameter(20) = New SqlParameter("@chrDiscountDesc2", SqlDbType.Char, 35)
-            objParameter(20).Value = CType(strDiscountDesc2, String)
+            objParameter(20).Value = strDiscountDesc2
 
             objParameter(21) = New SqlParameter("@decDiscountPU2", SqlDbType.Decimal)
-            objParameter(21).Value = CType(dblDiscountPU2, Double)
+            objParameter(21).Value = dblDiscountPU2
 
             objParameter(22) = New SqlParameter("@decDiscountAmount2", SqlDbType.Decimal)
-            objParameter(22).Value = CType(dblDiscountAmount2, Double)
+            objParameter(22).Value = dblDiscountAmount2
 
             objParameter(23) = New SqlParameter("@chrDiscountDesc3", SqlDbType.Char, 35)
-            objParameter(23).Value = CType(strDiscountDesc3, String)
+            objParameter(23).Value = strDiscountDesc3
 
             objParameter(24) = New SqlParameter("@decDiscountPU3", SqlDbType.Decimal)
-            objParameter(24).Value = CType(dblDiscountPU3, Double)
+            objParameter(24).Value = dblDiscountPU3
 
             objParameter(25) = New SqlParameter("@decDiscountAmount3", SqlDbType.Decimal)
-            objParameter(25).Value = CType(dblDiscountAmount3, Double)
+            objParameter(25).Value = dblDiscountAmount3
 
             objParameter(26) = New SqlParameter("@decDiscAvail", SqlDbType.Decimal)
-            objParameter(26).Value = CType(dblDiscAvail, Double)
+            objParameter(26).Value = dblDiscAvail
 
             objParameter(27) = New SqlParameter("@chrSplitLocation", SqlDbType.Char, 3)
-            objParameter(27).Value = CType(strSplitLocation, String)
+            objParameter(27).Value = strSplitLocation
 
             objParameter(28) = New SqlParameter("@chrSplitLot", SqlDbType.Char, 5)
-            objParameter(28).Value = CType(strSplitLot, String)
+            objParameter(28).Value = strSplitLot
 
             objParameter(29) = New SqlParameter("@chrDetOrTax", SqlDbType.Char, 1)
-            objParameter(29).Value = CType(strDetOrTax, String)
+            objParameter(29).Value = strDetOrTax
 
             objParameter(30) = New SqlParameter("@chrLegend ", SqlDbType.Char, 2)
-            objParameter(30).Value = CType(strLegend, String)
+            objParameter(30).Value = strLegend
 
             objParameter(31) = New SqlParameter("@chrTermsDesc", SqlDbType.Char, 25)
-            objParameter(31).Value = CType(strTermsDesc, String)
+            objParameter(31).Value = strTermsDesc
 
             objParameter(32) = New SqlParameter("@decPpdApplied", SqlDbType.Decimal)
-            objParameter(32).Value = CType(dblPpdApplied, Double)
+            objParameter(32).Value = dblPpdApplied
 
             objParameter(33) = New SqlParameter("@bitVoid", SqlDbType.Bit)
-            objParameter(33).Value = CType(blnVoid, Boolean)
+            objParameter(33).Value = blnVoid
 
             objParameter(34) = New SqlParameter("@bitTransmited", SqlDbType.Bit)
-            objParameter(34).Value = CType(blnTransmited, Boolean)
+            objParameter(34).Value = blnTransmited
 
             objParameter(35) = New SqlParameter("@chrDiscountAcct", SqlDbType.Char, 5)
-            objParameter(35).Value = CType(strDiscountAcct, String)
+            objParameter(35).Value = strDiscountAcct
 
             objParameter(36) = New SqlParameter("@chrSalesTaxAcct", SqlDbType.Char, 5)
-            objParameter(36).Value = CType(strSalesTaxAcct, String)
+            objParameter(36).Value = strSalesTaxAcct
 
             objParameter(37) = New SqlParameter("@decAmountTaxed", SqlDbType.Decimal)
-            objParameter(37).Value = CType(dblAmountTaxed, Double)
+            objParameter(37).Value = dblAmountTaxed
 
             objParameter(38) = New SqlParameter("@chrSalesTaxID", SqlDbType.Char, 5)
-            objParameter(38).Value = CType(strSalesTaxID, String)
+            objParameter(38).Value = strSalesTaxID
 
             objParameter(39) = New SqlParameter("@chrFuelTaxID", SqlDbType.Char, 2)
-            objParameter(39).Value = CType(strFuelTaxID, String)
+            objParameter(39).Value = strFuelTaxID
 
             objParameter(40) = New SqlParameter("@intPBKey", SqlDbType.Int)
-            objParameter(40).Value = CType(intPBKey, Integer)
+            objParameter(40).Value = intPBKey
 
             objParameter(41) = New SqlParameter("@chrStatusCode", SqlDbType.Char, 1)
-            objParameter(41).Value = CType(strStatusCode, String)
+            objParameter(41).Value = strStatusCode
 
             objParameter(42) = New SqlParameter("@chrComment", SqlDbType.Char, 30)
-            objParameter(42).Value = CType(strComment, String)
+            objParameter(42).Value = strComment
 
             ' Argument order here is strStatusCode, strComment, dblSalesTaxRate, strFullType. That
             ' differs from InsertCashDiscount, so copying a call between the two can swap comment
             ' and full type.
             objParameter(43) = New SqlParameter("@chrFullType", SqlDbType.Char, 1)
-            objParameter(43).Value = CType(strFullType, String)
+            objParameter(43).Value = strFullType
 
             ' The rate goes as a Decimal built from the Double. A rate like 0.0725 arrives with
             ' whatever digits the Double holds.
             objParameter(44) = New SqlParameter("@dblSalesTaxRate", SqlDbType.Decimal)
-            objParameter(44).Value = CType(dblSalesTaxRate, Double)
+            objParameter(44).Value = dblSalesTaxRate
 
             objParameter(45) = New SqlParameter("@chrCustomerID", SqlDbType.Char, 10)
-            objParameter(45).Value = CType(strCustomerID, String)
+            objParameter(45).Value = strCustomerID
 
             ' As in the cash discount insert, a False from ExecuteNonQuery becomes this generic
             ' message in strErrMsg.
@@ -389,86 +389,86 @@ Partial Public Class clsInvoice
             strProcedureName = "InsertDeliveryDocumentSplits"
 
             objParameter(0) = New SqlParameter("@chrRecType", SqlDbType.Char, 1)
-            objParameter(0).Value = CType(strRecType, String)
+            objParameter(0).Value = strRecType
 
             objParameter(1) = New SqlParameter("@chrTicketNo", SqlDbType.Char, 9)
-            objParameter(1).Value = CType(strTicketNo, String)
+            objParameter(1).Value = strTicketNo
 
             ' Party IDs are Char 10, matching the customer ID width used by the invoice inserts.
             objParameter(2) = New SqlParameter("@chrPatr1", SqlDbType.Char, 10)
-            objParameter(2).Value = CType(strPatr1, String)
+            objParameter(2).Value = strPatr1
 
             objParameter(3) = New SqlParameter("@chrPatr2", SqlDbType.Char, 10)
-            objParameter(3).Value = CType(strPatr2, String)
+            objParameter(3).Value = strPatr2
 
             objParameter(4) = New SqlParameter("@chrPatr3", SqlDbType.Char, 10)
-            objParameter(4).Value = CType(strPatr3, String)
+            objParameter(4).Value = strPatr3
 
             objParameter(5) = New SqlParameter("@chrPatr4", SqlDbType.Char, 10)
-            objParameter(5).Value = CType(strPatr4, String)
+            objParameter(5).Value = strPatr4
 
             objParameter(6) = New SqlParameter("@chrPatr5", SqlDbType.Char, 10)
-            objParameter(6).Value = CType(strPatr5, String)
+            objParameter(6).Value = strPatr5
 
             objParameter(7) = New SqlParameter("@chrPatr6", SqlDbType.Char, 10)
-            objParameter(7).Value = CType(strPatr6, String)
+            objParameter(7).Value = strPatr6
 
             objParameter(8) = New SqlParameter("@chrPatr7", SqlDbType.Char, 10)
-            objParameter(8).Value = CType(strPatr7, String)
+            objParameter(8).Value = strPatr7
 
             ' Shares pass through as given. Nothing here checks that they are non-negative or that
             ' they total any fixed amount.
             objParameter(9) = New SqlParameter("@decPatr1Share", SqlDbType.Decimal)
-            objParameter(9).Value = CType(dblPatr1Share, Double)
+            objParameter(9).Value = dblPatr1Share
 
             objParameter(10) = New SqlParameter("@decPatr2Share", SqlDbType.Decimal)
-            objParameter(10).Value = CType(dblPatr2Share, Double)
+            objParameter(10).Value = dblPatr2Share
 
             objParameter(11) = New SqlParameter("@decPatr3Share", SqlDbType.Decimal)
-            objParameter(11).Value = CType(dblPatr3Share, Double)
+            objParameter(11).Value = dblPatr3Share
 
             objParameter(12) = New SqlParameter("@decPatr4Share", SqlDbType.Decimal)
-            objParameter(12).Value = CType(dblPatr4Share, Double)
+            objParameter(12).Value = dblPatr4Share
 
             objParameter(13) = New SqlParameter("@decPatr5Share", SqlDbType.Decimal)
-            objParameter(13).Value = CType(dblPatr5Share, Double)
+            objParameter(13).Value = dblPatr5Share
 
             objParameter(14) = New SqlParameter("@decPatr6Share", SqlDbType.Decimal)
-            objParameter(14).Value = CType(dblPatr6Share, Double)
+            objParameter(14).Value = dblPatr6Share
 
             objParameter(15) = New SqlParameter("@decPatr7Share", SqlDbType.Decimal)
-            objParameter(15).Value = CType(dblPatr7Share, Double)
+            objParameter(15).Value = dblPatr7Share
 
             ' Book flags are one character, so only the first character of each string is sent.
             objParameter(16) = New SqlParameter("@chrPatr1Book", SqlDbType.Char, 1)
-            objParameter(16).Value = CType(strPatr1Book, String)
+            objParameter(16).Value = strPatr1Book
 
             objParameter(17) = New SqlParameter("@chrPatr2Book", SqlDbType.Char, 1)
-            objParameter(17).Value = CType(strPatr2Book, String)
+            objParameter(17).Value = strPatr2Book
 
             objParameter(18) = New SqlParameter("@chrPatr3Book", SqlDbType.Char, 1)
-            objParameter(18).Value = CType(strPatr3Book, String)
+            objParameter(18).Value = strPatr3Book
 
             objParameter(19) = New SqlParameter("@chrPatr4Book", SqlDbType.Char, 1)
-            objParameter(19).Value = CType(strPatr4Book, String)
+            objParameter(19).Value = strPatr4Book
 
             objParameter(20) = New SqlParameter("@chrPatr5Book", SqlDbType.Char, 1)
-            objParameter(20).Value = CType(strPatr5Book, String)
+            objParameter(20).Value = strPatr5Book
 
             objParameter(21) = New SqlParameter("@chrPatr6Book", SqlDbType.Char, 1)
-            objParameter(21).Value = CType(strPatr6Book, String)
+            objParameter(21).Value = strPatr6Book
 
             objParameter(22) = New SqlParameter("@chrPatr7Book", SqlDbType.Char, 1)
-            objParameter(22).Value = CType(strPatr7Book, String)
+            objParameter(22).Value = strPatr7Book
 
             ' The reserved field is sent as Char 25 even when unused.
             objParameter(23) = New SqlParameter("@chrReserved", SqlDbType.Char, 25)
-            objParameter(23).Value = CType(strReserved, String)
+            objParameter(23).Value = strReserved
 
             ' This parameter name spells "Transmitd", unlike "@bitTransmited" in the invoice
             ' inserts. Names must match the procedure's own spelling exactly.
             objParameter(24) = New SqlParameter("@bitTransmitd", SqlDbType.Bit)
-            objParameter(24).Value = CType(blnTransmitd, Boolean)
+            objParameter(24).Value = blnTransmitd
 
             If Not ExecuteNonQuery(strProcedureName, CommandType.StoredProcedure, objParameter, strErrMsg, 0) Then
                 Throw New Exception("An error has occurred updating the delivery document tables (Splits).")
@@ -499,15 +499,15 @@ Partial Public Class clsInvoice
 
             ' The invoice total goes as Decimal built from the Double, with no fixed scale.
             objParameter(0) = New SqlParameter("@dblInvoiceTotal", SqlDbType.Decimal)
-            objParameter(0).Value = CType(dblInvoiceTotal, Double)
+            objParameter(0).Value = dblInvoiceTotal
 
             ' Driver ID is Char 3 and ticket ID Char 9, the same widths the insert methods use for
             ' these fields.
             objParameter(1) = New SqlParameter("@chrDriverId", SqlDbType.Char, 3)
-            objParameter(1).Value = CType(strDriverID, String)
+            objParameter(1).Value = strDriverID
 
             objParameter(2) = New SqlParameter("@chrTicketId", SqlDbType.Char, 9)
-            objParameter(2).Value = CType(strTicketID, String)
+            objParameter(2).Value = strTicketID
 
             ' A False result becomes the generic message below, replacing whatever ExecuteNonQuery
             ' wrote to strErrMsg.
@@ -535,10 +535,10 @@ Partial Public Class clsInvoice
             strProcedureName = "GetTermsDeduction"
 
             objParameter(0) = New SqlParameter("@chrDriverId", SqlDbType.Char, 3)
-            objParameter(0).Value = CType(strDriverID, String)
+            objParameter(0).Value = strDriverID
 
             objParameter(1) = New SqlParameter("@chrTicketId", SqlDbType.Char, 9)
-            objParameter(1).Value = CType(strTicketID, String)
+            objParameter(1).Value = strTicketID
 
             ' No Value is set because this is an output-only slot that the procedure fills.
             objParameter(2) = New SqlParameter("@decReturnValue", SqlDbType.Decimal)
