@@ -241,7 +241,7 @@ Partial Public Class InvoiceMeter
                     bytResponse = 1
                     Try
                         WriteLog(System.DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytResponse, 1, 1)
+                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytResponse, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                     Catch exError As Exception
                         WriteLog("Error Message:" & exError.Message & "Error Description :" & exError.StackTrace + " Line No: " + FindLineNumber(exError))
                     End Try
@@ -252,7 +252,7 @@ Partial Public Class InvoiceMeter
                     bytResponse = 2
                     Try
                         WriteLog(System.DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytResponse, 1, 1)
+                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytResponse, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                     Catch exError As Exception
                         WriteLog(exError.Message)
                     End Try

@@ -33,7 +33,7 @@ Partial Public Class InvoiceMeter
             If intRegisterType = 2 Then
                 bytLCRNode = intMeterSelect
                 WriteLog(Date.Now & " :Sending Command to lcr Meter1 To get the no of decimals")
-                bytReturnStatus = LCP02GetField(bytLCRNode, 39, objNumDecimals, bytDevStatus, 1)
+                bytReturnStatus = LCP02GetField(bytLCRNode, LCRF_Decimals_WM, objNumDecimals, bytDevStatus, LCRM_WAIT)
                 WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR GetField Command error, rc=" & Str$(bytReturnStatus), "Error")
@@ -47,7 +47,7 @@ Partial Public Class InvoiceMeter
                     Exit Sub
                 End If
                 WriteLog(Date.Now & " :Sending Command to lcr Meter1 To get the Compensation Type")
-                bytReturnStatus = LCP02GetField(bytLCRNode, 57, objCompType, bytDevStatus, 1)
+                bytReturnStatus = LCP02GetField(bytLCRNode, LCRF_CompensationType_WM, objCompType, bytDevStatus, LCRM_WAIT)
                 WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR GetField Command error, rc=" & Str$(bytReturnStatus), "Error")
@@ -134,9 +134,9 @@ Partial Public Class InvoiceMeter
                     ' Compensation type 0 takes the preset in field 5, any other in field 6.
                     WriteLog(Date.Now & " :Sending preset command to Meter1")
                     If objCompType = 0 Then
-                        bytReturnStatus = LCP02MustSetField(bytLCRNode, 5, lngNetPresetAmt, bytDevStatus, 1, 0)
+                        bytReturnStatus = LCP02MustSetField(bytLCRNode, LCRF_GrossPreset_PL, lngNetPresetAmt, bytDevStatus, 1, 0)
                     Else
-                        bytReturnStatus = LCP02MustSetField(bytLCRNode, 6, lngNetPresetAmt, bytDevStatus, 1, 0)
+                        bytReturnStatus = LCP02MustSetField(bytLCRNode, LCRF_NetPreset_PL, lngNetPresetAmt, bytDevStatus, 1, 0)
                     End If
                     WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
                     WriteLog(Date.Now & " :Meter 1 preset sent: Comp. type = " & Trim$(objCompType) & "; Preset Amt = " & Trim$(lngNetPresetAmt))
@@ -200,7 +200,7 @@ Partial Public Class InvoiceMeter
                 Dim bytProdutcode(4) As Byte
                 itemno = Strings.Right(Trim$(strMeter1Item), 4)
                 StringToASCIIZ(Trim$(itemno), bytProdutcode)
-                bytReturnStatus = LCP02SetField(bytLCRNode, 1, bytProdutcode(0), bytDevStatus, 1)
+                bytReturnStatus = LCP02SetField(bytLCRNode, LCRF_ProductCode_DL, bytProdutcode(0), bytDevStatus, LCRM_WAIT)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR Set Field Command error (Product Code #1), rc=" & Str$(bytReturnStatus), "Error")
                     MessageBox.Show("LCR Set Field Command error (Product Code #1), rc=" & Str$(bytReturnStatus), "Error!", MessageBoxButtons.OK, MessageBoxIcon.Stop)
@@ -210,7 +210,7 @@ Partial Public Class InvoiceMeter
                 Dim bytProduceName1(18) As Byte
                 itemname = Mid$(Trim$(strMeter1ItemName), 1, 18)
                 StringToASCIIZ(Trim$(itemname), bytProduceName1)
-                bytReturnStatus = LCP02SetField(bytLCRNode, 11, bytProduceName1(0), bytDevStatus, 1)
+                bytReturnStatus = LCP02SetField(bytLCRNode, LCRF_ProductDescriptor_DL, bytProduceName1(0), bytDevStatus, LCRM_WAIT)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR Set Field Command error (Product Description #1), rc =" & Str$(bytReturnStatus), "Error")
                     MessageBox.Show("LCR Set Field Command error (Product Description #1), rc =" & Str$(bytReturnStatus), "Error!", MessageBoxButtons.OK, MessageBoxIcon.Stop)

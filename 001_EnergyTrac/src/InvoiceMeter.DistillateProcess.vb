@@ -43,7 +43,7 @@ Partial Public Class InvoiceMeter
             If intRegisterType = 2 Then
                 bytLCRNode = intMeterSelect
                 WriteLog(Date.Now & " :Sending Command to lcr Meter2 To get the no of decimals")
-                bytReturnStatus = LCP02GetField(bytLCRNode, 39, objNumDecimals, bytDevStatus, 1)
+                bytReturnStatus = LCP02GetField(bytLCRNode, LCRF_Decimals_WM, objNumDecimals, bytDevStatus, LCRM_WAIT)
                 WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR GetField Command error, rc=" & Str$(bytReturnStatus), "Error")
@@ -59,7 +59,7 @@ Partial Public Class InvoiceMeter
                 WriteLog(Date.Now & " :no of decimals =" & objNumDecimals)
                 bytLCRNode = intMeterSelect
                 WriteLog(Date.Now & " :Sending Command to lcr Meter1 To get the Compensation Type")
-                bytReturnStatus = LCP02GetField(bytLCRNode, 57, objCompType, bytDevStatus, 1)
+                bytReturnStatus = LCP02GetField(bytLCRNode, LCRF_CompensationType_WM, objCompType, bytDevStatus, LCRM_WAIT)
                 WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
 
                 If bytReturnStatus <> 0 Then
@@ -279,11 +279,11 @@ Partial Public Class InvoiceMeter
 
                         ''now put LCP02MustSetField for valvecode for preset amount
                         WriteLog(Date.Now & " :Sending preset command to Meter2")
-                        bytReturnStatus = LCP02MustSetField(bytLCRNode, 5, lngNetPresetAmt, bytDevStatus, 1, 0)
+                        bytReturnStatus = LCP02MustSetField(bytLCRNode, LCRF_GrossPreset_PL, lngNetPresetAmt, bytDevStatus, 1, 0)
                         WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
                     Else
                         WriteLog(Date.Now & " :Sending preset command to Meter2")
-                        bytReturnStatus = LCP02MustSetField(bytLCRNode, 6, lngNetPresetAmt, bytDevStatus, 1, 0)
+                        bytReturnStatus = LCP02MustSetField(bytLCRNode, LCRF_NetPreset_PL, lngNetPresetAmt, bytDevStatus, 1, 0)
                         WriteLog(Date.Now & " :bytReturnStatus =" & bytReturnStatus)
                     End If
 
@@ -366,7 +366,7 @@ Partial Public Class InvoiceMeter
                 itemno = Strings.Right(Trim$(strMeter2Item), 4)
 
                 StringToASCIIZ(Trim$(itemno), bytProdutcode)
-                bytReturnStatus = LCP02SetField(bytLCRNode, 1, bytProdutcode(0), bytDevStatus, 1)
+                bytReturnStatus = LCP02SetField(bytLCRNode, LCRF_ProductCode_DL, bytProdutcode(0), bytDevStatus, LCRM_WAIT)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR Set Field Command error (Product Code #2), rc=" & Str$(bytReturnStatus), "Error")
 
@@ -380,7 +380,7 @@ Partial Public Class InvoiceMeter
 
                 itemname = Mid$(Trim$(strMeter2ItemName), 1, 18)
                 StringToASCIIZ(Trim$(itemname), bytProduceName1)
-                bytReturnStatus = LCP02SetField(bytLCRNode, 11, bytProduceName1(0), bytDevStatus, 1)
+                bytReturnStatus = LCP02SetField(bytLCRNode, LCRF_ProductDescriptor_DL, bytProduceName1(0), bytDevStatus, LCRM_WAIT)
                 If bytReturnStatus <> 0 Then
                     objConfiguration.WriteMeterLog(Trim$(Date.Now) & Space(1) & "LCR Set Field Command error (Product Description #2), rc =" & Str$(bytReturnStatus), "Error")
 
@@ -440,7 +440,7 @@ Partial Public Class InvoiceMeter
                         Try
 
                             WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                            bytReturnStatus = LCP02IssueCommand(bytLCRNode, 0, 1)
+                            bytReturnStatus = LCP02IssueCommand(bytLCRNode, LCRC_RUN, LCRM_WAIT)
 
                         Catch ex As Exception
                             WriteLog(ex.Message)
@@ -478,7 +478,7 @@ Partial Public Class InvoiceMeter
                         Try
 
                             WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                            bytReturnStatus = LCP02IssueCommand(bytLCRNode, 0, 1)
+                            bytReturnStatus = LCP02IssueCommand(bytLCRNode, LCRC_RUN, LCRM_WAIT)
 
                         Catch ex As Exception
                             WriteLog(ex.Message)

@@ -19,7 +19,7 @@ Partial Public Class InvoiceMeter
                     tgtAddr = 1
                     Try
                         WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(tgtAddr, 1, 1)
+                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(tgtAddr, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                     Catch ex As Exception
                         WriteLog(ex.Message)
                     End Try
@@ -28,7 +28,7 @@ Partial Public Class InvoiceMeter
                     tgtAddr = 2
                     Try
                         WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(tgtAddr, 1, 1)
+                        bytReturnStatus = clsMeterInterface.LCP02IssueCommand(tgtAddr, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                     Catch ex As Exception
                         WriteLog(ex.Message)
                     End Try

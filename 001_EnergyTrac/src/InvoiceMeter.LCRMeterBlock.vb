@@ -334,7 +334,7 @@ Partial Public Class InvoiceMeter
             ' This is a narrowing Integer-to-Byte assignment. An intMeterSelect outside 0 to 255
             ' raises an OverflowException, which makes the function return False.
             bytLCRNode = intMeterSelect
-            bytReturnStatus = RenroRia.clsMeterInterface.LCP02GetField(bytLCRNode, 39, objNumDecimals, bytDevStatus, 1)
+            bytReturnStatus = RenroRia.clsMeterInterface.LCP02GetField(bytLCRNode, RenroRia.clsMeterInterface.LCRF_Decimals_WM, objNumDecimals, bytDevStatus, RenroRia.clsMeterInterface.LCRM_WAIT)
             If bytReturnStatus <> 0 Then
                 Startup.objConfiguration.WriteMeterLog(Trim(System.DateTime.Now) & Space(1) & "LCR GetField Command error, rc=" & Str(bytReturnStatus), "Error")
                 MessageBox.Show("LCR GetField Command error, rc=" & Str(bytReturnStatus) & " This is a fatal error and processing cannot continue. Contact support for assistance.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -117,7 +117,7 @@ Partial Public Class InvoiceMeter
                     intmeterNo = 1
                     WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
 
-                    bytReturnStatus = clsMeterInterface.LCP02IssueCommand(intmeterNo, 1, 1)
+                    bytReturnStatus = clsMeterInterface.LCP02IssueCommand(intmeterNo, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
 
                 Catch ex As Exception
                     WriteLog(ex.Message)
@@ -130,7 +130,7 @@ Partial Public Class InvoiceMeter
                     intmeterNo = 2
                     WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
 
-                    bytReturnStatus = clsMeterInterface.LCP02IssueCommand(intmeterNo, 1, 1)
+                    bytReturnStatus = clsMeterInterface.LCP02IssueCommand(intmeterNo, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
 
                 Catch ex As Exception
                     WriteLog(ex.Message)

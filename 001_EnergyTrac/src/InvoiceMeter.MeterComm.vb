@@ -148,7 +148,7 @@ Partial Public Class InvoiceMeter
                                                 ' Each meter in use is sent LCP02IssueCommand before
                                                 ' the interface is closed. A failure is only logged,
                                                 ' and the close still runs.
-                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, 1, 1)
+                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                                             Catch ex As Exception
                                                 WriteLog(ex.Message)
                                                 CloseFile()
@@ -158,7 +158,7 @@ Partial Public Class InvoiceMeter
                                             bytMeterNumber = 2
                                             Try
                                                 WriteLog(DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, 1, 1)
+                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                                             Catch ex As Exception
                                                 WriteLog(ex.Message)
                                                 CloseFile()
@@ -338,7 +338,7 @@ Partial Public Class InvoiceMeter
                                             bytMeterNumber = 1
                                             Try
                                                 WriteLog(DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, 1, 1)
+                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                                             Catch ex As Exception
                                                 WriteLog(ex.Message)
                                             End Try
@@ -348,7 +348,7 @@ Partial Public Class InvoiceMeter
                                             bytMeterNumber = 2
                                             Try
                                                 WriteLog(DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, 1, 1)
+                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                                             Catch ex As Exception
                                                 WriteLog(ex.Message)
                                             End Try
@@ -524,7 +524,7 @@ Partial Public Class InvoiceMeter
                                             bytMeterNumber = 1
                                             Try
                                                 WriteLog(DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, 1, 1)
+                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                                             Catch ex As Exception
                                                 WriteLog(ex.Message)
                                             End Try
@@ -534,7 +534,7 @@ Partial Public Class InvoiceMeter
                                             bytMeterNumber = 2
                                             Try
                                                 WriteLog(DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
-                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, 1, 1)
+                                                bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytMeterNumber, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
                                             Catch ex As Exception
                                                 WriteLog(ex.Message)
                                             End Try

@@ -238,7 +238,7 @@ Partial Public Class InvoiceMeter
             ' ReDim takes an upper bound, so this gives FieldSize + 1 bytes. For example, a size
             ' of 4 gives indexes 0 to 4.
             ReDim datax(FieldSize)
-            rc = clsMeterInterface.LCP02GetField(Reg, FieldNum, datax(0), nDec, 1)
+            rc = clsMeterInterface.LCP02GetField(Reg, FieldNum, datax(0), nDec, clsMeterInterface.LCRM_WAIT)
             ' Any nonzero return code is an error. 0 means the read succeeded.
             If rc Then
                 MessageBox.Show("LCP02GetField error, rc =" + Str(rc), _

@@ -1315,7 +1315,7 @@ Public Class clsMeterInterface
                         ' Always sends the full 36 bytes starting at Header(1). A shorter chunk is
                         ' padded with the zeros left by the clearing loop below. Element 0 is
                         ' never used.
-                        rc = LCP02MustPrint(bytNode, Header(1), 36, 0, 0)
+                        rc = LCP02MustPrint(bytNode, Header(1), MAX_PRN_BUFFER, 0, 0)
                         If rc <> LCPR_OK Then
                             Throw New Exception("Error processing LCP02MustPrint rc=" & CStr(rc))
                         End If
