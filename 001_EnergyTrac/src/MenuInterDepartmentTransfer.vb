@@ -309,11 +309,9 @@ Partial Public Class MenuInterDepartmentTransfer
             Dim frame As System.Diagnostics.StackFrame = _
                           trace.GetFrame(trace.FrameCount - 1)
             Dim line As Integer = frame.GetFileLineNumber()
-            Dim lineNumber As String = Convert.ToString(line)
-            Return lineNumber
+            Return Convert.ToString(line)
         Catch ex As Exception
-            Dim lineNumber As String = "Line Number not found."
-            Return lineNumber
+            Return "Line Number not found."
         End Try
     End Function
 End Class

@@ -832,8 +832,7 @@ Public Class RebuildSalesJournal
             ' 0, and any failure here returns the fallback text.
             Dim frame As Diagnostics.StackFrame = trace.GetFrame(trace.FrameCount - 1)
             Dim LineNumber As Integer = frame.GetFileLineNumber
-            Dim strLineNumber As String = Convert.ToString(LineNumber)
-            Return strLineNumber
+            Return Convert.ToString(LineNumber)
         Catch ex As Exception
             Return "Line Number not found."
         End Try
