@@ -319,12 +319,12 @@ Public Class BillingDateOdometer
                 Exit Sub
             End If
             ' Text that is not a date throws here, and the outer Catch shows the error.
-            Dim strDate As Date = CType(dtmNewBillingDate.Text.ToString.Trim, Date)
+            Dim dtDate As Date = CType(dtmNewBillingDate.Text.ToString.Trim, Date)
             Dim yester As Date
             Try
                 ' AddDays throws only past the ends of the Date range, and the click is then
                 ' ignored.
-                yester = strDate.AddDays(-1)
+                yester = dtDate.AddDays(-1)
             Catch er As Exception
                 Exit Sub
             End Try
@@ -342,11 +342,11 @@ Public Class BillingDateOdometer
                 dtmNewBillingDate.Focus()
                 Exit Sub
             End If
-            Dim strDate As Date = CType(dtmNewBillingDate.Text.ToString.Trim, Date)
+            Dim dtDate As Date = CType(dtmNewBillingDate.Text.ToString.Trim, Date)
             Dim yester As Date
             Try
                 ' The same range rule applies going forward.
-                yester = strDate.AddDays(1)
+                yester = dtDate.AddDays(1)
             Catch er As Exception
                 Exit Sub
             End Try

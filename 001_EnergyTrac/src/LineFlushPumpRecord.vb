@@ -734,12 +734,12 @@ Public Class LineFlushPumpRecord
     Private Sub CreateNetLineItem(ByVal strItemID As String, ByVal strItemDesc As String, ByVal dblNetAmount As Double, ByVal dblBlendAmount As Double)
         Dim drNewRow As DataRow
         Dim viwTransfers As New DataView(dsIntDeptTransfer.Tables("tblTransfers"))
-        Dim strKey As Integer
+        Dim intKey As Integer
         If viwTransfers.Count > 0 Then
             viwTransfers.Sort = "Key"
-            strKey = GetNextKey()
+            intKey = GetNextKey()
         Else
-            strKey = 1
+            intKey = 1
         End If
 
         txtItem.Text = strItemID
@@ -757,7 +757,7 @@ Public Class LineFlushPumpRecord
         drNewRow.Item("ToLoc") = Trim(strFromLocation)
         drNewRow.Item("Comment") = ""
         drNewRow.Item("ToSubLoc") = "LFH"
-        drNewRow.Item("Key") = strKey.ToString
+        drNewRow.Item("Key") = intKey.ToString
         dsIntDeptTransfer.Tables("tblTransfers").Rows.Add(drNewRow)
         drNewRow = Nothing
         viwTransfers = Nothing
@@ -809,12 +809,12 @@ Public Class LineFlushPumpRecord
                 Dim viwFavoriteItems As DataView
                 viwFavoriteItems = New DataView(dsIntDeptTransfer.Tables("tblTransfers"))
                 Dim drRow As DataRow
-                Dim strKey As Integer
+                Dim intKey As Integer
                 If viwFavoriteItems.Count > 0 Then
                     viwFavoriteItems.Sort = "Key"
-                    strKey = GetNextKey()
+                    intKey = GetNextKey()
                 Else
-                    strKey = 1
+                    intKey = 1
                 End If
                 drRow = dsIntDeptTransfer.Tables("tblTransfers").NewRow
                 'Insert data into row.
@@ -827,7 +827,7 @@ Public Class LineFlushPumpRecord
                 drRow("ToLoc") = Trim(strFromLocation)
                 drRow("Comment") = ""
                 drRow("ToSubLoc") = "LFH"
-                drRow("Key") = strKey.ToString
+                drRow("Key") = intKey.ToString
                 dsIntDeptTransfer.Tables("tblTransfers").Rows.Add(drRow)
                 drRow = Nothing
                 viwFavoriteItems = Nothing

@@ -175,8 +175,8 @@ Partial Public Class MenuLoadFuel
             ' reported is in the handler's method, not where the throw happened. Without debug
             ' symbols the number comes back as 0.
             Dim sf As System.Diagnostics.StackFrame = st.GetFrame(st.FrameCount - 1)
-            Dim strLineNumber As Integer = sf.GetFileLineNumber()
-            strMessage = Convert.ToString(strLineNumber)
+            Dim intLineNumber As Integer = sf.GetFileLineNumber()
+            strMessage = Convert.ToString(intLineNumber)
         Catch ex As Exception
             strMessage = "Line Number not found."
         End Try

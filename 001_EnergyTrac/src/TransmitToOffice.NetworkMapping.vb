@@ -187,7 +187,7 @@ Partial Public Class TransmitToOffice
     Function MapDrive(ByVal WhichDrive As String, ByVal UNC As String, ByVal MyShare As String, ByVal MyUser As String, ByVal MyPass As String) As Integer
 
         Try
-            Dim strResult As Integer
+            Dim intResult As Integer
             Dim objResource As NETRESOURCE
 
             objResource.dwScope = 2
@@ -198,9 +198,9 @@ Partial Public Class TransmitToOffice
             objResource.lpLocalName = WhichDrive       ' Local machine drive letter
             objResource.lpRemoteName = UNC & MyShare   ' Remote machine & share
 
-            strResult = WNetAddConnection2(objResource, MyPass, MyUser, 0)
+            intResult = WNetAddConnection2(objResource, MyPass, MyUser, 0)
 
-            Return strResult
+            Return intResult
 
         Catch ex As Exception
             WriteLog("Transmit/Receive files: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))

@@ -1512,7 +1512,7 @@ Public Class clsMeterInterface
     ''' </summary>
     Public Shared Function GetTicketVersion(ByVal bytNode As Byte) As String
         Dim bytDevStatus As Byte
-        Dim dblTicketVersion As String = ""
+        Dim strTicketVersion As String = ""
         Dim bytTicket(LCRTl_Ticket - 1) As Byte
         Dim strResult As String
         Dim lngExitDelay As Long
@@ -1524,15 +1524,15 @@ Public Class clsMeterInterface
 
         Try
             rc = LCP02MustGetTextField(bytNode, LCRF_Ticket_NE, bytTicket(0), bytDevStatus, lngEntryDelay, lngExitDelay)
-            ASCIIZToString(bytTicket, dblTicketVersion)
-            WriteLog1(CStr(Now) & ": " & CStr(bytNode) & " Meter Ticket Version: " & CStr(dblTicketVersion))
+            ASCIIZToString(bytTicket, strTicketVersion)
+            WriteLog1(CStr(Now) & ": " & CStr(bytNode) & " Meter Ticket Version: " & CStr(strTicketVersion))
 
             If rc <> LCPR_OK Then
                 objConfig.WriteMeterLog(Trim(CStr(Now)) & Space(1) & "Error processing LCP02MustGetField rc=" & CStr(rc), "Error")
             ElseIf (bytDevStatus And LCRSm_ERROR) <> 0 Then
                 objConfig.WriteMeterLog(Trim(CStr(Now)) & Space(1) & "Error processing LCP02MustGetField rc=" & CStr(bytDevStatus), "Error")
             Else
-                strVersion = CStr(dblTicketVersion)
+                strVersion = CStr(strTicketVersion)
             End If
 
             strResult = Trim(strVersion)
