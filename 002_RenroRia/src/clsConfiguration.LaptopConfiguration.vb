@@ -279,9 +279,9 @@ Partial Public Class clsConfiguration
                     If (Trim(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrID")) = "odometer_reading") Then
                         If Not IsDBNull(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue")) Then
                             If Not Trim(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue")) = "" Then
-                                intOdometerReading = Trim(CType(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue"), String))
+                                strOdometerReading = Trim(CType(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue"), String))
                             Else
-                                intOdometerReading = 0
+                                strOdometerReading = 0
                             End If
                         End If
                     End If
@@ -1087,7 +1087,7 @@ Partial Public Class clsConfiguration
                     End If
                     If (Trim(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrID")) = "backup_interval") Then
                         If Not IsDBNull(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue")) Then
-                            intBackupInterval = CType(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue"), Integer)
+                            strBackupInterval = CType(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrParamValue"), Integer)
                         End If
                     End If
                     If (Trim(dsLaptopConfig.Tables("tblLaptopConfig").Rows(i)("chrID")) = "last_backup_date") Then

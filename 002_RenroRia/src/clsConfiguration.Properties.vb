@@ -1392,10 +1392,10 @@ Partial Public Class clsConfiguration
     ''' </summary>
     Public Property OdometerReading() As String
         Get
-            Return intOdometerReading
+            Return strOdometerReading
         End Get
         Set(ByVal value As String)
-            intOdometerReading = value
+            strOdometerReading = value
         End Set
     End Property
 

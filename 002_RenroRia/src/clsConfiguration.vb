@@ -51,7 +51,7 @@ Partial Public Class clsConfiguration
     ''' <summary>
     ''' A String despite its int prefix; any reading stored here is kept as text.
     ''' </summary>
-    Private intOdometerReading As String
+    Private strOdometerReading As String
     Private dsListData As DataSet
     Private strHostType As String
     Private strDataViewerSelectionName As String
@@ -305,7 +305,7 @@ Partial Public Class clsConfiguration
     Private strUseOtherInvoiceType As String  '<-To determine if user want to Use The Other Invoice Style like Petro
 
     'AUTOMATIC BACKUP VARIABLES
-    Private intBackupInterval As String '<-This must be a value between 1 and 31 something but not zero. determines the days to backup.
+    Private strBackupInterval As String '<-This must be a value between 1 and 31 something but not zero. determines the days to backup.
     Private dtLastBackupDate As Date '<- This gives the  must return the date of the last backup.
 
     'ENTITY BOOKINGS
@@ -1214,17 +1214,17 @@ Partial Public Class clsConfiguration
     End Property
 
     ''' <summary>
-    ''' The value is kept as text in intBackupInterval: setting 7 stores "7" via CStr and the getter
+    ''' The value is kept as text in strBackupInterval: setting 7 stores "7" via CStr and the getter
     ''' turns it back with CInt. If the field holds text that is not a number, the getter throws
     ''' InvalidCastException. The setter accepts any integer, including zero and negatives, so
     ''' keeping to the 1 to 31 range noted on the field rests on the callers.
     ''' </summary>
     Public Property BackupInterval As Integer
         Get
-            Return CInt(intBackupInterval)
+            Return CInt(strBackupInterval)
         End Get
         Set(value As Integer)
-            intBackupInterval = CStr(value)
+            strBackupInterval = CStr(value)
         End Set
     End Property
 
