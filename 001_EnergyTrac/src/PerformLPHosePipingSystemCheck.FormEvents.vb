@@ -1,5 +1,3 @@
-Imports RenroRia.BusinessLogicLayer
-Imports RenroRia.DataAccessLayer
 Imports DevExpress.XtraGrid.Views.Grid
 
 Partial Public Class PerformLPHosePipingSystemCheck

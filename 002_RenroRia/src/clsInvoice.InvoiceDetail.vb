@@ -1,6 +1,3 @@
-Imports RenroRia.Common
-Imports RenroRia.clsLogActivities.LogActivity
-Imports RenroRia.DALLibrary
 Imports System.Data
 Imports System.Data.SqlClient
 Imports Microsoft.VisualBasic.FileIO.FileSystem

@@ -3,10 +3,8 @@ Option Explicit On
 
 Imports Microsoft.VisualBasic
 Imports System
-Imports RenroRia.bizlib.modFunctions
 Imports System.Data
 Imports System.Data.SqlClient
-Imports RenroRia.modUtils
 
 
 Partial Public Class clsInvoice
