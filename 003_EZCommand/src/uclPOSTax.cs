@@ -290,7 +290,7 @@ namespace EZCommand
         /// <param name="e">The cancel event.</param>
         public void cboPOSTaxTaxCategoryNumber_BeforeOpen(object sender, CancelEventArgs e)
         {
-            byte bounter = 0;
+            byte bytCounter = 0;
 
             string strLkUp = "";
             string strTaxCriteriaNumber = "";
@@ -311,16 +311,16 @@ namespace EZCommand
                 _cboPOSTaxTaxCategoryNumber.ClearItems();
 
                 // Categories are listed as 1–16, the numbers the configuration lookups use.
-                for (bounter = 1; bounter <= 16; bounter++)
+                for (bytCounter = 1; bytCounter <= 16; bytCounter++)
                 {
                     strLkUp = "";
                     // Each item is "number;name", split into two columns by the ';'
                     // AddItemSeparator. The leading ';' is dropped by Substring(1). A name
                     // containing ';' spills into a further column.
-                    strLkUp = strLkUp + ";" + bounter.ToString();
+                    strLkUp = strLkUp + ";" + bytCounter.ToString();
                     strLkUp = strLkUp + ";" + clsVariables._clsConfiguration
                                                .POSTaxCategoryFieldLookup(
-                                                   bounter.ToString(),
+                                                   bytCounter.ToString(),
                                                    LCL.LCR_FIELDS.taxcategoryname,
                                                    true, false);
                     _cboPOSTaxTaxCategoryNumber.AddItem(strLkUp.Substring(1));
@@ -475,7 +475,7 @@ namespace EZCommand
         /// <param name="e">No event arguments.</param>
         private void cboPOSTaxTaxCategoryIDType_SelectedIndexChanged(object sender, EventArgs e)
         {
-            int bounter = 0;
+            int intRow = 0;
             string sTaxOnCheck = "";
 
             try
@@ -486,9 +486,9 @@ namespace EZCommand
                 // The row number is the last digit of the combo's name, so
                 // "cboPOSTaxTaxCategoryIDType7" gives 7. A name that does not end in a digit
                 // throws, and the handler only logs.
-                bounter = Convert.ToInt32(sTaxOnCheck.Substring(sTaxOnCheck.Length - 1, 1));
+                intRow = Convert.ToInt32(sTaxOnCheck.Substring(sTaxOnCheck.Length - 1, 1));
 
-                switch (bounter)
+                switch (intRow)
                 {
                     case 0:
                         btnPOSTaxOnTaxA.Enabled = false;
@@ -531,22 +531,22 @@ namespace EZCommand
                 switch (((C1Combo)sender).WillChangeToIndex)
                 {
                     case -1:
-                        clsVariablesCS._clsLCRComm.SetTaxOnTax(bounter, 0);
+                        clsVariablesCS._clsLCRComm.SetTaxOnTax(intRow, 0);
                         break;
                     case 0:
-                        clsVariablesCS._clsLCRComm.SetTaxOnTax(bounter, 0);
+                        clsVariablesCS._clsLCRComm.SetTaxOnTax(intRow, 0);
                         break;
                     case 1:
-                        clsVariablesCS._clsLCRComm.SetTaxOnTax(bounter, 1);
+                        clsVariablesCS._clsLCRComm.SetTaxOnTax(intRow, 1);
                         break;
                     case 2:
-                        clsVariablesCS._clsLCRComm.SetTaxOnTax(bounter, 2);
+                        clsVariablesCS._clsLCRComm.SetTaxOnTax(intRow, 2);
                         break;
                     default:
                         sTaxOnCheck = ((Control)sender).Name;
-                        bounter = Convert.ToInt32(sTaxOnCheck.Substring(sTaxOnCheck.Length - 1, 1));
+                        intRow = Convert.ToInt32(sTaxOnCheck.Substring(sTaxOnCheck.Length - 1, 1));
 
-                        switch (bounter)
+                        switch (intRow)
                         {
                             case 0:
                                 btnPOSTaxOnTaxA.Enabled = true;
@@ -581,7 +581,7 @@ namespace EZCommand
                             default:
                                 break;
                         }
-                        clsVariablesCS._clsLCRComm.SetTaxOnTax(bounter, 3);
+                        clsVariablesCS._clsLCRComm.SetTaxOnTax(intRow, 3);
                         break;
                 }
             }
@@ -610,7 +610,7 @@ namespace EZCommand
         /// </param>
         public void PopulateConfigFields(object sender)
         {
-            int bounter = 0;
+            int intCounter = 0;
             BackgroundWorker bwkEvent = null;
 
             try
@@ -636,7 +636,7 @@ namespace EZCommand
                     // number, so index 15 is stored as "16". If the loop runs to the end, the last
                     // category set on the device is index 0. A failed set skips that category. A
                     // cancellation returns at once and leaves the device on the last category set.
-                    for (bounter = 15; bounter >= 0; bounter--)
+                    for (intCounter = 15; intCounter >= 0; intCounter--)
                     {
                         // Check for a cancellation to exit the thread.
                         if (bwkEvent.CancellationPending)
@@ -646,11 +646,11 @@ namespace EZCommand
 
                         // Set the tax category in the LCR.
                         if (clsVariablesCS._clsLCRComm.LCPSetField(
-                            LCL.LCR_FIELDS.taxcategory, bounter.ToString()))
+                            LCL.LCR_FIELDS.taxcategory, intCounter.ToString()))
                         {
                             clsVariables._clsConfiguration
                                         .PopulateTaxFields(
-                                            (bounter + 1).ToString(), sender);
+                                            (intCounter + 1).ToString(), sender);
                         }
                     }
                 }
@@ -938,7 +938,7 @@ namespace EZCommand
         /// </summary>
         public void LoadTaxCategoryData()
         {
-            int bounter = 0;
+            int intCounter = 0;
             uint usValue = 0;
 
             string strValue = "";
@@ -950,7 +950,7 @@ namespace EZCommand
             {
                 _log.Debug("START: LoadTaxCategoryData");
 
-                for (bounter = 0; bounter < 10; bounter++)
+                for (intCounter = 0; intCounter < 10; intCounter++)
                 {
                     // Find with false searches only direct children. Indexing [0] throws if a row
                     // control is renamed or moved into a container, and the catch then stops
@@ -958,13 +958,13 @@ namespace EZCommand
                     cboControl = (C1Combo)Controls
                                               .Find(
                                                   "cboPOSTaxTaxCategoryIDType" +
-                                                  bounter.ToString(), false)[
+                                                  intCounter.ToString(), false)[
                                                                            0];
 
                     strValue = clsVariables._clsConfiguration
                                             .POSTaxCategoryIDFieldLookup(
                                                 cboPOSTaxTaxCategoryNumber.Text,
-                                                Convert.ToChar(65 + bounter)
+                                                Convert.ToChar(65 + intCounter)
                                                        .ToString(),
                                                 LCL.LCR_FIELDS.
                                                     taxcategoryidtaxtype, true);
@@ -994,19 +994,19 @@ namespace EZCommand
                     }
 
                     // We will assume that 0-2 is normal and 3 is tax on tax.
-                    clsVariablesCS._clsLCRComm.SetTaxOnTax(bounter, usValue);
+                    clsVariablesCS._clsLCRComm.SetTaxOnTax(intCounter, usValue);
 
                     txtControl = (TextBox)Controls
                                               .Find(
                                                   "txtPOSTaxTaxCategoryIDName" +
-                                                  bounter.ToString(),
+                                                  intCounter.ToString(),
                                                   false)[0];
                     txtControl.Text = clsVariables._clsConfiguration
                                                   .POSTaxCategoryIDFieldLookup(
                                                       cboPOSTaxTaxCategoryNumber
                                                           .Text,
                                                       Convert.ToChar(65 +
-                                                                     bounter)
+                                                                     intCounter)
                                                              .ToString(),
                                                       LCL.LCR_FIELDS
                                                           .taxcategoryidname,
@@ -1015,13 +1015,13 @@ namespace EZCommand
                     txtControl = (TextBox)Controls
                                               .Find(
                                                   "txtPOSTaxTaxCategoryIDTax" +
-                                                  bounter.ToString(), false)[0];
+                                                  intCounter.ToString(), false)[0];
                     txtControl.Text = clsVariables._clsConfiguration
                                                   .POSTaxCategoryIDFieldLookup(
                                                       cboPOSTaxTaxCategoryNumber
                                                           .Text,
                                                       Convert.ToChar(65 +
-                                                                     bounter)
+                                                                     intCounter)
                                                              .ToString(),
                                                       LCL.LCR_FIELDS
                                                           .taxcategoryidtaxpercent,
@@ -1045,7 +1045,7 @@ namespace EZCommand
         // blnSaveToDisk - Boolean value whether to save to configuration file.
         public void SaveTaxCategoryData(bool blnSaveToDisk)
         {
-            int bounter = 0;
+            int intCounter = 0;
 
             TextBox txtControl = null;
             C1Combo cboControl = null;
@@ -1054,7 +1054,7 @@ namespace EZCommand
             {
                 _log.Debug("START: SaveTaxCategoryData");
 
-                for (bounter = 0; bounter < 10; bounter++)
+                for (intCounter = 0; intCounter < 10; intCounter++)
                 {
                     if (clsVariablesCS._clsLCRComm.IsConnected)
                     {
@@ -1062,19 +1062,19 @@ namespace EZCommand
                         // written after it, so this call comes first.
                         clsVariablesCS._clsLCRComm.LCPSetField(
                             LCL.LCR_FIELDS.taxcategoryidnumber,
-                            Convert.ToChar(65 + bounter).ToString());
+                            Convert.ToChar(65 + intCounter).ToString());
 
                         txtControl =
                             (TextBox)
                             Controls.Find("txtPOSTaxTaxCategoryIDName" +
-                                          bounter.ToString(), false)[0];
+                                          intCounter.ToString(), false)[0];
                         clsVariablesCS._clsLCRComm.LCPSetField(
                             LCL.LCR_FIELDS.taxcategoryidname, txtControl.Text);
 
                         txtControl =
                             (TextBox)
                             Controls.Find("txtPOSTaxTaxCategoryIDTax" +
-                                          bounter.ToString(), false)[0];
+                                          intCounter.ToString(), false)[0];
                         clsVariablesCS._clsLCRComm.LCPSetField(
                             LCL.LCR_FIELDS.taxcategoryidtaxpercent,
                             txtControl.Text);
@@ -1082,7 +1082,7 @@ namespace EZCommand
                         cboControl =
                             (C1Combo)
                             Controls.Find("cboPOSTaxTaxCategoryIDType" +
-                                          bounter.ToString(), false)[0];
+                                          intCounter.ToString(), false)[0];
 
                         // Index 3 stands for any device type above 2. A stored value of exactly 3,
                         // which the type selection handler stores for index 3 and above, is
@@ -1091,7 +1091,7 @@ namespace EZCommand
                         if (cboControl.SelectedIndex == 3)
                         {
                             if (clsVariablesCS._clsLCRComm
-                                              .GetTaxOnTax(bounter) == 3)
+                                              .GetTaxOnTax(intCounter) == 3)
                             {
                                 cboControl.SelectedIndex = 0;
                                 clsVariablesCS._clsLCRComm.LCPSetField(
@@ -1103,7 +1103,7 @@ namespace EZCommand
                                 clsVariablesCS._clsLCRComm.LCPSetField(
                                     LCL.LCR_FIELDS.taxcategoryidtaxtype,
                                     clsVariablesCS._clsLCRComm.GetTaxOnTax(
-                                        bounter).ToString());
+                                        intCounter).ToString());
                             }
                         }
                         else
@@ -1120,7 +1120,7 @@ namespace EZCommand
                         cboControl =
                             (C1Combo)
                             Controls.Find("cboPOSTaxTaxCategoryIDType" +
-                                          bounter.ToString(), false)[0];
+                                          intCounter.ToString(), false)[0];
 
                         // Only rows whose type shows index 3 reach the table here; names, rates
                         // and the other types are not saved by this method.
@@ -1128,7 +1128,7 @@ namespace EZCommand
                         {
                             // Matches the configuration row by the ID in the first '|' part of the
                             // combo's Tag, the row letter and the 1-based category number.
-                            // Convert.ToChar(bounter) + 65 is an int, so row 2 gives 'C'. Only the
+                            // Convert.ToChar(intCounter) + 65 is an int, so row 2 gives 'C'. Only the
                             // first match is updated, and with no match nothing is written.
                             DataRow[] drp
                                 = clsVariables._clsConfiguration.Configuration
@@ -1138,7 +1138,7 @@ namespace EZCommand
                                                             .Split('|')[0] +
                                                   @"' AND Group = '" +
                                                   Convert.ToChar(
-                                                      Convert.ToChar(bounter) +
+                                                      Convert.ToChar(intCounter) +
                                                       65) +
                                                   @"' AND MasterGroup = '" +
                                                   clsVariables._clsConfiguration
@@ -1149,7 +1149,7 @@ namespace EZCommand
                             {
                                 drp[0]["Value"] = clsVariablesCS._clsLCRComm
                                                                 .GetTaxOnTax(
-                                                                    bounter);
+                                                                    intCounter);
                             }
                         }
                     }
