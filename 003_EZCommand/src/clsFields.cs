@@ -535,7 +535,7 @@ namespace EZCommand
         ///</returns>
         public void UpdateFieldByID(Control.ControlCollection ccnWalk, clsLCPAPI.LCR_FIELDS intFieldID, string strValue)
 		{
-			int intFlag = 0;
+			int intIndex = 0;
 			string[] strGroup = null;
 			Control[] ctlGroup = null;
 			string strCode = null;
@@ -549,13 +549,13 @@ namespace EZCommand
 				// A field with no control in the field file is ignored.
 				if (strGroup.Length == 0) return;
 
-				intFlag = 0;
-				for (; intFlag < strGroup.Length; intFlag++)
+				intIndex = 0;
+				for (; intIndex < strGroup.Length; intIndex++)
 				{
 
 					// This searches all descendants, and only the first control with each name is
 					// updated.
-					ctlGroup = ccnWalk.Find(strGroup[intFlag], true);
+					ctlGroup = ccnWalk.Find(strGroup[intIndex], true);
 					if (ctlGroup.Length != 0)
 					{
 
