@@ -690,7 +690,7 @@ namespace LCRComm
 		public void LCPByteChecksum(byte byt)
 		{
 			// The register _intCRC carries over between calls. Nothing in this class resets it.
-			bool flag = false;
+			bool blnBit15Set = false;
 
 			try
 			{
@@ -702,12 +702,12 @@ namespace LCRComm
 				// set until 16 bits are in.
 				for( int i = 7; i >= 0; i--)
 				{
-					flag = ((_intCRC & 0x8000) != 0);
+					blnBit15Set = ((_intCRC & 0x8000) != 0);
 
 					_intCRC <<= 1;
 					_intCRC |= (ushort)((byt >> i) & 1);
 
-					if(flag)
+					if(blnBit15Set)
 						_intCRC ^= 0x1021;
 				}
 			}
