@@ -72,7 +72,7 @@ namespace EZCommand
                                         {  // FeedbackDevices #
 
                                             case LCR_FIELDS.LCR_FIELD_SYSTEM_FEEDBACK_DEVs:
-                                                string strtemp39 = clsVariablesCS._clsLCRComm.LCPGetField(LCR_FIELDS.LCR_FIELD_SYSTEM_FEEDBACK_DEVs);
+                                                string strFeedbackDevices = clsVariablesCS._clsLCRComm.LCPGetField(LCR_FIELDS.LCR_FIELD_SYSTEM_FEEDBACK_DEVs);
                                                 // ReportProgress(0) is only a tick for the UI, so
                                                 // the percentage is always 0. Cancellation is
                                                 // checked after each register read, so at most one
@@ -86,27 +86,27 @@ namespace EZCommand
                                                 }
                                                 // A reply containing "ERROR" leaves the row's
                                                 // previous value in place.
-                                                if (strtemp39.Contains("ERROR") == false)
+                                                if (strFeedbackDevices.Contains("ERROR") == false)
                                                 {
                                                     // The field type is looked up by the same field
                                                     // number as the read.
-                                                    LCR_DATA_TYPES typField39 = (LCR_DATA_TYPES)(clsVariablesCS._clsLCRComm.FieldType)[System.Convert.ToInt32(strTag.Split('|')[0].Split(',')[0])];
+                                                    LCR_DATA_TYPES typFeedbackDevices = (LCR_DATA_TYPES)(clsVariablesCS._clsLCRComm.FieldType)[System.Convert.ToInt32(strTag.Split('|')[0].Split(',')[0])];
                                                     // Enum-typed fields arrive as one raw character
                                                     // whose code is the enum value. That code is stored
                                                     // as a decimal string, so character code 3 becomes
                                                     // "3". An empty reply leaves the row unchanged.
-                                                    if (((int)typField39 >= (int)LCR_DATA_TYPES.LDT_ENUM_MIN) && ((int)typField39 < (int)LCR_DATA_TYPES.LDT_ENUM_MAX))
+                                                    if (((int)typFeedbackDevices >= (int)LCR_DATA_TYPES.LDT_ENUM_MIN) && ((int)typFeedbackDevices < (int)LCR_DATA_TYPES.LDT_ENUM_MAX))
                                                     {
-                                                        if (strtemp39 != "")
+                                                        if (strFeedbackDevices != "")
                                                         {
-                                                            drs[0]["Value"] = System.Convert.ToByte(strtemp39.ToCharArray()[0]).ToString();
+                                                            drs[0]["Value"] = System.Convert.ToByte(strFeedbackDevices.ToCharArray()[0]).ToString();
                                                         }
                                                     }
                                                     else
                                                     {
                                                         // Non-enum values are stored exactly as the register
                                                         // returned them.
-                                                        drs[0]["Value"] = strtemp39;
+                                                        drs[0]["Value"] = strFeedbackDevices;
                                                     }
                                                 }
                                                 break;
