@@ -783,7 +783,7 @@ namespace OldLoader
                 _spt.Handshake = Handshake.XOnXOff;
 
 
-                //Get comm type from LCPComm
+                //Get comm type from LCRComm
                 intCommType = clsVariablesCS._clsLCRComm.LCPGetCommTypeSetting();
                 // Only the serial communication type can flash. Any other type returns false
                 // without a message.

@@ -31,7 +31,7 @@ namespace SystemFrameworkCS
 
         /// <summary>
         /// Gets the data for each configuration field in the control and prepares it for transmission to
-        /// the device via LCPComm.dll.
+        /// the device via LCRComm.dll.
         /// </summary>
         void Save();
 
