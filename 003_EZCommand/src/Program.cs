@@ -37,7 +37,7 @@ namespace EZCommand
 
 		///<summary>
 		///Sets up any final items related to setting up the thread that may take some time.
-		///BL-974 - Needed to set up this way so that splash screen will appear while this
+		///Needed to set up this way so that splash screen will appear while this
 		///background thread runs.
 		///</summary>
 		static bool ApplicationInitialize()
