@@ -407,12 +407,11 @@ namespace ManagedSLF
             // Reset so that closing an unopened file reports mSLFr_OK.
             rc = ReturnCode.mSLFr_OK;
             
-            ushort fl = fx;
-            if (fl != 0) 
+            if (fx != 0) 
             {
                 // Set before the call so LastError reports the close even if it fails.
                 applID = OperationId.mSLFCa_SLFCloseFile;
-                rc = (ReturnCode)Module1.SLFCloseFile(fl);
+                rc = (ReturnCode)Module1.SLFCloseFile(fx);
                 // Clearing the handle makes Opened return 0 and turns later Close calls into
                 // no-ops.
                 fx = 0;
