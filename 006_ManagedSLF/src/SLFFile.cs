@@ -254,7 +254,6 @@ namespace ManagedSLF
 
         public static ReturnCode DeleteFile(string FileName)
         {
-            const bool RETURN_VALUE_OK = true;
             // The default value is 0, which is mSLFr_OK.
             ReturnCode rc = new ReturnCode();
 
@@ -262,7 +261,7 @@ namespace ManagedSLF
 
             // A null or empty name skips the native call, so the method returns mSLFr_OK without
             // deleting anything.
-            if (string.IsNullOrEmpty(FileName) != RETURN_VALUE_OK)
+            if (!string.IsNullOrEmpty(FileName))
             {
                 // Allocates an unmanaged ANSI copy of the name. It is freed with FreeHGlobal right
                 // after the native call.
@@ -312,12 +311,10 @@ namespace ManagedSLF
 
         private void SaveFileName(string fileName)
         {
-            const bool RETURN_VALUE_OK = true;
-
             mutex.WaitOne();
 
             // A null or empty name leaves the saved name unchanged.
-            if (string.IsNullOrEmpty(fileName) != RETURN_VALUE_OK)
+            if (!string.IsNullOrEmpty(fileName))
             {
                 SLFFileName = fileName;
             }
@@ -327,11 +324,9 @@ namespace ManagedSLF
 
         private ReturnCode SetupNewFile(SLFFileDefinition FileDef)
         {
-            const bool RETURN_VALUE_OK = true;
-
             mutex.WaitOne();
 
-            if (string.IsNullOrEmpty(FileDef.name) != RETURN_VALUE_OK)
+            if (!string.IsNullOrEmpty(FileDef.name))
             {
                 // Stores the copy built by SLFFileDefinition's constructor, not the caller's
                 // object.
@@ -348,7 +343,7 @@ namespace ManagedSLF
                     // still held until the final release.
                     mutex.WaitOne();
 
-                    if (string.IsNullOrEmpty(fileName) != RETURN_VALUE_OK)
+                    if (!string.IsNullOrEmpty(fileName))
                     {
                         SLFFileName = fileName;
                     }
@@ -485,11 +480,9 @@ namespace ManagedSLF
 
 		public ReturnCode SetFileName(string FileName) 
 		{
-            const bool RETURN_VALUE_OK = true;
-
             mutex.WaitOne();
 
-            if (string.IsNullOrEmpty(FileName) != RETURN_VALUE_OK)
+            if (!string.IsNullOrEmpty(FileName))
             {
                 IntPtr marshal = System.Runtime.InteropServices.Marshal.StringToHGlobalAnsi(FileName);
                 unsafe
