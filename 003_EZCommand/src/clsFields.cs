@@ -359,9 +359,8 @@ namespace EZCommand
 
                 // Containers are recognised only by the "gbx" or "pnl" name prefix. Anything else,
                 // including a user control, is treated as a leaf.
-                foreach (Control control_loopVariable in ccnWalk)
+                foreach (Control ct in ccnWalk)
 				{
-                    Control ct = control_loopVariable;
 					// Check to see if this is a control which holds other controls
                     if (ct.Name.StartsWith("gbx") || ct.Name.StartsWith("pnl"))
 					{
@@ -774,9 +773,8 @@ namespace EZCommand
 			{
 				_log.Debug("START: CheckFieldSecurity");
 
-				foreach (Control control_loopVariable in ccnWalk)
+				foreach (Control ct in ccnWalk)
 				{
-                    Control ct = control_loopVariable;
                     // These two group boxes and everything inside them are left exactly as they
                     // are.
                     if (ct.Name.Equals("gbxRegPDProdInformation") == false && ct.Name.Equals("gbxRegPDCalibInformation") == false)
