@@ -179,8 +179,8 @@ namespace NewLoader
         private SystemFrameworkCS.frmProgress _frmProgress;
         private SystemFrameworkCS.frmProgress _frmDelProgress;
         private Thread _thdFlash;
-        private Thread _thdDelete;
-        private Thread _thdDelete1;
+        private Thread _thdDeleteProgress;
+        private Thread _thdDeleteFile;
         private TRSDialogs.MemoryBox memoryBox;
         /// <summary>
         /// The source opened by FlashToLCRSLF. CreateSLFFile reads key details from it, so it must
@@ -3299,32 +3299,32 @@ namespace NewLoader
 
                         UpdateStatus("Deleting " + fioCurrent.Name + " file...", true, false, false);
 
-                        if (_thdDelete != null)
+                        if (_thdDeleteProgress != null)
                         {
-                            _thdDelete.Abort();
+                            _thdDeleteProgress.Abort();
                             _log.Debug("Delete thread join 1");
-                            _thdDelete = null;
+                            _thdDeleteProgress = null;
                         }
 
-                        if (_thdDelete1 != null)
+                        if (_thdDeleteFile != null)
                         {
-                            _thdDelete1.Abort();
+                            _thdDeleteFile.Abort();
                             _log.Debug("Delete thread join 5");
-                            _thdDelete1 = null;
+                            _thdDeleteFile = null;
                         }
 
                         abortDelProgressBar = false;
-                        // Two threads run here. _thdDelete1 performs the delete and sets
-                        // abortDelProgressBar when it returns, while _thdDelete only steps the
+                        // Two threads run here. _thdDeleteFile performs the delete and sets
+                        // abortDelProgressBar when it returns, while _thdDeleteProgress only steps the
                         // bar. The delete result reaches intDelReturnCode through this closure and
                         // is read after the dialog closes.
-                        _thdDelete1 = new Thread(new ThreadStart(delegate()
+                        _thdDeleteFile = new Thread(new ThreadStart(delegate()
                         {
                             intDelReturnCode = DeleteLCRSLF1(fioCurrent.Name);
                         }));
 
-                        _thdDelete1.IsBackground = true;
-                        _thdDelete1.Start();
+                        _thdDeleteFile.IsBackground = true;
+                        _thdDeleteFile.Start();
 
                         // Reset before the pacing thread starts, since DeleteLCRSLF counts it up.
                         delRecords = 0;
@@ -3337,9 +3337,9 @@ namespace NewLoader
 
                         lock (_frmDelProgress)
                         {
-                            _thdDelete = new Thread(this.DeleteLCRSLF);
-                            _thdDelete.IsBackground = true;
-                            _thdDelete.Start(new Object[] { mslfFileDetails.numRecords });
+                            _thdDeleteProgress = new Thread(this.DeleteLCRSLF);
+                            _thdDeleteProgress.IsBackground = true;
+                            _thdDeleteProgress.Start(new Object[] { mslfFileDetails.numRecords });
                         }
 
                         _frmDelProgress.ShowDialog(this);
@@ -3349,11 +3349,11 @@ namespace NewLoader
 
                         Application.DoEvents();
 
-                        if (_thdDelete != null)
+                        if (_thdDeleteProgress != null)
                         {
-                            _thdDelete.Abort();
+                            _thdDeleteProgress.Abort();
                             _log.Debug("Delete thread join 2");
-                            _thdDelete = null;
+                            _thdDeleteProgress = null;
                         }
                     }
                 }
@@ -4275,8 +4275,8 @@ namespace NewLoader
                     delRecords++;
                 }
 
-                _thdDelete1.Join();
-                _thdDelete.Abort();
+                _thdDeleteFile.Join();
+                _thdDeleteProgress.Abort();
             }
             catch (Exception ex)
             {
