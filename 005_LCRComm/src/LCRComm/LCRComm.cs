@@ -2794,19 +2794,19 @@ namespace LCRComm
                         {
                             // Type 90 and above is tested before 80 because those types also pass
                             // the 80 test. For example, type 92 formats 3.14159 as "3.14".
-                            if (_bytFieldType[(int)intField] >= ((byte)90))
+                            if (_bytFieldType[(int)intField] >= ((byte)clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_2))
                             {
                                 strReturn = PtrToStringCodePage(iprData, 4);
-                                strReturn = string.Format("{0:f" + (_bytFieldType[(int)intField] - 90).ToString() + "}", Convert.ToDouble(ByteToFloatString(strReturn)));
+                                strReturn = string.Format("{0:f" + (_bytFieldType[(int)intField] - (byte)clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_2).ToString() + "}", Convert.ToDouble(ByteToFloatString(strReturn)));
                                 break;
                             }
-                            if (_bytFieldType[(int)intField] >= ((byte)80))
+                            if (_bytFieldType[(int)intField] >= ((byte)clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_0))
                             {
                                 strReturn = PtrToStringCodePage(iprData, 4);
-                                strReturn = string.Format("{0:f" + (_bytFieldType[(int)intField] - 80).ToString() + "}", Convert.ToDouble(ByteToFloatString(strReturn)));
+                                strReturn = string.Format("{0:f" + (_bytFieldType[(int)intField] - (byte)clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_0).ToString() + "}", Convert.ToDouble(ByteToFloatString(strReturn)));
                                 break;
                             }
-                            if (_bytFieldType[(int)intField] >= ((byte)10))
+                            if (_bytFieldType[(int)intField] >= ((byte)clsLCPAPI.LCR_DATA_TYPES.TEXT))
                             {
                                 // POSTaxType reads a two-byte number; other types from 10 up read
                                 // one.
@@ -2945,7 +2945,7 @@ namespace LCRComm
                         {
                             // 0x50 (80) and above covers both float ranges read back, and each is
                             // written as a four-byte float.
-                            if (FieldType[(int)intField] >= ((byte)0x50))
+                            if (FieldType[(int)intField] >= ((byte)clsLCPAPI.LCR_DATA_TYPES.FIXED_POINT_0))
                             {
                                 if (strValue == "")
                                 {
@@ -2954,7 +2954,7 @@ namespace LCRComm
 
                                 strValue = FloatToByteString(strValue);
                             }
-                            else if (FieldType[(int)intField] >= ((byte)10))
+                            else if (FieldType[(int)intField] >= ((byte)clsLCPAPI.LCR_DATA_TYPES.TEXT))
                             {
                                 // "-1" and "" pass through as text.
                                 if ((strValue != "-1") && (strValue != ""))
