@@ -39,7 +39,7 @@ namespace EZCommand
 					// The low three bits of DeviceStatus give the model. For example, a status of
 					// 13 masked with 7 gives 5. Most failures below are recorded only when this
 					// equals _APT1850MI_IDLE; on other models they pass silently.
-					intLCRModel = (clsLCPAPI.LCR_MACHINE_STATUS)(SystemFrameworkCS.clsVariablesCS._clsLCRComm.DeviceStatus & 7);
+					intLCRModel = (clsLCPAPI.LCR_MACHINE_STATUS)(SystemFrameworkCS.clsVariablesCS._clsLCRComm.DeviceStatus & (byte)clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_SWITCH);
 					BackgroundWorker worker = sender as BackgroundWorker;
 
 					// Must write certain setting first for dependancies

@@ -811,7 +811,7 @@ namespace EZCommand
                     // Only the low three bits of DeviceStatus pick the selector image. For
                     // example, 0x0D & 7 = 5 shows Calibration. Values 0, 6 and 7 leave the current
                     // image as it is.
-                    switch (clsVariablesCS._clsLCRComm.DeviceStatus & 7)
+                    switch (clsVariablesCS._clsLCRComm.DeviceStatus & (byte)clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_SWITCH)
                     {
                         case 5:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Calibration.bmp");
@@ -836,7 +836,7 @@ namespace EZCommand
                     // This second switch covers the remaining positions, Shift (4) and Stop (2).
                     // Each status value matches at most one case across the two switches, so only
                     // one image is loaded per update.
-                    switch (clsVariablesCS._clsLCRComm.DeviceStatus & 7)
+                    switch (clsVariablesCS._clsLCRComm.DeviceStatus & (byte)clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_SWITCH)
                     {
                         case 4:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Shift.bmp");

@@ -431,7 +431,7 @@ namespace EZCommand
                 // Bits 0 to 2 of DeviceStatus hold the switch position, so the masked value ranges
                 // from 0 to 7. It is cast straight to LCR_MACHINE_STATUS, so the
                 // MS_SWITCH_POSITION_ members must use those low values.
-                switch ((LCRComm.clsLCPAPI.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & 0x7)))
+                switch ((LCRComm.clsLCPAPI.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & (byte)LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_SWITCH)))
                 {
                     case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_BETWEEN:
                         strState = "Between";
@@ -464,7 +464,7 @@ namespace EZCommand
                 // DeviceStatus 0x25 gives 0x20 here and 0x5 in the switch-position test above. Bit
                 // 3 (Printing) and bit 7 (Other Errors) fall outside both masks and get their own
                 // Yes/No fields below.
-                switch ((LCRComm.clsLCPAPI.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & 0x70)))
+                switch ((LCRComm.clsLCPAPI.LCR_MACHINE_STATUS)((clsVariablesCS._clsLCRComm.DeviceStatus & (byte)LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_STATE)))
                 {
                     case LCRComm.clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_RUN:
                         strState = "Run";

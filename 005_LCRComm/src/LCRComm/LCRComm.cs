@@ -1699,11 +1699,11 @@ namespace LCRComm
                                     blnSendStart = false;
                                     if (blnResumeDelivery == true)
                                     {
-                                        if (bytMachineState != 16)
+                                        if (bytMachineState != (byte)clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_STOP)
                                         {
                                            UpdateStatus("A delivery is already active on the selected LCR", false, false, true);
                                             return false;
-                                        } // End if (bytMachineState != 16)
+                                        } // End if (bytMachineState != (byte)clsLCPAPI.LCR_MACHINE_STATUS.MS_STATE_STOP)
                                     }
                                     else //Start a new delivery.
                                     {
