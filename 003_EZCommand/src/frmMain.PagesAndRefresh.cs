@@ -813,15 +813,15 @@ namespace EZCommand
                     // image as it is.
                     switch (clsVariablesCS._clsLCRComm.DeviceStatus & (byte)clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_SWITCH)
                     {
-                        case 5:
+                        case (int)clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_CALIBRATE:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Calibration.bmp");
                             break;
 
-                        case 3:
+                        case (int)clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_PRINT:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Print.bmp");
                             break;
 
-                        case 1:
+                        case (int)clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_RUN:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Run.bmp");
                             break;
                     }
@@ -838,11 +838,11 @@ namespace EZCommand
                     // one image is loaded per update.
                     switch (clsVariablesCS._clsLCRComm.DeviceStatus & (byte)clsLCPAPI.LCR_MACHINE_STATUS.LCRSm_SWITCH)
                     {
-                        case 4:
+                        case (int)clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_SPRINT:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Shift.bmp");
                             break;
 
-                        case 2:
+                        case (int)clsLCPAPI.LCR_MACHINE_STATUS.MS_SWITCH_POSITION_STOP:
                             this.pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch Stop.bmp");
                             break;
                     }
