@@ -766,7 +766,7 @@ namespace EZCommand {
             this.toolStripMenuItem1,
             this.mimFileExit});
             this.mimFile.Name = "mimFile";
-            this.mimFile.Size = new System.Drawing.Size(35, LINEAR_FIELD_COUNT);
+            this.mimFile.Size = new System.Drawing.Size(35, 20);
             this.mimFile.Text = "&File";
             // 
             // mimFileNew
@@ -882,7 +882,7 @@ namespace EZCommand {
             this.toolStripSeparator6,
             this.mimEditSelectAll});
             this.mimEdit.Name = "mimEdit";
-            this.mimEdit.Size = new System.Drawing.Size(37, LINEAR_FIELD_COUNT);
+            this.mimEdit.Size = new System.Drawing.Size(37, 20);
             this.mimEdit.Text = "&Edit";
             // 
             // mimEditUndo
@@ -949,7 +949,7 @@ namespace EZCommand {
             this.mimToolsOptions,
             this.mimToolsConfigureCommPort});
             this.mimTools.Name = "mimTools";
-            this.mimTools.Size = new System.Drawing.Size(44, LINEAR_FIELD_COUNT);
+            this.mimTools.Size = new System.Drawing.Size(44, 20);
             this.mimTools.Text = "&Tools";
             // 
             // mimToolsRefreshEnabled
@@ -992,7 +992,7 @@ namespace EZCommand {
             this.toolStripSeparator7,
             this.mimHelpAbout});
             this.mimHelp.Name = "mimHelp";
-            this.mimHelp.Size = new System.Drawing.Size(40, LINEAR_FIELD_COUNT);
+            this.mimHelp.Size = new System.Drawing.Size(40, 20);
             this.mimHelp.Text = "He&lp";
             // 
             // mimHelpContents
@@ -1367,7 +1367,7 @@ namespace EZCommand {
             this.txtLCRNodeTo.MaxLength = 3;
             this.txtLCRNodeTo.Name = "txtLCRNodeTo";
             this.CNetHelpProvider.SetShowHelp(this.txtLCRNodeTo, true);
-            this.txtLCRNodeTo.Size = new System.Drawing.Size(39, LINEAR_FIELD_COUNT);
+            this.txtLCRNodeTo.Size = new System.Drawing.Size(39, 20);
             this.txtLCRNodeTo.TabIndex = 3;
             // 
             // txtLCRNodeFrom
@@ -1378,7 +1378,7 @@ namespace EZCommand {
             this.txtLCRNodeFrom.MaxLength = 3;
             this.txtLCRNodeFrom.Name = "txtLCRNodeFrom";
             this.CNetHelpProvider.SetShowHelp(this.txtLCRNodeFrom, true);
-            this.txtLCRNodeFrom.Size = new System.Drawing.Size(39, LINEAR_FIELD_COUNT);
+            this.txtLCRNodeFrom.Size = new System.Drawing.Size(39, 20);
             this.txtLCRNodeFrom.TabIndex = 2;
             // 
             // txtLCRNode
@@ -1389,7 +1389,7 @@ namespace EZCommand {
             this.txtLCRNode.MaxLength = 3;
             this.txtLCRNode.Name = "txtLCRNode";
             this.CNetHelpProvider.SetShowHelp(this.txtLCRNode, true);
-            this.txtLCRNode.Size = new System.Drawing.Size(39, LINEAR_FIELD_COUNT);
+            this.txtLCRNode.Size = new System.Drawing.Size(39, 20);
             this.txtLCRNode.TabIndex = 0;
             this.txtLCRNode.TextChanged += new System.EventHandler(this.txtLCRNode_TextChanged);
             // 
