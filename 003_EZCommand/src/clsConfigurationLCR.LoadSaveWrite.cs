@@ -676,7 +676,7 @@ namespace EZCommand
                 {
                     intFileLen = 2284;
 
-                    if (clsVariablesCS._clsLCRComm.ProductCount == 4)
+                    if (clsVariablesCS._clsLCRComm.ProductCount == LCRComm.LCRComm.LCR2_PRODUCT_COUNT)
                     {
                         intFileLen = intFileLen + 236;
                     }
@@ -690,7 +690,7 @@ namespace EZCommand
                 // POS-only length.
                 if (blnOnlyBase == true)
                 {
-                    if (clsVariablesCS._clsLCRComm.ProductCount == 4)
+                    if (clsVariablesCS._clsLCRComm.ProductCount == LCRComm.LCRComm.LCR2_PRODUCT_COUNT)
                     {
                         intFileLen = 236;
                     }

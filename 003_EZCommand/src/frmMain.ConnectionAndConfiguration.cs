@@ -157,7 +157,7 @@ namespace EZCommand
                 pbxLCRSwitch.Load(_strFQN + @"/Graphics/Selector Switch None.bmp");
                 // The product count goes back to 16, so a later save with no register sizes its
                 // progress for 16 products.
-                SystemFrameworkCS.clsVariablesCS._clsLCRComm.ProductCount = 16;
+                SystemFrameworkCS.clsVariablesCS._clsLCRComm.ProductCount = LCRComm.LCRComm.LCR6_PRODUCT_COUNT;
             }
             catch (Exception ex)
             {
@@ -263,7 +263,7 @@ namespace EZCommand
                 // Each product has 18 preset fields and 20 calibration fields. With 4 products
                 // that is 72 + 80 = 152 fields; with any other count 16 products are assumed,
                 // giving 288 + 320 = 608.
-                if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.ProductCount == 4)
+                if (SystemFrameworkCS.clsVariablesCS._clsLCRComm.ProductCount == LCRComm.LCRComm.LCR2_PRODUCT_COUNT)
                 {
                     intDispenserPresetFields = 4 * 18;
                     intDispenserCalibrationFields = 4 * 20;
