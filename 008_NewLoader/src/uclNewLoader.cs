@@ -3224,7 +3224,7 @@ namespace NewLoader
 
                 fioCurrent = new FileInfo(strFilename);
                 ipFilename = Marshal.StringToHGlobalAnsi(fioCurrent.Name);
-                intCreated_ptr = Marshal.AllocHGlobal((Int32)sizeof(Int32));
+                intCreated_ptr = Marshal.AllocHGlobal(sizeof(Int32));
                 sfFileInfo = Marshal.AllocHGlobal(Marshal.SizeOf(slfFileDetails));
 
                 //

@@ -3205,7 +3205,7 @@ namespace LCRComm
                     _blnHideNewLoader = true;
                     // The new loader stays hidden except on 260, 600 and 960 at sub-version 1.11
                     // or later.
-                    switch( (int)intVersionNumber )
+                    switch( intVersionNumber )
                     {
                         case 260:
                         case 600:
@@ -3221,7 +3221,7 @@ namespace LCRComm
                         {
                             break; 
                         }
-                    } //End switch( (int)intVersionNumber )
+                    } //End switch( intVersionNumber )
 
                     return true;
                 } // End if (_strVersion != "")
