@@ -269,7 +269,7 @@ namespace ManagedSLF
                 unsafe
                 {
                     sbyte* unmanagedFileName = (sbyte*)(marshal.ToPointer());
-                    rc = (ReturnCode)Module1.SLFDeleteFile(unmanagedFileName);
+                    rc = (ReturnCode)NativeMethods.SLFDeleteFile(unmanagedFileName);
                     // Rebuilds an IntPtr with the same address that StringToHGlobalAnsi returned,
                     // so the block being freed is the one that was allocated.
                     IntPtr resetPointer = new IntPtr((void*)unmanagedFileName);
@@ -286,17 +286,17 @@ namespace ManagedSLF
         /// </summary>
         public static ReturnCode AbortSession()
         {
-            return (ReturnCode)Module1.SLFAbortSession();
+            return (ReturnCode)NativeMethods.SLFAbortSession();
         }
         
         public static ReturnCode BeginSession()
         {
-            return (ReturnCode)Module1.SLFBeginSession();
+            return (ReturnCode)NativeMethods.SLFBeginSession();
         }
         
         public static ReturnCode EndSession()
         {
-            return (ReturnCode)Module1.SLFEndSession();
+            return (ReturnCode)NativeMethods.SLFEndSession();
         }
         
         public static string GetVersion()
@@ -406,7 +406,7 @@ namespace ManagedSLF
             {
                 // Set before the call so LastError reports the close even if it fails.
                 applID = OperationId.mSLFCa_SLFCloseFile;
-                rc = (ReturnCode)Module1.SLFCloseFile(fx);
+                rc = (ReturnCode)NativeMethods.SLFCloseFile(fx);
                 // Clearing the handle makes Opened return 0 and turns later Close calls into
                 // no-ops.
                 fx = 0;
@@ -461,7 +461,7 @@ namespace ManagedSLF
 		{
             mutex.WaitOne();
             applID = OperationId.mSLFCa_SLFDeleteRec;
-            rc = (ReturnCode)Module1.SLFDeleteRec(fx);
+            rc = (ReturnCode)NativeMethods.SLFDeleteRec(fx);
             mutex.ReleaseMutex();
             return rc;
 		}	
@@ -471,7 +471,7 @@ namespace ManagedSLF
             mutex.WaitOne();
             
             applID = OperationId.mSLFCa_SLFSetFileID;
-                rc = (ReturnCode)Module1.SLFSetFileID(fx, fileID);
+                rc = (ReturnCode)NativeMethods.SLFSetFileID(fx, fileID);
 
             mutex.ReleaseMutex();
 
@@ -490,7 +490,7 @@ namespace ManagedSLF
                     sbyte* unmanagedFileName = (sbyte*)(marshal.ToPointer());
 
                     applID = OperationId.mSLFCa_SLFSetFileName;
-                    rc = (ReturnCode)Module1.SLFSetFileName(fx, unmanagedFileName);
+                    rc = (ReturnCode)NativeMethods.SLFSetFileName(fx, unmanagedFileName);
 
                     IntPtr resetPointer = new IntPtr((void*)unmanagedFileName);
                     System.Runtime.InteropServices.Marshal.FreeHGlobal(resetPointer);
@@ -513,7 +513,7 @@ namespace ManagedSLF
             mutex.WaitOne();
 
             applID = OperationId.mSLFCa_SLFSetSafeWrites;
-            rc = (ReturnCode)Module1.SLFSetSafeWrites(fx, safe);
+            rc = (ReturnCode)NativeMethods.SLFSetSafeWrites(fx, safe);
             
             mutex.ReleaseMutex();
             
@@ -528,7 +528,7 @@ namespace ManagedSLF
             mutex.WaitOne();
             
             applID = OperationId.mSLFCa_SLFSetSafeWrites;
-            rc = (ReturnCode)Module1.SLFSetSafeWrites(fx, 1);
+            rc = (ReturnCode)NativeMethods.SLFSetSafeWrites(fx, 1);
             
             mutex.ReleaseMutex();
 

@@ -63,7 +63,7 @@ namespace ManagedSLF
             IntPtr marshal = Marshal.StringToHGlobalAnsi(SLFFileName);
 
             applID = OperationId.mSLFCa_SLFOpenFile;
-            rc = (ReturnCode)Module1.SLFOpenFile((sbyte*)marshal.ToPointer(), (byte)access, &handle);
+            rc = (ReturnCode)NativeMethods.SLFOpenFile((sbyte*)marshal.ToPointer(), (byte)access, &handle);
             Marshal.FreeHGlobal(marshal);
 
             fx = handle;
@@ -92,7 +92,7 @@ namespace ManagedSLF
             fixed (byte* key = publicKey)
             {
                 applID = OperationId.mSLFCa_SLFCreateFile;
-                rc = (ReturnCode)Module1.SLFCreateFile(name, FileDef.recSize, FileDef.encrypted, key,
+                rc = (ReturnCode)NativeMethods.SLFCreateFile(name, FileDef.recSize, FileDef.encrypted, key,
                     (sbyte*)marshalDescription.ToPointer(), FileDef.fileID);
             }
 
@@ -100,14 +100,14 @@ namespace ManagedSLF
             {
                 ushort keyID;
                 applID = OperationId.mSLFCa_SLFCreateKey;
-                rc = (ReturnCode)Module1.SLFCreateKey(name, (byte)FileDef.keys[i].keyType,
+                rc = (ReturnCode)NativeMethods.SLFCreateKey(name, (byte)FileDef.keys[i].keyType,
                     FileDef.keys[i].keyOffset, FileDef.keys[i].keySize, &keyID);
             }
 
             if (rc == ReturnCode.mSLFr_OK)
             {
                 applID = OperationId.mSLFCa_SLFFinalizeCreate;
-                rc = (ReturnCode)Module1.SLFFinalizeCreate(name);
+                rc = (ReturnCode)NativeMethods.SLFFinalizeCreate(name);
             }
 
             Marshal.FreeHGlobal(marshalName);
@@ -122,7 +122,7 @@ namespace ManagedSLF
             mutex.WaitOne();
 
             applID = OperationId.mSLFCa_SLFFileInfo;
-            rc = (ReturnCode)Module1.SLFFileInfo(fx, ref info);
+            rc = (ReturnCode)NativeMethods.SLFFileInfo(fx, ref info);
             fileInfo = new mSLFFileInformation(info);
 
             mutex.ReleaseMutex();
@@ -137,7 +137,7 @@ namespace ManagedSLF
             mutex.WaitOne();
 
             applID = OperationId.mSLFCa_SLFKeyInfo;
-            rc = (ReturnCode)Module1.SLFKeyInfo(fx, key, ref info);
+            rc = (ReturnCode)NativeMethods.SLFKeyInfo(fx, key, ref info);
             keyInfo = new mSLFKeyInformation(info);
 
             mutex.ReleaseMutex();
@@ -154,7 +154,7 @@ namespace ManagedSLF
             fixed (byte* buffer = rec)
             {
                 applID = OperationId.mSLFCa_SLFReadRec;
-                rc = (ReturnCode)Module1.SLFReadRec(fx, buffer);
+                rc = (ReturnCode)NativeMethods.SLFReadRec(fx, buffer);
             }
 
             mutex.ReleaseMutex();
@@ -171,7 +171,7 @@ namespace ManagedSLF
             fixed (byte* key = keyValue, buffer = rec)
             {
                 applID = OperationId.mSLFCa_SLFReadRecEQ;
-                rc = (ReturnCode)Module1.SLFReadRecEQ(fx, 0, key, buffer);
+                rc = (ReturnCode)NativeMethods.SLFReadRecEQ(fx, 0, key, buffer);
             }
 
             mutex.ReleaseMutex();
@@ -188,7 +188,7 @@ namespace ManagedSLF
             fixed (byte* buffer = rec)
             {
                 applID = OperationId.mSLFCa_SLFReadRecLO;
-                rc = (ReturnCode)Module1.SLFReadRecLO(fx, key, buffer);
+                rc = (ReturnCode)NativeMethods.SLFReadRecLO(fx, key, buffer);
             }
 
             mutex.ReleaseMutex();
@@ -205,7 +205,7 @@ namespace ManagedSLF
             fixed (byte* buffer = rec)
             {
                 applID = OperationId.mSLFCa_SLFReadRecNX;
-                rc = (ReturnCode)Module1.SLFReadRecNX(fx, key, buffer);
+                rc = (ReturnCode)NativeMethods.SLFReadRecNX(fx, key, buffer);
             }
 
             mutex.ReleaseMutex();
@@ -225,7 +225,7 @@ namespace ManagedSLF
             fixed (byte* buffer = CopyRecord(rec))
             {
                 applID = OperationId.mSLFCa_SLFCreateRec;
-                rc = (ReturnCode)Module1.SLFCreateRec(fx, buffer);
+                rc = (ReturnCode)NativeMethods.SLFCreateRec(fx, buffer);
             }
 
             mutex.ReleaseMutex();
@@ -241,7 +241,7 @@ namespace ManagedSLF
             fixed (byte* buffer = CopyRecord(rec))
             {
                 applID = OperationId.mSLFCa_SLFUpdateRec;
-                rc = (ReturnCode)Module1.SLFUpdateRec(fx, buffer);
+                rc = (ReturnCode)NativeMethods.SLFUpdateRec(fx, buffer);
             }
 
             mutex.ReleaseMutex();

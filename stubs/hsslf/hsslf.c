@@ -1,5 +1,5 @@
 /*
- * Stand-in for HSSLF32.dll, the native keyed-record (SLF) file library that ManagedSLF.Module1
+ * Stand-in for HSSLF32.dll, the native keyed-record (SLF) file library that ManagedSLF.NativeMethods
  * imports. Only the functions ManagedSLF calls are here. Each SLF file is kept on disk as a
  * header (file ID, name, record size, public key, up to SLF_MAX_KEYS key definitions) followed by
  * fixed-size record slots, each a live/deleted marker byte and the record. Records are found by

@@ -7,7 +7,7 @@ namespace ManagedSLF
     /// The entry points of the native SLF file library HSSLF32. Each returns a ReturnCode value.
     /// File names are ANSI strings; record buffers hold the file's record size.
     /// </summary>
-    internal static unsafe class Module1
+    internal static unsafe class NativeMethods
     {
         private const string HSSLF = "HSSLF32.dll";
 
