@@ -213,8 +213,8 @@ namespace EZCommand
                 strFQN = fiConfigFile.Directory + @"\" + fiConfigFile.Name.Replace(fiConfigFile.Extension, ".lcr");
 
                 slffd = new SLFFileDefinition(strFQN, (ushort)Marshal.SizeOf(typeof(SLF.clsSLF.ConfigSLFRecord)), 
-                                                         (ushort)0, null, (byte)0, (byte[])null, null, (string)"LCRHost:LCR Configuration",
-                                                         (ushort)256, 
+                                                         0, null, 0, null, null, "LCRHost:LCR Configuration",
+                                                         256, 
                                                          (FileStartup)((byte)FileStartup.mSLF_FILE_CREATE | (byte)FileStartup.mSLF_FILE_IGNORE));
 
 
