@@ -191,7 +191,7 @@ namespace EZCommand
 
 				// Get ready to prepare drop-down style and layout
 				cboTemp.ExtendRightColumn = true;
-				cboTemp.MaxDropDownItems = (short)20;
+				cboTemp.MaxDropDownItems = 20;
 				cboTemp.ColumnHeaders = true;
 				// Column widths 30 + 60 + 100 + 100 = 290 fit within the 325 DropDownWidth.
 				// ExtendRightColumn stretches the last column over the remainder.
