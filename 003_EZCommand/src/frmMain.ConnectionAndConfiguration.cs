@@ -295,14 +295,14 @@ namespace EZCommand
                 _frmProgress.EventUserCancel += new SystemFrameworkCS.frmProgress.dlgEventUserCancel(_frmProgress_EventUserCancel);
                 lock (_frmProgress)
                 {
-                    _bwWriteConfigurationToDisk1 = new BackgroundWorker();
-                    _bwWriteConfigurationToDisk1.WorkerReportsProgress = true;
-                    _bwWriteConfigurationToDisk1.WorkerSupportsCancellation = true;
-                    _bwWriteConfigurationToDisk1.DoWork +=
+                    _bwWriteConfigurationToDisk = new BackgroundWorker();
+                    _bwWriteConfigurationToDisk.WorkerReportsProgress = true;
+                    _bwWriteConfigurationToDisk.WorkerSupportsCancellation = true;
+                    _bwWriteConfigurationToDisk.DoWork +=
                         new DoWorkEventHandler(DoConfigurationSave);
-                    _bwWriteConfigurationToDisk1.ProgressChanged +=
+                    _bwWriteConfigurationToDisk.ProgressChanged +=
                         new ProgressChangedEventHandler(ConfigurationSaveProgressChanged);
-                    _bwWriteConfigurationToDisk1.RunWorkerCompleted +=
+                    _bwWriteConfigurationToDisk.RunWorkerCompleted +=
                         new RunWorkerCompletedEventHandler(ConfigurationSaveCompleted);
                 }
 
@@ -312,9 +312,9 @@ namespace EZCommand
                     UpdateCurrentConfiguration();
                 }
 
-                if (!_bwWriteConfigurationToDisk1.IsBusy)
+                if (!_bwWriteConfigurationToDisk.IsBusy)
                 {
-                    _bwWriteConfigurationToDisk1.RunWorkerAsync(onlyPOS); //Asynchronously begins writing to disk.
+                    _bwWriteConfigurationToDisk.RunWorkerAsync(onlyPOS); //Asynchronously begins writing to disk.
                 }
 
                 // ShowDialog blocks this method until the dialog is closed, by the user or by
@@ -324,7 +324,7 @@ namespace EZCommand
                 _frmProgress.Dispose();
                 _frmProgress = null;
                 // A save the user cancelled returns false, so the caller does not go on.
-                return !_bwWriteConfigurationToDisk1.CancellationPending;
+                return !_bwWriteConfigurationToDisk.CancellationPending;
             }
             catch (Exception ex)
             {

@@ -54,7 +54,7 @@ namespace EZCommand
 		private System.Threading.Timer _tmrDateTime;
 		private bool _blnCommunicationFailedInvoke;
 		private Thread _thdLCRSearch;
-		private BackgroundWorker _bwWriteConfigurationToDisk1;
+		private BackgroundWorker _bwWriteConfigurationToDisk;
 		private TabPage _tpgPOS;
 		private frmProgress _frmProgress;
 		private bool _blnCancel;
@@ -291,10 +291,10 @@ namespace EZCommand
                 _log.Debug("START: _frmProgress_EventUserCancel");
 				// CancelAsync throws when the worker does not support cancellation, so the flag is
 				// tested first.
-				if(_bwWriteConfigurationToDisk1.WorkerSupportsCancellation == true)
+				if(_bwWriteConfigurationToDisk.WorkerSupportsCancellation == true)
 				{
 					// Cancel the asynchronous operation.
-					_bwWriteConfigurationToDisk1.CancelAsync();
+					_bwWriteConfigurationToDisk.CancelAsync();
 				}
             }
             catch(Exception eException)
