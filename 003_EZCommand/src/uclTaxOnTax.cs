@@ -400,7 +400,7 @@ namespace EZCommand
                     if (idx != TaxIDIndex)  // don't change value for self
                     {
                         // Mask of another tax, telling which taxes that tax is charged on.
-                        intTempSel = (uint)SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetTaxOnTax(idx);
+                        intTempSel = SystemFrameworkCS.clsVariablesCS._clsLCRComm.GetTaxOnTax(idx);
 
                         // If tax idx is already charged on the current tax, charging the current
                         // tax on idx would make each depend on the other. Example: editing C
