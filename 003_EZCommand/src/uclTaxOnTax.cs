@@ -405,7 +405,7 @@ namespace EZCommand
                         // If tax idx is already charged on the current tax, charging the current
                         // tax on idx would make each depend on the other. Example: editing C
                         // (index 2, bit 0x10) while 0x10 is set in A's mask disables box A.
-                        if ((intTempSel & ((uint)0x4 << TaxIDIndex)) != 0)  // if true, then cause circular ref, don't allow param to be changeable
+                        if ((intTempSel & (TAX_ID_A_BIT << TaxIDIndex)) != 0)  // if true, then cause circular ref, don't allow param to be changeable
                             DisableIndex(idx, false, true);  // it would cause circular ref if used
                     }
                 }
