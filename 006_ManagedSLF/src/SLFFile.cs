@@ -272,8 +272,7 @@ namespace ManagedSLF
                     rc = (ReturnCode)NativeMethods.SLFDeleteFile(unmanagedFileName);
                     // Rebuilds an IntPtr with the same address that StringToHGlobalAnsi returned,
                     // so the block being freed is the one that was allocated.
-                    IntPtr resetPointer = new IntPtr((void*)unmanagedFileName);
-                    System.Runtime.InteropServices.Marshal.FreeHGlobal(resetPointer);
+                    System.Runtime.InteropServices.Marshal.FreeHGlobal(new IntPtr((void*)unmanagedFileName));
                 }
             }
 
@@ -492,8 +491,7 @@ namespace ManagedSLF
                     applID = OperationId.mSLFCa_SLFSetFileName;
                     rc = (ReturnCode)NativeMethods.SLFSetFileName(fx, unmanagedFileName);
 
-                    IntPtr resetPointer = new IntPtr((void*)unmanagedFileName);
-                    System.Runtime.InteropServices.Marshal.FreeHGlobal(resetPointer);
+                    System.Runtime.InteropServices.Marshal.FreeHGlobal(new IntPtr((void*)unmanagedFileName));
                 }
             }
             else
