@@ -1,14 +1,14 @@
 #!/usr/bin/env bash
 # Starts what stands in for SQL Server instance (local)\EnergyTrac, each part only if it is not
 # running yet: Debian's MariaDB, the databases (master's lists, ET2000TS and ET2000 from
-# 001_EnergyTrac/db; loading again keeps existing rows), and the TDS stand-in on 127.0.0.1:1433.
+# EnergyTrac/db; loading again keeps existing rows), and the TDS stand-in on 127.0.0.1:1433.
 # Also puts RenroRia's connection-string file where clsDAL looks (Program Files is "" under Mono)
 # and the NTLM user file that Integrated Security=SSPI needs (export NTLM_USER_FILE to use it), and
 # lists the instances in the registry (HKLM\SOFTWARE\Microsoft\Microsoft SQL Server).
 set -e
 cd "$(dirname "$0")/../.."
 mariadb -e "SELECT 1" >/dev/null 2>&1 || service mariadb start >/dev/null
-for f in stubs/SqlServer/master.sql 001_EnergyTrac/db/*.sql; do mariadb < "$f"; done
+for f in stubs/SqlServer/master.sql EnergyTrac/db/*.sql; do mariadb < "$f"; done
 
 [ -f /EnergyTrac/ETConnectionString.txt ] || { mkdir -p /EnergyTrac &&
   printf '%s' 'Data Source=(local)\EnergyTrac;Initial Catalog=ET2000TS;Integrated Security=SSPI' > /EnergyTrac/ETConnectionString.txt; }

@@ -1,5 +1,5 @@
 /* Stands in for the field catalogue of an LCR600 register: one row per field number, the same
- * numbering as LCRComm.clsLCPAPI.LCR_FIELDS (005_LCRComm/src/LCRComm/clsLCPAPI.cs: RenroRia's
+ * numbering as LCRComm.clsLCPAPI.LCR_FIELDS (LCRComm/src/LCRComm/clsLCPAPI.cs: RenroRia's
  * LCRF_ numbers where RenroRia numbers the field), with the field's type code, security level, the index bank it is kept per, and its value on a new
  * register. Security 9 = never editable, 11 = not used on this register. */
 #ifndef LCP_FIELDS_H
