@@ -120,16 +120,16 @@ BEGIN
 END //
 
 -- Which received customers the driver sees (chrInclude): with states given ('IA' or 'IAORNE'),
--- 'ONLY' keeps just those states' customers and 'NO' leaves them out; with a customer number
--- limit, 'G' keeps the numbers above it and 'L' those below.
-CREATE OR REPLACE PROCEDURE UpdateCustomerIncludeExclude(IN chrStateInEx CHAR(200), IN chrStateInExOnly CHAR(2),
+-- 'ONLY' or 'IN' keeps just those states' customers and 'NO' or 'EX' leaves them out; with a
+-- customer number limit, 'G' keeps the numbers above it and 'L' those below.
+CREATE OR REPLACE PROCEDURE UpdateCustomerIncludeExclude(IN chrStateInEx CHAR(200), IN chrStateInExOnly CHAR(4),
     IN chrCustNumLimit CHAR(15), IN chrGreaterLessLimit CHAR(1))
 BEGIN
   UPDATE tblMstCustomer SET chrInclude = 'Y';
   IF TRIM(IFNULL(chrStateInEx, '')) <> '' THEN
     UPDATE tblMstCustomer SET chrInclude = 'N'
-    WHERE (UPPER(TRIM(chrStateInExOnly)) IN ('ON', 'ONLY') AND NOT FIND_IN_SET(TRIM(state), REPLACE(TRIM(chrStateInEx), 'OR', ',')))
-       OR (UPPER(TRIM(chrStateInExOnly)) = 'NO' AND FIND_IN_SET(TRIM(state), REPLACE(TRIM(chrStateInEx), 'OR', ',')));
+    WHERE (UPPER(TRIM(chrStateInExOnly)) IN ('ONLY', 'IN') AND NOT FIND_IN_SET(TRIM(state), REPLACE(TRIM(chrStateInEx), 'OR', ',')))
+       OR (UPPER(TRIM(chrStateInExOnly)) IN ('NO', 'EX') AND FIND_IN_SET(TRIM(state), REPLACE(TRIM(chrStateInEx), 'OR', ',')));
   END IF;
   IF TRIM(IFNULL(chrCustNumLimit, '')) <> '' THEN
     UPDATE tblMstCustomer SET chrInclude = 'N'

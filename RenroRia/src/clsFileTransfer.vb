@@ -162,7 +162,7 @@ Public Class clsFileTransfer
             Dim sqlParam(3) As SqlParameter
             sqlParam(0) = New SqlParameter("@chrStateInEx", SqlDbType.Char)
             sqlParam(0).Value = strStateInEx
-            sqlParam(1) = New SqlParameter("@chrStateInExOnly", SqlDbType.Char, 2)
+            sqlParam(1) = New SqlParameter("@chrStateInExOnly", SqlDbType.Char, 4)
             sqlParam(1).Value = strStateInExOnly
             sqlParam(2) = New SqlParameter("@chrCustNumLimit", SqlDbType.Char, 15)
             sqlParam(2).Value = steCustNumLimit

@@ -305,6 +305,9 @@ Public Class FileTransferTests
         Try
             Assert.True(transfer.UpdateCustomerIncludeExclude("IAORNE", "ONLY", "", "", msg), msg)
             Assert.Equal({"Y", "Y", "N"}, {"F26C1", "F26C2", "F26C3"}.Select(Function(c) CStr(StandIn.Scalar("SELECT chrInclude FROM tblMstCustomer WHERE cust_id = @p0", c))).ToArray())
+            ' The setup screen's codes: EX leaves the state's customers out
+            Assert.True(transfer.UpdateCustomerIncludeExclude("IA", "EX", "", "", msg), msg)
+            Assert.Equal({"N", "Y", "Y"}, {"F26C1", "F26C2", "F26C3"}.Select(Function(c) CStr(StandIn.Scalar("SELECT chrInclude FROM tblMstCustomer WHERE cust_id = @p0", c))).ToArray())
         Finally
             transfer.UpdateCustomerIncludeExclude("", "", "", "", msg)
             StandIn.Execute("DELETE FROM tblMstCustomer WHERE cust_id IN ('F26C1', 'F26C2', 'F26C3')")
