@@ -109,6 +109,7 @@ namespace SLF
                     284,
                     FileStartup.mSLF_FILE_DESIRED);
 
+                this._slfFile.Close();
                 this._slfFile = new SLFFile(fileOK);
                 if (this._slfFile.SetSafeWrites(1) == ReturnCode.mSLFr_OK)
                 {

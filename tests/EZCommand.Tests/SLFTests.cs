@@ -52,6 +52,15 @@ namespace EZCommand.Tests
             Assert.False(language.ReadIndexFromFile(ref text, 14));
             Assert.Equal("", text);
             language.Dispose();
+
+            // Each group box of a tab loads and disposes it again (clsFields), more often than
+            // the library has file handles.
+            for (int i = 0; i < 64; i++)
+            {
+                language = new clsSLF();
+                Assert.True(language.LoadLanguageFile(path));
+                language.Dispose();
+            }
         }
 
         [Fact]
