@@ -93,7 +93,7 @@ Public Class Download
         ProgressBarControl1.Show()
         ProgressBarControl1.Properties.Step = 1
         Try
-            Dim value As Integer = DownloadFileHttp("http://downloads.example/images/releases/EZCommand.msi", Application.StartupPath & "\" & "EZCommand" & ".msi")
+            Dim value As Integer = DownloadFileHttp("https://downloads.example/images/releases/EZCommand.msi", Application.StartupPath & "\" & "EZCommand" & ".msi")
             If value = 0 Then
                 MessageBox.Show("File is not available to download", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else

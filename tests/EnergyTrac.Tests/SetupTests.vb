@@ -445,4 +445,25 @@ Public Class SetupTests
             StandIn.Execute("DELETE FROM tblMstItemMaster1 WHERE initm LIKE 'S25%'")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LCREZCommandsDownloadAsksForTheInstallerOverAnEncryptedLink()
+        ' A proxy on the loopback keeps the first line of the download's request.
+        Dim proxy As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        proxy.Start()
+        Dim asked = proxy.AcceptTcpClientAsync().ContinueWith(Function(t)
+                                                                  Using client = t.Result, reader As New StreamReader(client.GetStream())
+                                                                      Return reader.ReadLine()
+                                                                  End Using
+                                                              End Function)
+        Dim kept = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(proxy.LocalEndpoint, Net.IPEndPoint).Port)
+        Try
+            RunForm(New Energy_Trac.Download, Sub(f) Return)
+            Assert.Equal("CONNECT downloads.example:443 HTTP/1.1", asked.Result)
+        Finally
+            Net.WebRequest.DefaultWebProxy = kept
+            proxy.Stop()
+        End Try
+    End Sub
 End Class
