@@ -271,9 +271,9 @@ Public Class Menu
             If MessageBox.Show("Do you really want to exit the application?", " Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
 
                 ' An Allow Read rule for "everyone" is added to the program folder's access list
-                ' before exit. If SetAccessControl fails, control jumps to the outer Catch. That
-                ' skips the meter shutdown and Application.Exit, and the application stays open.
-                ' Where the platform keeps no such lists (Mono), the folder's own permissions stand.
+                ' before exit. A user without the right to change that list gets the refusal
+                ' logged, and the meter shutdown and Application.Exit still run. Where the
+                ' platform keeps no such lists (Mono), the folder's own permissions stand.
                 Try
                 Dim directoryInfo As DirectoryInfo = New DirectoryInfo(Application.StartupPath)
                 Dim directorySecurity As System.Security.AccessControl.DirectorySecurity = directoryInfo.GetAccessControl
@@ -284,6 +284,8 @@ Public Class Menu
                 'then set the access control on the object
                 directoryInfo.SetAccessControl(directorySecurity)
                 Catch ex As PlatformNotSupportedException
+                Catch ex As UnauthorizedAccessException
+                    WriteLog1("Menu: Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
                 End Try
                 ' Meter shutdown is offered only for MeterType 1 and only when the driver answers
                 ' Yes.
