@@ -130,8 +130,8 @@ Partial Public Class TestScroll
         End Try
     End Sub
     ''' <summary>
-    ''' Fills dsDisplay with booking or split locations for the current viewer. For any other viewer
-    ''' name it returns without loading anything.
+    ''' Fills dsDisplay with booking or split locations for the current viewer and takes them as
+    ''' tblLocations. For any other viewer name it returns without loading anything.
     ''' </summary>
     Private Sub LoadLocations()
 
@@ -155,6 +155,7 @@ Partial Public Class TestScroll
                     Exit Sub
 
             End Select
+            tblLocations = dsDisplay.Tables("tblLocations")
 
         Catch ex As Exception
             MessageBox.Show("An error has occurred selecting the location data. " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -194,6 +195,14 @@ Partial Public Class TestScroll
                 drLoc("bp_no") = "*"
                 drLoc("bpname") = "All Locations"
                 tblLocations.Rows.InsertAt(drLoc, 0)
+                ' The list shows its "Display-" columns.
+                tblLocations.Columns.Add("Display-Location", GetType(String), "bp_no")
+                tblLocations.Columns.Add("Display-Name", GetType(String), "bpname")
+                objLookUp.LookupDataTable = tblLocations
+                objLookUp.DisplayMember = "bpname"
+                objLookUp.ValueMember = "bp_no"
+                objLookUp.FormText = "Location Selection"
+                objLookUp.ShowDialog()
 
                 If Not objConfiguration.ListItemSelected Then
 

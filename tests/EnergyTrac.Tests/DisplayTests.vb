@@ -239,6 +239,23 @@ Public Class DisplayTests
     End Sub
 
     <Fact>
+    Public Sub TestScrollListsTheSplitsLocationsAndKeepsTheOnePicked()
+        Dim kept As Object = StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'splits_location'")
+        SetConfig("DataViewerSelectionName", "View Splits")
+        SetConfig("SplitsLocation", "")
+        ' A pick made in an earlier list is still flagged.
+        SetConfig("ListItemSelected", True)
+        Try
+            Using screen As New Energy_Trac.TestScroll
+                Drive(Sub() screen.ShowDialog(), Sub(f) If TypeOf f Is Energy_Trac.Lookup Then Pick(f, "U27") Else CloseForm(f), New List(Of String))
+            End Using
+            Assert.Equal("U27", CStr(StandIn.Scalar("SELECT chrParamValue FROM tblMstConfig WHERE chrID = 'splits_location'")).Trim)
+        Finally
+            StandIn.Execute("UPDATE tblMstConfig SET chrParamValue = @p0 WHERE chrID = 'splits_location'", If(kept, DBNull.Value))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TankWagonInventoryShowsTheTrucksProductsAndItems()
         Dim bulk As DataTable = Nothing, items As DataTable = Nothing, messages As New List(Of String)
         Using menu As New Energy_Trac.MenuDisplayFiles
