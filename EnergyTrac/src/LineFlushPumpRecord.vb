@@ -483,6 +483,8 @@ Public Class LineFlushPumpRecord
                             objLookUp.FormText = "Item Selection"
                             objLookUp.MultiSelectionMode = False
                             objLookUp.LookupDataTable = dsIntDeptTransfer.Tables("tblGetItems")
+                            objLookUp.DisplayMember = "indesc"
+                            objLookUp.ValueMember = "initm"
                             objLookUp.ShowDialog()
                             If Startup.objConfiguration.ListItemSelected = True Then
                                 strItemID = Trim(Startup.objConfiguration.ListReturnValue)
@@ -654,6 +656,8 @@ Public Class LineFlushPumpRecord
             objLookUp.FormText = "Item Selection"
             objLookUp.MultiSelectionMode = False
             objLookUp.LookupDataTable = dsIntDeptTransfer.Tables("tblGetItems")
+            objLookUp.DisplayMember = "indesc"
+            objLookUp.ValueMember = "initm"
             objLookUp.ShowDialog()
             If Startup.objConfiguration.ListItemSelected = True Then
                 strSelectedItem = Trim(Startup.objConfiguration.ListReturnValue)
