@@ -233,6 +233,7 @@ Partial Public Class InvoiceMeter
         'Descripton: This event fires when the stop button is pressed.  It stops the meters in use.
         '***********************************************************************
         Dim bytResponse As Byte
+        Dim strStopError As String = ""
         Try
             ' LCR registers get a stop command for each meter in use, with the meter number (1 or
             ' 2) as the device byte.
@@ -242,8 +243,10 @@ Partial Public Class InvoiceMeter
                     Try
                         WriteLog(System.DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
                         bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytResponse, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
+                        If bytReturnStatus <> 0 Then strStopError = "LCR Issue Command error, rc=" & Str(bytReturnStatus)
                     Catch exError As Exception
                         WriteLog("Error Message:" & exError.Message & "Error Description :" & exError.StackTrace + " Line No: " + FindLineNumber(exError))
+                        strStopError = exError.Message
                     End Try
 
                 End If
@@ -253,12 +256,16 @@ Partial Public Class InvoiceMeter
                     Try
                         WriteLog(System.DateTime.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
                         bytReturnStatus = clsMeterInterface.LCP02IssueCommand(bytResponse, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
+                        If bytReturnStatus <> 0 Then strStopError = "LCR Issue Command error, rc=" & Str(bytReturnStatus)
                     Catch exError As Exception
                         WriteLog(exError.Message)
+                        strStopError = exError.Message
                     End Try
 
                 End If
 
+                ' A failed stop is shown by the Catch below instead, and the abort flag stays unset.
+                If strStopError <> "" Then Throw New Exception(strStopError & " The stop command has failed.")
                 MessageBox.Show("The delivery has been STOPPED! You MUST go to the LC Register(s) and turn the Red Switch(s) to Print", "MeterInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Else

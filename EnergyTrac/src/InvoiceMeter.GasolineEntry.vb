@@ -12,16 +12,19 @@ Partial Public Class InvoiceMeter
         Try
             ' Register type 2 is stopped by sending LCP02IssueCommand to each meter in use. Meter
             ' 1 is target address 1 and meter 2 is address 2. Each send has its own Try, so a
-            ' failure on meter 1 is only logged and meter 2 is still stopped.
+            ' failure on meter 1 is logged and kept, and meter 2 is still stopped.
             If intRegisterType = 2 Then
                 Dim tgtAddr As Byte
+                Dim strStopError As String = ""
                 If boolUseMeter1 = True Then
                     tgtAddr = 1
                     Try
                         WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
                         bytReturnStatus = clsMeterInterface.LCP02IssueCommand(tgtAddr, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
+                        If bytReturnStatus <> 0 Then strStopError = "LCR Issue Command error, rc=" & Str(bytReturnStatus)
                     Catch ex As Exception
                         WriteLog(ex.Message)
+                        strStopError = ex.Message
                     End Try
                 End If
                 If boolUseMeter2 = True Then
@@ -29,13 +32,15 @@ Partial Public Class InvoiceMeter
                     Try
                         WriteLog(Date.Now & ":Sending LCP02IssueCommand to meter. " & 1 & "," & 1)
                         bytReturnStatus = clsMeterInterface.LCP02IssueCommand(tgtAddr, clsMeterInterface.LCRC_STOP, clsMeterInterface.LCRM_WAIT)
+                        If bytReturnStatus <> 0 Then strStopError = "LCR Issue Command error, rc=" & Str(bytReturnStatus)
                     Catch ex As Exception
                         WriteLog(ex.Message)
+                        strStopError = ex.Message
                     End Try
                 End If
-                ' This warning appears even if either command failed, because errors above are
-                ' only logged and bytReturnStatus is not checked. Only the status of the last
-                ' command sent is kept.
+                ' A failed stop goes to the Catch below, which shows it instead of this warning and
+                ' leaves the abort flag unset, so the delivery screen stays up.
+                If strStopError <> "" Then Throw New Exception(strStopError & " The stop command has failed.")
                 MessageBox.Show("The delivery has been STOPPED! You MUST go to the LC Register(s) and turn the Red Switch(s) to Print", "MeterInterface", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ElseIf intRegisterType = 3 Then
                 If boolUseMeter1 = True Then

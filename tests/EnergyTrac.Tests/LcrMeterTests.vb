@@ -79,6 +79,50 @@ Public Class LcrMeterTests
     End Sub
 
     ''' <summary>
+    ''' Stop pressed once the delivery has reached its preset: the register refuses it (nothing flows),
+    ''' which the screen tells the driver instead of STOPPED; the delivery, still open, is then ended at
+    ''' the switch and recorded.
+    ''' </summary>
+    <Fact>
+    Public Sub AStopTheRegisterRefusesIsShownAsFailed()
+        MeterTests.Prepare(2, 1)
+        StartRegister()
+        Try
+            Using menu As New Energy_Trac.MenuInterDepartmentTransfer
+                Dim pressStop As Func(Of Boolean) =
+                    Function()
+                        Dim m = Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().FirstOrDefault(Function(f) f.Visible)
+                        If m Is Nothing OrElse CType(MeterTests.Member(m, "lblMessage"), Control).Text <> "Delivery in Progress....." OrElse Val(RenroRia.clsMeterInterface.GetMeterGrossAmount(1)) < 1000 Then Return False
+                        m.BeginInvoke(New MethodInvoker(Sub() CType(MeterTests.Member(m, "btnCommand3"), Button).PerformClick()))
+                        Return True
+                    End Function
+                ' The switch turned to print, unless the screen has already closed.
+                Dim turn As Func(Of Boolean) = TurnToPrint()
+                Dim turnIfOpen As Func(Of Boolean) = Function() Not Application.OpenForms.OfType(Of Energy_Trac.InvoiceMeter)().Any(Function(f) f.Visible) OrElse turn()
+                ' Back on the ticket (an aborted delivery leaves it asking an item, the last pick): the
+                ' delivery's meter record, then the ticket closed unsaved (once a recorded delivery's line
+                ' is on it).
+                Dim recorded As Object = Nothing
+                Dim close As Func(Of Boolean) =
+                    Function()
+                        Dim t = MeterTests.Ticket(0)
+                        If t Is Nothing Then Return False
+                        recorded = StandIn.Scalar("SELECT CONCAT_WS('|', ItemID, EndGallons) FROM tblMeterRecord WHERE TicketNo = 'V22T00011' AND Type = 'TRN'")
+                        If recorded IsNot Nothing AndAlso MeterTests.Ticket(1) Is Nothing Then Return False
+                        t.Close()
+                        Return True
+                    End Function
+                Dim texts = MeterTests.Drive(menu, {DialogResult.Yes, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes}, {"V01", "V02", "V22A", "V22A"},
+                                             {MeterTests.ClickMenu(menu, "btnWriteTransferTicket"), MeterTests.Preset("txtGasoline", 2, "100"), pressStop, turnIfOpen, close, Function() MeterTests.Visible() = 1})
+                Assert.Contains("LCR Issue Command error, rc= 120 The stop command has failed.", texts)
+                Assert.Equal("V22A|100.00", CStr(recorded))
+            End Using
+        Finally
+            MeterTests.Cleanup()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A delivery at the register itself (its preset in tenths, run and end), as the day before
     ''' left its totalizer.
     ''' </summary>
