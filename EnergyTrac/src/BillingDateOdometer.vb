@@ -484,14 +484,11 @@ Public Class BillingDateOdometer
                 strTruckNumber1 = Mid(strReturnValue, 30, 4)
                 strDriverNumber1 = Mid(strReturnValue, 36, 4)
                 strTotalizerReading1 = Mid(strReturnValue, 70, 8)
-                ' One leading "0" and one trailing "0" are removed before dividing by 10.
-                ' "01234560" becomes "1234560", then "123456", then 12345.6.
+                ' The field is in hundredths: one leading "0" is removed before dividing by 100.
+                ' "01234560" becomes "1234560", then 12345.6.
                 If Mid(strTotalizerReading1, 1, 1) = "0" Then strTotalizerReading1 = Mid(strTotalizerReading1, 2)
-                If Mid(strTotalizerReading1, Len(strTotalizerReading1), 1) = "0" Then
-                    strTotalizerReading1 = Mid(strTotalizerReading1, 1, Len(strTotalizerReading1) - 1)
-                End If
                 ' Val of an empty string is 0, so an empty field is recorded as 0.
-                strTotalizerReading1 = Val(strTotalizerReading1) / 10
+                strTotalizerReading1 = Val(strTotalizerReading1) / 100
 
                 Application.DoEvents()
                 Threading.Thread.Sleep(1000)
@@ -526,10 +523,7 @@ Public Class BillingDateOdometer
                 strDriverNumber1 = Mid(strReturnValue, 36, 4)
                 strTotalizerReading2 = Mid(strReturnValue, 70, 8)
                 If Mid(strTotalizerReading2, 1, 1) = "0" Then strTotalizerReading2 = Mid(strTotalizerReading2, 2)
-                If Mid(strTotalizerReading2, Len(strTotalizerReading2), 1) = "0" Then
-                    strTotalizerReading2 = Mid(strTotalizerReading2, 1, Len(strTotalizerReading2) - 1)
-                End If
-                strTotalizerReading2 = Val(strTotalizerReading2) / 10
+                strTotalizerReading2 = Val(strTotalizerReading2) / 100
 
                 If strTotalizerReading1 Is Nothing Then strTotalizerReading1 = 0
                 If strTotalizerReading2 Is Nothing Then strTotalizerReading2 = 0

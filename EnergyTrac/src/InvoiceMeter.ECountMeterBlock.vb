@@ -173,22 +173,19 @@ Partial Public Class InvoiceMeter
 
                     If Not clsMeterInterface.strNetTotalizer1 Is Nothing Then
                         If clsMeterInterface.strNetTotalizer1.Trim <> "" Then
-                            ' One leading zero and one trailing zero are removed, then the rest is
-                            ' divided by 10. For example, "0123450" becomes "12345", which gives
-                            ' 1234.5.
+                            ' The field is in hundredths: one leading zero is removed, then the
+                            ' rest is divided by 100. For example, "01234560" becomes "1234560",
+                            ' which gives 12345.6.
                             If Mid(clsMeterInterface.strNetTotalizer1, 1, 1) = "0" Then
                                 ' The trimmed text is written back to the shared clsMeterInterface
                                 ' field, so each further call trims it again.
                                 clsMeterInterface.strNetTotalizer1 = Mid(clsMeterInterface.strNetTotalizer1, 2)
                             End If
 
-                            If Mid(clsMeterInterface.strNetTotalizer1, Len(clsMeterInterface.strNetTotalizer1), 1) = "0" Then
-                                clsMeterInterface.strNetTotalizer1 = Mid(clsMeterInterface.strNetTotalizer1, 1, Len(clsMeterInterface.strNetTotalizer1) - 1)
-                            End If
-                            decNetTotalizer1 = Val(clsMeterInterface.strNetTotalizer1) / 10
+                            decNetTotalizer1 = Val(clsMeterInterface.strNetTotalizer1) / 100
 
                             ' A whole number such as 1234 is printed as "1234.0" so the register
-                            ' always shows one decimal place.
+                            ' always shows a decimal place.
                             If InStr(decNetTotalizer1.ToString.Trim, ".", CompareMethod.Text) = 0 Then
                                 strMeterBlock(8) = "Totalizer Register 1: " & decNetTotalizer1.ToString.Trim & ".0"
                             Else
@@ -229,10 +226,7 @@ Partial Public Class InvoiceMeter
                                 clsMeterInterface.strNetTotalizer2 = Mid(clsMeterInterface.strNetTotalizer2, 2)
                             End If
 
-                            If Mid(clsMeterInterface.strNetTotalizer2, Len(clsMeterInterface.strNetTotalizer2), 1) = "0" Then
-                                clsMeterInterface.strNetTotalizer2 = Mid(clsMeterInterface.strNetTotalizer2, 1, Len(clsMeterInterface.strNetTotalizer2) - 1)
-                            End If
-                            decNetTotalizer2 = Val(clsMeterInterface.strNetTotalizer2) / 10
+                            decNetTotalizer2 = Val(clsMeterInterface.strNetTotalizer2) / 100
                             If InStr(decNetTotalizer2.ToString.Trim, ".", CompareMethod.Text) = 0 Then
                                 strMeterBlock(14) = "Totalizer Register 2: " & decNetTotalizer2.ToString.Trim & ".0"
                             Else

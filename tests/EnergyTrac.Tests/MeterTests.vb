@@ -296,6 +296,24 @@ Public Class MeterTests
         End Using
     End Sub
 
+    ''' <summary>The eCount delivery record's totalizer (hundredths) goes on the ticket block at its scale, whatever its last digit.</summary>
+    <Fact>
+    Public Sub ECountTicketBlockReadsTheTotalizerInHundredths()
+        Using screen As New Energy_Trac.InvoiceMeter
+            Try
+                RenroRia.clsMeterInterface.strMeterReading1 = "100"
+                RenroRia.clsMeterInterface.strNetTotalizer1 = "01234567"
+                Config.MeterTypeInvoiceOrTransfer = ""
+                GetType(Energy_Trac.InvoiceMeter).GetMethod("ProcessECountMeterBlock", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, Nothing)
+                Assert.Equal("Totalizer Register 1: 12345.67", RenroRia.clsMeterInterface.MeterBlock(8))
+            Finally
+                RenroRia.clsMeterInterface.strMeterReading1 = ""
+                RenroRia.clsMeterInterface.strNetTotalizer1 = ""
+                RenroRia.clsMeterInterface.MeterBlock = Nothing
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MidCom8000TransferOfTwoProductsRunsOneMeterDeliveryEach()
         Prepare(4, 1)
