@@ -5,7 +5,7 @@ Partial Public Class InvoiceMeter
     ''' Builds one "~"-joined string per meter for MeterValues. For each enabled meter it then reads
     ''' the amount, totalizer and sale number. It writes one meter record for the configured
     ''' document type and closes the meter link. An exception from an amount read or from the insert
-    ''' is only logged, and everything after it is skipped, including LCP02Close.
+    ''' is logged and passed on to the caller, whose Catch closes the link and the form.
     ''' </summary>
     Private Sub LCRprocessMeterBlock(ByVal arrMeterReading1(,) As String, ByVal arrMeterreading2(,) As String)
         Try
@@ -171,7 +171,7 @@ Partial Public Class InvoiceMeter
                         If strMeter1NetAmt <> "" Then
                             ' This is an implicit String-to-Double conversion. A non-numeric
                             ' string throws to the outer Catch, so no record is written and the
-                            ' link is not closed.
+                            ' error goes on to the caller.
                             dblMeterReading1 = strMeter1NetAmt
                             WriteLog(System.DateTime.Now & ": 1 Net Amount: " & dblMeterReading1)
                         Else
@@ -283,8 +283,8 @@ Partial Public Class InvoiceMeter
             If Startup.objConfiguration.MeterTypeInvoiceOrTransfer = "Transfer" Then
                 ' Amounts and totalizers are divided by 10, and item codes are cut to their first
                 ' 10 characters. The time is zero-padded "HH:mm", so 9:05 becomes "09:05". A False
-                ' return throws with strErrMsg; the outer Catch only logs it, so MeterValues is
-                ' not set and LCP02Close is not reached.
+                ' return throws with strErrMsg; the outer Catch logs it and passes it on, so
+                ' MeterValues is not set here and the caller closes the link.
                 If Not objclsInvoice.InsertInvoiceMeterRecord(Startup.objConfiguration.BillingDate, 0.0, (dblMeterReading1 / 10), (dblTotalizer1 / 10), strMeterSaleNo1, "", RenroRia.clsMeterInterface.strDriverNumber1.Trim(), Startup.objConfiguration.MeterType, "", Mid(Trim(strMeter1Item), 1, 10), "TRN", CheckLastTransferNumber(), 0.0, dblMeterReading2 / 10, dblTotalizer2 / 10, Mid(Trim(strMeter2Item), 1, 10), Hour(Now()).ToString().Trim.PadLeft(2, "0") & ":" & Minute(Now()).ToString().Trim.PadLeft(2, "0"), strMeterSaleNo2, strErrMsg) Then
                     Throw New Exception(strErrMsg)
                 End If
@@ -321,6 +321,7 @@ Partial Public Class InvoiceMeter
 
         Catch ex As Exception
             WriteLog(ex.Message)
+            Throw
         End Try
     End Sub
     ''' <summary>
