@@ -14,8 +14,8 @@ Partial Public Class InvoiceMeter
         ' This routine runs the whole metered delivery. When intRegisterType is 2 it polls the
         ' LCP02 registers through clsMeterInterface. Otherwise it drives the meter with command
         ' strings on the serial port. Either way it builds the reading lines, stores a meter
-        ' record and closes the form. Every abort and fatal exit sets MeterValues and MeterBlock
-        ' to Nothing before closing, so no partial reading is left in clsMeterInterface.
+        ' record and closes the form. Every abort and fatal switch error sets MeterValues and
+        ' MeterBlock to Nothing before closing, so no partial reading is left in clsMeterInterface.
         Dim blnEnableNo1 As Boolean
         Dim blnEnableNo2 As Boolean
         Dim intGetSwitchMeter1 As Integer
@@ -1201,7 +1201,7 @@ Partial Public Class InvoiceMeter
                     If Not objclsInvoice.InsertInvoiceMeterRecord(Startup.objConfiguration.BillingDate, 0, dblMeterReading1 / 10, dblTotalizer1 / 10, strMeterSaleNo1, "", clsMeterInterface.strDriverNumber1.Trim, Startup.objConfiguration.MeterType, _
                                                              "", Mid(Trim(strMeter1Item), 1, 10), "TRN", CheckLastTransferNumber(), 0, dblMeterReading2 / 10, dblTotalizer2 / 10, Mid(Trim(strMeter2Item), 1, 10), Hour(Now).ToString.Trim.PadLeft(2, "0"c) & ":" & Minute(Now).ToString.Trim.PadLeft(2, "0"c), strMeterSaleNo2, strErrMsg) Then
                         ' A failed insert throws to the outer handler. That skips setting
-                        ' MeterValues, LCP02Close and the final Me.Close below.
+                        ' MeterValues; the handler closes the LCP02 interface and the form.
                         Throw (New Exception(strErrMsg))
                     End If
                 ElseIf Startup.objConfiguration.MeterTypeInvoiceOrTransfer = "LFT" Then
@@ -1482,10 +1482,16 @@ Partial Public Class InvoiceMeter
 
 
         Catch ex As Exception
-            ' Any failure is shown and logged here. This path does not close the form, the port or
-            ' the LCP02 interface.
+            ' Any failure is shown and logged here, then the LCP02 interface or the port is closed
+            ' and the form closes. MeterValues and MeterBlock are left as they are.
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             WriteLog("Error Message:" & ex.Message & "Error Description :" & ex.StackTrace & " Line No: " & FindLineNumber(ex))
+            If intRegisterType = 2 Then
+                bytReturnStatus = clsMeterInterface.LCP02Close()
+            ElseIf comPort.PortOpen = True Then
+                comPort.PortOpen = False
+            End If
+            Me.Close()
         End Try
 
     End Sub
