@@ -31,6 +31,7 @@ Partial Public Class InvoiceMeter
         Dim m_iIntAttListOfMeter1(100, 2) As String
         Dim m_iIntAttListOfMeter2(100, 2) As String
         Dim blnMeterPrintStatus As Boolean = False
+        Dim blnMeterPrintStatus2 As Boolean = False
         Dim m_iIntNoOfAttemptsOfMeter1 As Integer
         Dim m_iIntNoOfAttemptsOfMeter2 As Integer
         Dim intGetSwitchMeter2 As Integer
@@ -580,9 +581,9 @@ Partial Public Class InvoiceMeter
                             ElseIf intGetSwitchMeter1 = 2 And boolPrintCheck = True Then
 
 
-                                ' In the two-register loop blnMeterPrintStatus is shared by both
-                                ' registers. A state-1 report from either one clears it, and a
-                                ' capture on either one sets it.
+                                ' In the two-register loop blnMeterPrintStatus is register 1's and
+                                ' blnMeterPrintStatus2 register 2's: each register's state-1 report
+                                ' clears its own flag, and a capture on it sets it.
                                 If blnMeterPrintStatus = False Then
 
 
@@ -651,7 +652,7 @@ Partial Public Class InvoiceMeter
                                 'Need to set this True so that it is reset for the next loop
                                 boolPrintCheck2 = True
                                 boolInterrupt = False
-                                blnMeterPrintStatus = False
+                                blnMeterPrintStatus2 = False
 
                                 lblMessage.Text = "Delivery in Progress....."
                                 Application.DoEvents()
@@ -659,7 +660,7 @@ Partial Public Class InvoiceMeter
                             ElseIf intGetSwitchMeter2 = 2 And boolPrintCheck2 = True Then
 
 
-                                If blnMeterPrintStatus = False Then
+                                If blnMeterPrintStatus2 = False Then
 
 
                                     'here we are going to put the data we have just read into the array
@@ -682,7 +683,7 @@ Partial Public Class InvoiceMeter
 
                                     End If
 
-                                    blnMeterPrintStatus = True
+                                    blnMeterPrintStatus2 = True
 
                                 End If
 
