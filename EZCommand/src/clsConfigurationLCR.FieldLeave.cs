@@ -188,8 +188,8 @@ namespace EZCommand {
                 if (ctl.GetType().Name == "TextBox" && dbl != -2147483648) {
                     // Percentage and unsigned short fields follow the rules below. In these, zero
                     // is always accepted, even when it lies outside the minimum or maximum.
-                    if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PCNT || lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_USHORT) {
-                        if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_TIMEZONE) {
+                    if (Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PCNT || lcrDataType == LCRComm.clsLCPAPI.LCR_DATA_TYPES.LCR_DATATYPE_USHORT) {
+                        if (Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_TIMEZONE) {
                             // For the time zone, values strictly between 0 and 1 are raised to 1.
                             // For example, 0.5 becomes 1 and 0 stays 0.
                             if (dbl > 0 && dbl < 1) {
@@ -199,25 +199,25 @@ namespace EZCommand {
 
                                 dbl = 1;
                             }
-                            else if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] && dbl != 0) {
+                            else if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] && dbl != 0) {
                                 canceled = true;
 
-                                StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                                StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                                dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                                dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                             }
-                            else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] && dbl != 0) {
+                            else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] && dbl != 0) {
                                 canceled = true;
 
-                                StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                                StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                                dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                                dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                             }
                         }
                         else {
                             // The two pre-heat calibration fields are checked against the raw
                             // limits, without decimal scaling.
-                            if (Convert.ToInt32(_controlTagValue.Split('|')[0]) != (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PREH_CAL_HIGH && Convert.ToInt32(_controlTagValue.Split('|')[0]) != (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PREH_CAL_LOW) {
+                            if (Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) != (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PREH_CAL_HIGH && Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) != (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PREH_CAL_LOW) {
                                 int intDecimalPlaces = 0;
                                 string strFieldValue = "";
                                 int lngDecimal = 0;
@@ -265,58 +265,58 @@ namespace EZCommand {
                                     }
                                 }
 
-                                if (Convert.ToInt32(_controlTagValue.Split('|')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PCNT) {
+                                if (Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) == (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PCNT) {
                                     // For the percentage field, only the minimum is multiplied by
                                     // the scale factor; the maximum stays unscaled. With minimum 5
                                     // and factor 10, the lowest accepted nonzero value is 50.
-                                    if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] * intDecimalPlaces && dbl != 0) {
+                                    if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] * intDecimalPlaces && dbl != 0) {
                                         canceled = true;
 
-                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + (clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] * intDecimalPlaces).ToString(), false, false, true);
+                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + (clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] * intDecimalPlaces).ToString(), false, false, true);
 
-                                        dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] * intDecimalPlaces;
+                                        dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] * intDecimalPlaces;
                                     }
-                                    else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] && dbl != 0) {
+                                    else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] && dbl != 0) {
                                         canceled = true;
 
-                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                                        dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                                        dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                                     }
                                 }
                                 else {
                                     // Other fields divide both limits by the factor. With maximum
                                     // 10000 and factor 100, values above 100 are clamped to 100.
-                                    if (dbl < (clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] / intDecimalPlaces) && dbl != 0) {
+                                    if (dbl < (clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] / intDecimalPlaces) && dbl != 0) {
                                         canceled = true;
 
-                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + (clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] / intDecimalPlaces).ToString(), false, false, true);
+                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + (clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] / intDecimalPlaces).ToString(), false, false, true);
 
-                                        dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] / intDecimalPlaces;
+                                        dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] / intDecimalPlaces;
                                     }
-                                    else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] / intDecimalPlaces && dbl != 0) {
+                                    else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] / intDecimalPlaces && dbl != 0) {
                                         canceled = true;
 
-                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + (clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] / intDecimalPlaces).ToString(), false, false, true);
+                                        StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + (clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] / intDecimalPlaces).ToString(), false, false, true);
 
-                                        dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] / intDecimalPlaces;
+                                        dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] / intDecimalPlaces;
                                     }
                                 }
                             }
                             else {
-                                if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] && dbl != 0) {
+                                if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] && dbl != 0) {
                                     canceled = true;
 
-                                    StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                                    StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                                    dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                                    dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                                 }
-                                else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] && dbl != 0) {
+                                else if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] && dbl != 0) {
                                     canceled = true;
 
-                                    StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                                    StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                                    dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                                    dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                                 }
                             }
                         }
@@ -324,20 +324,20 @@ namespace EZCommand {
                     else {
                         // For all remaining types, zero gets no exemption. Values below the
                         // minimum are raised to it.
-                        if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])] || dbl < -2147483648) {
+                        if (dbl < clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] || dbl < -2147483648) {
                             canceled = true;
 
-                            StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                            StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is below the specified minimum of " + clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                            dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                            dbl = clsVariablesCS._clsLCRComm.FieldMin[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                         }
-                        else if (clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])] > 0) {
-                            if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])]) {
+                        else if (clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] > 0) {
+                            if (dbl > clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])]) {
                                 canceled = true;
 
-                                StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])].ToString(), false, false, true);
+                                StatusDisplay.Invoke("The " + ((Control)sender).AccessibleName + " value is above the specified maximum of " + clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])].ToString(), false, false, true);
 
-                                dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0])];
+                                dbl = clsVariablesCS._clsLCRComm.FieldMax[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])];
                             }
                         }
                         else if (dbl > (long)Int32.MaxValue) {

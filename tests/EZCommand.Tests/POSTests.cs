@@ -169,6 +169,12 @@ namespace EZCommand.Tests
             Assert.Equal("HAZMAT", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 3));
             Assert.Equal("12.5000", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_UNIT_PRICE));
             Assert.Equal("\u0001", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP));
+
+            // a field id with a part after a comma, as the header lines' ids have, is checked and formatted too
+            var amount = Find<TextBox>("txtPOSMiscMiscellaneousChargeAmount");
+            amount.Tag = amount.Tag.ToString().Replace("134|", "134,0|");
+            Type(amount, "7.5");
+            Assert.Equal("7.5000", amount.Text);
         }
 
         [Fact]
