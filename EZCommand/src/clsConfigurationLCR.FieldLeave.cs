@@ -374,7 +374,7 @@ namespace EZCommand {
                             // actually differs, so leaving a field unchanged does not dirty the
                             // configuration.
                             if (foundRows[0]["Value"].ToString() != ((C1Combo)ctl).SelectedIndex.ToString()) {
-                                switch ((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(_controlTagValue.Split('|')[0])) {
+                                switch ((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])) {
                                     case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PB900_LAN_IP_ADDRESS:
                                     case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_IPCHEM_LAN_IPADDRESS:
                                     case LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PUMP_CONTROL_IPADDRESS:
@@ -391,7 +391,7 @@ namespace EZCommand {
                                         break;
                                 }
 
-                                clsVariablesCS._clsLCRComm.FieldChanged[Convert.ToInt32(_controlTagValue.Split('|')[0])] = 1;
+                                clsVariablesCS._clsLCRComm.FieldChanged[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] = 1;
 
                                 MakeConfigurationDirty();
                             }
@@ -399,7 +399,7 @@ namespace EZCommand {
                         else {
                             if (foundRows[0]["Value"].ToString() != ((C1Combo)ctl).SelectedIndex.ToString()) {
                                 foundRows[0]["Value"] = ((C1Combo)ctl).SelectedIndex;
-                                clsVariablesCS._clsLCRComm.FieldChanged[Convert.ToInt32(_controlTagValue.Split('|')[0])] = 1;
+                                clsVariablesCS._clsLCRComm.FieldChanged[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] = 1;
 
                                 MakeConfigurationDirty();
                             }

@@ -187,6 +187,13 @@ namespace EZCommand.Tests
             clsVariables._clsConfiguration.ctlWalk_Leave(lockPrice, EventArgs.Empty);
             all.Save();
             Assert.Equal("\u0001", LCR.LCPGetField((LCL.LCR_FIELDS)Convert.ToInt32(lockPrice.Tag.ToString().Split('|')[0])));
+            // a list whose field id has a part after a comma (in its tag and its row) is sent as changed too
+            lockPrice.Tag = "141,0|LIST|POS";
+            clsVariables._clsConfiguration.Configuration.Tables["POS"].Select("ID = '141'")[0]["ID"] = "141,0";
+            lockPrice.SelectedIndex = 0;
+            clsVariables._clsConfiguration.ctlWalk_Leave(lockPrice, EventArgs.Empty);
+            all.Save();
+            Assert.Equal("\u0000", LCR.LCPGetField((LCL.LCR_FIELDS)141));
 
             // a named product shows with its calibration, and the list goes on past it
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.PRODUCT, "2"));
