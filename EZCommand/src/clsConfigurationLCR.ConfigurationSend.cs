@@ -66,7 +66,7 @@ namespace EZCommand
 							{
 								if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
 							}
 						}
@@ -87,7 +87,7 @@ namespace EZCommand
 								{
 									if (intLCRModel == clsLCPAPI.LCR_MACHINE_STATUS._APT1850MI_IDLE)
 									{
-										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+										_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 									}
 								}
 							}
@@ -334,7 +334,7 @@ namespace EZCommand
 								// POS IDs also use only the part before a comma.
 								if (!clsVariablesCS._clsLCRComm.LCPSetField((LCRComm.clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0]), myRow["Value"].ToString(), out strError))
 								{
-									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"])).ToString() + " to '" + myRow["Value"].ToString() + "'";
+									_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)Convert.ToInt32(myRow["ID"].ToString().Split(',')[0])).ToString() + " to '" + myRow["Value"].ToString() + "'";
 								}
 							}
 						}

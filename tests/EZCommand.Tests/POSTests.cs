@@ -267,12 +267,19 @@ namespace EZCommand.Tests
             };
             closer.Start();
             Assert.True(clsVariables._clsConfiguration.WriteConfigurationToLCR(_main, true, false));
-            closer.Dispose();
             Assert.Equal("FREIGHT", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 5));
             Assert.Equal("\u0004", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP));
             // what the user unlocked may be written; the weights and measures fields are refused
             Assert.Contains(results, r => r.Contains("ERROR: 35") && r.Contains("linearization point"));
             Assert.DoesNotContain(results, r => r.Contains("POS") || r.Contains("MISC") || r.Contains("113"));
+
+            // locked, the register refuses the POS settings: one whose id has a part after a comma is listed too
+            File.WriteAllText(file, File.ReadAllText(file).Replace("<ID>141</ID>", "<ID>141,0</ID>"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_PASSWORD, ""));
+            LCR.RetrieveSecurityLevel();
+            Assert.True(clsVariables._clsConfiguration.WriteConfigurationToLCR(_main, true, false));
+            closer.Dispose();
+            Assert.Contains(results, r => r.Contains("setting " + (LCL.LCR_FIELDS)141 + " to '1'"));
             File.Delete(file);
         }
 
