@@ -357,6 +357,10 @@ namespace EZCommand
 					}
 				}
 
+				// A close a page's check cancelled leaves the window in use: nothing below is stopped
+				// or released, and no Exit is asked.
+				if (e.Cancel) return;
+
 				// is this is the last form in the collection and the form is not canceled then we need to stop all the threads running which the 
 				// main form spawned...such is the case with the search lcr node thread.  Since this last form that is closing is in fact
 				// the main form then we know we need to stop any other threads as well.
@@ -371,8 +375,8 @@ namespace EZCommand
 					DisableApplyToLCR();
 				}
 
-				// The comm object and the three loader controls are disposed even if the close was
-				// cancelled above, because nothing here tests e.Cancel before this point.
+				// The comm object and the three loader controls are disposed only when the close goes
+				// ahead.
 				clsVariablesCS._clsLCRComm.Dispose();
 				uclOldLoader1.Dispose();
                 uclNewLoader1.Dispose();
@@ -386,9 +390,9 @@ namespace EZCommand
 			{
                 this.Cursor = Cursors.Default;
 
-				// Runs from finally, so Exit is requested even after an exception or a close a page's
-				// check cancelled; not when the close comes from Exit itself, which closes every form anyway.
-				if (e.CloseReason != CloseReason.ApplicationExitCall) Application.Exit();
+				// Runs from finally, so Exit is requested even after an exception; not after a close a
+				// page's check cancelled, nor when the close comes from Exit itself, which closes every form anyway.
+				if (e.CloseReason != CloseReason.ApplicationExitCall && !e.Cancel) Application.Exit();
 
                 _log.Debug("END: frmMain_FormClosing");
 			}

@@ -179,6 +179,32 @@ namespace EZCommand.Tests
             Assert.False(Ez.Lcr.IsConnected);
         }
 
+        // the close taken back at a page's save question leaves the window as it was
+        [Fact]
+        public void CloseCancelledAtAPagesSaveQuestionKeepsTheWindowConnected()
+        {
+            frmMain main = Ez.Open("cancel");
+            Ez.Connect(main);
+            Ez.Find<TabControl>(main, "tabMain").SelectedTab = Ez.Find<TabPage>(main, "tbpPOSSettings");
+            var lockPrice = Ez.Find<C1.Win.C1List.C1Combo>(main, "cboPOSAllLockPrice");
+            lockPrice.SelectedIndex = 1;
+            clsVariables._clsConfiguration.ctlWalk_Leave(lockPrice, EventArgs.Empty);
+            var loader = Ez.Find<UserControl>(main, "uclOldLoader1");
+            using (var tmr = new Timer { Interval = 200 })
+            {
+                tmr.Tick += (s, e) =>
+                {
+                    foreach (Form f in Application.OpenForms.Cast<Form>().Where(f => f.GetType().Name == "MessageBoxForm").ToArray())
+                        ((Button)f.Controls.Cast<Control>().First(b => b.Text == "Cancel")).PerformClick();
+                };
+                tmr.Start();
+                main.Close();
+            }
+            Assert.False(main.IsDisposed);
+            Assert.True(Ez.Lcr.IsConnected);
+            Assert.False(loader.IsDisposed);
+        }
+
         [Fact]
         public void SearchFindsTheNodeTheRegisterMovedTo()
         {
