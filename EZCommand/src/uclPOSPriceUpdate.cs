@@ -218,6 +218,7 @@ namespace EZCommand
             catch (Exception eEx)
             {
                 _log.ErrorException(eEx.Message, eEx);
+                throw;
             }
             finally
             {
@@ -268,8 +269,8 @@ namespace EZCommand
                 UpdateStatus("Updating POS product price fields, please wait...", true, false, false);
 
                 // Commits any cell still being edited and clamps every price to the device limits
-                // before anything is written. A non-numeric price throws at the cell parse below
-                // and ends the save before any row is written.
+                // before anything is written. A non-numeric price throws in that clamping and ends
+                // the save before any row is written.
                 DeActivateGrid();
 
                 foreach (DataGridViewRow row in dgdPOSPU.Rows)

@@ -207,6 +207,12 @@ namespace EZCommand.Tests
             grid[0, 4].Value = "2.5";
             prices.Save();
             Assert.Equal("2.500", Read(LCL.LCR_FIELDS.f_Val_Unit, LCL.LCR_FIELDS.PRODUCT, 5));
+
+            // a price that is no number, below another changed one: nothing is written
+            grid[0, 4].Value = "3.5";
+            grid[0, 6].Value = "abc";
+            prices.Save();
+            Assert.Equal("2.500", Read(LCL.LCR_FIELDS.f_Val_Unit, LCL.LCR_FIELDS.PRODUCT, 5));
         }
 
         [Fact]
