@@ -356,7 +356,7 @@ namespace EZCommand
 
                     if (clsVariablesCS._clsLCRComm.IsConnected)
                     {
-                        clsVariables._clsConfiguration.POSProductPriceUpdate(dgdPOSPU[(int)POS_PRICE_GRID.PG_NAME, iRow].Value.ToString(), dgdPOSPU[(int)POS_PRICE_GRID.PG_PRICE, iRow].Value.ToString(), false, false, false);
+                        clsVariables._clsConfiguration.POSProductPriceUpdate(dgdPOSPU[(int)POS_PRICE_GRID.PG_ID, iRow].Value.ToString(), dgdPOSPU[(int)POS_PRICE_GRID.PG_PRICE, iRow].Value.ToString(), false, false, false);
                     }
 
                     // Calibration columns are filled only for products that have a name and a

@@ -216,6 +216,19 @@ namespace EZCommand.Tests
         }
 
         [Fact]
+        public void PriceUpdateKeepsThePricesItReadsForTheConfiguration()
+        {
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.PRODUCT, "2"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.f_Val_Unit, "3.25"));
+            var prices = Find<uclPOSPriceUpdate>("uclPOSPriceUpdate1");
+            prices.Activate();
+            // offline the page shows the configuration's prices
+            LCR.LCRDisconnect(250);
+            prices.Activate();
+            Assert.Equal("3.250", Find<DataGridView>("dgdPOSPU")[0, 1].Value);
+        }
+
+        [Fact]
         public void SaveConfigurationKeepsEachPOSProductsDetailsAndUpdateSendsThemBack()
         {
             // product 7's input source on the register; the register stays on product 3
