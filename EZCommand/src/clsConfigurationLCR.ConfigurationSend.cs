@@ -434,12 +434,9 @@ namespace EZCommand
 											e.Cancel = true;
 											return;
 										}
-										if (myRow["Value"].ToString() != "")
+										if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD, (intLinearization - 1).ToString(), out strError))
 										{
-											if (!clsVariablesCS._clsLCRComm.LCPSetField(clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD, (intLinearization - 1).ToString(), out strError))
-											{
-												_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
-											}
+											_strErrorArray[intErrorArray++] = "Error occurred (" + strError + ") setting " + ((clsLCPAPI.LCR_FIELDS)clsLCPAPI.LCR_FIELDS.LCR_POS_DISCOUNT_CASH_INTERVAL_INDEX_FIELD).ToString() + " to '" + myRow["Value"].ToString() + "' for POS cash discount number " + intCalibration.ToString();
 										}
 									}
 

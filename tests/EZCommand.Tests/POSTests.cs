@@ -262,6 +262,9 @@ namespace EZCommand.Tests
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, "FREIGHT"));
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP, "4"));
             Assert.True(LCR.LCPSetField((LCL.LCR_FIELDS)141, "1"));     // Lock Price, as the field file tags it
+            Assert.Equal("", Read(LCL.LCR_FIELDS.POSCashName, LCL.LCR_FIELDS.POSCashNumber, 0));   // cash discount 1, unnamed
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.POSCashInterval, "0"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.POSCashPercent, "2"));
             string file = Path.Combine(Path.GetTempPath(), "pos-" + Guid.NewGuid() + ".xml");
             clsVariables._clsConfiguration.FQN = file;
             _main.ConfigurationSave(true);
@@ -273,6 +276,9 @@ namespace EZCommand.Tests
             // the register changed since, then the file is sent back: POS settings only
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, "5"));
             Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, "OTHER"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.POSCashNumber, "0"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.POSCashInterval, "0"));
+            Assert.True(LCR.LCPSetField(LCL.LCR_FIELDS.POSCashPercent, "9"));
             string[] results = null;
             var closer = new Timer { Interval = 200 };
             closer.Tick += (o, e) =>
@@ -288,6 +294,7 @@ namespace EZCommand.Tests
             Assert.True(clsVariables._clsConfiguration.WriteConfigurationToLCR(_main, true, false));
             Assert.Equal("FREIGHT", Read(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_NAME, LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_ID, 5));
             Assert.Equal("\u0004", LCR.LCPGetField(LCL.LCR_FIELDS.LCR_FIELD_MISC_CHARGE_TAX_GROUP));
+            Assert.Equal("2.00", Read(LCL.LCR_FIELDS.POSCashPercent, LCL.LCR_FIELDS.POSCashNumber, 0, LCL.LCR_FIELDS.POSCashInterval, 0));
             // what the user unlocked may be written; the weights and measures fields are refused
             Assert.Contains(results, r => r.Contains("ERROR: 35") && r.Contains("linearization point"));
             Assert.DoesNotContain(results, r => r.Contains("POS") || r.Contains("MISC") || r.Contains("113"));
