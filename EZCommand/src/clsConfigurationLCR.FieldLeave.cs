@@ -398,7 +398,8 @@ namespace EZCommand {
                         }
                         else {
                             if (foundRows[0]["Value"].ToString() != ((C1Combo)ctl).SelectedIndex.ToString()) {
-                                foundRows[0]["Value"] = ((C1Combo)ctl).SelectedIndex;
+                                // The IP address fields listed above (PB900 LAN through TRAFO) store the displayed text here too.
+                                foundRows[0]["Value"] = Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) >= (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_PB900_LAN_IP_ADDRESS && Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0]) <= (int)LCRComm.clsLCPAPI.LCR_FIELDS.LCR_FIELD_TRAFO_IPADDRESS ? ctl.Text : (object)((C1Combo)ctl).SelectedIndex;
                                 clsVariablesCS._clsLCRComm.FieldChanged[Convert.ToInt32(_controlTagValue.Split('|')[0].Split(',')[0])] = 1;
 
                                 MakeConfigurationDirty();
