@@ -139,9 +139,11 @@ Public Class DBMigration
                         Application.DoEvents()
                         MarqueeProgressBarControl1.Text = "Updating records in " & dsTableList.Tables(0).Rows(i)("name") & "..."
                         Try
-                            cmd.CommandText = "EXEC MigrateData @TableName"
+                            cmd.CommandText = "EXEC MigrateData @TableName, @SourceDatabase"
                             cmd.Parameters.Clear()
                             cmd.Parameters.AddWithValue("@TableName", dsTableList.Tables(0).Rows(i)("name"))
+                            ' The database picked to migrate from; ET2000 when none is picked.
+                            cmd.Parameters.AddWithValue("@SourceDatabase", If(lkpDatabase.EditValue, "ET2000"))
                             cmd.ExecuteNonQuery()
                             blnInfoMsgEventFired = False
                         Catch ex As Exception

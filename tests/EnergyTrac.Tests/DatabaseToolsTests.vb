@@ -27,11 +27,19 @@ Public Class DatabaseToolsTests
         Legacy("CREATE TABLE tblMstTerms (chrTermsCode CHAR(2) NOT NULL PRIMARY KEY, chrDescription CHAR(30), chrOldCode CHAR(4))")
         Legacy("INSERT INTO tblMstTerms VALUES (@p0, @p1, @p2), (@p3, @p4, @p5)", "~1", "Net 10", "N10", "~2", "Net 20", "N20")
         StandIn.Execute("INSERT INTO tblMstTerms (chrTermsCode, chrDescription) VALUES (@p0, @p1)", "~1", "Due now")
+        ' Another legacy database, for the second run.
+        Legacy("CREATE DATABASE ET2000OLD")
+        Legacy("CREATE TABLE ET2000OLD.tblMstTerms (chrTermsCode CHAR(2) NOT NULL PRIMARY KEY, chrDescription CHAR(30))")
+        Legacy("INSERT INTO ET2000OLD.tblMstTerms VALUES (@p0, @p1)", "~3", "Net 30")
         Try
             Using form As New MigrationTool.DBMigration
                 form.Show()
                 Dim shown = MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "btnMigrate"), DialogResult.OK)
                 Assert.Equal({"Migration completed successfully."}, shown)
+                ' The database picked to migrate from is the one copied.
+                DirectCast(form.Controls.Find("lkpDatabase", True)(0), DevExpress.XtraEditors.LookUpEdit).EditValue = "ET2000OLD"
+                MessageBoxes.Answer(Sub() MessageBoxes.Click(form, "btnMigrate"), DialogResult.OK)
+                Assert.Equal("Net 30", StandIn.Scalar("SELECT chrDescription FROM tblMstTerms WHERE chrTermsCode = @p0", "~3"))
                 ' A file where a folder of the program should go: the copy fails, and so does the migration.
                 File.WriteAllText(Path.Combine(installed, "Payment"), "")
                 Directory.CreateDirectory(Path.Combine(drive, "ETXXI/Payment"))
@@ -49,6 +57,7 @@ Public Class DatabaseToolsTests
             Environment.SetEnvironmentVariable("SystemDrive", savedDrive)
             StandIn.Execute("DELETE FROM tblMstTerms WHERE chrTermsCode LIKE @p0", "~%")
             Legacy("DROP TABLE tblMstTerms")
+            Legacy("DROP DATABASE ET2000OLD")
             Directory.Delete(drive, True)
         End Try
     End Sub
