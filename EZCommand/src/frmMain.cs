@@ -809,8 +809,19 @@ namespace EZCommand
 
 		private void closeCurrentConfigurationToolStripMenuItem_Click(object sender, EventArgs e)
 		{
+			// Offline, a dirty configuration must first pass the save prompt, as for New and Open;
+			// if the prompt returns false, the configuration stays loaded. While connected, the
+			// edits went to the LCR, and closing the file is what the user is told to do.
+			if (clsVariables._clsConfiguration.IsDirty == true && clsVariablesCS._clsLCRComm.IsConnected == false)
+			{
+				if (this.ConfigurationCheckDirtySave() == false)
+				{
+					return;
+				}
+			}
+
 			// FQN is cleared before the reset, so a later plain save has no path from the closed
-			// file; no dirty check is made, so unsaved edits are lost.
+			// file.
 			clsVariables._clsConfiguration.FQN = "";
 			clsVariables._clsConfiguration.InitializeConfiguration();
 			UpdateCurrentPage();

@@ -257,6 +257,24 @@ namespace EZCommand.Tests
             clsVariables._clsConfiguration.FQN = strXml;
             Ez.Call(main, "closeCurrentConfigurationToolStripMenuItem_Click", null, EventArgs.Empty);
             Assert.Equal("", clsVariables._clsConfiguration.FQN);
+
+            // offline, closing an edited file asks first, and Cancel keeps it open
+            Ez.Call(main, "mimFileDisconnectLCR_Click", null, EventArgs.Empty);
+            Assert.True(clsVariables._clsConfiguration.LoadFieldsFromDisk(strXml));
+            var unitId = Ez.Find<TextBox>(main, "txtRegGSUnitID");
+            unitId.Text = "TRUCK 10";
+            clsVariables._clsConfiguration.ctlWalk_Leave(unitId, EventArgs.Empty);
+            using (var tmr = new Timer { Interval = 200 })
+            {
+                tmr.Tick += (s, e) =>
+                {
+                    foreach (Form f in Application.OpenForms.Cast<Form>().Where(f => f.GetType().Name == "MessageBoxForm").ToArray())
+                        ((Button)f.Controls.Cast<Control>().First(b => b.Text == "Cancel")).PerformClick();
+                };
+                tmr.Start();
+                Ez.Call(main, "closeCurrentConfigurationToolStripMenuItem_Click", null, EventArgs.Empty);
+            }
+            Assert.Equal(strXml, clsVariables._clsConfiguration.FQN);
             Ez.Close(main);
         }
 
