@@ -932,10 +932,10 @@ Public Class clsMeterInterface
     Public Structure LCRTransaction
 
         Dim temperature As Single
-        Dim customer As Long 'customer name pointer
-        Dim saleNumber As Long 'delivery sales number
-        Dim gross As Long 'gross volume
-        Dim net As Long 'net volume
+        Dim customer As Integer 'customer name pointer
+        Dim saleNumber As Integer 'delivery sales number
+        Dim gross As Integer 'gross volume
+        Dim net As Integer 'net volume
         Dim status As Integer 'status pointer
         Dim compType As Byte 'compensation type
         Dim dateFormat As Byte 'date format
@@ -943,7 +943,7 @@ Public Class clsMeterInterface
         Dim product As Byte 'product code
         Dim qtyUnits As Byte 'quantity units
         Dim tempScale As Byte 'temperature scale
-        Dim dateTime() As Byte 'date/time of delivery (ddmmyyhhmmss).
+        <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=12)> Dim dateTime() As Byte 'date/time of delivery (ddmmyyhhmmss).
     End Structure
 
 #Region "Public Declare Sub declarations from LCI"
