@@ -72,6 +72,19 @@ namespace EZCommand.Tests
             tmr.Start();
             return tmr;
         }
+
+        // answers every message box the program shows with the named button, while it runs
+        public static Timer ClickWhenMessageShown(string strButton)
+        {
+            var tmr = new Timer { Interval = 200 };
+            tmr.Tick += (s, e) =>
+            {
+                foreach (Form f in Application.OpenForms.Cast<Form>().Where(f => f.GetType().Name == "MessageBoxForm").ToArray())
+                    ((Button)f.Controls.Cast<Control>().First(b => b.Text == strButton)).PerformClick();
+            };
+            tmr.Start();
+            return tmr;
+        }
     }
 
     public class MainFormTests : IClassFixture<StoredSettings>, IDisposable
@@ -190,16 +203,8 @@ namespace EZCommand.Tests
             lockPrice.SelectedIndex = 1;
             clsVariables._clsConfiguration.ctlWalk_Leave(lockPrice, EventArgs.Empty);
             var loader = Ez.Find<UserControl>(main, "uclOldLoader1");
-            using (var tmr = new Timer { Interval = 200 })
-            {
-                tmr.Tick += (s, e) =>
-                {
-                    foreach (Form f in Application.OpenForms.Cast<Form>().Where(f => f.GetType().Name == "MessageBoxForm").ToArray())
-                        ((Button)f.Controls.Cast<Control>().First(b => b.Text == "Cancel")).PerformClick();
-                };
-                tmr.Start();
+            using (Ez.ClickWhenMessageShown("Cancel"))
                 main.Close();
-            }
             Assert.False(main.IsDisposed);
             Assert.True(Ez.Lcr.IsConnected);
             Assert.False(loader.IsDisposed);
@@ -264,16 +269,8 @@ namespace EZCommand.Tests
             var unitId = Ez.Find<TextBox>(main, "txtRegGSUnitID");
             unitId.Text = "TRUCK 10";
             clsVariables._clsConfiguration.ctlWalk_Leave(unitId, EventArgs.Empty);
-            using (var tmr = new Timer { Interval = 200 })
-            {
-                tmr.Tick += (s, e) =>
-                {
-                    foreach (Form f in Application.OpenForms.Cast<Form>().Where(f => f.GetType().Name == "MessageBoxForm").ToArray())
-                        ((Button)f.Controls.Cast<Control>().First(b => b.Text == "Cancel")).PerformClick();
-                };
-                tmr.Start();
+            using (Ez.ClickWhenMessageShown("Cancel"))
                 Ez.Call(main, "closeCurrentConfigurationToolStripMenuItem_Click", null, EventArgs.Empty);
-            }
             Assert.Equal(strXml, clsVariables._clsConfiguration.FQN);
             Ez.Close(main);
         }
